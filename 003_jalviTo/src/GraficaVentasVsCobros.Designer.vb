@@ -1,0 +1,194 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class GraficaVentasVsCobros
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Legend1 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim resources As System.ComponentModel.ComponentResourceManager
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        resources = New System.ComponentModel.ComponentResourceManager(GetType(GraficaVentasVsCobros))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnBuscar = New System.Windows.Forms.Button()
+        Me.dtAnio = New System.Windows.Forms.DateTimePicker()
+        Me.VentasCobros = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.RadPanelBar1 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement1 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.tot = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        CType(Me.VentasCobros, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanelBar1.SuspendLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(64, 78)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(42, 20)
+        Me.Label1.TabIndex = 21
+        Me.Label1.Text = "Año:"
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBuscar.Location = New System.Drawing.Point(297, 74)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(147, 30)
+        Me.btnBuscar.TabIndex = 20
+        Me.btnBuscar.Text = "Buscar"
+        Me.btnBuscar.UseVisualStyleBackColor = True
+        '
+        'dtAnio
+        '
+        Me.dtAnio.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtAnio.Location = New System.Drawing.Point(112, 78)
+        Me.dtAnio.Name = "dtAnio"
+        Me.dtAnio.Size = New System.Drawing.Size(100, 20)
+        Me.dtAnio.TabIndex = 19
+        '
+        'VentasCobros
+        '
+        ChartArea1.Area3DStyle.Inclination = 70
+        ChartArea1.Area3DStyle.Rotation = 5
+        ChartArea1.AxisX.IntervalAutoMode = System.Windows.Forms.DataVisualization.Charting.IntervalAutoMode.VariableCount
+        ChartArea1.Name = "ChartArea1"
+        Me.VentasCobros.ChartAreas.Add(ChartArea1)
+        Legend1.Name = "Legend1"
+        Me.VentasCobros.Legends.Add(Legend1)
+        Me.VentasCobros.Location = New System.Drawing.Point(7, 110)
+        Me.VentasCobros.Name = "VentasCobros"
+        Me.VentasCobros.Palette = System.Windows.Forms.DataVisualization.Charting.ChartColorPalette.Bright
+        Series1.ChartArea = "ChartArea1"
+        Series1.Legend = "Legend1"
+        Series1.Name = "Ventas"
+        Series2.ChartArea = "ChartArea1"
+        Series2.Legend = "Legend1"
+        Series2.Name = "Cobranza"
+        Me.VentasCobros.Series.Add(Series1)
+        Me.VentasCobros.Series.Add(Series2)
+        Me.VentasCobros.Size = New System.Drawing.Size(1350, 575)
+        Me.VentasCobros.TabIndex = 23
+        Me.VentasCobros.Text = "Chart1"
+        '
+        'RadPanelBar1
+        '
+        Me.RadPanelBar1.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar1.Caption = "Default Caption"
+        Me.RadPanelBar1.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadPanelBar1.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement1})
+        Me.RadPanelBar1.Location = New System.Drawing.Point(0, 705)
+        Me.RadPanelBar1.Name = "RadPanelBar1"
+        Me.RadPanelBar1.Size = New System.Drawing.Size(1385, 83)
+        Me.RadPanelBar1.TabIndex = 31
+        Me.RadPanelBar1.Text = "RadPanelBar1"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.Image = My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(1291, 37)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(78, 35)
+        Me.btnCerrar.TabIndex = 4
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'RadPanelBarGroupElement1
+        '
+        Me.RadPanelBarGroupElement1.Caption = "Gráfica Ventas vs Cobros"
+        Me.RadPanelBarGroupElement1.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement1.ContentPanel.CausesValidation = True
+        Me.RadPanelBarGroupElement1.Expanded = True
+        Me.RadPanelBarGroupElement1.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.Name = "RadPanelBarGroupElement1"
+        Me.RadPanelBarGroupElement1.Selected = True
+        Me.RadPanelBarGroupElement1.Text = "Gráfica Ventas vs Cobros"
+        '
+        'tot
+        '
+        Me.tot.AutoSize = True
+        Me.tot.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tot.Location = New System.Drawing.Point(1387, 744)
+        Me.tot.Name = "tot"
+        Me.tot.Size = New System.Drawing.Size(71, 25)
+        Me.tot.TabIndex = 32
+        Me.tot.Text = "Label5"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(641, 54)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(324, 31)
+        Me.Label2.TabIndex = 33
+        Me.Label2.Text = "Gráfica Ventas vs Cobros"
+        '
+        'GraficaVentasVsCobros
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(1385, 788)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.tot)
+        Me.Controls.Add(Me.RadPanelBar1)
+        Me.Controls.Add(Me.VentasCobros)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnBuscar)
+        Me.Controls.Add(Me.dtAnio)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "GraficaVentasVsCobros"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Grafica Ventas vs Cobros"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.VentasCobros, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanelBar1.ResumeLayout(False)
+        Me.RadPanelBar1.PerformLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnBuscar As System.Windows.Forms.Button
+    Friend WithEvents dtAnio As System.Windows.Forms.DateTimePicker
+    Friend WithEvents VentasCobros As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents RadPanelBar1 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents tot As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class

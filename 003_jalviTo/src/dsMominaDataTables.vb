@@ -1,0 +1,2 @@
+Partial Class dsMominaDataTables
+End Class

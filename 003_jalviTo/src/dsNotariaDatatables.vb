@@ -1,0 +1,6 @@
+Partial Class dsNotariaDatatables
+    Partial Public Class dtDatosOperacionDataTable
+
+    End Class
+
+End Class

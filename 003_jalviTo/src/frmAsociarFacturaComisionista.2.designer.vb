@@ -1,0 +1,49 @@
+Partial Class frmAsociarFacturaComisionista
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Public WithEvents dgComisionistas3 As System.Windows.Forms.DataGridView
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents lblSaldo3 As System.Windows.Forms.Label
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtMontoBase3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarComisionista3 As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoComisionista3 As System.Windows.Forms.TextBox
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreComisionista3 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteComision3 As System.Windows.Forms.TextBox
+    Public WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeComision3 As System.Windows.Forms.TextBox
+    Public WithEvents txtComentarios3 As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents dgComisionistas4 As System.Windows.Forms.DataGridView
+    Public WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents lblSaldo4 As System.Windows.Forms.Label
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtMontoBase4 As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarComisionista4 As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoComisionista4 As System.Windows.Forms.TextBox
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreComisionista4 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteComision4 As System.Windows.Forms.TextBox
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeComision4 As System.Windows.Forms.TextBox
+    Public WithEvents txtComentarios4 As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents dgComisionistas5 As System.Windows.Forms.DataGridView
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents lblSaldo5 As System.Windows.Forms.Label
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtMontoBase5 As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarComisionista5 As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoComisionista5 As System.Windows.Forms.TextBox
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreComisionista5 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteComision5 As System.Windows.Forms.TextBox
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeComision5 As System.Windows.Forms.TextBox
+    Public WithEvents txtComentarios5 As Telerik.WinControls.UI.RadTextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmAsociarFacturaComisionista
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Friend WithEvents clCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecioInicial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecioFinal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcentajeDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIEPS As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clSubTotalSinDesc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clSubTotalConDesc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clUnidadMedida As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clRetencionIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clISR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIMCD As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clISSH As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clObservaciones As System.Windows.Forms.DataGridViewTextBoxColumn
+    Public WithEvents txtCliente As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents dgComisionistas As System.Windows.Forms.DataGridView
+    Friend WithEvents btnBuscarComisionista As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoComisionista As System.Windows.Forms.TextBox
+    Friend WithEvents lblNombreComisionista As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtMontoBase As System.Windows.Forms.TextBox
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeComision As System.Windows.Forms.TextBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteComision As System.Windows.Forms.TextBox
+    Public WithEvents txtComentarios As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents txtidFacturaComisionista As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents lblAccion As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents lblSaldo As System.Windows.Forms.Label
+    Friend WithEvents btnPagos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnImprimir As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents cbTipoDocumento As System.Windows.Forms.ComboBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents lblSaldo2 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtMontoBase2 As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarComisionista2 As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoComisionista2 As System.Windows.Forms.TextBox
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreComisionista2 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteComision2 As System.Windows.Forms.TextBox
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeComision2 As System.Windows.Forms.TextBox
+    Public WithEvents txtComentarios2 As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents dgComisionistas2 As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmClientes
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Friend WithEvents chkSistemaEscritorio As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSistemaWeb As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtSistemaEscritorio As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents cbComisionista2 As System.Windows.Forms.ComboBox
+    Friend WithEvents chkSistemaGestion As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSistemaGestion As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel21 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbGiroComercial As System.Windows.Forms.ComboBox
+    Friend WithEvents btnGiroComercial As Telerik.WinControls.UI.RadButton
+    Friend WithEvents tbClientes As System.Windows.Forms.TabControl
+    Friend WithEvents tabControlClientes As System.Windows.Forms.TabPage
+    Friend WithEvents tabContolClientesOtrosDatos As System.Windows.Forms.TabPage
+    Friend WithEvents txtTelefonos As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel17 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadLabel15 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtPaginaWeb As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel14 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtEmail As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel16 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtContacto As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtPrecioPorcentajeDescuento As System.Windows.Forms.TextBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtClavePais As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtClaveEstado As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents cbEstado As System.Windows.Forms.ComboBox
+    Public WithEvents cbPais As System.Windows.Forms.ComboBox
+    Public WithEvents lblMensajeContratoRentaAnual As System.Windows.Forms.Label
+    Friend WithEvents txtNumRegIdTrib As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents lblNumRegIdTrib As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadLabel18 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtDireccionEntrega As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents lblFormaPago As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbFormaPago As System.Windows.Forms.ComboBox
+    Public WithEvents cbCanal As System.Windows.Forms.ComboBox
+    Public WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents btnCanal As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblCondicionesPago As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblMetodoPago As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbCondicionesPago As System.Windows.Forms.ComboBox
+    Public WithEvents cbMetodoPago As System.Windows.Forms.ComboBox
+    Public WithEvents cbUsoCfdi As System.Windows.Forms.ComboBox
+    Friend WithEvents lblUsoCFDI As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents chkPublicoGeneral As System.Windows.Forms.CheckBox
+    Friend WithEvents tbControlClienteUbicacion As System.Windows.Forms.TabPage
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents lbldireccion As System.Windows.Forms.Label
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents tbControlImportar As System.Windows.Forms.TabPage
+    Friend WithEvents btnImportar As Telerik.WinControls.UI.RadButton
+    Public WithEvents dgImportar As System.Windows.Forms.DataGridView
+    Friend WithEvents lblRutaArchivoExcel As System.Windows.Forms.Label
+    Friend WithEvents btnGuardarImportar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Public WithEvents lblServiciosRenta As System.Windows.Forms.Label
+    Friend WithEvents txtidPoliza As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents chkSistemaPtoVenta As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSistemaPtoVenta As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents lblObservaciones As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtObservacionesCliente As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel22 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtCURP As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel23 As Telerik.WinControls.UI.RadLabel
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmComplementoPagos33
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btnNuevo As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtidComplementoPago As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents txtNumOperacion As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents dgPagosDetalle As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAgregarDetalle As Telerik.WinControls.UI.RadButton
+    Public WithEvents cbFormaPago As System.Windows.Forms.ComboBox
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cbMoneda As System.Windows.Forms.ComboBox
+    Friend WithEvents txtTipoCambio As System.Windows.Forms.TextBox
+    Public WithEvents lblTipoCambio As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtMonto As System.Windows.Forms.TextBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents txtRfcEmisorCtaOrd As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents txtNomBancoOrdExt As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents txtCtaOrdenante As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents txtCtaBeneficiario As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents txtRfcEmisorCtaBen As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents cbTipoCadenaPago As System.Windows.Forms.ComboBox
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents txtCertPago As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents txtCadPago As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents txtSelloPago As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtFolio As System.Windows.Forms.TextBox
+    Public WithEvents dgFacturas As System.Windows.Forms.DataGridView
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtUUID As System.Windows.Forms.TextBox
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtSerie As System.Windows.Forms.TextBox
+    Public WithEvents lblTipoCambioDR As System.Windows.Forms.Label
+    Friend WithEvents txtTipoCambioDR As System.Windows.Forms.TextBox
+    Public WithEvents cbMonedaDR As System.Windows.Forms.ComboBox
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents cbMetodoPagoDR As System.Windows.Forms.ComboBox
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents lblNumParcialidad As System.Windows.Forms.Label
+    Friend WithEvents txtNumParcialidad As System.Windows.Forms.TextBox
+    Public WithEvents lblImpSaldoAnt As System.Windows.Forms.Label
+    Friend WithEvents txtImpSaldoAnt As System.Windows.Forms.TextBox
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtImpPagado As System.Windows.Forms.TextBox
+    Public WithEvents lblImpSaldoInsoluto As System.Windows.Forms.Label
+    Friend WithEvents txtImpSaldoInsoluto As System.Windows.Forms.TextBox
+    Public WithEvents dgPagos As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAgregarPago As Telerik.WinControls.UI.RadButton
+End Class

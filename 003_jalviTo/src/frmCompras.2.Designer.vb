@@ -1,0 +1,55 @@
+Partial Class frmCompras
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents txtidEmpresa As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtidCompra As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents PanelEncabezado As Telerik.WinControls.UI.RadPanel
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents lblEstatus As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtObservaciones As System.Windows.Forms.TextBox
+    Friend WithEvents lblNombreProveedor As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents btnBuscarProveedor As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtCodigoProveedor As System.Windows.Forms.TextBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtFolio As System.Windows.Forms.TextBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cbTipoDocumento As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelDetalle As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents btnAgregar As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtCantidad As System.Windows.Forms.TextBox
+    Friend WithEvents lblNombreProducto As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents btnBuscarProducto As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtIdentificador As System.Windows.Forms.TextBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents dgDetalle As System.Windows.Forms.DataGridView
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtTotal As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalIVA As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtDescuentoComercial As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtSubTotal As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtRutaXML As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents lblSaldo As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents btnPagos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtRutaPDF As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents btnLeerXML As Telerik.WinControls.UI.RadButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Public WithEvents dgProveedores As System.Windows.Forms.DataGridView
+    Public WithEvents dgProductos As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,62 @@
+Imports Telerik.WinControls.UI
+Partial Class frmEmpleados
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Public WithEvents dgEmpleados As System.Windows.Forms.DataGridView
+    Friend WithEvents txtidEmpresa As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtidEmpleado As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtCodigoPostal As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel13 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtPais As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel12 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtEstado As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel11 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtMunicipio As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel10 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtLocalidad As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel8 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtColonia As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel7 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtNumeroInterior As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel6 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtNumeroExterior As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel5 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtCalle As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel4 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtNombreEmpleado As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel1 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtRFC As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel2 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadPanelBar1 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents RadLabel19 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtNumeroEmpleado As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtCURP As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel3 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbTipoRegimen As System.Windows.Forms.ComboBox
+    Friend WithEvents RadLabel18 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtNumSeguridadSocial As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel21 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbDepartamento As System.Windows.Forms.ComboBox
+    Friend WithEvents RadLabel22 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtCLABE As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents cbBanco As System.Windows.Forms.ComboBox
+    Friend WithEvents RadLabel24 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtPrecioSalarioBaseCotApor As System.Windows.Forms.TextBox
+    Public WithEvents txtFechaInicioRelLaboral As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents RadLabel9 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtPuesto As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadLabel14 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadLabel15 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents RadLabel16 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents txtPrecioSalarioDiarioIntegrado As System.Windows.Forms.TextBox
+    Public WithEvents cbTipoContrato As System.Windows.Forms.ComboBox
+    Friend WithEvents RadLabel17 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbTipoJornada As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,298 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmFacturasCliente
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFacturasCliente))
+        Me.dtpFechaFinal = New Telerik.WinControls.UI.RadDateTimePicker
+        Me.dtpFechaInicial = New Telerik.WinControls.UI.RadDateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblCliente = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.dgFacturas = New System.Windows.Forms.DataGridView
+        Me.clPDF = New System.Windows.Forms.DataGridViewButtonColumn
+        Me.txtidCliente = New Telerik.WinControls.UI.RadTextBox
+        Me.btnExport = New Telerik.WinControls.UI.RadButton
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton
+        Me.btnImprimir = New Telerik.WinControls.UI.RadButton
+        CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgFacturas, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidCliente, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnImprimir, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dtpFechaFinal
+        '
+        Me.dtpFechaFinal.AutoSize = True
+        Me.dtpFechaFinal.Checked = True
+        Me.dtpFechaFinal.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaFinal.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaFinal.Location = New System.Drawing.Point(399, 45)
+        Me.dtpFechaFinal.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaFinal.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Name = "dtpFechaFinal"
+        Me.dtpFechaFinal.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaFinal.TabIndex = 189
+        Me.dtpFechaFinal.Text = "Fecha final"
+        Me.dtpFechaFinal.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'dtpFechaInicial
+        '
+        Me.dtpFechaInicial.AutoSize = True
+        Me.dtpFechaInicial.Checked = True
+        Me.dtpFechaInicial.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaInicial.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaInicial.Location = New System.Drawing.Point(140, 41)
+        Me.dtpFechaInicial.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaInicial.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Name = "dtpFechaInicial"
+        Me.dtpFechaInicial.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaInicial.TabIndex = 188
+        Me.dtpFechaInicial.Text = "Fecha inicial"
+        Me.dtpFechaInicial.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label2.Location = New System.Drawing.Point(299, 45)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(103, 19)
+        Me.Label2.TabIndex = 187
+        Me.Label2.Text = "Fecha final:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label1.Location = New System.Drawing.Point(18, 45)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(115, 19)
+        Me.Label1.TabIndex = 186
+        Me.Label1.Text = "Fecha inicial:"
+        '
+        'lblCliente
+        '
+        Me.lblCliente.AutoSize = True
+        Me.lblCliente.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCliente.Location = New System.Drawing.Point(171, 83)
+        Me.lblCliente.Name = "lblCliente"
+        Me.lblCliente.Size = New System.Drawing.Size(0, 19)
+        Me.lblCliente.TabIndex = 185
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label9.Location = New System.Drawing.Point(16, 83)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(161, 19)
+        Me.Label9.TabIndex = 184
+        Me.Label9.Text = "MOVIMIENTOS DE "
+        '
+        'dgFacturas
+        '
+        Me.dgFacturas.AllowUserToAddRows = False
+        Me.dgFacturas.AllowUserToDeleteRows = False
+        Me.dgFacturas.AllowUserToOrderColumns = True
+        Me.dgFacturas.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.White
+        Me.dgFacturas.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgFacturas.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.dgFacturas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgFacturas.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clPDF})
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgFacturas.DefaultCellStyle = DataGridViewCellStyle3
+        Me.dgFacturas.Location = New System.Drawing.Point(6, 105)
+        Me.dgFacturas.MultiSelect = False
+        Me.dgFacturas.Name = "dgFacturas"
+        Me.dgFacturas.ReadOnly = True
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.dgFacturas.RowHeadersVisible = False
+        Me.dgFacturas.RowTemplate.Height = 24
+        Me.dgFacturas.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgFacturas.Size = New System.Drawing.Size(894, 406)
+        Me.dgFacturas.TabIndex = 182
+        '
+        'clPDF
+        '
+        Me.clPDF.HeaderText = "Ver "
+        Me.clPDF.Name = "clPDF"
+        Me.clPDF.ReadOnly = True
+        Me.clPDF.Text = "Ver"
+        Me.clPDF.ToolTipText = "Visualizar el PDF"
+        Me.clPDF.UseColumnTextForButtonValue = True
+        Me.clPDF.Width = 50
+        '
+        'txtidCliente
+        '
+        Me.txtidCliente.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtidCliente.Location = New System.Drawing.Point(35, 8)
+        Me.txtidCliente.MaxLength = 20
+        Me.txtidCliente.Name = "txtidCliente"
+        Me.txtidCliente.Size = New System.Drawing.Size(69, 20)
+        Me.txtidCliente.TabIndex = 183
+        Me.txtidCliente.Tag = "idProducto"
+        Me.txtidCliente.Visible = False
+        '
+        'btnExport
+        '
+        Me.btnExport.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnExport.BackColor = System.Drawing.Color.Transparent
+        Me.btnExport.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnExport.Image = My.Resources.Resources.export_excel_icon
+        Me.btnExport.Location = New System.Drawing.Point(724, 520)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(80, 35)
+        Me.btnExport.TabIndex = 180
+        Me.btnExport.Text = "E&xportar"
+        Me.btnExport.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.Image = My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(810, 520)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(80, 35)
+        Me.btnCerrar.TabIndex = 181
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.Image = My.Resources.Resources.Buscar
+        Me.btnBuscar.Location = New System.Drawing.Point(552, 520)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(80, 35)
+        Me.btnBuscar.TabIndex = 179
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnImprimir.BackColor = System.Drawing.Color.Transparent
+        Me.btnImprimir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnImprimir.Image = CType(resources.GetObject("btnImprimir.Image"), System.Drawing.Image)
+        Me.btnImprimir.Location = New System.Drawing.Point(638, 520)
+        Me.btnImprimir.Name = "btnImprimir"
+        Me.btnImprimir.Size = New System.Drawing.Size(80, 35)
+        Me.btnImprimir.TabIndex = 190
+        Me.btnImprimir.Text = "Im&primir"
+        Me.btnImprimir.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmFacturasCliente
+        '
+        Me.AllowResize = False
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.CancelButton = Me.btnCerrar
+        Me.ClientSize = New System.Drawing.Size(912, 565)
+        Me.Controls.Add(Me.btnImprimir)
+        Me.Controls.Add(Me.dtpFechaFinal)
+        Me.Controls.Add(Me.dtpFechaInicial)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblCliente)
+        Me.Controls.Add(Me.btnExport)
+        Me.Controls.Add(Me.btnCerrar)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.dgFacturas)
+        Me.Controls.Add(Me.btnBuscar)
+        Me.Controls.Add(Me.txtidCliente)
+        Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Name = "frmFacturasCliente"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmFacturasCliente"
+        CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgFacturas, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidCliente, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnImprimir, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents dtpFechaFinal As Telerik.WinControls.UI.RadDateTimePicker
+    Friend WithEvents dtpFechaInicial As Telerik.WinControls.UI.RadDateTimePicker
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents lblCliente As System.Windows.Forms.Label
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents dgFacturas As System.Windows.Forms.DataGridView
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Public WithEvents txtidCliente As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents clPDF As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents btnImprimir As Telerik.WinControls.UI.RadButton
+End Class

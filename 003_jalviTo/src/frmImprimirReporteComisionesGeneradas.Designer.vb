@@ -1,0 +1,57 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmImprimirReporteComisionesGeneradas
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.crVentasPeriodo = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
+        Me.SuspendLayout()
+        '
+        'crVentasPeriodo
+        '
+        Me.crVentasPeriodo.ActiveViewIndex = -1
+        Me.crVentasPeriodo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.crVentasPeriodo.DisplayBackgroundEdge = False
+        Me.crVentasPeriodo.DisplayGroupTree = False
+        Me.crVentasPeriodo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.crVentasPeriodo.Location = New System.Drawing.Point(0, 0)
+        Me.crVentasPeriodo.Name = "crVentasPeriodo"
+        Me.crVentasPeriodo.SelectionFormula = ""
+        Me.crVentasPeriodo.ShowCloseButton = False
+        Me.crVentasPeriodo.ShowGroupTreeButton = False
+        Me.crVentasPeriodo.Size = New System.Drawing.Size(813, 491)
+        Me.crVentasPeriodo.TabIndex = 0
+        Me.crVentasPeriodo.ViewTimeSelectionFormula = ""
+        '
+        'frmImprimirReporteVentasPeriodo
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(813, 491)
+        Me.Controls.Add(Me.crVentasPeriodo)
+        Me.Name = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents crVentasPeriodo As CrystalDecisions.Windows.Forms.CrystalReportViewer
+End Class

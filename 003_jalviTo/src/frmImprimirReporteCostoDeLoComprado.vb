@@ -1,0 +1,111 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+Imports ClassDatos
+
+''' <summary>
+''' Shows the cost of purchases for a date range and the current company, filtered by product family
+''' and warehouse.
+''' </summary>
+Public Class frmImprimirReporteCostoDeLoComprado
+    Dim ld_FechaIni, ld_FechaFin, ld_Familia As String
+    Dim ld_Almacen As String
+    ''' <summary>
+    ''' Familia and almacen are kept as text but sent as Int parameters. Text that is not a whole
+    ''' number therefore fails when the procedure runs, not here.
+    ''' </summary>
+    Public Sub New(ByVal FechaInicial As String, ByVal FechaFinal As String, ByVal Familia As String, ByVal almacen As String)
+        InitializeComponent()
+        ld_FechaIni = FechaInicial
+        ld_FechaFin = FechaFinal
+        ld_Familia = Familia
+        ld_Almacen = almacen
+    End Sub
+
+    Private Sub frmImprimirFactura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Using Conn As New SqlClient.SqlConnection(StringConection)
+            ' Bound 4 gives five slots, one per parameter. Adding a parameter means raising this
+            ' bound too.
+            Dim Pars(4) As SqlClient.SqlParameter
+            Dim ds As New DataSet()
+            Dim rpt As ReportDocument
+            Dim Tablas(0) As String
+
+            Pars(0) = New SqlParameter("@FechaInicial", SqlDbType.VarChar, 20)
+            Pars(0).Value = ld_FechaIni
+            Pars(1) = New SqlParameter("@FechaFinal", SqlDbType.VarChar, 20)
+            Pars(1).Value = ld_FechaFin
+            Pars(2) = New SqlParameter("@idEmpresa", SqlDbType.Int)
+            Pars(2).Value = DatosEmpresa.idEmpresa
+            Pars(3) = New SqlParameter("@idTipoProducto", SqlDbType.Int)
+            Pars(3).Value = ld_Familia
+            Pars(4) = New SqlParameter("@idAlmacen", SqlDbType.Int)
+            Pars(4).Value = ld_Almacen
+
+            ' This name must match the one read back after the fill, or Tables("tbl") finds no
+            ' table.
+            Tablas(0) = "tbl"
+            SqlHelper.FillDataset(Conn, CommandType.StoredProcedure, "SPCostoDeLoComprado", ds, Tablas, Pars)
+            rpt = New crCostoDeLoComprado()
+            rpt.SetDataSource(ds.Tables("tbl"))
+            Me.crVentasPeriodo.ReportSource = rpt
+            Me.crVentasPeriodo.Show()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Puts a copy of the viewer's export button first in the toolbar and hides the original, so
+    ''' exporting goes through Export_Click and only offers PDF.
+    ''' </summary>
+    Private Sub ChangeExportButton()
+        For Each control As Control In Me.crVentasPeriodo.Controls
+            If TypeOf (control) Is ToolStrip Then
+                Dim toolStrip As ToolStrip = CType(control, ToolStrip)
+                For Each item As ToolStripItem In toolStrip.Items
+                    If TypeOf (item) Is ToolStripButton AndAlso item.ImageIndex = 8 Then
+                        Dim exportButton As ToolStripButton = CType(item, ToolStripButton)
+                        Dim newExportButton As ToolStripButton = New ToolStripButton()
+                        newExportButton.Size = exportButton.Size
+                        newExportButton.Padding = exportButton.Padding
+                        newExportButton.Margin = exportButton.Margin
+                        newExportButton.TextImageRelation = exportButton.TextImageRelation
+                        newExportButton.Text = exportButton.Text
+                        newExportButton.ToolTipText = exportButton.ToolTipText
+                        newExportButton.ImageScaling = exportButton.ImageScaling
+                        newExportButton.ImageAlign = exportButton.ImageAlign
+                        newExportButton.ImageIndex = exportButton.ImageIndex
+                        newExportButton.Visible = exportButton.Visible
+                        newExportButton.Enabled = exportButton.Enabled
+                        toolStrip.Items.Insert(0, newExportButton)
+                        AddHandler newExportButton.Click, AddressOf Export_Click
+                        ' The loop must end right after the insert, because continuing a For Each
+                        ' over Items after the collection changed throws.
+                        Exit For
+                    End If
+                Next
+            End If
+        Next
+
+        Me.crVentasPeriodo.ShowExportButton = False
+    End Sub
+
+    Private Sub Export_Click(sender As Object, e As EventArgs)
+        Dim saveFileDialog1 As SaveFileDialog = New SaveFileDialog()
+        saveFileDialog1.Title = "Exportar Informe"
+        saveFileDialog1.Filter = "Adobe Acrobat (*.pdf)|*.pdf"
+        saveFileDialog1.FilterIndex = 1
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Dim destOpt As New DiskFileDestinationOptions()
+            ' This assumes Load has already set a ReportDocument as the viewer's source.
+            Dim reportDoc As ReportDocument = CType(crVentasPeriodo.ReportSource, ReportDocument)
+            Dim expOpts As ExportOptions = reportDoc.ExportOptions
+            destOpt.DiskFileName = saveFileDialog1.FileName()
+            expOpts.ExportDestinationOptions = destOpt
+            expOpts.ExportDestinationType = ExportDestinationType.DiskFile
+            expOpts.ExportFormatType = ExportFormatType.PortableDocFormat
+            reportDoc.Export(expOpts)
+        End If
+    End Sub
+End Class

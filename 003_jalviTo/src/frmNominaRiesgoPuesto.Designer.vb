@@ -1,0 +1,333 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmNominaRiesgoPuesto
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle16 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNominaRiesgoPuesto))
+        Me.RadPanelBar1 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.btnEliminar = New Telerik.WinControls.UI.RadButton()
+        Me.btnGuardar = New Telerik.WinControls.UI.RadButton()
+        Me.btnLimpiar = New Telerik.WinControls.UI.RadButton()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement1 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.dgRiesgoPuesto = New System.Windows.Forms.DataGridView()
+        Me.txtidRiesgoPuesto = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtRiesgoPuesto = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtClaveRiesgoPuesto = New Telerik.WinControls.UI.RadTextBox()
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanelBar1.SuspendLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgRiesgoPuesto, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidRiesgoPuesto, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRiesgoPuesto, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtClaveRiesgoPuesto, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RadPanelBar1
+        '
+        Me.RadPanelBar1.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar1.Caption = "Default Caption"
+        Me.RadPanelBar1.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadPanelBar1.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar1.Controls.Add(Me.btnEliminar)
+        Me.RadPanelBar1.Controls.Add(Me.btnLimpiar)
+        Me.RadPanelBar1.Controls.Add(Me.btnGuardar)
+        Me.RadPanelBar1.Controls.Add(Me.btnBuscar)
+        Me.RadPanelBar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement1})
+        Me.RadPanelBar1.Location = New System.Drawing.Point(0, 402)
+        Me.RadPanelBar1.Name = "RadPanelBar1"
+        Me.RadPanelBar1.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar1.Size = New System.Drawing.Size(640, 85)
+        Me.RadPanelBar1.TabIndex = 7
+        Me.RadPanelBar1.Text = "Mantenimiento a usuarios"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Image = Global.jalviTo.My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(550, 39)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Size = New System.Drawing.Size(80, 35)
+        Me.btnCerrar.TabIndex = 4
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEliminar.BackColor = System.Drawing.Color.Transparent
+        Me.btnEliminar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEliminar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Image = Global.jalviTo.My.Resources.Resources.Actions_trash_empty_icon
+        Me.btnEliminar.Location = New System.Drawing.Point(464, 39)
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Size = New System.Drawing.Size(80, 35)
+        Me.btnEliminar.TabIndex = 3
+        Me.btnEliminar.Text = "&Eliminar"
+        Me.btnEliminar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnGuardar.BackColor = System.Drawing.Color.Transparent
+        Me.btnGuardar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnGuardar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Image = Global.jalviTo.My.Resources.Resources.Save
+        Me.btnGuardar.Location = New System.Drawing.Point(379, 39)
+        Me.btnGuardar.Name = "btnGuardar"
+        Me.btnGuardar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Size = New System.Drawing.Size(80, 35)
+        Me.btnGuardar.TabIndex = 2
+        Me.btnGuardar.Text = "&Guardar"
+        Me.btnGuardar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnLimpiar
+        '
+        Me.btnLimpiar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnLimpiar.BackColor = System.Drawing.Color.Transparent
+        Me.btnLimpiar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLimpiar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Image = Global.jalviTo.My.Resources.Resources._38
+        Me.btnLimpiar.Location = New System.Drawing.Point(293, 39)
+        Me.btnLimpiar.Name = "btnLimpiar"
+        Me.btnLimpiar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Size = New System.Drawing.Size(80, 35)
+        Me.btnLimpiar.TabIndex = 1
+        Me.btnLimpiar.Text = "&Limpiar"
+        Me.btnLimpiar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Image = Global.jalviTo.My.Resources.Resources.Buscar
+        Me.btnBuscar.Location = New System.Drawing.Point(207, 38)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Size = New System.Drawing.Size(80, 35)
+        Me.btnBuscar.TabIndex = 0
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'RadPanelBarGroupElement1
+        '
+        Me.RadPanelBarGroupElement1.Caption = "Mantenimiento a riesgos del puesto"
+        Me.RadPanelBarGroupElement1.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement1.ContentPanel.CausesValidation = True
+        Me.RadPanelBarGroupElement1.Expanded = True
+        Me.RadPanelBarGroupElement1.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.Name = "RadPanelBarGroupElement1"
+        Me.RadPanelBarGroupElement1.Text = "Mantenimiento a riesgos del puesto"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(229, 18)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(189, 19)
+        Me.Label9.TabIndex = 1
+        Me.Label9.Text = "RIESGOS DEL PUESTO"
+        '
+        'dgRiesgoPuesto
+        '
+        Me.dgRiesgoPuesto.AllowUserToAddRows = False
+        Me.dgRiesgoPuesto.AllowUserToDeleteRows = False
+        Me.dgRiesgoPuesto.AllowUserToOrderColumns = True
+        Me.dgRiesgoPuesto.AllowUserToResizeRows = False
+        DataGridViewCellStyle13.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle13.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle13.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle13.SelectionForeColor = System.Drawing.Color.White
+        Me.dgRiesgoPuesto.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle13
+        Me.dgRiesgoPuesto.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle14.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle14.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle14.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle14.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle14.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgRiesgoPuesto.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle14
+        Me.dgRiesgoPuesto.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle15.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle15.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle15.ForeColor = System.Drawing.Color.MidnightBlue
+        DataGridViewCellStyle15.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle15.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle15.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgRiesgoPuesto.DefaultCellStyle = DataGridViewCellStyle15
+        Me.dgRiesgoPuesto.Location = New System.Drawing.Point(12, 104)
+        Me.dgRiesgoPuesto.MultiSelect = False
+        Me.dgRiesgoPuesto.Name = "dgRiesgoPuesto"
+        Me.dgRiesgoPuesto.ReadOnly = True
+        DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle16.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle16.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle16.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle16.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle16.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgRiesgoPuesto.RowHeadersDefaultCellStyle = DataGridViewCellStyle16
+        Me.dgRiesgoPuesto.RowHeadersVisible = False
+        Me.dgRiesgoPuesto.RowTemplate.Height = 24
+        Me.dgRiesgoPuesto.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgRiesgoPuesto.Size = New System.Drawing.Size(616, 292)
+        Me.dgRiesgoPuesto.TabIndex = 6
+        '
+        'txtidRiesgoPuesto
+        '
+        Me.txtidRiesgoPuesto.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtidRiesgoPuesto.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidRiesgoPuesto.Location = New System.Drawing.Point(12, 3)
+        Me.txtidRiesgoPuesto.MaxLength = 20
+        Me.txtidRiesgoPuesto.Name = "txtidRiesgoPuesto"
+        Me.txtidRiesgoPuesto.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidRiesgoPuesto.Size = New System.Drawing.Size(69, 20)
+        Me.txtidRiesgoPuesto.TabIndex = 0
+        Me.txtidRiesgoPuesto.Tag = "idRiesgoPuesto"
+        Me.txtidRiesgoPuesto.Visible = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(22, 82)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(75, 13)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "Descripción:"
+        '
+        'txtRiesgoPuesto
+        '
+        Me.txtRiesgoPuesto.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtRiesgoPuesto.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRiesgoPuesto.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRiesgoPuesto.Location = New System.Drawing.Point(100, 78)
+        Me.txtRiesgoPuesto.MaxLength = 50
+        Me.txtRiesgoPuesto.Name = "txtRiesgoPuesto"
+        Me.txtRiesgoPuesto.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRiesgoPuesto.Size = New System.Drawing.Size(426, 20)
+        Me.txtRiesgoPuesto.TabIndex = 5
+        Me.txtRiesgoPuesto.Tag = "RiesgoPuesto"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(54, 56)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(41, 13)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Clave:"
+        '
+        'txtClaveRiesgoPuesto
+        '
+        Me.txtClaveRiesgoPuesto.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtClaveRiesgoPuesto.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtClaveRiesgoPuesto.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtClaveRiesgoPuesto.Location = New System.Drawing.Point(100, 52)
+        Me.txtClaveRiesgoPuesto.MaxLength = 50
+        Me.txtClaveRiesgoPuesto.Name = "txtClaveRiesgoPuesto"
+        Me.txtClaveRiesgoPuesto.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtClaveRiesgoPuesto.Size = New System.Drawing.Size(112, 20)
+        Me.txtClaveRiesgoPuesto.TabIndex = 3
+        Me.txtClaveRiesgoPuesto.Tag = "ClaveRiesgoPuesto"
+        '
+        'frmNominaRiesgoPuesto
+        '
+        Me.AllowResize = False
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.CancelButton = Me.btnCerrar
+        Me.ClientSize = New System.Drawing.Size(640, 487)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.txtClaveRiesgoPuesto)
+        Me.Controls.Add(Me.RadPanelBar1)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.dgRiesgoPuesto)
+        Me.Controls.Add(Me.txtidRiesgoPuesto)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtRiesgoPuesto)
+        Me.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Name = "frmNominaRiesgoPuesto"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmFormaPago"
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanelBar1.ResumeLayout(False)
+        Me.RadPanelBar1.PerformLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgRiesgoPuesto, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidRiesgoPuesto, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRiesgoPuesto, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtClaveRiesgoPuesto, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RadPanelBar1 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents dgRiesgoPuesto As System.Windows.Forms.DataGridView
+    Public WithEvents txtidRiesgoPuesto As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents txtRiesgoPuesto As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents txtClaveRiesgoPuesto As Telerik.WinControls.UI.RadTextBox
+End Class

@@ -1,0 +1,333 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmNominaTipoIncapacidad
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNominaTipoIncapacidad))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.RadPanelBar1 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.btnEliminar = New Telerik.WinControls.UI.RadButton()
+        Me.btnGuardar = New Telerik.WinControls.UI.RadButton()
+        Me.btnLimpiar = New Telerik.WinControls.UI.RadButton()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement1 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.dgTipoIncapacidad = New System.Windows.Forms.DataGridView()
+        Me.txtidTipoIncapacidad = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtTipoIncapacidad = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtClaveTipoIncapacidad = New Telerik.WinControls.UI.RadTextBox()
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanelBar1.SuspendLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgTipoIncapacidad, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidTipoIncapacidad, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTipoIncapacidad, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtClaveTipoIncapacidad, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RadPanelBar1
+        '
+        Me.RadPanelBar1.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar1.Caption = "Default Caption"
+        Me.RadPanelBar1.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadPanelBar1.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar1.Controls.Add(Me.btnEliminar)
+        Me.RadPanelBar1.Controls.Add(Me.btnGuardar)
+        Me.RadPanelBar1.Controls.Add(Me.btnLimpiar)
+        Me.RadPanelBar1.Controls.Add(Me.btnBuscar)
+        Me.RadPanelBar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement1})
+        Me.RadPanelBar1.Location = New System.Drawing.Point(0, 404)
+        Me.RadPanelBar1.Name = "RadPanelBar1"
+        Me.RadPanelBar1.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar1.Size = New System.Drawing.Size(640, 83)
+        Me.RadPanelBar1.TabIndex = 7
+        Me.RadPanelBar1.Text = "Mantenimiento a usuarios"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Image = Global.jalviTo.My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(547, 36)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Size = New System.Drawing.Size(80, 35)
+        Me.btnCerrar.TabIndex = 4
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEliminar.BackColor = System.Drawing.Color.Transparent
+        Me.btnEliminar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEliminar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Image = Global.jalviTo.My.Resources.Resources.Actions_trash_empty_icon
+        Me.btnEliminar.Location = New System.Drawing.Point(461, 36)
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Size = New System.Drawing.Size(80, 35)
+        Me.btnEliminar.TabIndex = 3
+        Me.btnEliminar.Text = "&Eliminar"
+        Me.btnEliminar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnGuardar.BackColor = System.Drawing.Color.Transparent
+        Me.btnGuardar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnGuardar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Image = Global.jalviTo.My.Resources.Resources.Save
+        Me.btnGuardar.Location = New System.Drawing.Point(375, 36)
+        Me.btnGuardar.Name = "btnGuardar"
+        Me.btnGuardar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Size = New System.Drawing.Size(80, 35)
+        Me.btnGuardar.TabIndex = 2
+        Me.btnGuardar.Text = "&Guardar"
+        Me.btnGuardar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnLimpiar
+        '
+        Me.btnLimpiar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnLimpiar.BackColor = System.Drawing.Color.Transparent
+        Me.btnLimpiar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLimpiar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Image = Global.jalviTo.My.Resources.Resources._38
+        Me.btnLimpiar.Location = New System.Drawing.Point(289, 36)
+        Me.btnLimpiar.Name = "btnLimpiar"
+        Me.btnLimpiar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Size = New System.Drawing.Size(80, 35)
+        Me.btnLimpiar.TabIndex = 1
+        Me.btnLimpiar.Text = "&Limpiar"
+        Me.btnLimpiar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Image = Global.jalviTo.My.Resources.Resources.Buscar
+        Me.btnBuscar.Location = New System.Drawing.Point(203, 36)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Size = New System.Drawing.Size(80, 35)
+        Me.btnBuscar.TabIndex = 0
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'RadPanelBarGroupElement1
+        '
+        Me.RadPanelBarGroupElement1.Caption = "Mantenimiento a TIPO DE INCAPACIDAD"
+        Me.RadPanelBarGroupElement1.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement1.ContentPanel.CausesValidation = True
+        Me.RadPanelBarGroupElement1.Expanded = True
+        Me.RadPanelBarGroupElement1.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupCollapseVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement1.GroupExpandVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement1.Name = "RadPanelBarGroupElement1"
+        Me.RadPanelBarGroupElement1.Selected = True
+        Me.RadPanelBarGroupElement1.Text = "Mantenimiento a TIPO DE INCAPACIDAD"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(178, 25)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(211, 19)
+        Me.Label9.TabIndex = 1
+        Me.Label9.Text = "TIPOS DE INCAPACIDAD"
+        '
+        'dgTipoIncapacidad
+        '
+        Me.dgTipoIncapacidad.AllowUserToAddRows = False
+        Me.dgTipoIncapacidad.AllowUserToDeleteRows = False
+        Me.dgTipoIncapacidad.AllowUserToOrderColumns = True
+        Me.dgTipoIncapacidad.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.White
+        Me.dgTipoIncapacidad.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgTipoIncapacidad.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgTipoIncapacidad.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.dgTipoIncapacidad.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.MidnightBlue
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgTipoIncapacidad.DefaultCellStyle = DataGridViewCellStyle3
+        Me.dgTipoIncapacidad.Location = New System.Drawing.Point(12, 104)
+        Me.dgTipoIncapacidad.MultiSelect = False
+        Me.dgTipoIncapacidad.Name = "dgTipoIncapacidad"
+        Me.dgTipoIncapacidad.ReadOnly = True
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgTipoIncapacidad.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.dgTipoIncapacidad.RowHeadersVisible = False
+        Me.dgTipoIncapacidad.RowTemplate.Height = 24
+        Me.dgTipoIncapacidad.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgTipoIncapacidad.Size = New System.Drawing.Size(616, 294)
+        Me.dgTipoIncapacidad.TabIndex = 6
+        '
+        'txtidTipoIncapacidad
+        '
+        Me.txtidTipoIncapacidad.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtidTipoIncapacidad.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidTipoIncapacidad.Location = New System.Drawing.Point(12, 3)
+        Me.txtidTipoIncapacidad.MaxLength = 20
+        Me.txtidTipoIncapacidad.Name = "txtidTipoIncapacidad"
+        Me.txtidTipoIncapacidad.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidTipoIncapacidad.Size = New System.Drawing.Size(69, 20)
+        Me.txtidTipoIncapacidad.TabIndex = 0
+        Me.txtidTipoIncapacidad.Tag = "idTipoIncapacidad"
+        Me.txtidTipoIncapacidad.Visible = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(22, 82)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(75, 13)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "Descripción:"
+        '
+        'txtTipoIncapacidad
+        '
+        Me.txtTipoIncapacidad.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTipoIncapacidad.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtTipoIncapacidad.Location = New System.Drawing.Point(100, 78)
+        Me.txtTipoIncapacidad.MaxLength = 100
+        Me.txtTipoIncapacidad.Name = "txtTipoIncapacidad"
+        Me.txtTipoIncapacidad.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtTipoIncapacidad.Size = New System.Drawing.Size(528, 20)
+        Me.txtTipoIncapacidad.TabIndex = 5
+        Me.txtTipoIncapacidad.Tag = "TipoIncapacidad"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(54, 56)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(41, 13)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Clave:"
+        '
+        'txtClaveTipoIncapacidad
+        '
+        Me.txtClaveTipoIncapacidad.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtClaveTipoIncapacidad.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtClaveTipoIncapacidad.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtClaveTipoIncapacidad.Location = New System.Drawing.Point(100, 52)
+        Me.txtClaveTipoIncapacidad.MaxLength = 2
+        Me.txtClaveTipoIncapacidad.Name = "txtClaveTipoIncapacidad"
+        Me.txtClaveTipoIncapacidad.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtClaveTipoIncapacidad.Size = New System.Drawing.Size(67, 20)
+        Me.txtClaveTipoIncapacidad.TabIndex = 3
+        Me.txtClaveTipoIncapacidad.Tag = "ClaveTipoIncapacidad"
+        '
+        'frmNominaTipoIncapacidad
+        '
+        Me.AllowResize = False
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.CancelButton = Me.btnCerrar
+        Me.ClientSize = New System.Drawing.Size(640, 487)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.txtClaveTipoIncapacidad)
+        Me.Controls.Add(Me.RadPanelBar1)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.dgTipoIncapacidad)
+        Me.Controls.Add(Me.txtidTipoIncapacidad)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtTipoIncapacidad)
+        Me.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "frmNominaTipoIncapacidad"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmFormaPago"
+        CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanelBar1.ResumeLayout(False)
+        Me.RadPanelBar1.PerformLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgTipoIncapacidad, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidTipoIncapacidad, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtTipoIncapacidad, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtClaveTipoIncapacidad, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RadPanelBar1 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents dgTipoIncapacidad As System.Windows.Forms.DataGridView
+    Public WithEvents txtidTipoIncapacidad As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents txtTipoIncapacidad As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents txtClaveTipoIncapacidad As Telerik.WinControls.UI.RadTextBox
+End Class

@@ -1,0 +1,572 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmObraDocumentos
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmObraDocumentos))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.RadPanelBar3 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnGuardar = New Telerik.WinControls.UI.RadButton()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.btnLimpiar = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement3 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.lblDescripción = New System.Windows.Forms.Label()
+        Me.dgObraDocumento = New System.Windows.Forms.DataGridView()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtDescripcion = New Telerik.WinControls.UI.RadTextBox()
+        Me.txtidObra = New Telerik.WinControls.UI.RadTextBox()
+        Me.txtidObraDocumento = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtRutaDocumento = New Telerik.WinControls.UI.RadTextBox()
+        Me.btnRutaArchivos = New Telerik.WinControls.UI.RadButton()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.RadLabel17 = New Telerik.WinControls.UI.RadLabel()
+        Me.cbObraTipoDocumento = New System.Windows.Forms.ComboBox()
+        Me.RadButton1 = New Telerik.WinControls.UI.RadButton()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.cbRevisado = New System.Windows.Forms.ComboBox()
+        Me.RadButton2 = New Telerik.WinControls.UI.RadButton()
+        Me.RadLabel1 = New Telerik.WinControls.UI.RadLabel()
+        Me.cbObraTipoOtroDocumento = New System.Windows.Forms.ComboBox()
+        Me.btnRuta = New Telerik.WinControls.UI.RadButton()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txtRuta = New Telerik.WinControls.UI.RadTextBox()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
+        Me.btnEliminar = New Telerik.WinControls.UI.RadButton()
+        CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanelBar3.SuspendLayout()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgObraDocumento, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDescripcion, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidObra, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidObraDocumento, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRutaDocumento, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnRutaArchivos, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadLabel17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadButton1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadButton2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadLabel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnRuta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRuta, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RadPanelBar3
+        '
+        Me.RadPanelBar3.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar3.Caption = "Default Caption"
+        Me.RadPanelBar3.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadPanelBar3.Controls.Add(Me.btnEliminar)
+        Me.RadPanelBar3.Controls.Add(Me.btnGuardar)
+        Me.RadPanelBar3.Controls.Add(Me.btnBuscar)
+        Me.RadPanelBar3.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar3.Controls.Add(Me.btnLimpiar)
+        Me.RadPanelBar3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar3.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar3.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement3})
+        Me.RadPanelBar3.Location = New System.Drawing.Point(0, 493)
+        Me.RadPanelBar3.Name = "RadPanelBar3"
+        Me.RadPanelBar3.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadPanelBar3.Size = New System.Drawing.Size(970, 89)
+        Me.RadPanelBar3.TabIndex = 12
+        Me.RadPanelBar3.Text = "RadPanelBar3"
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnGuardar.BackColor = System.Drawing.Color.Transparent
+        Me.btnGuardar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnGuardar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Image = My.Resources.Resources.Save1
+        Me.btnGuardar.Location = New System.Drawing.Point(714, 42)
+        Me.btnGuardar.Name = "btnGuardar"
+        Me.btnGuardar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Size = New System.Drawing.Size(77, 35)
+        Me.btnGuardar.TabIndex = 2
+        Me.btnGuardar.Text = "&Guardar"
+        Me.btnGuardar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Image = My.Resources.Resources.Buscar
+        Me.btnBuscar.Location = New System.Drawing.Point(546, 42)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Size = New System.Drawing.Size(77, 35)
+        Me.btnBuscar.TabIndex = 0
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Image = My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(877, 42)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Size = New System.Drawing.Size(80, 35)
+        Me.btnCerrar.TabIndex = 3
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnLimpiar
+        '
+        Me.btnLimpiar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnLimpiar.BackColor = System.Drawing.Color.Transparent
+        Me.btnLimpiar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLimpiar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Image = My.Resources.Resources.Limpiar
+        Me.btnLimpiar.Location = New System.Drawing.Point(631, 42)
+        Me.btnLimpiar.Name = "btnLimpiar"
+        Me.btnLimpiar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Size = New System.Drawing.Size(77, 35)
+        Me.btnLimpiar.TabIndex = 1
+        Me.btnLimpiar.Text = "&Limpiar"
+        Me.btnLimpiar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'RadPanelBarGroupElement3
+        '
+        Me.RadPanelBarGroupElement3.Caption = "Documentos de la obra"
+        Me.RadPanelBarGroupElement3.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement3.ContentPanel.CausesValidation = True
+        Me.RadPanelBarGroupElement3.Expanded = True
+        Me.RadPanelBarGroupElement3.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.Name = "RadPanelBarGroupElement3"
+        Me.RadPanelBarGroupElement3.Text = "Documentos de la obra"
+        '
+        'lblDescripción
+        '
+        Me.lblDescripción.AutoSize = True
+        Me.lblDescripción.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescripción.Location = New System.Drawing.Point(142, 31)
+        Me.lblDescripción.Name = "lblDescripción"
+        Me.lblDescripción.Size = New System.Drawing.Size(203, 20)
+        Me.lblDescripción.TabIndex = 2
+        Me.lblDescripción.Text = "Documentos de la Obra:"
+        '
+        'dgObraDocumento
+        '
+        Me.dgObraDocumento.AllowUserToAddRows = False
+        Me.dgObraDocumento.AllowUserToDeleteRows = False
+        Me.dgObraDocumento.AllowUserToOrderColumns = True
+        Me.dgObraDocumento.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.White
+        Me.dgObraDocumento.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgObraDocumento.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgObraDocumento.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.dgObraDocumento.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.MidnightBlue
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgObraDocumento.DefaultCellStyle = DataGridViewCellStyle3
+        Me.dgObraDocumento.Location = New System.Drawing.Point(14, 190)
+        Me.dgObraDocumento.MultiSelect = False
+        Me.dgObraDocumento.Name = "dgObraDocumento"
+        Me.dgObraDocumento.ReadOnly = True
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgObraDocumento.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.dgObraDocumento.RowHeadersVisible = False
+        Me.dgObraDocumento.RowTemplate.Height = 24
+        Me.dgObraDocumento.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.CellSelect
+        Me.dgObraDocumento.Size = New System.Drawing.Size(943, 297)
+        Me.dgObraDocumento.TabIndex = 11
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label3.Location = New System.Drawing.Point(354, 115)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(75, 13)
+        Me.Label3.TabIndex = 9
+        Me.Label3.Text = "Descripción:"
+        '
+        'txtDescripcion
+        '
+        Me.txtDescripcion.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescripcion.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtDescripcion.Location = New System.Drawing.Point(437, 112)
+        Me.txtDescripcion.MaxLength = 500
+        Me.txtDescripcion.Multiline = True
+        Me.txtDescripcion.Name = "txtDescripcion"
+        Me.txtDescripcion.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtDescripcion.RootElement.StretchVertically = True
+        Me.txtDescripcion.Size = New System.Drawing.Size(520, 72)
+        Me.txtDescripcion.TabIndex = 10
+        Me.txtDescripcion.Tag = "Descripcion"
+        '
+        'txtidObra
+        '
+        Me.txtidObra.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtidObra.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidObra.Location = New System.Drawing.Point(225, 4)
+        Me.txtidObra.MaxLength = 20
+        Me.txtidObra.Name = "txtidObra"
+        Me.txtidObra.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidObra.Size = New System.Drawing.Size(69, 20)
+        Me.txtidObra.TabIndex = 1
+        Me.txtidObra.Tag = "idObra"
+        Me.txtidObra.Visible = False
+        '
+        'txtidObraDocumento
+        '
+        Me.txtidObraDocumento.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtidObraDocumento.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidObraDocumento.Location = New System.Drawing.Point(29, 4)
+        Me.txtidObraDocumento.MaxLength = 20
+        Me.txtidObraDocumento.Name = "txtidObraDocumento"
+        Me.txtidObraDocumento.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtidObraDocumento.Size = New System.Drawing.Size(69, 20)
+        Me.txtidObraDocumento.TabIndex = 0
+        Me.txtidObraDocumento.Tag = "idObraDocumento"
+        Me.txtidObraDocumento.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label1.Location = New System.Drawing.Point(49, 57)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 13)
+        Me.Label1.TabIndex = 3
+        Me.Label1.Text = "Archivo:"
+        '
+        'txtRutaDocumento
+        '
+        Me.txtRutaDocumento.Enabled = False
+        Me.txtRutaDocumento.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRutaDocumento.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRutaDocumento.Location = New System.Drawing.Point(108, 54)
+        Me.txtRutaDocumento.MaxLength = 500
+        Me.txtRutaDocumento.Name = "txtRutaDocumento"
+        Me.txtRutaDocumento.ReadOnly = True
+        Me.txtRutaDocumento.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRutaDocumento.Size = New System.Drawing.Size(808, 20)
+        Me.txtRutaDocumento.TabIndex = 4
+        Me.txtRutaDocumento.TabStop = False
+        Me.txtRutaDocumento.Tag = "RutaDocumento"
+        '
+        'btnRutaArchivos
+        '
+        Me.btnRutaArchivos.BackColor = System.Drawing.Color.Transparent
+        Me.btnRutaArchivos.DisplayStyle = Telerik.WinControls.DisplayStyle.Image
+        Me.btnRutaArchivos.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnRutaArchivos.Image = My.Resources.Resources.Inbox
+        Me.btnRutaArchivos.ImageAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnRutaArchivos.Location = New System.Drawing.Point(926, 52)
+        Me.btnRutaArchivos.Name = "btnRutaArchivos"
+        Me.btnRutaArchivos.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnRutaArchivos.Size = New System.Drawing.Size(29, 23)
+        Me.btnRutaArchivos.TabIndex = 5
+        Me.btnRutaArchivos.ThemeName = "Vista"
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'RadLabel17
+        '
+        Me.RadLabel17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadLabel17.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadLabel17.Location = New System.Drawing.Point(15, 114)
+        Me.RadLabel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.RadLabel17.Name = "RadLabel17"
+        Me.RadLabel17.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadLabel17.Size = New System.Drawing.Size(33, 16)
+        Me.RadLabel17.TabIndex = 6
+        Me.RadLabel17.Text = "Tipo:"
+        '
+        'cbObraTipoDocumento
+        '
+        Me.cbObraTipoDocumento.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbObraTipoDocumento.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbObraTipoDocumento.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbObraTipoDocumento.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbObraTipoDocumento.FormattingEnabled = True
+        Me.cbObraTipoDocumento.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbObraTipoDocumento.Items.AddRange(New Object() {"Formato general", "Formato Morelia"})
+        Me.cbObraTipoDocumento.Location = New System.Drawing.Point(55, 112)
+        Me.cbObraTipoDocumento.Name = "cbObraTipoDocumento"
+        Me.cbObraTipoDocumento.Size = New System.Drawing.Size(264, 22)
+        Me.cbObraTipoDocumento.TabIndex = 7
+        Me.cbObraTipoDocumento.Tag = "idObraTipoDocumento"
+        '
+        'RadButton1
+        '
+        Me.RadButton1.BackColor = System.Drawing.Color.Transparent
+        Me.RadButton1.DisplayStyle = Telerik.WinControls.DisplayStyle.Image
+        Me.RadButton1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadButton1.Image = My.Resources.Resources.Inbox
+        Me.RadButton1.ImageAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.RadButton1.Location = New System.Drawing.Point(321, 113)
+        Me.RadButton1.Name = "RadButton1"
+        Me.RadButton1.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadButton1.Size = New System.Drawing.Size(29, 23)
+        Me.RadButton1.TabIndex = 8
+        Me.RadButton1.ThemeName = "Vista"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label2.Location = New System.Drawing.Point(310, 168)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(62, 13)
+        Me.Label2.TabIndex = 13
+        Me.Label2.Text = "Revisado:"
+        '
+        'cbRevisado
+        '
+        Me.cbRevisado.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbRevisado.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbRevisado.FormattingEnabled = True
+        Me.cbRevisado.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbRevisado.Location = New System.Drawing.Point(374, 162)
+        Me.cbRevisado.Name = "cbRevisado"
+        Me.cbRevisado.Size = New System.Drawing.Size(55, 22)
+        Me.cbRevisado.TabIndex = 14
+        Me.cbRevisado.Tag = "idRevisado"
+        '
+        'RadButton2
+        '
+        Me.RadButton2.BackColor = System.Drawing.Color.Transparent
+        Me.RadButton2.DisplayStyle = Telerik.WinControls.DisplayStyle.Image
+        Me.RadButton2.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadButton2.Image = My.Resources.Resources.Inbox
+        Me.RadButton2.ImageAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.RadButton2.Location = New System.Drawing.Point(321, 141)
+        Me.RadButton2.Name = "RadButton2"
+        Me.RadButton2.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadButton2.Size = New System.Drawing.Size(29, 23)
+        Me.RadButton2.TabIndex = 11
+        Me.RadButton2.ThemeName = "Vista"
+        '
+        'RadLabel1
+        '
+        Me.RadLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadLabel1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadLabel1.Location = New System.Drawing.Point(15, 142)
+        Me.RadLabel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.RadLabel1.Name = "RadLabel1"
+        Me.RadLabel1.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.RadLabel1.Size = New System.Drawing.Size(33, 16)
+        Me.RadLabel1.TabIndex = 9
+        Me.RadLabel1.Text = "Otro:"
+        '
+        'cbObraTipoOtroDocumento
+        '
+        Me.cbObraTipoOtroDocumento.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbObraTipoOtroDocumento.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbObraTipoOtroDocumento.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbObraTipoOtroDocumento.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbObraTipoOtroDocumento.FormattingEnabled = True
+        Me.cbObraTipoOtroDocumento.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbObraTipoOtroDocumento.Items.AddRange(New Object() {"Formato general", "Formato Morelia"})
+        Me.cbObraTipoOtroDocumento.Location = New System.Drawing.Point(55, 140)
+        Me.cbObraTipoOtroDocumento.Name = "cbObraTipoOtroDocumento"
+        Me.cbObraTipoOtroDocumento.Size = New System.Drawing.Size(264, 22)
+        Me.cbObraTipoOtroDocumento.TabIndex = 10
+        Me.cbObraTipoOtroDocumento.Tag = "idObraTipoOtroDocumento"
+        '
+        'btnRuta
+        '
+        Me.btnRuta.BackColor = System.Drawing.Color.Transparent
+        Me.btnRuta.DisplayStyle = Telerik.WinControls.DisplayStyle.Image
+        Me.btnRuta.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnRuta.Image = My.Resources.Resources.Inbox
+        Me.btnRuta.ImageAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnRuta.Location = New System.Drawing.Point(926, 78)
+        Me.btnRuta.Name = "btnRuta"
+        Me.btnRuta.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnRuta.Size = New System.Drawing.Size(29, 23)
+        Me.btnRuta.TabIndex = 8
+        Me.btnRuta.ThemeName = "Vista"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label4.Location = New System.Drawing.Point(49, 83)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(55, 13)
+        Me.Label4.TabIndex = 6
+        Me.Label4.Text = "Carpeta:"
+        '
+        'txtRuta
+        '
+        Me.txtRuta.Enabled = False
+        Me.txtRuta.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRuta.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRuta.Location = New System.Drawing.Point(108, 80)
+        Me.txtRuta.MaxLength = 500
+        Me.txtRuta.Name = "txtRuta"
+        Me.txtRuta.ReadOnly = True
+        Me.txtRuta.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtRuta.Size = New System.Drawing.Size(808, 20)
+        Me.txtRuta.TabIndex = 7
+        Me.txtRuta.TabStop = False
+        Me.txtRuta.Tag = "RutaDocumento"
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEliminar.BackColor = System.Drawing.Color.Transparent
+        Me.btnEliminar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEliminar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Image = My.Resources.Resources.Actions_trash_empty_icon
+        Me.btnEliminar.Location = New System.Drawing.Point(795, 42)
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.RootElement.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Size = New System.Drawing.Size(76, 35)
+        Me.btnEliminar.TabIndex = 10
+        Me.btnEliminar.Text = "&Eliminar"
+        Me.btnEliminar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmObraDocumentos
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.ClientSize = New System.Drawing.Size(970, 582)
+        Me.Controls.Add(Me.btnRuta)
+        Me.Controls.Add(Me.RadButton2)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.cbRevisado)
+        Me.Controls.Add(Me.txtRuta)
+        Me.Controls.Add(Me.RadLabel1)
+        Me.Controls.Add(Me.cbObraTipoOtroDocumento)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.RadButton1)
+        Me.Controls.Add(Me.RadLabel17)
+        Me.Controls.Add(Me.cbObraTipoDocumento)
+        Me.Controls.Add(Me.btnRutaArchivos)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.txtRutaDocumento)
+        Me.Controls.Add(Me.dgObraDocumento)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtDescripcion)
+        Me.Controls.Add(Me.txtidObra)
+        Me.Controls.Add(Me.txtidObraDocumento)
+        Me.Controls.Add(Me.lblDescripción)
+        Me.Controls.Add(Me.RadPanelBar3)
+        Me.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.MaximumSize = New System.Drawing.Size(970, 582)
+        Me.MinimumSize = New System.Drawing.Size(970, 582)
+        Me.Name = "frmObraDocumentos"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmNominaDetalleEmpleados"
+        CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanelBar3.ResumeLayout(False)
+        Me.RadPanelBar3.PerformLayout()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgObraDocumento, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDescripcion, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidObra, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidObraDocumento, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRutaDocumento, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnRutaArchivos, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadLabel17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadButton1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadButton2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadLabel1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnRuta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRuta, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents lblDescripción As System.Windows.Forms.Label
+    Public WithEvents dgObraDocumento As System.Windows.Forms.DataGridView
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents txtDescripcion As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents txtidObra As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents txtidObraDocumento As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents txtRutaDocumento As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents btnRutaArchivos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents RadLabel17 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbObraTipoDocumento As System.Windows.Forms.ComboBox
+    Friend WithEvents RadButton1 As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents cbRevisado As System.Windows.Forms.ComboBox
+    Friend WithEvents RadButton2 As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadLabel1 As Telerik.WinControls.UI.RadLabel
+    Public WithEvents cbObraTipoOtroDocumento As System.Windows.Forms.ComboBox
+    Friend WithEvents btnRuta As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents txtRuta As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+End Class

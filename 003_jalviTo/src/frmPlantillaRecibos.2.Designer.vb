@@ -1,0 +1,53 @@
+Partial Class frmPlantillaRecibos
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents PanelEncabezado As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents txtNombrePlantilla As System.Windows.Forms.TextBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtidEmpresa As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtidPlantillaRecibo As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents dgTipoPercepcion As System.Windows.Forms.DataGridView
+    Friend WithEvents txtTipoPercepcion As System.Windows.Forms.TextBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteGravadoPercepcion As System.Windows.Forms.TextBox
+    Friend WithEvents btnAgregarPercepciones As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblTipoPercepcion As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteExentoPercepcion As System.Windows.Forms.TextBox
+    Friend WithEvents txtTipoDeduccion As System.Windows.Forms.TextBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblTipoDeduccion As Telerik.WinControls.UI.RadLabel
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteGravadoDeduccion As System.Windows.Forms.TextBox
+    Friend WithEvents btnAgregarDeducciones As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtImporteExentoDeduccion As System.Windows.Forms.TextBox
+    Public WithEvents dgTipoDeduccion As System.Windows.Forms.DataGridView
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalPercepciones As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalDeducciones As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalISR As System.Windows.Forms.TextBox
+    Friend WithEvents txtNetoCobrar As System.Windows.Forms.TextBox
+    Public WithEvents lblCantidadLetras As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents dgDetallePercepcion As System.Windows.Forms.DataGridView
+    Friend WithEvents clidTipoPercepcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clTipoPercepcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clClavePercepcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clConceptoPercepcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clImportePercepcionGravado As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clImportePercepcionExento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clEliminarPercepcion As System.Windows.Forms.DataGridViewButtonColumn
+End Class

@@ -1,0 +1,661 @@
+Imports ClassDatos.datos
+Imports System.Data.SqlClient
+Imports System.Text
+
+Partial Public Class frmPlantillaRecibos
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+#Region "Percepciones"
+
+#Region "Eventos"
+
+    Private Sub txtImportePercepcion_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtImporteGravadoPercepcion.Enter _
+        , txtImporteExentoPercepcion.Enter, txtClavePercepcion.Enter
+
+        ' Moving to the amount or key fields hides the suggestion list so it does not cover them.
+        dgTipoPercepcion.Visible = False
+
+    End Sub
+
+    Private Sub txtTipoPercepcion_TextChanged(sender As Object, e As EventArgs) Handles txtTipoPercepcion.TextChanged
+
+        ' Any text shows the catalog and refreshes it on every keystroke. Clearing the box hides
+        ' it.
+        If txtTipoPercepcion.Text.Length > 0 Then
+            dgTipoPercepcion.Visible = True
+            BuscarPercepciones()
+        Else
+            dgTipoPercepcion.Visible = False
+        End If
+
+
+    End Sub
+
+    Private Sub dgTipoPercepcion_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgTipoPercepcion.CellContentClick
+
+        Dim id As Integer = e.RowIndex
+
+        Dim ClaveTipoPercepcion As String = sender.Rows(id).Cells("ClaveTipoPercepcion").Value
+        If id >= 0 Then
+            txtTipoPercepcion.Text = ClaveTipoPercepcion
+            ' Fills arrPercepciones with the id, type key, key and concept of the chosen type.
+            arrPercepciones = fnDatosPercepcion(ClaveTipoPercepcion)
+        End If
+        txtClavePercepcion.Text = arrPercepciones(2)
+        lblTipoPercepcion.Text = arrPercepciones(3)
+        txtImporteGravadoPercepcion.Focus()
+
+
+    End Sub
+
+    Private Sub dgTipoPercepcion_Enter(sender As Object, e As EventArgs) Handles dgTipoPercepcion.Enter
+
+        If dgTipoPercepcion.RowCount > 0 Then
+            ' Selecting the first row when the grid gets focus gives Leave a selection to copy if
+            ' the user leaves straight away.
+            dgTipoPercepcion.Rows.Item(0).Selected = True
+            dgTipoPercepcion.CurrentCell = dgTipoPercepcion.Rows(0).Cells(1)
+        End If
+
+    End Sub
+
+    Private Sub dgTipoPercepcion_KeyDown(sender As Object, e As KeyEventArgs) Handles dgTipoPercepcion.KeyDown
+
+        If e.KeyCode = Keys.Enter Then
+            ' Marking Enter as handled stops the grid from moving to the next row, so the selected
+            ' row stays the chosen one. KeyUp then moves focus to the amount, and that fires
+            ' Leave, which copies the row.
+            e.Handled = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' When focus leaves the catalog, the selected row's type is copied into the search box and its
+    ''' data loaded before the grid is hidden.
+    ''' </summary>
+    Private Sub dgTipoPercepcion_Leave(sender As Object, e As EventArgs) Handles dgTipoPercepcion.Leave
+
+        If dgTipoPercepcion.RowCount > 0 Then
+            If dgTipoPercepcion.SelectedCells.Count > 0 Then
+                Dim Idx As Integer = dgTipoPercepcion.SelectedCells(1).RowIndex
+
+                If Idx >= 0 Then
+                    txtTipoPercepcion.Text = sender.Rows(Idx).Cells("ClaveTipoPercepcion").Value
+                    arrPercepciones = fnDatosPercepcion(txtTipoPercepcion.Text)
+                End If
+            End If
+        End If
+        ' These lines run even when nothing was selected, so they show whatever arrPercepciones
+        ' currently holds.
+        txtClavePercepcion.Text = arrPercepciones(2)
+        lblTipoPercepcion.Text = arrPercepciones(3)
+        dgTipoPercepcion.Visible = False
+
+    End Sub
+
+    Private Sub dgTipoPercepcion_KeyUp(sender As Object, e As KeyEventArgs) Handles dgTipoPercepcion.KeyUp
+
+        If e.KeyCode = Keys.Enter Then
+            txtImporteGravadoPercepcion.Focus()
+        End If
+    End Sub
+
+    Private Sub btnAgregarPercepciones_Click(sender As Object, e As EventArgs) Handles btnAgregarPercepciones.Click
+
+        ' At least three characters are required before the line is added.
+        If txtClavePercepcion.Text.Length < 3 Then
+            ShowErrorMessage("La clave debe ser de 3 a 15 caracteres.", DatosEmpresa.Nombre)
+            txtClavePercepcion.Focus()
+        Else
+            ' Todo correcto agregamos el detalle de la percepcion
+            'arrPercepciones (arreglo del detalle de la percepcion),importegrabado,importeexento
+            dgDetallePercepcion.Rows.Add(arrPercepciones(0), arrPercepciones(1), txtClavePercepcion.Text, arrPercepciones(3), txtImporteGravadoPercepcion.Text, txtImporteExentoPercepcion.Text)
+            ' The total is refreshed before the fields are cleared, then focus returns to the type
+            ' search for the next line.
+            ActualizaTotal()
+            LimpiaCamposPercepciones()
+            txtTipoPercepcion.Focus()
+        End If
+    End Sub
+
+    Private Sub LimpiaCamposPercepciones()
+        txtTipoPercepcion.Text = ""
+        lblTipoPercepcion.Text = ""
+        txtImporteGravadoPercepcion.Text = "0"
+        txtImporteExentoPercepcion.Text = "0"
+        txtClavePercepcion.Text = ""
+        ' All six slots are cleared so the next line cannot carry over the previous type's id or
+        ' concept.
+        For i As Integer = 0 To 5
+            arrPercepciones(i) = ""
+        Next
+    End Sub
+
+#End Region
+
+#End Region
+
+
+#Region "Guardado"
+
+    Private Function ValidaCamposEncabezado() As Boolean
+        If txtNombrePlantilla.Text = "" Then
+            Return False
+        Else
+            Return True
+        End If
+    End Function
+
+    Private Sub btnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
+
+        Cursor.Current = Cursors.WaitCursor
+
+        ' A template needs a name and at least one perception line. Deductions and other payments
+        ' may be empty.
+        Dim EsCorrecto As Boolean = ValidaCamposEncabezado() And dgDetallePercepcion.RowCount > 0
+        If EsCorrecto Then
+
+            ActualizaTotal()
+
+            ' An empty id means the template has never been saved, so it is inserted. Otherwise it
+            ' is updated.
+            If txtidPlantillaRecibo.Text = "" Then
+                'guardar plantilla
+                If GuardarPlantillaRecibo() Then
+                    ShowMessage("Plantilla guardada correctamente. ", DatosEmpresa.Nombre)
+                Else
+                    ShowErrorMessage("Error al guardar la plantilla.", DatosEmpresa.Nombre)
+                End If
+
+            Else
+                If ModificarPlantillaRecibo() Then
+                    ShowMessage("Plantilla modificada correctamente. ", DatosEmpresa.Nombre)
+                Else
+                    ShowErrorMessage("Error al modificar la plantilla.", DatosEmpresa.Nombre)
+                End If
+            End If
+
+        Else
+            ShowErrorMessage("Información incompleta en los datos del recibo.", DatosEmpresa.Nombre)
+        End If
+
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Function ModificarPlantillaRecibo() As Boolean
+        Dim EsOK As Boolean = False
+
+        Using conn As New SqlConnection(StringConection)
+            conn.Open()
+            Using cmd As SqlCommand = conn.CreateCommand
+                Dim strsql As String = ""
+                Dim strsqlDed As String = ""
+                Dim strsqlOtro As String = ""
+                Dim sql As String = ""
+                Dim SentVarios, SentVariosDed, SentVariosOtro As ArrayList
+
+                Dim Transaccion As SqlTransaction
+
+                ' The transaction starts before the header update, so the update, the three
+                ' deletes and every insert commit or roll back together. Each command on this
+                ' connection must carry the transaction while it is pending.
+                Transaccion = conn.BeginTransaction()
+                cmd.Connection = conn
+                cmd.Transaction = Transaccion
+
+
+                '--ENCABEZADO
+                cmd.CommandType = CommandType.Text
+
+                ' The @idPlantillaRecibo parameter added below stays on the command, and the three
+                ' Delete statements that follow refer to it by that same name.
+                sql = "Update NOMINA_PlantillaRecibos Set NombrePlantilla=@NombrePlantilla Where idPlantillaRecibo= @idPlantillaRecibo"
+
+                cmd.CommandText = sql.ToString
+                cmd.Parameters.AddWithValue("@NombrePlantilla", txtNombrePlantilla.Text)
+                cmd.Parameters.AddWithValue("@idPlantillaRecibo", txtidPlantillaRecibo.Text)
+                cmd.ExecuteNonQuery()
+
+                'si vienen datos, se borra el detalle y se vuelve a insertar
+                cmd.CommandType = CommandType.Text
+                sql = "Delete from NOMINA_PlantillaReciboDeduccion Where idPlantillaRecibo= @idPlantillaRecibo"
+                cmd.CommandText = sql.ToString
+                cmd.Parameters.AddWithValue("@idPlantillaRec", txtidPlantillaRecibo.Text)
+                cmd.ExecuteNonQuery()
+
+                sql = "Delete from NOMINA_PlantillaReciboPercepcion Where idPlantillaRecibo= @idPlantillaRecibo"
+                cmd.CommandText = sql.ToString
+                cmd.Parameters.AddWithValue("@idPlantilla", txtidPlantillaRecibo.Text)
+                cmd.ExecuteNonQuery()
+
+                sql = "Delete from NOMINA_PlantillaReciboOtroPago Where idPlantillaRecibo= @idPlantillaRecibo"
+                cmd.CommandText = sql.ToString
+                cmd.Parameters.AddWithValue("@idPlantillaOtro", txtidPlantillaRecibo.Text)
+                cmd.ExecuteNonQuery()
+
+
+
+                Try
+
+                    ''--DETALLE PERCEPCION
+                    SentVarios = GuardarDetallePercepciones(txtidPlantillaRecibo.Text)
+                    '--DETALLE DEDUCCION
+                    SentVariosDed = GuardarDetalleDeducciones(txtidPlantillaRecibo.Text)
+                    '--DETALLE OTROS PAgosS
+                    SentVariosOtro = GuardarDetalleOtroPago(txtidPlantillaRecibo.Text)
+
+                    For Each obj As Object In SentVarios
+                        strsql = obj.ToString
+                        cmd.CommandText = strsql.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+                    For Each obj As Object In SentVariosDed
+                        strsqlDed = obj.ToString
+                        cmd.CommandText = strsqlDed.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+                    For Each obj As Object In SentVariosOtro
+                        strsqlOtro = obj.ToString
+                        cmd.CommandText = strsqlOtro.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+
+                    ' Commit happens only after all three detail loops succeed. Any exception
+                    ' before this point rolls back the header update and the deleted detail rows
+                    ' as well.
+                    Transaccion.Commit()
+
+                    EsOK = True
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Transaccion.Rollback()
+                    EsOK = False
+                Finally
+                    If conn.State = ConnectionState.Open Then
+                        conn.Close()
+                    End If
+                End Try
+            End Using
+        End Using
+
+        Return EsOK
+    End Function
+
+    ''' <summary>
+    ''' Strips thousands commas and the dollar sign, then parses and prints with the invariant
+    ''' culture, so the SQL literal always uses a dot as the decimal separator. For example,
+    ''' "$1,234.50" becomes "1234.50". Empty or non-numeric text throws, which inside the save
+    ''' methods leads to a rollback.
+    ''' </summary>
+    Private Function FormatoImporte(ByVal valor As String) As String
+        Return Decimal.Parse(valor.Replace(",", "").Replace("$", ""), Globalization.NumberStyles.Number Or Globalization.NumberStyles.AllowExponent, Globalization.CultureInfo.InvariantCulture).ToString(Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    '---DETALLE DE PERCEPCIONES
+    Private Function GuardarDetallePercepciones(ByVal idPlantilla As Integer) As ArrayList
+        Dim str As String = ""
+        Dim arraySent As New ArrayList
+        ''--DETALLE PERCEPCION
+        For r As Integer = 0 To dgDetallePercepcion.Rows.Count - 1
+
+            Dim TipoPercepcion, ClavePercepcion, ConceptoPercepcion, ImporteGravadoPercepcion, ImporteExentoPercepcion As String
+
+            TipoPercepcion = dgDetallePercepcion.Rows(r).Cells("clTipoPercepcion").Value
+            ClavePercepcion = dgDetallePercepcion.Rows(r).Cells("clClavePercepcion").Value
+            ConceptoPercepcion = dgDetallePercepcion.Rows(r).Cells("clConceptoPercepcion").Value
+            ImporteGravadoPercepcion = dgDetallePercepcion.Rows(r).Cells("clImportePercepcionGravado").Value
+            ImporteExentoPercepcion = dgDetallePercepcion.Rows(r).Cells("clImportePercepcionExento").Value
+
+            str = "INSERT INTO NOMINA_PlantillaReciboPercepcion (idPlantillaRecibo,TipoPercepcion,ClavePercepcion,ConceptoPercepcion,ImporteGravadoPercepcion,ImporteExentoPercepcion) " & _
+                          "VALUES (" & idPlantilla & ",'" & Replace(TipoPercepcion, "'", "''") & "','" & Replace(ClavePercepcion, "'", "''") & "','" & Replace(ConceptoPercepcion, "'", "''") & "'," & _
+                          FormatoImporte(ImporteGravadoPercepcion) & "," & FormatoImporte(ImporteExentoPercepcion) & ");"
+            arraySent.Add(str)
+
+        Next
+
+        Return arraySent
+    End Function
+
+    Private Function GuardarDetalleDeducciones(ByVal idPlantilla As Integer) As ArrayList
+        Dim str As String = ""
+        Dim arraySent As New ArrayList
+        '--DETALLE DEDUCCION
+        For r As Integer = 0 To dgDetalleDeduccion.Rows.Count - 1
+
+            Dim TipoDeduccion, ClaveDeduccion, ConceptoDeduccion, ImporteGravadoDeduccion, ImporteExentoDeduccion As String
+
+            TipoDeduccion = dgDetalleDeduccion.Rows(r).Cells("clTipoDeduccion").Value
+            ClaveDeduccion = dgDetalleDeduccion.Rows(r).Cells("clClaveDeduccion").Value
+            ConceptoDeduccion = dgDetalleDeduccion.Rows(r).Cells("clConceptoDeduccion").Value
+            ImporteGravadoDeduccion = dgDetalleDeduccion.Rows(r).Cells("clImporteDeduccionGravado").Value
+            ImporteExentoDeduccion = dgDetalleDeduccion.Rows(r).Cells("clImporteDeduccionExento").Value
+
+
+            str = "INSERT INTO NOMINA_PlantillaReciboDeduccion (idPlantillaRecibo,TipoDeduccion,ClaveDeduccion,ConceptoDeduccion,ImporteGravadoDeduccion,ImporteExentoDeduccion) " & _
+                                 "VALUES (" & idPlantilla & ",'" & Replace(TipoDeduccion, "'", "''") & "','" & Replace(ClaveDeduccion, "'", "''") & "','" & Replace(ConceptoDeduccion, "'", "''") & "'," & _
+                                 FormatoImporte(ImporteGravadoDeduccion) & "," & FormatoImporte(ImporteExentoDeduccion) & ");"
+            arraySent.Add(str)
+
+        Next
+
+        Return arraySent
+    End Function
+
+
+    Private Function GuardarDetalleOtroPago(ByVal idPlantilla As Integer) As ArrayList
+        Dim str As String = ""
+        Dim arraySent As New ArrayList
+
+        For r As Integer = 0 To dgDetalleOtroPago.Rows.Count - 1
+
+            Dim TipoOtroPago, ClaveOtroPago, ConceptoOtroPago, ImporteOtroPago, SubsidioCausado, SaldoAFavor, Anno, RemanenteSalFav As String
+
+            TipoOtroPago = dgDetalleOtroPago.Rows(r).Cells("clTipoOtroPago").Value
+            ClaveOtroPago = dgDetalleOtroPago.Rows(r).Cells("clClaveOtroPago").Value
+            ConceptoOtroPago = dgDetalleOtroPago.Rows(r).Cells("clConceptoOtroPago").Value
+            ImporteOtroPago = dgDetalleOtroPago.Rows(r).Cells("clImporteOtroPago").Value
+            SubsidioCausado = dgDetalleOtroPago.Rows(r).Cells("clSubsidioCausado").Value
+
+            'estos 3 se guardan en ceros. Pues no se llenan
+            SaldoAFavor = "0"
+            Anno = "0"
+            RemanenteSalFav = "0"
+
+
+            str = "INSERT INTO NOMINA_PlantillaReciboOtroPago (idPlantillaRecibo,TipoOtroPago,ClaveOtroPago " & _
+                                     ",ConceptoOtroPago,ImporteOtroPago,SubsidioCausado " & _
+                                     ",SaldoAFavor ,Anno ,RemanenteSalFav) " & _
+                                " VALUES (" & idPlantilla & ",'" & Replace(TipoOtroPago, "'", "''") & "','" & Replace(ClaveOtroPago, "'", "''") & "','" & Replace(ConceptoOtroPago, "'", "''") & "'," & _
+                                FormatoImporte(ImporteOtroPago) & "," & FormatoImporte(SubsidioCausado) & "," & _
+                                 FormatoImporte(SaldoAFavor) & "," & FormatoImporte(Anno) & "," & _
+                                 FormatoImporte(RemanenteSalFav) & ");"
+
+            arraySent.Add(str)
+        Next
+
+        Return arraySent
+    End Function
+
+    Public Function GuardarPlantillaRecibo() As Boolean
+        Dim EsOK As Boolean = False
+
+        Dim idPlantillaRec As Integer = 0
+        Using conn As New SqlConnection(StringConection)
+            conn.Open()
+            Using cmd As SqlCommand = conn.CreateCommand
+                Dim strsql As String = ""
+                Dim strsqlDed As String = ""
+                Dim strsqlOtro As String = ""
+                Dim Transaccion As SqlTransaction
+                Dim SentVarios, SentVariosDed, SentVariosOtro As ArrayList
+
+                Transaccion = conn.BeginTransaction()
+                cmd.Connection = conn
+                cmd.Transaction = Transaccion
+
+                Try
+
+                    Dim cm As SqlCommand = cmd
+                    With cm
+                        .CommandType = CommandType.StoredProcedure
+                        ' A timeout of 0 lets the procedure run with no time limit.
+                        .CommandTimeout = 0
+                        .CommandText = "SPInsertPlantillaRecibos"
+                        .Parameters.AddWithValue("@idEmpresa", DatosEmpresa.idEmpresa)
+                        .Parameters.AddWithValue("@NombrePlantilla", txtNombrePlantilla.Text)
+
+                        Dim p As New SqlClient.SqlParameter("@idPlantillaRecibo", SqlDbType.Int)
+                        p.Direction = ParameterDirection.Output
+                        cmd.Parameters.Add(p)
+
+                        cmd.ExecuteNonQuery()
+
+                        ' The output value is read only after ExecuteNonQuery and is converted
+                        ' through a string into the Integer id.
+                        idPlantillaRec = cmd.Parameters("@idPlantillaRecibo").Value.ToString 'Recuperando el parametro de salida de la constante
+
+                        ' Writing the new id into the box sends a later click of Guardar down the
+                        ' update path instead of inserting again.
+                        txtidPlantillaRecibo.Text = idPlantillaRec
+
+
+                    End With
+                    cm = Nothing
+
+                    ' The same command ran the stored procedure, so it is switched back to Text
+                    ' for the INSERT strings. The procedure's parameters stay attached, but the
+                    ' INSERT texts do not reference them.
+                    cmd.CommandType = CommandType.Text
+
+                    SentVarios = GuardarDetallePercepciones(idPlantillaRec)
+                    SentVariosDed = GuardarDetalleDeducciones(idPlantillaRec)
+                    SentVariosOtro = GuardarDetalleOtroPago(idPlantillaRec)
+
+
+                    For Each obj As Object In SentVarios
+                        strsql = obj.ToString
+                        cmd.CommandText = strsql.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+                    For Each obj As Object In SentVariosDed
+                        strsqlDed = obj.ToString
+                        cmd.CommandText = strsqlDed.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+                    For Each obj As Object In SentVariosOtro
+                        strsqlOtro = obj.ToString
+                        cmd.CommandText = strsqlOtro.ToString
+                        cmd.ExecuteNonQuery()
+                    Next
+
+                    Transaccion.Commit()
+                    EsOK = True
+                Catch ex As Exception
+
+                    ' The unique index name in the server message is what identifies a duplicate
+                    ' template name. Any other error shows the raw message.
+                    If InStr(ex.Message, "idx_NombrePlantilla") > 0 Then
+                        ShowErrorMessage("Plantilla existe.", DatosEmpresa.Nombre)
+                    Else
+                        MessageBox.Show(ex.Message)
+                    End If
+
+                    Transaccion.Rollback()
+                    EsOK = False
+                Finally
+                    If conn.State = ConnectionState.Open Then
+                        conn.Close()
+                    End If
+                End Try
+            End Using
+        End Using
+
+        Return EsOK
+    End Function
+
+#End Region
+
+#Region "Deducciones"
+
+
+#Region "Eventos"
+
+
+    ''' <summary>
+    ''' This runs on entering the deduction type box. It hides the perception catalog and reruns the
+    ''' search if text is already there.
+    ''' </summary>
+    Private Sub txtClaveDeduccion_Enter(sender As Object, e As EventArgs) Handles txtTipoDeduccion.Enter
+
+        dgTipoPercepcion.Visible = False
+
+        If txtTipoDeduccion.Text.Length > 0 Then
+            dgTipoDeduccion.Visible = True
+            BuscarDeducciones()
+        Else
+            dgTipoDeduccion.Visible = False
+        End If
+
+    End Sub
+
+    Private Sub BuscarDeducciones()
+
+        Using conn As New SqlConnection(StringConection)
+
+            '--CLAVE DEDUCCION
+
+            Try
+
+                btnBuscar.Cursor = Cursors.WaitCursor
+
+                Dim sql As New System.Text.StringBuilder
+
+                ' When a type has no key of its own, its type key is shown as the key.
+                sql.Append("SELECT idTipoDeduccion,ClaveTipoDeduccion,isNull(ClaveDeduccion,ClaveTipoDeduccion) as ClaveDeduccion,TipoDeduccion  ")
+                sql.Append("FROM NOMINA_TipoDeduccion ")
+                ' Types 006 and 014 are left out of the search list only. fnDatosDeduccion has no
+                ' such filter, so typing one of these keys and pressing Enter still finds it.
+                sql.Append(" Where ClaveTipoDeduccion not in ('006', '014') ")
+
+                If txtTipoDeduccion.Text.Trim.Length > 0 Then
+                    sql.Append(" and (ClaveTipoDeduccion like '%")
+                    ' Doubling the quote keeps a typed apostrophe inside the LIKE literal. Typed %
+                    ' or _ still act as wildcards.
+                    sql.Append(txtTipoDeduccion.Text.Trim.Replace("'", "''")).Append("%' ")
+                    sql.Append(" Or  TipoDeduccion like '%")
+                    sql.Append(txtTipoDeduccion.Text.Trim.Replace("'", "''")).Append("%') ")
+                End If
+                sql.Append(" ORDER BY ClaveTipoDeduccion")
+
+                dgTipoDeduccion.DataSource = LoadDataSet(sql.ToString, conn)
+                dgTipoDeduccion.Columns("TipoDeduccion").Width = 250
+
+                dgTipoDeduccion.Columns("idTipoDeduccion").Visible = False
+                dgTipoDeduccion.Columns("TipoDeduccion").HeaderText = "Concepto percepción"
+                dgTipoDeduccion.Columns("ClaveTipoDeduccion").HeaderText = "Tipo"
+                dgTipoDeduccion.Columns("ClaveDeduccion").HeaderText = "Clave"
+
+                ' The list starts with no row selected.
+                dgTipoDeduccion.ClearSelection()
+                sql = Nothing
+
+            Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Finally
+                ' The cursor is restored even when the query fails.
+                btnBuscar.Cursor = Cursors.Hand
+
+            End Try
+
+
+        End Using
+
+
+    End Sub
+
+    Private Sub txtTipoDeduccion_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTipoDeduccion.KeyPress
+
+        ' Character 13 is the Enter key.
+        If e.KeyChar = Convert.ToChar(13) Then
+            arrDeducciones = fnDatosDeduccion(txtTipoDeduccion.Text)
+            lblTipoDeduccion.Text = arrDeducciones(3)
+            ' An empty id means the type was not found. In that case the label is cleared, and the
+            ' key box and focus are left as they are.
+            If arrDeducciones(0) <> "" Then
+                txtClaveDeduccion.Text = arrDeducciones(2)
+                txtClaveDeduccion.Focus()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returns six strings: 0 id, 1 type key, 2 key, 3 concept, with 4 and 5 always empty. If there
+    ''' is no match or any error occurs, all six are empty, because the Catch is empty.
+    ''' </summary>
+    Private Function fnDatosDeduccion(ByVal clave As String) As String()
+        Dim Datos(5) As String
+
+        Using conn As New SqlConnection(StringConection)
+            Try
+                For i As Integer = 0 To 5
+                    Datos(i) = ""
+                Next
+
+                Using cmd As New SqlCommand
+                    With cmd
+                        .CommandType = CommandType.Text
+                        .CommandText = "SELECT idTipoDeduccion,ClaveTipoDeduccion,isNull(ClaveDeduccion,ClaveTipoDeduccion) as ClaveDeduccion,TipoDeduccion FROM NOMINA_TipoDeduccion WHERE ClaveTipoDeduccion = @Clave  "
+                        .Parameters.AddWithValue("@Clave", clave)
+                        .Connection = conn
+                        .Connection.Open()
+                        Using dr As SqlDataReader = .ExecuteReader()
+                            ' Only the first matching row is read. HasRows is true whenever the
+                            ' query returned any row.
+                            dr.Read()
+                            If dr.HasRows Then
+                                Datos(0) = CStr(dr("idTipoDeduccion"))
+                                Datos(1) = CStr(dr("ClaveTipoDeduccion"))
+                                Datos(2) = CStr(dr("ClaveDeduccion"))
+                                Datos(3) = CStr(dr("TipoDeduccion"))
+                                Datos(4) = ""
+                                lblTipoDeduccion.Text = Datos(3)
+                            End If
+                        End Using
+                    End With
+                End Using
+
+            Catch ex As Exception
+            Finally
+                If conn.State = ConnectionState.Open Then
+                    conn.Close()
+                End If
+            End Try
+        End Using
+
+        Return Datos
+    End Function
+
+    Private Sub txtClaveDeduccion_TextChanged(sender As Object, e As EventArgs) Handles txtTipoDeduccion.TextChanged
+
+        If txtTipoDeduccion.Text.Length > 0 Then
+            dgTipoDeduccion.Visible = True
+            BuscarDeducciones()
+        Else
+            dgTipoDeduccion.Visible = False
+        End If
+
+    End Sub
+
+    Private Sub txtImporteGravadoDeduccion_Enter(sender As Object, e As EventArgs) Handles txtImporteGravadoDeduccion.Enter _
+        , txtImporteExentoDeduccion.Enter, txtClaveDeduccion.Enter
+
+        dgTipoDeduccion.Visible = False
+
+    End Sub
+
+    Private Sub txtImporteGravadoDeduccion_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtImporteGravadoDeduccion.KeyPress _
+        , txtImporteExentoDeduccion.KeyPress
+
+        ' The key is filtered for numeric input first. Enter then adds the deduction line, the
+        ' same as clicking the button.
+        NumConFracTextBox(CType(sender, TextBox), e)
+        If e.KeyChar = Convert.ToChar(13) Then
+            btnAgregarDeducciones.PerformClick()
+        End If
+
+    End Sub
+
+
+#End Region
+
+
+#End Region
+
+
+End Class

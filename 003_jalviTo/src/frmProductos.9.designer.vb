@@ -1,0 +1,52 @@
+Partial Public Class frmProductos
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    Public WithEvents cbFacturable As System.Windows.Forms.ComboBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtUnidadConversion As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtPrecioCostoActual As System.Windows.Forms.TextBox
+    Friend WithEvents lnkEnPedido As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblTieneLote As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTieneTallas As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTieneSerie As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTienePromocion As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTienePresentacion As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTienePaquete As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents tbUbicacion As System.Windows.Forms.TabPage
+    Public WithEvents txtUbicacionNivel As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Public WithEvents txtUbicacionFila As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Public WithEvents txtUbicacionPasillo As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents txtUbicacionDescripcion As Telerik.WinControls.UI.RadTextBox
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtPrecioUtilidad As System.Windows.Forms.TextBox
+    Public WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents btnHistoricoCostos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtPrecio18Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio14Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio10Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio6Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecioMayoristaCon As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio17Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio13Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio9Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio5Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio20Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio16Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio12Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio8Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio4Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio19Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio15Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio11Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio7Con As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecio3Con As System.Windows.Forms.TextBox
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents Label40 As System.Windows.Forms.Label
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+End Class

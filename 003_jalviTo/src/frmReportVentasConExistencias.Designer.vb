@@ -1,0 +1,327 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmReportVentasConExistencias
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmReportVentasConExistencias))
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.RadPanelBar3 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.btnImprimir = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement3 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.dgFacturas = New System.Windows.Forms.DataGridView()
+        Me.RadPanel1 = New Telerik.WinControls.UI.RadPanel()
+        Me.cbFamilia = New System.Windows.Forms.ComboBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.dtpFechaFinal = New Telerik.WinControls.UI.RadDateTimePicker()
+        Me.dtpFechaInicial = New Telerik.WinControls.UI.RadDateTimePicker()
+        Me.btnExport = New Telerik.WinControls.UI.RadButton()
+        CType(Me.RadPanelBar3,System.ComponentModel.ISupportInitialize).BeginInit
+        Me.RadPanelBar3.SuspendLayout
+        CType(Me.btnCerrar,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.btnImprimir,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.btnBuscar,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.dgFacturas,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.RadPanel1,System.ComponentModel.ISupportInitialize).BeginInit
+        Me.RadPanel1.SuspendLayout
+        CType(Me.dtpFechaFinal,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.dtpFechaInicial,System.ComponentModel.ISupportInitialize).BeginInit
+        CType(Me.btnExport,System.ComponentModel.ISupportInitialize).BeginInit
+        Me.SuspendLayout
+        '
+        'RadPanelBar3
+        '
+        Me.RadPanelBar3.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar3.Caption = "Default Caption"
+        Me.RadPanelBar3.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.RadPanelBar3.Controls.Add(Me.btnExport)
+        Me.RadPanelBar3.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar3.Controls.Add(Me.btnImprimir)
+        Me.RadPanelBar3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar3.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement3})
+        Me.RadPanelBar3.Location = New System.Drawing.Point(0, 428)
+        Me.RadPanelBar3.Name = "RadPanelBar3"
+        Me.RadPanelBar3.Size = New System.Drawing.Size(894, 93)
+        Me.RadPanelBar3.TabIndex = 202
+        Me.RadPanelBar3.Text = "RadPanelBar3"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.Image = My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(800, 42)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(81, 36)
+        Me.btnCerrar.TabIndex = 9
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
+        Me.btnImprimir.BackColor = System.Drawing.Color.Transparent
+        Me.btnImprimir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnImprimir.Image = CType(resources.GetObject("btnImprimir.Image"),System.Drawing.Image)
+        Me.btnImprimir.Location = New System.Drawing.Point(34, 42)
+        Me.btnImprimir.Name = "btnImprimir"
+        Me.btnImprimir.Size = New System.Drawing.Size(81, 36)
+        Me.btnImprimir.TabIndex = 10
+        Me.btnImprimir.Text = "Im&primir"
+        Me.btnImprimir.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnImprimir.Visible = false
+        '
+        'RadPanelBarGroupElement3
+        '
+        Me.RadPanelBarGroupElement3.Caption = "Reporte de ventas por fechas"
+        Me.RadPanelBarGroupElement3.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement3.ContentPanel.CausesValidation = true
+        Me.RadPanelBarGroupElement3.Expanded = true
+        Me.RadPanelBarGroupElement3.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseExplorerBarImage"),System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseVSImage"),System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandExplorerBarImage"),System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandVSImage"),System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.Name = "RadPanelBarGroupElement3"
+        Me.RadPanelBarGroupElement3.Selected = true
+        Me.RadPanelBarGroupElement3.Text = "Reporte de ventas por fecha"
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.Image = My.Resources.Resources.Buscar2uscar
+        Me.btnBuscar.Location = New System.Drawing.Point(438, 26)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(88, 39)
+        Me.btnBuscar.TabIndex = 7
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'dgFacturas
+        '
+        Me.dgFacturas.AllowUserToAddRows = false
+        Me.dgFacturas.AllowUserToDeleteRows = false
+        Me.dgFacturas.AllowUserToOrderColumns = true
+        Me.dgFacturas.AllowUserToResizeRows = false
+        DataGridViewCellStyle5.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle5.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle5.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle5.SelectionForeColor = System.Drawing.Color.White
+        Me.dgFacturas.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle5
+        Me.dgFacturas.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
+        Me.dgFacturas.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgFacturas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgFacturas.DefaultCellStyle = DataGridViewCellStyle2
+        Me.dgFacturas.Location = New System.Drawing.Point(8, 127)
+        Me.dgFacturas.MultiSelect = false
+        Me.dgFacturas.Name = "dgFacturas"
+        Me.dgFacturas.ReadOnly = true
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
+        Me.dgFacturas.RowHeadersVisible = false
+        Me.dgFacturas.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgFacturas.Size = New System.Drawing.Size(874, 295)
+        Me.dgFacturas.TabIndex = 203
+        '
+        'RadPanel1
+        '
+        Me.RadPanel1.Controls.Add(Me.cbFamilia)
+        Me.RadPanel1.Controls.Add(Me.Label3)
+        Me.RadPanel1.Controls.Add(Me.Label2)
+        Me.RadPanel1.Controls.Add(Me.Label1)
+        Me.RadPanel1.Controls.Add(Me.dtpFechaFinal)
+        Me.RadPanel1.Controls.Add(Me.dtpFechaInicial)
+        Me.RadPanel1.Controls.Add(Me.btnBuscar)
+        Me.RadPanel1.Location = New System.Drawing.Point(12, 43)
+        Me.RadPanel1.Name = "RadPanel1"
+        Me.RadPanel1.Size = New System.Drawing.Size(869, 78)
+        Me.RadPanel1.TabIndex = 204
+        '
+        'cbFamilia
+        '
+        Me.cbFamilia.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbFamilia.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbFamilia.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbFamilia.Font = New System.Drawing.Font("Calibri", 9!)
+        Me.cbFamilia.FormattingEnabled = true
+        Me.cbFamilia.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbFamilia.IntegralHeight = false
+        Me.cbFamilia.Items.AddRange(New Object() {"Formato general", "Formato Morelia"})
+        Me.cbFamilia.Location = New System.Drawing.Point(192, 43)
+        Me.cbFamilia.Name = "cbFamilia"
+        Me.cbFamilia.Size = New System.Drawing.Size(214, 22)
+        Me.cbFamilia.TabIndex = 228
+        Me.cbFamilia.Tag = "TipoProducto"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = true
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label3.Location = New System.Drawing.Point(46, 45)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(145, 16)
+        Me.Label3.TabIndex = 227
+        Me.Label3.Text = "Seleccione Familia:"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = true
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label2.Location = New System.Drawing.Point(220, 17)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(88, 16)
+        Me.Label2.TabIndex = 226
+        Me.Label2.Text = "Fecha final:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = true
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label1.Location = New System.Drawing.Point(3, 17)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.TabIndex = 225
+        Me.Label1.Text = "Fecha inicial:"
+        '
+        'dtpFechaFinal
+        '
+        Me.dtpFechaFinal.AutoSize = true
+        Me.dtpFechaFinal.Checked = true
+        Me.dtpFechaFinal.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaFinal.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaFinal.Location = New System.Drawing.Point(311, 15)
+        Me.dtpFechaFinal.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaFinal.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Name = "dtpFechaFinal"
+        Me.dtpFechaFinal.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaFinal.TabIndex = 197
+        Me.dtpFechaFinal.Text = "Fecha final"
+        Me.dtpFechaFinal.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'dtpFechaInicial
+        '
+        Me.dtpFechaInicial.AutoSize = true
+        Me.dtpFechaInicial.Checked = true
+        Me.dtpFechaInicial.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaInicial.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaInicial.Location = New System.Drawing.Point(103, 15)
+        Me.dtpFechaInicial.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaInicial.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Name = "dtpFechaInicial"
+        Me.dtpFechaInicial.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaInicial.TabIndex = 196
+        Me.dtpFechaInicial.Text = "Fecha inicial"
+        Me.dtpFechaInicial.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'btnExport
+        '
+        Me.btnExport.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right),System.Windows.Forms.AnchorStyles)
+        Me.btnExport.BackColor = System.Drawing.Color.Transparent
+        Me.btnExport.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnExport.Image = My.Resources.Resources.export_excel_icon
+        Me.btnExport.Location = New System.Drawing.Point(714, 42)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(80, 36)
+        Me.btnExport.TabIndex = 11
+        Me.btnExport.Text = "E&xportar"
+        Me.btnExport.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmReportVentasConExistencias
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.ClientSize = New System.Drawing.Size(894, 521)
+        Me.Controls.Add(Me.RadPanel1)
+        Me.Controls.Add(Me.dgFacturas)
+        Me.Controls.Add(Me.RadPanelBar3)
+        Me.Name = "frmReportePuntoVentaProductosVendidos"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmReporteVentasMensuales"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.RadPanelBar3,System.ComponentModel.ISupportInitialize).EndInit
+        Me.RadPanelBar3.ResumeLayout(false)
+        Me.RadPanelBar3.PerformLayout
+        CType(Me.btnCerrar,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.btnImprimir,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.btnBuscar,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.dgFacturas,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.RadPanel1,System.ComponentModel.ISupportInitialize).EndInit
+        Me.RadPanel1.ResumeLayout(false)
+        Me.RadPanel1.PerformLayout
+        CType(Me.dtpFechaFinal,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.dtpFechaInicial,System.ComponentModel.ISupportInitialize).EndInit
+        CType(Me.btnExport,System.ComponentModel.ISupportInitialize).EndInit
+        Me.ResumeLayout(false)
+
+End Sub
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnImprimir As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Public WithEvents dgFacturas As System.Windows.Forms.DataGridView
+    Friend WithEvents RadPanel1 As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents dtpFechaFinal As Telerik.WinControls.UI.RadDateTimePicker
+    Friend WithEvents dtpFechaInicial As Telerik.WinControls.UI.RadDateTimePicker
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents cbFamilia As System.Windows.Forms.ComboBox
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+End Class

@@ -1,0 +1,403 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmResumenPorFamilia
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmResumenPorFamilia))
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.RadPanelBar3 = New Telerik.WinControls.UI.RadPanelBar()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        Me.btnExport = New Telerik.WinControls.UI.RadButton()
+        Me.btnImprimir = New Telerik.WinControls.UI.RadButton()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.RadPanelBarGroupElement3 = New Telerik.WinControls.UI.RadPanelBarGroupElement()
+        Me.dtpFechaFinal = New Telerik.WinControls.UI.RadDateTimePicker()
+        Me.dtpFechaInicial = New Telerik.WinControls.UI.RadDateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.dgFacturas = New System.Windows.Forms.DataGridView()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.cbTipoProducto = New System.Windows.Forms.ComboBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.cbAlmacen = New System.Windows.Forms.ComboBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.cbTipo = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.cbTipoDocumento = New System.Windows.Forms.ComboBox()
+        CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanelBar3.SuspendLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnImprimir, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgFacturas, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RadPanelBar3
+        '
+        Me.RadPanelBar3.BackColor = System.Drawing.SystemColors.MenuHighlight
+        Me.RadPanelBar3.Caption = "Default Caption"
+        Me.RadPanelBar3.CaptionTextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadPanelBar3.Controls.Add(Me.btnCerrar)
+        Me.RadPanelBar3.Controls.Add(Me.btnExport)
+        Me.RadPanelBar3.Controls.Add(Me.btnImprimir)
+        Me.RadPanelBar3.Controls.Add(Me.btnBuscar)
+        Me.RadPanelBar3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanelBar3.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadPanelBarGroupElement3})
+        Me.RadPanelBar3.Location = New System.Drawing.Point(0, 454)
+        Me.RadPanelBar3.Name = "RadPanelBar3"
+        Me.RadPanelBar3.Size = New System.Drawing.Size(976, 89)
+        Me.RadPanelBar3.TabIndex = 9
+        Me.RadPanelBar3.Text = "RadPanelBar3"
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.Image = Global.jalviTo.My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(881, 40)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(80, 35)
+        Me.btnCerrar.TabIndex = 5
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnExport
+        '
+        Me.btnExport.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnExport.BackColor = System.Drawing.Color.Transparent
+        Me.btnExport.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnExport.Image = Global.jalviTo.My.Resources.Resources.Exportar
+        Me.btnExport.Location = New System.Drawing.Point(795, 40)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(80, 35)
+        Me.btnExport.TabIndex = 4
+        Me.btnExport.Text = "E&xportar"
+        Me.btnExport.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnImprimir.BackColor = System.Drawing.Color.Transparent
+        Me.btnImprimir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnImprimir.Image = CType(resources.GetObject("btnImprimir.Image"), System.Drawing.Image)
+        Me.btnImprimir.Location = New System.Drawing.Point(709, 40)
+        Me.btnImprimir.Name = "btnImprimir"
+        Me.btnImprimir.Size = New System.Drawing.Size(80, 35)
+        Me.btnImprimir.TabIndex = 6
+        Me.btnImprimir.Text = "Im&primir"
+        Me.btnImprimir.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnBuscar.BackColor = System.Drawing.Color.Transparent
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.Image = Global.jalviTo.My.Resources.Resources.Buscar2uscar
+        Me.btnBuscar.Location = New System.Drawing.Point(623, 40)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(80, 35)
+        Me.btnBuscar.TabIndex = 0
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'RadPanelBarGroupElement3
+        '
+        Me.RadPanelBarGroupElement3.Caption = "Reporte de movimientos por familia"
+        Me.RadPanelBarGroupElement3.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RadPanelBarGroupElement3.ContentPanel.CausesValidation = True
+        Me.RadPanelBarGroupElement3.Expanded = True
+        Me.RadPanelBarGroupElement3.GroupCollapseExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupCollapseVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupCollapseVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandExplorerBarImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandExplorerBarImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.GroupExpandVSImage = CType(resources.GetObject("RadPanelBarGroupElement3.GroupExpandVSImage"), System.Drawing.Image)
+        Me.RadPanelBarGroupElement3.Name = "RadPanelBarGroupElement3"
+        Me.RadPanelBarGroupElement3.Selected = True
+        Me.RadPanelBarGroupElement3.Text = "Reporte de ventas por fecha"
+        '
+        'dtpFechaFinal
+        '
+        Me.dtpFechaFinal.AutoSize = True
+        Me.dtpFechaFinal.Checked = True
+        Me.dtpFechaFinal.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaFinal.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaFinal.Location = New System.Drawing.Point(362, 43)
+        Me.dtpFechaFinal.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaFinal.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Name = "dtpFechaFinal"
+        Me.dtpFechaFinal.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaFinal.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaFinal.TabIndex = 193
+        Me.dtpFechaFinal.Text = "Fecha final"
+        Me.dtpFechaFinal.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'dtpFechaInicial
+        '
+        Me.dtpFechaInicial.AutoSize = True
+        Me.dtpFechaInicial.Checked = True
+        Me.dtpFechaInicial.Culture = New System.Globalization.CultureInfo("es-MX")
+        Me.dtpFechaInicial.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpFechaInicial.Location = New System.Drawing.Point(154, 43)
+        Me.dtpFechaInicial.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
+        Me.dtpFechaInicial.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Name = "dtpFechaInicial"
+        Me.dtpFechaInicial.NullDate = New Date(1900, 1, 1, 0, 0, 0, 0)
+        Me.dtpFechaInicial.Size = New System.Drawing.Size(95, 22)
+        Me.dtpFechaInicial.TabIndex = 192
+        Me.dtpFechaInicial.Text = "Fecha inicial"
+        Me.dtpFechaInicial.Value = New Date(2010, 6, 25, 19, 22, 10, 904)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(257, 44)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(103, 19)
+        Me.Label2.TabIndex = 191
+        Me.Label2.Text = "Fecha final:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(37, 44)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(115, 19)
+        Me.Label1.TabIndex = 190
+        Me.Label1.Text = "Fecha inicial:"
+        '
+        'dgFacturas
+        '
+        Me.dgFacturas.AllowUserToAddRows = False
+        Me.dgFacturas.AllowUserToDeleteRows = False
+        Me.dgFacturas.AllowUserToOrderColumns = True
+        Me.dgFacturas.AllowUserToResizeRows = False
+        DataGridViewCellStyle10.BackColor = System.Drawing.Color.AliceBlue
+        DataGridViewCellStyle10.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle10.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle10.SelectionForeColor = System.Drawing.Color.White
+        Me.dgFacturas.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle10
+        Me.dgFacturas.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.dgFacturas.BackgroundColor = System.Drawing.Color.White
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle11.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle11.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle11.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle11.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle11
+        Me.dgFacturas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle12.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle12.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle12.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle12.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle12.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgFacturas.DefaultCellStyle = DataGridViewCellStyle12
+        Me.dgFacturas.Location = New System.Drawing.Point(12, 102)
+        Me.dgFacturas.MultiSelect = False
+        Me.dgFacturas.Name = "dgFacturas"
+        Me.dgFacturas.ReadOnly = True
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle13.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle13.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle13.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle13.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle13.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgFacturas.RowHeadersDefaultCellStyle = DataGridViewCellStyle13
+        Me.dgFacturas.RowHeadersVisible = False
+        Me.dgFacturas.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgFacturas.Size = New System.Drawing.Size(952, 346)
+        Me.dgFacturas.TabIndex = 194
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(98, 74)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(50, 13)
+        Me.Label4.TabIndex = 208
+        Me.Label4.Text = "Familia:"
+        '
+        'cbTipoProducto
+        '
+        Me.cbTipoProducto.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbTipoProducto.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbTipoProducto.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbTipoProducto.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbTipoProducto.FormattingEnabled = True
+        Me.cbTipoProducto.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbTipoProducto.Location = New System.Drawing.Point(154, 71)
+        Me.cbTipoProducto.Name = "cbTipoProducto"
+        Me.cbTipoProducto.Size = New System.Drawing.Size(242, 22)
+        Me.cbTipoProducto.TabIndex = 207
+        Me.cbTipoProducto.Tag = "TipoProducto"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(415, 74)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(59, 13)
+        Me.Label5.TabIndex = 216
+        Me.Label5.Text = "Almacen:"
+        '
+        'cbAlmacen
+        '
+        Me.cbAlmacen.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbAlmacen.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbAlmacen.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbAlmacen.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbAlmacen.FormattingEnabled = True
+        Me.cbAlmacen.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbAlmacen.Location = New System.Drawing.Point(476, 71)
+        Me.cbAlmacen.Name = "cbAlmacen"
+        Me.cbAlmacen.Size = New System.Drawing.Size(215, 22)
+        Me.cbAlmacen.TabIndex = 215
+        Me.cbAlmacen.Tag = "TipoProducto"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(700, 74)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(34, 13)
+        Me.Label3.TabIndex = 218
+        Me.Label3.Text = "Tipo:"
+        '
+        'cbTipo
+        '
+        Me.cbTipo.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbTipo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbTipo.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbTipo.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbTipo.FormattingEnabled = True
+        Me.cbTipo.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbTipo.Location = New System.Drawing.Point(741, 71)
+        Me.cbTipo.Name = "cbTipo"
+        Me.cbTipo.Size = New System.Drawing.Size(149, 22)
+        Me.cbTipo.TabIndex = 217
+        Me.cbTipo.Tag = "TipoProducto"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label6.Location = New System.Drawing.Point(470, 47)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(62, 13)
+        Me.Label6.TabIndex = 219
+        Me.Label6.Text = "Tipo dcto:"
+        '
+        'cbTipoDocumento
+        '
+        Me.cbTipoDocumento.BackColor = System.Drawing.Color.AliceBlue
+        Me.cbTipoDocumento.DropDownHeight = 200
+        Me.cbTipoDocumento.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbTipoDocumento.DropDownWidth = 200
+        Me.cbTipoDocumento.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cbTipoDocumento.Font = New System.Drawing.Font("Calibri", 9.0!)
+        Me.cbTipoDocumento.FormattingEnabled = True
+        Me.cbTipoDocumento.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.cbTipoDocumento.IntegralHeight = False
+        Me.cbTipoDocumento.Location = New System.Drawing.Point(534, 43)
+        Me.cbTipoDocumento.Name = "cbTipoDocumento"
+        Me.cbTipoDocumento.Size = New System.Drawing.Size(157, 22)
+        Me.cbTipoDocumento.TabIndex = 220
+        Me.cbTipoDocumento.Tag = "TipoDocumento"
+        '
+        'frmResumenPorFamilia
+        '
+        Me.AcceptButton = Me.btnBuscar
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.CancelButton = Me.btnCerrar
+        Me.ClientSize = New System.Drawing.Size(976, 543)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.cbTipoDocumento)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.cbTipo)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.cbAlmacen)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.cbTipoProducto)
+        Me.Controls.Add(Me.dgFacturas)
+        Me.Controls.Add(Me.dtpFechaFinal)
+        Me.Controls.Add(Me.dtpFechaInicial)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.RadPanelBar3)
+        Me.Name = "frmResumenPorFamilia"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "frmReporteVentasPeriodo"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanelBar3.ResumeLayout(False)
+        Me.RadPanelBar3.PerformLayout()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnImprimir, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgFacturas, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents dtpFechaFinal As Telerik.WinControls.UI.RadDateTimePicker
+    Friend WithEvents dtpFechaInicial As Telerik.WinControls.UI.RadDateTimePicker
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents dgFacturas As System.Windows.Forms.DataGridView
+    Friend WithEvents btnImprimir As Telerik.WinControls.UI.RadButton
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cbTipoProducto As System.Windows.Forms.ComboBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents cbAlmacen As System.Windows.Forms.ComboBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents cbTipo As System.Windows.Forms.ComboBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents cbTipoDocumento As System.Windows.Forms.ComboBox
+End Class
