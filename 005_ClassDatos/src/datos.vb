@@ -64,8 +64,8 @@ Public NotInheritable Class datos
 
     Public Shared Function ValidateInfo(ByVal fields As Dictionary(Of String, String()),
                                         ByVal frmForm As Object,
-                                        ByVal strMsgValidationRules As String,
-                                         Empresa As String) As Boolean
+                                        Optional ByVal strMsgValidationRules As String = "",
+                                        Optional Empresa As String = "") As Boolean
         Try
 
             Dim strTypeControl As String = String.Empty
@@ -625,6 +625,42 @@ Public NotInheritable Class datos
         Next
     End Sub
 
+    ''' <summary>
+    ''' Clears the controls for a new item: the reverse of FillControlsOnSelectRow. The key controls
+    ''' it disabled are enabled again, and the grid loses its selection, so DeleteItem finds no row.
+    ''' </summary>
+    Public Shared Sub AddItem(ByVal dg As DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal frm As Object)
+        Dim strTypetemp As String = String.Empty
+
+        dg.ClearSelection()
+        For Each item As String In fields.Keys
+            Dim arrField() As String = fields.Item(item)
+            strTypetemp = frm.Controls(item).ToString.ToLower()
+
+            If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
+                ' A bound list moves back to its first item on the first -1; the second one stays.
+                CType(frm.Controls(item), ListControl).SelectedIndex = -1
+                CType(frm.Controls(item), ListControl).SelectedIndex = -1
+            ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 Then
+                frm.Controls(item).Value = Date.Today
+            ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
+                For i As Integer = 0 To frm.Controls(item).Controls.Count - 1
+                    CType(frm.Controls(item).Controls(i), RadioButton).Checked = False
+                Next
+            ElseIf strTypetemp.IndexOf("numbartextbox") >= 0 Then
+                frm.Controls(item).Value = 0
+            ElseIf strTypetemp.IndexOf("numericupdown") >= 0 Then
+                CType(frm.Controls(item), NumericUpDown).Value = CType(frm.Controls(item), NumericUpDown).Minimum
+            Else
+                frm.Controls(item).Text = String.Empty
+            End If
+
+            If arrField(1).Equals("K") Or arrField(1).Equals("KF") Then
+                frm.Controls(item).Enabled = True
+            End If
+        Next
+    End Sub
+
     Public Shared Function DeleteItem(ByVal dgData As DataGridView, ByVal fields As Dictionary(Of String, String()),
                                       ByVal strTableName As String, ByVal Conn As SqlConnection, Empresa As String) As Integer
         Try
@@ -700,5 +736,11 @@ Public NotInheritable Class datos
 
     End Function
 
+    ''' <summary>
+    ''' The TipoComprobante values as the Facturas rows hold them.
+    ''' </summary>
+    Public NotInheritable Class TiposComprobante
+        Public Const Ingreso As String = "ingreso"
+    End Class
 
 End Class
