@@ -63,24 +63,14 @@ Partial Public Class frmFactura33
                 nomHoja = ObtenerNombrePrimeraHoja(archivoImportar)
 
                 Try
-                    Dim cnxnStr As String
-                    ' HDR=YES takes the first sheet row as column names. The sheet therefore needs
+                    ' The first sheet row gives the column names. The sheet therefore needs
                     ' headers Folio, Total, Facturado and IVA, and a missing one throws on lookup
                     ' and lands in the Catch.
-                    cnxnStr = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & archivoImportar & ";Extended Properties=" & Chr(34) & "Excel 12.0;HDR=YES;IMEX=0" & Chr(34) & ";"
-                    Using cnx As New OleDbConnection(cnxnStr)
-                        ' The "$" suffix addresses a worksheet by name through the ACE provider.
-                        ' The name comes from the first sheet of the chosen file.
-                        Using com As New OleDbCommand(String.Format("SELECT * FROM [{0}$]", nomHoja))
                             Using ds As New DataSet
-                                Using da As New OleDbDataAdapter
                                     Using dt As New DataTable
 
-                                        'Open the connection and fill the DataSet
-                                        cnx.Open()
-                                        com.Connection = cnx
-                                        da.SelectCommand = com
-                                        da.Fill(ds)
+                                        'Read the first sheet of the chosen file into the DataSet
+                                        LeerHojaExcel(archivoImportar, nomHoja, ds)
                                         Dim Folio As String
                                         Dim total As Double
                                         Dim facturado As String
@@ -93,7 +83,7 @@ Partial Public Class frmFactura33
 
                                             ' A row with no folio ends the whole import, and later
                                             ' rows are not read. Leaving through Exit Sub still
-                                            ' disposes the connection and the other Using objects.
+                                            ' disposes the Using objects.
                                             If Folio = "" Then
                                                 Exit Sub
                                             End If
@@ -204,12 +194,8 @@ Partial Public Class frmFactura33
                                         Next
 
                                     End Using
-                                End Using
 
                             End Using
-                        End Using
-                        cnx.Close()
-                    End Using
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error")
                 End Try

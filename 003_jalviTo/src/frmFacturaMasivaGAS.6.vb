@@ -276,30 +276,17 @@ Partial Public Class frmFacturaMasivaGAS
         Dim lrNombreHojaExcel As String = ObtenerNombrePrimeraHoja(ldRutaXLS)
         Try
 
-            Dim conection As String
-            Dim objConection As OleDb.OleDbConnection
-            Dim objCommand As OleDb.OleDbCommand
-            Dim DataAdap As OleDb.OleDbDataAdapter
             Dim DtArticulos As DataTable
             Dim DtSet As DataSet
             Dim lrCodigo As String
             Dim lrImporte As String
 
 
-            ' HDR=YES makes the first row the column names, so the sheet must have "Codigo" and
+            ' The first row gives the column names, so the sheet must have "Codigo" and
             ' "Importe" headers.
-            conection = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & ldRutaXLS & ";Extended Properties=""Excel 12.0;HDR=YES;IMEX=0"";"
-            objConection = New OleDb.OleDbConnection(conection)
-            ' Excel sheets are addressed as [name$].
-            objCommand = New OleDb.OleDbCommand(String.Format("SELECT * FROM [{0}$]", lrNombreHojaExcel))
             DtSet = New DataSet
-            DataAdap = New OleDb.OleDbDataAdapter
             Dim DtProveedor As New DataTable
-            objConection.Open()
-
-            objCommand.Connection = objConection
-            DataAdap.SelectCommand = objCommand
-            DataAdap.Fill(DtSet)
+            LeerHojaExcel(ldRutaXLS, lrNombreHojaExcel, DtSet)
             DtProveedor = DtSet.Tables(0)
             Dim dv As New DataView(DtProveedor)
             Dim dvTransporte As New DataTable

@@ -144,21 +144,11 @@ Partial Public Class frmFacturaRestaurant33
 
                 Dim Primera As String = ObtenerNombrePrimeraHoja(vArchivoEx)
                 Try
-                    Dim uri As String
-                    ' HDR=YES makes the first sheet row the column names, so columns are read by
+                    ' The first sheet row gives the column names, so columns are read by
                     ' name (Folio, Total, Facturado, IVA).
-                    uri = String.Concat("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=", vArchivoEx, _
-                                        ";Extended Properties=""Excel 12.0;HDR=YES;IMEX=0"";")
-                    Using con As New OleDbConnection(uri)
-                        ' The $ suffix addresses the whole sheet by name.
-                        Using cmd As New OleDbCommand(String.Format("SELECT * FROM [{0}$]", Primera))
                             Using ds As New DataSet
-                                Using da As New OleDbDataAdapter
                                     Using dt As New DataTable
-                                        con.Open()
-                                        cmd.Connection = con
-                                        da.SelectCommand = cmd
-                                        da.Fill(ds)
+                                        LeerHojaExcel(vArchivoEx, Primera, ds)
                                         Dim frow As DataRow
                                         Dim ProcesoVenta As String
                                         Dim Facturado As String
@@ -276,11 +266,7 @@ Partial Public Class frmFacturaRestaurant33
                                         Next
 
                                     End Using
-                                End Using
                             End Using
-                        End Using
-                        con.Close()
-                    End Using
                 Catch EX As Exception
                     ' Rows added before the failing row remain in the grid.
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
