@@ -47,10 +47,12 @@ Public Class frmImprimirReporteVentasConUnidadConversion
             FillDataset(Cnn, CommandType.StoredProcedure, "SPVentasProductosUnidadConversion", dtsConsultaGastos, arrTablas, myParams)
 
             'add the datasource to the preconfigured report
+            cryGastosPorSucursal = New crVentasProductosUnidadConversion
             cryGastosPorSucursal.SetDataSource(dtsConsultaGastos.Tables("tbl"))
 
             'fill report viewer
             Me.crVentasProductosUnidadConversion.ReportSource = cryGastosPorSucursal
+            ChangeExportButton()
             Me.crVentasProductosUnidadConversion.Show()
 
         End Using

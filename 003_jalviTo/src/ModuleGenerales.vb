@@ -291,6 +291,30 @@ Partial Module ModuleGenerales
         End If
     End Sub
 
+    ''' <summary>
+    ''' Loads the current grid row into the controls on the pages of a TabControl (the fourth element
+    ''' of each field names its page): the reverse of UpdateGridRowLocal.
+    ''' </summary>
+    Public Sub FillControlsOnSelectRowLocal(ByVal dgData As System.Windows.Forms.DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal frmForm As Object)
+        datos.FillControlsOnSelectRow(dgData, fields, New PaginasTab(CType(frmForm, TabControl)))
+    End Sub
+
+    ''' <summary>
+    ''' Hands the datos routines, which look a field up as frmForm.Controls(name), the control on
+    ''' whichever page of a TabControl holds it.
+    ''' </summary>
+    Public Class PaginasTab
+        Private ReadOnly paginas As TabControl
+        Public Sub New(ByVal tb As TabControl)
+            paginas = tb
+        End Sub
+        Public ReadOnly Property Controls(ByVal key As String) As Control
+            Get
+                Return paginas.Controls.Find(key, True)(0)
+            End Get
+        End Property
+    End Class
+
     Public Function DeleteItemLocal(ByVal dgData As System.Windows.Forms.DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal strTableName As String, ByVal Conn As System.Data.SqlClient.SqlConnection, ByVal Empresa As String) As Integer
         Try
             If dgData.RowCount > 0 Then
@@ -559,6 +583,15 @@ Partial Module ModuleGenerales
             Return DatosEmpresa.idSYBERIA + " - " + DatosEmpresa.Nombre + " - (" + DatosEmpresa.AliasEmpresa + ")        " + MensajeDemo
         End If
     End Function
+
+    ''' <summary>
+    ''' The format for quantities, with the decimals the configuration gives (DecimalesCantidad).
+    ''' </summary>
+    Public ReadOnly Property CantidadCerosParaFormatCantidad As String
+        Get
+            Return fnCantidadCerosParaFormat(Val(ContaConfiguracion.DecimalesCantidad))
+        End Get
+    End Property
 
     ''' <summary>
     ''' Builds a format string for 0 to 6 decimals. For example, 2 gives "0.00", so 3.5 formats as

@@ -420,6 +420,20 @@ Partial Public Class dsComisionistas
         Return type
     End Function
     
+    Public Delegate Sub SPComisionesGeneradasPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComisionesGeneradasPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPComisionesPagadasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComisionesPagadasRowChangeEvent)
+    
+    Public Delegate Sub SPComisionesPorPagarRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComisionesPorPagarRowChangeEvent)
+    
+    Public Delegate Sub SPPagosComisionesRowChangeEventHandler(ByVal sender As Object, ByVal e As SPPagosComisionesRowChangeEvent)
+    
+    Public Delegate Sub SPFacturaComisionistaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturaComisionistaRowChangeEvent)
+    
+    Public Delegate Sub SPComisionesPorFamiliaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComisionesPorFamiliaRowChangeEvent)
+    
+    Public Delegate Sub SPProductosConComisionRowChangeEventHandler(ByVal sender As Object, ByVal e As SPProductosConComisionRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

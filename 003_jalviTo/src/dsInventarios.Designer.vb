@@ -449,6 +449,22 @@ Partial Public Class dsInventarios
         Return type
     End Function
     
+    Public Delegate Sub SPKardexRowChangeEventHandler(ByVal sender As Object, ByVal e As SPKardexRowChangeEvent)
+    
+    Public Delegate Sub SPNegativosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNegativosRowChangeEvent)
+    
+    Public Delegate Sub SPCostoInventarioFamiliaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPCostoInventarioFamiliaRowChangeEvent)
+    
+    Public Delegate Sub SPReporteVentasClienteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPReporteVentasClienteRowChangeEvent)
+    
+    Public Delegate Sub SPMinimoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPMinimoRowChangeEvent)
+    
+    Public Delegate Sub SPMaximoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPMaximoRowChangeEvent)
+    
+    Public Delegate Sub SPAjustesProductosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPAjustesProductosRowChangeEvent)
+    
+    Public Delegate Sub SPInventariosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPInventariosRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

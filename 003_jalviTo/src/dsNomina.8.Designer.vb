@@ -4,10 +4,278 @@ Option Explicit On
 Partial Public Class dsNomina
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class SPNominaMovimientoHorasExtraRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSPNominaMovimientoHorasExtra As SPNominaMovimientoHorasExtraDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSPNominaMovimientoHorasExtra = CType(Me.Table,SPNominaMovimientoHorasExtraDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaHoraExtra() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.idNominaHoraExtraColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.idNominaHoraExtraColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaMovimiento() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.idNominaMovimientoColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.idNominaMovimientoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Dias() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.DiasColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.DiasColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TipoHoras() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.TipoHorasColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.TipoHorasColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HorasExtra() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.HorasExtraColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.HorasExtraColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ImportePagadoHorasExtra() As Decimal
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoHorasExtra.ImportePagadoHorasExtraColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoHorasExtra.ImportePagadoHorasExtraColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class SPNominaMovimientoIncapacidadRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSPNominaMovimientoIncapacidad As SPNominaMovimientoIncapacidadDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSPNominaMovimientoIncapacidad = CType(Me.Table,SPNominaMovimientoIncapacidadDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaIncapacidad() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.idNominaIncapacidadColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.idNominaIncapacidadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaMovimiento() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.idNominaMovimientoColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.idNominaMovimientoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DiasIncapacidad() As Decimal
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.DiasIncapacidadColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.DiasIncapacidadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TipoIncapacidad() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.TipoIncapacidadColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.TipoIncapacidadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ConceptoIncapacidad() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.ConceptoIncapacidadColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.ConceptoIncapacidadColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DescuentoIncapacidad() As Decimal
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoIncapacidad.DescuentoIncapacidadColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoIncapacidad.DescuentoIncapacidadColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class SPNominaMovimientoDeduccionesRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSPNominaMovimientoDeducciones As SPNominaMovimientoDeduccionesDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSPNominaMovimientoDeducciones = CType(Me.Table,SPNominaMovimientoDeduccionesDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaDeduccion() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.idNominaDeduccionColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.idNominaDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property idNominaMovimiento() As Integer
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.idNominaMovimientoColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.idNominaMovimientoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TipoDeduccion() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.TipoDeduccionColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.TipoDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClaveDeduccion() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.ClaveDeduccionColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.ClaveDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ConceptoDeduccion() As String
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.ConceptoDeduccionColumn),String)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.ConceptoDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ImporteGravadoDeduccion() As Decimal
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.ImporteGravadoDeduccionColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.ImporteGravadoDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ImporteExentoDeduccion() As Decimal
+            Get
+                Return CType(Me(Me.tableSPNominaMovimientoDeducciones.ImporteExentoDeduccionColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.ImporteExentoDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ObservacionesDeduccion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSPNominaMovimientoDeducciones.ObservacionesDeduccionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ObservacionesDeduccion' de la tabla 'SPNominaMovimientoDeducciones' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSPNominaMovimientoDeducciones.ObservacionesDeduccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsObservacionesDeduccionNull() As Boolean
+            Return Me.IsNull(Me.tableSPNominaMovimientoDeducciones.ObservacionesDeduccionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetObservacionesDeduccionNull()
+            Me(Me.tableSPNominaMovimientoDeducciones.ObservacionesDeduccionColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
     Partial Public Class SPNominaRecibosxFechaPagoRow
         Inherits Global.System.Data.DataRow
         
         Private tableSPNominaRecibosxFechaPago As SPNominaRecibosxFechaPagoDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSPNominaRecibosxFechaPago = CType(Me.Table,SPNominaRecibosxFechaPagoDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property RutaXML() As String

@@ -450,6 +450,22 @@ Partial Public Class dsNomina
         Return type
     End Function
     
+    Public Delegate Sub SPNominaMovimientoHorasExtraRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimientoHorasExtraRowChangeEvent)
+    
+    Public Delegate Sub SPNominaMovimientoIncapacidadRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimientoIncapacidadRowChangeEvent)
+    
+    Public Delegate Sub SPNominaMovimientoDeduccionesRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimientoDeduccionesRowChangeEvent)
+    
+    Public Delegate Sub SPNominaRecibosxFechaPagoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaRecibosxFechaPagoRowChangeEvent)
+    
+    Public Delegate Sub SPNominaRecibosCanceladosxFechaPagoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaRecibosCanceladosxFechaPagoRowChangeEvent)
+    
+    Public Delegate Sub SPNominaMovimientoPercepcionesRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimientoPercepcionesRowChangeEvent)
+    
+    Public Delegate Sub SPNominaMovimientoOtrosPagosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimientoOtrosPagosRowChangeEvent)
+    
+    Public Delegate Sub SPNominaMovimiento12RowChangeEventHandler(ByVal sender As Object, ByVal e As SPNominaMovimiento12RowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

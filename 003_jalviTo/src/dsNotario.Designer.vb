@@ -393,6 +393,18 @@ Partial Public Class dsNotario
         Return type
     End Function
     
+    Public Delegate Sub SPFacturasNotaria_DatosAdquirienteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturasNotaria_DatosAdquirienteRowChangeEvent)
+    
+    Public Delegate Sub SPFacturasNotaria_DatosEnajenanteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturasNotaria_DatosEnajenanteRowChangeEvent)
+    
+    Public Delegate Sub SPFacturasNotaria_DatosOperacionRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturasNotaria_DatosOperacionRowChangeEvent)
+    
+    Public Delegate Sub SPFacturasNotaria_DescInmuebleRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturasNotaria_DescInmuebleRowChangeEvent)
+    
+    Public Delegate Sub SPFacturasNotaria_DatosProvisionRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturasNotaria_DatosProvisionRowChangeEvent)
+    
+    Public Delegate Sub SPFacturaNotariaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPFacturaNotariaRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

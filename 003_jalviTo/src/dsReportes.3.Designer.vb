@@ -358,6 +358,64 @@ Partial Public Class dsReportes
         End Function
     End Class
     
+    Public Delegate Sub SPBitacoraComisionistaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPBitacoraComisionistaRowChangeEvent)
+    
+    Public Delegate Sub SPOperacionesCajaPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPOperacionesCajaPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPLotesCaducosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPLotesCaducosRowChangeEvent)
+    
+    Public Delegate Sub SPExistenciaTallaColorRowChangeEventHandler(ByVal sender As Object, ByVal e As SPExistenciaTallaColorRowChangeEvent)
+    
+    Public Delegate Sub SPComprobantesPagoEmitidosYCanceladosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComprobantesPagoEmitidosYCanceladosRowChangeEvent)
+    
+    Public Delegate Sub SPClientesSinVentasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPClientesSinVentasRowChangeEvent)
+    
+    Public Delegate Sub SPContratosProximosVencerRowChangeEventHandler(ByVal sender As Object, ByVal e As SPContratosProximosVencerRowChangeEvent)
+    
+    Public Delegate Sub SPVentasArtesanosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasArtesanosRowChangeEvent)
+    
+    Public Delegate Sub SPVentasGlobalesAgrupadasPorClienteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasGlobalesAgrupadasPorClienteRowChangeEvent)
+    
+    Public Delegate Sub SPVentasProductosConExistenciaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasProductosConExistenciaRowChangeEvent)
+    
+    Public Delegate Sub SPVentasProductosAgrupadasPorClienteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasProductosAgrupadasPorClienteRowChangeEvent)
+    
+    Public Delegate Sub SPVentasPorFamiliaAgrupadoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasPorFamiliaAgrupadoRowChangeEvent)
+    
+    Public Delegate Sub SPSolicitudCancelacionesEmitidasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPSolicitudCancelacionesEmitidasRowChangeEvent)
+    
+    Public Delegate Sub SPVentasNoCFDiPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasNoCFDiPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPReporteContabilidadInventariosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPReporteContabilidadInventariosRowChangeEvent)
+    
+    Public Delegate Sub SPBitacoraClienteRowChangeEventHandler(ByVal sender As Object, ByVal e As SPBitacoraClienteRowChangeEvent)
+    
+    Public Delegate Sub SPReporteEspecialUtilidadRowChangeEventHandler(ByVal sender As Object, ByVal e As SPReporteEspecialUtilidadRowChangeEvent)
+    
+    Public Delegate Sub SPProductosMasVendidosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPProductosMasVendidosRowChangeEvent)
+    
+    Public Delegate Sub SPPedidosPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPPedidosPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPVentasProductosUnidadConversionRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVentasProductosUnidadConversionRowChangeEvent)
+    
+    Public Delegate Sub SPCostoDeLoCompradoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPCostoDeLoCompradoRowChangeEvent)
+    
+    Public Delegate Sub SPProductosMasVendidosNuevoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPProductosMasVendidosNuevoRowChangeEvent)
+    
+    Public Delegate Sub SPComprasMensualesRowChangeEventHandler(ByVal sender As Object, ByVal e As SPComprasMensualesRowChangeEvent)
+    
+    Public Delegate Sub SPCostoDeLoVendidoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPCostoDeLoVendidoRowChangeEvent)
+    
+    Public Delegate Sub SPreporteMejoresClientesRowChangeEventHandler(ByVal sender As Object, ByVal e As SPreporteMejoresClientesRowChangeEvent)
+    
+    Public Delegate Sub SPImprimeCodigoBarrasComprasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPImprimeCodigoBarrasComprasRowChangeEvent)
+    
+    Public Delegate Sub SPMovimientosPorFamiliaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPMovimientosPorFamiliaRowChangeEvent)
+    
+    Public Delegate Sub SPReporteProductosConExistenciaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPReporteProductosConExistenciaRowChangeEvent)
+    
+    Public Delegate Sub SPClientesNuevosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPClientesNuevosRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

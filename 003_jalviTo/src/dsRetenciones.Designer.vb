@@ -333,6 +333,14 @@ Partial Public Class dsRetenciones
         Return type
     End Function
     
+    Public Delegate Sub SPImprimeRetencionDividendosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPImprimeRetencionDividendosRowChangeEvent)
+    
+    Public Delegate Sub SPRetencionesCanceladasPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPRetencionesCanceladasPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPRetencionesPorFechaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPRetencionesPorFechaRowChangeEvent)
+    
+    Public Delegate Sub SPImprimeRetencionRowChangeEventHandler(ByVal sender As Object, ByVal e As SPImprimeRetencionRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -386,6 +386,18 @@ Partial Public Class dsVehicular
         Return type
     End Function
     
+    Public Delegate Sub SPVehicularCartaReporteMensualRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularCartaReporteMensualRowChangeEvent)
+    
+    Public Delegate Sub SPVehicularHologramasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularHologramasRowChangeEvent)
+    
+    Public Delegate Sub SPVehicularHologramasDanadosRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularHologramasDanadosRowChangeEvent)
+    
+    Public Delegate Sub SPVehicularCorteCajaRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularCorteCajaRowChangeEvent)
+    
+    Public Delegate Sub SPVehicularResumenHologramasRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularResumenHologramasRowChangeEvent)
+    
+    Public Delegate Sub SPVehicularConsolidadoRowChangeEventHandler(ByVal sender As Object, ByVal e As SPVehicularConsolidadoRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -59,7 +59,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
         Dim Total As Double
         Using cmd As New SqlCommand
           With cmd
-            .CommandType = Data.CommandType.StoredProcedure
+            .CommandType = System.Data.CommandType.StoredProcedure
             .CommandTimeout = 0
             Dim Sql As New StringBuilder
             .CommandText = "SPFacturasParaComisionesPorFecha"
@@ -242,7 +242,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
       Try
         Using cmd As New SqlCommand
           With cmd
-            .CommandType = Data.CommandType.StoredProcedure
+            .CommandType = System.Data.CommandType.StoredProcedure
             .CommandTimeout = 0
             .CommandText = "SPBuscarCliente"
             .Parameters.AddWithValue("@CodigoCom", CodigoCom)
@@ -321,7 +321,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
         Next
         Using cmd As New SqlCommand
           With cmd
-            .CommandType = Data.CommandType.StoredProcedure
+            .CommandType = System.Data.CommandType.StoredProcedure
             .CommandTimeout = 0
             .CommandText = "SPBuscarComisionistaXID"
             .Parameters.AddWithValue("@idCom", idCom)
@@ -446,7 +446,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
               cmd.Connection = cn
               Try
                 With cmd
-                  .CommandType = Data.CommandType.StoredProcedure
+                  .CommandType = System.Data.CommandType.StoredProcedure
                   .CommandTimeout = 0
                   .CommandText = "SPInsertFacturaComisionista"
                   .Parameters.AddWithValue("@idComisionista", arrDatosComisionista(0))
@@ -460,7 +460,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
                   .Parameters.AddWithValue("@idUsuario", idUsuario)
                   ' The output value is not read after the call.
                   Dim par As New SqlParameter("@idFacturaComisionista", SqlDbType.Int)
-                  par.Direction = Data.ParameterDirection.Output
+                  par.Direction = System.Data.ParameterDirection.Output
                   cmd.Parameters.Add(par)
                   cmd.ExecuteNonQuery()
                 End With

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmClientes
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -2368,4 +2369,22 @@ Partial Class frmClientes
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents btnMail As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtFechaAlta As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtSyberiaCloud As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents chkSyberiaCloud As System.Windows.Forms.CheckBox
+    Friend WithEvents txtFechaNacimiento As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents tbBiometricos As System.Windows.Forms.TabPage
+    Friend WithEvents RadLabel26 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents lblTieneHuella As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents btnOpenFotoCamara As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadLabel25 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents btnHuella As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadLabel24 As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents btnOpenFotoArchivo As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtFechaProximoPago As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

@@ -9,7 +9,7 @@ Partial Public Class frmClientes
     Friend WithEvents PictureFoto As System.Windows.Forms.PictureBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
-    Private Sub btnOpenFoto_Click(sender As Object, e As EventArgs)
+    Private Sub btnOpenFoto_Click(sender As Object, e As EventArgs) Handles btnOpenFotoArchivo.Click
         If Me.txtNombre.Text.ToString.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
@@ -42,7 +42,7 @@ Partial Public Class frmClientes
         End If
     End Sub
 
-    Private Sub PictureFoto_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub PictureFoto_DoubleClick(sender As Object, e As EventArgs) Handles PictureFoto.DoubleClick
         Dim mostrarimagen As New frmMostrarImagenProducto(PictureFoto.Image)
         mostrarimagen.StartPosition = FormStartPosition.CenterScreen
         mostrarimagen.ShowDialog()
@@ -88,7 +88,7 @@ Partial Public Class frmClientes
         End Using
     End Function
 
-    Private Sub btnHuella_Click(sender As Object, e As EventArgs)
+    Private Sub btnHuella_Click(sender As Object, e As EventArgs) Handles btnHuella.Click
         If Me.txtNombre.Text.ToString.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
@@ -102,7 +102,7 @@ Partial Public Class frmClientes
         End If
     End Sub
 
-    Private Sub btnOpenFotoCamara_Click(sender As Object, e As EventArgs)
+    Private Sub btnOpenFotoCamara_Click(sender As Object, e As EventArgs) Handles btnOpenFotoCamara.Click
         If Me.txtNombre.Text.ToString.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
@@ -116,7 +116,7 @@ Partial Public Class frmClientes
 
 #Region "Email"
 
-    Private Sub btnMail_Click(sender As Object, e As EventArgs)
+    Private Sub btnMail_Click(sender As Object, e As EventArgs) Handles btnMail.Click
         Dim mensaje As String = ""
         'Iniciamos con enviar un mensaje a la venta
         mensaje = InputBox("Mensaje publicitario", "PUBLICIDAD")

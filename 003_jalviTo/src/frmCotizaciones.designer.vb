@@ -1396,4 +1396,6 @@ Partial Class frmCotizaciones
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

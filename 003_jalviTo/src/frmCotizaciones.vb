@@ -72,7 +72,7 @@ Partial Public Class frmCotizaciones
     ''' VB array bounds are upper indexes, so this holds 33 elements (0 to 32); the same applies to
     ''' the arrays below.
     ''' </summary>
-    Dim arrDatosCliente(32) As String
+    Public arrDatosCliente(32) As String
     Dim arrDatosProducto(60) As String
     Dim Buscando As Boolean = False
     Dim arrMoneda(3) As String

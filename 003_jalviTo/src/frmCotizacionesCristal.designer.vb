@@ -1558,4 +1558,6 @@ Partial Class frmCotizacionesCristal
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

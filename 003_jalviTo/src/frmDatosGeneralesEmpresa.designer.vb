@@ -1612,4 +1612,6 @@ Partial Class frmDatosGeneralesEmpresa
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

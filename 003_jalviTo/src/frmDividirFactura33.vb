@@ -289,7 +289,7 @@ Partial Public Class frmDividirFactura33
                             Traslado.ImporteSpecified = True
                             Traslado.TasaOCuota = Format(vTasa, "0.000000")
                             Traslado.TasaOCuotaSpecified = True
-                            Traslado.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Tasa
+                            Traslado.TipoFactor = c_TipoFactor.Tasa
                             Trasladados.Add(Traslado)
                         Else
                             'EXENTO
@@ -298,7 +298,7 @@ Partial Public Class frmDividirFactura33
                             Traslado.Base = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value) + CDbl(dgDetalle.Rows(i).Cells("clIEPS").Value), "0.00"))
                             ' An exempt transfer carries only Base and TipoFactor. Importe and
                             ' TasaOCuota stay unspecified.
-                            Traslado.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Exento
+                            Traslado.TipoFactor = c_TipoFactor.Exento
                             Trasladados.Add(Traslado)
                         End If
                     End If
@@ -313,7 +313,7 @@ Partial Public Class frmDividirFactura33
                         Traslado.ImporteSpecified = True
                         Traslado.TasaOCuota = Format(PorcientoIEPS, "0.000000")
                         Traslado.TasaOCuotaSpecified = True
-                        Traslado.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Tasa
+                        Traslado.TipoFactor = c_TipoFactor.Tasa
 
                         Trasladados.Add(Traslado)
                     End If
@@ -333,7 +333,7 @@ Partial Public Class frmDividirFactura33
                         Retenido.Base = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value), "0.00"))
                         Retenido.Importe = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clRetencionIVA").Value), "0.00"))
                         Retenido.TasaOCuota = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clPorcientoRetIVA").Value), "0.000000"))
-                        Retenido.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Tasa
+                        Retenido.TipoFactor = c_TipoFactor.Tasa
                         Retenidos.Add(Retenido)
                     End If
 
@@ -343,7 +343,7 @@ Partial Public Class frmDividirFactura33
                         Retenido.Base = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value), "0.00"))
                         Retenido.Importe = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clISR").Value), "0.00"))
                         Retenido.TasaOCuota = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clPorcientoISR").Value), "0.000000"))
-                        Retenido.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Tasa
+                        Retenido.TipoFactor = c_TipoFactor.Tasa
                         Retenidos.Add(Retenido)
                     End If
 
@@ -461,7 +461,7 @@ Partial Public Class frmDividirFactura33
                                         Traslado.Importe = CDec(Format(dameImporteIVA(vKey), "0.00"))
                                         Traslado.Impuesto = "002"
                                         Traslado.TasaOCuota = Format(vKey, "0.000000")
-                                        Traslado.TipoFactor = ClassCFDi_RALNEZO_V32.c_TipoFactor.Tasa
+                                        Traslado.TipoFactor = c_TipoFactor.Tasa
                                         Trasladados.Add(Traslado)
                                         vExisteIVA = True
                                     End While

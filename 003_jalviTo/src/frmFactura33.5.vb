@@ -47,9 +47,9 @@ Partial Public Class frmFactura33
 
         myComprobante.Version = "3.3"
         ' TipoComprobante33 must match a c_TipoDeComprobante member name, or Enum.Parse throws.
-        myComprobante.TipoDeComprobante = [Enum].Parse(GetType(ClassDatos.ModuleGenerales.c_TipoDeComprobante), TipoComprobante33)
-        myComprobante.NoCertificado = ClassDatos.ModuleGenerales.DatosEmpresaCertificado.Serie
-        myComprobante.Certificado = ClassDatos.ModuleGenerales.DatosEmpresaCertificado.Certificado
+        myComprobante.TipoDeComprobante = [Enum].Parse(GetType(c_TipoDeComprobante), TipoComprobante33)
+        myComprobante.NoCertificado = ModuleGenerales.DatosEmpresaCertificado.Serie
+        myComprobante.Certificado = ModuleGenerales.DatosEmpresaCertificado.Certificado
         ' Payment terms are omitted for the receiver RFC XAXX010101000, and so is the unit text
         ' further down.
         If myCondPagoTexto <> "" And arrDatosCliente(4) <> "XAXX010101000" Then
@@ -83,7 +83,7 @@ Partial Public Class frmFactura33
             myComprobante.FormaPagoSpecified = False
         End If
 
-        myComprobante.LugarExpedicion = ClassDatos.ModuleGenerales.DatosEmpresa.CodigoPostal
+        myComprobante.LugarExpedicion = ModuleGenerales.DatosEmpresa.CodigoPostal
         If cbMetodoPago.SelectedValue <> "0" Then
             myComprobante.MetodoPago = cbMetodoPago.SelectedValue
             myComprobante.MetodoPagoSpecified = True
@@ -167,15 +167,15 @@ Partial Public Class frmFactura33
 
         myComprobanteEmisor = New ComprobanteEmisor
 
-        myComprobanteEmisor.Rfc = ClassDatos.ModuleGenerales.DatosEmpresa.RFC
+        myComprobanteEmisor.Rfc = ModuleGenerales.DatosEmpresa.RFC
 
-        If ClassDatos.ModuleGenerales.DatosEmpresa.Nombre.Trim <> "" Then
+        If ModuleGenerales.DatosEmpresa.Nombre.Trim <> "" Then
             ' Dots, parentheses and slashes are removed from the name. For example, "Servicios
             ' S.A. de C.V." becomes "Servicios SA de CV". The receiver name gets the same
             ' treatment.
-            myComprobanteEmisor.Nombre = ClassDatos.ModuleGenerales.DatosEmpresa.Nombre.Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "")
+            myComprobanteEmisor.Nombre = ModuleGenerales.DatosEmpresa.Nombre.Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "")
         End If
-        myComprobanteEmisor.RegimenFiscal = ClassDatos.ModuleGenerales.DatosEmpresa.ClaveRegimenFiscal
+        myComprobanteEmisor.RegimenFiscal = ModuleGenerales.DatosEmpresa.ClaveRegimenFiscal
 
         myComprobante.Emisor = myComprobanteEmisor
 
@@ -236,7 +236,7 @@ Partial Public Class frmFactura33
                 End If
 
                 ' The number of decimals for quantity comes from CantidadCerosParaFormatCantidad.
-                myConceptos.Cantidad = Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), ClassDatos.ModuleGenerales.CantidadCerosParaFormatCantidad)
+                myConceptos.Cantidad = Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), ModuleGenerales.CantidadCerosParaFormatCantidad)
                 myConceptos.ClaveProdServ = dgDetalle.Rows(i).Cells("clClaveProdServ").Value
                 myConceptos.ClaveUnidad = unidades(0).Trim()
                 ' The description is the product followed by a space and the observations. It is
@@ -333,7 +333,7 @@ Partial Public Class frmFactura33
                             cTraslado_IVA.ImporteSpecified = True
                             cTraslado_IVA.TasaOCuota = Format(vPorcentajeIVA, "0.000000")
                             cTraslado_IVA.TasaOCuotaSpecified = True
-                            cTraslado_IVA.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                            cTraslado_IVA.TipoFactor = c_TipoFactor.Tasa
                             lstTraslados.Add(cTraslado_IVA)
                         Else
                             ' Exempt lines still carry an IVA node with its base, but with no
@@ -341,7 +341,7 @@ Partial Public Class frmFactura33
                             Dim cTraslado_IVA_Exento As New ComprobanteConceptoImpuestosTraslado
                             cTraslado_IVA_Exento.Impuesto = "002"
                             cTraslado_IVA_Exento.Base = Format((CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value) + CDbl(dgDetalle.Rows(i).Cells("clIEPS").Value)), "0.00")
-                            cTraslado_IVA_Exento.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Exento
+                            cTraslado_IVA_Exento.TipoFactor = c_TipoFactor.Exento
                             lstTraslados.Add(cTraslado_IVA_Exento)
                         End If
                     End If
@@ -355,7 +355,7 @@ Partial Public Class frmFactura33
                         cTraslado_IEPS.ImporteSpecified = True
                         cTraslado_IEPS.TasaOCuota = Format(vPorcentajeIEPS, "0.000000")
                         cTraslado_IEPS.TasaOCuotaSpecified = True
-                        cTraslado_IEPS.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                        cTraslado_IEPS.TipoFactor = c_TipoFactor.Tasa
                         lstTraslados.Add(cTraslado_IEPS)
                     End If
 
@@ -374,7 +374,7 @@ Partial Public Class frmFactura33
                         cRetencion_IVA.Base = Format(CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value), "0.00")
                         cRetencion_IVA.Importe = Format(CDbl(dgDetalle.Rows(i).Cells("clRetencionIVA").Value), "0.00")
                         cRetencion_IVA.TasaOCuota = Format(CDbl(dgDetalle.Rows(i).Cells("clPorcientoRetIVA").Value), "0.000000")
-                        cRetencion_IVA.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                        cRetencion_IVA.TipoFactor = c_TipoFactor.Tasa
                         lstRetenciones.Add(cRetencion_IVA)
                     End If
 
@@ -384,7 +384,7 @@ Partial Public Class frmFactura33
                         cRetencion_ISR.Base = Format(CDbl(dgDetalle.Rows(i).Cells("clSubTotalConDesc").Value), "0.00")
                         cRetencion_ISR.Importe = Format(CDbl(dgDetalle.Rows(i).Cells("clISR").Value), "0.00")
                         cRetencion_ISR.TasaOCuota = Format(CDbl(dgDetalle.Rows(i).Cells("clPorcientoISR").Value), "0.000000")
-                        cRetencion_ISR.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                        cRetencion_ISR.TipoFactor = c_TipoFactor.Tasa
                         lstRetenciones.Add(cRetencion_ISR)
                     End If
 
@@ -457,7 +457,7 @@ Partial Public Class frmFactura33
                                         cTrasladoIVA.Importe = Format(dameImporteIVA(vTasa), "0.00")
                                         cTrasladoIVA.Impuesto = "002"
                                         cTrasladoIVA.TasaOCuota = Format(vTasa, "0.000000")
-                                        cTrasladoIVA.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                                        cTrasladoIVA.TipoFactor = c_TipoFactor.Tasa
                                         lstTraslados.Add(cTrasladoIVA)
                                         EstaPresenteTraslados = True
                                     End While
@@ -509,7 +509,7 @@ Partial Public Class frmFactura33
                                         cTrasladoIEPS.Importe = Format(CDbl(resultado("Importe")), "0.00")
                                         cTrasladoIEPS.Impuesto = "003"
                                         cTrasladoIEPS.TasaOCuota = Format(vTasa, "0.000000")
-                                        cTrasladoIEPS.TipoFactor = ClassDatos.ModuleGenerales.c_TipoFactor.Tasa
+                                        cTrasladoIEPS.TipoFactor = c_TipoFactor.Tasa
                                         lstTraslados.Add(cTrasladoIEPS)
                                         EstaPresenteTraslados = True
                                     End While

@@ -276,7 +276,7 @@ Partial Public Class frmFacturaAduana33
                             End With
                             If txtUUID.Text <> "" Then
                                 Dim SD As String = txtSelloDigital.Text
-                                If SD.Length > 8 Then SD = Right(SD, 8)
+                                If SD.Length > 8 Then SD = Strings.Right(SD, 8)
                                 generaImagenEncoder(arrDatosCliente(4), txtTotal.Text.Replace("$", "").Replace(",", ""), txtUUID.Text, SD)
                                 guardaarchivoEnBD(imagen, txtidFactura.Text)
                             End If

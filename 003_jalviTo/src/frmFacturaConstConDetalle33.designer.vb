@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmFacturaConstConDetalle33
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -1855,4 +1856,6 @@ Partial Class frmFacturaConstConDetalle33
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Label25 As System.Windows.Forms.Label
 End Class

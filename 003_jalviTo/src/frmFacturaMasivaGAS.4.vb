@@ -516,7 +516,7 @@ Partial Public Class frmFacturaMasivaGAS
                                         ' "...Q1w2E3r4" gives "Q1w2E3r4". Shorter seals are
                                         ' used whole.
                                         If vSello.Length > 8 Then
-                                            vSello = Right(vSello, 8)
+                                            vSello = Strings.Right(vSello, 8)
                                         End If
                                         generaImagenEncoder(vRFC, Total, UUIDF, vSello)
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmFacturaNotaria33
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -2068,4 +2069,104 @@ Partial Class frmFacturaNotaria33
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents lblCantidadLetras As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnBuscarProducto As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscarCliente As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCalculadora As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCFDiRelacionados As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtTotalIVA As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalDescuento As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtSerie As System.Windows.Forms.TextBox
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtDatosEnvio As System.Windows.Forms.TextBox
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents panelPie As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents lblCantidadProductos As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalISR As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalRetIVA As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtSubTotalSinDesc As System.Windows.Forms.TextBox
+    Friend WithEvents txtCadenaOriginalTFD As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents PanelDetalle As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblISR As System.Windows.Forms.Label
+    Friend WithEvents lblRetIVA As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreProducto As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents clidProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIdentificador As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clModelo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecioInicial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecioFinal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcentajeDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clSubTotalSinDesc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clSubTotalConDesc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clUnidadMedida As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clRetencionIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clISR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIMCD As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clObservaciones As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clClaveProdServ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoRetIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoISR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clExento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lblIMCD As System.Windows.Forms.Label
+    Friend WithEvents PanelEncabezado As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents dgClientes As System.Windows.Forms.DataGridView
+    Friend WithEvents lblNombreCliente As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtTipoCambio As System.Windows.Forms.TextBox
+    Friend WithEvents cbMoneda As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtFolio As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblSeleccione As System.Windows.Forms.Label
+    Friend WithEvents cbSerie As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtEscritura As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents cbUsoCfdi As System.Windows.Forms.ComboBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LimpiarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EliminarSeleccionadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtFechaSat As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtidEmpresa As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtidCliente As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtLlavePrivada As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtRutaCertificado As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtRFCPAC As Telerik.WinControls.UI.RadTextBox
 End Class

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmFacturaRestaurant33
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -2130,4 +2131,72 @@ Partial Class frmFacturaRestaurant33
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnBuscarProducto As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnMail As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCalculadora As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btnCFDiRelacionados As Telerik.WinControls.UI.RadButton
+    Friend WithEvents txtSelloDigital As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents txtCadenaOriginal As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents panelPie As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtCadenaOriginalTFD As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lblNombreProducto As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents clidProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecioInicial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clUnidadMedida As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcentajeDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clRetIva As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clClaveProdServ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoRetIVA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcientoISR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clExento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents PanelEncabezado As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LimpiarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EliminarSeleccionadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnComplementos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents RadPanelBarGroupElement2 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents txtRFCPAC As Telerik.WinControls.UI.RadTextBox
 End Class

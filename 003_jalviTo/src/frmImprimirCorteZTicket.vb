@@ -77,6 +77,7 @@ Public Class frmImprimirCorteZTicket
             ' Using block closes the connection.
             lrd.SetDataSource(ldtsDatos.Tables("tbl"))
             crCorteZTicket.ReportSource = lrd
+            ChangeExportButton()
             crCorteZTicket.Show()
         End Using
     End Sub

@@ -60,6 +60,7 @@ Public Class frmImprimirCostoInventarioFamilia
 
             'Asigar documento al visor del reporte
             crListaPrecios.ReportSource = objListaPrecio
+            ChangeExportButton()
 
             'Mostrar reporte
             crListaPrecios.Show()

@@ -41,6 +41,7 @@ Public Class frmImprimirDentalOrdenTrabajo
             ' table from that array.
             lReporte.SetDataSource(lDs.Tables("tbl"))
             crPedidoCliente.ReportSource = lReporte
+            ChangeExportButton()
             crPedidoCliente.Show()
         End Using
 

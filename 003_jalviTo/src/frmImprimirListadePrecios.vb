@@ -51,6 +51,7 @@ Public Class frmImprimirListadePrecios
 
             'Asigar documento al visor del reporte
             crListaPrecios.ReportSource = objListaPrecio
+            ChangeExportButton()
 
             'Mostrar reporte
             crListaPrecios.Show()

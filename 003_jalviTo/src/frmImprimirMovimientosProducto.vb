@@ -62,6 +62,7 @@ Public Class frmImprimirMovimientosProducto
 
             crrFactura.SetDataSource(ldsDatos.Tables("tbl"))
             crMovimientosProducto.ReportSource = crrFactura
+            ChangeExportButton()
             crMovimientosProducto.Show()
         End Using
 

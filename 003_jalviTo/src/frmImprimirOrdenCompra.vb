@@ -55,6 +55,7 @@ Public Class frmImprimirOrdenCompra
 
             crrFactura.SetDataSource(ldsDatos.Tables("tbl"))
             crOrdenCompra.ReportSource = crrFactura
+            ChangeExportButton()
             crOrdenCompra.Show()
 
             'Guardamos el archivo en PDF

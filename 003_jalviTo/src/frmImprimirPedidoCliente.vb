@@ -68,6 +68,7 @@ Public Class frmImprimirPedidoCliente
 
             crrFactura.SetDataSource(ldsDatos.Tables("tbl"))
             crPedidoCliente.ReportSource = crrFactura
+            ChangeExportButton()
             crPedidoCliente.Show()
 
             'Guardamos el archivo en PDF

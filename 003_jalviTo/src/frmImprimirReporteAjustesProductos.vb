@@ -55,6 +55,7 @@ Public Class frmImprimirReporteAjustesProductos
             ' data after End Using closes the connection.
             Compras.SetDataSource(ds.Tables("tbl"))
             crVentasPeriodo.ReportSource = Compras
+            ChangeExportButton()
             crVentasPeriodo.Show()
 
         End Using

@@ -47,6 +47,7 @@ Public Class frmImprimirReporteCFDiCanceladasPeriodo
             ' The table is looked up by the same name passed in tbl(0); the two must stay equal.
             rp.SetDataSource(ds.Tables("tbl"))
             Me.crCancelacionesPeriodo.ReportSource = rp
+            ChangeExportButton()
             Me.crCancelacionesPeriodo.Show()
 
         End Using

@@ -73,6 +73,7 @@ Public Class frmImprimirReporteCFDiPeriodo
             myReporte = New crVentasPeriodo
             myReporte.SetDataSource(ds.Tables("tbl"))
             crVentasPeriodo.ReportSource = myReporte
+            ChangeExportButton()
             crVentasPeriodo.Show()
         End Using
     End Sub

@@ -105,6 +105,7 @@ Public Class frmImprimirReporteCobros
             rptDoc = New crCobros()
             rptDoc.SetDataSource(DatSetReportes.Tables("tbl"))
             Me.crCobros.ReportSource = rptDoc
+            ChangeExportButton()
             Me.crCobros.Show()
 
             ' This clears only the local variable. The viewer keeps the report through

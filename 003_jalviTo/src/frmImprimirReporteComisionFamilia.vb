@@ -65,6 +65,7 @@ Public Class frmImprimirReporteComisionFamilia
             oFilial = New crComisionesPorFamilia
             oFilial.SetDataSource(dsInfo.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = oFilial
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

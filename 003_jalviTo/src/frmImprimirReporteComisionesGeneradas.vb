@@ -47,6 +47,7 @@ Public Class frmImprimirReporteComisionesGeneradas
             cryRpt = New crComisionesGeneradas
             cryRpt.SetDataSource(ds_regreso.Tables("tbl"))
             crVentasPeriodo.ReportSource = cryRpt
+            ChangeExportButton()
             crVentasPeriodo.Show()
         End Using
     End Sub

@@ -52,6 +52,7 @@ Public Class frmImprimirReporteComisionesPorPagar
             oFilial = New crComisionesPorPagar
             oFilial.SetDataSource(dsInfo.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = oFilial
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

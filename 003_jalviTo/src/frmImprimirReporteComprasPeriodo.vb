@@ -61,6 +61,7 @@ Public Class frmImprimirReporteComprasPeriodo
             ' connection.
             ls_report.SetDataSource(dsInfo.Tables("tbl"))
             crComprasPeriodo.ReportSource = ls_report
+            ChangeExportButton()
             crComprasPeriodo.Show()
 
         End Using

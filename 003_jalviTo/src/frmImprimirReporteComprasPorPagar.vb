@@ -62,6 +62,7 @@ Public Class frmImprimirReporteComprasPorPagar
             ' connection.
             ls_report.SetDataSource(dsInfo.Tables("tbl"))
             crComprasPorPagar.ReportSource = ls_report
+            ChangeExportButton()
             crComprasPorPagar.Show()
 
         End Using

@@ -57,6 +57,7 @@ Public Class frmImprimirReporteComprobantesPagoEmitidosYCancelados
             ' connection.
             ls_report.SetDataSource(dsInfo.Tables("tbl"))
             crComprobantesPago.ReportSource = ls_report
+            ChangeExportButton()
             crComprobantesPago.Show()
 
         End Using

@@ -44,6 +44,7 @@ Public Class frmImprimirReporteContratosProximosVencer
             rpt = New crContratosProximosVencer()
             rpt.SetDataSource(ds.Tables("tbl"))
             Me.crCotizacionesPeriodo.ReportSource = rpt
+            ChangeExportButton()
             Me.crCotizacionesPeriodo.Show()
         End Using
     End Sub

@@ -50,6 +50,7 @@ Public Class frmImprimirReporteCostoDeLoComprado
             rpt = New crCostoDeLoComprado()
             rpt.SetDataSource(ds.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = rpt
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

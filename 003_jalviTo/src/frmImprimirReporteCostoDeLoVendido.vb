@@ -65,6 +65,7 @@ Public Class frmImprimirReporteCostoDeLoVendido
             rpt = New crCostoDeLoVendido()
             rpt.SetDataSource(ds.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = rpt
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

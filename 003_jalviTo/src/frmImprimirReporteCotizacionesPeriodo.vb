@@ -80,6 +80,7 @@ Public Class frmImprimirReporteCotizacionesPeriodo
 
             obj.SetDataSource(dst.Tables("tbl"))
             crCotizacionesPeriodo.ReportSource = obj
+            ChangeExportButton()
             crCotizacionesPeriodo.Show()
 
         End Using

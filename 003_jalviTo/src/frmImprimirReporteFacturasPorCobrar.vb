@@ -102,6 +102,7 @@ Public Class frmImprimirReporteFacturasPorCobrar
             End If
             oReport.SetDataSource(dst.Tables("tbl"))
             Me.crFacturasPorCobrar.ReportSource = oReport
+            ChangeExportButton()
             Me.crFacturasPorCobrar.Show()
 
             cadena = Nothing

@@ -71,6 +71,7 @@ Public Class frmImprimirReporteInventariosInventarioGeneral
             End If
             Facturas.SetDataSource(ds.Tables("tbl"))
             crInventarios.ReportSource = Facturas
+            ChangeExportButton()
             crInventarios.Show()
 
 

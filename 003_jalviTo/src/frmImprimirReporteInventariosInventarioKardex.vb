@@ -36,6 +36,7 @@ Public Class frmImprimirReporteInventariosInventarioKardex
             ' data after End Using.
             Kardex.SetDataSource(ds.Tables("tbl"))
             crKardex.ReportSource = Kardex
+            ChangeExportButton()
             crKardex.Show()
 
             sSql = Nothing

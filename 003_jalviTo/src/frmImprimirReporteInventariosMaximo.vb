@@ -62,6 +62,7 @@ Public Class frmImprimirReporteInventariosMaximo
 
             'Visualiza el reporte
             crMaximo.ReportSource = dst
+            ChangeExportButton()
             crMaximo.Show()
 
             'Limpia la cadena

@@ -62,6 +62,7 @@ Public Class frmImprimirReporteInventariosMinimo
 
             'Visualiza el reporte
             crMinimo.ReportSource = dst
+            ChangeExportButton()
             crMinimo.Show()
 
             'Limpia la cadena

@@ -62,6 +62,7 @@ Public Class frmImprimirReporteInventariosNegativos
 
             'Visualiza el reporte
             crNegativos.ReportSource = dst
+            ChangeExportButton()
             crNegativos.Show()
 
             'Limpia la cadena

@@ -69,6 +69,7 @@ Public Class frmImprimirReporteMovimientosCliente
             End If
             rpd.SetDataSource(dts.Tables("tbl"))
             crVentasPeriodo.ReportSource = rpd
+            ChangeExportButton()
             crVentasPeriodo.Show()
         Finally
             If Not cnn Is Nothing Then

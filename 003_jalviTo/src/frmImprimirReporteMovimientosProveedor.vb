@@ -63,6 +63,7 @@ Public Class frmImprimirReporteMovimientosProveedor
 
             'Pasa reporte al control CrystalReportViewer
             crMovimientosProveedor.ReportSource = lo_Reporte
+            ChangeExportButton()
             ' The data is already copied into the DataSet, so the report keeps working after the
             ' Using block closes the connection.
             crMovimientosProveedor.Show()

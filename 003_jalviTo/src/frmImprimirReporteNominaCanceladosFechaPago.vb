@@ -44,6 +44,7 @@ Public Class frmImprimirReporteNominaCanceladosFechaPago
             lo_Reporte = New crRecibosCanceladosFechaPago
             lo_Reporte.SetDataSource(lo_Datos.Tables("tbl"))
             Me.crRecibosFechaPago.ReportSource = lo_Reporte
+            ChangeExportButton()
             Me.crRecibosFechaPago.Show()
         End Using
     End Sub

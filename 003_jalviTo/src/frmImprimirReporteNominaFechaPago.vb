@@ -44,6 +44,7 @@ Public Class frmImprimirReporteNominaFechaPago
             lo_Reporte = New crRecibosFechaPago
             lo_Reporte.SetDataSource(lo_Datos.Tables("tbl"))
             Me.crRecibosFechaPago.ReportSource = lo_Reporte
+            ChangeExportButton()
             Me.crRecibosFechaPago.Show()
         End Using
     End Sub

@@ -42,6 +42,7 @@ Public Class frmImprimirReporteNotasCreditoCanceladasPeriodo
             rpd = New crCancelacionesPeriodo
             rpd.SetDataSource(dts.Tables("tbl"))
             crCancelacionesPeriodo.ReportSource = rpd
+            ChangeExportButton()
             crCancelacionesPeriodo.Show()
         End Using
     End Sub

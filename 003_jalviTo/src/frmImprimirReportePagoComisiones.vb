@@ -42,6 +42,7 @@ Public Class frmImprimirReportePagoComisiones
             oFilial = New crPagoComisiones
             oFilial.SetDataSource(dsInfo.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = oFilial
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

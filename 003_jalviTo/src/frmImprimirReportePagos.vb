@@ -55,6 +55,7 @@ Public Class frmImprimirReportePagos
             rptDoc = New crPagos()
             rptDoc.SetDataSource(DatSetReportes.Tables("tbl"))
             Me.crPagos.ReportSource = rptDoc
+            ChangeExportButton()
             Me.crPagos.Show()
 
             ' This clears only the local variable. The viewer keeps the report through

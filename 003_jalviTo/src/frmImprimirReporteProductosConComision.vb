@@ -38,6 +38,7 @@ Public Class frmImprimirReporteProductosConComision
             rptTotalFactura.SetDataSource(oDs.Tables("tbl"))
 
             Me.crVentasPeriodo.ReportSource = rptTotalFactura
+            ChangeExportButton()
 
             Me.crVentasPeriodo.Show()
         End Using

@@ -54,6 +54,7 @@ Public Class frmImprimirReporteRetencionesCanceladasPeriodo
             rptDocument = New crRetencionesCanceladasPeriodo
             rptDocument.SetDataSource(ds.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = rptDocument
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

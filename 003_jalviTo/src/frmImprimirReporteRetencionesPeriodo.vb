@@ -54,6 +54,7 @@ Public Class frmImprimirReporteRetencionesPeriodo
             rptDocument = New crRetencionesPeriodo
             rptDocument.SetDataSource(ds.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = rptDocument
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
         End Using
     End Sub

@@ -55,6 +55,7 @@ Public Class frmImprimirReporteVentasCliente
 
             reporte.SetDataSource(ds.Tables("tbl"))
             crCotizacionesPeriodo.ReportSource = reporte
+            ChangeExportButton()
             crCotizacionesPeriodo.Show()
 
         End Using
@@ -105,7 +106,7 @@ Public Class frmImprimirReporteVentasCliente
         sfd.Filter = "Adobe Acrobat (*.pdf)|*.pdf"
         sfd.FilterIndex = 1
 
-        If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If sfd.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim diskOpts As New DiskFileDestinationOptions()
             Dim exportOpts As ExportOptions
             ' Assumes the Load handler has already set a ReportDocument as the viewer's source.

@@ -67,6 +67,7 @@ Public Class frmImprimirReporteVentasParaRutas
             Reporte.SetDataSource(ds.Tables("tbl"))
 
             Me.crVentasPeriodo.ReportSource = Reporte
+            ChangeExportButton()
 
             Me.crVentasPeriodo.Show()
 

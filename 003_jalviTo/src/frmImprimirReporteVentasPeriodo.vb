@@ -100,6 +100,7 @@ Public Class frmImprimirReporteVentasPeriodo
             ' report.
             rptDoc.SetDataSource(dsReporteVtaPeriodo.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = rptDoc
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
 
         End Using

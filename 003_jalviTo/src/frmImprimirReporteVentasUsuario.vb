@@ -55,6 +55,7 @@ Public Class frmImprimirReporteVentasUsuario
             myReportDocument.SetDataSource(ds_Imprimir.Tables("tbl"))
             'Mostramos el reporte
             Me.crVentasPeriodo.ReportSource = myReportDocument
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
 
         End Using

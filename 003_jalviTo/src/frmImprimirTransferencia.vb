@@ -47,6 +47,7 @@ Public Class frmImprimirTransferencia
             rep.SetDataSource(ld_dsAux.Tables("tbl"))
 
             crTransferencia.ReportSource = rep
+            ChangeExportButton()
             crTransferencia.Show()
 
         End Using

@@ -55,6 +55,7 @@ Public Class frmImprimirVentasPorFamiliaSubFamilia
             'con el reporte
             cryrpt.SetDataSource(ds.Tables("tbl"))
             Me.crVentasPeriodo.ReportSource = cryrpt
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
 
         End Using

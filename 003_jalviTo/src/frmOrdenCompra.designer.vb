@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmOrdenCompra
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -1121,4 +1122,64 @@ Partial Class frmOrdenCompra
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnMail As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnImprimir As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents PanelEncabezado As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents txtFecha As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtNumeroPedido As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtObservaciones As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarProveedor As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtFechaPromesa As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtDescuento As System.Windows.Forms.TextBox
+    Friend WithEvents txtidEmpresa As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents PanelDetalle As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents btnAgregar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtCantidad As System.Windows.Forms.TextBox
+    Friend WithEvents btnBuscarProducto As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtPrecio As System.Windows.Forms.TextBox
+    Friend WithEvents txtIVA As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtPorcentajeDescuento As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtTotal As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalIVA As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalDescuento As System.Windows.Forms.TextBox
+    Friend WithEvents txtSubTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtIEPS As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents clidProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clProducto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPrecio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIva As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clSubTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clTotal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnidadMedida As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clPorcentajeDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clDescuento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents clIEPSDetalle As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents txtTotalIEPS As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
 End Class

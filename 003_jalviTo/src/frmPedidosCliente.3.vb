@@ -227,7 +227,7 @@ Partial Public Class frmPedidosCliente
             For i = 0 To Filas
                 idProductoInt = CType(.Rows(i).Cells("clidProducto").Value, Integer)
                 Cantidad = CType(.Rows(i).Cells("clCantidad").Value, String)
-                FechaVigencia = DateAdd(DateInterval.Day, CInt(ContaConfiguracion.DiasVigenciaPedido), txtFecha.Text)
+                FechaVigencia = DateAdd(DateInterval.Day, CInt(ContaConfiguracion.DiasVigenciaPedido), CDate(txtFecha.Text))
                 vFechaFinal = FechaISO(FechaVigencia.ToShortDateString)
 
                 sqlFac = "INSERT INTO ProductoBloqueado (idProducto ,idPedidoCliente ,Cantidad ,Activo, FechaFinal) " & _

@@ -1364,4 +1364,6 @@ Partial Class frmPedidosCliente
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

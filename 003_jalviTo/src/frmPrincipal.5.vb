@@ -241,7 +241,7 @@ Partial Public Class frmPrincipal
         frmReporteVentasConUnidadConversion.Show()
     End Sub
 
-    Private Sub rmenuProductosInventariosConteo_Click(sender As Object, e As EventArgs) Handles jalviTo.Click
+    Private Sub rmenuProductosInventariosConteo_Click(sender As Object, e As EventArgs) Handles rmenuProductosInventariosConteo.Click
         frmCargarConteoInventarios.MdiParent = Me
         frmCargarConteoInventarios.BringToFront()
         frmCargarConteoInventarios.Show()

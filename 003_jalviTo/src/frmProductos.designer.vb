@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmProductos
     Inherits Telerik.WinControls.UI.ShapedForm
 
@@ -860,4 +861,53 @@ Partial Class frmProductos
         InitializeComponentPart5()
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents btnProveedores As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents cbComplementoSAT As System.Windows.Forms.ComboBox
+    Friend WithEvents txtPuntos As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents lblPuntos As System.Windows.Forms.Label
+    Friend WithEvents txtPeso As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtPrecioPorcentajeComision As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrecioImporteComision As System.Windows.Forms.TextBox
+    Friend WithEvents tbExtras As System.Windows.Forms.TabPage
+    Friend WithEvents lblDocumentos As System.Windows.Forms.Label
+    Friend WithEvents lblFabrica As System.Windows.Forms.Label
+    Friend WithEvents btnDocumentos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnFabrica As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblCostos As System.Windows.Forms.Label
+    Friend WithEvents btnCostos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblCodigos As System.Windows.Forms.Label
+    Friend WithEvents btnCodigos As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblSimilares As System.Windows.Forms.Label
+    Friend WithEvents btnSimilares As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblPresentaciones As System.Windows.Forms.Label
+    Friend WithEvents btnPresentaciones As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblPromociones As System.Windows.Forms.Label
+    Friend WithEvents btnPromociones As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblTalla As System.Windows.Forms.Label
+    Friend WithEvents btnTallaColor As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblLote As System.Windows.Forms.Label
+    Friend WithEvents btnLotes As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblSerie As System.Windows.Forms.Label
+    Friend WithEvents btnSeries As Telerik.WinControls.UI.RadButton
+    Friend WithEvents lblPaquete As System.Windows.Forms.Label
+    Friend WithEvents btnPaquete As Telerik.WinControls.UI.RadButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
+    Friend WithEvents RadPanelBarGroupElement3 As Telerik.WinControls.UI.RadPanelBarGroupElement
+    Friend WithEvents RadPanelBar3 As Telerik.WinControls.UI.RadPanelBar
+    Friend WithEvents lblEnceros As System.Windows.Forms.Label
+    Friend WithEvents lblConExistencia As System.Windows.Forms.Label
+    Friend WithEvents lblCantidadProductos As System.Windows.Forms.Label
+    Friend WithEvents RadPanelBarGroupElement1 As Telerik.WinControls.UI.RadPanelBarGroupElement
 End Class

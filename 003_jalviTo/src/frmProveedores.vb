@@ -278,6 +278,16 @@ Public Class frmProveedores
         ExportToXML(dgProveedores)
     End Sub
 
+    Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
+        Using dbConn As New SqlConnection(StringConection)
+            ' Once the grid is empty there is no row to update, so the next save inserts.
+            If datos.DeleteItem(dgProveedores, hsFields, strTableName, dbConn, DatosEmpresa.Nombre) = 1 And dgProveedores.RowCount = 0 Then
+                strOptType = String.Empty
+            End If
+        End Using
+        HuboCambios = False
+    End Sub
+
     Private Sub dgProveedores_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProveedores.CellClick
         Try
             If dgProveedores.RowCount > 0 Then

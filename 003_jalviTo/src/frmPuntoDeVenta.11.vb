@@ -71,7 +71,7 @@ Partial Public Class frmPuntodeVenta
             If TipoComprobante <> "egreso" And arrDatosProducto(16) = "1" And CDbl(arrDatosProducto(9)) - CantidadOriginal < 0 And CDbl(ContaConfiguracion.PermiteVentaNegativos) = 0 Then
                 ' MessageBox.Show never returns DialogResult.None, so this always exits and leaves
                 ' the row as it was before the edit.
-                If MessageBox.Show("No hay existencia suficiente. No es posible hacer la venta.", "Control de existencias.") <> Windows.Forms.DialogResult.None Then
+                If MessageBox.Show("No hay existencia suficiente. No es posible hacer la venta.", "Control de existencias.") <> System.Windows.Forms.DialogResult.None Then
                     Exit Sub
                 End If
             End If
@@ -425,7 +425,7 @@ Partial Public Class frmPuntodeVenta
             cantidad = dgDetalle.Rows(i).Cells("clCantidad").Value
             ' With DiasVigenciaPedido = 3, a ticket dated day N is held until day N + 3. txtFecha
             ' is parsed with the current culture.
-            fechafinal = DateAdd(DateInterval.Day, CInt(ContaConfiguracion.DiasVigenciaPedido), txtFecha.Text)
+            fechafinal = DateAdd(DateInterval.Day, CInt(ContaConfiguracion.DiasVigenciaPedido), CDate(txtFecha.Text))
             fechafinalstr = ModuleGenerales.FechaISO(fechafinal.ToShortDateString)
 
             sqlinsert = "INSERT INTO ProductoBloqueado  WITH (ROWLOCK)" & _

@@ -23,7 +23,7 @@ Partial Public Class frmRecibosNomina33
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub btnTimbrar_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnTimbrar_Click(sender As System.Object, e As System.EventArgs) Handles btnTimbrar.Click
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim lbProceso As Boolean = False
         Dim lstDatosRecibo As New TDatosRecibo
@@ -206,7 +206,7 @@ Partial Public Class frmRecibosNomina33
                         .ExecuteNonQuery()
                     End With
                     'INSERTAR CÉDULA ELECTRÓNICA
-                    generaImagenEncoder(vRecibo.RFC, vRecibo.Neto, vRecibo.UUID, Right(vRecibo.SelloDigital, 8))
+                    generaImagenEncoder(vRecibo.RFC, vRecibo.Neto, vRecibo.UUID, Strings.Right(vRecibo.SelloDigital, 8))
                     ' guardaarchivoEnBD reads the form-level imagen that generaImagenEncoder just
                     ' set, so these two calls must stay in this order.
                     guardaarchivoEnBD(imagen, CInt(vRecibo.idNominaMovimiento))

@@ -339,7 +339,7 @@ Partial Public Class frmRecibosNomina33
     ''' the receipt is printed only when it has a UUID, after the original string and the QR image
     ''' are stored.
     ''' </summary>
-    Private Sub btnImprimir_Click(sender As Object, e As EventArgs)
+    Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         ' The loop indexes SelectedRows, so the count must be the number of selected rows, not the
         ' number of ticked ones.
         Dim NumReg As Integer = dgRecibos.Rows.GetRowCount(DataGridViewElementStates.Selected)

@@ -18,7 +18,7 @@ Partial Public Class frmRecibosNomina33
     ''' never stamped, so its row is deleted outright; a stamped one is checked with the tax
     ''' authority first.
     ''' </summary>
-    Private Sub dgRecibos_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgRecibos_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgRecibos.CellContentClick
         Dim i As Integer = e.RowIndex
         If dgRecibos.Columns(e.ColumnIndex).Name = "clCancelar" Then
 
@@ -177,7 +177,7 @@ Partial Public Class frmRecibosNomina33
         If HE = "Simples" Then Return c_TipoHoras.Item03
     End Function
 
-    Private Sub chkTodos_Click(sender As Object, e As EventArgs)
+    Private Sub chkTodos_Click(sender As Object, e As EventArgs) Handles chkTodos.Click
         Dim K As Integer
         If chkTodos.Checked = True Then
             For K = 0 To dgRecibos.Rows.Count - 1
@@ -194,7 +194,7 @@ Partial Public Class frmRecibosNomina33
     ''' A row is mailed only if it is selected in the grid and also ticked in clSeleccionar. Each
     ''' row gets its own message.
     ''' </summary>
-    Private Sub btnMail_Click(sender As Object, e As EventArgs)
+    Private Sub btnMail_Click(sender As Object, e As EventArgs) Handles btnMail.Click
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim Fila As Integer = dgRecibos.Rows.GetRowCount(DataGridViewElementStates.Selected)
         If Fila > 0 Then
@@ -330,7 +330,7 @@ Partial Public Class frmRecibosNomina33
     ''' Passes the payroll text, its selected value, the net total and the fixed type label "Nómina"
     ''' to the payments form.
     ''' </summary>
-    Private Sub btnPagos_Click(sender As Object, e As EventArgs)
+    Private Sub btnPagos_Click(sender As Object, e As EventArgs) Handles btnPagos.Click
         Dim frmPagos As New frmPagos(cbNomina.Text, cbNomina.SelectedValue, txtNeto.Text, "Nómina")
         frmPagos.StartPosition = FormStartPosition.CenterScreen
         frmPagos.ShowDialog()

@@ -62,7 +62,7 @@ Public Class frmReporteMejoresClientes
                 dgFacturas.Columns("fechaFinal").Visible = False
                 dgFacturas.Columns("Ventas").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("Saldo").DefaultCellStyle.Format = "c"
-                dgFacturas.Columns("ventas").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                dgFacturas.Columns("Ventas").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Saldo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Cliente").Width = 300
                 dgFacturas.ClearSelection()

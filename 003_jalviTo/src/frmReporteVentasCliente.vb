@@ -54,7 +54,8 @@ Public Class frmReporteVentasCliente
                 ' These columns must exist in the procedure's result set; a missing name returns
                 ' Nothing and the resulting NullReferenceException is shown through the Catch
                 ' below.
-                dgFacturas.Columns("Logotipo").Visible = False
+                ' Mono's grid makes no column for a byte() field such as the logo.
+                If dgFacturas.Columns.Contains("Logotipo") Then dgFacturas.Columns("Logotipo").Visible = False
                 dgFacturas.Columns("FechaInicial").Visible = False
                 dgFacturas.Columns("FechaFinal").Visible = False
                 dgFacturas.Columns("Alias").Visible = False

@@ -62,7 +62,8 @@ Public Class frmReporteVentasUsuario
                 dgFacturas.Columns("ImporteDescuento").HeaderText = "Desc."
                 dgFacturas.Columns("ImporteIVA").HeaderText = "IVA"
 
-                dgFacturas.Columns("Logotipo").Visible = False
+                ' Mono's grid makes no column for a byte() field such as the logo.
+                If dgFacturas.Columns.Contains("Logotipo") Then dgFacturas.Columns("Logotipo").Visible = False
                 dgFacturas.Columns("idUsuario").Visible = False
                 dgFacturas.Columns("EmisorNombre").Visible = False
                 dgFacturas.Columns("FechaInicial").Visible = False

@@ -79,7 +79,7 @@ Public Class frmImprimirReporteNotasCreditoPeriodo
 
             ' The table is fetched below by this same name, so change both together.
             tables(0) = "tbl"
-            SqlHelper.FillDataset(Cnn, Data.CommandType.StoredProcedure, "SPNotasCreditoPorFecha", ds, tables, Parameter)
+            SqlHelper.FillDataset(Cnn, System.Data.CommandType.StoredProcedure, "SPNotasCreditoPorFecha", ds, tables, Parameter)
 
             dt = ds.Tables("tbl")
             ' New takes a type, so this is the report class, not the viewer field of the same
@@ -89,6 +89,7 @@ Public Class frmImprimirReporteNotasCreditoPeriodo
             cry.SetDataSource(dt)
 
             Me.crVentasPeriodo.ReportSource = cry
+            ChangeExportButton()
             Me.crVentasPeriodo.Show()
 
         End Using

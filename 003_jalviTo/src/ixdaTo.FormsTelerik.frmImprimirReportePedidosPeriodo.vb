@@ -61,7 +61,7 @@ Public Class frmImprimirReportePedidosPeriodo
 
             ' The DataTable is fetched below under this name, so the two must match.
             tables(0) = "tbl"
-            SqlHelper.FillDataset(Cnn, Data.CommandType.StoredProcedure, "SPPedidosPorFecha", ds, tables, Parameter)
+            SqlHelper.FillDataset(Cnn, System.Data.CommandType.StoredProcedure, "SPPedidosPorFecha", ds, tables, Parameter)
 
             dt = ds.Tables("tbl")
 
@@ -73,6 +73,7 @@ Public Class frmImprimirReportePedidosPeriodo
             cry.SetDataSource(dt)
 
             Me.crPedidosPeriodo.ReportSource = cry
+            ChangeExportButton()
             Me.crPedidosPeriodo.Show()
 
         End Using

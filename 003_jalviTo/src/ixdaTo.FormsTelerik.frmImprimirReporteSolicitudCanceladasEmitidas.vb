@@ -55,7 +55,7 @@ Public Class frmImprimirReporteSolicitudCanceladasEmitidas
 
             ' The lookup below relies on this same table name.
             tables(0) = "tbl"
-            SqlHelper.FillDataset(Cnn, Data.CommandType.StoredProcedure, "SPSolicitudCancelacionesEmitidas", ds, tables, Parameter)
+            SqlHelper.FillDataset(Cnn, System.Data.CommandType.StoredProcedure, "SPSolicitudCancelacionesEmitidas", ds, tables, Parameter)
 
             dt = ds.Tables("tbl")
             ' New needs a type, so this creates the report class named here.
@@ -64,6 +64,7 @@ Public Class frmImprimirReporteSolicitudCanceladasEmitidas
             cry.SetDataSource(dt)
 
             Me.crCancelacionesPeriodo.ReportSource = cry
+            ChangeExportButton()
             Me.crCancelacionesPeriodo.Show()
 
         End Using

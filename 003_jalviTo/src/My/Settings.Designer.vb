@@ -110,6 +110,46 @@ Namespace My
                 Me("CodigoConfirmacionCSD") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8085/WSTimbre.asmx")>  _
+        Public ReadOnly Property jalviTo_com_talbezo_timbradodcs_WSTimbre_ws_generatemd() As String
+            Get
+                Return CType(Me("jalviTo_com_talbezo_timbradodcs_WSTimbre_ws_generatemd"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8085/FacturacionRALNEZO.asmx")>  _
+        Public ReadOnly Property jalviTo_com_talbezo_timbradodcs_FacturacionRALNEZO() As String
+            Get
+                Return CType(Me("jalviTo_com_talbezo_timbradodcs_FacturacionRALNEZO"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8085/WSCancelacion.asmx")>  _
+        Public ReadOnly Property jalviTo_com_talbezo_timbradodcs_WSCancelacion_ws_effectcancelation() As String
+            Get
+                Return CType(Me("jalviTo_com_talbezo_timbradodcs_WSCancelacion_ws_effectcancelation"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8085/ConsultaCFDIService.svc")>  _
+        Public ReadOnly Property ConsultaCFDIService() As String
+            Get
+                Return CType(Me("ConsultaCFDIService"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,230 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCondicionesPago
+    Inherits Telerik.WinControls.UI.ShapedForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.dgCondicionesPago = New System.Windows.Forms.DataGridView()
+        Me.txtidCondicionesPago = New Telerik.WinControls.UI.RadTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txtCondicionesPago = New Telerik.WinControls.UI.RadTextBox()
+        Me.RadPanel1 = New Telerik.WinControls.UI.RadPanel()
+        Me.btnBuscar = New Telerik.WinControls.UI.RadButton()
+        Me.btnLimpiar = New Telerik.WinControls.UI.RadButton()
+        Me.btnGuardar = New Telerik.WinControls.UI.RadButton()
+        Me.btnEliminar = New Telerik.WinControls.UI.RadButton()
+        Me.btnExport = New Telerik.WinControls.UI.RadButton()
+        Me.btnCerrar = New Telerik.WinControls.UI.RadButton()
+        CType(Me.dgCondicionesPago, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtidCondicionesPago, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCondicionesPago, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RadPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RadPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(10, 12)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Text = "Condiciones de Pago"
+        '
+        'txtidCondicionesPago
+        '
+        Me.txtidCondicionesPago.Location = New System.Drawing.Point(480, 12)
+        Me.txtidCondicionesPago.Name = "txtidCondicionesPago"
+        Me.txtidCondicionesPago.Size = New System.Drawing.Size(41, 20)
+        Me.txtidCondicionesPago.Tag = "idCondicionesPago"
+        Me.txtidCondicionesPago.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(10, 48)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "Condiciones de pago:"
+        '
+        'txtCondicionesPago
+        '
+        Me.txtCondicionesPago.MaxLength = 100
+        Me.txtCondicionesPago.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.txtCondicionesPago.Location = New System.Drawing.Point(130, 45)
+        Me.txtCondicionesPago.Name = "txtCondicionesPago"
+        Me.txtCondicionesPago.Size = New System.Drawing.Size(395, 20)
+        Me.txtCondicionesPago.TabIndex = 0
+        Me.txtCondicionesPago.Tag = "Condiciones de pago"
+        '
+        'dgCondicionesPago
+        '
+        Me.dgCondicionesPago.AllowUserToAddRows = False
+        Me.dgCondicionesPago.AllowUserToDeleteRows = False
+        Me.dgCondicionesPago.AllowUserToResizeRows = False
+        Me.dgCondicionesPago.BackgroundColor = System.Drawing.Color.White
+        Me.dgCondicionesPago.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgCondicionesPago.Location = New System.Drawing.Point(11, 77)
+        Me.dgCondicionesPago.MultiSelect = False
+        Me.dgCondicionesPago.Name = "dgCondicionesPago"
+        Me.dgCondicionesPago.ReadOnly = True
+        Me.dgCondicionesPago.RowHeadersVisible = False
+        Me.dgCondicionesPago.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgCondicionesPago.Size = New System.Drawing.Size(515, 300)
+        Me.dgCondicionesPago.TabIndex = 1
+        '
+        'RadPanel1
+        '
+        Me.RadPanel1.Controls.Add(Me.btnBuscar)
+        Me.RadPanel1.Controls.Add(Me.btnLimpiar)
+        Me.RadPanel1.Controls.Add(Me.btnGuardar)
+        Me.RadPanel1.Controls.Add(Me.btnEliminar)
+        Me.RadPanel1.Controls.Add(Me.btnExport)
+        Me.RadPanel1.Controls.Add(Me.btnCerrar)
+        Me.RadPanel1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RadPanel1.Location = New System.Drawing.Point(0, 383)
+        Me.RadPanel1.Name = "RadPanel1"
+        Me.RadPanel1.Size = New System.Drawing.Size(541, 50)
+        Me.RadPanel1.TabIndex = 2
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBuscar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnBuscar.Image = My.Resources.Resources.Buscar
+        Me.btnBuscar.Location = New System.Drawing.Point(14, 6)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(83, 39)
+        Me.btnBuscar.TabIndex = 0
+        Me.btnBuscar.Text = "&Buscar"
+        Me.btnBuscar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnLimpiar
+        '
+        Me.btnLimpiar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLimpiar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnLimpiar.Image = My.Resources.Resources._38
+        Me.btnLimpiar.Location = New System.Drawing.Point(100, 6)
+        Me.btnLimpiar.Name = "btnLimpiar"
+        Me.btnLimpiar.Size = New System.Drawing.Size(83, 39)
+        Me.btnLimpiar.TabIndex = 1
+        Me.btnLimpiar.Text = "&Limpiar"
+        Me.btnLimpiar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnGuardar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnGuardar.Image = My.Resources.Resources.Save1
+        Me.btnGuardar.Location = New System.Drawing.Point(186, 6)
+        Me.btnGuardar.Name = "btnGuardar"
+        Me.btnGuardar.Size = New System.Drawing.Size(83, 39)
+        Me.btnGuardar.TabIndex = 2
+        Me.btnGuardar.Text = "&Guardar"
+        Me.btnGuardar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEliminar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnEliminar.Image = My.Resources.Resources.Actions_trash_empty_icon
+        Me.btnEliminar.Location = New System.Drawing.Point(272, 6)
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.Size = New System.Drawing.Size(83, 39)
+        Me.btnEliminar.TabIndex = 3
+        Me.btnEliminar.Text = "&Eliminar"
+        Me.btnEliminar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnExport
+        '
+        Me.btnExport.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnExport.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnExport.Image = My.Resources.Resources.export_excel_icon
+        Me.btnExport.Location = New System.Drawing.Point(358, 6)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(83, 39)
+        Me.btnExport.TabIndex = 4
+        Me.btnExport.Text = "E&xportar"
+        Me.btnExport.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btnCerrar
+        '
+        Me.btnCerrar.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCerrar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCerrar.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.btnCerrar.Image = My.Resources.Resources.Close1
+        Me.btnCerrar.Location = New System.Drawing.Point(444, 6)
+        Me.btnCerrar.Name = "btnCerrar"
+        Me.btnCerrar.Size = New System.Drawing.Size(83, 39)
+        Me.btnCerrar.TabIndex = 5
+        Me.btnCerrar.Text = "&Cerrar"
+        Me.btnCerrar.TextAlignment = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmCondicionesPago
+        '
+        Me.AllowResize = False
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.AliceBlue
+        Me.CancelButton = Me.btnCerrar
+        Me.ClientSize = New System.Drawing.Size(541, 433)
+        Me.Controls.Add(Me.RadPanel1)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.dgCondicionesPago)
+        Me.Controls.Add(Me.txtidCondicionesPago)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.txtCondicionesPago)
+        Me.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Name = "frmCondicionesPago"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Condiciones de pago"
+        CType(Me.dgCondicionesPago, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtidCondicionesPago, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCondicionesPago, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RadPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnLimpiar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnGuardar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnEliminar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnExport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents dgCondicionesPago As System.Windows.Forms.DataGridView
+    Friend WithEvents txtidCondicionesPago As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtCondicionesPago As Telerik.WinControls.UI.RadTextBox
+    Friend WithEvents RadPanel1 As Telerik.WinControls.UI.RadPanel
+    Friend WithEvents btnBuscar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnLimpiar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnGuardar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnEliminar As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnExport As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
+End Class
