@@ -138,7 +138,7 @@ CREATE TABLE dbo.ChequesTransito (
     idChequeTransito int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     idCuentaBanco int NULL,
     NumeroCheque varchar(250) NULL,
-    Cobrado decimal(18,6) NULL DEFAULT 0,
+    Cobrado int NULL DEFAULT 0,
     NombreBeneficiario varchar(250) NULL,
     RFCBeneficiario varchar(250) NULL,
     Fecha datetime NULL,
@@ -181,7 +181,6 @@ CREATE TABLE dbo.Cliente (
     SistemaWeb varchar(250) NULL,
     FechaProximoPago datetime NULL,
     FechaRegistro datetime NULL DEFAULT GETDATE(),
-    Vendedor varchar(250) NULL,
     NumCtaPago varchar(250) NULL,
     isMayorista int NULL,
     Saldo decimal(18,6) NULL,
@@ -618,7 +617,7 @@ CREATE TABLE dbo.Empleados (
     idPlantillaRecibo int NULL,
     ClavePais varchar(250) NULL,
     ClaveEstado varchar(250) NULL,
-    Sindicalizado int NULL,
+    Sindicalizado varchar(10) NULL,
     ClaveEntFed varchar(250) NULL,
     RegistroPatronal varchar(250) NULL,
     RfcPatronOrigen varchar(250) NULL
@@ -1303,26 +1302,26 @@ GO
 
 CREATE TABLE dbo.nombrelistaprecios (
     idNombreListaPrecios int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    Precio1 decimal(18,6) NULL,
-    Precio10 decimal(18,6) NULL,
-    Precio11 decimal(18,6) NULL,
-    Precio12 decimal(18,6) NULL,
-    Precio13 decimal(18,6) NULL,
-    Precio14 decimal(18,6) NULL,
-    Precio15 decimal(18,6) NULL,
-    Precio16 decimal(18,6) NULL,
-    Precio17 decimal(18,6) NULL,
-    Precio18 decimal(18,6) NULL,
-    Precio19 decimal(18,6) NULL,
-    Precio2 decimal(18,6) NULL,
-    Precio20 decimal(18,6) NULL,
-    Precio3 decimal(18,6) NULL,
-    Precio4 decimal(18,6) NULL,
-    Precio5 decimal(18,6) NULL,
-    Precio6 decimal(18,6) NULL,
-    Precio7 decimal(18,6) NULL,
-    Precio8 decimal(18,6) NULL,
-    Precio9 decimal(18,6) NULL,
+    Precio1 varchar(100) NULL,
+    Precio10 varchar(100) NULL,
+    Precio11 varchar(100) NULL,
+    Precio12 varchar(100) NULL,
+    Precio13 varchar(100) NULL,
+    Precio14 varchar(100) NULL,
+    Precio15 varchar(100) NULL,
+    Precio16 varchar(100) NULL,
+    Precio17 varchar(100) NULL,
+    Precio18 varchar(100) NULL,
+    Precio19 varchar(100) NULL,
+    Precio2 varchar(100) NULL,
+    Precio20 varchar(100) NULL,
+    Precio3 varchar(100) NULL,
+    Precio4 varchar(100) NULL,
+    Precio5 varchar(100) NULL,
+    Precio6 varchar(100) NULL,
+    Precio7 varchar(100) NULL,
+    Precio8 varchar(100) NULL,
+    Precio9 varchar(100) NULL,
     idEmpresa int NULL
 )
 GO
@@ -1341,7 +1340,7 @@ CREATE TABLE dbo.NOMINA (
     FechaInicialPago datetime NULL,
     FechaFinalPago datetime NULL,
     FechaPago datetime NULL,
-    idTipoNomina int NULL,
+    idTipoNomina varchar(1) NULL,
     idPeriodicidadPago int NULL,
     idOrigenRecurso int NULL,
     MontoRecursoPropio decimal(18,6) NULL,
@@ -5665,7 +5664,7 @@ BEGIN
     SELECT B.Banco, CTA.NumeroCuenta, MC.Fecha, ISNULL(MC.Deposito,0) AS Deposito, ISNULL(MC.Retiro,0) AS Retiro,
            ISNULL(CTA.Saldo,0) + (SELECT ISNULL(SUM(ISNULL(M2.Deposito,0) - ISNULL(M2.Retiro,0)),0) FROM MovimientosCuentaBanco M2
                                    WHERE M2.idCuentaBanco = MC.idCuentaBanco AND (M2.Fecha < MC.Fecha OR (M2.Fecha = MC.Fecha AND M2.idMovimientoCuentaBanco <= MC.idMovimientoCuentaBanco))) AS Saldo,
-           (SELECT ISNULL(SUM(CT.Importe),0) FROM ChequesTransito CT WHERE CT.idCuentaBanco = MC.idCuentaBanco AND ISNULL(CT.Cobrado,'0') IN ('0','N')) AS ChequesTransito,
+           (SELECT ISNULL(SUM(CT.Importe),0) FROM ChequesTransito CT WHERE CT.idCuentaBanco = MC.idCuentaBanco AND ISNULL(CT.Cobrado,0) = 0) AS ChequesTransito,
            MC.Observaciones, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
       FROM MovimientosCuentaBanco MC
       INNER JOIN CuentasBancos CTA ON CTA.idCuentaBanco = MC.idCuentaBanco
@@ -9152,6 +9151,12 @@ BEGIN
      WHERE idFacturaAduanaDetalle = @idFacturaAduanaDetalle
 END
 GO
+
+-- ===================================================================================
+-- Procedures of the typed DataTables that the missing print forms use (frmImprimirRetenciones,
+-- frmImprimirFactura33ComercioExterior, the notary invoice, frmImprimirChecador,
+-- frmImprimirReporteFacturasPorPagar, ...): same names, parameters by what they print.
+-- ===================================================================================
 
 CREATE PROCEDURE dbo.SPImprimeRetencion
     @idCFDIRetencion int = NULL
