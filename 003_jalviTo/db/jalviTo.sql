@@ -208,7 +208,8 @@ CREATE TABLE dbo.Cliente (
     SistemaGestion varchar(250) NULL,
     SistemaPtoVenta varchar(250) NULL,
     SyberiaCloud varchar(250) NULL,
-    idPoliza int NULL
+    idPoliza int NULL,
+    ObservacionesCliente varchar(250) NULL
 )
 GO
 
@@ -894,7 +895,8 @@ CREATE TABLE dbo.Facturas (
     FolioAutoFactura varchar(250) NULL,
     TipoRelacion varchar(250) NULL,
     ObservacionesReceta varchar(max) NULL,
-    RutaCertificado varchar(250) NULL
+    RutaCertificado varchar(250) NULL,
+    esFacturaGlobal bit NOT NULL DEFAULT 0
 )
 GO
 
@@ -2193,7 +2195,9 @@ CREATE TABLE dbo.Productos (
     PorcentajePrecio17 decimal(18,6) NULL,
     PorcentajePrecio18 decimal(18,6) NULL,
     PorcentajePrecio19 decimal(18,6) NULL,
-    PorcentajePrecio20 decimal(18,6) NULL
+    PorcentajePrecio20 decimal(18,6) NULL,
+    PorcentajeComision decimal(18,6) NULL,
+    ImporteComision decimal(18,6) NULL
 )
 GO
 

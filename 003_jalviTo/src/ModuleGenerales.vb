@@ -594,6 +594,15 @@ Partial Module ModuleGenerales
     End Property
 
     ''' <summary>
+    ''' The format for unit prices, with the decimals the configuration gives (DecimalesPrecio).
+    ''' </summary>
+    Public ReadOnly Property CantidadCerosParaFormatPrecio As String
+        Get
+            Return fnCantidadCerosParaFormat(Val(ContaConfiguracion.DecimalesPrecio))
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Builds a format string for 0 to 6 decimals. For example, 2 gives "0.00", so 3.5 formats as
     ''' "3.50". Any other count returns Nothing.
     ''' </summary>

@@ -49,7 +49,8 @@ Public Class frmChecador
             btnSalidaOficina.Enabled = False
         End If
     End Sub
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private WithEvents Timer1 As New System.Windows.Forms.Timer With {.Interval = 1000, .Enabled = True}
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         lblReloj.Text = Format(Now, "dd/MM/yyyy HH:mm:ss")
     End Sub
     ''' <summary>

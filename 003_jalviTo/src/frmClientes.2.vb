@@ -141,7 +141,7 @@ Partial Public Class frmClientes
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 Dim sql As New System.Text.StringBuilder("SELECT idCliente,Nombre,RFC,CodigoCliente,Telefonos,email,Calle,NumeroExterior,NumeroInterior,Colonia,Localidad,Referencia,Municipio,Estado,Pais,CodigoPostal,Contacto,PaginaWeb,")
-                sql.Append("idEmpresa,idUsuario,ISNULL(Estatus,'A') AS Estatus,ISNULL(ClavePais,'0') AS ClavePais,ISNULL(ClaveEstado,'0') AS ClaveEstado,ObservacionesCliente,CuentaContable,NumCtaPago,NumRegIdTrib,DireccionEntrega,CURP,")
+                sql.Append("idEmpresa,ISNULL(idUsuario,0) AS idUsuario,ISNULL(Estatus,'A') AS Estatus,ISNULL(ClavePais,'0') AS ClavePais,ISNULL(ClaveEstado,'0') AS ClaveEstado,ObservacionesCliente,CuentaContable,NumCtaPago,NumRegIdTrib,DireccionEntrega,CURP,")
                 sql.Append("ISNULL(SistemaWeb,0) AS SistemaWeb,ISNULL(SistemaEscritorio,0) AS SistemaEscritorio,ISNULL(SistemaGestion,0) AS SistemaGestion,ISNULL(SistemaPtoVenta,0) AS SistemaPtoVenta,ISNULL(SyberiaCloud,0) AS SyberiaCloud,")
                 sql.Append("CONVERT(varchar(10),FechaAlta,103) AS FechaAlta,CONVERT(varchar(10),FechaNacimiento,103) AS FechaNacimiento,ISNULL(LimiteCredito,0) AS LimiteCredito,ISNULL(DiasCredito,0) AS DiasCredito,ISNULL(Saldo,0) AS Saldo,ISNULL(PorcentajeDescuento,0) AS PorcentajeDescuento,")
                 ' Missing keys come back as the "0" entry of each combo, so every combo has a value.
@@ -292,6 +292,57 @@ Partial Public Class frmClientes
         chkSistemaGestion.Checked = txtSistemaGestion.Text = "1"
         chkSistemaPtoVenta.Checked = txtSistemaPtoVenta.Text = "1"
         chkSyberiaCloud.Checked = txtSyberiaCloud.Text = "1"
+    End Sub
+
+    Private Sub tbControlClienteUbicacion_Enter(sender As Object, e As EventArgs) Handles tbControlClienteUbicacion.Enter
+        ' The client's address is shown on a map over the grid while the page is open.
+        lbldireccion.Text = String.Join(", ", {txtCalle.Text & " " & txtNumeroExterior.Text, txtColonia.Text, txtCodigoPostal.Text, txtMunicipio.Text, txtEstado.Text, txtPais.Text}.Where(Function(parte) parte.Trim <> ""))
+        WebBrowser1.Visible = True
+        WebBrowser1.BringToFront()
+        WebBrowser1.Navigate("https://www.google.com/maps?q=" & Uri.EscapeDataString(lbldireccion.Text))
+    End Sub
+
+    Private Sub tbControlClienteUbicacion_Leave(sender As Object, e As EventArgs) Handles tbControlClienteUbicacion.Leave
+        WebBrowser1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The Cliente columns an import sheet may fill: those the form saves.
+    ''' </summary>
+    Private Function ColumnasImportar() As IEnumerable(Of String)
+        Return hsFields.Values.Where(Function(campo) campo(1) <> "KA").Select(Function(campo) campo(0)).Except({"idEmpresa", "idUsuario"})
+    End Function
+
+    Private Sub tbControlImportar_Enter(sender As Object, e As EventArgs) Handles tbControlImportar.Enter
+        ' The sheet being imported is shown over the grid while the page is open.
+        dgImportar.Visible = True
+        dgImportar.BringToFront()
+    End Sub
+
+    Private Sub tbControlImportar_Leave(sender As Object, e As EventArgs) Handles tbControlImportar.Leave
+        dgImportar.Visible = False
+    End Sub
+
+    Private Sub btnImportar_Click(sender As Object, e As EventArgs) Handles btnImportar.Click
+        Try
+            AbrirHojaImportar(dgImportar, lblRutaArchivoExcel)
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
+    End Sub
+
+    Private Sub btnGuardarImportar_Click(sender As Object, e As EventArgs) Handles btnGuardarImportar.Click
+        Try
+            Dim importados As Integer = GuardarHojaImportar(dgImportar, strTableName, ColumnasImportar(), New Dictionary(Of String, Object) From {{"idEmpresa", DatosEmpresa.idEmpresa}, {"idUsuario", idUsuario}})
+            datos.ShowMessage(importados & " clientes importados.", DatosEmpresa.Nombre)
+            btnBuscar.PerformClick()
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        GuardarPlantillaImportar(ColumnasImportar())
     End Sub
 
     Private Sub Campos_TextChanged(sender As Object, e As EventArgs) Handles txtNombre.TextChanged, txtRFC.TextChanged, txtCodigoCliente.TextChanged, txtCalle.TextChanged, txtNumeroExterior.TextChanged, txtNumeroInterior.TextChanged, txtColonia.TextChanged, txtLocalidad.TextChanged, txtReferencia.TextChanged, txtMunicipio.TextChanged, txtEstado.TextChanged, txtPais.TextChanged, txtCodigoPostal.TextChanged

@@ -13,7 +13,7 @@ Public Class frmComplementoDividendos
 
     End Sub
 
-    Private Sub btnCerrar_Click_1(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click_1(sender As Object, e As EventArgs) Handles btnCerrar.Click
         If MsgBox("Desea guardar la información? ", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             btnGuardar.PerformClick()
             Me.Close()

@@ -23,7 +23,7 @@ Partial Public Class frmEditarRecibosNomina33
 
 #End Region
 
-    Private Sub dgDetallePercepcion_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetallePercepcion_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellLeave, dgDetalleDeduccion.CellLeave
 
         ' Leaving an amount or concept cell on a data row makes the whole grid read-only.
         If sender.Columns(e.ColumnIndex).Name = "clImportePercepcionGravado" Or sender.Columns(e.ColumnIndex).Name = "clImportePercepcionExento" Or sender.Columns(e.ColumnIndex).Name = "clImporteDeduccionGravado" Or sender.Columns(e.ColumnIndex).Name = "clImporteDeduccionExento" Or sender.Columns(e.ColumnIndex).Name = "clConceptoPercepcion" Or sender.Columns(e.ColumnIndex).Name = "clConceptoDeduccion" Then
@@ -37,13 +37,13 @@ Partial Public Class frmEditarRecibosNomina33
 
     End Sub
 
-    Private Sub dgDetallePercepcion_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetallePercepcion_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellEndEdit, dgDetalleDeduccion.CellEndEdit
 
         ActualizaTotal()
 
     End Sub
 
-    Private Sub Grid_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetallePercepcion.DragDrop, dgDetalleDeduccion.DragDrop
         Dim clientPoint As Point = sender.PointToClient(New Point(e.X, e.Y))
         ' HitTest gives -1 when the drop point is not on a row, so a drop there leaves the grid
         ' unchanged.
@@ -62,7 +62,7 @@ Partial Public Class frmEditarRecibosNomina33
         End If
     End Sub
 
-    Private Sub Grid_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetallePercepcion.DragOver, dgDetalleDeduccion.DragOver
         ' The effect is always Move, so any drag over the grid passes the Move check in
         ' Grid_DragDrop.
         e.Effect = DragDropEffects.Move
@@ -74,7 +74,7 @@ Partial Public Class frmEditarRecibosNomina33
     Private rowIndexFromMouseDown As Integer
     Private rowIndexOfItemUnderMouseToDrop As Integer
 
-    Private Sub Grid_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgDetallePercepcion.MouseMove, dgDetalleDeduccion.MouseMove
         If (e.Button = MouseButtons.Left) Then
 
             ' -1 means the button was not pressed on a row, so there is nothing to drag.
@@ -94,7 +94,7 @@ Partial Public Class frmEditarRecibosNomina33
         End If
     End Sub ' =====================================================================================================================
 
-    Private Sub btnOtrosPagos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOtrosPagos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOtrosPagos.Click
 
         Dim lfrm As New frmOtrosPagos33(txtidNominaMovimiento.Text)
         lfrm.StartPosition = FormStartPosition.CenterScreen
@@ -110,7 +110,7 @@ Partial Public Class frmEditarRecibosNomina33
         SoloEnterosTextBox(sender, e)
     End Sub
 
-    Private Sub btnSubcontratacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSubcontratacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubcontratacion.Click
         Dim lfrm As New frmSubcontratacion33(txtidNominaMovimiento.Text)
         lfrm.StartPosition = FormStartPosition.CenterScreen
         lfrm.ShowDialog()
@@ -118,7 +118,7 @@ Partial Public Class frmEditarRecibosNomina33
 
 #Region " Formato de Campos "
 
-    Private Sub cbOrigenRecurso_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbOrigenRecurso_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbOrigenRecurso.SelectedIndexChanged
 
         ' Skipped while the form is loading so that loaded values keep their visibility.
         If cargando = True Then Exit Sub
@@ -139,7 +139,7 @@ Partial Public Class frmEditarRecibosNomina33
 
 #End Region
 
-    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCFDiRelacionados.Click
         Dim lfrm As New frmNominaCFDiRelacionados33(txtidNominaMovimiento.Text, txtTipoRelacion.Text.Trim)
         lfrm.StartPosition = FormStartPosition.CenterScreen
         lfrm.ShowDialog()

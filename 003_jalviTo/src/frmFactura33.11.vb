@@ -412,7 +412,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub Grid_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetalle.DragDrop
         Dim clientPoint As Point = dgDetalle.PointToClient(New Point(e.X, e.Y))
         ' HitTest returns -1 when the drop is outside any row, and the drop is then ignored.
         rowIndexOfItemUnderMouseToDrop = Me.dgDetalle.HitTest(clientPoint.X, clientPoint.Y).RowIndex
@@ -433,12 +433,12 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub Grid_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetalle.DragOver
         ' Always allowing Move here is what lets the Move check in Grid_DragDrop pass.
         e.Effect = DragDropEffects.Move
     End Sub
 
-    Private Sub Grid_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgDetalle.MouseMove
 
         If e.Button = MouseButtons.Left Then
             ' If the mouse moves outside the rectangle, start the drag.
@@ -460,7 +460,7 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellClick
         If dgDetalle.Columns(e.ColumnIndex).Name = "clIdentificador" Then
             If e.RowIndex >= 0 Then
                 ' The whole grid becomes editable, not just this cell. CellLeave sets it back to
@@ -491,7 +491,7 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub dgDetalle_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellLeave
         If dgDetalle.Columns(e.ColumnIndex).Name = "clPredial" Then
 
             If e.RowIndex >= 0 Then
@@ -521,11 +521,11 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub btnCalculadora_Click(sender As Object, e As EventArgs)
+    Private Sub btnCalculadora_Click(sender As Object, e As EventArgs) Handles btnCalculadora.Click
         System.Diagnostics.Process.Start(MyApp)
     End Sub
 
-    Private Sub lnkPrecio_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub lnkPrecio_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkPrecio.LinkClicked
         ' A product must be loaded before its price list can be opened.
         If arrDatosProducto(0) <> "" Then
             Dim cFrmEdit As New frmListaPrecios(arrDatosProducto(0), CInt(arrDatosCliente(20)))
@@ -538,7 +538,7 @@ Partial Public Class frmFactura33
     End Sub
 
 
-    Private Sub btnDonativos_Click(sender As Object, e As EventArgs)
+    Private Sub btnDonativos_Click(sender As Object, e As EventArgs) Handles btnComplementos.Click
         Dim cfrmDonativos As New frmComplementos33(txtidFactura.Text, TipoComprobante33)
         cfrmDonativos.StartPosition = FormStartPosition.CenterScreen
         cfrmDonativos.ShowDialog()
@@ -547,15 +547,15 @@ Partial Public Class frmFactura33
     End Sub
 
 
-    Private Sub txtDescripcionImpuestoLocal_Leave(sender As Object, e As EventArgs)
+    Private Sub txtDescripcionImpuestoLocal_Leave(sender As Object, e As EventArgs) Handles txtDescripcionImpuestoLocal.Leave
         lblDescImpLocRet.Text = txtDescripcionImpuestoLocal.Text + ":"
     End Sub
 
-    Private Sub txtIMCD_Leave(sender As Object, e As EventArgs)
+    Private Sub txtIMCD_Leave(sender As Object, e As EventArgs) Handles txtIMCD.Leave
 
     End Sub
 
-    Private Sub txtPrecio_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtPrecio_TextChanged(sender As Object, e As EventArgs) Handles txtPrecio.TextChanged
         If txtPorcientoIEPS.Text <> "" And txtPrecio.Text <> "" Then
             ' IEPS is only recalculated when the IEPS rate is above zero. Otherwise txtIEPS keeps
             ' its last value.
@@ -575,13 +575,13 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub btnAddendas_Click(sender As Object, e As EventArgs)
+    Private Sub btnAddendas_Click(sender As Object, e As EventArgs) Handles btnAddendas.Click
         Dim cfrmAddendas As New frmAddendas33(txtidFactura.Text)
         cfrmAddendas.StartPosition = FormStartPosition.CenterScreen
         cfrmAddendas.ShowDialog()
     End Sub
 
-    Private Sub btnCFDiRelacionados_Click(sender As Object, e As EventArgs)
+    Private Sub btnCFDiRelacionados_Click(sender As Object, e As EventArgs) Handles btnCFDiRelacionados.Click
 
         Dim cFrmCfdiRelacionados As New frmCFDiRelacionados33(txtidFactura.Text, txtTipoRelacion.Text.Trim, TipoComprobante33)
         cFrmCfdiRelacionados.StartPosition = FormStartPosition.CenterScreen
@@ -590,7 +590,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub txtPorcentajeDescuento_Leave(sender As Object, e As EventArgs)
+    Private Sub txtPorcentajeDescuento_Leave(sender As Object, e As EventArgs) Handles txtPorcentajeDescuento.Leave
         If String.IsNullOrEmpty(sender.text) Then
             ' An empty discount becomes "0.00" so SoloPorcientos never receives an empty string.
             sender.text = "0.00"

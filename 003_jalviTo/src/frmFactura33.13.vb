@@ -269,7 +269,7 @@ Partial Public Class frmFactura33
             End Try
         End Using
     End Sub
-    Private Sub dgProductos_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub dgProductos_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgProductos.CellFormatting
 
         If e.ColumnIndex = 11 Then
             e.CellStyle.ForeColor = Color.Red
@@ -397,7 +397,7 @@ Partial Public Class frmFactura33
         Return vExitoso
 
     End Function
-    Private Sub btnAcuse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAcuse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAcuse.Click
 
 
         Dim vEsCancelable, vCodigoEstatus As String
@@ -428,7 +428,7 @@ Partial Public Class frmFactura33
             AcuseCancelacionRALNEZO(txtFecha.Text, txtRutaXML.Text, txtUUID.Text)
         End If
     End Sub
-    Private Sub cbCondicionesPago_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbCondicionesPago_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCondicionesPago.SelectedIndexChanged
         If cbCondicionesPago.Text.ToUpper.Contains("CREDITO") = True Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") = True Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO") = True Then
             lblFechaVencimientoCredito.Visible = True
             txtFechaVencimientoCredito.Visible = True

@@ -33,7 +33,7 @@ Partial Public Class frmFactura33
 
     Dim esGas As Boolean
 
-    Private Sub btnAgregar_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
         ' Empty boxes become "0" because these texts are later used directly in arithmetic and
         ' numeric comparisons.
         If String.IsNullOrEmpty(txtIVA.Text) Then txtIVA.Text = "0"

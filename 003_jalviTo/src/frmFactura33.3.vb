@@ -24,7 +24,7 @@ Partial Public Class frmFactura33
     Public WithEvents cbUsoCfdi As System.Windows.Forms.ComboBox
     Friend WithEvents btnAddendas As Telerik.WinControls.UI.RadButton
 
-    Private Sub btnGuardar_Click(sender As Object, e As EventArgs)
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         ' A CFD must come from a sales note when FacturarNotasVenta is "1". A note or ticket may
         ' never be built from another sales note.
         If vidNotaVenta = "0" And EsCFD = True And ContaConfiguracion.FacturarNotasVenta = "1" Then 'Bandera que se agrego para bloquear las facturas sin nota de venta

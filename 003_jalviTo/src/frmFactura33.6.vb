@@ -111,7 +111,7 @@ Partial Public Class frmFactura33
 
     End Function
 
-    Private Sub btnLimpiar_Click(sender As Object, e As EventArgs)
+    Private Sub btnLimpiar_Click(sender As Object, e As EventArgs) Handles btnLimpiar.Click
         If arrDatosCliente(0) <> "" And Not TieneTicket And btnTimbrar.Enabled Then
             If MessageBox.Show("Existe un documento en proceso. ¿Seguro desea continuar?", "Nuevo documento", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 LimpiaTodo()
@@ -130,7 +130,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub btnBuscar_Click(sender As Object, e As EventArgs)
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
         'Se usa para buscar el XML 
         Me.Enabled = False
         Buscando = True
@@ -150,7 +150,7 @@ Partial Public Class frmFactura33
         Me.Enabled = True
     End Sub
 
-    Private Sub opHuboCambios(sender As Object, e As EventArgs)
+    Private Sub opHuboCambios(sender As Object, e As EventArgs) Handles txtCodigoCliente.TextChanged, txtDatosEnvio.TextChanged, dgDetalle.RowsAdded
         'Procedimiento para detectar que hubieron cambios en la pantalla
         If Not Buscando Then
             HuboCambios = True
@@ -189,7 +189,7 @@ Partial Public Class frmFactura33
         End Using
     End Function
 
-    Private Sub btnImprimir_Click(sender As Object, e As EventArgs)
+    Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         '-------------------------------------------------
         'Se usa para imprimir el documento
         '-------------------------------------------------
@@ -453,7 +453,7 @@ Partial Public Class frmFactura33
         Return cadena
     End Function
 
-    Private Sub txtCodigoCliente_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub txtCodigoCliente_MouseEnter(sender As Object, e As EventArgs) Handles txtCodigoCliente.MouseEnter
         If String.IsNullOrEmpty(txtCodigoCliente.Text) Then
             ToolTip1.SetToolTip(txtCodigoCliente, "Teclee RFC del cliente.")
         Else
@@ -475,7 +475,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub txtRetIVA_Leave(sender As Object, e As EventArgs)
+    Private Sub txtRetIVA_Leave(sender As Object, e As EventArgs) Handles txtRetIVA.Leave
         If String.IsNullOrEmpty(sender.text) Then
             sender.text = "0.00"
         End If

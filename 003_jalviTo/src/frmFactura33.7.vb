@@ -10,7 +10,7 @@ Partial Public Class frmFactura33
     Public WithEvents lblEstatus As System.Windows.Forms.Label
     Public WithEvents lblSaldo As System.Windows.Forms.Label
 
-    Private Sub btnEliminar_Click(sender As Object, e As EventArgs)
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         If txtidFactura.Text = "" Then
             ShowErrorMessage("Debe seleccionar una factura.", DatosEmpresa.Nombre)
         ElseIf fnTieneCobro(txtidFactura.Text) > 0 Then
@@ -317,7 +317,7 @@ Partial Public Class frmFactura33
     End Sub
 
 
-    Private Sub btnMail_Click(sender As Object, e As EventArgs)
+    Private Sub btnMail_Click(sender As Object, e As EventArgs) Handles btnMail.Click
         ' txtidFactura must hold a whole number here, or CInt throws before the mail form opens.
         Dim EnviarCorreo As New frmMail33(txtRutaXML.Text, CInt(txtidFactura.Text))
         EnviarCorreo.StartPosition = FormStartPosition.CenterScreen
@@ -377,7 +377,7 @@ Partial Public Class frmFactura33
         End Using
     End Function
 
-    Private Sub btnCobros_Click(sender As Object, e As EventArgs)
+    Private Sub btnCobros_Click(sender As Object, e As EventArgs) Handles btnCobros.Click
         ' arrDatosCliente must have at least four elements.
         Dim cobros As New frmCobros(arrDatosCliente(3), txtidFactura.Text, txtTotal.Text, False)
         cobros.StartPosition = FormStartPosition.CenterScreen

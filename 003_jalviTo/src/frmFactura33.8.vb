@@ -310,7 +310,7 @@ Partial Public Class frmFactura33
         End Select
     End Sub
 
-    Private Sub txtCodigoCliente_Enter(sender As Object, e As System.EventArgs)
+    Private Sub txtCodigoCliente_Enter(sender As Object, e As System.EventArgs) Handles txtCodigoCliente.Enter
         dgClientes.Visible = False
         ' The grid is hidden first, so while Buscando is set it stays hidden.
         If Buscando Then Exit Sub
@@ -370,7 +370,7 @@ Partial Public Class frmFactura33
         End Try
     End Sub
 
-    Private Sub txtCodigoCliente_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtCodigoCliente_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtCodigoCliente.TextChanged
         If Buscando Then Exit Sub
         ' Customer search starts from the first character typed.
         If txtCodigoCliente.Text.Length > 0 Then
@@ -382,7 +382,7 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub dgClientes_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgClientes_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgClientes.CellContentClick
         Dim Id, fila As Integer
         fila = e.RowIndex
         ' Clicks on the header row give index -1 and are ignored.
@@ -405,11 +405,11 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub txtDatosEnvio_Enter(sender As Object, e As System.EventArgs)
+    Private Sub txtDatosEnvio_Enter(sender As Object, e As System.EventArgs) Handles txtDatosEnvio.Enter
         dgClientes.Visible = False
     End Sub
 
-    Private Sub txtIdentificador_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub txtIdentificador_TextChanged(sender As Object, e As System.EventArgs) Handles txtIdentificador.TextChanged
         If Buscando Then Exit Sub
         ' The text must be longer than the configured count. With a setting of 3, the search
         ' starts at the fourth character.
@@ -422,7 +422,7 @@ Partial Public Class frmFactura33
         End If
     End Sub
 
-    Private Sub txtIdentificador_Enter(sender As Object, e As System.EventArgs)
+    Private Sub txtIdentificador_Enter(sender As Object, e As System.EventArgs) Handles txtIdentificador.Enter
         dgClientes.Visible = False
         If Buscando Then Exit Sub
         If txtIdentificador.Text.Length > CInt(ContaConfiguracion.CantidadCaracteresBusqueda) Then

@@ -106,7 +106,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub dgProductos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgProductos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgProductos.CellContentClick
         Dim fila As Integer = e.RowIndex
 
         If fila >= 0 Then
@@ -125,22 +125,22 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub txtCantidad_Enter(sender As Object, e As EventArgs)
+    Private Sub txtCantidad_Enter(sender As Object, e As EventArgs) Handles txtCantidad.Enter
         dgProductos.Visible = False
     End Sub
-    Private Sub dgClientes_Enter(sender As Object, e As System.EventArgs)
+    Private Sub dgClientes_Enter(sender As Object, e As System.EventArgs) Handles dgClientes.Enter
         If dgClientes.RowCount > 0 Then
             dgClientes.Rows(0).Selected = True
             dgClientes.CurrentCell = dgClientes.Rows(0).Cells(1)
         End If
     End Sub
-    Private Sub dgProductos_Enter(sender As Object, e As System.EventArgs)
+    Private Sub dgProductos_Enter(sender As Object, e As System.EventArgs) Handles dgProductos.Enter
         If dgProductos.RowCount > 0 Then
             dgProductos.Rows(0).Selected = True
             dgProductos.CurrentCell = dgProductos.Rows(0).Cells(1)
         End If
     End Sub
-    Private Sub txtTipoCambio_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTipoCambio_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTipoCambio.KeyPress
         NumConFracTextBox(sender, e)
     End Sub
     Function fnDatosMoneda(idMon As Integer) As String()
@@ -176,11 +176,11 @@ Partial Public Class frmFactura33
         End Using
         Return arr
     End Function
-    Private Sub cbMoneda_Leave(sender As Object, e As EventArgs)
+    Private Sub cbMoneda_Leave(sender As Object, e As EventArgs) Handles cbMoneda.Leave
         arrMoneda = fnDatosMoneda(cbMoneda.SelectedValue)
         ActualizaTotal()
     End Sub
-    Private Sub dgClientes_Leave(sender As Object, e As EventArgs)
+    Private Sub dgClientes_Leave(sender As Object, e As EventArgs) Handles dgClientes.Leave
         Dim fila As Integer, idcliente As Integer
         Try
             If dgClientes.RowCount > 0 Then
@@ -224,22 +224,22 @@ Partial Public Class frmFactura33
         dgClientes.Visible = False
     End Sub
 
-    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
         End If
     End Sub
-    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtDatosEnvio.Focus()
         End If
     End Sub
-    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
         End If
     End Sub
-    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtCantidad.Focus()
         End If
@@ -290,7 +290,7 @@ Partial Public Class frmFactura33
             End Try
         End Using
     End Sub
-    Private Sub dgProductos_Leave(sender As Object, e As EventArgs)
+    Private Sub dgProductos_Leave(sender As Object, e As EventArgs) Handles dgProductos.Leave
         If dgProductos.RowCount > 0 Then
             If dgProductos.SelectedCells.Count > 0 Then
                 Dim fila As Integer, idProduct As Integer
@@ -315,7 +315,7 @@ Partial Public Class frmFactura33
         dgProductos.Visible = False
     End Sub
 
-    Private Sub dgDetalle_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellContentDoubleClick
         If btnGuardar.Enabled = False Then
             datos.ShowErrorMessage("Esta factura ya está guardada, no se puede modificar.", DatosEmpresa.Nombre)
         Else
@@ -356,7 +356,7 @@ Partial Public Class frmFactura33
 
     End Sub
 
-    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigoCliente.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             dgClientes.Focus()
 
@@ -364,7 +364,7 @@ Partial Public Class frmFactura33
     End Sub
 
 
-    Private Sub btnOtrosDatos_Click(sender As Object, e As EventArgs)
+    Private Sub btnOtrosDatos_Click(sender As Object, e As EventArgs) Handles btnOtrosDatos.Click
         Dim frmCartaPorte As New frmCartaPorteDetalle33(txtidFactura.Text)
         frmCartaPorte.StartPosition = FormStartPosition.CenterScreen
         frmCartaPorte.ShowDialog()

@@ -658,4 +658,369 @@ Partial Public Class frmPlantillaRecibos
 #End Region
 
 
+
+#Region "Búsqueda, limpieza y captura de deducciones y otros pagos"
+
+    ''' <summary>
+    ''' Loads the template's perception lines into their grid (frmBuscarPlantillaRecibos calls it
+    ''' for the template picked).
+    ''' </summary>
+    Public Sub BuscarDetallesPercepciones(ByVal idPlantilla As Integer)
+        dgDetallePercepcion.RowCount = 0
+        For Each r As DataRow In DetallesPlantilla("SELECT idPlantillaReciboPercepcion, TipoPercepcion, ClavePercepcion, ConceptoPercepcion, ImporteGravadoPercepcion, ImporteExentoPercepcion FROM NOMINA_PlantillaReciboPercepcion WHERE idPlantillaRecibo = @idPlantilla ORDER BY idPlantillaReciboPercepcion", idPlantilla).Rows
+            dgDetallePercepcion.Rows.Add(r(0), r(1), r(2), r(3), r(4), r(5))
+        Next
+        ActualizaTotal()
+    End Sub
+
+    Public Sub BuscarDetallesDeducciones(ByVal idPlantilla As Integer)
+        dgDetalleDeduccion.RowCount = 0
+        For Each r As DataRow In DetallesPlantilla("SELECT idPlantillaReciboDeduccion, TipoDeduccion, ClaveDeduccion, ConceptoDeduccion, ImporteGravadoDeduccion, ImporteExentoDeduccion FROM NOMINA_PlantillaReciboDeduccion WHERE idPlantillaRecibo = @idPlantilla ORDER BY idPlantillaReciboDeduccion", idPlantilla).Rows
+            dgDetalleDeduccion.Rows.Add(r(0), r(1), r(2), r(3), r(4), r(5))
+        Next
+        ActualizaTotal()
+    End Sub
+
+    Public Sub BuscarDetallesOtroPago(ByVal idPlantilla As Integer)
+        dgDetalleOtroPago.RowCount = 0
+        For Each r As DataRow In DetallesPlantilla("SELECT idPlantillaReciboOtroPago, TipoOtroPago, ClaveOtroPago, ConceptoOtroPago, ImporteOtroPago, SubsidioCausado FROM NOMINA_PlantillaReciboOtroPago WHERE idPlantillaRecibo = @idPlantilla ORDER BY idPlantillaReciboOtroPago", idPlantilla).Rows
+            dgDetalleOtroPago.Rows.Add(r(0), r(1), r(2), r(3), r(4), r(5))
+        Next
+        ActualizaTotal()
+    End Sub
+
+    Private Function DetallesPlantilla(ByVal consulta As String, ByVal idPlantilla As Integer) As DataTable
+        Dim tabla As New DataTable
+        Using cn As New SqlConnection(StringConection)
+            Using cmd As New SqlCommand(consulta, cn)
+                cmd.Parameters.AddWithValue("@idPlantilla", idPlantilla)
+                Using adp As New SqlDataAdapter(cmd)
+                    adp.Fill(tabla)
+                End Using
+            End Using
+        End Using
+        Return tabla
+    End Function
+
+    ''' <summary>
+    ''' Clears the template on screen, header and lines, for a new one.
+    ''' </summary>
+    Public Sub LimpiaTodo()
+        txtidPlantillaRecibo.Text = ""
+        txtNombrePlantilla.Text = ""
+        txtidEmpresa.Text = DatosEmpresa.idEmpresa
+        dgDetallePercepcion.RowCount = 0
+        dgDetalleDeduccion.RowCount = 0
+        dgDetalleOtroPago.RowCount = 0
+        LimpiaCamposPercepciones()
+        LimpiaCamposDeducciones()
+        LimpiaCamposOtroPago()
+        ActualizaTotal()
+        txtNombrePlantilla.Focus()
+    End Sub
+
+    Private Sub btnLimpiar_Click(sender As Object, e As EventArgs) Handles btnLimpiar.Click
+        LimpiaTodo()
+    End Sub
+
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        frmBuscarPlantillaRecibos.StartPosition = FormStartPosition.CenterScreen
+        frmBuscarPlantillaRecibos.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the template on screen with its lines, after the user confirms.
+    ''' </summary>
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
+        If txtidPlantillaRecibo.Text = "" Then
+            ShowErrorMessage("Seleccione la plantilla a eliminar.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        If MessageBox.Show("¿Seguro desea eliminar esta plantilla?", DatosEmpresa.Nombre, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        Using cn As New SqlConnection(StringConection)
+            cn.Open()
+            Dim tran As SqlTransaction = cn.BeginTransaction
+            Try
+                Using cmd As SqlCommand = cn.CreateCommand
+                    cmd.Transaction = tran
+                    cmd.Parameters.AddWithValue("@idPlantillaRecibo", txtidPlantillaRecibo.Text)
+                    For Each tabla As String In {"NOMINA_PlantillaReciboPercepcion", "NOMINA_PlantillaReciboDeduccion", "NOMINA_PlantillaReciboOtroPago", "NOMINA_PlantillaRecibos"}
+                        cmd.CommandText = "DELETE FROM " & tabla & " WHERE idPlantillaRecibo = @idPlantillaRecibo"
+                        cmd.ExecuteNonQuery()
+                    Next
+                End Using
+                tran.Commit()
+                LimpiaTodo()
+                ShowMessage("Plantilla eliminada correctamente.", DatosEmpresa.Nombre)
+            Catch ex As Exception
+                tran.Rollback()
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The delete button column of each detail grid removes that line.
+    ''' </summary>
+    Private Sub dgDetalle_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellContentClick, dgDetalleDeduccion.CellContentClick, dgDetalleOtroPago.CellContentClick
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf grid.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then
+            grid.Rows.RemoveAt(e.RowIndex)
+            ActualizaTotal()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A click on an amount or concept cell lets it be edited; leaving the cell locks the grid
+    ''' again and updates the totals.
+    ''' </summary>
+    Private Sub dgDetalle_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellClick, dgDetalleDeduccion.CellClick
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
+            Dim nombre As String = CType(sender, DataGridView).Columns(e.ColumnIndex).Name
+            If nombre.StartsWith("clImporte") Or nombre.StartsWith("clConcepto") Then CType(sender, DataGridView).ReadOnly = False
+        End If
+    End Sub
+
+    Private Sub dgDetalle_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellLeave, dgDetalleDeduccion.CellLeave
+        CType(sender, DataGridView).ReadOnly = True
+        ActualizaTotal()
+    End Sub
+
+    Private Sub txtTipoPercepcion_Leave(sender As Object, e As EventArgs) Handles txtTipoPercepcion.Leave
+        If dgTipoPercepcion.Focused Then Exit Sub
+        arrPercepciones = fnDatosPercepcion(txtTipoPercepcion.Text)
+        lblTipoPercepcion.Text = arrPercepciones(3)
+        If arrPercepciones(0) <> "" Then txtClavePercepcion.Text = arrPercepciones(2)
+    End Sub
+
+    Private Sub txtTipoDeduccion_Leave(sender As Object, e As EventArgs) Handles txtTipoDeduccion.Leave
+        If dgTipoDeduccion.Focused Then Exit Sub
+        arrDeducciones = fnDatosDeduccion(txtTipoDeduccion.Text)
+        lblTipoDeduccion.Text = arrDeducciones(3)
+        If arrDeducciones(0) <> "" Then txtClaveDeduccion.Text = arrDeducciones(2)
+    End Sub
+
+    ''' <summary>
+    ''' Enter in a key box moves on to the next field.
+    ''' </summary>
+    Private Sub txtClave_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtClavePercepcion.KeyPress, txtClaveDeduccion.KeyPress
+        If e.KeyChar = Convert.ToChar(13) Then
+            e.Handled = True
+            Me.SelectNextControl(CType(sender, Control), True, True, True, True)
+        End If
+    End Sub
+
+    Private Sub btnAgregarDeducciones_Click(sender As Object, e As EventArgs) Handles btnAgregarDeducciones.Click
+        If txtClaveDeduccion.Text.Length < 3 Then
+            ShowErrorMessage("La clave debe ser de 3 a 15 caracteres.", DatosEmpresa.Nombre)
+            txtClaveDeduccion.Focus()
+        Else
+            dgDetalleDeduccion.Rows.Add(arrDeducciones(0), arrDeducciones(1), txtClaveDeduccion.Text, arrDeducciones(3), txtImporteGravadoDeduccion.Text, txtImporteExentoDeduccion.Text)
+            ActualizaTotal()
+            LimpiaCamposDeducciones()
+            txtTipoDeduccion.Focus()
+        End If
+    End Sub
+
+    Private Sub LimpiaCamposDeducciones()
+        txtTipoDeduccion.Text = ""
+        lblTipoDeduccion.Text = ""
+        txtImporteGravadoDeduccion.Text = "0"
+        txtImporteExentoDeduccion.Text = "0"
+        txtClaveDeduccion.Text = ""
+        For i As Integer = 0 To 5
+            arrDeducciones(i) = ""
+        Next
+    End Sub
+
+    Private Sub dgTipoDeduccion_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgTipoDeduccion.CellContentClick
+        If e.RowIndex >= 0 Then
+            txtTipoDeduccion.Text = sender.Rows(e.RowIndex).Cells("ClaveTipoDeduccion").Value
+            arrDeducciones = fnDatosDeduccion(txtTipoDeduccion.Text)
+        End If
+        txtClaveDeduccion.Text = arrDeducciones(2)
+        lblTipoDeduccion.Text = arrDeducciones(3)
+        txtImporteGravadoDeduccion.Focus()
+    End Sub
+
+    Private Sub dgTipoDeduccion_Enter(sender As Object, e As EventArgs) Handles dgTipoDeduccion.Enter
+        If dgTipoDeduccion.RowCount > 0 Then
+            dgTipoDeduccion.Rows.Item(0).Selected = True
+            dgTipoDeduccion.CurrentCell = dgTipoDeduccion.Rows(0).Cells(1)
+        End If
+    End Sub
+
+    Private Sub dgTipoDeduccion_KeyDown(sender As Object, e As KeyEventArgs) Handles dgTipoDeduccion.KeyDown
+        If e.KeyCode = Keys.Enter Then e.Handled = True
+    End Sub
+
+    Private Sub dgTipoDeduccion_KeyUp(sender As Object, e As KeyEventArgs) Handles dgTipoDeduccion.KeyUp
+        If e.KeyCode = Keys.Enter Then txtImporteGravadoDeduccion.Focus()
+    End Sub
+
+    Private Sub dgTipoDeduccion_Leave(sender As Object, e As EventArgs) Handles dgTipoDeduccion.Leave
+        If dgTipoDeduccion.RowCount > 0 AndAlso dgTipoDeduccion.SelectedCells.Count > 0 Then
+            Dim Idx As Integer = dgTipoDeduccion.SelectedCells(0).RowIndex
+            If Idx >= 0 Then
+                txtTipoDeduccion.Text = dgTipoDeduccion.Rows(Idx).Cells("ClaveTipoDeduccion").Value
+                arrDeducciones = fnDatosDeduccion(txtTipoDeduccion.Text)
+            End If
+        End If
+        txtClaveDeduccion.Text = arrDeducciones(2)
+        lblTipoDeduccion.Text = arrDeducciones(3)
+        dgTipoDeduccion.Visible = False
+    End Sub
+
+#Region "Otros pagos"
+
+    Private Sub BuscarTipoOtroPago()
+        Using cn As New SqlConnection(StringConection)
+            Try
+                Dim sql As New StringBuilder("SELECT idTipoOtroPago, ClaveTipoOtroPago, TipoOtroPago FROM NOMINA_TipoOtroPago")
+                If txtTipoOtroPago.Text.Trim.Length > 0 Then sql.Append(" WHERE ClaveTipoOtroPago LIKE @Texto OR TipoOtroPago LIKE @Texto")
+                sql.Append(" ORDER BY ClaveTipoOtroPago")
+                dgTipoOtroPago.DataSource = LoadDataSet(sql.ToString, {New SqlParameter("@Texto", "%" & txtTipoOtroPago.Text.Trim & "%")}, cn)
+                dgTipoOtroPago.Columns("TipoOtroPago").Width = 250
+                dgTipoOtroPago.Columns("idTipoOtroPago").Visible = False
+                dgTipoOtroPago.Columns("TipoOtroPago").HeaderText = "Concepto otro pago"
+                dgTipoOtroPago.Columns("ClaveTipoOtroPago").HeaderText = "Clave"
+                dgTipoOtroPago.ClearSelection()
+            Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The other-payment type of that key: 0 id, 1 key, 2 name, 3 name (the concept of the line);
+    ''' six empty slots when there is none. Type 002 (employment subsidy) shows the subsidy box.
+    ''' </summary>
+    Private Function fnDatosOtroPago(ByVal clave As String) As String()
+        Dim arr() As String = {"", "", "", "", "", ""}
+        Using cn As New SqlConnection(StringConection)
+            Using cmd As New SqlCommand("SELECT idTipoOtroPago, ClaveTipoOtroPago, TipoOtroPago FROM NOMINA_TipoOtroPago WHERE ClaveTipoOtroPago = @Clave", cn)
+                cmd.Parameters.AddWithValue("@Clave", clave.Trim)
+                cn.Open()
+                Using dr As SqlDataReader = cmd.ExecuteReader()
+                    If dr.Read() Then
+                        arr(0) = CStr(dr("idTipoOtroPago"))
+                        arr(1) = CStr(dr("ClaveTipoOtroPago"))
+                        arr(2) = CStr(dr("TipoOtroPago"))
+                        arr(3) = arr(2)
+                    End If
+                End Using
+            End Using
+        End Using
+        lblSubsidioCausado.Visible = (arr(1) = "002")
+        txtSubsidioCausado.Visible = (arr(1) = "002")
+        Return arr
+    End Function
+
+    Private Sub txtTipoOtroPago_Enter(sender As Object, e As EventArgs) Handles txtTipoOtroPago.Enter
+        dgTipoPercepcion.Visible = False
+        dgTipoDeduccion.Visible = False
+        dgTipoOtroPago.Visible = txtTipoOtroPago.Text.Length > 0
+        If dgTipoOtroPago.Visible Then BuscarTipoOtroPago()
+    End Sub
+
+    Private Sub txtTipoOtroPago_TextChanged(sender As Object, e As EventArgs) Handles txtTipoOtroPago.TextChanged
+        dgTipoOtroPago.Visible = txtTipoOtroPago.Text.Length > 0
+        If dgTipoOtroPago.Visible Then BuscarTipoOtroPago()
+    End Sub
+
+    Private Sub txtTipoOtroPago_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTipoOtroPago.KeyPress
+        If e.KeyChar = Convert.ToChar(13) Then
+            arrOtroPago = fnDatosOtroPago(txtTipoOtroPago.Text)
+            lblTipoOtroPago.Text = arrOtroPago(2)
+            If arrOtroPago(0) <> "" Then
+                txtClaveOtroPago.Text = arrOtroPago(1)
+                txtClaveOtroPago.Focus()
+            End If
+        End If
+    End Sub
+
+    Private Sub txtTipoOtroPago_Leave(sender As Object, e As EventArgs) Handles txtTipoOtroPago.Leave
+        If dgTipoOtroPago.Focused Then Exit Sub
+        arrOtroPago = fnDatosOtroPago(txtTipoOtroPago.Text)
+        lblTipoOtroPago.Text = arrOtroPago(2)
+        If arrOtroPago(0) <> "" Then txtClaveOtroPago.Text = arrOtroPago(1)
+    End Sub
+
+    Private Sub txtClaveOtroPago_Enter(sender As Object, e As EventArgs) Handles txtClaveOtroPago.Enter
+        dgTipoOtroPago.Visible = False
+    End Sub
+
+    Private Sub txtImporteOtroPago_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtImporteOtroPago.KeyPress, txtSubsidioCausado.KeyPress
+        NumConFracTextBox(CType(sender, TextBox), e)
+        If e.KeyChar = Convert.ToChar(13) Then btnAgregarOtroPago.PerformClick()
+    End Sub
+
+    Private Sub btnAgregarOtroPago_Click(sender As Object, e As EventArgs) Handles btnAgregarOtroPago.Click
+        If arrOtroPago(0) = "" Then
+            ShowErrorMessage("Capture un tipo de otro pago válido.", DatosEmpresa.Nombre)
+            txtTipoOtroPago.Focus()
+        ElseIf txtClaveOtroPago.Text.Length < 3 Then
+            ShowErrorMessage("La clave debe ser de 3 a 15 caracteres.", DatosEmpresa.Nombre)
+            txtClaveOtroPago.Focus()
+        Else
+            dgDetalleOtroPago.Rows.Add("", arrOtroPago(1), txtClaveOtroPago.Text, arrOtroPago(2), If(txtImporteOtroPago.Text = "", "0", txtImporteOtroPago.Text), If(txtSubsidioCausado.Text = "", "0", txtSubsidioCausado.Text))
+            ActualizaTotal()
+            LimpiaCamposOtroPago()
+            txtTipoOtroPago.Focus()
+        End If
+    End Sub
+
+    Private Sub LimpiaCamposOtroPago()
+        txtTipoOtroPago.Text = ""
+        lblTipoOtroPago.Text = ""
+        txtClaveOtroPago.Text = ""
+        txtImporteOtroPago.Text = "0"
+        txtSubsidioCausado.Text = "0"
+        For i As Integer = 0 To 5
+            arrOtroPago(i) = ""
+        Next
+    End Sub
+
+    Private Sub dgTipoOtroPago_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgTipoOtroPago.CellContentClick
+        If e.RowIndex >= 0 Then
+            txtTipoOtroPago.Text = sender.Rows(e.RowIndex).Cells("ClaveTipoOtroPago").Value
+            arrOtroPago = fnDatosOtroPago(txtTipoOtroPago.Text)
+        End If
+        txtClaveOtroPago.Text = arrOtroPago(1)
+        lblTipoOtroPago.Text = arrOtroPago(2)
+        txtClaveOtroPago.Focus()
+    End Sub
+
+    Private Sub dgTipoOtroPago_Enter(sender As Object, e As EventArgs) Handles dgTipoOtroPago.Enter
+        If dgTipoOtroPago.RowCount > 0 Then
+            dgTipoOtroPago.Rows(0).Selected = True
+            dgTipoOtroPago.CurrentCell = dgTipoOtroPago.Rows(0).Cells(1)
+        End If
+    End Sub
+
+    Private Sub dgTipoOtroPago_KeyDown(sender As Object, e As KeyEventArgs) Handles dgTipoOtroPago.KeyDown
+        If e.KeyCode = Keys.Enter Then e.Handled = True
+    End Sub
+
+    Private Sub dgTipoOtroPago_KeyUp(sender As Object, e As KeyEventArgs) Handles dgTipoOtroPago.KeyUp
+        If e.KeyCode = Keys.Enter Then txtClaveOtroPago.Focus()
+    End Sub
+
+    Private Sub dgTipoOtroPago_Leave(sender As Object, e As EventArgs) Handles dgTipoOtroPago.Leave
+        If dgTipoOtroPago.RowCount > 0 AndAlso dgTipoOtroPago.SelectedCells.Count > 0 Then
+            Dim i As Integer = dgTipoOtroPago.SelectedCells(0).RowIndex
+            If i >= 0 Then
+                txtTipoOtroPago.Text = dgTipoOtroPago.Rows(i).Cells("ClaveTipoOtroPago").Value
+                arrOtroPago = fnDatosOtroPago(txtTipoOtroPago.Text)
+            End If
+        End If
+        txtClaveOtroPago.Text = arrOtroPago(1)
+        lblTipoOtroPago.Text = arrOtroPago(2)
+        dgTipoOtroPago.Visible = False
+    End Sub
+
+#End Region
+
+#End Region
+
 End Class

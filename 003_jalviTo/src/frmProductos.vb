@@ -61,7 +61,7 @@ Partial Public Class frmProductos
             PorcentajeIVA = CDec(datos.LoadDataSet("SELECT dbo.fnIvaVigente(@idEmpresa)", {New SqlParameter("@idEmpresa", DatosEmpresa.idEmpresa)}, conn).Rows(0)(0))
         End Using
 
-        Dim principal As String = tbPrincipal.Name, precios As String = tbPrecios.Name
+        Dim principal As String = tbPrincipal.Name, paginaPrecios As String = tbPrecios.Name
         Dim adicionales As String = tbAdicionales.Name, ubicacion As String = tbUbicacion.Name
         hsFields.Clear()
         hsFields.Add("txtidProducto", {"idProducto", "KA", "N", principal})
@@ -83,8 +83,8 @@ Partial Public Class frmProductos
         hsFields.Add("cbUnidadMedida", {"idUnidadMedida", "M", "N", principal})
         hsFields.Add("cbEstatus", {"Estatus", "M", "V", principal})
         For Each precio As TextBox() In Precios()
-            hsFields.Add(precio(0).Name, {CStr(precio(0).Tag), "", "N", precios})
-            hsFields.Add(precio(2).Name, {CStr(precio(2).Tag), "", "N", precios})
+            hsFields.Add(precio(0).Name, {CStr(precio(0).Tag), "", "N", paginaPrecios})
+            hsFields.Add(precio(2).Name, {CStr(precio(2).Tag), "", "N", paginaPrecios})
         Next
         For Each campo As String In {"PrecioCompra", "PrecioPorcientoUtilidad", "PrecioPorcentajeDescuento", "PrecioPorcentajeComision", "PrecioImporteComision", "Maximo", "Minimo", "Peso", "Puntos", "UnidadConversion", "RequiereReceta"}
             hsFields.Add("txt" & campo, {CStr(tbAdicionales.Controls("txt" & campo).Tag), "", "N", adicionales})
@@ -111,7 +111,8 @@ Partial Public Class frmProductos
             dgProductos.Rows(fila).Selected = True
             FillControlsOnSelectRowLocal(dgProductos, hsFields, TabControlProductos)
             chkRequiereReceta.Checked = txtRequiereReceta.Text = "1"
-            Dim imagen As Object = dgProductos.Rows(fila).Cells("Imagen").Value
+            ' The grid shows no column for the image bytes; they are read from the bound row.
+            Dim imagen As Object = CType(dgProductos.Rows(fila).DataBoundItem, DataRowView)("Imagen")
             PictureImagen.Image = If(TypeOf imagen Is Byte(), Image.FromStream(New IO.MemoryStream(CType(imagen, Byte()))), Nothing)
             CalcularConIVA()
             strOptType = "U"
@@ -142,13 +143,16 @@ Partial Public Class frmProductos
         Using conn As New SqlConnection(StringConection)
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
-                Dim sql As New System.Text.StringBuilder("SELECT idProducto,Identificador,Producto,Precio,PrecioConIVA,Existencia,idEmpresa,idUsuario,Producto2,CodigoDeBarras,ClaveProdServ,Modelo,IEPS,Imagen,")
-                sql.Append("ISNULL(Estatus,'A') AS Estatus,ISNULL(AplicaIVA,1) AS AplicaIVA,ISNULL(idTipoProducto,0) AS idTipoProducto,ISNULL(idTipoProductoDetalle,0) AS idTipoProductoDetalle,ISNULL(idUnidadMedida,0) AS idUnidadMedida,")
-                sql.Append("ISNULL(idMoneda,1) AS idMoneda,ISNULL(idAlmacen,0) AS idAlmacen,ISNULL(Facturable,1) AS Facturable,ISNULL(TienePredial,0) AS TienePredial,ISNULL(RequiereReceta,0) AS RequiereReceta,")
-                sql.Append("PrecioCompra,PorcientoUtilidad,PorcentajeDescuento,PorcentajeComision,ImporteComision,Maximo,Minimo,Peso,Puntos,UnidadConversion,Pedimento,UbicacionDescripcion,UbicacionFila,UbicacionNivel,UbicacionPasillo,PrecioMayorista")
+                Dim sql As New System.Text.StringBuilder("SELECT idProducto,Identificador,Producto,idEmpresa,Producto2,CodigoDeBarras,ClaveProdServ,Modelo,Pedimento,UbicacionDescripcion,UbicacionFila,UbicacionNivel,UbicacionPasillo,Imagen,")
+                sql.Append("ISNULL(Estatus,'A') AS Estatus,ISNULL(AplicaIVA,1) AS AplicaIVA,ISNULL(idMoneda,1) AS idMoneda,ISNULL(Facturable,1) AS Facturable,")
+                ' Numbers come back as 0, not NULL: a saved row is copied back into the grid's typed
+                ' columns (UpdateGridRowLocal), where an empty text does not fit.
+                Dim numeros As New List(Of String) From {"idUsuario", "idTipoProducto", "idTipoProductoDetalle", "idUnidadMedida", "idAlmacen", "TienePredial", "RequiereReceta", "Precio", "PrecioConIVA", "Existencia", "IEPS", "PrecioCompra", "PorcientoUtilidad", "PorcentajeDescuento", "PorcentajeComision", "ImporteComision", "Maximo", "Minimo", "Peso", "Puntos", "UnidadConversion", "PrecioMayorista"}
                 For n As Integer = 2 To 20
-                    sql.Append(If(n > 2, ",Precio" & n, "")).Append(",PorcentajePrecio").Append(n)
+                    If n > 2 Then numeros.Add("Precio" & n)
+                    numeros.Add("PorcentajePrecio" & n)
                 Next
+                sql.Append(String.Join(",", numeros.Select(Function(c) "ISNULL(" & c & ",0) AS " & c)))
                 sql.Append(" FROM Productos WHERE idEmpresa = @idEmpresa")
                 Dim parametros As New List(Of SqlParameter) From {New SqlParameter("@idEmpresa", DatosEmpresa.idEmpresa)}
                 For Each campo As Control In New Control() {txtIdentificador, txtProducto, txtCodigoDeBarras, txtClaveProdServ, txtModelo}
@@ -306,12 +310,22 @@ Partial Public Class frmProductos
         If cbTipoProducto.SelectedValue IsNot Nothing Then FillTipoProductoDetalle(cbTipoProductoDetalle, cbTipoProducto.SelectedValue.ToString)
     End Sub
 
-    Private Sub btnHistoricoCostos_Click(sender As Object, e As EventArgs) Handles btnHistoricoCostos.Click
+    ''' <summary>
+    ''' The history of the purchase price (also a double click on it), of the sale price with VAT
+    ''' and of the wholesale price with VAT.
+    ''' </summary>
+    Private Sub Historico_Click(sender As Object, e As EventArgs) Handles btnHistoricoCostos.Click, txtPrecioCompra.DoubleClick, txtPrecioConIVA.DoubleClick, txtPrecioMayoristaCon.DoubleClick
         If txtidProducto.Text = "" Then Exit Sub
-        For Each historico As Form In New Form() {New frmHistoricoPrecioCompra(txtidProducto.Text), New frmHistoricoPrecioVenta(txtidProducto.Text), New frmHistoricoPrecioMayoreo(txtidProducto.Text)}
-            historico.StartPosition = FormStartPosition.CenterScreen
-            historico.ShowDialog()
-        Next
+        Dim historico As Form
+        If sender Is txtPrecioConIVA Then
+            historico = New frmHistoricoPrecioVenta(txtidProducto.Text)
+        ElseIf sender Is txtPrecioMayoristaCon Then
+            historico = New frmHistoricoPrecioMayoreo(txtidProducto.Text)
+        Else
+            historico = New frmHistoricoPrecioCompra(txtidProducto.Text)
+        End If
+        historico.StartPosition = FormStartPosition.CenterScreen
+        historico.ShowDialog()
     End Sub
 
     Private Sub btnOpenImagen_Click(sender As Object, e As EventArgs) Handles btnOpenImagen.Click
@@ -351,6 +365,45 @@ Partial Public Class frmProductos
         extra.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' The Productos columns an import sheet may fill: those the form saves.
+    ''' </summary>
+    Private Function ColumnasImportar() As IEnumerable(Of String)
+        Return hsFields.Values.Where(Function(campo) campo(1) <> "KA").Select(Function(campo) campo(0)).Except({"idEmpresa", "idUsuario"})
+    End Function
+
+    Private Sub tbImportar_Enter(sender As Object, e As EventArgs) Handles tbImportar.Enter
+        ' The sheet being imported is shown over the grid while the page is open.
+        dgImportar.Visible = True
+        dgImportar.BringToFront()
+    End Sub
+
+    Private Sub tbImportar_Leave(sender As Object, e As EventArgs) Handles tbImportar.Leave
+        dgImportar.Visible = False
+    End Sub
+
+    Private Sub btnImportar_Click(sender As Object, e As EventArgs) Handles btnImportar.Click
+        Try
+            AbrirHojaImportar(dgImportar, lblRutaArchivoExcel)
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
+    End Sub
+
+    Private Sub btnGuardarImportar_Click(sender As Object, e As EventArgs) Handles btnGuardarImportar.Click
+        Try
+            Dim importados As Integer = GuardarHojaImportar(dgImportar, strTableName, ColumnasImportar(), New Dictionary(Of String, Object) From {{"idEmpresa", DatosEmpresa.idEmpresa}, {"idUsuario", idUsuario}})
+            datos.ShowMessage(importados & " productos importados.", DatosEmpresa.Nombre)
+            btnBuscar.PerformClick()
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        GuardarPlantillaImportar(ColumnasImportar())
+    End Sub
+
 #End Region
 
 #Region "Precios"
@@ -372,7 +425,7 @@ Partial Public Class frmProductos
         Next
     End Sub
 
-    Private Sub Precio_Changed(sender As Object, e As EventArgs) Handles txtPrecio.Leave, cbAplicaIVA.SelectedIndexChanged, txtPrecioMayorista.TextChanged, txtPrecio3.TextChanged, txtPrecio4.TextChanged, txtPrecio5.TextChanged, txtPrecio6.TextChanged, txtPrecio7.TextChanged, txtPrecio8.TextChanged, txtPrecio9.TextChanged, txtPrecio10.TextChanged, txtPrecio11.TextChanged, txtPrecio12.TextChanged, txtPrecio13.TextChanged, txtPrecio14.TextChanged, txtPrecio15.TextChanged, txtPrecio16.TextChanged, txtPrecio17.TextChanged, txtPrecio18.TextChanged, txtPrecio19.TextChanged, txtPrecio20.TextChanged
+    Private Sub Precio_Changed(sender As Object, e As EventArgs) Handles txtPrecio.Leave, txtPrecio.TextChanged, cbAplicaIVA.SelectedIndexChanged, txtPrecioMayorista.Leave, txtPrecioMayorista.TextChanged, txtPrecio3.TextChanged, txtPrecio4.TextChanged, txtPrecio5.TextChanged, txtPrecio6.TextChanged, txtPrecio7.TextChanged, txtPrecio8.TextChanged, txtPrecio9.TextChanged, txtPrecio10.TextChanged, txtPrecio11.TextChanged, txtPrecio12.TextChanged, txtPrecio13.TextChanged, txtPrecio14.TextChanged, txtPrecio15.TextChanged, txtPrecio16.TextChanged, txtPrecio17.TextChanged, txtPrecio18.TextChanged, txtPrecio19.TextChanged, txtPrecio20.TextChanged
         If hsFields.Count > 0 Then CalcularConIVA()
         If Not cargando Then HuboCambios = True
     End Sub
@@ -398,6 +451,21 @@ Partial Public Class frmProductos
         precio.Text = Format(Val(txtPrecioCompra.Text) * (1 + Val(porcentaje.Text) / 100), "0.00")
         CalcularConIVA()
         txtPrecioUtilidad.Text = Format(Val(txtPrecio.Text) - Val(txtPrecioCompra.Text), "0.00")
+    End Sub
+
+    Private Sub txtPrecioCompra_Leave(sender As Object, e As EventArgs) Handles txtPrecioCompra.Leave
+        ' The profit follows the purchase price.
+        If Val(txtPrecioCompra.Text) = 0 Then Exit Sub
+        txtPrecioUtilidad.Text = Format(Val(txtPrecio.Text) - Val(txtPrecioCompra.Text), "0.00")
+        txtPrecioPorcientoUtilidad.Text = Format((Val(txtPrecio.Text) / Val(txtPrecioCompra.Text) - 1) * 100, "0")
+    End Sub
+
+    Private Sub Importe_Enter(sender As Object, e As EventArgs) Handles txtPrecio.Enter, txtPrecioCompra.Enter
+        CType(sender, TextBox).SelectAll()
+    End Sub
+
+    Private Sub txtIEPS_TextChanged(sender As Object, e As EventArgs) Handles txtIEPS.TextChanged
+        If Not cargando Then HuboCambios = True
     End Sub
 
     Private Sub txtPrecioUtilidad_Leave(sender As Object, e As EventArgs) Handles txtPrecioUtilidad.Leave

@@ -65,4 +65,19 @@ Partial Public Class frmRetenciones
 
     Private imagen As Bitmap
 
+
+    ''' <summary>
+    ''' Remembers the row under the pointer and the box the pointer must leave before Grid_MouseMove
+    ''' starts dragging that row.
+    ''' </summary>
+    Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dgDetalleImpuestosRetenidos.MouseDown
+        rowIndexFromMouseDown = dgDetalleImpuestosRetenidos.HitTest(e.X, e.Y).RowIndex
+        If rowIndexFromMouseDown <> -1 Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        Else
+            dragBoxFromMouseDown = Rectangle.Empty
+        End If
+    End Sub
+
 End Class

@@ -114,7 +114,7 @@ Public Class frmTipoProducto
             Me.btnBuscar.PerformClick()
         Catch ex As Exception
             ' A duplicate is recognised by the unique index name in the error text.
-            If InStr(ex.Message, "idx_NombreTipoProducto") > 0 Then
+            If InStr(ex.Message, "idx_TipoProducto") > 0 Then
                 datos.ShowErrorMessage("Familia existe.", DatosEmpresa.Nombre)
             Else
                 datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)

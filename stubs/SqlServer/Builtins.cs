@@ -84,6 +84,8 @@ public static class Builtins
         F("upper", a => N(a[0]) ? null : S(a[0]).ToUpperInvariant());
         F("lower", a => N(a[0]) ? null : S(a[0]).ToLowerInvariant());
         F("like", a => N(a[0]) || N(a[1]) ? null : Like(S(a[1]), S(a[0]), a.Length > 2 ? S(a[2]) : null) ? 1L : 0L);
+        F("encryptbypassphrase", a => N(a[0]) || N(a[1]) ? null : Passphrase(S(a[0]), a[1] as byte[] ?? System.Text.Encoding.Latin1.GetBytes(S(a[1])), true), false);
+        F("decryptbypassphrase", a => N(a[0]) || a[1] is not byte[] b ? null : Passphrase(S(a[0]), b, false));
         F("t_convert", a => ConvertTo(S(a[0]), a[1], a.Length > 2 && !N(a[2]) ? (int)L(a[2]) : -1, a.Length > 3 ? (int)L(a[3]) : -1));
     }
 
@@ -115,6 +117,25 @@ public static class Builtins
             return new Regex(sb.Append(" *$").ToString(), RegexOptions.IgnoreCase | RegexOptions.CultureInvariant);
         });
         return re.IsMatch(value);
+    }
+
+    /// <summary>AES with a key derived from the passphrase; a wrong passphrase decrypts to NULL.</summary>
+    static byte[] Passphrase(string pass, byte[] data, bool encrypt)
+    {
+        using var aes = System.Security.Cryptography.Aes.Create();
+        aes.Key = System.Security.Cryptography.SHA256.HashData(System.Text.Encoding.UTF8.GetBytes(pass));
+        byte[] mark = "TSQL"u8.ToArray();
+        if (encrypt)
+        {
+            var iv = System.Security.Cryptography.RandomNumberGenerator.GetBytes(16);
+            return iv.Concat(aes.EncryptCbc(mark.Concat(data).ToArray(), iv)).ToArray();
+        }
+        try
+        {
+            var plain = data.Length < 32 ? null : aes.DecryptCbc(data[16..], data[..16]);
+            return plain?.Length >= 4 && plain.AsSpan(0, 4).SequenceEqual(mark) ? plain[4..] : null;
+        }
+        catch (System.Security.Cryptography.CryptographicException) { return null; }
     }
 
     static object ObjectId(SqliteConnection c, string name)

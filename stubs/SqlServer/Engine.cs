@@ -534,6 +534,14 @@ public sealed class Session
         return list;
     }
 
+    /// <summary>The columns an INSERT with no column list fills: all but the IDENTITY (which
+    /// CreateTable writes as SQLite's INTEGER PRIMARY KEY) and computed ones; null with no IDENTITY.</summary>
+    public List<string> InsertColumns(string table)
+    {
+        var cols = Query($"SELECT name, pk = 1 AND type = 'INTEGER' FROM pragma_table_info({Values.Literal(table)})");
+        return cols.Any(c => (long)c[1] == 1) ? cols.Where(c => (long)c[1] == 0).Select(c => (string)c[0]).ToList() : null;
+    }
+
     public string TableVariable(Frame f, string name) =>
         f.Tables.TryGetValue(name.ToLowerInvariant(), out var t) ? t : throw new SqlError(1087, $"Must declare the table variable \"{name}\".", 15);
 
@@ -863,7 +871,7 @@ public sealed class Session
             return new SqlError(515, $"Cannot insert the value NULL into column '{x.Groups[2].Value}', table '{catalog}.dbo.{x.Groups[1].Value}'; column does not allow nulls. INSERT fails.");
         if ((x = Regex.Match(m, @"no such table: (?:\w+\.)?([^'\s]+)")).Success)
             return new SqlError(208, $"Invalid object name '{x.Groups[1].Value}'.");
-        if ((x = Regex.Match(m, @"no such column: ([^'\s]+)")).Success)
+        if ((x = Regex.Match(m, @"(?:no such column: |has no column named )([^'\s]+)")).Success)
             return new SqlError(207, $"Invalid column name '{x.Groups[1].Value.Split('.')[^1]}'.");
         if ((x = Regex.Match(m, @"no such function: ([^'\s]+)")).Success)
             return new SqlError(4121, $"Cannot find either column \"dbo\" or the user-defined function or aggregate \"dbo.{x.Groups[1].Value}\", or the name is ambiguous.");

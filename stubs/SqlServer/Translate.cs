@@ -189,6 +189,9 @@ public sealed class Tx : TSqlFragmentVisitor
             Delete(e.ColumnName.FirstTokenIndex, e.Expression.FirstTokenIndex - 1);
             Post(e.Expression.LastTokenIndex, " AS \"" + e.ColumnName.Value + "\"");
         }
+        // SQL Server's ORDER BY finds a qualified column by its output name; SQLite only finds aliases.
+        else if (e.ColumnName == null && e.Expression is ColumnReferenceExpression { MultiPartIdentifier.Identifiers: { Count: > 1 } ids })
+            Post(e.Expression.LastTokenIndex, " AS \"" + ids[^1].Value + "\"");
     }
 
     public override void Visit(SelectStatement s)
@@ -218,11 +221,19 @@ public sealed class Tx : TSqlFragmentVisitor
 
     public override void Visit(InsertSpecification i)
     {
+        // With no column list SQL Server fills every column but the identity.
+        var table = TargetTable(i.Target, null);
+        var cols = i.Columns.Select(c => c.MultiPartIdentifier.Identifiers[^1].Value).ToList();
+        if (cols.Count == 0 && table != null && session.InsertColumns(table) is { } all)
+        {
+            cols = all;
+            Post(i.Target.LastTokenIndex, " (" + string.Join(", ", cols.Select(c => "\"" + c + "\"")) + ")");
+        }
         // Values take the column's type, as SQL Server converts them ('' is 0, 'yyyyMMdd' a date).
-        if (i.Columns.Count > 0 && i.InsertSource is ValuesInsertSource vs && TargetTable(i.Target, null) is { } table)
+        if (i.InsertSource is ValuesInsertSource vs && table != null)
             foreach (var row in vs.RowValues)
-                for (int j = 0; j < row.ColumnValues.Count && j < i.Columns.Count; j++)
-                    Convert(row.ColumnValues[j], session.ColumnType(table, i.Columns[j].MultiPartIdentifier.Identifiers[^1].Value));
+                for (int j = 0; j < row.ColumnValues.Count && j < cols.Count; j++)
+                    Convert(row.ColumnValues[j], session.ColumnType(table, cols[j]));
         int t = i.FirstTokenIndex + 1;
         while (tok[t].TokenType == TSqlTokenType.WhiteSpace) t++;
         if (tok[t].TokenType != TSqlTokenType.Into) Pre(i.Target.FirstTokenIndex, "INTO ");

@@ -136,6 +136,38 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub ProgramQueries_OrderByAJoinedColumnAndInsertWithoutAColumnList()
+        Using conn As New SqlConnection(cs)
+            Dim id As Integer = NewBank(conn, "Afirme")
+            ' The copy of advances into Cobros (frmPuntodeVenta): no column list, the identity skipped.
+            SqlHelper.ExecuteNonQuery(conn, CommandType.Text, "INSERT INTO Movimientos WITH (ROWLOCK) VALUES (" & id & ", '20240105', 7.5)")
+            SqlHelper.ExecuteNonQuery(conn, CommandType.Text,
+                "insert into Movimientos WITH (ROWLOCK) SELECT idBanco, Fecha, Importe * 2 FROM Movimientos Where idBanco in (" & id & ")")
+            ' The document-type combo (FillTipoDocumentoNoCFD): ORDER BY the output name of a qualified column.
+            Dim dt As DataTable = datos.LoadDataSet(
+                "select Movimientos.idBanco, Importe from Movimientos with (NOLOCK) inner join Bancos with (NOLOCK) on Bancos.idBanco = Movimientos.idBanco " &
+                "where Bancos.Nombre = 'Afirme' order by idBanco, Importe", conn)
+            Assert.Equal({7.5D, 15D}, dt.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Importe"))).ToArray())
+            Assert.Equal(id, CInt(dt.Rows(1)("idBanco")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PassphraseEncryption_ReadsBackOnlyWithTheSamePassphrase()
+        ' The stamp counts of frmEmpresaTimbres: stored with ENCRYPTBYPASSPHRASE, shown through DECRYPTBYPASSPHRASE.
+        Using conn As New SqlConnection(cs)
+            Dim id As Integer = NewBank(conn, "Timbres")
+            SqlHelper.ExecuteNonQuery(conn, CommandType.Text, "UPDATE Bancos SET Timbres = ENCRYPTBYPASSPHRASE('CLAVE','150') WHERE idBanco = " & id)
+            Dim dt As DataTable = datos.LoadDataSet(
+                "Select isnull(CONVERT(varchar(9),DECRYPTBYPASSPHRASE('CLAVE',B.Timbres)),0) as Comprados" &
+                ",isnull(CONVERT(varchar(9),DECRYPTBYPASSPHRASE('OTRA',B.Timbres)),0) as Otra, B.Timbres FROM Bancos B Where B.idBanco = " & id, conn)
+            Assert.Equal("150", CStr(dt.Rows(0)("Comprados")))
+            Assert.Equal("0", CStr(dt.Rows(0)("Otra")))
+            Assert.DoesNotContain("150", Text.Encoding.ASCII.GetString(CType(dt.Rows(0)("Timbres"), Byte())))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BackupDatabase_WritesACopyOfTheCatalog()
         Dim file As String = Path.Combine(Path.GetTempPath(), "DataTests-" & Guid.NewGuid().ToString("N") & ".bak")
         Try

@@ -5,7 +5,8 @@ CREATE TABLE dbo.Bancos (
     Saldo money NULL,
     Alta datetime NOT NULL DEFAULT (getdate()),
     Activo bit NOT NULL DEFAULT (1),
-    Estatus char(1) NULL DEFAULT ('A')
+    Estatus char(1) NULL DEFAULT ('A'),
+    Timbres varbinary(max) NULL
 )
 GO
 CREATE UNIQUE INDEX idx_Bancos ON dbo.Bancos (Nombre)
