@@ -163,6 +163,18 @@ public sealed class Tx : TSqlFragmentVisitor
         Post(b.LastTokenIndex, ")");
     }
 
+    // A date that is not a plain column (ISNULL(a, b), DATEADD ...) has no collation of its own:
+    // compared with text ('yyyyMMdd') it is compared as a date, as SQL Server converts the text.
+    public override void Visit(BooleanComparisonExpression b) => DateCollate(b.FirstExpression, b.SecondExpression);
+    public override void Visit(BooleanTernaryExpression b) => DateCollate(b.FirstExpression, b.SecondExpression, b.ThirdExpression);
+
+    void DateCollate(ScalarExpression first, params ScalarExpression[] others)
+    {
+        var typer = new Typer(session, frame);
+        if (first is not ColumnReferenceExpression && others.Prepend(first).Any(e => typer.Infer(e, current)?.Kind == TK.DateTime))
+            Post(first.LastTokenIndex, " COLLATE SQLDATE");
+    }
+
     public override void Visit(NamedTableReference n)
     {
         if (n.TableHints.Count == 0) return;
@@ -187,12 +199,16 @@ public sealed class Tx : TSqlFragmentVisitor
         if (e.ColumnName != null && e.ColumnName.FirstTokenIndex >= 0 && e.ColumnName.FirstTokenIndex < e.Expression.FirstTokenIndex)
         {
             Delete(e.ColumnName.FirstTokenIndex, e.Expression.FirstTokenIndex - 1);
-            Post(e.Expression.LastTokenIndex, " AS \"" + e.ColumnName.Value + "\"");
+            Alias(e.Expression, e.ColumnName.Value);
         }
         // SQL Server's ORDER BY finds a qualified column by its output name; SQLite only finds aliases.
         else if (e.ColumnName == null && e.Expression is ColumnReferenceExpression { MultiPartIdentifier.Identifiers: { Count: > 1 } ids })
-            Post(e.Expression.LastTokenIndex, " AS \"" + ids[^1].Value + "\"");
+            Alias(e.Expression, ids[^1].Value);
     }
+
+    /// <summary>Written after whatever closes the expression (a UNION branch's conversion).</summary>
+    void Alias(ScalarExpression e, string name) =>
+        post[e.LastTokenIndex] = (post.TryGetValue(e.LastTokenIndex, out var p) ? p : "") + " AS \"" + name + "\"";
 
     public override void Visit(SelectStatement s)
     {
@@ -224,7 +240,7 @@ public sealed class Tx : TSqlFragmentVisitor
         // With no column list SQL Server fills every column but the identity.
         var table = TargetTable(i.Target, null);
         var cols = i.Columns.Select(c => c.MultiPartIdentifier.Identifiers[^1].Value).ToList();
-        if (cols.Count == 0 && table != null && session.InsertColumns(table) is { } all)
+        if (cols.Count == 0 && table != null && i.InsertSource is not ValuesInsertSource { IsDefaultValues: true } && session.InsertColumns(table) is { } all)
         {
             cols = all;
             Post(i.Target.LastTokenIndex, " (" + string.Join(", ", cols.Select(c => "\"" + c + "\"")) + ")");

@@ -58,6 +58,8 @@ public sealed record TType(TK Kind, int Prec = 0, int Scale = 0)
         var k = FromDecl(t).Kind;
         if (k == TK.DateTime || t.StartsWith("uniqueidentifier", StringComparison.OrdinalIgnoreCase) || t.StartsWith("xml", StringComparison.OrdinalIgnoreCase))
             return t + " text";
+        // REAL affinity keeps 8 as 8.0, so that 8 / 100 divides as decimal, as SQL Server does.
+        if (k is TK.Decimal or TK.Money) return Regex.Replace(t, @"^\w+", "$0 real");
         return t;
     }
 }

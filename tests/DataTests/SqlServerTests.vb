@@ -62,6 +62,11 @@ Public Class SqlServerTests
             Assert.Equal({11, 21}, dt.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Dias"))).ToArray())
             Assert.Equal(GetType(Integer), dt.Columns("Anio").DataType)
             Assert.Equal(2024, CInt(dt.Rows(0)("Anio")))
+
+            ' A date expression against date strings, as in SPRetencionesCanceladasPorFecha.
+            Assert.Equal(2, CInt(SqlHelper.ExecuteDataset(conn, CommandType.Text,
+                "SELECT COUNT(*) FROM Movimientos WHERE idBanco = @id AND ISNULL(Fecha, GETDATE()) BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59'",
+                New SqlParameter("@id", id), New SqlParameter("@FechaInicial", "20240101"), New SqlParameter("@FechaFinal", "20240120")).Tables(0).Rows(0)(0)))
         End Using
     End Sub
 
@@ -136,18 +141,20 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
-    Public Sub ProgramQueries_OrderByAJoinedColumnAndInsertWithoutAColumnList()
+    Public Sub ProgramQueries_JoinOrderInsertWithoutColumnListAndDecimalDivision()
         Using conn As New SqlConnection(cs)
             Dim id As Integer = NewBank(conn, "Afirme")
             ' The copy of advances into Cobros (frmPuntodeVenta): no column list, the identity skipped.
             SqlHelper.ExecuteNonQuery(conn, CommandType.Text, "INSERT INTO Movimientos WITH (ROWLOCK) VALUES (" & id & ", '20240105', 7.5)")
             SqlHelper.ExecuteNonQuery(conn, CommandType.Text,
                 "insert into Movimientos WITH (ROWLOCK) SELECT idBanco, Fecha, Importe * 2 FROM Movimientos Where idBanco in (" & id & ")")
-            ' The document-type combo (FillTipoDocumentoNoCFD): ORDER BY the output name of a qualified column.
+            ' The document-type combo (FillTipoDocumentoNoCFD): ORDER BY the output name of a qualified column;
+            ' the price list's tax terms (P.Porcientoieps/100): a whole decimal value divides as a decimal.
             Dim dt As DataTable = datos.LoadDataSet(
-                "select Movimientos.idBanco, Importe from Movimientos with (NOLOCK) inner join Bancos with (NOLOCK) on Bancos.idBanco = Movimientos.idBanco " &
+                "select Movimientos.idBanco, Importe, Importe/100 as Tasa from Movimientos with (NOLOCK) inner join Bancos with (NOLOCK) on Bancos.idBanco = Movimientos.idBanco " &
                 "where Bancos.Nombre = 'Afirme' order by idBanco, Importe", conn)
             Assert.Equal({7.5D, 15D}, dt.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Importe"))).ToArray())
+            Assert.Equal(0.15D, CDec(dt.Rows(1)("Tasa")))
             Assert.Equal(id, CInt(dt.Rows(1)("idBanco")))
         End Using
     End Sub
