@@ -106,13 +106,18 @@ Partial Module ModuleGenerales
     End Function
 
     ''' <summary>
-    ''' Process.Start opens the file through its shell association, which runs a .bat. There is no
-    ''' timeout, so a hung process blocks the caller indefinitely.
+    ''' Process.Start opens the file through its shell association, which runs a .bat; where there
+    ''' is no such association (Unix), a .bat runs through /bin/sh. There is no timeout, so a hung
+    ''' process blocks the caller indefinitely.
     ''' </summary>
     Public Sub EjecutarPrograma(ByVal ruta As String)
         Dim codigo As Integer = -1
         Dim proceso As Process
-        proceso = Process.Start(ruta)
+        If Environment.OSVersion.Platform = PlatformID.Unix AndAlso ruta.ToLower().EndsWith(".bat") Then
+            proceso = Process.Start("/bin/sh", """" & ruta & """")
+        Else
+            proceso = Process.Start(ruta)
+        End If
         Dim valor1 = proceso.Id
         proceso.WaitForExit()
         If proceso.HasExited Then

@@ -28,9 +28,17 @@ Partial Module ModuleGenerales
     ''' </summary>
     Public ctlMDI As MdiClient
     ''' <summary>
+    ''' The company's file server account (EmpresaFTP): 0 folder (RutaFTP), 1 user, 2 password.
+    ''' </summary>
+    Public arrEmpresaFTP() As String = {"", "", ""}
+    ''' <summary>
     ''' True once frmInicializarSistema has started wiping the data; the exit menu then does nothing.
     ''' </summary>
     Public DesdeInicializar As Boolean
+    ''' <summary>
+    ''' Whether frmAutorizacionCambios accepted an administrator's user and password.
+    ''' </summary>
+    Public vAutorizacionCambio As Boolean
 
 #End Region
 
@@ -54,10 +62,11 @@ Partial Module ModuleGenerales
     End Sub
 
     ''' <summary>
-    ''' Loads the chosen company: DatosEmpresa and its folders, ContaConfiguracion and
-    ''' DatosEmpresaCertificado. A company that is not found raises an error.
+    ''' Loads the chosen company: DatosEmpresa and its folders, ContaConfiguracion,
+    ''' DatosEmpresaCertificado, its taxes, its mail and file server accounts. The forms that change the
+    ''' company call it again to reload. A company that is not found raises an error.
     ''' </summary>
-    Public Sub CargarDatosEmpresa(ByVal idEmpresa As Integer)
+    Public Sub fnDatosEmpresa(ByVal idEmpresa As Integer)
         Dim empresa As New TEmpresa
         Dim fila As Dictionary(Of String, Object) = fnCargarRegistro(empresa, "SELECT * FROM Empresa WHERE idEmpresa = @idEmpresa",
                                                                        New SqlParameter("@idEmpresa", idEmpresa))
@@ -80,7 +89,40 @@ Partial Module ModuleGenerales
         ' The table names the key's password Contrasena.
         If fila IsNot Nothing AndAlso fila.ContainsKey("contrasena") Then certificado.Contrasea = fila("contrasena")
         DatosEmpresaCertificado = certificado
+        fnDatosEmpresaImpuestos(idEmpresa)
+        fnDatosEmpresaMail(idEmpresa)
+        fnDatosEmpresaFTP(idEmpresa)
     End Sub
+
+    ''' <summary>
+    ''' Reloads the company's tax rates (DatosEmpresaImpuestos) after frmEmpresaImpuestos saves them.
+    ''' </summary>
+    Public Sub fnDatosEmpresaImpuestos(ByVal idEmpresa As Integer)
+        fnCargarDatosEmpresaImpuestos(idEmpresa)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the company's file server account into arrEmpresaFTP and returns it; a company without
+    ''' a row leaves every slot empty.
+    ''' </summary>
+    Public Function fnDatosEmpresaFTP(ByVal idEmpresa As Integer) As String()
+        Dim vFTP() As String = {"", "", ""}
+        Using cn As New SqlConnection(StringConection)
+            Using cmd As New SqlCommand("SELECT RutaFTP, Usuario, Contrasena FROM EmpresaFTP WHERE idEmpresa = @idEmpresa", cn)
+                cmd.Parameters.AddWithValue("@idEmpresa", idEmpresa)
+                cn.Open()
+                Using dr As SqlDataReader = cmd.ExecuteReader
+                    If dr.Read Then
+                        For i As Integer = 0 To 2
+                            If Not IsDBNull(dr(i)) Then vFTP(i) = CStr(dr(i))
+                        Next
+                    End If
+                End Using
+            End Using
+        End Using
+        arrEmpresaFTP = vFTP
+        Return vFTP
+    End Function
 
     ''' <summary>
     ''' Loads the user's name, type and flags into UsuarioNombre, idTipoUsuario and DatosUsuario.

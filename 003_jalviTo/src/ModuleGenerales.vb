@@ -21,6 +21,14 @@ Partial Module ModuleGenerales
     ''' </summary>
     Public StringConection As String
 
+    ''' <summary>
+    ''' The SAT product key picked in frmClaveProdServ and the unit picked in frmUnidadMedida, read
+    ''' back by frmCapturaClaveProdServ and frmCapturaUnidadMedida.
+    ''' </summary>
+    Public ld_ClaveProdServ As String = ""
+    Public ld_idUnidadMedida As String = ""
+    Public ld_ClaveUnidadMedida As String = ""
+
     Public Sub UpdateItemLocal(ByVal dgData As System.Windows.Forms.DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal strTableName As String, ByVal frmForm As Object, ByVal Conn As System.Data.SqlClient.SqlConnection, ByVal Empresa As String)
         Try
             Dim strCommand As System.Text.StringBuilder = New System.Text.StringBuilder()

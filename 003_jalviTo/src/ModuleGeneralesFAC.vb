@@ -8,6 +8,9 @@ Partial Module ModuleGenerales
     ''' <summary>1 cuando la factura en pantalla es una factura global (público en general).</summary>
     Public esFacturaGlobal As Integer = 0
 
+    ''' <summary>Importe máximo que un comprobante puede tener (facturas, aduana, notaría); 0 sin límite.</summary>
+    Public LimiteMaximo As Double = 0
+
     ''' <summary>Tasas de impuestos de la empresa (EmpresaImpuestos); fnCargarDatosEmpresaImpuestos las lee.</summary>
     Public DatosEmpresaImpuestos As New TEmpresaImpuestos
 
@@ -29,6 +32,13 @@ Partial Module ModuleGenerales
         DatosEmpresaImpuestos = vImpuestos
     End Sub
 
+    ''' <summary>Carpeta de los ZIP de comprobantes del periodo, junto a los XML de la empresa.</summary>
+    Public ReadOnly Property RutaArchivosZIP As String
+        Get
+            Return RutaArchivos & "ArchivosZIP\"
+        End Get
+    End Property
+
     ''' <summary>Servidor de archivos de la nube donde se copian los XML y PDF (BaseDatosNube = "1").</summary>
     Private Const ServidorArchivosNube As String = "ftp://archivos.example:82"
 
@@ -42,6 +52,16 @@ Partial Module ModuleGenerales
             If vForma Is Dialogo Then Continue For
             If vForma.GetType().GetMember(Miembro, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase).Length > 0 Then Return vForma
         Next
+        Return Nothing
+    End Function
+
+    ''' <summary>El valor de un campo o propiedad de la ventana, aunque no sea público (sus controles son Friend).</summary>
+    Public Function fnValorMiembro(ByVal Forma As Object, ByVal Miembro As String) As Object
+        Const vAlcance As Reflection.BindingFlags = Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase
+        Dim vPropiedad As Reflection.PropertyInfo = Forma.GetType().GetProperty(Miembro, vAlcance)
+        If vPropiedad IsNot Nothing Then Return vPropiedad.GetValue(Forma, Nothing)
+        Dim vCampo As Reflection.FieldInfo = Forma.GetType().GetField(Miembro, vAlcance)
+        If vCampo IsNot Nothing Then Return vCampo.GetValue(Forma)
         Return Nothing
     End Function
 
@@ -118,6 +138,90 @@ Partial Module ModuleGenerales
         Next
         Return ""
     End Function
+
+    ''' <summary>
+    ''' Llena las cajas txt+Campo de una pantalla de complemento: del renglón guardado en la tabla
+    ''' cuando hay factura y tabla, si no de los datos que la factura en captura guarda en memoria.
+    ''' </summary>
+    Public Sub CargarComplemento(ByVal Pantalla As Form, ByVal Tabla As String, ByVal Campos() As String, ByVal idFactura As String, ByVal MiembroDatos As String)
+        If Tabla <> "" And Val(idFactura) <> 0 Then
+            Using cn As New SqlConnection(StringConection)
+                Using cmd As New SqlCommand("SELECT " & String.Join(",", Campos) & " FROM " & Tabla & " WHERE idFactura = @idFactura", cn)
+                    cmd.Parameters.AddWithValue("@idFactura", Val(idFactura))
+                    cn.Open()
+                    Using dr As SqlDataReader = cmd.ExecuteReader()
+                        If dr.Read() Then
+                            For Each vCampo As String In Campos
+                                Pantalla.Controls("txt" & vCampo).Text = If(IsDBNull(dr(vCampo)), "", CStr(dr(vCampo)))
+                            Next
+                            Exit Sub
+                        End If
+                    End Using
+                End Using
+            End Using
+        End If
+        Dim vFactura As Object = fnFormaQueAbre(Pantalla, MiembroDatos)
+        If vFactura Is Nothing Then Exit Sub
+        Dim vDatos As Object = fnValorMiembro(vFactura, MiembroDatos)
+        For Each vCampo As String In Campos
+            Pantalla.Controls("txt" & vCampo).Text = CStr(If(fnValorMiembro(vDatos, vCampo), ""))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Guarda las cajas txt+Campo: reemplaza el renglón de la factura en la tabla (si hay factura
+    ''' y tabla) y deja los datos en la factura en captura para el XML.
+    ''' </summary>
+    Public Sub GuardarComplemento(ByVal Pantalla As Form, ByVal Tabla As String, ByVal Campos() As String, ByVal idFactura As String, ByVal MiembroDatos As String)
+        If Tabla <> "" And Val(idFactura) <> 0 Then
+            Using cn As New SqlConnection(StringConection)
+                cn.Open()
+                Using tr As SqlTransaction = cn.BeginTransaction()
+                    Using cmd As New SqlCommand("DELETE FROM " & Tabla & " WHERE idFactura = @idFactura", cn, tr)
+                        cmd.Parameters.AddWithValue("@idFactura", CInt(Val(idFactura)))
+                        cmd.ExecuteNonQuery()
+                        cmd.CommandText = "INSERT INTO " & Tabla & " (idFactura," & String.Join(",", Campos) & ") VALUES (@idFactura,@" & String.Join(",@", Campos) & ")"
+                        For Each vCampo As String In Campos
+                            cmd.Parameters.AddWithValue("@" & vCampo, Pantalla.Controls("txt" & vCampo).Text)
+                        Next
+                        cmd.ExecuteNonQuery()
+                    End Using
+                    tr.Commit()
+                End Using
+            End Using
+        End If
+        Dim vFactura As Object = fnFormaQueAbre(Pantalla, MiembroDatos)
+        If vFactura Is Nothing Then Exit Sub
+        Dim vDatos As Object = fnValorMiembro(vFactura, MiembroDatos)
+        For Each vCampo As String In Campos
+            vDatos.GetType().GetProperty(vCampo).SetValue(vDatos, Pantalla.Controls("txt" & vCampo).Text, Nothing)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Agrega al comprobante la addenda de talleres de una aseguradora: un elemento por dato del
+    ''' comprobante y uno por cada caja o lista capturada en la pantalla (con el nombre del control).
+    ''' </summary>
+    Public Sub EscribirAddendaTalleres(ByVal ArchivoXML As String, ByVal NombreAddenda As String, ByVal DatosComprobante As Dictionary(Of String, String), ByVal Capturas As IEnumerable(Of Control))
+        Dim xDoc As New XmlDocument
+        xDoc.XmlResolver = Nothing
+        xDoc.Load(ArchivoXML)
+        Dim addenda As XmlElement = xDoc.CreateElement("cfdi", "Addenda", "http://www.sat.gob.mx/cfd/3")
+        Dim raiz As XmlElement = xDoc.CreateElement(NombreAddenda)
+        addenda.AppendChild(raiz)
+        Dim comprobante As XmlElement = xDoc.CreateElement("Comprobante")
+        For Each vDato As KeyValuePair(Of String, String) In DatosComprobante
+            comprobante.SetAttribute(vDato.Key, If(vDato.Value, ""))
+        Next
+        raiz.AppendChild(comprobante)
+        For Each vControl As Control In Capturas
+            Dim nodo As XmlElement = xDoc.CreateElement(vControl.Name)
+            nodo.InnerText = vControl.Text
+            raiz.AppendChild(nodo)
+        Next
+        xDoc.DocumentElement.AppendChild(addenda)
+        xDoc.Save(ArchivoXML)
+    End Sub
 
 #End Region
 

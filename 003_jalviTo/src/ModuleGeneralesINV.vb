@@ -64,4 +64,18 @@ Partial Module ModuleGenerales
         End Using
     End Function
 
+    ''' <summary>
+    ''' Sets a product's stock to the quantity counted and logs the difference in AjusteExistencias
+    ''' (Operacion 1 for an entry, -1 for an exit). Returns False when the count matches the stock.
+    ''' </summary>
+    Friend Function AjustarExistencia(ByVal idProducto As Integer, ByVal Conteo As Double, ByVal Observaciones As String) As Boolean
+        Dim Existencia As Double = CDbl(fnEjecutaINV("SELECT ISNULL(Existencia,0) FROM Productos WHERE idProducto = @id", "@id", idProducto))
+        Dim Diferencia As Double = Math.Round(Conteo - Existencia, 6)
+        If Diferencia = 0 Then Return False
+        fnEjecutaINV("UPDATE Productos SET Existencia = @Conteo WHERE idProducto = @id; " &
+                     "INSERT INTO AjusteExistencias (idProducto, Fecha, Observaciones, Operacion, Cantidad, idUsuario, ExistenciaFinal) VALUES (@id, GETDATE(), @Observaciones, @Operacion, @Cantidad, @idUsuario, @Conteo)",
+                     "@Conteo", Conteo, "@id", idProducto, "@Observaciones", Observaciones, "@Operacion", If(Diferencia > 0, 1, -1), "@Cantidad", Math.Abs(Diferencia), "@idUsuario", idUsuario)
+        Return True
+    End Function
+
 End Module

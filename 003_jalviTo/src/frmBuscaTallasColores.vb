@@ -57,7 +57,7 @@ Public Class frmBuscaTallasColores
                 ' missing one ends up in the error message below.
                 dgTallasColores.Columns("idProductoTallaColor").Visible = False
                 ' Holds the stored barcode image bytes, so it stays out of the grid.
-                dgTallasColores.Columns("CodigoBarras").Visible = False
+                If dgTallasColores.Columns.Contains("CodigoBarras") Then dgTallasColores.Columns("CodigoBarras").Visible = False
                 dgTallasColores.Columns("PrecioConIva").DefaultCellStyle.Format = "c"
                 dgTallasColores.Columns("PrecioConIva").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgTallasColores.ClearSelection()

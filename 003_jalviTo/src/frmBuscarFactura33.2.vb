@@ -12,7 +12,7 @@ Partial Public Class frmBuscarFactura33
     ''' Fills the lists before choosing a currency, caches the fuel flag and the project button
     ''' state, then builds the field map.
     ''' </summary>
-    Private Sub frmBuscarFactura_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmBuscarFactura_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'Agregar los valores del estatus
         FillTipoDocumento(cbTipoDocumento)
         FillEstatusDocumento(cbEstatus)

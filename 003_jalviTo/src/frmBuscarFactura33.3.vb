@@ -10,7 +10,7 @@ Partial Public Class frmBuscarFactura33
     Public WithEvents txtidFactura As Telerik.WinControls.UI.RadTextBox
     Public WithEvents dgFacturas As System.Windows.Forms.DataGridView
 
-    Private Sub btnCerrar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
 
         ' Nothing is copied unless a row was selected, which fills txtidFactura. Otherwise the
         ' form closes without touching the editor.
@@ -239,7 +239,7 @@ Partial Public Class frmBuscarFactura33
         End Try
     End Function
 
-    Private Sub dgFacturas_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgFacturas_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgFacturas.CellClick
         Try
             ' With no rows there is nothing to copy into the hidden controls.
             If dgFacturas.RowCount > 0 Then
@@ -250,7 +250,7 @@ Partial Public Class frmBuscarFactura33
         End Try
     End Sub
 
-    Private Sub dgFacturas_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgFacturas_KeyUp(sender As Object, e As KeyEventArgs) Handles dgFacturas.KeyUp
         Try
             Dim KeyPressed As Integer
             If DirectCast(sender, DataGridView).RowCount > 0 Then

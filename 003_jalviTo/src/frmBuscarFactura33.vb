@@ -70,10 +70,9 @@ Partial Public Class frmBuscarFactura33
     Friend WithEvents btnObra As Telerik.WinControls.UI.RadButton
 
     ''' <summary>
-    ''' Declared without New, so it stays Nothing until code elsewhere assigns it; reading it before
-    ''' then throws NullReferenceException.
+    ''' Map of hidden controls to the grid columns they are filled from; Load adds the entries.
     ''' </summary>
-    Protected hsFields As Dictionary(Of String, String())
+    Protected hsFields As New Dictionary(Of String, String())
     ''' <summary>
     ''' Starts as False, since Boolean fields take their default value and no initializer is given.
     ''' </summary>

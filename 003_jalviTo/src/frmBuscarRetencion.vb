@@ -138,7 +138,7 @@ Public Class frmBuscarRetencion
             If Not IsDBNull(r("FechaExpedicion")) Then f.txtFechaExp.Text = Format(CDate(r("FechaExpedicion")), "dd/MM/yyyy")
             f.cbClaveRetencion.SelectedValue = Texto("ClaveRetencion").PadLeft(2, "0"c)
             f.txtDescripcion.Text = Texto("DescripcionRetencion")
-            f.cbNacionalidad.SelectedValue = CInt(Val(Texto("NacionalidadReceptor")))
+            f.cbNacionalidad.SelectedIndex = If(Val(Texto("NacionalidadReceptor")) = 1 Or Texto("NacionalidadReceptor") = "Extranjero", 1, 0)
             f.txtRFCReceptor.Text = Texto("RFCReceptor")
             f.txtRazonSocial.Text = Texto("NombreReceptor")
             f.txtCURPReceptor.Text = Texto("CURPReceptor")

@@ -8,7 +8,7 @@ Partial Public Class frmDividirFactura33
     Public arrDatosProducto() As String
     Public TipoComprobante33 As String
 
-    Private MyApp As ProcessStartInfo
+    Private MyApp As New ProcessStartInfo("Calc")
 
     Friend WithEvents txtPorcentajeDescuento As System.Windows.Forms.TextBox
     Friend WithEvents txtDatosEnvio As System.Windows.Forms.TextBox
@@ -25,7 +25,7 @@ Partial Public Class frmDividirFactura33
     Public WithEvents cbUsoCfdi As System.Windows.Forms.ComboBox
     Friend WithEvents txtImporteDescuento As System.Windows.Forms.TextBox
 
-    Private Sub dgClientes_Leave(sender As Object, e As System.EventArgs)
+    Private Sub dgClientes_Leave(sender As Object, e As System.EventArgs) Handles dgClientes.Leave
         Dim fila As Integer
         Dim idCliente As Integer
         Dim j As Integer
@@ -78,7 +78,7 @@ Partial Public Class frmDividirFactura33
 
     End Sub
 
-    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops the grid from moving to the next row on Enter, so Leave still reads the row
             ' the user picked.
@@ -86,26 +86,26 @@ Partial Public Class frmDividirFactura33
         End If
     End Sub
 
-    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyUp
         If e.KeyCode = Keys.Enter Then
             ' Moving focus fires dgClientes_Leave, which loads the customer and hides the grid.
             txtDatosEnvio.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True 'PARA QUE YA NO HAGA EL CLICK (CUANDO PRECIONAS EL ENTER)
         End If
     End Sub
 
-    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtCantidad.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_Leave(sender As Object, e As System.EventArgs)
+    Private Sub dgProductos_Leave(sender As Object, e As System.EventArgs) Handles dgProductos.Leave
         Dim fila As Integer
         Dim idProducto As Integer
 
@@ -124,26 +124,26 @@ Partial Public Class frmDividirFactura33
         dgProductos.Visible = False
     End Sub
 
-    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigoCliente.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             dgClientes.Focus()
         End If
     End Sub
 
 
-    Private Sub btnCalculadora_Click(sender As Object, e As EventArgs)
+    Private Sub btnCalculadora_Click(sender As Object, e As EventArgs) Handles btnCalculadora.Click
         Process.Start(MyApp)
     End Sub
 
 
-    Private Sub txtPorcentajeDescuento_Leave(sender As Object, e As EventArgs)
+    Private Sub txtPorcentajeDescuento_Leave(sender As Object, e As EventArgs) Handles txtPorcentajeDescuento.Leave
         ' An empty box becomes "0.00" before the percent check runs.
         If String.IsNullOrEmpty(sender.text) Then sender.text = "0.00"
         SoloPorcientos(sender)
 
     End Sub
 
-    Private Sub txtCantidad_Leave(sender As Object, e As System.EventArgs)
+    Private Sub txtCantidad_Leave(sender As Object, e As System.EventArgs) Handles txtCantidad.Leave
         If txtCantidad.Text <> "" Then
             txtCantidad.Text = Format(CDbl(txtCantidad.Text), CantidadCerosParaFormatCantidad)
         Else
@@ -151,7 +151,7 @@ Partial Public Class frmDividirFactura33
         End If
     End Sub
 
-    Private Sub txtImporteDescuento_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtImporteDescuento_TextChanged(sender As Object, e As EventArgs) Handles txtImporteDescuento.TextChanged
 
         If txtCantidad.Text <> "" And txtPrecio.Text <> "" Then
             If txtImporteDescuento.Text <> "" Then
@@ -182,7 +182,7 @@ Partial Public Class frmDividirFactura33
         End If
     End Sub
 
-    Private Sub txtDescuento_Leave(sender As Object, e As System.EventArgs)
+    Private Sub txtDescuento_Leave(sender As Object, e As System.EventArgs) Handles txtDescuento.Leave
         SoloPorcientos(sender)
     End Sub
 End Class

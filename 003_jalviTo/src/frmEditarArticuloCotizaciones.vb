@@ -11,6 +11,8 @@ Public Class frmEditarArticuloCotizaciones
     ''' </summary>
     Dim cargando As Boolean = True 'Se inicia de TRUE y al final de Load se pasa a FALSE
     Dim TienePromocion As Boolean
+    ''' <summary>Almacén del usuario; 0 busca el producto en todos los almacenes.</summary>
+    Private idAlmacenUsuario As Integer = 0
 
     Public Sub New(ByVal cant As String, ByVal prec As String, ByVal idProd As Integer)
         Me.Shape = New RoundRectShape(12)

@@ -439,7 +439,7 @@ Partial Public Class frmEditarRecibosNomina33
                         If Not IsDBNull(dr("FechaPago")) Then txtFechaPago.Text = Format(CDate(dr("FechaPago")), "dd/MM/yyyy")
                         If Not IsDBNull(dr("FechaInicialPago")) Then txtFechaInicialPago.Text = Format(CDate(dr("FechaInicialPago")), "dd/MM/yyyy")
                         If Not IsDBNull(dr("FechaFinalPago")) Then txtFechaFinalPago.Text = Format(CDate(dr("FechaFinalPago")), "dd/MM/yyyy")
-                        txtDiasPagados.Text = CStr(CDec(dr("NumDiasPagados")))
+                        txtDiasPagados.Text = Format(CDec(dr("NumDiasPagados")), "0.###")
                         txtidTipoNomina.Text = CStr(dr("idTipoNomina"))
                         txtUUID.Text = CStr(dr("UUID"))
                         txtTipoRelacion.Text = CStr(dr("TipoRelacion"))
@@ -527,7 +527,7 @@ Partial Public Class frmEditarRecibosNomina33
         For Each fila As DataGridViewRow In dgDetalleHorasExtra.Rows
             HorasExtra += Val(fila.Cells("clImporteHorasExtra").Value)
         Next
-        Dim OtroPago As Double = Val(txtTotalOtroPago.Text.Replace("$", "").Replace(",", ""))
+        Dim OtroPago As Double = Monto(txtTotalOtroPago.Text)
         Dim Neto As Double = Percepciones - Deducciones + OtroPago
         txtTotalPercepciones.Text = Format(Percepciones, "c")
         txtTotalSueldos.Text = Format(Percepciones - Separacion - Jubilacion, "c")
@@ -543,6 +543,13 @@ Partial Public Class frmEditarRecibosNomina33
         Numalet.SeparadorDecimalSalida = "PESOS "
         lblCantidadLetras.Text = Numalet.ToCustomCardinal(Neto).ToUpper
     End Sub
+
+    ''' <summary>
+    ''' The amount in a total box, without the currency sign and group separators that Format "c" adds.
+    ''' </summary>
+    Private Function Monto(ByVal texto As String) As Double
+        Return Val(System.Text.RegularExpressions.Regex.Replace(texto, "[^0-9.\-]", ""))
+    End Function
 
     Private Sub MostrarHorasExtras(ByVal Mostrar As Boolean)
         For Each control As Control In New Control() {dgDetalleHorasExtra, btnAgregarHorasExtra, txtDiasHorasExtra, cbTipoHoras, txtHorasExtra, txtImporteHorasExtra, Label14, Label15, Label16, Label17}
@@ -696,7 +703,7 @@ Partial Public Class frmEditarRecibosNomina33
         If Not IsDBNull(FechaInicioRelLaboral) AndAlso FechaInicioRelLaboral IsNot Nothing AndAlso IsDate(FechaFinalPago) Then
             Antiguedad = "P" & Math.Max(0, DateDiff(DateInterval.Day, CDate(FechaInicioRelLaboral), CDate(FechaFinalPago)) \ 7) & "W"
         End If
-        Dim Importe = Function(caja As TextBox) CDec(Val(caja.Text.Replace("$", "").Replace(",", "")))
+        Dim Importe = Function(caja As TextBox) CDec(Monto(caja.Text))
 
         Using cn As New SqlConnection(StringConection)
             cn.Open()

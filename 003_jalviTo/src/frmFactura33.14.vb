@@ -7,8 +7,6 @@ Partial Public Class frmFactura33
 
     ''' <summary>Motivo de descuento elegido en frmBuscarMotivoDescuento para el renglón que se agrega.</summary>
     Public vidMotivoDescuento As Integer = 0
-    ''' <summary>Importe máximo autorizado por documento; 0 sin límite.</summary>
-    Private LimiteMaximo As Double = 0
     ''' <summary>Almacén del usuario; 0 busca en todos los almacenes.</summary>
     Private idAlmacenUsuario As Integer = 0
 
@@ -140,10 +138,45 @@ Partial Public Class frmFactura33
             Dim vForm As New frmFacturaDetalleTalla(CInt(dgDetalle.Rows(e.RowIndex).Cells("clidProducto").Value), CStr(dgDetalle.Rows(e.RowIndex).Cells("clCantidad").Value), e.RowIndex, CStr(dgDetalle.Rows(e.RowIndex).Cells("clidProductoTallas").Value))
             vForm.StartPosition = FormStartPosition.CenterScreen
             vForm.ShowDialog()
+        ElseIf vColumna = "clComplemento" Then
+            ' Complemento IEDU del concepto: alumno, CURP, nivel educativo y RVOE del renglón.
+            With dgDetalle.Rows(e.RowIndex)
+                vNombreAlumno = CStr(.Cells("clNombreAlumno").Value) : vCURP = CStr(.Cells("clCURP").Value)
+                vnivelEducativo = CStr(.Cells("clnivelEducativo").Value) : vautRVOE = CStr(.Cells("clautRVOE").Value)
+                Dim vForm As New frmComplementoIEDU33
+                vForm.StartPosition = FormStartPosition.CenterScreen
+                vForm.ShowDialog()
+                .Cells("clNombreAlumno").Value = vNombreAlumno : .Cells("clCURP").Value = vCURP
+                .Cells("clnivelEducativo").Value = vnivelEducativo : .Cells("clautRVOE").Value = vautRVOE
+            End With
+        ElseIf vColumna = "clInfoAduanera" Then
+            ' Información aduanera del concepto: número de pedimento.
+            Dim vPedimento As String = InputBox("Número de pedimento", "Información aduanera", CStr(dgDetalle.Rows(e.RowIndex).Cells("clComplementoPedimento").Value))
+            If vPedimento <> "" Then dgDetalle.Rows(e.RowIndex).Cells("clComplementoPedimento").Value = vPedimento
+        ElseIf vColumna = "clComplementoSAT" Then
+            ' Clave de producto o servicio del SAT del concepto.
+            Dim vForm As New frmCapturaClaveProdServ(dgDetalle.Rows(e.RowIndex).Cells("clidProducto").Value, dgDetalle.Rows(e.RowIndex).Cells("clProducto").Value)
+            vForm.StartPosition = FormStartPosition.CenterScreen
+            vForm.ShowDialog()
+            If vForm.txtClaveProdServ.Text <> "" Then dgDetalle.Rows(e.RowIndex).Cells("clClaveProdServ").Value = vForm.txtClaveProdServ.Text
         ElseIf vColumna = "clBtnSeries" Then
             Dim vForm As New frmFacturaDetalleSerie(CInt(dgDetalle.Rows(e.RowIndex).Cells("clidProducto").Value), CStr(dgDetalle.Rows(e.RowIndex).Cells("clCantidad").Value), e.RowIndex, CStr(dgDetalle.Rows(e.RowIndex).Cells("clidProductoSeries").Value))
             vForm.StartPosition = FormStartPosition.CenterScreen
             vForm.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Recuerda el renglón bajo el puntero y el recuadro que el puntero debe dejar para que
+    ''' Grid_MouseMove empiece a arrastrar ese renglón.
+    ''' </summary>
+    Private Sub Grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dgDetalle.MouseDown
+        rowIndexFromMouseDown = dgDetalle.HitTest(e.X, e.Y).RowIndex
+        If rowIndexFromMouseDown <> -1 Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        Else
+            dragBoxFromMouseDown = Rectangle.Empty
         End If
     End Sub
 
@@ -171,6 +204,9 @@ Partial Public Class frmFactura33
             Exit Sub
         End If
 
+        ' CrearSello33 firma con la llave privada del certificado vigente, escrita aquí en PEM.
+        File.WriteAllText(RutaAplicacion & "pkey.key.pem", DatosEmpresaCertificado.LlavePrivada)
+
         Dim strXmlFile As String = txtRutaXML.Text
         Dim strCadenaOriginalXSLT As String = RutaAplicacion & "cadenaoriginal_3_3.xslt"
         If Not Directory.Exists(Path.GetDirectoryName(strXmlFile)) Then Directory.CreateDirectory(Path.GetDirectoryName(strXmlFile))
@@ -188,6 +224,17 @@ Partial Public Class frmFactura33
                 Exit Sub
             End If
             AgregarComplementoPagos(strXmlFile)
+            ' El espacio de nombres de pagos se declara una vez, en la raíz del comprobante.
+            Dim xdoc As New XmlDocument
+            xdoc.Load(strXmlFile)
+            For Each xNode As XmlNode In xdoc.GetElementsByTagName("pago10:Pagos")
+                For Each vAtributo As String In {"xmlns:pago10", "xsi:schemaLocation", "xmlns:xsi"}
+                    If xNode.Attributes(vAtributo) IsNot Nothing Then xNode.Attributes.Remove(xNode.Attributes(vAtributo))
+                Next
+            Next
+            xdoc.DocumentElement.SetAttribute("xmlns:pago10", "http://www.sat.gob.mx/Pagos")
+            xdoc.DocumentElement.SetAttribute("schemaLocation", "http://www.w3.org/2001/XMLSchema-instance", "http://www.sat.gob.mx/cfd/3 http://www.sat.gob.mx/sitio_internet/cfd/3/cfdv33.xsd http://www.sat.gob.mx/Pagos http://www.sat.gob.mx/sitio_internet/cfd/Pagos/Pagos10.xsd")
+            xdoc.Save(strXmlFile)
         End If
         If TieneDatosComercioExterior(txtidFactura.Text) > 0 Then AgregarComplementoComercioExterior(strXmlFile)
 
@@ -261,8 +308,8 @@ Partial Public Class frmFactura33
     End Sub
 
     ''' <summary>
-    ''' Gasolineras: el importe de cada renglón ya es el total cobrado; IEPS e IVA vienen del
-    ''' renglón y la retención de IVA se resta.
+    ''' Gasolineras: cada renglón trae su subtotal (base más IEPS), IVA, IEPS, retención y el importe
+    ''' cobrado como total, así que los totales son las sumas de esas columnas.
     ''' </summary>
     Private Sub ActualizaTotalGas()
         Dim SubTotal, IVA, IEPS, RetIVA, Total As Double
@@ -273,18 +320,18 @@ Partial Public Class frmFactura33
                 IVA += Val(.Cells("clIVA").Value)
                 IEPS += Val(.Cells("clIEPS").Value)
                 RetIVA += Val(.Cells("clRetencionIVA").Value)
-                Total += Val(.Cells("clTotal").Value) + Val(.Cells("clIVA").Value)
+                Total += Val(.Cells("clTotal").Value)
             End With
         Next
-        txtSubTotalSinDesc.Text = Format(Math.Round(SubTotal + IEPS, 2), "c")
+        txtSubTotalSinDesc.Text = Format(Math.Round(SubTotal, 2), "c")
         txtTotalDescuento.Text = Format(0, "c")
-        txtSubTotalConDesc.Text = Format(Math.Round(SubTotal + IEPS, 2), "c")
+        txtSubTotalConDesc.Text = Format(Math.Round(SubTotal, 2), "c")
         txtTotalIVA.Text = Format(Math.Round(IVA, 2), "c")
         txtTotalIEPS.Text = Format(Math.Round(IEPS, 2), "c")
         txtTotalRetIVA.Text = Format(Math.Round(RetIVA, 2), "c")
         txtTotalISR.Text = Format(0, "c")
         txtTotalIMCD.Text = Format(0, "c")
-        txtTotal.Text = Format(Math.Round(Total - RetIVA * 2, 2), "c")
+        txtTotal.Text = Format(Math.Round(Total, 2), "c")
         lblCantidadProductos.Text = dgDetalle.Rows.Count
         CantidadLetras()
     End Sub
@@ -651,7 +698,7 @@ Partial Public Class frmFactura33
                     Using cmd As New SqlCommand("", cn, tr)
                         ' Las ventas descuentan existencia (las notas de crédito la regresan) y las
                         ' series vendidas quedan inactivas.
-                        If EsCFD Or vidNotaVenta = 0 Then
+                        If vidNotaVenta = 0 Then
                             Dim vOperacion As Integer = If(TipoComprobante = "egreso", 1, -1)
                             If TipoComprobante33 <> "T" And TipoComprobante33 <> "P" Then
                                 For Each vSentencia As String In ActualizaExistencias(vOperacion)
@@ -678,6 +725,18 @@ Partial Public Class frmFactura33
                         cmd.Parameters.AddWithValue("@idTipoDocumento", cbTipoDocumento.SelectedValue)
                         cmd.Parameters.AddWithValue("@Serie", vSerie)
                         cmd.ExecuteNonQuery()
+                        ' Las notas de venta o tickets que esta factura ampara quedan facturados y
+                        ' ligados a la primera nota (vidNotaVenta), como lo deshace la cancelación.
+                        If vidNotaVenta <> 0 AndAlso Not String.IsNullOrEmpty(vidNotasDeVentaFacturar) Then
+                            For Each vNota As String In vidNotasDeVentaFacturar.Replace("(", "").Replace(")", "").Split(","c)
+                                If Val(vNota) = 0 Then Continue For
+                                cmd.Parameters.Clear()
+                                cmd.CommandText = "Update Facturas Set facturado = 1, idNotaVenta = @idNotaVenta Where idFactura = @idNota"
+                                cmd.Parameters.AddWithValue("@idNotaVenta", vidNotaVenta)
+                                cmd.Parameters.AddWithValue("@idNota", CInt(Val(vNota)))
+                                cmd.ExecuteNonQuery()
+                            Next
+                        End If
                         If esFacturaGlobal <> 0 Then
                             cmd.Parameters.Clear()
                             cmd.CommandText = "Update Facturas Set esFacturaGlobal = 1 Where idFactura = @idFactura"

@@ -156,7 +156,7 @@ Partial Public Class frmFacturaAduana33
 #Region "Limpiar"
 
 
-    Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
         If arrDatosCliente(0) <> "" And Not TieneTicket And btnTimbrar.Enabled Then
             If MessageBox.Show("Existe un documento en proceso. ¿Seguro desea continuar?", "Nuevo documento", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 LimpiaTodo()
@@ -180,7 +180,7 @@ Partial Public Class frmFacturaAduana33
 #Region "Buscar"
 
 
-    Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
         Me.Enabled = False
         Buscando = True
         If txtUUID.Text.Length > 0 Then
@@ -231,7 +231,7 @@ Partial Public Class frmFacturaAduana33
             End Try
         End Using
     End Function
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         If Not String.IsNullOrEmpty(txtidFactura.Text) Then
             Dim mes As String = fnMesActual(CDate(txtFecha.Text))
             Dim Ruta As String = ""
@@ -377,7 +377,7 @@ Partial Public Class frmFacturaAduana33
 #End Region
 
 
-    Private Sub txtCodigoCliente_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCodigoCliente_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodigoCliente.MouseEnter
         If String.IsNullOrEmpty(txtCodigoCliente.Text) Then
             ToolTip1.SetToolTip(txtCodigoCliente, "Teclee RFC del cliente.")
         Else
@@ -398,7 +398,7 @@ Partial Public Class frmFacturaAduana33
 
     End Sub
 
-    Private Sub txtRetIVA_Leave(sender As Object, e As EventArgs)
+    Private Sub txtRetIVA_Leave(sender As Object, e As EventArgs) Handles txtRetIVA.Leave
         If String.IsNullOrEmpty(sender.text) Then sender.text = "0.00"
     End Sub
 

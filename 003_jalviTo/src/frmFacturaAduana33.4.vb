@@ -18,7 +18,7 @@ Partial Public Class frmFacturaAduana33
     Public WithEvents lblDescImpLocRet As System.Windows.Forms.Label
     Public WithEvents lblPorcientoImpLocRet As System.Windows.Forms.Label
 
-    Private Buscando As Boolean
+    Friend Buscando As Boolean
     'Lógica para agregar el complemento Impuestos locales al XML
     Private Function AgregarComplementoImpuestosLocales(ByVal vArchivoXML As String) As Boolean
         Dim MyXMLDocument As XmlDocument
@@ -131,7 +131,7 @@ Partial Public Class frmFacturaAduana33
 
     End Sub
 
-    Private Sub btnTimbrar_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnTimbrar_Click(sender As System.Object, e As System.EventArgs) Handles btnTimbrar.Click
 
         ' An empty TipoComprobante33 marks a 3.2 invoice, which this form does not stamp.
         If TipoComprobante33 = "" Then
@@ -430,7 +430,7 @@ Partial Public Class frmFacturaAduana33
         End Using
     End Sub
 
-    Private Sub btnEliminar_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnEliminar_Click(sender As System.Object, e As System.EventArgs) Handles btnEliminar.Click
         If txtidFactura.Text = "" Then
             datos.ShowErrorMessage("Debe seleccionar una factura.", DatosEmpresa.Nombre)
             Exit Sub

@@ -242,7 +242,7 @@ Partial Public Class frmFacturaAduana33
 #End Region
 
 #Region "Enviar Email"
-    Private Sub btnMail_Click(sender As Object, e As EventArgs)
+    Private Sub btnMail_Click(sender As Object, e As EventArgs) Handles btnMail.Click
         Dim fmMail As New frmMailAduana33(txtRutaXML.Text)
 
         fmMail.StartPosition = FormStartPosition.CenterScreen
@@ -300,7 +300,7 @@ Partial Public Class frmFacturaAduana33
         End Using
     End Function
 
-    Private Sub btnCobros_Click(sender As Object, e As EventArgs)
+    Private Sub btnCobros_Click(sender As Object, e As EventArgs) Handles btnCobros.Click
         ' arrDatosCliente must already hold at least four items, which fnDatosCliente fills when a
         ' customer is picked.
         Dim xForm As frmCobros = New frmCobros(arrDatosCliente(3), txtidFactura.Text, txtTotal.Text, False)
@@ -310,7 +310,7 @@ Partial Public Class frmFacturaAduana33
         lblSaldo.Text = Format(fnTotalCobrado(), "c")
     End Sub
 #End Region
-    Private Sub frmFactura_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub frmFactura_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyData
             ' KeyData must match exactly, so an extra Shift or Alt skips these shortcuts. Each
             ' shortcut clears the form before opening its dialog.
@@ -343,7 +343,7 @@ Partial Public Class frmFacturaAduana33
     End Sub
 
 #Region "Clientes"
-    Private Sub txtCodigoCliente_Enter(sender As Object, e As EventArgs)
+    Private Sub txtCodigoCliente_Enter(sender As Object, e As EventArgs) Handles txtCodigoCliente.Enter
         ' Hidden first, then shown again only if there is text to search.
         dgClientes.Visible = False
         If Not Buscando Then
@@ -402,7 +402,7 @@ Partial Public Class frmFacturaAduana33
         End Using
     End Sub
 
-    Private Sub txtCodigoCliente_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCodigoCliente_TextChanged(sender As Object, e As EventArgs) Handles txtCodigoCliente.TextChanged
         If Not Buscando Then
             If txtCodigoCliente.Text.Length > 0 Then
                 dgClientes.Visible = True
@@ -414,7 +414,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgClientes_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgClientes_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgClientes.CellContentClick
         Try
             Dim x As Integer = e.RowIndex
             ' Read before the row check, so a header click (row -1) throws here and ends in the
@@ -433,14 +433,14 @@ Partial Public Class frmFacturaAduana33
             datos.ShowErrorMessage("Seleccione el cliente.", DatosEmpresa.Nombre)
         End Try
     End Sub
-    Private Sub txtDatosEnvio_Enter(sender As Object, e As EventArgs)
+    Private Sub txtDatosEnvio_Enter(sender As Object, e As EventArgs) Handles txtDatosEnvio.Enter
         dgClientes.Visible = False
     End Sub
 
 #End Region
 
 #Region "Productos"
-    Private Sub txtIdentificador_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtIdentificador_TextChanged(sender As Object, e As EventArgs) Handles txtIdentificador.TextChanged
         If Not Buscando Then
             ' The search starts only when the length is strictly greater than the setting. With a
             ' setting of 3, it starts at 4 characters.
@@ -453,7 +453,7 @@ Partial Public Class frmFacturaAduana33
             End If
         End If
     End Sub
-    Private Sub txtIdentificador_Enter(sender As Object, e As EventArgs)
+    Private Sub txtIdentificador_Enter(sender As Object, e As EventArgs) Handles txtIdentificador.Enter
         dgClientes.Visible = False
         If Not Buscando Then
             If txtIdentificador.Text.Length > CInt(ContaConfiguracion.CantidadCaracteresBusqueda) Then

@@ -29,7 +29,7 @@ Partial Public Class frmFacturaAduana33
     Friend WithEvents clPorcientoRetIVA As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents clPorcientoISR As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub dgProductos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgProductos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgProductos.CellContentClick
 
         Try
             Dim vRenglon As Integer
@@ -62,7 +62,7 @@ Partial Public Class frmFacturaAduana33
     End Sub
 
 
-    Private Sub txtCantidad_Enter(sender As Object, e As EventArgs)
+    Private Sub txtCantidad_Enter(sender As Object, e As EventArgs) Handles txtCantidad.Enter
 
         ' The product grid is hidden once the user moves on to the quantity.
         dgProductos.Visible = False
@@ -71,7 +71,7 @@ Partial Public Class frmFacturaAduana33
     End Sub
 
 
-    Private Sub dgClientes_Enter(sender As Object, e As EventArgs)
+    Private Sub dgClientes_Enter(sender As Object, e As EventArgs) Handles dgClientes.Enter
         ' Selecting the first row on entry gives the Leave handler a selection even when the user
         ' only tabs through the grid.
         If dgClientes.RowCount > 0 Then
@@ -80,7 +80,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgProductos_Enter(sender As Object, e As EventArgs)
+    Private Sub dgProductos_Enter(sender As Object, e As EventArgs) Handles dgProductos.Enter
         If dgProductos.RowCount > 0 Then
 
             dgProductos.Rows(0).Selected = True
@@ -90,7 +90,7 @@ Partial Public Class frmFacturaAduana33
 
     End Sub
 
-    Private Sub txtTipoCambio_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtTipoCambio_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTipoCambio.KeyPress
         ' Only numeric input with a fraction is accepted for the exchange rate.
         NumConFracTextBox(CType(sender, TextBox), e)
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class frmFacturaAduana33
 
     End Function
 
-    Private Sub cbMoneda_Leave(sender As Object, e As EventArgs)
+    Private Sub cbMoneda_Leave(sender As Object, e As EventArgs) Handles cbMoneda.Leave
 
         ' The currency data is reloaded before totals are recomputed, so totals use the currency
         ' that was just chosen.
@@ -147,7 +147,7 @@ Partial Public Class frmFacturaAduana33
         ActualizaTotal()
     End Sub
 
-    Private Sub dgClientes_Leave(sender As Object, e As EventArgs)
+    Private Sub dgClientes_Leave(sender As Object, e As EventArgs) Handles dgClientes.Leave
 
         Try
 
@@ -204,7 +204,7 @@ Partial Public Class frmFacturaAduana33
     End Sub
 
 
-    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyDown(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             ' Marking Enter as handled keeps the grid from moving to the next row, so the selected
@@ -214,7 +214,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs) Handles dgClientes.KeyUp
         If e.KeyCode = Keys.Enter Then
 
             ' Moving focus fires dgClientes_Leave, which reads the selected client.
@@ -223,7 +223,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyDown(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             e.Handled = True
@@ -231,7 +231,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub dgProductos_KeyUp(sender As Object, e As KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
 
             ' Moving focus fires dgProductos_Leave, which loads the selected product.
@@ -240,7 +240,7 @@ Partial Public Class frmFacturaAduana33
         End If
     End Sub
 
-    Private Sub dgProductos_Leave(sender As Object, e As EventArgs)
+    Private Sub dgProductos_Leave(sender As Object, e As EventArgs) Handles dgProductos.Leave
 
         If dgProductos.RowCount > 0 Then
             If dgProductos.SelectedCells.Count > 0 Then
@@ -277,7 +277,7 @@ Partial Public Class frmFacturaAduana33
         precioFinal = dgDetalle.Rows(numFila).Cells("clPrecioFinal").Value
 
 
-        Dim idProd As Integer = CInt(dgDetalle.Rows(numFila).Cells("clidproducto").Value)
+        Dim idProd As Integer = CInt(dgDetalle.Rows(numFila).Cells("clidProducto").Value)
 
         'aquí ya tengo los datos y lo que sigue hacer la venta de artículo
         arrDatosProducto = fnDatosProducto(idProd)
@@ -413,7 +413,7 @@ Partial Public Class frmFacturaAduana33
 
     End Sub
 
-    Private Sub dgDetalle_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellContentDoubleClick
 
         ' A disabled save button marks the invoice as already saved, and from then on its lines
         ' cannot be edited.
@@ -449,7 +449,7 @@ Partial Public Class frmFacturaAduana33
 
     End Sub
 
-    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCodigoCliente_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigoCliente.KeyPress
         ' Enter in the client code box moves to the client grid, where the selection is confirmed.
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
 

@@ -36,7 +36,7 @@ Partial Public Class frmFacturaAduana33
     ''' Checks run in a fixed order and stop at the first failure, which shows a message and usually
     ''' focuses the field. Nothing is saved unless every check passes.
     ''' </summary>
-    Private Sub btnGuardar_Click(sender As Object, e As EventArgs)
+    Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         Dim IdMes As String
         ' A document built from an existing note is rejected unless it is a CFD.
         If vidNotaVenta <> 0 And EsCFD = False Then

@@ -314,7 +314,7 @@ Partial Public Class frmFacturaConstConDetalle33
     Private Sub txtDatosEnvio_Enter(sender As Object, e As EventArgs) Handles txtDatosEnvio.Enter
         dgClientes.Visible = False
     End Sub
-    Private Sub ActualizaTotal()
+    Friend Sub ActualizaTotal()
 
         If txtIVA.Text = "" Then
             txtIVA.Text = "0"

@@ -363,7 +363,7 @@ Partial Public Class frmFacturaConstConDetalle33
 
     End Sub
 
-    Private Sub frmFacturaConstConDetalle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmFacturaConstConDetalle_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyData
             ' KeyData must match exactly, so Ctrl+Shift+F does not trigger this. The whole form is
             ' cleared before the preload dialog opens.

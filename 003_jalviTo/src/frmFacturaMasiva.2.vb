@@ -403,7 +403,7 @@ Partial Public Class frmFacturaMasiva
 
 #Region "FuncionesStandar"
 
-    Private Sub frmFacturaMasiva_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmFacturaMasiva_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Guards cbPlantillaFactura_SelectedIndexChanged while the combos are filled and
         ' LimpiaTodo resets them.
         cargando = True

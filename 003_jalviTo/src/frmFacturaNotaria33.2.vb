@@ -326,7 +326,7 @@ Partial Public Class frmFacturaNotaria33
         End If
     End Function
 
-    Private Sub btnTimbrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTimbrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimbrar.Click
         'Crear key.pem
         If File.Exists(RutaAplicacion + "pkey.key.pem") Then
             File.Delete(RutaAplicacion + "pkey.key.pem")

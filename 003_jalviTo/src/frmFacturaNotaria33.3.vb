@@ -14,7 +14,7 @@ Partial Public Class frmFacturaNotaria33
     Dim rowIndexOfItemUnderMouseToDrop As Integer
     '************************************
 
-    Private Sub Grid_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetalle.DragDrop
         'The mouse locations are relative to the screen, so they must be 
         'converted to client coordinates. 
         Dim clientPoint As Point = dgDetalle.PointToClient(New Point(e.X, e.Y))
@@ -39,12 +39,12 @@ Partial Public Class frmFacturaNotaria33
     End Sub
 
 
-    Private Sub Grid_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub Grid_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles dgDetalle.DragOver
         ' The effect is always Move, so the Move check in Grid_DragDrop always passes.
         e.Effect = DragDropEffects.Move
     End Sub
 
-    Private Sub Grid_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgDetalle.MouseMove
         If e.Button = MouseButtons.Left Then
 
             ' If the mouse moves outside the rectangle, start the drag. 
@@ -62,7 +62,7 @@ Partial Public Class frmFacturaNotaria33
         End If
     End Sub
     '#####################################################################################################
-    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellClick
 
         Select Case dgDetalle.Columns(e.ColumnIndex).Name
             Case "clPredial"
@@ -76,16 +76,16 @@ Partial Public Class frmFacturaNotaria33
                 End If
         End Select
     End Sub
-    Private Sub btnCalculadora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCalculadora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculadora.Click
         Process.Start(MyApp)
     End Sub
     Dim MyApp As ProcessStartInfo
-    Private Sub btnProvision_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnProvision_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProvision.Click
         Dim frm As New frmFacturaNotariaProvision33()
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
     End Sub
-    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCFDiRelacionados.Click
         ' The relation type is trimmed before it is passed on.
         Dim frm As New frmCFDiRelacionadosNotaria33(Me.txtidFacturaNotaria.Text, Me.txtTipoRelacion.Text.Trim)
         frm.StartPosition = FormStartPosition.CenterScreen
@@ -93,7 +93,7 @@ Partial Public Class frmFacturaNotaria33
         frm.ShowDialog()
 
     End Sub
-    Private Sub btnComplementos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnComplementos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComplementos.Click
         Dim frm As New frmComplementos33(Me.txtidFacturaNotaria.Text, TipoComprobante33)
         frm.StartPosition = FormStartPosition.CenterScreen
 

@@ -40,7 +40,7 @@ Partial Public Class frmFacturaNotaria33
     Friend WithEvents txtTipoRelacion As Telerik.WinControls.UI.RadTextBox
     Friend WithEvents btnComplementos As Telerik.WinControls.UI.RadButton
 
-    Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAgregar.Click
         ' A disabled Save button means the invoice was already saved, so its lines are locked.
         If btnGuardar.Enabled = False Then
             datos.ShowErrorMessage("Esta factura ya está guardada, no se puede modificar.", DatosEmpresa.Nombre)
@@ -143,7 +143,7 @@ Partial Public Class frmFacturaNotaria33
         NumConFracPositivos(sender, e)
     End Sub
 
-    Private Sub txtPorcentajeDescuento_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub txtPorcentajeDescuento_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtPorcentajeDescuento.KeyPress
         NumConFracPositivos(sender, e)
         ' Pressing Enter in the discount field adds the line, as if Add had been clicked.
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
@@ -151,7 +151,7 @@ Partial Public Class frmFacturaNotaria33
         End If
     End Sub
 
-    Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
         If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
             dgDetalle.Rows.RemoveAt(e.RowIndex)
             ActualizaTotal()
@@ -170,7 +170,7 @@ Partial Public Class frmFacturaNotaria33
         End If
     End Sub
 
-    Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
 
         ' A SelectedValue of 0 means no document type was chosen.
         If cbTipoDocumento.SelectedValue = 0 Then

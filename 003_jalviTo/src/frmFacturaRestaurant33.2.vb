@@ -229,7 +229,7 @@ Partial Public Class frmFacturaRestaurant33
     End Function
 
 
-    Private Sub btnMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMail.Click
         ' The mail form gets the path of the invoice XML. ShowDialog blocks until it closes.
         Dim frmMail As New frmMailRestaurant33(txtRutaXML.Text)
         frmMail.StartPosition = FormStartPosition.CenterScreen
@@ -238,7 +238,7 @@ Partial Public Class frmFacturaRestaurant33
         GC.Collect()
     End Sub
 
-    Private Sub txtCodigoCliente_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCodigoCliente_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodigoCliente.Enter
         If Not Buscando Then
             dgClientes.Visible = True
             BuscarClientes()
@@ -292,7 +292,7 @@ Partial Public Class frmFacturaRestaurant33
             End Try
         End Using
     End Sub
-    Private Sub txtCodigoCliente_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCodigoCliente_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodigoCliente.TextChanged
         If Not Buscando Then
             ' Every keystroke runs a new customer query while Buscando is False.
             BuscarClientes()
@@ -300,7 +300,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub dgClientes_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgClientes_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgClientes.CellContentClick
         Dim i As Integer
         Dim idCte As Integer
         Try
@@ -318,11 +318,11 @@ Partial Public Class frmFacturaRestaurant33
         End Try
     End Sub
 
-    Private Sub txtDatosEnvio_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtDatosEnvio_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDatosEnvio.Enter
         dgClientes.Visible = False
     End Sub
 
-    Private Sub txtIdentificador_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtIdentificador_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIdentificador.TextChanged
 
         If Not Buscando Then
             ' The search needs strictly more characters than the setting. A setting of 2 starts
@@ -338,7 +338,7 @@ Partial Public Class frmFacturaRestaurant33
 
     End Sub
 
-    Private Sub txtIdentificador_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtIdentificador_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIdentificador.Enter
         dgClientes.Visible = False
         If Not Buscando Then
             If txtIdentificador.Text.Length > CInt(ContaConfiguracion.CantidadCaracteresBusqueda) Then
@@ -386,7 +386,7 @@ Partial Public Class frmFacturaRestaurant33
         End Using
 
     End Sub
-    Private Sub dgProductos_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgProductos_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProductos.CellContentClick
         Dim i As Integer
 
         Try
@@ -403,11 +403,11 @@ Partial Public Class frmFacturaRestaurant33
         txtCantidad.Focus()
     End Sub
 
-    Private Sub txtCantidad_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCantidad_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCantidad.Enter
         dgProductos.Visible = False
     End Sub
 
-    Private Sub dgClientes_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgClientes_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgClientes.Enter
 
         If dgClientes.RowCount > 0 Then
             dgClientes.Rows(0).Selected = True
@@ -418,7 +418,7 @@ Partial Public Class frmFacturaRestaurant33
 
     End Sub
 
-    Private Sub dgProductos_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgProductos_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgProductos.Enter
         If dgProductos.RowCount > 0 Then
             dgProductos.Rows(0).Selected = True
             ' Column 0 (idProducto) is hidden, so the current cell is set on column 1.
@@ -426,7 +426,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub txtTipoCambio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTipoCambio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTipoCambio.KeyPress
         NumConFracTextBox(sender, e)
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class frmFacturaRestaurant33
         Return arrDatos
     End Function
 
-    Private Sub cbMoneda_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbMoneda_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbMoneda.Leave
 
         ' The currency is looked up when the combo loses focus. The totals are then recalculated
         ' with it.
@@ -480,7 +480,7 @@ Partial Public Class frmFacturaRestaurant33
     End Sub
 
 
-    Private Sub dgClientes_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dgClientes_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgClientes.Leave
         Dim idCliente As Integer
         Dim i As Integer
         Dim columna As Integer
@@ -524,7 +524,7 @@ Partial Public Class frmFacturaRestaurant33
 
     End Sub
 
-    Private Sub dgClientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgClientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Marking Enter as handled stops the grid from moving to the next row. KeyUp then
             ' moves the focus on.
@@ -532,13 +532,13 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub dgClientes_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgClientes_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgClientes.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtDatosEnvio.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgProductos.KeyDown
         ' Marking Enter as handled stops the grid from moving to the next row. KeyUp then moves
         ' the focus to the quantity.
         If e.KeyCode = Keys.Enter Then
@@ -546,13 +546,13 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub dgProductos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtCantidad.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgProductos_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgProductos.Leave
         Dim i As Integer
 
         Try

@@ -12,7 +12,7 @@ Partial Public Class frmFacturaRestaurant33
     Friend WithEvents clIdentificador As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents clObservaciones As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub dgDetalle_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentDoubleClick
         ' Negative indices come from header cells, which have no note to edit.
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             Dim IndRow As Integer
@@ -32,7 +32,7 @@ Partial Public Class frmFacturaRestaurant33
     End Sub
 
 
-    Private Sub txtCodigoCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCodigoCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCodigoCliente.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
             fnBuscarCliente(txtCodigoCliente.Text)
             ' Reads element 0 as the lookup key, then replaces the whole array with the result.
@@ -81,13 +81,13 @@ Partial Public Class frmFacturaRestaurant33
         End Using
     End Sub
 
-    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCFDiRelacionados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCFDiRelacionados.Click
         Dim frmCFD As New frmCFDiRelacionadosRestaurant33(txtidFactura.Text, txtTipoRelacion.Text.Trim)
         frmCFD.StartPosition = FormStartPosition.CenterScreen
         frmCFD.ShowDialog()
     End Sub
 
-    Private Sub btnComplementos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnComplementos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComplementos.Click
         Dim frmCFD As New frmComplementos33(txtidFactura.Text, TipoComprobante33)
         frmCFD.StartPosition = FormStartPosition.CenterScreen
         frmCFD.ShowDialog()
@@ -98,7 +98,7 @@ Partial Public Class frmFacturaRestaurant33
     ''' ReadOnly applies to the whole grid, so while an identifier cell is selected every column is
     ''' editable. Leaving that cell sets the grid back to read-only.
     ''' </summary>
-    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellClick
         If dgDetalle.Columns(e.ColumnIndex).Name = "clIdentificador" Then
             If e.RowIndex >= 0 Then
                 dgDetalle.ReadOnly = False
@@ -106,7 +106,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub dgDetalle_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellLeave
         If dgDetalle.Columns(e.ColumnIndex).Name = "clIdentificador" Then
             If e.RowIndex >= 0 Then
                 dgDetalle.ReadOnly = True
@@ -118,7 +118,7 @@ Partial Public Class frmFacturaRestaurant33
     ''' Ctrl+X imports unbilled sales from the first sheet of an Excel file. Each sale becomes one
     ''' grid line.
     ''' </summary>
-    Private Sub frmFacturaRestaurant33_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmFacturaRestaurant33_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyData
             Case Keys.Control + Keys.X
                 '=========================

@@ -87,7 +87,7 @@ Partial Public Class frmFacturaRestaurant33
             TotalIVA += CDbl(dgDetalle.Rows(R).Cells("clIVA").Value)
             Total += CDbl(dgDetalle.Rows(R).Cells("clTotal").Value)
             TotalDescuento += CDbl(dgDetalle.Rows(R).Cells("clDescuento").Value)
-            TotalRetIVA += CDbl(dgDetalle.Rows(R).Cells("clRetIVA").Value)
+            TotalRetIVA += CDbl(dgDetalle.Rows(R).Cells("clRetIva").Value)
             TotalISR += CDbl(dgDetalle.Rows(R).Cells("clRetISR").Value)
             TotalISSH += CDbl(dgDetalle.Rows(R).Cells("clISSH").Value)
         Next
@@ -136,7 +136,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub frmFactura_Load(sender As Object, e As EventArgs)
+    Private Sub frmFactura_Load(sender As Object, e As EventArgs) Handles Me.Load
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
         txtLlavePrivada.Text = DatosEmpresaCertificado.LlavePrivada
         txtRutaCertificado.Text = DatosEmpresaCertificado.RutaCertificado
@@ -157,7 +157,7 @@ Partial Public Class frmFacturaRestaurant33
         ActualizaTotal()
     End Sub
 
-    Private Sub btnCerrar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         ' Confirmation is asked only when HuboCambios is set. Otherwise the form closes at once.
         If HuboCambios Then
             If MessageBox.Show("Existen cambios sin guardar." & Chr(13) & "¿Seguro desea salir y perder los cambios?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then Me.Close()
@@ -166,7 +166,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub cbTipoDocumento_Leave(sender As Object, e As EventArgs)
+    Private Sub cbTipoDocumento_Leave(sender As Object, e As EventArgs) Handles cbTipoDocumento.Leave
         ' The header is reset only when not searching, so this event leaves loaded invoice data
         ' untouched.
         If Not Buscando Then
@@ -221,7 +221,7 @@ Partial Public Class frmFacturaRestaurant33
 
     End Sub
 
-    Private Sub btnBuscarCliente_Click(sender As Object, e As EventArgs)
+    Private Sub btnBuscarCliente_Click(sender As Object, e As EventArgs) Handles btnBuscarCliente.Click
         ' Editing is blocked only when both Timbrar and Guardar are disabled.
         If Not btnTimbrar.Enabled Then
             If Not btnGuardar.Enabled Then
@@ -257,7 +257,7 @@ Partial Public Class frmFacturaRestaurant33
         cbUsoCfdi.Focus()
     End Sub
 
-    Private Sub txtIdentificador_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtIdentificador_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIdentificador.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             arrDatosProducto = fnDatosProducto(txtIdentificador.Text)
             ' Focus moves to the quantity only when the lookup returned a product.
@@ -265,7 +265,7 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub btnBuscarProducto_Click(sender As Object, e As EventArgs)
+    Private Sub btnBuscarProducto_Click(sender As Object, e As EventArgs) Handles btnBuscarProducto.Click
         If Not btnGuardar.Enabled Then
             ShowErrorMessage("Esta factura ya está guardada, no se puede modificar.", DatosEmpresa.Nombre)
             Exit Sub
@@ -282,12 +282,12 @@ Partial Public Class frmFacturaRestaurant33
         End If
     End Sub
 
-    Private Sub txtCantidad_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCantidad_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCantidad.KeyPress
         ModuleGenerales.NumConFracTextBox(sender, e)
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then btnAgregar.PerformClick()
     End Sub
 
-    Private Sub btnAgregar_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
         If Not btnGuardar.Enabled Then
             ShowErrorMessage("Esta factura ya está guardada, no se puede modificar.", DatosEmpresa.Nombre)
             Exit Sub
@@ -407,12 +407,12 @@ Partial Public Class frmFacturaRestaurant33
         ModuleGenerales.NumConFracPositivos(sender, e)
     End Sub
 
-    Private Sub txtPorcentajeDescuento_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtPorcentajeDescuento_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPorcentajeDescuento.KeyPress
         ModuleGenerales.NumConFracPositivos(sender, e)
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then btnAgregar.PerformClick()
     End Sub
 
-    Private Sub dgDetalle_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
         ' Clicks on headers report a negative index and are ignored.
         If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then

@@ -11,6 +11,8 @@ Public Class frmImprimirFactura33
     Protected ld_idFactura As Integer
     Protected ld_ArchivoPDF As String
     Protected esCFD As Boolean
+    ''' <summary>Clase del reporte de factura a usar; vacío (o una que no existe) usa el formato de la configuración.</summary>
+    Public Property FormatoReporte As String = ""
 
     Public Sub New(ByVal idFactura As Integer, ByVal ArchivoPDF As String, ByVal CFD As Boolean)
         InitializeComponent()
@@ -43,10 +45,15 @@ Public Class frmImprimirFactura33
             ClassDatos.SqlHelper.FillDataset(cn, CommandType.StoredProcedure, "SPFacturaCFDiRelacionado", dsRelacionados, New String() {"CFDiRelacionados"}, ParaFact)
         End Using
         Dim objReporte As ReportDocument
+        Dim vTipo As Type = If(FormatoReporte = "", Nothing, Type.GetType("jalviTo." & FormatoReporte.Trim, False, True))
         If vPago Then
             objReporte = New crFacturaComplementoPago2017
+        ElseIf vTipo IsNot Nothing AndAlso GetType(ReportDocument).IsAssignableFrom(vTipo) Then
+            objReporte = CType(Activator.CreateInstance(vTipo), ReportDocument)
+        ElseIf esCFD Then
+            objReporte = FormatoCFDi()
         Else
-            objReporte = New crFactura2017_Azul
+            objReporte = FormatoNotaVenta()
         End If
         objReporte.SetDataSource(dsReporte.Tables("tbl"))
         Try

@@ -33,7 +33,7 @@ Public Class frmImprimirRentaAnual
 
             SqlHelper.FillDataset(lconexion, CommandType.StoredProcedure, "SPImprimePolizaServicio", dts, tables, lparam)
 
-            Dim cryRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument
+            Dim cryRpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             cryRpt.SetDataSource(dts.Tables("tbl"))
             crPoliza.ReportSource = cryRpt
             crPoliza.Show()

@@ -20,7 +20,7 @@ Partial Public Class frmImprimirRetenciones
     End Sub
 
     Private Sub frmImprimirRetenciones_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dts As New dsRetenciones
+        Dim dts As New dsRetenciones With {.EnforceConstraints = False}
         Using cn As New SqlConnection(StringConection)
             Using cmd As New SqlCommand("SPImprimeRetencion", cn)
                 cmd.CommandType = CommandType.StoredProcedure

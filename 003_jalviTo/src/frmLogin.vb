@@ -55,7 +55,7 @@ Public Class frmLogin
         End If
 
         Try
-            CargarDatosEmpresa(CInt(cbEmpresa.SelectedValue))
+            fnDatosEmpresa(CInt(cbEmpresa.SelectedValue))
             CargarDatosUsuario(vidUsuario)
             Logged = True
             Me.Close()

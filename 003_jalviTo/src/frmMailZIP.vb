@@ -97,4 +97,8 @@ Public Class frmMailZIP
 
 #End Region
 
+    Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
+        Me.Close()
+    End Sub
+
 End Class

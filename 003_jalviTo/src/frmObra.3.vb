@@ -332,7 +332,7 @@ Partial Public Class frmObra
         HuboCambios = True
     End Sub
 
-    Private Sub txtPrecioPresupuesto_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPrecioPresupuesto_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrecioPresupuesto.KeyPress
         NumConFracTextBox(sender, e)
     End Sub
 

@@ -173,6 +173,7 @@ Public Class frmOelleNixlucion
                         txtidOelleNixlucion.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, con)
                         strSQL = "EXEC SPActualizaExistencias " & ld_idProd & "," & txtPrecioCantidad.Text & ",1,0.00;" 'Actualiza Existente
+                        SqlHelper.ExecuteNonQuery(con, CommandType.Text, strSQL)
                         strOptType = "U"
                     End If
                 Else

@@ -71,13 +71,13 @@ Partial Public Class frmOrdenCompra
         End Using
     End Sub
 
-    Private Sub txtCodigoCliente_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtCodigoCliente_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtCodigoProveedor.TextChanged
         ' No supplier search runs while Buscando is True.
         If Buscando Then Exit Sub
         BuscarProveedores()
     End Sub
 
-    Private Sub dgClientes_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgClientes_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProveedores.CellContentClick
         Dim i As Integer
         Dim idCliente As Integer
         Try
@@ -92,7 +92,7 @@ Partial Public Class frmOrdenCompra
         End Try
     End Sub
 
-    Private Sub dgClientes_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub dgClientes_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles dgProveedores.Enter
         If dgProveedores.RowCount > 0 Then
             dgProveedores.Rows(0).Selected = True
             ' Column 0 is the hidden idProveedor, and CurrentCell cannot be set to a hidden cell,
@@ -101,7 +101,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub dgClientes_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub dgClientes_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgProveedores.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Marking Enter as handled here stops the grid from moving down a row. KeyUp then
             ' moves focus, which fires Leave and loads the selected row.
@@ -109,13 +109,13 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub dgClientes_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub dgClientes_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgProveedores.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtNombreProveedor.Focus()
         End If
     End Sub
 
-    Private Sub dgClientes_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub dgClientes_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles dgProveedores.Leave
         Dim idCliente As Integer
         Dim indice As Integer
         Dim i As Integer
@@ -145,7 +145,7 @@ Partial Public Class frmOrdenCompra
         dgProveedores.Visible = False
     End Sub
 
-    Private Sub txtIdentificador_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtIdentificador_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtIdentificador.Enter
         dgProveedores.Visible = False
         If Buscando Then Exit Sub
         ' Search starts only when the text is longer than the configured count. With a setting of
@@ -222,7 +222,7 @@ Partial Public Class frmOrdenCompra
 
     End Sub
 
-    Private Sub txtIdentificador_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub txtIdentificador_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtIdentificador.KeyPress
         If e.KeyChar = Convert.ToChar(13) Then
             arrDatosProducto = fnDatosProducto(txtIdentificador.Text, cbAlmacen.SelectedValue)
             ' An empty first element means no product matched, so focus stays in the code box.
@@ -232,7 +232,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub txtIdentificador_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtIdentificador_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtIdentificador.TextChanged
         ' No product search runs while Buscando is True.
         If Buscando Then Exit Sub
         ' Text up to the configured length hides the grid instead of querying, so short input
@@ -245,7 +245,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub dgProductos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgProductos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProductos.CellContentClick
         Dim i As Integer
         Dim idProducto As Integer
         Try
@@ -262,7 +262,7 @@ Partial Public Class frmOrdenCompra
         txtNombreProducto.Focus()
     End Sub
 
-    Private Sub dgProductos_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub dgProductos_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles dgProductos.Enter
         If dgProductos.RowCount > 0 Then
             dgProductos.Rows(0).Selected = True
             ' Column 0 is the hidden idProducto, so the current cell goes to column 1, the first
@@ -271,7 +271,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub dgProductos_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub dgProductos_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgProductos.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Marking Enter as handled keeps the grid from advancing a row. KeyUp moves focus, and
             ' Leave loads the row that was selected.
@@ -279,13 +279,13 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub dgProductos_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub dgProductos_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtNombreProducto.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub dgProductos_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles dgProductos.Leave
         Dim indice As Integer
         Dim idProducto As Integer
         If dgProductos.RowCount > 0 Then
@@ -308,7 +308,7 @@ Partial Public Class frmOrdenCompra
         dgProductos.Visible = False
     End Sub
 
-    Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
 
         If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
             dgDetalle.Rows.RemoveAt(e.RowIndex)
@@ -319,7 +319,7 @@ Partial Public Class frmOrdenCompra
 
     End Sub
 
-    Private Sub btnMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMail.Click
         Dim f As frmMailOrdenesCompra
         f = New frmMailOrdenesCompra("ordenes@proveedor.example", txtRutaPDF.Text)
         f.StartPosition = FormStartPosition.CenterScreen
@@ -328,12 +328,12 @@ Partial Public Class frmOrdenCompra
         GC.Collect()
     End Sub
 
-    Private Sub txtObservaciones_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtObservaciones_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtObservaciones.Enter
         dgProveedores.Visible = False
     End Sub
 
 
-    Private Sub btnEliminar_Click(sender As Object, e As EventArgs)
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         ' An empty id means no saved order is loaded, so there is nothing to delete.
         If Not String.IsNullOrEmpty(txtidPedido.Text) Then
             Dim r As MsgBoxResult
@@ -355,4 +355,118 @@ Partial Public Class frmOrdenCompra
             datos.ShowErrorMessage("Debe seleccionar una orden de compra.", DatosEmpresa.Nombre)
         End If
     End Sub
+
+    Public mensajeMaximo As Boolean = True
+
+    Public Sub New()
+        Shape = New Telerik.WinControls.RoundRectShape(12)
+        BorderColor = Color.Gray
+        BorderWidth = 0
+        InitializeComponent()
+    End Sub
+
+    Private Sub frmOrdenCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        txtidEmpresa.Text = DatosEmpresa.idEmpresa
+        FillAlmacenes(cbAlmacen)
+        LimpiaTodo()
+    End Sub
+
+    Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
+        LimpiaTodo()
+    End Sub
+
+    Private Sub btnBuscarProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarProveedor.Click
+        Dim frm As New frmProveedores
+        frm.StartPosition = FormStartPosition.CenterScreen
+        frm.ShowDialog()
+        txtCodigoProveedor.Focus()
+    End Sub
+
+    ''' <summary>Leaves the form as a new order: today's dates, the next order number, no supplier and no lines.</summary>
+    Public Sub LimpiaTodo()
+        Buscando = True
+        btnImprimir.Enabled = False
+        txtidPedido.Text = ""
+        txtFecha.Text = Format(fnFechaServidor(), "dd/MM/yyyy")
+        txtFechaPromesa.Text = txtFecha.Text
+        txtCodigoProveedor.Text = ""
+        txtNombreProveedor.Text = ""
+        txtObservaciones.Text = ""
+        txtDescuento.Text = "0"
+        txtRutaPDF.Text = ""
+        cbAlmacen.SelectedValue = 0
+        txtNumeroPedido.Text = CStr(fnEjecutaINV("SELECT ISNULL(MAX(NumeroPedido),0) + 1 FROM Pedidos WHERE idEmpresa = @idEmpresa", "@idEmpresa", DatosEmpresa.idEmpresa))
+        ReDim arrDatosProveedor(19)
+        For p As Integer = 0 To 19
+            arrDatosProveedor(p) = ""
+        Next
+        LimpiaCamposDetalle()
+        dgDetalle.RowCount = 0
+        dgProveedores.Visible = False
+        dgProductos.Visible = False
+        ActualizaTotal()
+        mensajeMaximo = True
+        Buscando = False
+    End Sub
+
+    Private Sub LimpiaCamposDetalle()
+        Buscando = True
+        txtIdentificador.Text = ""
+        txtNombreProducto.Text = ""
+        txtCantidad.Text = "0"
+        txtPrecio.Text = "0"
+        txtIVA.Text = "0"
+        txtIEPS.Text = "0"
+        txtPorcentajeDescuento.Text = txtDescuento.Text
+        ReDim arrDatosProducto(25)
+        For x As Integer = 0 To 25
+            arrDatosProducto(x) = ""
+        Next
+        Buscando = False
+    End Sub
+
+    Private Function ValidaCamposEncabezado() As Boolean
+        Return Not (arrDatosProveedor Is Nothing OrElse arrDatosProveedor(0) = "" Or String.IsNullOrEmpty(txtNumeroPedido.Text) Or String.IsNullOrEmpty(txtCodigoProveedor.Text))
+    End Function
+
+    ''' <summary>True when the text is the code of an active product of the company.</summary>
+    Private Function fnBuscarProducto(ByVal codProd As String) As Boolean
+        Return CInt(fnEjecutaINV("SELECT COUNT(*) FROM Productos WHERE Identificador = @codProd AND idEmpresa = @idEmp AND ISNULL(Estatus,'A') = 'A'", "@codProd", codProd, "@idEmp", DatosEmpresa.idEmpresa)) > 0
+    End Function
+
+    ''' <summary>The product whose code (not id) is typed, looked up by its id.</summary>
+    Private Function fnDatosProducto(ByVal codProd As String, ByVal idAlmacen As String) As String()
+        Dim id As Object = fnEjecutaINV("SELECT idProducto FROM Productos WHERE Identificador = @codProd AND idEmpresa = @idEmp AND ISNULL(Estatus,'A') = 'A' AND (idAlmacen = @idAlmacen OR @idAlmacen = 0)",
+                                        "@codProd", codProd, "@idEmp", DatosEmpresa.idEmpresa, "@idAlmacen", CInt(Val(idAlmacen)))
+        If id Is Nothing OrElse IsDBNull(id) Then
+            Dim vacio(25) As String
+            For i As Integer = 0 To 25
+                vacio(i) = ""
+            Next
+            Return vacio
+        End If
+        Return fnDatosProducto(CInt(id), idAlmacen)
+    End Function
+
+    ''' <summary>The supplier's data in the slots the order reads (0 id, 3 name, 4 RFC ...), and its name in the header.</summary>
+    Public Function fnDatosProveedor(ByVal idProv As Integer) As String()
+        Dim Datos(19) As String
+        For p As Integer = 0 To 19
+            Datos(p) = ""
+        Next
+        Dim t As DataTable = fnConsultaINV("SELECT * FROM Proveedor WHERE idProveedor = @id", "@id", idProv)
+        If t.Rows.Count > 0 Then
+            Dim Campos() As String = {"idProveedor", "idEmpresa", "CodigoProveedor", "Nombre", "RFC", "Calle", "NumeroExterior", "NumeroInterior", "Colonia", "Localidad", "Referencia", "Municipio", "Estado", "Pais", "CodigoPostal", "Contacto", "Telefonos", "email", "PaginaWeb"}
+            For p As Integer = 0 To Campos.Length - 1
+                If t.Columns.Contains(Campos(p)) AndAlso Not IsDBNull(t.Rows(0)(Campos(p))) Then Datos(p) = CStr(t.Rows(0)(Campos(p)))
+            Next
+            txtNombreProveedor.Text = Datos(3)
+        End If
+        Return Datos
+    End Function
+
 End Class

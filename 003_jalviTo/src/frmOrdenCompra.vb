@@ -95,7 +95,7 @@ Partial Public Class frmOrdenCompra
         Return tmpFila
     End Function
 
-    Private Sub btnBuscarProducto_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBuscarProducto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBuscarProducto.Click
         If ValidaCamposEncabezado() Then
             If fnBuscarProducto(txtIdentificador.Text) Then
                 arrDatosProducto = fnDatosProducto(txtIdentificador.Text, CStr(cbAlmacen.SelectedValue))
@@ -123,7 +123,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Function
 
-    Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAgregar.Click
         Dim Cantidad As Double
         Dim cantidadVendida As Double
         Dim PorcentajeDescuento As Double
@@ -243,7 +243,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub btnBuscar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBuscar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
         Dim frm As New frmBuscarOrdenCompra
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
@@ -318,7 +318,7 @@ Partial Public Class frmOrdenCompra
         Return Pedidos
 
     End Function
-    Private Sub btnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Cursor.Current = Cursors.WaitCursor
         Dim resu As Boolean
         'Valida los datos del encabezado
@@ -347,7 +347,7 @@ Partial Public Class frmOrdenCompra
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ActualizaTotal()
+    Friend Sub ActualizaTotal()
         Dim Desc_Det As Double = 0
         Dim SumaSubtotalDet As Double = 0
         Dim SubtotalMenosDescuento As Double = 0
@@ -497,14 +497,14 @@ Partial Public Class frmOrdenCompra
 
     End Function
 
-    Private Sub txtNombreProducto_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtNombreProducto_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNombreProducto.KeyPress
         ' Enter in the product name adds the line.
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             btnAgregar.PerformClick()
         End If
     End Sub
 
-    Private Sub btnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         ' Printing needs a saved order id.
         If Not String.IsNullOrEmpty(txtidPedido.Text) Then
             Dim frm As New frmImprimirOrdenCompra(txtidPedido.Text, txtRutaPDF.Text)
@@ -517,7 +517,7 @@ Partial Public Class frmOrdenCompra
         End If
     End Sub
 
-    Private Sub txtCodigoProveedor_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCodigoProveedor_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodigoProveedor.Enter
         If Not Buscando Then
             dgProveedores.Visible = True
             BuscarProveedores()

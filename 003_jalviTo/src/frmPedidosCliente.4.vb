@@ -86,7 +86,7 @@ Partial Public Class frmPedidosCliente
         dgClientes.Visible = False
     End Sub
 
-    Private Sub txtNombreCliente_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtNombreCliente_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNombreCliente.Enter
         dgClientes.Visible = False
     End Sub
 

@@ -99,80 +99,6 @@ Partial Class frmPrincipal
         Me.rmenuOperacionesCapturaRapidaProductos = New Telerik.WinControls.UI.RadMenuItem()
         Me.rmenuExportarProductosWEB = New Telerik.WinControls.UI.RadMenuItem()
         Me.rmenuActualizarExistenciasPedidosWEB = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rMenuReportes = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteProductos = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem83 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem84 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem85 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem86 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem87 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem88 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem89 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem90 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem91 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem92 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem93 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem2 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem21 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuGraficas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteCFDi = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteCFDIPeriodo = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem10 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem11 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem106 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem107 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuNotasCredito = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem104 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem105 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuRetenciones = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem33 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem34 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteCobranza = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuCuentasXCobrar = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuCobrosRealizados = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuPanelCuentasCobrar = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuClientesComprobantesPago = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuComprobantesPagoEmitidos = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuComprobantesPagoCancelados = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReportesComplementoPagoPendientes = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabCompras = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabComprasPeriodo = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabComprasCuentasPagar = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabComprasPagos = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabOrdenesCompra = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabCotizacionesPeriodo = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuPanelCuentasPagar = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuProveedoresComprasMensuales = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReportesClientesMas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteClienteSinVenta = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteClientePriductosAgrupados = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteClienteVentasGlobalesAgrupadas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteClientesNuevos = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteArtesanos = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuClienteReporteUltimaVenta = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuClientesMejoresClientes = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuGYM = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rMenuReporteProductosMas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuVentasFamiliaSubFamilia = New Telerik.WinControls.UI.RadMenuItem()
-        Me.frmVentasConUnidadConversion = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteEspecialUtilidad = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuVentasParaRutas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuMedicamentoReceta = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem32 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem35 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuExistenciaCeros = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuContabComisionistas = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem7 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem8 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem9 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem13 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem64 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem99 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReportesVendedorComisionFamilia = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuVendedoresProductosComision = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuReporteUsuarios = New Telerik.WinControls.UI.RadMenuItem()
-        Me.RadMenuItem66 = New Telerik.WinControls.UI.RadMenuItem()
-        Me.rmenuGraficaIngresos = New Telerik.WinControls.UI.RadMenuItem()
         Me.rmenuProveedores = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem3 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem4 = New Telerik.WinControls.UI.RadMenuItem()
@@ -264,6 +190,80 @@ Partial Class frmPrincipal
         Me.RadMenuItem52 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem53 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem67 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rMenuReportes = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteProductos = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem83 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem84 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem85 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem86 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem87 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem88 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem89 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem90 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem91 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem92 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem93 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem2 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem21 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuGraficas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteCFDi = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteCFDIPeriodo = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem10 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem11 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem106 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem107 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuNotasCredito = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem104 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem105 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuRetenciones = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem33 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem34 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteCobranza = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuCuentasXCobrar = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuCobrosRealizados = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuPanelCuentasCobrar = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuClientesComprobantesPago = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuComprobantesPagoEmitidos = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuComprobantesPagoCancelados = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReportesComplementoPagoPendientes = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabCompras = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabComprasPeriodo = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabComprasCuentasPagar = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabComprasPagos = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabOrdenesCompra = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabCotizacionesPeriodo = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuPanelCuentasPagar = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuProveedoresComprasMensuales = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReportesClientesMas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteClienteSinVenta = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteClientePriductosAgrupados = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteClienteVentasGlobalesAgrupadas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteClientesNuevos = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteArtesanos = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuClienteReporteUltimaVenta = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuClientesMejoresClientes = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuGYM = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rMenuReporteProductosMas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuVentasFamiliaSubFamilia = New Telerik.WinControls.UI.RadMenuItem()
+        Me.frmVentasConUnidadConversion = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteEspecialUtilidad = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuVentasParaRutas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuMedicamentoReceta = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem32 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem35 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuExistenciaCeros = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuContabComisionistas = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem7 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem8 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem9 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem13 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem64 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem99 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReportesVendedorComisionFamilia = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuVendedoresProductosComision = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuReporteUsuarios = New Telerik.WinControls.UI.RadMenuItem()
+        Me.RadMenuItem66 = New Telerik.WinControls.UI.RadMenuItem()
+        Me.rmenuGraficaIngresos = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem55 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem56 = New Telerik.WinControls.UI.RadMenuItem()
         Me.RadMenuItem57 = New Telerik.WinControls.UI.RadMenuItem()
@@ -292,7 +292,7 @@ Partial Class frmPrincipal
         'rmenuPrincipal
         '
         Me.rmenuPrincipal.Dock = System.Windows.Forms.DockStyle.Top
-        Me.rmenuPrincipal.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rMenuConfiguracion, Me.rmenuCatalogos, Me.rmenuClientes, Me.rmenuProductos, Me.rMenuReportes, Me.rmenuProveedores, Me.rMenuOperaciones, Me.rmenuPuntodeVenta, Me.rmenuNomina})
+        Me.rmenuPrincipal.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rMenuConfiguracion, Me.rmenuCatalogos, Me.rmenuClientes, Me.rmenuProductos, Me.rmenuProveedores, Me.rMenuOperaciones, Me.rmenuPuntodeVenta, Me.rmenuNomina, Me.rMenuReportes})
         Me.rmenuPrincipal.Location = New System.Drawing.Point(0, 0)
         Me.rmenuPrincipal.Name = "rmenuPrincipal"
         Me.rmenuPrincipal.Size = New System.Drawing.Size(1024, 24)
@@ -812,463 +812,6 @@ Partial Class frmPrincipal
         Me.rmenuActualizarExistenciasPedidosWEB.Name = "rmenuActualizarExistenciasPedidosWEB"
         Me.rmenuActualizarExistenciasPedidosWEB.Tag = "317"
         Me.rmenuActualizarExistenciasPedidosWEB.Text = "Actualizar existencias de pedidos WEB"
-        '
-        'rMenuReportes
-        '
-        Me.rMenuReportes.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteProductos, Me.rmenuGraficas, Me.rmenuReporteCFDi, Me.rmenuReporteCobranza, Me.rmenuContabCompras, Me.rmenuReportesClientesMas, Me.rMenuReporteProductosMas, Me.rmenuContabComisionistas, Me.rmenuReporteUsuarios, Me.rmenuGraficaIngresos})
-        Me.rMenuReportes.Name = "rMenuReportes"
-        Me.rMenuReportes.Tag = "4"
-        Me.rMenuReportes.Text = "Reportes"
-        '
-        'rmenuReporteProductos
-        '
-        Me.rmenuReporteProductos.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem83, Me.RadMenuItem84, Me.RadMenuItem85, Me.RadMenuItem86, Me.RadMenuItem87, Me.RadMenuItem88, Me.RadMenuItem89, Me.RadMenuItem90, Me.RadMenuItem91, Me.RadMenuItem92, Me.RadMenuItem93, Me.RadMenuItem2, Me.RadMenuItem21})
-        Me.rmenuReporteProductos.Name = "rmenuReporteProductos"
-        Me.rmenuReporteProductos.Tag = "41"
-        Me.rmenuReporteProductos.Text = "Productos e inventarios"
-        '
-        'RadMenuItem83
-        '
-        Me.RadMenuItem83.Name = "RadMenuItem83"
-        Me.RadMenuItem83.Tag = "411"
-        Me.RadMenuItem83.Text = "Inventario general"
-        '
-        'RadMenuItem84
-        '
-        Me.RadMenuItem84.Name = "RadMenuItem84"
-        Me.RadMenuItem84.Tag = "412"
-        Me.RadMenuItem84.Text = "Inventario de máximos"
-        '
-        'RadMenuItem85
-        '
-        Me.RadMenuItem85.Name = "RadMenuItem85"
-        Me.RadMenuItem85.Tag = "413"
-        Me.RadMenuItem85.Text = "Inventario de mínimos"
-        '
-        'RadMenuItem86
-        '
-        Me.RadMenuItem86.Name = "RadMenuItem86"
-        Me.RadMenuItem86.Tag = "414"
-        Me.RadMenuItem86.Text = "Inventario negativo"
-        '
-        'RadMenuItem87
-        '
-        Me.RadMenuItem87.Name = "RadMenuItem87"
-        Me.RadMenuItem87.Tag = "415"
-        Me.RadMenuItem87.Text = "Resumen por familia"
-        '
-        'RadMenuItem88
-        '
-        Me.RadMenuItem88.Name = "RadMenuItem88"
-        Me.RadMenuItem88.Tag = "416"
-        Me.RadMenuItem88.Text = "Movimiento de productos"
-        '
-        'RadMenuItem89
-        '
-        Me.RadMenuItem89.Name = "RadMenuItem89"
-        Me.RadMenuItem89.Tag = "417"
-        Me.RadMenuItem89.Text = "Costo de lo vendido"
-        '
-        'RadMenuItem90
-        '
-        Me.RadMenuItem90.Name = "RadMenuItem90"
-        Me.RadMenuItem90.Tag = "418"
-        Me.RadMenuItem90.Text = "Costo de lo comprado"
-        '
-        'RadMenuItem91
-        '
-        Me.RadMenuItem91.Name = "RadMenuItem91"
-        Me.RadMenuItem91.Tag = "419"
-        Me.RadMenuItem91.Text = "Ajustes de productos"
-        '
-        'RadMenuItem92
-        '
-        Me.RadMenuItem92.Name = "RadMenuItem92"
-        Me.RadMenuItem92.Tag = "420"
-        Me.RadMenuItem92.Text = "Inventario con existencias"
-        '
-        'RadMenuItem93
-        '
-        Me.RadMenuItem93.Name = "RadMenuItem93"
-        Me.RadMenuItem93.Tag = "421"
-        Me.RadMenuItem93.Text = "Costo de inventario por familia"
-        '
-        'RadMenuItem2
-        '
-        Me.RadMenuItem2.Name = "RadMenuItem2"
-        Me.RadMenuItem2.Tag = "422"
-        Me.RadMenuItem2.Text = "Ventas con existencias"
-        '
-        'RadMenuItem21
-        '
-        Me.RadMenuItem21.Name = "RadMenuItem21"
-        Me.RadMenuItem21.Tag = "423"
-        Me.RadMenuItem21.Text = "Ventas mensuales"
-        '
-        'rmenuGraficas
-        '
-        Me.rmenuGraficas.Name = "rmenuGraficas"
-        Me.rmenuGraficas.Tag = "42"
-        Me.rmenuGraficas.Text = "Gráficas"
-        '
-        'rmenuReporteCFDi
-        '
-        Me.rmenuReporteCFDi.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteCFDIPeriodo, Me.RadMenuItem106, Me.RadMenuItem107, Me.rmenuNotasCredito, Me.rmenuRetenciones})
-        Me.rmenuReporteCFDi.Name = "rmenuReporteCFDi"
-        Me.rmenuReporteCFDi.Tag = "43"
-        Me.rmenuReporteCFDi.Text = "CFDI"
-        '
-        'rmenuReporteCFDIPeriodo
-        '
-        Me.rmenuReporteCFDIPeriodo.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem10, Me.RadMenuItem11})
-        Me.rmenuReporteCFDIPeriodo.Name = "rmenuReporteCFDIPeriodo"
-        Me.rmenuReporteCFDIPeriodo.Tag = "431"
-        Me.rmenuReporteCFDIPeriodo.Text = "CFDI por período"
-        '
-        'RadMenuItem10
-        '
-        Me.RadMenuItem10.Name = "RadMenuItem10"
-        Me.RadMenuItem10.Tag = "4311"
-        Me.RadMenuItem10.Text = "CFDI emitidos por período"
-        '
-        'RadMenuItem11
-        '
-        Me.RadMenuItem11.Name = "RadMenuItem11"
-        Me.RadMenuItem11.Tag = "4312"
-        Me.RadMenuItem11.Text = "CFDI cancelados por período"
-        '
-        'RadMenuItem106
-        '
-        Me.RadMenuItem106.Name = "RadMenuItem106"
-        Me.RadMenuItem106.Tag = "432"
-        Me.RadMenuItem106.Text = "Ventas por período"
-        '
-        'RadMenuItem107
-        '
-        Me.RadMenuItem107.Name = "RadMenuItem107"
-        Me.RadMenuItem107.Tag = "433"
-        Me.RadMenuItem107.Text = "Ventas canceladas por período"
-        '
-        'rmenuNotasCredito
-        '
-        Me.rmenuNotasCredito.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem104, Me.RadMenuItem105})
-        Me.rmenuNotasCredito.Name = "rmenuNotasCredito"
-        Me.rmenuNotasCredito.Tag = "434"
-        Me.rmenuNotasCredito.Text = "Notas de crédito"
-        '
-        'RadMenuItem104
-        '
-        Me.RadMenuItem104.Name = "RadMenuItem104"
-        Me.RadMenuItem104.Tag = "4341"
-        Me.RadMenuItem104.Text = "Notas de crédito por período"
-        '
-        'RadMenuItem105
-        '
-        Me.RadMenuItem105.Name = "RadMenuItem105"
-        Me.RadMenuItem105.Tag = "4342"
-        Me.RadMenuItem105.Text = "Notas de crédito canceladas"
-        '
-        'rmenuRetenciones
-        '
-        Me.rmenuRetenciones.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem33, Me.RadMenuItem34})
-        Me.rmenuRetenciones.Name = "rmenuRetenciones"
-        Me.rmenuRetenciones.Tag = "435"
-        Me.rmenuRetenciones.Text = "Retenciones"
-        '
-        'RadMenuItem33
-        '
-        Me.RadMenuItem33.Name = "RadMenuItem33"
-        Me.RadMenuItem33.Tag = "4351"
-        Me.RadMenuItem33.Text = "Retenciones por período"
-        '
-        'RadMenuItem34
-        '
-        Me.RadMenuItem34.Name = "RadMenuItem34"
-        Me.RadMenuItem34.Tag = "4352"
-        Me.RadMenuItem34.Text = "Retenciones canceladas"
-        '
-        'rmenuReporteCobranza
-        '
-        Me.rmenuReporteCobranza.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuCuentasXCobrar, Me.rmenuCobrosRealizados, Me.rmenuPanelCuentasCobrar, Me.rmenuClientesComprobantesPago})
-        Me.rmenuReporteCobranza.Name = "rmenuReporteCobranza"
-        Me.rmenuReporteCobranza.Tag = "44"
-        Me.rmenuReporteCobranza.Text = "Cobranza"
-        '
-        'rmenuCuentasXCobrar
-        '
-        Me.rmenuCuentasXCobrar.Name = "rmenuCuentasXCobrar"
-        Me.rmenuCuentasXCobrar.Tag = "441"
-        Me.rmenuCuentasXCobrar.Text = "Cuentas por cobrar"
-        '
-        'rmenuCobrosRealizados
-        '
-        Me.rmenuCobrosRealizados.Name = "rmenuCobrosRealizados"
-        Me.rmenuCobrosRealizados.Tag = "442"
-        Me.rmenuCobrosRealizados.Text = "Cobros realizados"
-        '
-        'rmenuPanelCuentasCobrar
-        '
-        Me.rmenuPanelCuentasCobrar.Name = "rmenuPanelCuentasCobrar"
-        Me.rmenuPanelCuentasCobrar.Tag = "443"
-        Me.rmenuPanelCuentasCobrar.Text = "Panel de cuentas por cobrar"
-        '
-        'rmenuClientesComprobantesPago
-        '
-        Me.rmenuClientesComprobantesPago.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuComprobantesPagoEmitidos, Me.rmenuComprobantesPagoCancelados, Me.rmenuReportesComplementoPagoPendientes})
-        Me.rmenuClientesComprobantesPago.Name = "rmenuClientesComprobantesPago"
-        Me.rmenuClientesComprobantesPago.Tag = "444"
-        Me.rmenuClientesComprobantesPago.Text = "Comprobantes de pago"
-        '
-        'rmenuComprobantesPagoEmitidos
-        '
-        Me.rmenuComprobantesPagoEmitidos.Name = "rmenuComprobantesPagoEmitidos"
-        Me.rmenuComprobantesPagoEmitidos.Tag = "4441"
-        Me.rmenuComprobantesPagoEmitidos.Text = "Comprobantes de pago emitidos"
-        '
-        'rmenuComprobantesPagoCancelados
-        '
-        Me.rmenuComprobantesPagoCancelados.Name = "rmenuComprobantesPagoCancelados"
-        Me.rmenuComprobantesPagoCancelados.Tag = "4442"
-        Me.rmenuComprobantesPagoCancelados.Text = "Comprobantes de pago cancelados"
-        '
-        'rmenuReportesComplementoPagoPendientes
-        '
-        Me.rmenuReportesComplementoPagoPendientes.Name = "rmenuReportesComplementoPagoPendientes"
-        Me.rmenuReportesComplementoPagoPendientes.Tag = "4443"
-        Me.rmenuReportesComplementoPagoPendientes.Text = "Complementos de pago pendientes"
-        '
-        'rmenuContabCompras
-        '
-        Me.rmenuContabCompras.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuContabComprasPeriodo, Me.rmenuContabComprasCuentasPagar, Me.rmenuContabComprasPagos, Me.rmenuContabOrdenesCompra, Me.rmenuContabCotizacionesPeriodo, Me.rmenuPanelCuentasPagar, Me.rmenuProveedoresComprasMensuales})
-        Me.rmenuContabCompras.Name = "rmenuContabCompras"
-        Me.rmenuContabCompras.Tag = "45"
-        Me.rmenuContabCompras.Text = "Compras"
-        '
-        'rmenuContabComprasPeriodo
-        '
-        Me.rmenuContabComprasPeriodo.Name = "rmenuContabComprasPeriodo"
-        Me.rmenuContabComprasPeriodo.Tag = "451"
-        Me.rmenuContabComprasPeriodo.Text = "Compras por período"
-        '
-        'rmenuContabComprasCuentasPagar
-        '
-        Me.rmenuContabComprasCuentasPagar.Name = "rmenuContabComprasCuentasPagar"
-        Me.rmenuContabComprasCuentasPagar.Tag = "452"
-        Me.rmenuContabComprasCuentasPagar.Text = "Cuentas por pagar"
-        '
-        'rmenuContabComprasPagos
-        '
-        Me.rmenuContabComprasPagos.Name = "rmenuContabComprasPagos"
-        Me.rmenuContabComprasPagos.Tag = "453"
-        Me.rmenuContabComprasPagos.Text = "Pagos a proveedores"
-        '
-        'rmenuContabOrdenesCompra
-        '
-        Me.rmenuContabOrdenesCompra.Name = "rmenuContabOrdenesCompra"
-        Me.rmenuContabOrdenesCompra.Tag = "454"
-        Me.rmenuContabOrdenesCompra.Text = "Órdenes de compra por período"
-        '
-        'rmenuContabCotizacionesPeriodo
-        '
-        Me.rmenuContabCotizacionesPeriodo.Name = "rmenuContabCotizacionesPeriodo"
-        Me.rmenuContabCotizacionesPeriodo.Tag = "455"
-        Me.rmenuContabCotizacionesPeriodo.Text = "Cotizaciones por período"
-        '
-        'rmenuPanelCuentasPagar
-        '
-        Me.rmenuPanelCuentasPagar.Name = "rmenuPanelCuentasPagar"
-        Me.rmenuPanelCuentasPagar.Tag = "456"
-        Me.rmenuPanelCuentasPagar.Text = "Panel de cuentas por pagar"
-        '
-        'rmenuProveedoresComprasMensuales
-        '
-        Me.rmenuProveedoresComprasMensuales.Name = "rmenuProveedoresComprasMensuales"
-        Me.rmenuProveedoresComprasMensuales.Tag = "457"
-        Me.rmenuProveedoresComprasMensuales.Text = "Compras mensuales por proveedor"
-        '
-        'rmenuReportesClientesMas
-        '
-        Me.rmenuReportesClientesMas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteClienteSinVenta, Me.rmenuReporteClientePriductosAgrupados, Me.rmenuReporteClienteVentasGlobalesAgrupadas, Me.rmenuReporteClientesNuevos, Me.rmenuReporteArtesanos, Me.rmenuClienteReporteUltimaVenta, Me.rmenuClientesMejoresClientes, Me.rmenuGYM})
-        Me.rmenuReportesClientesMas.Name = "rmenuReportesClientesMas"
-        Me.rmenuReportesClientesMas.Tag = "46"
-        Me.rmenuReportesClientesMas.Text = "Clientes"
-        '
-        'rmenuReporteClienteSinVenta
-        '
-        Me.rmenuReporteClienteSinVenta.Name = "rmenuReporteClienteSinVenta"
-        Me.rmenuReporteClienteSinVenta.Tag = "461"
-        Me.rmenuReporteClienteSinVenta.Text = "Clientes sin ventas"
-        '
-        'rmenuReporteClientePriductosAgrupados
-        '
-        Me.rmenuReporteClientePriductosAgrupados.Name = "rmenuReporteClientePriductosAgrupados"
-        Me.rmenuReporteClientePriductosAgrupados.Tag = "462"
-        Me.rmenuReporteClientePriductosAgrupados.Text = "Productos agrupados por cliente"
-        '
-        'rmenuReporteClienteVentasGlobalesAgrupadas
-        '
-        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Name = "rmenuReporteClienteVentasGlobalesAgrupadas"
-        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Tag = "463"
-        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Text = "Ventas globales por cliente"
-        '
-        'rmenuReporteClientesNuevos
-        '
-        Me.rmenuReporteClientesNuevos.Name = "rmenuReporteClientesNuevos"
-        Me.rmenuReporteClientesNuevos.Tag = "464"
-        Me.rmenuReporteClientesNuevos.Text = "Clientes nuevos"
-        '
-        'rmenuReporteArtesanos
-        '
-        Me.rmenuReporteArtesanos.Name = "rmenuReporteArtesanos"
-        Me.rmenuReporteArtesanos.Tag = "465"
-        Me.rmenuReporteArtesanos.Text = "Artesanos"
-        '
-        'rmenuClienteReporteUltimaVenta
-        '
-        Me.rmenuClienteReporteUltimaVenta.Name = "rmenuClienteReporteUltimaVenta"
-        Me.rmenuClienteReporteUltimaVenta.Tag = "466"
-        Me.rmenuClienteReporteUltimaVenta.Text = "Última venta por cliente"
-        '
-        'rmenuClientesMejoresClientes
-        '
-        Me.rmenuClientesMejoresClientes.Name = "rmenuClientesMejoresClientes"
-        Me.rmenuClientesMejoresClientes.Tag = "467"
-        Me.rmenuClientesMejoresClientes.Text = "Mejores clientes"
-        '
-        'rmenuGYM
-        '
-        Me.rmenuGYM.Name = "rmenuGYM"
-        Me.rmenuGYM.Tag = "468"
-        Me.rmenuGYM.Text = "Membresías por vencer"
-        '
-        'rMenuReporteProductosMas
-        '
-        Me.rMenuReporteProductosMas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuVentasFamiliaSubFamilia, Me.frmVentasConUnidadConversion, Me.rmenuReporteEspecialUtilidad, Me.rmenuVentasParaRutas, Me.rmenuMedicamentoReceta, Me.RadMenuItem32, Me.RadMenuItem35, Me.rmenuExistenciaCeros})
-        Me.rMenuReporteProductosMas.Name = "rMenuReporteProductosMas"
-        Me.rMenuReporteProductosMas.Tag = "47"
-        Me.rMenuReporteProductosMas.Text = "Ventas de productos"
-        '
-        'rmenuVentasFamiliaSubFamilia
-        '
-        Me.rmenuVentasFamiliaSubFamilia.Name = "rmenuVentasFamiliaSubFamilia"
-        Me.rmenuVentasFamiliaSubFamilia.Tag = "471"
-        Me.rmenuVentasFamiliaSubFamilia.Text = "Ventas por familia y subfamilia"
-        '
-        'frmVentasConUnidadConversion
-        '
-        Me.frmVentasConUnidadConversion.Name = "frmVentasConUnidadConversion"
-        Me.frmVentasConUnidadConversion.Tag = "472"
-        Me.frmVentasConUnidadConversion.Text = "Ventas con unidad de conversión"
-        '
-        'rmenuReporteEspecialUtilidad
-        '
-        Me.rmenuReporteEspecialUtilidad.Name = "rmenuReporteEspecialUtilidad"
-        Me.rmenuReporteEspecialUtilidad.Tag = "473"
-        Me.rmenuReporteEspecialUtilidad.Text = "Reporte especial de utilidad"
-        '
-        'rmenuVentasParaRutas
-        '
-        Me.rmenuVentasParaRutas.Name = "rmenuVentasParaRutas"
-        Me.rmenuVentasParaRutas.Tag = "474"
-        Me.rmenuVentasParaRutas.Text = "Ventas para rutas"
-        '
-        'rmenuMedicamentoReceta
-        '
-        Me.rmenuMedicamentoReceta.Name = "rmenuMedicamentoReceta"
-        Me.rmenuMedicamentoReceta.Tag = "475"
-        Me.rmenuMedicamentoReceta.Text = "Medicamentos con receta"
-        '
-        'RadMenuItem32
-        '
-        Me.RadMenuItem32.Name = "RadMenuItem32"
-        Me.RadMenuItem32.Tag = "476"
-        Me.RadMenuItem32.Text = "Lotes caducos"
-        '
-        'RadMenuItem35
-        '
-        Me.RadMenuItem35.Name = "RadMenuItem35"
-        Me.RadMenuItem35.Tag = "477"
-        Me.RadMenuItem35.Text = "Existencias por talla y color"
-        '
-        'rmenuExistenciaCeros
-        '
-        Me.rmenuExistenciaCeros.Name = "rmenuExistenciaCeros"
-        Me.rmenuExistenciaCeros.Tag = "478"
-        Me.rmenuExistenciaCeros.Text = "Existencias en ceros"
-        '
-        'rmenuContabComisionistas
-        '
-        Me.rmenuContabComisionistas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem7, Me.RadMenuItem8, Me.RadMenuItem9, Me.RadMenuItem13, Me.RadMenuItem64, Me.RadMenuItem99, Me.rmenuReportesVendedorComisionFamilia, Me.rmenuVendedoresProductosComision})
-        Me.rmenuContabComisionistas.Name = "rmenuContabComisionistas"
-        Me.rmenuContabComisionistas.Tag = "48"
-        Me.rmenuContabComisionistas.Text = "Comisionistas"
-        '
-        'RadMenuItem7
-        '
-        Me.RadMenuItem7.Name = "RadMenuItem7"
-        Me.RadMenuItem7.Tag = "481"
-        Me.RadMenuItem7.Text = "Comisiones generadas"
-        '
-        'RadMenuItem8
-        '
-        Me.RadMenuItem8.Name = "RadMenuItem8"
-        Me.RadMenuItem8.Tag = "482"
-        Me.RadMenuItem8.Text = "Comisiones por pagar"
-        '
-        'RadMenuItem9
-        '
-        Me.RadMenuItem9.Name = "RadMenuItem9"
-        Me.RadMenuItem9.Tag = "483"
-        Me.RadMenuItem9.Text = "Comisiones pagadas"
-        '
-        'RadMenuItem13
-        '
-        Me.RadMenuItem13.Name = "RadMenuItem13"
-        Me.RadMenuItem13.Tag = "484"
-        Me.RadMenuItem13.Text = "Pagos de comisiones"
-        '
-        'RadMenuItem64
-        '
-        Me.RadMenuItem64.Name = "RadMenuItem64"
-        Me.RadMenuItem64.Tag = "485"
-        Me.RadMenuItem64.Text = "Ventas por comisionista"
-        '
-        'RadMenuItem99
-        '
-        Me.RadMenuItem99.Name = "RadMenuItem99"
-        Me.RadMenuItem99.Tag = "486"
-        Me.RadMenuItem99.Text = "Bitácora de comisionistas"
-        '
-        'rmenuReportesVendedorComisionFamilia
-        '
-        Me.rmenuReportesVendedorComisionFamilia.Name = "rmenuReportesVendedorComisionFamilia"
-        Me.rmenuReportesVendedorComisionFamilia.Tag = "487"
-        Me.rmenuReportesVendedorComisionFamilia.Text = "Vendedores y comisión por familia"
-        '
-        'rmenuVendedoresProductosComision
-        '
-        Me.rmenuVendedoresProductosComision.Name = "rmenuVendedoresProductosComision"
-        Me.rmenuVendedoresProductosComision.Tag = "488"
-        Me.rmenuVendedoresProductosComision.Text = "Vendedores y productos con comisión"
-        '
-        'rmenuReporteUsuarios
-        '
-        Me.rmenuReporteUsuarios.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem66})
-        Me.rmenuReporteUsuarios.Name = "rmenuReporteUsuarios"
-        Me.rmenuReporteUsuarios.Tag = "49"
-        Me.rmenuReporteUsuarios.Text = "Usuarios"
-        '
-        'RadMenuItem66
-        '
-        Me.RadMenuItem66.Name = "RadMenuItem66"
-        Me.RadMenuItem66.Tag = "491"
-        Me.RadMenuItem66.Text = "Ventas por usuario"
-        '
-        'rmenuGraficaIngresos
-        '
-        Me.rmenuGraficaIngresos.Name = "rmenuGraficaIngresos"
-        Me.rmenuGraficaIngresos.Tag = "410"
-        Me.rmenuGraficaIngresos.Text = "Estadística de ventas"
         '
         'rmenuProveedores
         '
@@ -1831,6 +1374,463 @@ Partial Class frmPrincipal
         Me.RadMenuItem67.Name = "RadMenuItem67"
         Me.RadMenuItem67.Tag = "87"
         Me.RadMenuItem67.Text = "Imprimir checador"
+        '
+        'rMenuReportes
+        '
+        Me.rMenuReportes.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteProductos, Me.rmenuGraficas, Me.rmenuReporteCFDi, Me.rmenuReporteCobranza, Me.rmenuContabCompras, Me.rmenuReportesClientesMas, Me.rMenuReporteProductosMas, Me.rmenuContabComisionistas, Me.rmenuReporteUsuarios, Me.rmenuGraficaIngresos})
+        Me.rMenuReportes.Name = "rMenuReportes"
+        Me.rMenuReportes.Tag = "4"
+        Me.rMenuReportes.Text = "Reportes"
+        '
+        'rmenuReporteProductos
+        '
+        Me.rmenuReporteProductos.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem83, Me.RadMenuItem84, Me.RadMenuItem85, Me.RadMenuItem86, Me.RadMenuItem87, Me.RadMenuItem88, Me.RadMenuItem89, Me.RadMenuItem90, Me.RadMenuItem91, Me.RadMenuItem92, Me.RadMenuItem93, Me.RadMenuItem2, Me.RadMenuItem21})
+        Me.rmenuReporteProductos.Name = "rmenuReporteProductos"
+        Me.rmenuReporteProductos.Tag = "41"
+        Me.rmenuReporteProductos.Text = "Productos e inventarios"
+        '
+        'RadMenuItem83
+        '
+        Me.RadMenuItem83.Name = "RadMenuItem83"
+        Me.RadMenuItem83.Tag = "411"
+        Me.RadMenuItem83.Text = "Inventario general"
+        '
+        'RadMenuItem84
+        '
+        Me.RadMenuItem84.Name = "RadMenuItem84"
+        Me.RadMenuItem84.Tag = "412"
+        Me.RadMenuItem84.Text = "Inventario de máximos"
+        '
+        'RadMenuItem85
+        '
+        Me.RadMenuItem85.Name = "RadMenuItem85"
+        Me.RadMenuItem85.Tag = "413"
+        Me.RadMenuItem85.Text = "Inventario de mínimos"
+        '
+        'RadMenuItem86
+        '
+        Me.RadMenuItem86.Name = "RadMenuItem86"
+        Me.RadMenuItem86.Tag = "414"
+        Me.RadMenuItem86.Text = "Inventario negativo"
+        '
+        'RadMenuItem87
+        '
+        Me.RadMenuItem87.Name = "RadMenuItem87"
+        Me.RadMenuItem87.Tag = "415"
+        Me.RadMenuItem87.Text = "Resumen por familia"
+        '
+        'RadMenuItem88
+        '
+        Me.RadMenuItem88.Name = "RadMenuItem88"
+        Me.RadMenuItem88.Tag = "416"
+        Me.RadMenuItem88.Text = "Movimiento de productos"
+        '
+        'RadMenuItem89
+        '
+        Me.RadMenuItem89.Name = "RadMenuItem89"
+        Me.RadMenuItem89.Tag = "417"
+        Me.RadMenuItem89.Text = "Costo de lo vendido"
+        '
+        'RadMenuItem90
+        '
+        Me.RadMenuItem90.Name = "RadMenuItem90"
+        Me.RadMenuItem90.Tag = "418"
+        Me.RadMenuItem90.Text = "Costo de lo comprado"
+        '
+        'RadMenuItem91
+        '
+        Me.RadMenuItem91.Name = "RadMenuItem91"
+        Me.RadMenuItem91.Tag = "419"
+        Me.RadMenuItem91.Text = "Ajustes de productos"
+        '
+        'RadMenuItem92
+        '
+        Me.RadMenuItem92.Name = "RadMenuItem92"
+        Me.RadMenuItem92.Tag = "420"
+        Me.RadMenuItem92.Text = "Inventario con existencias"
+        '
+        'RadMenuItem93
+        '
+        Me.RadMenuItem93.Name = "RadMenuItem93"
+        Me.RadMenuItem93.Tag = "421"
+        Me.RadMenuItem93.Text = "Costo de inventario por familia"
+        '
+        'RadMenuItem2
+        '
+        Me.RadMenuItem2.Name = "RadMenuItem2"
+        Me.RadMenuItem2.Tag = "422"
+        Me.RadMenuItem2.Text = "Ventas con existencias"
+        '
+        'RadMenuItem21
+        '
+        Me.RadMenuItem21.Name = "RadMenuItem21"
+        Me.RadMenuItem21.Tag = "423"
+        Me.RadMenuItem21.Text = "Ventas mensuales"
+        '
+        'rmenuGraficas
+        '
+        Me.rmenuGraficas.Name = "rmenuGraficas"
+        Me.rmenuGraficas.Tag = "42"
+        Me.rmenuGraficas.Text = "Gráficas"
+        '
+        'rmenuReporteCFDi
+        '
+        Me.rmenuReporteCFDi.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteCFDIPeriodo, Me.RadMenuItem106, Me.RadMenuItem107, Me.rmenuNotasCredito, Me.rmenuRetenciones})
+        Me.rmenuReporteCFDi.Name = "rmenuReporteCFDi"
+        Me.rmenuReporteCFDi.Tag = "43"
+        Me.rmenuReporteCFDi.Text = "CFDI"
+        '
+        'rmenuReporteCFDIPeriodo
+        '
+        Me.rmenuReporteCFDIPeriodo.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem10, Me.RadMenuItem11})
+        Me.rmenuReporteCFDIPeriodo.Name = "rmenuReporteCFDIPeriodo"
+        Me.rmenuReporteCFDIPeriodo.Tag = "431"
+        Me.rmenuReporteCFDIPeriodo.Text = "CFDI por período"
+        '
+        'RadMenuItem10
+        '
+        Me.RadMenuItem10.Name = "RadMenuItem10"
+        Me.RadMenuItem10.Tag = "4311"
+        Me.RadMenuItem10.Text = "CFDI emitidos por período"
+        '
+        'RadMenuItem11
+        '
+        Me.RadMenuItem11.Name = "RadMenuItem11"
+        Me.RadMenuItem11.Tag = "4312"
+        Me.RadMenuItem11.Text = "CFDI cancelados por período"
+        '
+        'RadMenuItem106
+        '
+        Me.RadMenuItem106.Name = "RadMenuItem106"
+        Me.RadMenuItem106.Tag = "432"
+        Me.RadMenuItem106.Text = "Ventas por período"
+        '
+        'RadMenuItem107
+        '
+        Me.RadMenuItem107.Name = "RadMenuItem107"
+        Me.RadMenuItem107.Tag = "433"
+        Me.RadMenuItem107.Text = "Ventas canceladas por período"
+        '
+        'rmenuNotasCredito
+        '
+        Me.rmenuNotasCredito.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem104, Me.RadMenuItem105})
+        Me.rmenuNotasCredito.Name = "rmenuNotasCredito"
+        Me.rmenuNotasCredito.Tag = "434"
+        Me.rmenuNotasCredito.Text = "Notas de crédito"
+        '
+        'RadMenuItem104
+        '
+        Me.RadMenuItem104.Name = "RadMenuItem104"
+        Me.RadMenuItem104.Tag = "4341"
+        Me.RadMenuItem104.Text = "Notas de crédito por período"
+        '
+        'RadMenuItem105
+        '
+        Me.RadMenuItem105.Name = "RadMenuItem105"
+        Me.RadMenuItem105.Tag = "4342"
+        Me.RadMenuItem105.Text = "Notas de crédito canceladas"
+        '
+        'rmenuRetenciones
+        '
+        Me.rmenuRetenciones.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem33, Me.RadMenuItem34})
+        Me.rmenuRetenciones.Name = "rmenuRetenciones"
+        Me.rmenuRetenciones.Tag = "435"
+        Me.rmenuRetenciones.Text = "Retenciones"
+        '
+        'RadMenuItem33
+        '
+        Me.RadMenuItem33.Name = "RadMenuItem33"
+        Me.RadMenuItem33.Tag = "4351"
+        Me.RadMenuItem33.Text = "Retenciones por período"
+        '
+        'RadMenuItem34
+        '
+        Me.RadMenuItem34.Name = "RadMenuItem34"
+        Me.RadMenuItem34.Tag = "4352"
+        Me.RadMenuItem34.Text = "Retenciones canceladas"
+        '
+        'rmenuReporteCobranza
+        '
+        Me.rmenuReporteCobranza.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuCuentasXCobrar, Me.rmenuCobrosRealizados, Me.rmenuPanelCuentasCobrar, Me.rmenuClientesComprobantesPago})
+        Me.rmenuReporteCobranza.Name = "rmenuReporteCobranza"
+        Me.rmenuReporteCobranza.Tag = "44"
+        Me.rmenuReporteCobranza.Text = "Cobranza"
+        '
+        'rmenuCuentasXCobrar
+        '
+        Me.rmenuCuentasXCobrar.Name = "rmenuCuentasXCobrar"
+        Me.rmenuCuentasXCobrar.Tag = "441"
+        Me.rmenuCuentasXCobrar.Text = "Cuentas por cobrar"
+        '
+        'rmenuCobrosRealizados
+        '
+        Me.rmenuCobrosRealizados.Name = "rmenuCobrosRealizados"
+        Me.rmenuCobrosRealizados.Tag = "442"
+        Me.rmenuCobrosRealizados.Text = "Cobros realizados"
+        '
+        'rmenuPanelCuentasCobrar
+        '
+        Me.rmenuPanelCuentasCobrar.Name = "rmenuPanelCuentasCobrar"
+        Me.rmenuPanelCuentasCobrar.Tag = "443"
+        Me.rmenuPanelCuentasCobrar.Text = "Panel de cuentas por cobrar"
+        '
+        'rmenuClientesComprobantesPago
+        '
+        Me.rmenuClientesComprobantesPago.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuComprobantesPagoEmitidos, Me.rmenuComprobantesPagoCancelados, Me.rmenuReportesComplementoPagoPendientes})
+        Me.rmenuClientesComprobantesPago.Name = "rmenuClientesComprobantesPago"
+        Me.rmenuClientesComprobantesPago.Tag = "444"
+        Me.rmenuClientesComprobantesPago.Text = "Comprobantes de pago"
+        '
+        'rmenuComprobantesPagoEmitidos
+        '
+        Me.rmenuComprobantesPagoEmitidos.Name = "rmenuComprobantesPagoEmitidos"
+        Me.rmenuComprobantesPagoEmitidos.Tag = "4441"
+        Me.rmenuComprobantesPagoEmitidos.Text = "Comprobantes de pago emitidos"
+        '
+        'rmenuComprobantesPagoCancelados
+        '
+        Me.rmenuComprobantesPagoCancelados.Name = "rmenuComprobantesPagoCancelados"
+        Me.rmenuComprobantesPagoCancelados.Tag = "4442"
+        Me.rmenuComprobantesPagoCancelados.Text = "Comprobantes de pago cancelados"
+        '
+        'rmenuReportesComplementoPagoPendientes
+        '
+        Me.rmenuReportesComplementoPagoPendientes.Name = "rmenuReportesComplementoPagoPendientes"
+        Me.rmenuReportesComplementoPagoPendientes.Tag = "4443"
+        Me.rmenuReportesComplementoPagoPendientes.Text = "Complementos de pago pendientes"
+        '
+        'rmenuContabCompras
+        '
+        Me.rmenuContabCompras.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuContabComprasPeriodo, Me.rmenuContabComprasCuentasPagar, Me.rmenuContabComprasPagos, Me.rmenuContabOrdenesCompra, Me.rmenuContabCotizacionesPeriodo, Me.rmenuPanelCuentasPagar, Me.rmenuProveedoresComprasMensuales})
+        Me.rmenuContabCompras.Name = "rmenuContabCompras"
+        Me.rmenuContabCompras.Tag = "45"
+        Me.rmenuContabCompras.Text = "Compras"
+        '
+        'rmenuContabComprasPeriodo
+        '
+        Me.rmenuContabComprasPeriodo.Name = "rmenuContabComprasPeriodo"
+        Me.rmenuContabComprasPeriodo.Tag = "451"
+        Me.rmenuContabComprasPeriodo.Text = "Compras por período"
+        '
+        'rmenuContabComprasCuentasPagar
+        '
+        Me.rmenuContabComprasCuentasPagar.Name = "rmenuContabComprasCuentasPagar"
+        Me.rmenuContabComprasCuentasPagar.Tag = "452"
+        Me.rmenuContabComprasCuentasPagar.Text = "Cuentas por pagar"
+        '
+        'rmenuContabComprasPagos
+        '
+        Me.rmenuContabComprasPagos.Name = "rmenuContabComprasPagos"
+        Me.rmenuContabComprasPagos.Tag = "453"
+        Me.rmenuContabComprasPagos.Text = "Pagos a proveedores"
+        '
+        'rmenuContabOrdenesCompra
+        '
+        Me.rmenuContabOrdenesCompra.Name = "rmenuContabOrdenesCompra"
+        Me.rmenuContabOrdenesCompra.Tag = "454"
+        Me.rmenuContabOrdenesCompra.Text = "Órdenes de compra por período"
+        '
+        'rmenuContabCotizacionesPeriodo
+        '
+        Me.rmenuContabCotizacionesPeriodo.Name = "rmenuContabCotizacionesPeriodo"
+        Me.rmenuContabCotizacionesPeriodo.Tag = "455"
+        Me.rmenuContabCotizacionesPeriodo.Text = "Cotizaciones por período"
+        '
+        'rmenuPanelCuentasPagar
+        '
+        Me.rmenuPanelCuentasPagar.Name = "rmenuPanelCuentasPagar"
+        Me.rmenuPanelCuentasPagar.Tag = "456"
+        Me.rmenuPanelCuentasPagar.Text = "Panel de cuentas por pagar"
+        '
+        'rmenuProveedoresComprasMensuales
+        '
+        Me.rmenuProveedoresComprasMensuales.Name = "rmenuProveedoresComprasMensuales"
+        Me.rmenuProveedoresComprasMensuales.Tag = "457"
+        Me.rmenuProveedoresComprasMensuales.Text = "Compras mensuales por proveedor"
+        '
+        'rmenuReportesClientesMas
+        '
+        Me.rmenuReportesClientesMas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuReporteClienteSinVenta, Me.rmenuReporteClientePriductosAgrupados, Me.rmenuReporteClienteVentasGlobalesAgrupadas, Me.rmenuReporteClientesNuevos, Me.rmenuReporteArtesanos, Me.rmenuClienteReporteUltimaVenta, Me.rmenuClientesMejoresClientes, Me.rmenuGYM})
+        Me.rmenuReportesClientesMas.Name = "rmenuReportesClientesMas"
+        Me.rmenuReportesClientesMas.Tag = "46"
+        Me.rmenuReportesClientesMas.Text = "Clientes"
+        '
+        'rmenuReporteClienteSinVenta
+        '
+        Me.rmenuReporteClienteSinVenta.Name = "rmenuReporteClienteSinVenta"
+        Me.rmenuReporteClienteSinVenta.Tag = "461"
+        Me.rmenuReporteClienteSinVenta.Text = "Clientes sin ventas"
+        '
+        'rmenuReporteClientePriductosAgrupados
+        '
+        Me.rmenuReporteClientePriductosAgrupados.Name = "rmenuReporteClientePriductosAgrupados"
+        Me.rmenuReporteClientePriductosAgrupados.Tag = "462"
+        Me.rmenuReporteClientePriductosAgrupados.Text = "Productos agrupados por cliente"
+        '
+        'rmenuReporteClienteVentasGlobalesAgrupadas
+        '
+        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Name = "rmenuReporteClienteVentasGlobalesAgrupadas"
+        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Tag = "463"
+        Me.rmenuReporteClienteVentasGlobalesAgrupadas.Text = "Ventas globales por cliente"
+        '
+        'rmenuReporteClientesNuevos
+        '
+        Me.rmenuReporteClientesNuevos.Name = "rmenuReporteClientesNuevos"
+        Me.rmenuReporteClientesNuevos.Tag = "464"
+        Me.rmenuReporteClientesNuevos.Text = "Clientes nuevos"
+        '
+        'rmenuReporteArtesanos
+        '
+        Me.rmenuReporteArtesanos.Name = "rmenuReporteArtesanos"
+        Me.rmenuReporteArtesanos.Tag = "465"
+        Me.rmenuReporteArtesanos.Text = "Artesanos"
+        '
+        'rmenuClienteReporteUltimaVenta
+        '
+        Me.rmenuClienteReporteUltimaVenta.Name = "rmenuClienteReporteUltimaVenta"
+        Me.rmenuClienteReporteUltimaVenta.Tag = "466"
+        Me.rmenuClienteReporteUltimaVenta.Text = "Última venta por cliente"
+        '
+        'rmenuClientesMejoresClientes
+        '
+        Me.rmenuClientesMejoresClientes.Name = "rmenuClientesMejoresClientes"
+        Me.rmenuClientesMejoresClientes.Tag = "467"
+        Me.rmenuClientesMejoresClientes.Text = "Mejores clientes"
+        '
+        'rmenuGYM
+        '
+        Me.rmenuGYM.Name = "rmenuGYM"
+        Me.rmenuGYM.Tag = "468"
+        Me.rmenuGYM.Text = "Membresías por vencer"
+        '
+        'rMenuReporteProductosMas
+        '
+        Me.rMenuReporteProductosMas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuVentasFamiliaSubFamilia, Me.frmVentasConUnidadConversion, Me.rmenuReporteEspecialUtilidad, Me.rmenuVentasParaRutas, Me.rmenuMedicamentoReceta, Me.RadMenuItem32, Me.RadMenuItem35, Me.rmenuExistenciaCeros})
+        Me.rMenuReporteProductosMas.Name = "rMenuReporteProductosMas"
+        Me.rMenuReporteProductosMas.Tag = "47"
+        Me.rMenuReporteProductosMas.Text = "Ventas de productos"
+        '
+        'rmenuVentasFamiliaSubFamilia
+        '
+        Me.rmenuVentasFamiliaSubFamilia.Name = "rmenuVentasFamiliaSubFamilia"
+        Me.rmenuVentasFamiliaSubFamilia.Tag = "471"
+        Me.rmenuVentasFamiliaSubFamilia.Text = "Ventas por familia y subfamilia"
+        '
+        'frmVentasConUnidadConversion
+        '
+        Me.frmVentasConUnidadConversion.Name = "frmVentasConUnidadConversion"
+        Me.frmVentasConUnidadConversion.Tag = "472"
+        Me.frmVentasConUnidadConversion.Text = "Ventas con unidad de conversión"
+        '
+        'rmenuReporteEspecialUtilidad
+        '
+        Me.rmenuReporteEspecialUtilidad.Name = "rmenuReporteEspecialUtilidad"
+        Me.rmenuReporteEspecialUtilidad.Tag = "473"
+        Me.rmenuReporteEspecialUtilidad.Text = "Reporte especial de utilidad"
+        '
+        'rmenuVentasParaRutas
+        '
+        Me.rmenuVentasParaRutas.Name = "rmenuVentasParaRutas"
+        Me.rmenuVentasParaRutas.Tag = "474"
+        Me.rmenuVentasParaRutas.Text = "Ventas para rutas"
+        '
+        'rmenuMedicamentoReceta
+        '
+        Me.rmenuMedicamentoReceta.Name = "rmenuMedicamentoReceta"
+        Me.rmenuMedicamentoReceta.Tag = "475"
+        Me.rmenuMedicamentoReceta.Text = "Medicamentos con receta"
+        '
+        'RadMenuItem32
+        '
+        Me.RadMenuItem32.Name = "RadMenuItem32"
+        Me.RadMenuItem32.Tag = "476"
+        Me.RadMenuItem32.Text = "Lotes caducos"
+        '
+        'RadMenuItem35
+        '
+        Me.RadMenuItem35.Name = "RadMenuItem35"
+        Me.RadMenuItem35.Tag = "477"
+        Me.RadMenuItem35.Text = "Existencias por talla y color"
+        '
+        'rmenuExistenciaCeros
+        '
+        Me.rmenuExistenciaCeros.Name = "rmenuExistenciaCeros"
+        Me.rmenuExistenciaCeros.Tag = "478"
+        Me.rmenuExistenciaCeros.Text = "Existencias en ceros"
+        '
+        'rmenuContabComisionistas
+        '
+        Me.rmenuContabComisionistas.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem7, Me.RadMenuItem8, Me.RadMenuItem9, Me.RadMenuItem13, Me.RadMenuItem64, Me.RadMenuItem99, Me.rmenuReportesVendedorComisionFamilia, Me.rmenuVendedoresProductosComision})
+        Me.rmenuContabComisionistas.Name = "rmenuContabComisionistas"
+        Me.rmenuContabComisionistas.Tag = "48"
+        Me.rmenuContabComisionistas.Text = "Comisionistas"
+        '
+        'RadMenuItem7
+        '
+        Me.RadMenuItem7.Name = "RadMenuItem7"
+        Me.RadMenuItem7.Tag = "481"
+        Me.RadMenuItem7.Text = "Comisiones generadas"
+        '
+        'RadMenuItem8
+        '
+        Me.RadMenuItem8.Name = "RadMenuItem8"
+        Me.RadMenuItem8.Tag = "482"
+        Me.RadMenuItem8.Text = "Comisiones por pagar"
+        '
+        'RadMenuItem9
+        '
+        Me.RadMenuItem9.Name = "RadMenuItem9"
+        Me.RadMenuItem9.Tag = "483"
+        Me.RadMenuItem9.Text = "Comisiones pagadas"
+        '
+        'RadMenuItem13
+        '
+        Me.RadMenuItem13.Name = "RadMenuItem13"
+        Me.RadMenuItem13.Tag = "484"
+        Me.RadMenuItem13.Text = "Pagos de comisiones"
+        '
+        'RadMenuItem64
+        '
+        Me.RadMenuItem64.Name = "RadMenuItem64"
+        Me.RadMenuItem64.Tag = "485"
+        Me.RadMenuItem64.Text = "Ventas por comisionista"
+        '
+        'RadMenuItem99
+        '
+        Me.RadMenuItem99.Name = "RadMenuItem99"
+        Me.RadMenuItem99.Tag = "486"
+        Me.RadMenuItem99.Text = "Bitácora de comisionistas"
+        '
+        'rmenuReportesVendedorComisionFamilia
+        '
+        Me.rmenuReportesVendedorComisionFamilia.Name = "rmenuReportesVendedorComisionFamilia"
+        Me.rmenuReportesVendedorComisionFamilia.Tag = "487"
+        Me.rmenuReportesVendedorComisionFamilia.Text = "Vendedores y comisión por familia"
+        '
+        'rmenuVendedoresProductosComision
+        '
+        Me.rmenuVendedoresProductosComision.Name = "rmenuVendedoresProductosComision"
+        Me.rmenuVendedoresProductosComision.Tag = "488"
+        Me.rmenuVendedoresProductosComision.Text = "Vendedores y productos con comisión"
+        '
+        'rmenuReporteUsuarios
+        '
+        Me.rmenuReporteUsuarios.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem66})
+        Me.rmenuReporteUsuarios.Name = "rmenuReporteUsuarios"
+        Me.rmenuReporteUsuarios.Tag = "49"
+        Me.rmenuReporteUsuarios.Text = "Usuarios"
+        '
+        'RadMenuItem66
+        '
+        Me.RadMenuItem66.Name = "RadMenuItem66"
+        Me.RadMenuItem66.Tag = "491"
+        Me.RadMenuItem66.Text = "Ventas por usuario"
+        '
+        'rmenuGraficaIngresos
+        '
+        Me.rmenuGraficaIngresos.Name = "rmenuGraficaIngresos"
+        Me.rmenuGraficaIngresos.Tag = "410"
+        Me.rmenuGraficaIngresos.Text = "Estadística de ventas"
         '
         'RadMenu1
         '

@@ -468,6 +468,21 @@ Partial Public Class frmProductos
         If Not cargando Then HuboCambios = True
     End Sub
 
+    Private Sub lnkEnPedido_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkEnPedido.LinkClicked
+        ' The quantity held by customers' orders, and what is left of the stock.
+        If txtidProducto.Text = "" Then Exit Sub
+        Using conn As New SqlConnection(StringConection)
+            Dim enPedido As Decimal = CDec(Val(datos.LoadDataSet("SELECT dbo.fnExistenciaBloqueada(@idProducto)", {New SqlParameter("@idProducto", CInt(txtidProducto.Text))}, conn).Rows(0)(0).ToString))
+            datos.ShowMessage("En pedido: " & Format(enPedido, "#,##0.##") & vbCrLf & "Disponible: " & Format(Val(txtExistencia.Text) - enPedido, "#,##0.##"), DatosEmpresa.Nombre)
+        End Using
+    End Sub
+
+    Private Sub Importe_MouseEnter(sender As Object, e As EventArgs) Handles txtPrecio.MouseEnter, txtPrecioCompra.MouseEnter
+        ' The amount with VAT, as a tip.
+        Dim importe As TextBox = CType(sender, TextBox)
+        ToolTip1.SetToolTip(importe, "Con IVA: " & Format(Val(importe.Text) * FactorIVA(), "#,##0.00"))
+    End Sub
+
     Private Sub txtPrecioUtilidad_Leave(sender As Object, e As EventArgs) Handles txtPrecioUtilidad.Leave
         If txtPrecioUtilidad.Text.Trim = "" Then Exit Sub
         txtPrecio.Text = Format(Val(txtPrecioCompra.Text) + Val(txtPrecioUtilidad.Text), "0.00")

@@ -35,7 +35,7 @@ Partial Public Class frmPuntodeVenta
         Dim PrecioInicial As Double = dgDetalle.Rows(NumeroFila).Cells("clPrecioInicial").Value
 
         Dim PrecioFinal As Double = dgDetalle.Rows(NumeroFila).Cells("clPrecioFinal").Value
-        Dim idProducto As Integer = dgDetalle.Rows(NumeroFila).Cells("clidproducto").Value
+        Dim idProducto As Integer = dgDetalle.Rows(NumeroFila).Cells("clidProducto").Value
         Dim Paquete As Integer = dgDetalle.Rows(NumeroFila).Cells("clesPaquete").Value
         vTienePresentacion = dgDetalle.Rows(NumeroFila).Cells("clPresentacion").Value
         c = 0
@@ -174,7 +174,7 @@ Partial Public Class frmPuntodeVenta
     ''' means 0.16). With 125.28, 16 and 8, the result is 8.00. When IEPS is 0, txtIEPS is left
     ''' unchanged.
     ''' </summary>
-    Private Sub txtPrecio_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtPrecio_TextChanged(sender As Object, e As EventArgs) Handles txtPrecio.TextChanged
         If txtPorcientoIEPS.Text <> "" And txtPrecio.Text <> "" Then
             If CDbl(txtPorcientoIEPS.Text) > 0 Then
                 Dim vPrecioSinCalculoIeps = CDbl(txtPrecio.Text)
@@ -200,7 +200,7 @@ Partial Public Class frmPuntodeVenta
     ''' <summary>
     ''' The checks run in order, and only the first failing one is reported.
     ''' </summary>
-    Private Sub btnPedidos_Click(sender As Object, e As EventArgs)
+    Private Sub btnPedidos_Click(sender As Object, e As EventArgs) Handles btnPedidos.Click
 
         If cbTipoDocumento.SelectedValue = 0 Then
             MessageBox.Show("Debe seleccionar el tipo de documento.", "Información incompleta.", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -27,7 +27,7 @@ Public Class frmPuntoVentaDetalleLote
         Me.InitializeComponent()
     End Sub
 
-    Private Sub txtCantidad_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCantidad_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCantidad.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
             btnGuardar.PerformClick()
         End If

@@ -8,7 +8,7 @@ Imports ThoughtWorks.QRCode.Codec
 Partial Public Class frmPuntodeVenta
     Inherits Form
 
-    Private Sub dgDetalle_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub dgDetalle_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dgDetalle.KeyPress
 
 
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then 'Para que no marque error con la tecla enter
@@ -25,7 +25,7 @@ Partial Public Class frmPuntodeVenta
             Dim vCantidad As Double = 0
 
             If e.KeyChar = "+" Then
-                Dim clCantidad As Double = CDbl(sender.Rows(rowIndex).Cells("clcantidad").Value)
+                Dim clCantidad As Double = CDbl(sender.Rows(rowIndex).Cells("clCantidad").Value)
                 If rowIndex >= 0 Then
 
                     clCantidad += 1
@@ -38,7 +38,7 @@ Partial Public Class frmPuntodeVenta
                         End If
 
                     End If
-                    sender.Rows(rowIndex).Cells("clcantidad").Value = clCantidad
+                    sender.Rows(rowIndex).Cells("clCantidad").Value = clCantidad
                     ' A package line is followed by its item rows, marked "-1". Every later row
                     ' with that mark is removed and the items are added again for the new
                     ' quantity.
@@ -62,14 +62,14 @@ Partial Public Class frmPuntodeVenta
 
 
             If e.KeyChar = "-" Then
-                Dim clCantidad As Double = CDbl(sender.Rows(rowIndex).Cells("clcantidad").Value)
+                Dim clCantidad As Double = CDbl(sender.Rows(rowIndex).Cells("clCantidad").Value)
                 If rowIndex >= 0 Then
 
                     clCantidad -= 1
                     ' Minus never takes the quantity below 1. At 1 the quantity stays the same,
                     ' but the line is still recalculated below.
                     If clCantidad >= 1 Then
-                        sender.Rows(rowIndex).Cells("clcantidad").Value = clCantidad
+                        sender.Rows(rowIndex).Cells("clCantidad").Value = clCantidad
                         If clesPaquete > 0 Then
                             For i As Integer = (rowIndex + 1) To sender.Rows.Count - 1
                                 If sender.Rows(i).Cells("clesPaquete").Value = "-1" Then
@@ -151,7 +151,7 @@ Partial Public Class frmPuntodeVenta
 
             End If
 
-            vCantidad = sender.Rows(rowIndex).Cells("clcantidad").Value
+            vCantidad = sender.Rows(rowIndex).Cells("clCantidad").Value
 
             Dim vPrecioConPromocion As Decimal = 0
             ' A promotion replaces any price chosen by a digit key. It is looked up with the

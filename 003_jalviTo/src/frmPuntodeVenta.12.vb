@@ -107,7 +107,7 @@ Partial Public Class frmPuntodeVenta
         End If
         Timer1.Enabled = False
     End Sub
-    Private Sub dgProductoPresentacion_Leave(sender As Object, e As EventArgs)
+    Private Sub dgProductoPresentacion_Leave(sender As Object, e As EventArgs) Handles dgProductoPresentacion.Leave
         Dim NumFilaPresentacion As Integer
         If Me.dgProductoPresentacion.RowCount > 0 Then
             If dgProductoPresentacion.SelectedCells.Count > 0 Then
@@ -177,7 +177,7 @@ Partial Public Class frmPuntodeVenta
         End If
     End Sub
 
-    Private Sub dgDetalle_CellEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellEnter
         Try
             Dim row As String = e.RowIndex
             Dim column As String = dgDetalle.Rows(row).Cells("clidProducto").Value
@@ -231,7 +231,7 @@ Partial Public Class frmPuntodeVenta
                     Dim strTara As String
                     Dim vIdProd As Integer
 
-                    idProducto = dgDetalle.Rows(i).Cells("clidproducto").Value
+                    idProducto = dgDetalle.Rows(i).Cells("clidProducto").Value
                     ' The entered percentage becomes a fraction: 10 becomes 0.10.
                     ' clPorcentajeDescuento stores this fraction, and SustituirArticulo reads it
                     ' back as one.
@@ -298,7 +298,7 @@ Partial Public Class frmPuntodeVenta
         GC.Collect()
         ld_idFacturaDesdePuntoVenta = ""
     End Sub
-    Private Sub btnCFDi_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnCFDi_Click(sender As System.Object, e As System.EventArgs) Handles btnCFDi.Click
         ' txtFacturado holds the Boolean's text, so this compares against "True" exactly.
         If txtFacturado.Text = "True" Then
             ClassDatos.datos.ShowErrorMessage("Este ticket ya está facturado", DatosEmpresa.Nombre)
@@ -307,7 +307,7 @@ Partial Public Class frmPuntodeVenta
         Facturar()
     End Sub
 
-    Private Sub btnCobros_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnCobros_Click(sender As System.Object, e As System.EventArgs) Handles btnCobros.Click
         Dim nfrmCobros As frmCobros
 
         nfrmCobros = New frmCobros(arrDatosCliente(3), txtidFactura.Text, txtTotal.Text, True)
@@ -344,7 +344,7 @@ Partial Public Class frmPuntodeVenta
 
     End Sub
 
-    Private Sub btnAyuda_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnAyuda_Click(sender As System.Object, e As System.EventArgs) Handles btnAyuda.Click
         Dim ofrmAyudaPuntoVenta As frmAyudaPuntoVenta
         ofrmAyudaPuntoVenta = New frmAyudaPuntoVenta
         ofrmAyudaPuntoVenta.StartPosition = FormStartPosition.CenterScreen
@@ -353,13 +353,13 @@ Partial Public Class frmPuntodeVenta
         GC.Collect()
     End Sub
 
-    Private Sub txtPlacas_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPlacas_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtPlacas.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             btnAgregar.PerformClick()
         End If
     End Sub
 
-    Private Sub txtFolioHolograma_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtFolioHolograma_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtFolioHolograma.KeyPress
         ' The integer filter runs before the Enter check, so a plain Enter still adds the item.
         Call SoloEnterosTextBox(sender, e)
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
@@ -530,7 +530,7 @@ Partial Public Class frmPuntodeVenta
         ActualizaTotal()
 
     End Sub
-    Private Sub btnSimilares_Click(sender As Object, e As EventArgs)
+    Private Sub btnSimilares_Click(sender As Object, e As EventArgs) Handles btnSimilares.Click
         Dim vIdProd As Integer
         Dim vNombre As String
         Dim vNumFila As Integer

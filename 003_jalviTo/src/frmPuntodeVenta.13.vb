@@ -6,7 +6,7 @@ Partial Public Class frmPuntodeVenta
     ''' <summary>
     ''' Permite hacer calculos para la entrada del precio con o sin IVA del producto
     ''' </summary>
-    Private Sub chkIVA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkIVA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkIVA.CheckedChanged
         'Si viene marcada la opcion de iva, entonces el precio lo multiplicamos por el iva
         'sino, solo lo ponemos sin iva
         If chkIVA.Checked Then
@@ -34,7 +34,7 @@ Partial Public Class frmPuntodeVenta
     ''' <summary>
     ''' Despliega el menu touch con las familias disponibles.
     ''' </summary>
-    Private Sub btnTouch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTouch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTouch.Click
         LimpiaPanelFamilias()
         ' Opening the touch menu discards any lines staged but not yet added.
         dgPanelProductos.Rows.Clear()
@@ -454,7 +454,7 @@ Partial Public Class frmPuntodeVenta
     ''' This sends each line staged from the touch panel through the normal add flow, then hides the
     ''' touch controls. With no staged rows, nothing is added and the panel still closes.
     ''' </summary>
-    Private Sub RadButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadButton1.Click
         For contPan = 0 To dgPanelProductos.RowCount - 1 Step 1
 
             ' The cells are read by column name, so they must match the order used in
@@ -595,11 +595,11 @@ Partial Public Class frmPuntodeVenta
 
     End Sub
 
-    Private Sub txtCantidadPanel_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCantidadPanel_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCantidadPanel.KeyPress
         NumConFracTextBox(sender, e)
     End Sub
 
-    Private Sub btnSumarProducto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSumarProducto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSumarProducto.Click
         ' With VB's + on a String and an Integer, the text is converted to a number and added,
         ' e.g. "2" becomes "3" and "1.5" becomes "2.5".
         txtCantidadPanel.Text = txtCantidadPanel.Text + 1

@@ -17,7 +17,7 @@ Partial Public Class frmPuntodeVenta
     Friend WithEvents chkMayorista As CheckBox
     Public WithEvents txtFechaProximoPago As MaskedTextBox
 
-    Private Sub btnRestarProducto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRestarProducto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestarProducto.Click
         ' The quantity only goes down while it is above 1. Text that is not numeric makes CDbl
         ' throw.
         If CDbl(txtCantidadPanel.Text) > 1 Then
@@ -25,14 +25,14 @@ Partial Public Class frmPuntodeVenta
         End If
 
     End Sub
-    Private Sub dgPanelProductos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgPanelProductos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgPanelProductos.CellContentClick
         ' Only a click in the delete button column removes the row.
         If (Me.dgPanelProductos.Columns(e.ColumnIndex).Name = "clPanelEliminar") Then
             Me.dgPanelProductos.Rows.RemoveAt(e.RowIndex)
         End If
     End Sub
 
-    Private Sub chkMayorista_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkMayorista_CheckedChanged(sender As Object, e As EventArgs) Handles chkMayorista.CheckedChanged
         ' When the grid is empty, nothing is recalculated and focus stays where it is.
         If dgDetalle.RowCount > 0 Then
             If chkMayorista.Checked Then
@@ -41,7 +41,7 @@ Partial Public Class frmPuntodeVenta
                 ' catalog price is fetched.
                 For fila As Integer = 0 To dgDetalle.RowCount - 1
 
-                    Dim Identificador As Integer = dgDetalle.Rows(fila).Cells("clidproducto").Value
+                    Dim Identificador As Integer = dgDetalle.Rows(fila).Cells("clidProducto").Value
 
                     ' This returns 0 when the product is not found or the query fails, and every
                     ' amount on the row then becomes 0.
@@ -104,7 +104,7 @@ Partial Public Class frmPuntodeVenta
 
                 For fila As Integer = 0 To dgDetalle.RowCount - 1
 
-                    Dim Identificador As Integer = dgDetalle.Rows(fila).Cells("clidproducto").Value
+                    Dim Identificador As Integer = dgDetalle.Rows(fila).Cells("clidProducto").Value
 
                     Dim vPrecioFinal As Double = fmDamePrecioVenta(Identificador)
 
@@ -257,7 +257,7 @@ Partial Public Class frmPuntodeVenta
 
         End Using
     End Function
-    Private Sub btnRecargas_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnRecargas_Click(sender As System.Object, e As System.EventArgs) Handles btnRecargas.Click
         Dim conceptoSca As New frmRecargasCaptura
         conceptoSca.StartPosition = FormStartPosition.CenterScreen
         conceptoSca.ShowDialog()
@@ -267,7 +267,7 @@ Partial Public Class frmPuntodeVenta
         GC.Collect()
     End Sub
 
-    Private Sub txtFechaProximoPago_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFechaProximoPago_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFechaProximoPago.Leave
 
         Dim fechitaaux As DateTime
 

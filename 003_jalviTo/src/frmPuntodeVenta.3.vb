@@ -216,7 +216,7 @@ Partial Public Class frmPuntodeVenta
         End Using
     End Sub
 
-    Private Sub txtPorcentajeDescuento_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtPorcentajeDescuento_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPorcentajeDescuento.KeyPress
         NumConFracPositivos(sender, e)
 
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then

@@ -31,7 +31,7 @@ Partial Public Class frmPuntodeVenta
     ''' Handles delete, series, lot and size clicks on the cart grid. Clicks on the header row
     ''' (RowIndex -1) do nothing.
     ''' </summary>
-    Private Sub dgDetalle_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
         ' A disabled save button marks the ticket as already saved, so the cart is locked from
         ' then on.
         If btnGuardar.Enabled = False Then
@@ -109,7 +109,7 @@ Partial Public Class frmPuntodeVenta
                 frm = Me
                 Dim intRow As Integer = e.RowIndex
                 Dim idProducto As String = sender.Rows(intRow).Cells("clidProducto").Value
-                Dim cantidad As String = sender.Rows(intRow).Cells("clcantidad").Value
+                Dim cantidad As String = sender.Rows(intRow).Cells("clCantidad").Value
                 Dim idProductoSeries As String = sender.Rows(intRow).Cells("clidProductoSeries").Value
 
                 Dim frmSerie As New frmPuntoVentaDetalleSerie(frm, idProducto, cantidad, intRow, idProductoSeries)
@@ -129,7 +129,7 @@ Partial Public Class frmPuntodeVenta
                 frm = Me
                 Dim intRows As Integer = e.RowIndex
                 Dim idProducto As String = sender.Rows(intRows).Cells("clidProducto").Value
-                Dim cantidad As String = sender.Rows(intRows).Cells("clcantidad").Value
+                Dim cantidad As String = sender.Rows(intRows).Cells("clCantidad").Value
                 Dim idProductoLotes As String = sender.Rows(intRows).Cells("clidProductoLotes").Value
 
                 Dim frmLote As New frmPuntoVentaDetalleLote(frm, idProducto, cantidad, intRows, idProductoLotes)
@@ -149,7 +149,7 @@ Partial Public Class frmPuntodeVenta
                 frm = Me
                 Dim intRows As Integer = e.RowIndex
                 Dim idProducto As String = sender.Rows(intRows).Cells("clidProducto").Value
-                Dim cantidad As String = sender.Rows(intRows).Cells("clcantidad").Value
+                Dim cantidad As String = sender.Rows(intRows).Cells("clCantidad").Value
                 Dim idProductoTallas As String = sender.Rows(intRows).Cells("clidProductoTallas").Value
 
                 Dim frmTalla As New frmPuntoVentaDetalleTalla(frm, idProducto, cantidad, intRows, idProductoTallas)
@@ -172,7 +172,7 @@ Partial Public Class frmPuntodeVenta
         ' With VentaPrecioCeros = "0", one zero-price line blocks the whole sale.
         If ContaConfiguracion.VentaPrecioCeros = "0" Then
             For x = 0 To dgDetalle.Rows.Count - 1
-                Dim Preciot As Double = dgDetalle.Rows(x).Cells("clPrecioFInal").Value
+                Dim Preciot As Double = dgDetalle.Rows(x).Cells("clPrecioFinal").Value
                 If Preciot = 0 Then
                     ShowErrorMessage("No se permite venta de productos con precio en ceros", DatosEmpresa.Nombre)
                     Exit Sub

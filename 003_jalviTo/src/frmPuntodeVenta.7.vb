@@ -12,7 +12,7 @@ Partial Public Class frmPuntodeVenta
 
     Dim DesdeIdentificador As Boolean
     Dim vTienePresentacion As Integer
-    Private Sub dgClientes_Leave(sender As Object, e As System.EventArgs)
+    Private Sub dgClientes_Leave(sender As Object, e As System.EventArgs) Handles dgClientes.Leave
         Try
             If dgClientes.RowCount > 0 Then
                 If dgClientes.SelectedCells.Count > 0 Then
@@ -68,7 +68,7 @@ Partial Public Class frmPuntodeVenta
     ''' Handling Enter stops the grid's default move to the next row, so the selected row is the one
     ''' taken on Leave.
     ''' </summary>
-    Private Sub dgClientes_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgClientes_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgClientes.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
         End If
@@ -76,13 +76,13 @@ Partial Public Class frmPuntodeVenta
     ''' <summary>
     ''' Moving focus out of the grid fires dgClientes_Leave, which loads the customer.
     ''' </summary>
-    Private Sub dgClientes_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgClientes_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgClientes.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtIdentificador.Focus()
         End If
     End Sub
 
-    Private Sub dgProductos_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductos_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgProductos.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
         End If
@@ -90,18 +90,18 @@ Partial Public Class frmPuntodeVenta
     ''' <summary>
     ''' Clearing DesdeIdentificador lets the matching KeyUp send focus to the quantity box.
     ''' </summary>
-    Private Sub dgProductoPresentacion_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductoPresentacion_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgProductoPresentacion.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
             DesdeIdentificador = False
         End If
     End Sub
-    Private Sub dgProductos_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductos_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgProductos.KeyUp
         If e.KeyCode = Keys.Enter Then
             txtCantidad.Focus()
         End If
     End Sub
-    Private Sub dgProductoPresentacion_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgProductoPresentacion_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgProductoPresentacion.KeyUp
         ' When the grid was opened from the identifier, the Enter that opened it must not jump to
         ' quantity.
         If e.KeyCode = Keys.Enter And Not DesdeIdentificador Then
@@ -109,7 +109,7 @@ Partial Public Class frmPuntodeVenta
         End If
     End Sub
 
-    Private Sub dgProductos_Leave(sender As Object, e As System.EventArgs)
+    Private Sub dgProductos_Leave(sender As Object, e As System.EventArgs) Handles dgProductos.Leave
         Try
             If dgProductos.RowCount > 0 Then
                 If dgProductos.SelectedCells.Count > 0 Then

@@ -301,7 +301,7 @@ Partial Public Class frmPuntodeVenta
     ''' Keyboard shortcuts. Ctrl+T, Ctrl+D and Ctrl+F clear the sale before loading quotations, a
     ''' customer order or a preloaded ticket.
     ''' </summary>
-    Private Sub frmPuntodeVenta_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub frmPuntodeVenta_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyData
             Case Keys.F1
                 Dim frm As New frmAyudaPuntoVenta
@@ -411,7 +411,7 @@ Partial Public Class frmPuntodeVenta
     ''' Saved tickets (Guardar disabled) cannot be edited. With price permission, quantity and price
     ''' cells open the item editor; any other cell edits the line's notes.
     ''' </summary>
-    Private Sub dgDetalle_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetalle_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentDoubleClick
         If btnGuardar.Enabled = False Then
             datos.ShowErrorMessage("Este ticket ya está guardado, no se puede modificar.", DatosEmpresa.Nombre)
             Exit Sub
@@ -447,7 +447,7 @@ Partial Public Class frmPuntodeVenta
         NumConFracPositivos(sender, e)
     End Sub
 
-    Private Sub btnCalculadora_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnCalculadora_Click(sender As System.Object, e As System.EventArgs) Handles btnCalculadora.Click
         Process.Start(MyApp)
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class frmPuntodeVenta
     ''' The first row added creates the pending-ticket header; later rows find the id already filled
     ''' and reuse it. No header is created when the company RFC is EMP010101AA1.
     ''' </summary>
-    Private Sub dgDetalle_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs)
+    Private Sub dgDetalle_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles dgDetalle.RowsAdded
         If DatosEmpresa.RFC <> "EMP010101AA1" Then
             If txtidTicketPendiente.Text = "" Then
                 txtidTicketPendiente.Text = AgregarEncabezadoTicketPendiente()

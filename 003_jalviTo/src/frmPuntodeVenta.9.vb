@@ -200,7 +200,7 @@ Partial Public Class frmPuntodeVenta
         Return coleccion
     End Function
 
-    Private Sub btnImprimirCuenta_Click(sender As Object, e As EventArgs)
+    Private Sub btnImprimirCuenta_Click(sender As Object, e As EventArgs) Handles btnImprimirCuenta.Click
         ' Printing is skipped only when the company's RFC equals this exact value. For every other
         ' RFC the account ticket form opens modally.
         If DatosEmpresa.RFC <> "AAA010101AAA" Then
@@ -217,7 +217,7 @@ Partial Public Class frmPuntodeVenta
     ''' Enter turns the typed quantity into a net quantity and adds the product in the same
     ''' keystroke. Other keys only go through NumConFracTextBox.
     ''' </summary>
-    Private Sub txtTara_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtTara_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTara.KeyPress
         NumConFracTextBox(sender, e)
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
             ' Both boxes must hold text CDbl can parse in the current culture, or this throws. For

@@ -65,7 +65,7 @@ Public Class frmRecargasRegistro
 
             data.Append("&forzarActivacion=1")
 
-            Dim oHTTP_Request As System.Net.WebRequest = System.Net.WebRequest.Create("https://taecel.com/app/api/RegistroCuenta")
+            Dim oHTTP_Request As System.Net.WebRequest = System.Net.WebRequest.Create(My.Settings.RecargasURL & "RegistroCuenta")
             ' Establecemos Datos de la peticion
             oHTTP_Request.ContentType = "application/x-www-form-urlencoded"
             oHTTP_Request.Method = "POST"

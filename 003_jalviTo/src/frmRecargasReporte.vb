@@ -27,7 +27,7 @@ Partial Public Class frmRecargasReporte
         InitializeComponent()
     End Sub
 
-    Private Sub btnCerrar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Close()
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class frmRecargasReporte
             sQuery.Append("&nip=" & DatosRecargas.nipUsuario)
             sQuery.Append("&fecha=" & sFecha)
             sQuery.Append("&bolsa=" & cBolsa)
-            Dim postReq As WebRequest = WebRequest.Create("https://taecel.com/app/api/getSales")
+            Dim postReq As WebRequest = WebRequest.Create(My.Settings.RecargasURL & "getSales")
             postReq.ContentType = "application/x-www-form-urlencoded"
             postReq.Method = "POST"
             Dim byteData() As Byte = Encoding.ASCII.GetBytes(sQuery.ToString())

@@ -60,12 +60,12 @@ Public Class frmReporteComprasMensuales
                 dgFacturas.Columns("Nombre").HeaderText = "Proveedor"
                 dgFacturas.Columns("Total").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("Total").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                dgFacturas.Columns("Fecha").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                dgFacturas.Columns("fecha").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                 dgFacturas.Columns("Cantidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
                 dgFacturas.Columns("Folio").Width = 50
                 dgFacturas.Columns("Total").Width = 65
-                dgFacturas.Columns("Fecha").Width = 75
+                dgFacturas.Columns("fecha").Width = 75
                 dgFacturas.Columns("Nombre").Width = 250
                 dgFacturas.Columns("Almacen").Width = 250
                 dgFacturas.ClearSelection()

@@ -63,7 +63,7 @@ Public Class frmReporteComprasPeriodo
                 dgCompras.Columns("idCompra").Visible = False
                 dgCompras.Columns("idProveedor").Visible = False
                 dgCompras.Columns("EmisorNombre").Visible = False
-                dgCompras.Columns("Logotipo").Visible = False
+                If dgCompras.Columns.Contains("Logotipo") Then dgCompras.Columns("Logotipo").Visible = False
                 dgCompras.Columns("FechaInicial").Visible = False
                 dgCompras.Columns("FechaFinal").Visible = False
                 dgCompras.Columns("FormaPago").Visible = False

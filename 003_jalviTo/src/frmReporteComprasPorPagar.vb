@@ -73,9 +73,9 @@ Public Class frmReporteComprasPorPagar
                 ' throws after the new data is already bound.
                 dgComprasPagar.DataSource = dtCompras
                 dgComprasPagar.Columns("Nombre").HeaderText = "Proveedor"
-                dgComprasPagar.Columns("Logotipo").Visible = False
+                If dgComprasPagar.Columns.Contains("Logotipo") Then dgComprasPagar.Columns("Logotipo").Visible = False
                 dgComprasPagar.Columns("EmisorNombre").Visible = False
-                dgComprasPagar.Columns("metodoPago").Visible = False
+                dgComprasPagar.Columns("MetodoPago").Visible = False
                 dgComprasPagar.Columns("FormaPago").Visible = False
                 dgComprasPagar.Columns("idCompra").Visible = False
                 dgComprasPagar.Columns("FechaInicial").Visible = False

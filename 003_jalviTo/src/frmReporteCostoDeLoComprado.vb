@@ -53,7 +53,7 @@ Public Class frmReporteCostoDeLoComprado
                 ' These column names must match what SPCostoDeLoComprado returns; a missing one
                 ' throws and ends in the error message below.
                 dgFacturas.Columns("FechaInicial").Visible = False
-                dgFacturas.Columns("fechaFinal").Visible = False
+                dgFacturas.Columns("FechaFinal").Visible = False
 
                 dgFacturas.Columns("CostoSinIva").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("TotalIVA").DefaultCellStyle.Format = "c"

@@ -98,11 +98,11 @@ Public Class frmReporteCostoDeLoVendido
                 ' throws, and the error is shown as a message box.
                 Me.dgFacturas.Columns("SubTotal").HeaderText = "Venta Sin"
                 Me.dgFacturas.Columns("TotalDetalle").HeaderText = "Venta Con"
-                Me.dgFacturas.Columns("CostoSinIVA").HeaderText = "Costo Sin"
+                Me.dgFacturas.Columns("CostoSinIva").HeaderText = "Costo Sin"
                 Me.dgFacturas.Columns("Costo").HeaderText = "Costo Con"
 
                 Me.dgFacturas.Columns("FechaInicial").Visible = False
-                Me.dgFacturas.Columns("fechaFinal").Visible = False
+                Me.dgFacturas.Columns("FechaFinal").Visible = False
                 ' idFactura is hidden but still read by the print handler, so the stored procedure
                 ' must keep returning it.
                 Me.dgFacturas.Columns("idFactura").Visible = False

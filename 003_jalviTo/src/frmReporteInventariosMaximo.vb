@@ -59,7 +59,7 @@ Public Class frmReporteInventariosMaximo
                 ' Nothing, the property access throws, and the Catch shows the error.
                 dgMaximo.Columns("idProducto").Visible = False
                 dgMaximo.Columns("idEmpresa").Visible = False
-                dgMaximo.Columns("Logotipo").Visible = False
+                If dgMaximo.Columns.Contains("Logotipo") Then dgMaximo.Columns("Logotipo").Visible = False
                 dgMaximo.Columns("EmisorNombre").Visible = False
 
                 ' Shows five decimals with thousands separators, e.g. 1234.5 displays as

@@ -47,7 +47,7 @@ Public Class frmReporteInventariosMinimo
                 ' return Nothing, and the error ends up in the Catch message.
                 dgMinimo.Columns("idProducto").Visible = False
                 dgMinimo.Columns("idEmpresa").Visible = False
-                dgMinimo.Columns("Logotipo").Visible = False
+                If dgMinimo.Columns.Contains("Logotipo") Then dgMinimo.Columns("Logotipo").Visible = False
                 dgMinimo.Columns("EmisorNombre").Visible = False
 
                 ' Example: 1234.5 shows as 1,234.50000, and 0 shows as 0.00000.

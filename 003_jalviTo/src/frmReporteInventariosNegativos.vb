@@ -66,7 +66,7 @@ Public Class frmReporteInventariosNegativos
                 ' Nothing and the error ends up in the catch.
                 dgMinimo.Columns("idProducto").Visible = False
                 dgMinimo.Columns("idEmpresa").Visible = False
-                dgMinimo.Columns("Logotipo").Visible = False
+                If dgMinimo.Columns.Contains("Logotipo") Then dgMinimo.Columns("Logotipo").Visible = False
                 dgMinimo.Columns("EmisorNombre").Visible = False
 
                 ' For example, -1234.5 is shown as -1,234.50000.

@@ -81,7 +81,7 @@ Partial Public Class frmReporteMovimientoProductos
                 dgFacturas.Columns("IEPS").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Total").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-                dgFacturas.Columns("Fecha").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                dgFacturas.Columns("fecha").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                 dgFacturas.Columns("Cantidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
@@ -91,7 +91,7 @@ Partial Public Class frmReporteMovimientoProductos
                 dgFacturas.Columns("IEPS").Width = 65
                 dgFacturas.Columns("Total").Width = 120
                 dgFacturas.Columns("Producto").Width = 320
-                dgFacturas.Columns("Fecha").Width = 75
+                dgFacturas.Columns("fecha").Width = 75
 
                 dgFacturas.ClearSelection()
                 strQuery = Nothing

@@ -34,6 +34,7 @@ Public Class frmRestaurantEditarArticulo
         nuevaCantidad = CDbl(txtCantidad.Text)
         nuevoPorientoDescuento = CDbl(txtPorcientoDescuento.Text)
         nuevoObservacionCuentaDetalle = txtObservacionesDetalleCuenta.Text
+        Me.Close()
     End Sub
 
     Private Sub frmEditarArticulo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

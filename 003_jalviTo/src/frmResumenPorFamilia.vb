@@ -92,7 +92,7 @@ Public Class frmResumenPorFamilia
                     dgFacturas.Columns("Obra").Visible = False
                 End If
                 dgFacturas.Columns("FechaInicial").Visible = False
-                dgFacturas.Columns("fechaFinal").Visible = False
+                dgFacturas.Columns("FechaFinal").Visible = False
                 dgFacturas.Columns("Importe").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("IVA").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("IVA").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight

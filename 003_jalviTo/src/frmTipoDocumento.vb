@@ -51,6 +51,10 @@ Public Class frmTipoDocumento
         Try
             If dgTipoDocumento.RowCount > 0 AndAlso e.RowIndex >= 0 Then
                 datos.FillControlsOnSelectRow(dgTipoDocumento, hsFields, Me)
+                ' esCFD is a number and the Si/No list holds "0"/"1" texts; the list is set only when
+                ' it differs, since under Mono a list given the value it shows loses its selection.
+                Dim esCFD As String = CStr(Val(dgTipoDocumento.CurrentRow.Cells("esCFD").Value & ""))
+                If CStr(cbesCFD.SelectedValue & "") <> esCFD Then cbesCFD.SelectedValue = esCFD
                 strOptType = "U"
             End If
         Catch ex As Exception

@@ -154,11 +154,3 @@ Public Class frmUnidadMedida
     End Sub
 
 End Class
-
-Partial Module ModuleGenerales
-    ''' <summary>
-    ''' The unit last picked in frmUnidadMedida, read back by frmCapturaUnidadMedida.
-    ''' </summary>
-    Public ld_idUnidadMedida As String = ""
-    Public ld_ClaveUnidadMedida As String = ""
-End Module

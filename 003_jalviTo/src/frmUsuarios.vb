@@ -48,7 +48,8 @@ Public Class frmUsuarios
         hsFields.Add("txtPassword", New String() {"Password", "M", "V"})
         hsFields.Add("cbTipoUsuario", New String() {"idTipoUsuario", "M", "N"})
         hsFields.Add("cbEstatus", New String() {"Estatus", "M", "V"})
-        hsFields.Add("cbidVendedor", New String() {"idVendedor", "", "N"})
+        ' 0 is no salesman; ValidateInfo reads an optional combo's text, a required one's value.
+        hsFields.Add("cbidVendedor", New String() {"idVendedor", "M", "N"})
         For Each cb As ComboBox In Banderas()
             hsFields.Add(cb.Name, New String() {cb.Name.Substring(2), "M", "V"})
         Next
@@ -117,6 +118,19 @@ Public Class frmUsuarios
         Try
             If dgUsuarios.RowCount > 0 AndAlso e.RowIndex >= 0 Then
                 FillControlsOnSelectRow(dgUsuarios, hsFields, CType(Me, Form))
+                ' The lists of numbers and of "0"/"1" texts are set from the row here, whatever the
+                ' type of the cell, and only when they differ: under Mono a list given the value it
+                ' already shows loses its selection.
+                Dim fila As DataGridViewRow = dgUsuarios.CurrentRow
+                Dim valores As New Dictionary(Of ComboBox, Object)
+                valores.Add(cbTipoUsuario, CInt(Val(fila.Cells("idTipoUsuario").Value & "")))
+                valores.Add(cbidVendedor, CInt(Val(fila.Cells("idVendedor").Value & "")))
+                For Each cb As ComboBox In Banderas()
+                    valores.Add(cb, CStr(Val(fila.Cells(cb.Name.Substring(2)).Value & "")))
+                Next
+                For Each par In valores
+                    If Not Object.Equals(par.Key.SelectedValue, par.Value) Then par.Key.SelectedValue = par.Value
+                Next
                 strOptType = "U"
                 MarcarPermisos(CInt(Val(txtidUsuario.Text)))
             End If
@@ -166,7 +180,8 @@ Public Class frmUsuarios
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
             Dim reglas As String = ""
-            If Val(cbTipoUsuario.SelectedValue & "") = 0 Then reglas = "- Tipo de usuario no puede ser blanco" & vbCrLf
+            ' The placeholder of the user types may come back as 0 rather than empty.
+            If CStr(cbTipoUsuario.SelectedValue & "") = "0" Then reglas = "- Tipo de usuario no puede ser blanco" & vbCrLf
             Using cn As New SqlConnection(StringConection)
                 If ValidateInfo(hsFields, CType(Me, Form), reglas, DatosEmpresa.Nombre) Then
                     If String.IsNullOrEmpty(strOptType) Then

@@ -586,9 +586,9 @@ Public NotInheritable Class datos
             End If
 
             If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
-                ' The list must hold an item whose value equals the cell text for the selection to
-                ' match.
-                CType(frm.Controls(item), ListControl).SelectedValue = strValue
+                ' The list must hold an item whose value equals the cell value for the selection to
+                ' match; the cell's own typed value is given, since Mono does not convert text keys.
+                CType(frm.Controls(item), ListControl).SelectedValue = dg.Rows(rowIndex).Cells(arrField(0)).Value
             ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 And Not strValue = "" Then
                 frm.Controls(item).value = strValue
             ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then

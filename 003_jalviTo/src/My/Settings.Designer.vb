@@ -150,6 +150,15 @@ Namespace My
                 Return CType(Me("ConsultaCFDIService"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8087/app/api/")>  _
+        Public ReadOnly Property RecargasURL() As String
+            Get
+                Return CType(Me("RecargasURL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
