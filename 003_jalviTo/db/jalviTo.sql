@@ -106,14 +106,14 @@ CREATE TABLE dbo.CatalogoServiciosRALNEZO (
 GO
 
 CREATE TABLE dbo.CatalogoTipoRelacion (
-    ClaveTipoRelacion varchar(20) NOT NULL PRIMARY KEY,
+    ClaveTipoRelacion varchar(20) NOT NULL CONSTRAINT idx_CatalogoTipoRelacion PRIMARY KEY,
     TipoRelacion varchar(250) NULL
 )
 GO
 
 CREATE TABLE dbo.CatalogoUsoCFDi (
-    ClaveUsoCFDi varchar(20) NOT NULL PRIMARY KEY,
-    UsoCFDi varchar(50) NULL,
+    ClaveUsoCFDi varchar(20) NOT NULL CONSTRAINT idx_CatalogoUsoCFDi PRIMARY KEY,
+    UsoCFDi varchar(250) NULL,
     PersonaMoral varchar(250) NULL
 )
 GO
@@ -772,7 +772,7 @@ CREATE TABLE dbo.EmpresaTimbres (
 GO
 
 CREATE TABLE dbo.EntidadFederativa (
-    ClaveEntidadFederativa varchar(20) NOT NULL PRIMARY KEY,
+    ClaveEntidadFederativa varchar(20) NOT NULL CONSTRAINT idx_EntidadFederativa PRIMARY KEY,
     EntidadFederativa varchar(250) NULL
 )
 GO
@@ -1220,7 +1220,7 @@ CREATE TABLE dbo.FacturasNotaria_DescInmueble (
 GO
 
 CREATE TABLE dbo.FormaPago33 (
-    ClaveFormaPago varchar(20) NOT NULL PRIMARY KEY,
+    ClaveFormaPago varchar(20) NOT NULL CONSTRAINT idx_FormaPago33 PRIMARY KEY,
     FormaPago varchar(250) NULL,
     idFormaPago varchar(50) NULL
 )
@@ -1254,7 +1254,7 @@ CREATE TABLE dbo.HologramasDanados (
 GO
 
 CREATE TABLE dbo.MetodoPago33 (
-    ClaveMetodoPago varchar(20) NOT NULL PRIMARY KEY,
+    ClaveMetodoPago varchar(20) NOT NULL CONSTRAINT idx_MetodoPago33 PRIMARY KEY,
     MetodoPago varchar(250) NULL
 )
 GO
@@ -1344,7 +1344,7 @@ CREATE TABLE dbo.NOMINA (
     FechaPago datetime NULL,
     idTipoNomina varchar(1) NULL,
     idPeriodicidadPago int NULL,
-    idOrigenRecurso int NULL,
+    idOrigenRecurso varchar(2) NULL,
     MontoRecursoPropio decimal(18,6) NULL,
     Estatus varchar(1) NULL DEFAULT 'A'
 )
@@ -1428,7 +1428,7 @@ CREATE TABLE dbo.NOMINA_MovimientosDeducciones (
     idNominaMovimiento int NULL,
     ImporteExentoDeduccion decimal(18,6) NULL,
     ImporteGravadoDeduccion decimal(18,6) NULL,
-    TipoDeduccion char(1) NULL,
+    TipoDeduccion varchar(250) NULL,
     ObservacionesDeduccion varchar(max) NULL
 )
 GO
@@ -1449,7 +1449,7 @@ CREATE TABLE dbo.NOMINA_MovimientosIncapacidad (
     DescuentoIncapacidad decimal(18,6) NULL,
     DiasIncapacidad decimal(18,6) NULL,
     idNominaMovimiento int NULL,
-    TipoIncapacidad char(1) NULL
+    TipoIncapacidad varchar(250) NULL
 )
 GO
 
@@ -1613,7 +1613,8 @@ CREATE TABLE dbo.NOTARIA_DatosNotario (
     NumNotaria int NULL,
     EntidadFederativa varchar(250) NULL,
     Adscripcion varchar(250) NULL,
-    CURP varchar(50) NULL
+    CURP varchar(50) NULL,
+    idEmpresa int NULL
 )
 GO
 
@@ -1818,7 +1819,7 @@ CREATE TABLE dbo.PagosComisiones (
 GO
 
 CREATE TABLE dbo.Paises (
-    ClavePais varchar(20) NOT NULL PRIMARY KEY,
+    ClavePais varchar(20) NOT NULL CONSTRAINT idx_Paises PRIMARY KEY,
     Pais varchar(250) NULL
 )
 GO
@@ -2275,7 +2276,7 @@ CREATE TABLE dbo.Proveedor (
 GO
 
 CREATE TABLE dbo.RegimenFiscal (
-    ClaveRegimenFiscal varchar(20) NOT NULL PRIMARY KEY,
+    ClaveRegimenFiscal varchar(20) NOT NULL CONSTRAINT idx_RegimenFiscal PRIMARY KEY,
     RegimenFiscal varchar(250) NULL
 )
 GO
@@ -2286,7 +2287,8 @@ CREATE TABLE dbo.RestaurantComanda (
     Estatus varchar(1) NULL DEFAULT 'A',
     idProducto int NULL,
     Cantidad decimal(18,6) NULL,
-    PrecioFinal decimal(18,6) NULL
+    PrecioFinal decimal(18,6) NULL,
+    Observaciones varchar(500) NULL
 )
 GO
 
@@ -2440,8 +2442,15 @@ CREATE TABLE dbo.SerieFolioPedido (
 GO
 
 CREATE TABLE dbo.SERVICIOS_Productos (
-    BolsaID varchar(20) NOT NULL PRIMARY KEY,
-    Bolsa varchar(250) NULL
+    idProducto int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    BolsaID varchar(20) NULL,
+    Bolsa varchar(250) NULL,
+    Carrier varchar(250) NULL,
+    Codigo varchar(250) NULL,
+    Descripcion varchar(250) NULL,
+    Precio decimal(18,6) NULL,
+    Categoria varchar(250) NULL,
+    Estatus varchar(1) NULL DEFAULT 'A'
 )
 GO
 
@@ -2555,7 +2564,7 @@ GO
 
 CREATE TABLE dbo.TipoProducto (
     idTipoProducto int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    Descripcion varchar(max) NULL,
+    Descripcion varchar(250) NULL,
     TipoProducto varchar(250) NULL,
     PorcentajeComision decimal(18,6) NULL,
     idEmpresa int NULL,
@@ -2693,6 +2702,53 @@ CREATE TABLE dbo.Viaticos (
 )
 GO
 
+-- The generic products of the global and consumption invoices (frmFactura33) and the counter
+-- customer a new ticket starts with (frmPuntodeVenta): one row, ids of Productos and Cliente.
+CREATE TABLE dbo.Predeterminados (
+    VENTAS int NULL,
+    CONSUMO int NULL,
+    idCliente int NULL
+)
+GO
+
+CREATE TABLE dbo.FacturasCartaPorte (
+    idFacturaCartaPorte int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    idFactura int NULL,
+    Remitente varchar(250) NULL,
+    DomicilioRemitente varchar(250) NULL,
+    RFCremitente varchar(250) NULL,
+    Destinatario varchar(250) NULL,
+    DomicilioDestinatario varchar(250) NULL,
+    RFCDestinatario varchar(250) NULL,
+    Conductor varchar(250) NULL,
+    Placas varchar(250) NULL
+)
+GO
+
+CREATE TABLE dbo.FacturasConstFirmas (
+    idFacturaConstFirma int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    idEmpresa int NULL,
+    NombreUno varchar(250) NULL,
+    NombreDos varchar(250) NULL,
+    NombreTres varchar(250) NULL,
+    NombreCuatro varchar(250) NULL,
+    NombreCinco varchar(250) NULL,
+    NombreSeis varchar(250) NULL,
+    CargoUno varchar(250) NULL,
+    CargoDos varchar(250) NULL,
+    CargoTres varchar(250) NULL,
+    CargoCuatro varchar(250) NULL,
+    CargoCinco varchar(250) NULL,
+    CargoSeis varchar(250) NULL,
+    AutorizaUno varchar(250) NULL,
+    AutorizaDos varchar(250) NULL,
+    AutorizaTres varchar(250) NULL,
+    AutorizaCuatro varchar(250) NULL,
+    AutorizaCinco varchar(250) NULL,
+    AutorizaSeis varchar(250) NULL
+)
+GO
+
 CREATE UNIQUE INDEX idx_TipoContrato ON dbo.NOMINA_TipoContrato (ClaveTipoContrato)
 GO
 
@@ -2796,6 +2852,39 @@ CREATE UNIQUE INDEX idx_TransportistaOperadores ON dbo.TransportistaOperadores (
 GO
 
 CREATE UNIQUE INDEX idx_Holograma ON dbo.Hologramas (idEmpresa, idProducto, FolioInicial)
+GO
+
+CREATE UNIQUE INDEX idx_UnidadMedida ON dbo.UnidadMedida (UnidadMedida)
+GO
+
+CREATE UNIQUE INDEX idx_TipoProducto ON dbo.TipoProducto (idEmpresa, Descripcion)
+GO
+
+CREATE UNIQUE INDEX idx_CondicionesPago ON dbo.CondicionesPago (CondicionesPago)
+GO
+
+CREATE UNIQUE INDEX idx_GiroComercial ON dbo.GiroComercial (GiroComercial)
+GO
+
+CREATE UNIQUE INDEX idx_TipoGasto ON dbo.TipoGasto (TipoGasto)
+GO
+
+CREATE UNIQUE INDEX idx_Monedas ON dbo.Monedas (Abreviatura)
+GO
+
+CREATE UNIQUE INDEX idx_Tallas ON dbo.Tallas (Talla)
+GO
+
+CREATE UNIQUE INDEX idx_Colores ON dbo.Colores (Color)
+GO
+
+CREATE UNIQUE INDEX idx_TipoOperacion ON dbo.TipoOperacion (TipoOperacion)
+GO
+
+CREATE UNIQUE INDEX idx_TipoDocumento ON dbo.TipoDocumento (TipoDocumento)
+GO
+
+CREATE UNIQUE INDEX idx_Usuario ON dbo.Usuarios (Usuario)
 GO
 
 -- ===================================================================================
@@ -3084,9 +3173,8 @@ RETURNS int
 AS
 BEGIN
     DECLARE @n int
-    SELECT @n = COUNT(*) FROM RestaurantCuenta WHERE idMesa = @idMesa AND ISNULL(Estatus,'A') = 'A'
-    IF @n > 0 RETURN 1
-    RETURN 0
+    SELECT TOP 1 @n = ISNULL(idMesero,0) FROM RestaurantCuenta WHERE idMesa = @idMesa AND ISNULL(Estatus,'A') = 'A'
+    RETURN ISNULL(@n,0)
 END
 GO
 CREATE FUNCTION dbo.fnpadleft (@Valor decimal(18,6))
@@ -3217,7 +3305,8 @@ BEGIN
            ISNULL(usoCFDi, '') AS usoCFDi,
            ISNULL(idComisionista, 0) AS idComisionista,
            ISNULL(idCanal, 0) AS idCanal,
-           ISNULL(DiasCredito, 0) AS DiasCredito
+           ISNULL(DiasCredito, 0) AS DiasCredito,
+           ISNULL(NumRegIdTrib, '') AS NumRegIdTrib
       FROM Cliente WHERE idCliente = @idCli
 END
 GO
@@ -3761,12 +3850,12 @@ CREATE PROCEDURE dbo.SPInsertTicketPendiente
     @idMoneda int = NULL,
     @CantidadLetras varchar(250) = NULL,
     @Fecha datetime = NULL,
-    @SubTotalSinDescuento decimal(18,6) = NULL,
-    @Descuento decimal(18,6) = NULL,
-    @SubTotal decimal(18,6) = NULL,
-    @IVA decimal(18,6) = NULL,
-    @IEPS decimal(18,6) = NULL,
-    @Total decimal(18,6) = NULL,
+    @SubTotalSinDescuento money = NULL,
+    @Descuento money = NULL,
+    @SubTotal money = NULL,
+    @IVA money = NULL,
+    @IEPS money = NULL,
+    @Total money = NULL,
     @Estatus varchar(1) = NULL,
     @Observaciones varchar(max) = NULL,
     @DesdeBuscar varchar(250) = NULL,
@@ -3955,7 +4044,7 @@ BEGIN
            V.Nombre AS Vendedor,
            F.NotariaEscritura AS NotariaEscritura,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            CASE WHEN EXISTS (SELECT 1 FROM FacturasComplementoPagosDetalle PD INNER JOIN FacturasComplementoPagos CPG ON CPG.idComplementoPago = PD.idComplementoPago INNER JOIN Facturas FC ON FC.idFactura = CPG.idFactura WHERE PD.idFacturaRelacionada = F.idFactura AND ISNULL(FC.Estatus,'A') = 'A') THEN 1 ELSE 0 END AS TieneCFDiPago,
            E.LogoTipo AS Logotipo
       FROM Facturas F
@@ -4019,7 +4108,7 @@ BEGIN
            V.Nombre AS Vendedor,
            F.NotariaEscritura AS NotariaEscritura,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
       LEFT JOIN Cliente C ON C.idCliente = F.idCliente
@@ -4094,7 +4183,7 @@ BEGIN
            PT.Color AS Color,
            GC.GiroComercial AS GiroComercial,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            (SELECT V2.Nombre FROM Facturas F2 INNER JOIN Comisionista V2 ON V2.idComisionista = F2.idVendedor WHERE F2.idFactura = F.idDevolucion) AS VendedorDevolucion
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
@@ -4156,7 +4245,7 @@ BEGIN
            F.FechaSAT AS FechaSAT,
            MP.ClaveMetodoPago + ' ' + MP.MetodoPago AS MetodoPago,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
       LEFT JOIN Cliente C ON C.idCliente = F.idCliente
@@ -4201,7 +4290,7 @@ BEGIN
            U.NombreCompleto AS NombreCompleto,
            F.RutaXML AS RutaXML,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            F.FechaCancelacion AS FechaCancelacion,
            F.UUID AS UUID,
            F.RutaCertificado AS RutaCertificado,
@@ -4254,7 +4343,7 @@ BEGIN
            U.NombreCompleto AS NombreCompleto,
            F.RutaXML AS RutaXML,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            F.FechaCancelacion AS FechaCancelacion,
            F.UUID AS UUID,
            F.RutaCertificado AS RutaCertificado,
@@ -4310,7 +4399,7 @@ BEGIN
            U.NombreCompleto AS NombreCompleto,
            F.RutaXML AS RutaXML,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            PC.UUID AS UUID,
            F.RutaCertificado AS RutaCertificado,
            ISNULL(PC.MotivoCancelacion, F.MotivoCancelacion) AS MotivoCancelacion,
@@ -4432,7 +4521,7 @@ BEGIN
            FD.TotalDetalle AS Total,
            V.Nombre AS Vendedor,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
       LEFT JOIN Cliente C ON C.idCliente = F.idCliente
@@ -4566,7 +4655,7 @@ BEGIN
            E.Nombre AS EmisorNombre,
            V.Nombre AS Vendedor,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            FD.TotalDetalle AS Total,
            FD.SubTotalConDescuentoDetalle - FD.Cantidad * ISNULL(P.PrecioCompra,0) AS Utilidad
       FROM Facturas F
@@ -4727,7 +4816,7 @@ BEGIN
            FD.SubTotalConDescuentoDetalle - FD.Cantidad * ISNULL(P.PrecioCompra,0) AS UtilidadBruta,
            P.PorcientoUtilidad AS PorcientoUtilidad,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
       LEFT JOIN Cliente C ON C.idCliente = F.idCliente
@@ -5020,7 +5109,7 @@ BEGIN
     -- Clients by amount bought between the two dates.
     SELECT E.Nombre AS EmisorNombre, C.Nombre AS Cliente, C.RFC AS RFc, C.Telefonos, SUM(F.Total) AS Ventas,
            SUM(F.Total) - SUM(dbo.fnFacturaTotalCobrado(F.idFactura)) AS Saldo,
-           CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       INNER JOIN Cliente C ON C.idCliente = F.idCliente
       LEFT JOIN Empresa E ON E.idEmpresa = F.idEmpresa
@@ -5080,7 +5169,7 @@ BEGIN
     -- Sales per product family between the two dates; Cobrado counts the lines of fully paid documents.
     SELECT P.idTipoProducto AS IdTipoProducto, P.idAlmacen, TP.TipoProducto, SUM(FD.TotalDetalle) AS Total,
            SUM(CASE WHEN dbo.fnFacturaTotalCobrado(F.idFactura) >= F.Total THEN FD.TotalDetalle ELSE 0 END) AS Cobrado,
-           CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       INNER JOIN FacturasDetalle FD ON FD.idFactura = F.idFactura
       INNER JOIN Productos P ON P.idProducto = FD.idProducto
@@ -5473,7 +5562,7 @@ BEGIN
        AND (ISNULL(@idCondicionesPago,0) = 0 OR F.idCondicionesPago = @idCondicionesPago)
        AND (ISNULL(@idUsuario,0) = 0 OR F.idUsuario = @idUsuario)
        AND (ISNULL(@Serie,'') = '' OR F.Serie = @Serie)
-       AND (ISNULL(@Localidad,'') = '' OR C.Localidad = @Localidad)
+       AND (ISNULL(@Localidad,'') = '' OR ISNULL(C.Localidad,'') LIKE @Localidad)
      ORDER BY C.Nombre, F.Fecha
 END
 GO
@@ -5555,7 +5644,7 @@ BEGIN
        AND (ISNULL(@idCondicionesPago,0) = 0 OR F.idCondicionesPago = @idCondicionesPago)
        AND (ISNULL(@idUsuario,0) = 0 OR F.idUsuario = @idUsuario)
        AND (ISNULL(@Serie,'') = '' OR F.Serie = @Serie)
-       AND (ISNULL(@Localidad,'') = '' OR C.Localidad = @Localidad)
+       AND (ISNULL(@Localidad,'') = '' OR ISNULL(C.Localidad,'') LIKE @Localidad)
      ORDER BY C.Nombre, F.Fecha
 END
 GO
@@ -5603,7 +5692,7 @@ BEGIN
     -- PPD invoices of the period with payments received and no active payment complement relating them.
     SELECT F.idFactura, F.Fecha, TD.TipoDocumento, F.Serie, F.Folio, F.UUID, C.Nombre AS Cliente, C.RFC, F.Total,
            dbo.fnFacturaTotalCobrado(F.idFactura) AS ImportePagado, F.Total - dbo.fnFacturaTotalCobrado(F.idFactura) AS Saldo, F.RutaXML,
-           E.Nombre AS EmisorNombre, E.RFC AS RFCEmisor, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
+           E.Nombre AS EmisorNombre, E.RFC AS RFCEmisor, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       INNER JOIN Cliente C ON C.idCliente = F.idCliente
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
@@ -5641,7 +5730,7 @@ BEGIN
            F.RutaXML AS RutaXML,
            F.Estatus AS Estatus,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            F.idFactura AS idFactura
       FROM Facturas F
       INNER JOIN FacturasComplementoPagos CPG ON CPG.idFactura = F.idFactura
@@ -6859,14 +6948,14 @@ BEGIN
            F.UsoCFDi AS UsoCFDi,
            M.Abreviatura AS Moneda,
            P.ClaveProdServ AS ClaveProdServ,
-           CAST(NULL AS varchar(250)) AS Remitente,
-           CAST(NULL AS varchar(250)) AS DomicilioRemitente,
-           CAST(NULL AS varchar(250)) AS RFCremitente,
-           CAST(NULL AS varchar(250)) AS Destinatario,
-           CAST(NULL AS varchar(250)) AS DomicilioDestinatario,
-           CAST(NULL AS varchar(250)) AS RFCDestinatario,
-           CAST(NULL AS varchar(250)) AS Conductor,
-           FD.Placas AS Placas,
+           FCP.Remitente AS Remitente,
+           FCP.DomicilioRemitente AS DomicilioRemitente,
+           FCP.RFCremitente AS RFCremitente,
+           FCP.Destinatario AS Destinatario,
+           FCP.DomicilioDestinatario AS DomicilioDestinatario,
+           FCP.RFCDestinatario AS RFCDestinatario,
+           FCP.Conductor AS Conductor,
+           ISNULL(FCP.Placas, FD.Placas) AS Placas,
            CAST(NULL AS varchar(250)) AS OrdenCompra,
            CAST(NULL AS varchar(250)) AS Referencia,
            CAST(NULL AS varchar(250)) AS Partida,
@@ -6911,6 +7000,7 @@ BEGIN
       LEFT JOIN EmpresaImpuestos EI ON EI.idEmpresa = F.idEmpresa
       LEFT JOIN CONTA_Configuracion CC ON CC.idEmpresa = F.idEmpresa
       LEFT JOIN ProductosDetalle PL ON PL.idProductoDetalle = FD.idProductoLotes
+      LEFT JOIN FacturasCartaPorte FCP ON FCP.idFactura = F.idFactura
       LEFT JOIN FacturasComplementoDonatarias DON ON DON.idFactura = F.idFactura
       LEFT JOIN FacturasComplementoServParcialesConst SPC ON SPC.idfactura = F.idFactura
       LEFT JOIN FacturasComplementoINE INE ON INE.idfactura = F.idFactura
@@ -7111,27 +7201,27 @@ BEGIN
            CAST(NULL AS decimal(18,6)) AS Deducciones,
            CAST(NULL AS decimal(18,6)) AS AlcanceLiquido,
            CAST(NULL AS varchar(250)) AS TotalLetrasAlcanceLiquido,
-           CAST(NULL AS varchar(250)) AS NombreUno,
-           CAST(NULL AS varchar(250)) AS NombreDos,
-           CAST(NULL AS varchar(250)) AS NombreTres,
-           CAST(NULL AS varchar(250)) AS NombreCuatro,
-           CAST(NULL AS varchar(250)) AS NombreCinco,
-           CAST(NULL AS varchar(250)) AS NombreSeis,
-           CAST(NULL AS varchar(250)) AS CargoUno,
-           CAST(NULL AS varchar(250)) AS CargoDos,
-           CAST(NULL AS varchar(250)) AS CargoTres,
-           CAST(NULL AS varchar(250)) AS CargoCuatro,
-           CAST(NULL AS varchar(250)) AS CargoCinco,
-           CAST(NULL AS varchar(250)) AS CargoSeis,
-           CAST(NULL AS varchar(250)) AS AutorizaUno,
-           CAST(NULL AS varchar(250)) AS AutorizaDos,
-           CAST(NULL AS varchar(250)) AS AutorizaTres,
-           CAST(NULL AS varchar(250)) AS AutorizaCuatro,
-           CAST(NULL AS varchar(250)) AS AutorizaCinco,
-           CAST(NULL AS varchar(250)) AS AutorizaSeis,
-           M.Descripcion AS Descripcion,
+           FF.NombreUno AS NombreUno,
+           FF.NombreDos AS NombreDos,
+           FF.NombreTres AS NombreTres,
+           FF.NombreCuatro AS NombreCuatro,
+           FF.NombreCinco AS NombreCinco,
+           FF.NombreSeis AS NombreSeis,
+           FF.CargoUno AS CargoUno,
+           FF.CargoDos AS CargoDos,
+           FF.CargoTres AS CargoTres,
+           FF.CargoCuatro AS CargoCuatro,
+           FF.CargoCinco AS CargoCinco,
+           FF.CargoSeis AS CargoSeis,
+           FF.AutorizaUno AS AutorizaUno,
+           FF.AutorizaDos AS AutorizaDos,
+           FF.AutorizaTres AS AutorizaTres,
+           FF.AutorizaCuatro AS AutorizaCuatro,
+           FF.AutorizaCinco AS AutorizaCinco,
+           FF.AutorizaSeis AS AutorizaSeis,
+           (SELECT TOP 1 FD1.DescripcionProducto FROM FacturasDetalle FD1 WHERE FD1.idFactura = F.idFactura ORDER BY FD1.idFacturaDetalle) AS Descripcion,
            FD.SubTotalSinDescuentoDetalle AS Importe,
-           CAST(NULL AS varchar(250)) AS Concepto,
+           FD.DescripcionProducto AS Concepto,
            C.Nombre AS ClienteNombre,
            ISNULL(C.Calle,'') + ' ' + ISNULL(C.NumeroExterior,'') + ' ' + ISNULL(C.NumeroInterior,'') + ', ' + ISNULL(C.Colonia,'') + ', ' + ISNULL(C.Municipio,'') + ', ' + ISNULL(C.Estado,'') + ', C.P. ' + ISNULL(C.CodigoPostal,'') AS DireccionCliente,
            E.Nombre AS EmisorNombre,
@@ -7205,6 +7295,7 @@ BEGIN
       LEFT JOIN EmpresaImpuestos EI ON EI.idEmpresa = F.idEmpresa
       LEFT JOIN CONTA_Configuracion CC ON CC.idEmpresa = F.idEmpresa
       LEFT JOIN ProductosDetalle PL ON PL.idProductoDetalle = FD.idProductoLotes
+      LEFT JOIN FacturasConstFirmas FF ON FF.idEmpresa = F.idEmpresa
      WHERE F.idFactura = @idFactura
      ORDER BY FD.idFacturaDetalle
 END
@@ -7271,14 +7362,14 @@ BEGIN
            EI.RetencionISR AS RetencionISRVigente,
            CAST(NULL AS varbinary(max)) AS Cedula,
            F.TipoCambio AS TipoCambio,
-           CAST(NULL AS varchar(250)) AS Remitente,
-           CAST(NULL AS varchar(250)) AS DomicilioRemitente,
-           CAST(NULL AS varchar(250)) AS RFCremitente,
-           CAST(NULL AS varchar(250)) AS Destinatario,
-           CAST(NULL AS varchar(250)) AS DomicilioDestinatario,
-           CAST(NULL AS varchar(250)) AS RFCDestinatario,
-           CAST(NULL AS varchar(250)) AS Conductor,
-           FD.Placas AS Placas,
+           FCP.Remitente AS Remitente,
+           FCP.DomicilioRemitente AS DomicilioRemitente,
+           FCP.RFCremitente AS RFCremitente,
+           FCP.Destinatario AS Destinatario,
+           FCP.DomicilioDestinatario AS DomicilioDestinatario,
+           FCP.RFCDestinatario AS RFCDestinatario,
+           FCP.Conductor AS Conductor,
+           ISNULL(FCP.Placas, FD.Placas) AS Placas,
            CAST(NULL AS varchar(250)) AS OrdenCompra,
            C.Referencia AS Referencia,
            CAST(NULL AS varchar(250)) AS Partida,
@@ -7315,6 +7406,7 @@ BEGIN
       LEFT JOIN EmpresaImpuestos EI ON EI.idEmpresa = F.idEmpresa
       LEFT JOIN CONTA_Configuracion CC ON CC.idEmpresa = F.idEmpresa
       LEFT JOIN ProductosDetalle PL ON PL.idProductoDetalle = FD.idProductoLotes
+      LEFT JOIN FacturasCartaPorte FCP ON FCP.idFactura = F.idFactura
      WHERE F.idFactura = @idFactura
      ORDER BY FD.idFacturaDetalle
 END
@@ -7783,7 +7875,7 @@ BEGIN
            F.Total AS TotalFactura,
            V.Nombre AS Vendedor,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM PedidosCliente PC
       LEFT JOIN Cliente C ON C.idCliente = PC.idCliente
       LEFT JOIN Usuarios U ON U.idUsuario = PC.idUsuario
@@ -8365,7 +8457,7 @@ BEGIN
            R.UUID AS UUID,
            R.Observaciones AS Observaciones,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            R.RutaXML AS RutaXML
       FROM RET_CFDIRetencion R
      WHERE R.idEmpresa = @idEmpresa
@@ -8410,7 +8502,7 @@ BEGIN
            R.UUID AS UUID,
            R.Observaciones AS Observaciones,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            R.RutaXML AS RutaXML
       FROM RET_CFDIRetencion R
      WHERE R.idEmpresa = @idEmpresa
@@ -8487,7 +8579,7 @@ BEGIN
            dbo.fnComisionesTotalPagado(FC.idFacturaComisionista) AS Pagado,
            E.Nombre AS EmisorNombre,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            F.idFactura AS idFactura,
            CONVERT(varchar(10), ISNULL(FC.Nivel,1)) AS Nivel
       FROM FacturaComisionista FC
@@ -8531,7 +8623,7 @@ BEGIN
            dbo.fnComisionesTotalPagado(FC.idFacturaComisionista) AS Pagado,
            E.Nombre AS EmisorNombre,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            F.idFactura AS idFactura,
            CONVERT(varchar(10), ISNULL(FC.Nivel,1)) AS Nivel
       FROM FacturaComisionista FC
@@ -8597,7 +8689,7 @@ BEGIN
            TOPR.TipoOperacion AS Operacion,
            E.Nombre AS EmisorNombre,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM FacturaComisionista FC
       INNER JOIN Facturas F ON F.idFactura = FC.idfactura
       LEFT JOIN Comisionista V ON V.idComisionista = FC.idComisionista
@@ -9040,7 +9132,7 @@ BEGIN
            CN.Canal AS Canal,
            CAT.Categoria AS Categoria,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM ClienteObservaciones CO
       INNER JOIN Cliente C ON C.idCliente = CO.idCliente
       LEFT JOIN Usuarios U ON U.idUsuario = CO.idUsuario
@@ -9072,7 +9164,7 @@ BEGIN
            U.NombreCompleto AS NombreCompleto,
            E.Nombre AS EmisorNombre,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM ComisionistaObservaciones CO
       INNER JOIN Comisionista V ON V.idComisionista = CO.idComisionista
       LEFT JOIN Usuarios U ON U.idUsuario = CO.idUsuario
@@ -9750,11 +9842,15 @@ GO
 -- frmInicializarSistema.InsertarUsuario writes for the first user (a / a, type 1, the
 -- administrator) with its menu permissions 1 to 16. The company is in demo mode
 -- (Empresa.esDEMO keeps its default) and has no activation key.
+-- One SAT catalog row: the peso as currency 1, which the code takes as the default currency
+-- (ISNULL(P.idMoneda,1) in the quotes and sales screens; 'MXN' in the payment complement) and
+-- without which no product can be saved (frmProductos requires a currency).
 -- ===================================================================================
+INSERT INTO Monedas (Abreviatura, Descripcion) VALUES ('MXN', 'Peso mexicano')
 DECLARE @idEmpresa int
 DECLARE @idUsuario int
 INSERT INTO Empresa (Nombre, RFC, Calle, NumeroExterior, Colonia, Localidad, Municipio, Estado, Pais, CodigoPostal, RutaArchivos, RutaArchivosNomina, RegimenFiscal, Alias, idPAC)
-VALUES ('EMPRESA DEMO', 'AAA010101AAA', 'CONOCIDO', 'S/N', 'CENTRO', 'CENTRO', 'CENTRO', 'CENTRO', 'MEXICO', '00000', 'ArchivosXML\AAA010101AAA\', 'ArchivosXMLNomina\AAA010101AAA\', 'REGIMEN GENERAL', 'DEMO', 3)
+VALUES ('EMPRESA DEMO', 'AAA010101AAA', 'CONOCIDO', 'S/N', 'CENTRO', 'CENTRO', 'CENTRO', 'CENTRO', 'MEXICO', '00000', 'ArchivosXML\AAA010101AAA\', 'ArchivosXMLNomina\AAA010101AAA\', 'REGIMEN GENERAL', 'DEMO', 2)
 SET @idEmpresa = SCOPE_IDENTITY()
 INSERT INTO Usuarios (idEmpresa, Nombre, Apellido_Paterno, Apellido_Materno, Usuario, Password, idTipoUsuario)
 VALUES (@idEmpresa, 'Administrador', 'del', 'sistema', 'a', 'a', 1)

@@ -9,7 +9,7 @@ Partial Public Class frmContaConfiguracion
 
     Private cargando As Boolean
 
-    Private Sub btnFormatoCompra_Click(sender As Object, e As EventArgs)
+    Private Sub btnFormatoCompra_Click(sender As Object, e As EventArgs) Handles btnFormatoCompra.Click
         Dim frm As frmVistaPreviaFormatoCompra
         Dim idCompra As Integer
         Dim ReporteImp As CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -40,7 +40,7 @@ Partial Public Class frmContaConfiguracion
         End If
     End Sub
 
-    Private Sub cbBaseDatosNube_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbBaseDatosNube_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbBaseDatosNube.SelectedIndexChanged
         ' While the form is loading, the button's visibility is left as it is.
         If Not cargando Then
             If cbBaseDatosNube.SelectedValue = 0 Then
@@ -51,7 +51,7 @@ Partial Public Class frmContaConfiguracion
         End If
     End Sub
 
-    Private Sub btnConfigurarFTP_Click(sender As Object, e As EventArgs)
+    Private Sub btnConfigurarFTP_Click(sender As Object, e As EventArgs) Handles btnConfigurarFTP.Click
         ' Checked again because the button can be visible while the cloud option is off.
         If cbBaseDatosNube.SelectedValue = 0 Then
             datos.ShowErrorMessage("Debe configurar base de datos en la nube en SI.", DatosEmpresa.Nombre)

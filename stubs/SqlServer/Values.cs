@@ -143,6 +143,7 @@ public static class Values
                 if (TryNumber(v, out var x)) return t.Kind == TK.Bit ? (x != 0 ? 1L : 0L) : (long)x;
                 throw Conversion(v, t);
             case TK.Decimal: case TK.Money: case TK.Float:
+                if (t.Kind == TK.Money && v is string ms) v = ms.Trim().TrimStart('$').Replace(",", ""); // money takes '$1,234.50'
                 if (TryNumber(v, out var y))
                     return t.Kind == TK.Float || Math.Abs(y) > 7.9e27 ? y : (double)Math.Round((decimal)y, t.Kind == TK.Money ? 4 : t.Scale, MidpointRounding.AwayFromZero);
                 throw Conversion(v, t);
