@@ -5431,7 +5431,7 @@ BEGIN
            CB.FechaCaptura AS FechaCaptura,
            C.CodigoCliente AS CodigoCliente,
            C.Nombre AS Nombre,
-           F.idFactura AS idfactura,
+           F.idFactura AS idFactura,
            TD.TipoDocumento AS TipoDocumento,
            F.Serie AS Serie,
            F.Folio AS Folio,
@@ -5874,7 +5874,7 @@ BEGIN
            CM.Estatus AS Estatus,
            E.Nombre AS EmisorNombre,
            E.LogoTipo AS Logotipo,
-           CM.idUsuario AS idUsuario,
+           CM.idUsuario AS idusuario,
            U.NombreCompleto AS NombreCompleto,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
            CONVERT(datetime, @FechaFinal) AS FechaFinal,
@@ -6739,7 +6739,7 @@ CREATE PROCEDURE dbo.SPHistoricoPrecioVenta
 AS
 BEGIN
     -- The recorded changes of the product's Precio list price, newest first.
-    SELECT H.idProductoHistoricoPrecio, H.idProducto, H.Fecha, H.PrecioAnterior, H.PrecioNuevo, H.idUsuario, U.NombreCompleto AS Usuario
+    SELECT H.idProductoHistoricoPrecio, H.idProducto, H.Fecha, H.PrecioAnterior, H.PrecioNuevo, H.idUsuario AS idusuario, U.NombreCompleto AS Usuario
       FROM ProductoHistoricoPrecio H
       LEFT JOIN Usuarios U ON U.idUsuario = H.idUsuario
      WHERE H.idProducto = @idProducto AND ISNULL(H.Lista,'Precio') = 'Precio'
@@ -9159,7 +9159,7 @@ BEGIN
            CO.idComisionista AS idComisionista,
            V.Nombre AS Nombre,
            CO.Observaciones AS Observaciones,
-           CO.Fecha AS Fecha,
+           CO.Fecha AS fecha,
            CO.idUsuario AS idUsuario,
            U.NombreCompleto AS NombreCompleto,
            E.Nombre AS EmisorNombre,

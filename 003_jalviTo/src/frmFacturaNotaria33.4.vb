@@ -283,9 +283,7 @@ Partial Public Class frmFacturaNotaria33
         txtidFacturaNotaria.Text = vidFactura
         txtSerie.Text = vSerie
         txtFolio.Text = enc("Folio")
-        Dim vCarpeta As String = RutaArchivos & "Facturas\" & fnMesActual(txtFecha.Text) & "\"
-        Directory.CreateDirectory(vCarpeta)
-        txtRutaXML.Text = vCarpeta & cbTipoDocumento.Text & "_" & DatosEmpresa.RFC & "_" & vSerie & txtFolio.Text & ".xml"
+        txtRutaXML.Text = RutaArchivos & fnMesActual(CDate(txtFecha.Text)) & cbTipoDocumento.Text & "_" & DatosEmpresa.RFC & "_" & vSerie & txtFolio.Text & ".xml"
         fnGuardarRutaXMLVar(vidFactura, txtRutaXML.Text)
         Return True
     End Function

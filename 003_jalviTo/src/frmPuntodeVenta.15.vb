@@ -188,13 +188,8 @@ Partial Public Class frmPuntodeVenta
                         & "isnull(P.Precio17,0) as Precio17, isnull(P.Precio18,0) as Precio18,isnull(P.Precio19,0) as Precio19,isnull(P.Precio20,0) as Precio20, isnull(P.TienePredial,0) as TienePredial, dbo.fnProductoTienePromocion(idProducto) as TienePromocion, " _
                         & "dbo.fnProductoTienePresentacion(idProducto) as TienePresentacion, isNull(P.Pedimento,'') as Pedimento " _
                         & " FROM Productos P Left outer join UnidadMedida UM On P.idUnidadMedida = UM.idUnidadMedida WHERE isNull(P.Estatus,'A') = 'A' and P.idEmpresa = @idEmpresa and "
-                    If IsNumeric(idProd) And Not DesdeIdentificador Then
-                        cmd.CommandText &= "P.idProducto = @idProd"
-                        cmd.Parameters.AddWithValue("@idProd", CInt(idProd))
-                    Else
-                        cmd.CommandText &= "(P.Identificador = @Ident or P.CodigoDeBarras = @Ident)"
-                        cmd.Parameters.AddWithValue("@Ident", idProd)
-                    End If
+                    cmd.CommandText &= "P.idProducto = @idProd"
+                    cmd.Parameters.AddWithValue("@idProd", CInt(Val(idProd)))
                     cmd.Parameters.AddWithValue("@idEmpresa", DatosEmpresa.idEmpresa)
                     cmd.Connection = conn
                     conn.Open()
@@ -508,7 +503,9 @@ Partial Public Class frmPuntodeVenta
             e.Handled = True
             If txtIdentificador.Text.Trim = "" Then Exit Sub
             DesdeIdentificador = True
-            arrDatosProducto = fnDatosProducto(txtIdentificador.Text.Trim)
+            Dim vidProducto As Object = fnEjecutaINV("Select top 1 idProducto from Productos where idEmpresa = @idEmpresa and isnull(Estatus,'A') = 'A' and (Identificador = @Codigo or CodigoDeBarras = @Codigo)",
+                                                     "@idEmpresa", DatosEmpresa.idEmpresa, "@Codigo", txtIdentificador.Text.Trim)
+            arrDatosProducto = fnDatosProducto(If(vidProducto, 0).ToString)
             If arrDatosProducto(0) <> "" Then
                 dgProductos.Visible = False
                 If CInt(Val(arrDatosProducto(46))) > 0 Then

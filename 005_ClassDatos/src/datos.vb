@@ -586,9 +586,11 @@ Public NotInheritable Class datos
             End If
 
             If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
-                ' The list must hold an item whose value equals the cell value for the selection to
-                ' match; the cell's own typed value is given, since Mono does not convert text keys.
-                CType(frm.Controls(item), ListControl).SelectedValue = dg.Rows(rowIndex).Cells(arrField(0)).Value
+                ' The list must hold an item whose value equals the cell text for the selection to
+                ' match; the text is given in the type of the list's key, since Mono does not convert it.
+                Dim lista As ListControl = CType(frm.Controls(item), ListControl)
+                Dim tabla As DataTable = TryCast(lista.DataSource, DataTable)
+                lista.SelectedValue = If(tabla Is Nothing OrElse strValue = "", CObj(strValue), Convert.ChangeType(strValue, tabla.Columns(lista.ValueMember).DataType))
             ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 And Not strValue = "" Then
                 frm.Controls(item).value = strValue
             ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
