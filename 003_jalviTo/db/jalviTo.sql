@@ -9845,8 +9845,12 @@ GO
 -- One SAT catalog row: the peso as currency 1, which the code takes as the default currency
 -- (ISNULL(P.idMoneda,1) in the quotes and sales screens; 'MXN' in the payment complement) and
 -- without which no product can be saved (frmProductos requires a currency).
+-- The user types: nothing in the program writes TipoUsuarios, the first user is type 1 and the
+-- authorization checks take type 1 as the administrator and any other type as a plain user.
 -- ===================================================================================
 INSERT INTO Monedas (Abreviatura, Descripcion) VALUES ('MXN', 'Peso mexicano')
+INSERT INTO TipoUsuarios (TipoUsuario) VALUES ('Administrador')
+INSERT INTO TipoUsuarios (TipoUsuario) VALUES ('Usuario')
 DECLARE @idEmpresa int
 DECLARE @idUsuario int
 INSERT INTO Empresa (Nombre, RFC, Calle, NumeroExterior, Colonia, Localidad, Municipio, Estado, Pais, CodigoPostal, RutaArchivos, RutaArchivosNomina, RegimenFiscal, Alias, idPAC)

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports ClassDatos
 
 ''' <summary>
@@ -25,14 +24,12 @@ Public Class frmConvertirPedidoClienteEnTicket
     End Sub
 
     Private Sub Buscar()
-        Using cn As New SqlConnection(StringConection)
-            Dim vSql As String = "SELECT P.idPedidoCliente, P.NumeroPedidoCliente as Pedido, P.Fecha, P.idCliente, C.Nombre as Cliente, " &
-                "isnull(P.SubTotalAntesDescuento,0) - isnull(P.ImporteDescuento,0) + isnull(P.ImporteIVA,0) + isnull(P.ImporteIEPS,0) as Total " &
-                "FROM PedidosCliente P Left Join Cliente C On C.idCliente = P.idCliente WHERE P.idEmpresa = @idEmpresa and isnull(P.idFactura,0) = 0 and isnull(P.Estatus,'A') = 'A' and " & fnDameFiltroBusquedaNombreCliente(txtBuscar.Text) & " ORDER BY P.Fecha desc"
-            dgDocumentos.DataSource = fnConsultaINV(vSql, "@idEmpresa", DatosEmpresa.idEmpresa)
-            dgDocumentos.Columns("idPedidoCliente").Visible = False
-            dgDocumentos.Columns("idCliente").Visible = False
-        End Using
+        Dim vSql As String = "SELECT P.idPedidoCliente, P.NumeroPedidoCliente as Pedido, P.Fecha, P.idCliente, C.Nombre as Cliente, " &
+            "isnull(P.SubTotalAntesDescuento,0) - isnull(P.ImporteDescuento,0) + isnull(P.ImporteIVA,0) + isnull(P.ImporteIEPS,0) as Total " &
+            "FROM PedidosCliente P Left Join Cliente C On C.idCliente = P.idCliente WHERE P.idEmpresa = @idEmpresa and isnull(P.idFactura,0) = 0 and isnull(P.Estatus,'A') = 'A' and " & fnDameFiltroBusquedaNombreCliente(txtBuscar.Text) & " ORDER BY P.Fecha desc"
+        dgDocumentos.DataSource = fnConsultaINV(vSql, "@idEmpresa", DatosEmpresa.idEmpresa)
+        dgDocumentos.Columns("idPedidoCliente").Visible = False
+        dgDocumentos.Columns("idCliente").Visible = False
     End Sub
 
     Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click

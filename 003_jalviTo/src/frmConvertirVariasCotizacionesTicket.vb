@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports ClassDatos
 
 ''' <summary>
@@ -26,13 +25,11 @@ Public Class frmConvertirVariasCotizacionesTicket
     End Sub
 
     Private Sub Buscar()
-        Using cn As New SqlConnection(StringConection)
-            Dim vSql As String = "SELECT Q.idCotizacion, Q.NumeroCotizacion as Cotizacion, Q.Fecha, Q.idCliente, C.Nombre as Cliente, isnull(Q.Total,0) as Total " &
-                "FROM Cotizaciones Q Left Join Cliente C On C.idCliente = Q.idCliente WHERE Q.idEmpresa = @idEmpresa and isnull(Q.idFactura,0) = 0 and isnull(Q.Estatus,'A') = 'A' and " & fnDameFiltroBusquedaNombreCliente(txtBuscar.Text) & " ORDER BY Q.Fecha desc"
-            dgDocumentos.DataSource = fnConsultaINV(vSql, "@idEmpresa", DatosEmpresa.idEmpresa)
-            dgDocumentos.Columns("idCotizacion").Visible = False
-            dgDocumentos.Columns("idCliente").Visible = False
-        End Using
+        Dim vSql As String = "SELECT Q.idCotizacion, Q.NumeroCotizacion as Cotizacion, Q.Fecha, Q.idCliente, C.Nombre as Cliente, isnull(Q.Total,0) as Total " &
+            "FROM Cotizaciones Q Left Join Cliente C On C.idCliente = Q.idCliente WHERE Q.idEmpresa = @idEmpresa and isnull(Q.idFactura,0) = 0 and isnull(Q.Estatus,'A') = 'A' and " & fnDameFiltroBusquedaNombreCliente(txtBuscar.Text) & " ORDER BY Q.Fecha desc"
+        dgDocumentos.DataSource = fnConsultaINV(vSql, "@idEmpresa", DatosEmpresa.idEmpresa)
+        dgDocumentos.Columns("idCotizacion").Visible = False
+        dgDocumentos.Columns("idCliente").Visible = False
     End Sub
 
     ''' <summary>Las cotizaciones seleccionadas deben ser del mismo cliente; sus renglones se suman a la venta.</summary>

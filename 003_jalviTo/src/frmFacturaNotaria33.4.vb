@@ -493,6 +493,98 @@ Partial Public Class frmFacturaNotaria33
         Return True
     End Function
 
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        Dim f As New frmBuscarFacturaAduana33(AddressOf CargarFactura)
+        f.StartPosition = FormStartPosition.CenterScreen
+        f.ShowDialog()
+    End Sub
+
+    ''' <summary>Shows a saved invoice with its lines and deed data; only an unstamped one can still be stamped.</summary>
+    Private Sub CargarFactura(ByVal idFactura As Integer)
+        Dim enc As DataTable = fnConsultaINV("SELECT F.*, C.RFC FROM Facturas F LEFT JOIN Cliente C ON C.idCliente = F.idCliente WHERE F.idFactura = @id", "@id", idFactura)
+        If enc.Rows.Count = 0 Then Exit Sub
+        LimpiaTodo()
+        Buscando = True
+        Dim r As DataRow = enc.Rows(0)
+        Dim Texto = Function(c As String) If(IsDBNull(r(c)), "", r(c).ToString)
+        cbTipoDocumento.SelectedValue = CInt(Val(Texto("idTipoDocumento")))
+        TipoComprobante33 = fnTipoComprobanteDocumento33(Texto("idTipoDocumento"))
+        EsCFD = fnVerificarSiEsCFD(Texto("idTipoDocumento"))
+        txtidFacturaNotaria.Text = idFactura
+        txtSerie.Text = Texto("Serie") : txtFolio.Text = Texto("Folio") : txtUUID.Text = Texto("UUID") : txtRutaXML.Text = Texto("RutaXML")
+        txtCadenaOriginal.Text = Texto("CadenaOriginal") : txtSelloDigital.Text = Texto("SelloDigital") : txtEscritura.Text = Texto("NotariaEscritura")
+        txtDatosEnvio.Text = Texto("DatosEnvio") : txtTipoRelacion.Text = If(Texto("TipoRelacion") = "", "0", Texto("TipoRelacion"))
+        If IsDate(Texto("Fecha")) Then txtFecha.Text = Format(CDate(r("Fecha")), "dd/MM/yyyy")
+        If IsDate(Texto("FechaSAT")) Then txtFechaSat.Text = Format(CDate(r("FechaSAT")), "yyyy-MM-ddTHH:mm:ss")
+        txtCodigoCliente.Text = Texto("RFC")
+        arrDatosCliente = fnDatosCliente(Texto("idCliente"))
+        cbFormaPago.SelectedValue = Texto("idFormaPago")
+        cbMetodoPago.SelectedValue = Texto("idMetodoPago")
+        cbCondicionesPago.SelectedValue = CInt(Val(Texto("idCondicionesPago")))
+        cbUsoCfdi.SelectedValue = Texto("UsoCFDi")
+        cbMoneda.SelectedValue = CInt(Val(Texto("idMoneda")))
+        For Each d As DataRow In fnConsultaINV("SELECT FD.*, isnull(P.Modelo,'') as Modelo, isnull(UM.ClaveUnidadMedida,'') + '|' + isnull(UM.UnidadMedida,'') as UnidadMedida, isnull(P.ClaveProdServ,'') as ClaveProdServ " &
+                                               "FROM FacturasDetalle FD LEFT JOIN Productos P ON P.idProducto = FD.idProducto LEFT JOIN UnidadMedida UM ON UM.idUnidadMedida = P.idUnidadMedida WHERE FD.idFactura = @id ORDER BY FD.idFacturaDetalle", "@id", idFactura).Rows
+            dgDetalle.Rows.Add(d("idProducto"), d("IdentificadorProducto"), d("Modelo"), d("DescripcionProducto"), d("Cantidad"), d("PrecioInicial"), d("PrecioFinal"), d("PorcentajeDescuento"), d("DescuentoDetalle"),
+                               d("SubTotalSinDescuentoDetalle"), d("SubTotalConDescuentoDetalle"), d("ImporteIVA"), d("TotalDetalle"), d("UnidadMedida"), d("RetIVA"), d("ISR"), d("IMCD"), d("Observaciones"),
+                               d("ClaveProdServ"), d("PorcientoIVA"), d("PorcientoRetIVA"), d("PorcientoISR"), d("Exento"))
+        Next
+        For Each d As DataRow In fnConsultaINV("SELECT * FROM FacturasNotaria_DescInmueble WHERE idFactura = @id", "@id", idFactura).Rows
+            DatosInmuebleList.Add(New TDescripcionInmueble With {.TipoInmueble = d("ClaveInmueble").ToString, .Calle = d("Calle").ToString, .NumeroExterior = d("NoExterior").ToString, .NumeroInterior = d("NoInterior").ToString,
+                                  .Colonia = d("Colonia").ToString, .Localidad = d("Localidad").ToString, .Referencia = d("Referencia").ToString, .Municipio = d("Municipio").ToString, .Estado = d("Estado").ToString,
+                                  .Pais = d("Pais").ToString, .CodigoPostal = d("CodigoPostal").ToString})
+        Next
+        For Each d As DataRow In fnConsultaINV("SELECT * FROM FacturasNotaria_DatosOperacion WHERE idFactura = @id", "@id", idFactura).Rows
+            DatosOperacionList.Add(New TDatosOperacion With {.NumInstrumentoNotarial = d("NumInstrumentoNotarial").ToString, .FechaInstNotarial = If(IsDBNull(d("FechaInstNotarial")), "", Format(CDate(d("FechaInstNotarial")), "yyyy-MM-dd")),
+                                   .MontoOperacion = d("MontoOperacion").ToString, .SubTotal = d("SubTotal").ToString, .IVA = d("IVA").ToString})
+        Next
+        For Each d As DataRow In fnConsultaINV("SELECT * FROM FacturasNotaria_DatosEnajenante WHERE idFactura = @id", "@id", idFactura).Rows
+            DatosEnajenanteList.Add(New TDatosEnajenante With {.Nombre = d("Nombre").ToString, .ApellidoPaterno = d("ApellidoPaterno").ToString, .ApellidoMaterno = d("ApellidoMaterno").ToString, .RFC = d("RFC").ToString, .CURP = d("CURP").ToString, .Porcentaje = d("Porcentaje").ToString})
+        Next
+        For Each d As DataRow In fnConsultaINV("SELECT * FROM FacturasNotaria_DatosAdquiriente WHERE idFactura = @id", "@id", idFactura).Rows
+            DatosAdquirienteList.Add(New TDatosAdquiriente With {.Nombre = d("Nombre").ToString, .ApellidoPaterno = d("ApellidoPaterno").ToString, .ApellidoMaterno = d("ApellidoMaterno").ToString, .RFC = d("RFC").ToString, .CURP = d("CURP").ToString, .Porcentaje = d("Porcentaje").ToString})
+        Next
+        ActualizaTotal()
+        lblEstatus.Text = If(Texto("Estatus") = "C", "Cancelada", If(txtUUID.Text <> "", "Timbrada", ""))
+        btnGuardar.Enabled = False
+        btnProvision.Enabled = False
+        btnTimbrar.Enabled = EsCFD And txtUUID.Text = "" And Texto("Estatus") <> "C"
+        btnComplementos.Enabled = btnTimbrar.Enabled
+        btnImprimir.Enabled = True
+        btnMail.Enabled = txtUUID.Text <> ""
+        btnCobros.Enabled = Texto("Estatus") <> "C"
+        HuboCambios = False
+        Buscando = False
+    End Sub
+
+    ''' <summary>
+    ''' Cancels the invoice: a stamped one through the cancellation service (with its acuse), then
+    ''' in the database; one already collected is refused.
+    ''' </summary>
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
+        If txtidFacturaNotaria.Text = "" Then
+            ShowErrorMessage("Debe seleccionar una factura.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        If CInt(fnEjecutaINV("SELECT COUNT(0) FROM Cobros WHERE idFactura = @id AND isnull(idNotaVenta,0) = 0", "@id", CInt(txtidFacturaNotaria.Text))) > 0 Then
+            ShowErrorMessage("No se puede cancelar porque ya está registrada como cobrado.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        Dim motivo As String = InputBox("Seguro desea cancelar este " & cbTipoDocumento.Text & "?", "Motivo de cancelación")
+        If motivo = "" Then
+            ShowErrorMessage("Factura NO cancelada. Debe escribir un motivo. Reintente.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        If txtUUID.Text <> "" Then
+            If Not CancelacionRALNEZO(txtCodigoCliente.Text, txtUUID.Text, txtRutaXML.Text) Then Exit Sub
+            AcuseCancelacionRALNEZO(txtFecha.Text, txtRutaXML.Text, txtUUID.Text)
+        End If
+        CancelacionInternaBD(motivo)
+        btnTimbrar.Enabled = False
+        btnEliminar.Enabled = False
+        btnCobros.Enabled = False
+    End Sub
+
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         If txtidFacturaNotaria.Text = "" Then
             ShowErrorMessage("Debe guardar el documento antes de imprimirlo.", DatosEmpresa.Nombre)

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports ClassDatos
 
 ''' <summary>
@@ -27,9 +26,7 @@ Public Class frmPuntoVentaDetalleTalla
     Private Sub frmPuntoVentaDetalleTalla_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblBuscar.Text = "Cantidad vendida: " & vCantidadVendida
         txtBuscar.Visible = False
-        Using cn As New SqlConnection(StringConection)
-            dgDocumentos.DataSource = fnConsultaINV("SELECT idProductoTallaColor, idTalla as Talla, idColor as Color, isnull(ExistenciaTallaColor,0) as Existencia, 0.0 as Cantidad FROM ProductosTallaColor WHERE idProducto = @idProducto ORDER BY idTalla, idColor", "@idProducto", vidProducto)
-        End Using
+        dgDocumentos.DataSource = fnConsultaINV("SELECT idProductoTallaColor, idTalla as Talla, idColor as Color, isnull(ExistenciaTallaColor,0) as Existencia, 0.0 as Cantidad FROM ProductosTallaColor WHERE idProducto = @idProducto ORDER BY idTalla, idColor", "@idProducto", vidProducto)
         dgDocumentos.Columns("idProductoTallaColor").Visible = False
         For Each vColumna As DataGridViewColumn In dgDocumentos.Columns
             vColumna.ReadOnly = vColumna.Name <> "Cantidad"

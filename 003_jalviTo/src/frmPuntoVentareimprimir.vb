@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports ClassDatos
 
 ''' <summary>
@@ -26,17 +25,15 @@ Public Class frmPuntoVentareimprimir
     End Sub
 
     Private Sub Buscar()
-        Using cn As New SqlConnection(StringConection)
-            Dim vSql As String = "SELECT top 200 F.idFactura, F.idTipoDocumento, F.idCliente, TD.TipoDocumento, isnull(F.Serie,'') as Serie, F.Folio, F.Fecha, C.Nombre as Cliente, F.Total, isnull(F.RutaXML,'') as RutaXML " &
-                "FROM Facturas F Inner Join TipoDocumento TD On TD.idTipoDocumento = F.idTipoDocumento Left Join Cliente C On C.idCliente = F.idCliente " &
-                "WHERE F.idEmpresa = @idEmpresa and (TD.TipoDocumento like '%TICKET%' or TD.TipoDocumento like '%DEVOL%')"
-            If IsNumeric(txtBuscar.Text) Then vSql &= " and F.Folio = @Folio"
-            dgDocumentos.DataSource = fnConsultaINV(vSql & " ORDER BY F.idFactura desc", "@idEmpresa", DatosEmpresa.idEmpresa, "@Folio", Val(txtBuscar.Text))
-            dgDocumentos.Columns("idFactura").Visible = False
-            dgDocumentos.Columns("RutaXML").Visible = False
-            dgDocumentos.Columns("idTipoDocumento").Visible = False
-            dgDocumentos.Columns("idCliente").Visible = False
-        End Using
+        Dim vSql As String = "SELECT top 200 F.idFactura, F.idTipoDocumento, F.idCliente, TD.TipoDocumento, isnull(F.Serie,'') as Serie, F.Folio, F.Fecha, C.Nombre as Cliente, F.Total, isnull(F.RutaXML,'') as RutaXML " &
+            "FROM Facturas F Inner Join TipoDocumento TD On TD.idTipoDocumento = F.idTipoDocumento Left Join Cliente C On C.idCliente = F.idCliente " &
+            "WHERE F.idEmpresa = @idEmpresa and (TD.TipoDocumento like '%TICKET%' or TD.TipoDocumento like '%DEVOL%')"
+        If IsNumeric(txtBuscar.Text) Then vSql &= " and F.Folio = @Folio"
+        dgDocumentos.DataSource = fnConsultaINV(vSql & " ORDER BY F.idFactura desc", "@idEmpresa", DatosEmpresa.idEmpresa, "@Folio", Val(txtBuscar.Text))
+        dgDocumentos.Columns("idFactura").Visible = False
+        dgDocumentos.Columns("RutaXML").Visible = False
+        dgDocumentos.Columns("idTipoDocumento").Visible = False
+        dgDocumentos.Columns("idCliente").Visible = False
     End Sub
 
     Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click

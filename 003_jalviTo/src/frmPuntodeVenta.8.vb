@@ -269,7 +269,7 @@ Partial Public Class frmPuntodeVenta
                             'aqui debo hacer lo de las series
                             Dim frm As New frmPuntodeVenta
                             frm = Me
-                            arrDatosProducto = fnDatosProducto(Identificador)
+                            arrDatosProducto = fnDatosProducto(dr("idProducto"))
                             If CInt(arrDatosProducto(21)) > 0 Then 'cuando es uno, tiene requerido registrar las series
                                 dgDetalle.Columns("clBtnSeries").Visible = True
                                 Dim frmDS As New frmPuntoVentaDetalleSerie(frm, arrDatosProducto(0), Cantidad, idx, idProductoSerie)

@@ -177,13 +177,13 @@ Partial Class frmPuntodeVenta
         'Captura del artículo
         '
         Me.panelCaptura.Dock = System.Windows.Forms.DockStyle.Top
-        Me.panelCaptura.Size = New System.Drawing.Size(1200, 64)
+        Me.panelCaptura.Size = New System.Drawing.Size(1200, 84)
         Me.panelCaptura.Name = "panelCaptura"
         Dim vX As Integer = 8
         For Each vPar As Control() In New Control()() {
             New Control() {Me.lblIdentificador, Me.txtIdentificador}, New Control() {Me.lblCantidad, Me.txtCantidad}, New Control() {Me.lblPrecio, Me.txtPrecio},
             New Control() {Me.lblPorcentajeDescuento, Me.txtPorcentajeDescuento}, New Control() {Me.lblIVA, Me.txtIVA}, New Control() {Me.lblIEPS, Me.txtIEPS},
-            New Control() {Me.lblTara, Me.txtTara}, New Control() {Me.lblPlacas, Me.txtPlacas}, New Control() {Me.lblFolioHolograma, Me.txtFolioHolograma}}
+            New Control() {Me.lblTara, Me.txtTara}}
             Dim vAncho As Integer = If(vPar(1) Is Me.txtIdentificador, 220, 80)
             vPar(0).Location = New System.Drawing.Point(vX, 4) : vPar(0).AutoSize = True
             vPar(1).Location = New System.Drawing.Point(vX, 20) : vPar(1).Size = New System.Drawing.Size(vAncho, 20)
@@ -203,9 +203,15 @@ Partial Class frmPuntodeVenta
         Me.btnAgregar.Text = "&Agregar" : Me.btnAgregar.Name = "btnAgregar"
         Me.btnBuscarProducto.Location = New System.Drawing.Point(vX + 196, 14) : Me.btnBuscarProducto.Size = New System.Drawing.Size(110, 30)
         Me.btnBuscarProducto.Text = "Buscar producto" : Me.btnBuscarProducto.Name = "btnBuscarProducto"
-        Me.lblNombreProducto.Location = New System.Drawing.Point(8, 44) : Me.lblNombreProducto.Size = New System.Drawing.Size(600, 18)
+        Me.lblNombreProducto.Location = New System.Drawing.Point(8, 50) : Me.lblNombreProducto.Size = New System.Drawing.Size(600, 18)
+        ' Placas y folio del holograma (módulo vehicular), en el segundo renglón.
+        Me.lblPlacas.Location = New System.Drawing.Point(620, 44) : Me.lblPlacas.AutoSize = True
+        Me.txtPlacas.Location = New System.Drawing.Point(620, 60) : Me.txtPlacas.Size = New System.Drawing.Size(100, 20)
+        Me.lblFolioHolograma.Location = New System.Drawing.Point(730, 44) : Me.lblFolioHolograma.AutoSize = True
+        Me.txtFolioHolograma.Location = New System.Drawing.Point(730, 60) : Me.txtFolioHolograma.Size = New System.Drawing.Size(100, 20)
         Me.lblNombreProducto.Name = "lblNombreProducto"
-        Me.panelCaptura.Controls.AddRange(New Control() {Me.txtPorcientoIEPS, Me.chkIVA, Me.btnAgregar, Me.btnBuscarProducto, Me.lblNombreProducto})
+        Me.panelCaptura.Controls.AddRange(New Control() {Me.txtPorcientoIEPS, Me.chkIVA, Me.btnAgregar, Me.btnBuscarProducto, Me.lblNombreProducto,
+            Me.lblPlacas, Me.txtPlacas, Me.lblFolioHolograma, Me.txtFolioHolograma})
         '
         'Listas de búsqueda, sobre el detalle
         '
@@ -219,8 +225,8 @@ Partial Class frmPuntodeVenta
             vGrid.Size = New System.Drawing.Size(900, 220)
         Next
         Me.dgClientes.Location = New System.Drawing.Point(8, 118) : Me.dgClientes.Name = "dgClientes"
-        Me.dgProductos.Location = New System.Drawing.Point(8, 182) : Me.dgProductos.Name = "dgProductos"
-        Me.dgProductoPresentacion.Location = New System.Drawing.Point(8, 182) : Me.dgProductoPresentacion.Name = "dgProductoPresentacion"
+        Me.dgProductos.Location = New System.Drawing.Point(8, 202) : Me.dgProductos.Name = "dgProductos"
+        Me.dgProductoPresentacion.Location = New System.Drawing.Point(8, 202) : Me.dgProductoPresentacion.Name = "dgProductoPresentacion"
         '
         'dgDetalle
         '
@@ -268,7 +274,7 @@ Partial Class frmPuntodeVenta
         '
         'Panel táctil: familias, subfamilias, productos y los que se van a agregar
         '
-        Me.PanelTouch.Location = New System.Drawing.Point(8, 182)
+        Me.PanelTouch.Location = New System.Drawing.Point(8, 202)
         Me.PanelTouch.Size = New System.Drawing.Size(1180, 330)
         Me.PanelTouch.Name = "PanelTouch"
         Me.PanelTouch.Visible = False

@@ -19,6 +19,12 @@ namespace Telerik.WinControls.UI
 
         public RootRadElement RootElement { get; private set; }
 
+        /// <summary>Raises Click even while the button is hidden: the forms click hidden buttons.</summary>
+        public new void PerformClick()
+        {
+            OnClick(System.EventArgs.Empty);
+        }
+
         public ContentAlignment TextAlignment
         {
             get { return TextAlign; }
