@@ -8736,8 +8736,9 @@ CREATE PROCEDURE dbo.SPFacturasParaComisionesPorFecha
 AS
 BEGIN
     -- Active documents of the month, with the sales agent of the client and whether a commission is recorded for them.
-    SELECT CASE WHEN EXISTS (SELECT 1 FROM FacturaComisionista FC WHERE FC.idfactura = F.idFactura) THEN 1 ELSE 0 END AS Comisionado,
-           V.Nombre AS Comisionista, F.Folio, F.Serie, C.Nombre AS ClienteNombre, C.RFC, F.idFactura, F.SubTotalConDescuento AS SubTotal, F.ImporteIVA, F.Total
+    SELECT CONVERT(bit, CASE WHEN EXISTS (SELECT 1 FROM FacturaComisionista FC WHERE FC.idfactura = F.idFactura) THEN 1 ELSE 0 END) AS Comisionado,
+           ISNULL(V.Nombre,'') AS Comisionista, F.Folio, ISNULL(F.Serie,'') AS Serie, ISNULL(C.Nombre,'') AS ClienteNombre, ISNULL(C.RFC,'') AS RFC, F.idFactura,
+           ISNULL(F.SubTotalConDescuento,0) AS SubTotal, ISNULL(F.ImporteIVA,0) AS ImporteIVA, ISNULL(F.Total,0) AS Total
       FROM Facturas F
       INNER JOIN Cliente C ON C.idCliente = F.idCliente
       LEFT JOIN Comisionista V ON V.idComisionista = ISNULL(F.idVendedor, C.idComisionista)
@@ -9875,4 +9876,35 @@ INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 13)
 INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 14)
 INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 15)
 INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 16)
+-- The company's configuration (CONTA_Configuracion), with the defaults the program assumes when
+-- a flag is unset: every 0/1 switch off ("0"; Premium, the paid cancellation service, too), 2
+-- decimals for quantities and prices (fnCantidadCerosParaFormat's "0.00"), the product search from
+-- the 4th character (CantidadCaracteresBusqueda 3), one ticket tab and one copy of each ticket, no
+-- order expiry, no web products account and the standard ticket layout (idFormatoTicket 0, not the
+-- 58mm 6). The default payment, use, format and scale-port columns name catalog rows or devices a
+-- new install does not have, and stay empty.
+INSERT INTO CONTA_Configuracion (
+    idEmpresa, DecimalesCantidad, DecimalesPrecio, CantidadCaracteresBusqueda,
+    CantidadCopiasTicket, CantidadCopiasTicketPedido, CantidadTickets, DiasVigenciaPedido,
+    ProductosWEB, idFormatoTicket, PorcientoComisionTC, LimiteEfectivoCaja, PorcentajeMoratorio,
+    ComisionServicio, ComisionTiempoAire, GraficaBancos, ResumenEjecutivo, CostoAlmacen,
+    CostoVendido, ProductosDebajoMinimo, MostrarCantidadTimbres, ReporteMovimientoProductos,
+    ReportePagosRealizados, ReporteCobrosRealizados, ReporteFacturasEmitidas, AplicaIVA,
+    ManejaSerie, PermiteVentaNegativos, ImprimeDetallePaquete, TieneNomina, SNCF, RedondeaPrecio,
+    TieneComplemento, TieneAddenda, TienePoliza, MostrarPreciosConImpuestos,
+    BusquedaPorCodigoBarras, LeerXMLCompras, CombosCliente, PedidosPuntoVenta,
+    FolioPedidoPorUsuario, DescuentoPorImporte, ComisionesFacturaPagada, OtrosPreciosPorciento,
+    ComplementoPagoEnCobros, DividirFacturas, Premium, ControlObras, CostoPromedio,
+    MultiEmpresaCompartida, esTransportista, ActivarEdicionPOS, VentasDebajoCosto,
+    PonerMotivoDescuento, ImprimirSurtido, ModuloVehicular, SumarProductosIguales,
+    ModuloRestaurante, FacturarNotasVenta, EliminaImpuestosFacturaGlobal, EliminaPartePaquete,
+    ListarProductosClientes, MostrarTara, ModificarCosto, ConectaInternet, AutoFactura,
+    PermiteExportarCambioPrecios, BaseDatosNube, ConvertiraPesos, PrecioPorNumero,
+    CantidadLetrasIngles, VendedorPorUsuario, PagoServicios, VentaPrecioCeros, HuellaDigital, GYM)
+VALUES (
+    @idEmpresa, '2', '2', '3', '1', '1', '1', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
+    '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
+    '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
+    '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
+    '0', '0')
 GO

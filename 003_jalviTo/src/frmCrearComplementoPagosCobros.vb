@@ -85,7 +85,7 @@ Public Class frmCrearComplementoPagosCobros
             End Using
             Dim vMes As String = fnMesActual(Now)
             If Not Directory.Exists(RutaArchivos & vMes) Then Directory.CreateDirectory(RutaArchivos & vMes)
-            vRutaXML = RutaArchivos & vMes & "\PAGO_" & DatosEmpresa.RFC & "_" & vFolio & ".xml"
+            vRutaXML = RutaArchivos & vMes & "PAGO_" & DatosEmpresa.RFC & "_" & vFolio & ".xml"
             Using tr As SqlTransaction = cn.BeginTransaction()
                 Try
                     Dim vidFactura As Integer

@@ -221,7 +221,7 @@ Public Class frmDatosNomina33
                 Me.dgNomina.Columns("FechaFinalPago").HeaderText = "Fecha Final"
                 Me.dgNomina.Columns("FechaPago").HeaderText = "Fecha Pago"
                 Me.dgNomina.Columns("CantidadEmpleados").HeaderText = "Recibos"
-                Me.dgNomina.Columns("idTipoNomina").HeaderText = "Tipo"
+                Me.dgNomina.Columns("idtipoNomina").HeaderText = "Tipo"
 
                 Me.dgNomina.Columns("CantidadEmpleados").Width = 50
                 Me.dgNomina.Columns("Timbrados").Width = 50

@@ -571,7 +571,7 @@ Partial Public Class frmFactura33
         If arrFolio(0) <> "0" Then vFolio = Math.Max(CInt(arrFolio(5)) + 1, CInt(arrFolio(4)))
         Dim vMes As String = fnMesActual(CDate(txtFecha.Text))
         If Not Directory.Exists(RutaArchivos & vMes) Then Directory.CreateDirectory(RutaArchivos & vMes)
-        Dim vRutaXML As String = RutaArchivos & vMes & "\" & cbTipoDocumento.Text & "_" & DatosEmpresa.RFC & "_" & vSerie & vFolio & ".xml"
+        Dim vRutaXML As String = RutaArchivos & vMes & cbTipoDocumento.Text & "_" & DatosEmpresa.RFC & "_" & vSerie & vFolio & ".xml"
         Dim fnImporte = Function(t As String) As Double
                             Return CDbl("0" & t.Replace("$", "").Replace(",", "").Trim)
                         End Function

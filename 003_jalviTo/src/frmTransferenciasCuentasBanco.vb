@@ -31,6 +31,7 @@ Public Class frmTransferenciasCuentasBanco
     Private Sub frmCobros_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCuentasBancos(Me.cbCuentaOrigen)
         FillCuentasBancos(Me.cbCuentaDestino)
+        FechaServidor = Format(fnFechaServidor(), "dd/MM/yyyy")
         LimpiaTodo()
     End Sub
 

@@ -1,0 +1,382 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports jalviTo
+Imports Xunit
+
+''' <summary>
+''' Point of sale (area POS): a ticket sold and paid, cash withdrawals, the day's close (corte Z),
+''' a restaurant table ordered and closed to a ticket, and a phone top-up sold through the
+''' top-ups stand-in; and the rules they rest on.
+''' </summary>
+<Collection("Programa")>
+Public Class PuntoVentaTests
+    Implements IDisposable
+
+    Private ReadOnly programa As Programa
+    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    ''' <summary>The till runs under the culture frmPrincipal_Load sets: its dates and amounts go through it.</summary>
+    Public Sub New(ByVal programa As Programa)
+        Me.programa = programa
+        Dim mexico As New Globalization.CultureInfo("es-MX")
+        mexico.NumberFormat.CurrencyDecimalSeparator = "."
+        mexico.NumberFormat.CurrencyGroupSeparator = ","
+        mexico.NumberFormat.NumberDecimalSeparator = "."
+        mexico.NumberFormat.NumberGroupSeparator = ","
+        Threading.Thread.CurrentThread.CurrentCulture = mexico
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
+
+    ' ---- data ----
+
+    Private Function Leer(ByVal sql As String, ParamArray valores As Object()) As Object
+        Dim parametros As New List(Of SqlParameter)
+        For i As Integer = 0 To valores.Length - 1
+            parametros.Add(New SqlParameter("@p" & i, valores(i)))
+        Next
+        Return programa.Valor(sql, parametros.ToArray())
+    End Function
+
+    Private Function Id(ByVal sql As String, ParamArray valores As Object()) As Integer
+        Return CInt(Leer(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", valores))
+    End Function
+
+    ''' <summary>
+    ''' What a till needs that a new install lacks, made once: settings, taxes, SAT catalogs, the
+    ''' counter customer; then a ticket document of its own (the one the sale is made with) and a
+    ''' product with 20 in stock at 10 + IVA. Returns the product's code and the document type.
+    ''' </summary>
+    Private Function Sembrar(ByRef idTipoDocumento As Integer) As String
+        Leer("IF NOT EXISTS (SELECT 1 FROM CONTA_Configuracion WHERE idEmpresa = 1) INSERT INTO CONTA_Configuracion (idEmpresa) VALUES (1)")
+        Leer("UPDATE CONTA_Configuracion SET PermiteVentaNegativos = ISNULL(PermiteVentaNegativos,'0'), VentaPrecioCeros = ISNULL(VentaPrecioCeros,'0'), " &
+             "CantidadTickets = ISNULL(CantidadTickets,'1'), CantidadCaracteresBusqueda = ISNULL(CantidadCaracteresBusqueda,'3'), " &
+             "DecimalesCantidad = ISNULL(DecimalesCantidad,'2'), DecimalesPrecio = ISNULL(DecimalesPrecio,'2'), idFormaPagoDefault = ISNULL(idFormaPagoDefault,'1') WHERE idEmpresa = 1")
+        Leer("IF NOT EXISTS (SELECT 1 FROM EmpresaImpuestos WHERE idEmpresa = 1) INSERT INTO EmpresaImpuestos (idEmpresa, IVA) VALUES (1, 16)")
+        Leer("IF NOT EXISTS (SELECT 1 FROM FormaPago33 WHERE ClaveFormaPago = '01') INSERT INTO FormaPago33 (ClaveFormaPago, FormaPago) VALUES ('01','Efectivo')")
+        Leer("IF NOT EXISTS (SELECT 1 FROM MetodoPago33 WHERE ClaveMetodoPago = 'PUE') INSERT INTO MetodoPago33 (ClaveMetodoPago, MetodoPago) VALUES ('PUE','Pago en una sola exhibición')")
+        Leer("IF NOT EXISTS (SELECT 1 FROM CondicionesPago WHERE CondicionesPago = 'CONTADO') INSERT INTO CondicionesPago (CondicionesPago) VALUES ('CONTADO')")
+        Leer("IF NOT EXISTS (SELECT 1 FROM TipoOperacionCaja WHERE OperacionCaja = 'Retiro de efectivo') INSERT INTO TipoOperacionCaja (OperacionCaja) VALUES ('Retiro de efectivo')")
+        Leer("IF NOT EXISTS (SELECT 1 FROM Predeterminados) BEGIN INSERT INTO Cliente (Nombre, RFC, idEmpresa, Estatus) VALUES ('Público en general', 'XAXX010101000', 1, 'A'); " &
+             "INSERT INTO Predeterminados (idCliente) VALUES (SCOPE_IDENTITY()) END")
+        fnDatosEmpresa(1)
+        fnDatosEmpresaImpuestos(1)
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        idTipoDocumento = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'ingreso',0)", "TICKET " & n)
+        Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'T',1,0,'A')", idTipoDocumento)
+        Dim unidad As Object = Leer("SELECT MIN(idUnidadMedida) FROM UnidadMedida")
+        Leer("INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioConIVA, PrecioCompra, Existencia, Maximo, Minimo, idUnidadMedida, AplicaIVA, Estatus) " &
+             "VALUES (1,@p0,@p1,10,11.6,5,20,1000,0,@p2,1,'A')", "Refresco " & n, "R" & n, If(unidad, DBNull.Value))
+        Return "R" & n
+    End Function
+
+    ' ---- driving the forms ----
+
+    ''' <summary>Runs a form's own key handler, as typing the key into the control does.</summary>
+    Private Shared Sub Tecla(ByVal form As Form, ByVal handler As String, ByVal tecla As Char)
+        form.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
+            Invoke(form, New Object() {form, New KeyPressEventArgs(tecla)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action; each modal form it opens is handed to the inspector, then closed unless the
+    ''' inspector keeps it (True). Returns the captions of those forms, the text of a message box.
+    ''' </summary>
+    Private Shared Function Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean)) As List(Of String)
+        Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim vistos As New HashSet(Of Form)
+        Dim textos As New List(Of String)
+        Using t As New Timer() With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If Not antes.Contains(f) AndAlso f.Modal AndAlso vistos.Add(f) Then
+                                           Dim mensaje As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           textos.Add(If(mensaje Is Nothing, f.Text, CStr(mensaje.GetValue(f))))
+                                           If Not inspector(f) Then f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+            t.Stop()
+        End Using
+        Return textos
+    End Function
+
+    ''' <summary>Closes every dialog but the ones the given inspectors take.</summary>
+    Private Shared Function Todos(ParamArray inspectores As Func(Of Form, Boolean)()) As Func(Of Form, Boolean)
+        Return Function(f) inspectores.Any(Function(i) i(f))
+    End Function
+
+    ''' <summary>Works a dialog of type T later on its own message loop (the caller is inside ShowDialog).</summary>
+    Private Shared Function Con(Of T As Form)(ByVal accion As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim dialogo As T = TryCast(f, T)
+                   If dialogo Is Nothing Then Return False
+                   dialogo.BeginInvoke(Sub()
+                                           accion(dialogo)
+                                           If dialogo.Visible Then dialogo.Close()
+                                       End Sub)
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Pays in frmCobroPuntoVenta with what is received (the total it offers when Nothing).</summary>
+    Private Shared Function Cobrando(ByVal recibido As String) As Func(Of Form, Boolean)
+        Return Con(Of frmCobroPuntoVenta)(Sub(c)
+                                              If recibido IsNot Nothing Then c.txtRecibido.Text = recibido
+                                              c.btnGuardar.PerformClick()
+                                          End Sub)
+    End Function
+
+    ''' <summary>Sells one ticket of the product through the till and returns its idFactura.</summary>
+    Private Function VenderTicket(ByVal idTipoDocumento As Integer, ByVal codigo As String, ByVal cantidad As String) As Integer
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Agregar(venta, codigo, cantidad)
+            Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando(Nothing))
+        End Using
+        Return CInt(Leer("SELECT MAX(idFactura) FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento))
+    End Function
+
+    ''' <summary>Puts a product on the ticket as the cashier does: its code, Enter, the quantity, Agregar.</summary>
+    Private Shared Sub Agregar(ByVal venta As frmPuntodeVenta, ByVal codigo As String, ByVal cantidad As String)
+        venta.txtIdentificador.Text = codigo
+        Tecla(venta, "txtIdentificador_KeyPress", ChrW(13))
+        venta.txtCantidad.Text = cantidad
+        Dialogos.Cerrando(Sub() venta.btnAgregar.PerformClick())
+    End Sub
+
+    ' ---- the jobs ----
+
+    <Fact>
+    Public Sub UnTicketCobradoSeGuardaBajaLaExistenciaEntraALaCajaYSeImprime()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Agregar(venta, codigo, "2")
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+            Assert.Equal(Format(20, "c"), venta.txtTotal.Text)
+
+            Dim dialogos = Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando("50"))
+            Dim idFactura As Object = Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento)
+            Assert.True(idFactura IsNot Nothing, String.Join(" | ", dialogos))
+            Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+            Assert.Equal(2.0, CDbl(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(18.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+            Assert.Equal(30, CDbl(Leer("SELECT Cambio FROM OperacionCaja WHERE idFactura = @p0", idFactura)), 2)
+            Dim ruta As String = CStr(Leer("SELECT RutaXML FROM Facturas WHERE idFactura = @p0", idFactura))
+            Assert.True(File.Exists(Path.ChangeExtension(ruta, "pdf").Replace("\"c, Path.DirectorySeparatorChar)), ruta)
+            Assert.Equal(Format(30, "c"), venta.txtUltimoCambioEntregado.Text)
+            Assert.Equal(0, venta.dgDetalle.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnTicketSinConceptosOPagadoDeMenosNoSeGuarda()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Assert.StartsWith("Debe agregar al ticket a menos un concepto.", Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando(Nothing)).Single())
+
+            Agregar(venta, codigo, "3")
+            Dim dialogos = Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando("29.99"))
+            Assert.Contains("Fondo insuficiente.", dialogos)
+            Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento)))
+            Assert.Equal(20.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnRetiroDeEfectivoSaleDeLaCajaYSinImporteSeRechaza()
+        Dim idTipoDocumento As Integer
+        Sembrar(idTipoDocumento)
+        Dim antes As Double = CDbl(Leer("SELECT ISNULL(dbo.fnSaldoenCaja(@p0),0)", idUsuario))
+        Using frm As New frmOperacionesCaja
+            frm.Show()
+            Application.DoEvents()
+            frm.cbOperacion.SelectedIndex = frm.cbOperacion.FindStringExact("Retiro de efectivo")
+            frm.txtConcepto.Text = "Pago al proveedor de hielo"
+            Assert.Equal({"Teclee el importe."}, Modales(Sub() frm.btnGuardar.PerformClick(), Todos()))
+            frm.txtImporte.Text = "125.50"
+            Assert.Empty(Modales(Sub() frm.btnGuardar.PerformClick(), Todos()))
+            Assert.Equal(-1, CInt(Leer("SELECT Multiplicador FROM OperacionCaja WHERE NotaVenta = 'Pago al proveedor de hielo' AND Importe = 125.5")))
+            Assert.Equal(antes - 125.5, CDbl(Leer("SELECT ISNULL(dbo.fnSaldoenCaja(@p0),0)", idUsuario)), 2)
+            Assert.Equal("Efectivo en caja hoy: " & Format(antes - 125.5, "c"), frm.lblSaldo.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElCorteZSumaLosTicketsDelDiaYSeImprime()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        VenderTicket(idTipoDocumento, codigo, "1")
+        VenderTicket(idTipoDocumento, codigo, "2")
+        Using frm As New frmCorteZPuntoVenta
+            frm.Show()
+            Application.DoEvents()
+            frm.cbTipoDocumento.SelectedValue = idTipoDocumento
+            frm.btnBuscar.PerformClick()
+            Assert.Equal(2, frm.dgCorte.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.StartsWith("2 tickets   Total: " & Format(30, "c"), frm.lblTotales.Text)
+            Dim impreso As Form = Nothing
+            Modales(Sub() frm.btnImprimir.PerformClick(), Function(f)
+                                                              impreso = f
+                                                              Return False
+                                                          End Function)
+            Assert.IsType(Of frmImprimirCorteZTicket)(impreso)
+        End Using
+    End Sub
+
+    ''' <summary>A zone with one free table, and a waiter who may charge.</summary>
+    Private Function NuevaMesa(ByRef idZona As Integer, ByRef idMesero As Integer) As Integer
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        idZona = Id("INSERT INTO RestaurantZonaMesas (Nombre, Estatus) VALUES (@p0, 'A')", "Terraza " & n)
+        idMesero = Id("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) VALUES (@p0, 'A', 1, 1, 0, 0, 0)", "Mesero " & n)
+        Return Id("INSERT INTO RestaurantMesas (Nombre, Estatus, idZona, cantidadPersonas) VALUES (@p0, 'A', @p1, 0)", "Mesa " & n, idZona)
+    End Function
+
+    Private Shared Function Boton(ByVal panel As Control, ByVal tag As Integer) As Button
+        Return panel.Controls.OfType(Of Button)().Single(Function(b) CInt(b.Tag) = tag)
+    End Function
+
+    <Fact>
+    Public Sub UnaMesaSeAbrePideYCierraEnUnTicket()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idZona, idMesero As Integer
+        Dim idMesa As Integer = NuevaMesa(idZona, idMesero)
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero")
+            mesas.Show()
+            Application.DoEvents()
+            Boton(mesas.panelZonas, idZona).PerformClick()
+            Boton(mesas.panelMesas, idMesa).PerformClick()
+            Modales(Sub() mesas.btnComanda.PerformClick(),
+                    Todos(Con(Of frmCantidadPersonas)(Sub(p) p.btnAceptar.PerformClick()),
+                          Con(Of frmComandero)(Sub(c)
+                                                   c.txtBuscar.Text = codigo
+                                                   c.txtCantidad.Text = "3"
+                                                   c.btnAgregar.PerformClick()
+                                                   c.btnEnviar.PerformClick()
+                                               End Sub)))
+            Dim idCuenta As Integer = CInt(Leer("SELECT idCuenta FROM RestaurantCuenta WHERE idMesa = @p0 AND Estatus = 'A'", idMesa))
+            Assert.Equal(34.8, CDbl(Leer("SELECT Total FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)), 2)
+            Assert.Equal(idMesero, CInt(Leer("SELECT dbo.fnRestaurantMesaOcupada(@p0)", idMesa)))
+
+            Boton(mesas.panelMesas, idMesa).PerformClick()
+            Modales(Sub() mesas.btnCerrarCuenta.PerformClick(),
+                    Todos(Con(Of frmCerrarCuenta)(Sub(c) c.btnCobrar.PerformClick()),
+                          Con(Of frmPuntodeVenta)(Sub(v)
+                                                      v.cbTipoDocumento.SelectedValue = idTipoDocumento
+                                                      v.btnGuardar.PerformClick()
+                                                  End Sub),
+                          Cobrando(Nothing)))
+            Dim idFactura As Object = Leer("SELECT idFactura FROM RestaurantCuenta WHERE idCuenta = @p0 AND Estatus = 'C'", idCuenta)
+            Assert.NotNull(idFactura)
+            Assert.Equal(idTipoDocumento, CInt(Leer("SELECT idTipoDocumento FROM Facturas WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(3.0, CDbl(Leer("SELECT SUM(Cantidad) FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(0, CInt(Leer("SELECT dbo.fnRestaurantMesaOcupada(@p0)", idMesa)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaMesaOcupadaNoLaTomaOtroMesero()
+        Dim idTipoDocumento As Integer
+        Sembrar(idTipoDocumento)
+        Dim idZona, idMesero As Integer
+        Dim idMesa As Integer = NuevaMesa(idZona, idMesero)
+        Leer("INSERT INTO RestaurantCuenta (Estatus, idMesa, idFactura, Fecha, Total, idMesero) VALUES ('A', @p0, 0, GETDATE(), 0, @p1)", idMesa, idMesero)
+        Dim otro As Integer = Id("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, Administrador) VALUES ('Otro', 'A', 1, 0)")
+        fnDatosMesero(otro)
+        Using mesas As New frmZonasMesas(otro, "Otro")
+            mesas.Show()
+            Application.DoEvents()
+            Boton(mesas.panelZonas, idZona).PerformClick()
+            Dim nombre As String = CStr(Leer("SELECT Nombre FROM RestaurantMeseros WHERE idMesero = @p0", idMesero))
+            Assert.Equal({"Mesa asignada al mesero: " & nombre}, Modales(Sub() Boton(mesas.panelMesas, idMesa).PerformClick(), Todos()))
+            Assert.False(mesas.btnComanda.Enabled)
+            Assert.False(mesas.btnCerrarCuenta.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaRecargaSeVendeConSaldoYSinSaldoSeRechaza()
+        Dim idTipoDocumento As Integer
+        Sembrar(idTipoDocumento)
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "jalvito-recargas-" & Guid.NewGuid().ToString("N"))
+        Dim puerto As Integer = Programa.PuertoLibre()
+        Dim dll As String = GetType(PuntoVentaTests).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().
+            First(Function(a) a.Key = "RecargasStandIn").Value
+        Dim ajustes = jalviTo.My.MySettings.Default
+        Dim url As Object = ajustes("RecargasURL")
+        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False})
+            Try
+                Programa.EsperarPuerto(puerto, servidor)
+                ajustes("RecargasURL") = $"http://127.0.0.1:{puerto}/app/api/"
+                Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+                Leer("INSERT INTO SERVICIOS_Productos (BolsaID, Bolsa, Carrier, Codigo, Descripcion, Precio, Categoria) VALUES ('1', 'Tiempo aire', @p0, 'T50', 'Recarga 50', 50, 'Recargas')", "Carrier " & n)
+
+                Using cuenta As New frmRecargas
+                    cuenta.Show()
+                    Application.DoEvents()
+                    If cuenta.btnRegistrar.Enabled Then
+                        Modales(Sub() cuenta.btnRegistrar.PerformClick(),
+                                Con(Of frmRecargasRegistro)(Sub(r)
+                                                                r.txtNombre.Text = "Ana"
+                                                                r.txtApellidos.Text = "Pérez"
+                                                                r.txteMail.Text = "ana@tienda.example"
+                                                                r.txtTelefono.Text = "5512345678"
+                                                                r.btnRegistrarCuenta.PerformClick()
+                                                            End Sub))
+                    End If
+                    Assert.True(cuenta.btnAbonar.Enabled)
+                    cuenta.cbBolsa.SelectedIndex = 0
+                    cuenta.txtImporte.Text = "80"
+                    Assert.Empty(Modales(Sub() cuenta.btnAbonar.PerformClick(), Todos()))
+                End Using
+
+                Using captura As New frmRecargasCaptura
+                    captura.Show()
+                    Application.DoEvents()
+                    captura.cbBolsa.SelectedValue = "1"
+                    Dim fila As DataGridViewRow = captura.dgProductos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Carrier").Value) = "Carrier " & n)
+                    captura.dgProductos.CurrentCell = fila.Cells("Descripcion")
+                    Dim vender = Function() Modales(Sub() captura.btnVender.PerformClick(),
+                                                    Todos(Con(Of frmRecargaReferencia)(Sub(r)
+                                                                                           r.txtReferencia1.Text = "5598765432"
+                                                                                           r.txtReferencia2.Text = "5598765432"
+                                                                                           r.btnAceptar.PerformClick()
+                                                                                       End Sub),
+                                                          Con(Of frmCobroRecarga)(Sub(c) c.btnGuardar.PerformClick())))
+                    Dim consulta As String = "SELECT COUNT(*) FROM OperacionCaja WHERE Operacion = 'Recarga' AND NotaVenta LIKE @p0"
+                    Assert.DoesNotContain(vender(), Function(t) t.StartsWith("Saldo"))
+                    Assert.Equal(1, CInt(Leer(consulta, "Carrier " & n & " 5598765432 Folio %")))
+                    Assert.Equal(50.0, CDbl(Leer("SELECT Importe FROM OperacionCaja WHERE Operacion = 'Recarga' AND NotaVenta LIKE @p0", "Carrier " & n & "%")))
+
+                    Assert.Contains(vender(), Function(t) t.StartsWith("Saldo insuficiente"))
+                    Assert.Equal(1, CInt(Leer(consulta, "Carrier " & n & " 5598765432 Folio %")))
+                End Using
+            Finally
+                ajustes("RecargasURL") = url
+                servidor.Kill()
+            End Try
+        End Using
+    End Sub
+
+End Class
