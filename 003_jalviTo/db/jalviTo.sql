@@ -645,6 +645,7 @@ CREATE TABLE dbo.Empresa (
     eMail varchar(250) NULL,
     PaginaWeb varchar(250) NULL,
     Leyenda varchar(max) NULL,
+    LeyendaCotizacion varchar(max) NULL,
     esGas int NULL,
     CuentaContablePoliza varchar(250) NULL,
     NombreCuentaContable varchar(250) NULL,
@@ -1103,8 +1104,8 @@ CREATE TABLE dbo.FacturasDetalle (
     TotalDetalle decimal(18,6) NULL,
     PorcientoIEPS decimal(18,6) NULL,
     DescuentoDetalle decimal(18,6) NULL,
-    ISR decimal(18,6) NULL,
-    RetIVA decimal(18,6) NULL,
+    ISR decimal(18,6) NULL DEFAULT 0,
+    RetIVA decimal(18,6) NULL DEFAULT 0,
     SubTotalConDescuentoDetalle decimal(18,6) NULL,
     PrecioFinal decimal(18,6) NULL,
     esPaquete int NULL,
@@ -3954,7 +3955,7 @@ BEGIN
            F.SubTotalAntesDescuento AS SubTotalAntesDescuento,
            F.ImporteDescuento AS ImporteDescuento,
            F.ImporteIVA AS ImporteIVA,
-           F.ImporteISR AS ImPorteISR,
+           F.ImporteISR AS ImporteISR,
            F.ImporteRetIVA AS ImporteRetIVA,
            F.ImporteISSH AS ImporteISSH,
            F.ImporteIEPS AS ImporteIEPS,
@@ -3978,7 +3979,7 @@ BEGIN
            V.Nombre AS Vendedor,
            F.NotariaEscritura AS NotariaEscritura,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           CONVERT(datetime, @FechaFinal) AS fechaFinal,
            CASE WHEN EXISTS (SELECT 1 FROM FacturasComplementoPagosDetalle PD INNER JOIN FacturasComplementoPagos CPG ON CPG.idComplementoPago = PD.idComplementoPago INNER JOIN Facturas FC ON FC.idFactura = CPG.idFactura WHERE PD.idFacturaRelacionada = F.idFactura AND ISNULL(FC.Estatus,'A') = 'A') THEN 1 ELSE 0 END AS TieneCFDiPago
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
@@ -4180,7 +4181,7 @@ BEGIN
            V.Nombre AS Vendedor,
            F.idProcesoTempladora AS idProcesoTempladora,
            PT.ClaveProcesoTempladora AS ClaveProcesoTempladora,
-           PT.Color AS Color,
+           ISNULL(PT.Color, 0) AS Color,
            GC.GiroComercial AS GiroComercial,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
            CONVERT(datetime, @FechaFinal) AS fechaFinal,
@@ -4208,7 +4209,7 @@ BEGIN
        AND (ISNULL(@idUsuario,0) = 0 OR F.idUsuario = @idUsuario)
        AND (ISNULL(@idFacturasListar,'') = '' OR ',' + REPLACE(@idFacturasListar,' ','') + ',' LIKE '%,' + CONVERT(varchar(20), F.idFactura) + ',%')
        AND ISNULL(TD.esCFD,0) = 0
-       AND (ISNULL(@Facturado,'') IN ('','0') OR ISNULL(F.facturado,0) = @Facturado)
+       AND (ISNULL(@Facturado,-1) = -1 OR ISNULL(F.facturado,0) = @Facturado)
        AND (ISNULL(@idProcesoTempladora,0) = 0 OR F.idProcesoTempladora = @idProcesoTempladora)
        AND (ISNULL(@idGiroComercial,0) = 0 OR C.idGiroComercial = @idGiroComercial)
      ORDER BY F.Fecha, F.Serie, F.Folio
@@ -4509,7 +4510,7 @@ CREATE PROCEDURE dbo.SPVentasParaRutas
     @Pagado int = NULL
 AS
 BEGIN
-    -- Sold lines by route (sales agent) between the two dates; @Pagado 1 = paid, 2 = unpaid, 0 = all.
+    -- Sold lines by route (sales agent) between the two dates; @Pagado 1 = paid, -1 = on credit (unpaid), 0 = all.
     SELECT TD.TipoDocumento AS TipoDocumento,
            F.Serie AS Serie,
            F.Folio AS Folio,
@@ -4543,7 +4544,7 @@ BEGIN
        AND ISNULL(F.Estatus,'A') = 'A'
        AND (ISNULL(@idTipoDocumento,0) = 0 OR F.idTipoDocumento = @idTipoDocumento)
        AND (ISNULL(@idComisionista,0) = 0 OR F.idVendedor = @idComisionista)
-       AND (ISNULL(@Pagado,0) = 0 OR (@Pagado = 1 AND dbo.fnFacturaTotalCobrado(F.idFactura) >= F.Total) OR (@Pagado = 2 AND dbo.fnFacturaTotalCobrado(F.idFactura) < F.Total))
+       AND (ISNULL(@Pagado,0) = 0 OR (@Pagado = 1 AND dbo.fnFacturaTotalCobrado(F.idFactura) >= F.Total) OR (@Pagado = -1 AND dbo.fnFacturaTotalCobrado(F.idFactura) < F.Total))
      ORDER BY V.Nombre, F.Fecha, F.Folio
 END
 GO
@@ -4748,7 +4749,7 @@ CREATE PROCEDURE dbo.SPCostoDeLoVendido
     @idFacturasListar varchar(max) = NULL
 AS
 BEGIN
-    -- Cost and margin of the lines sold between the two dates; @Ganancia 1 = with profit, 2 = at a loss, 0 = all.
+    -- Cost and margin of the lines sold between the two dates; @Ganancia 1 = with profit, -1 = at a loss, 0 = all (FillTipoReporte).
     SELECT P.Producto AS Producto,
            P.Identificador AS Identificador,
            P.Modelo AS Modelo,
@@ -4789,7 +4790,7 @@ BEGIN
        AND (ISNULL(@idAlmacen,0) = 0 OR P.idAlmacen = @idAlmacen)
        AND (ISNULL(@idComisionista,0) = 0 OR F.idVendedor = @idComisionista)
        AND (ISNULL(@idFacturasListar,'') = '' OR ',' + REPLACE(@idFacturasListar,' ','') + ',' LIKE '%,' + CONVERT(varchar(20), F.idFactura) + ',%')
-       AND (ISNULL(@Ganancia,0) = 0 OR (@Ganancia = 1 AND FD.SubTotalConDescuentoDetalle >= FD.Cantidad * ISNULL(P.PrecioCompra,0)) OR (@Ganancia = 2 AND FD.SubTotalConDescuentoDetalle < FD.Cantidad * ISNULL(P.PrecioCompra,0)))
+       AND (ISNULL(@Ganancia,0) = 0 OR (@Ganancia = 1 AND FD.SubTotalConDescuentoDetalle >= FD.Cantidad * ISNULL(P.PrecioCompra,0)) OR (@Ganancia = -1 AND FD.SubTotalConDescuentoDetalle < FD.Cantidad * ISNULL(P.PrecioCompra,0)))
      ORDER BY P.Producto
 END
 GO
@@ -5034,7 +5035,7 @@ BEGIN
       LEFT JOIN TipoProductoDetalle TPD ON TPD.idTipoProductoDetalle = P.idTipoProductoDetalle
       LEFT JOIN Almacenes A ON A.idAlmacen = P.idAlmacen
       LEFT JOIN Proveedor PR ON PR.idProveedor = P.idProveedor
-     WHERE C.RFC = @RFCCliente
+     WHERE (ISNULL(@RFCCliente,'') = '' OR C.RFC = @RFCCliente)
        AND ISNULL(F.Estatus,'A') = 'A'
      ORDER BY P.Producto
 END
@@ -5251,8 +5252,8 @@ BEGIN
            TD.TipoDocumento AS TipoDocumento,
            F.Serie AS Serie,
            CONVERT(varchar(20), F.Folio) AS Folio,
-           dbo.fnFacturaTotalCobrado(F.idFactura) AS Cobrado,
-           F.Total - dbo.fnFacturaTotalCobrado(F.idFactura) AS Saldo,
+           dbo.fnFacturaTotalCobrado(F.idFactura) + ISNULL(OC.Cobrado,0) AS Cobrado,
+           F.Total - dbo.fnFacturaTotalCobrado(F.idFactura) - ISNULL(OC.Cobrado,0) AS Saldo,
            F.Total AS Total,
            MP.ClaveMetodoPago + ' ' + MP.MetodoPago AS MetodoPago,
            FP.ClaveFormaPago + ' ' + FP.FormaPago AS FormaPago,
@@ -5274,6 +5275,9 @@ BEGIN
       LEFT JOIN MetodoPago33 MP ON MP.ClaveMetodoPago = F.idMetodoPago
       LEFT JOIN CondicionesPago CP ON CP.idCondicionesPago = F.idCondicionesPago
       LEFT JOIN Monedas M ON M.idMoneda = F.idMoneda
+      -- what was paid at the till too (received less change; a sale on credit, PPD, pays nothing there)
+      LEFT JOIN (SELECT idFactura, SUM(ISNULL(Recibido, Importe) - ISNULL(Cambio,0)) AS Cobrado FROM OperacionCaja
+                  WHERE Operacion = 'Cobro en caja' AND ISNULL(idMetodoPago,'') <> 'PPD' GROUP BY idFactura) OC ON OC.idFactura = F.idFactura
      WHERE F.idEmpresa = @idEmpresa
        AND F.Fecha BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59'
        AND ISNULL(F.Estatus,'A') = 'A'
@@ -5690,8 +5694,9 @@ CREATE PROCEDURE dbo.SPFacturasPendientesComplementoPago
 AS
 BEGIN
     -- PPD invoices of the period with payments received and no active payment complement relating them.
+    -- ImportePagado is what complements already cover (none here): the final payment settles Total - ImportePagado.
     SELECT F.idFactura, F.Fecha, TD.TipoDocumento, F.Serie, F.Folio, F.UUID, C.Nombre AS Cliente, C.RFC, F.Total,
-           dbo.fnFacturaTotalCobrado(F.idFactura) AS ImportePagado, F.Total - dbo.fnFacturaTotalCobrado(F.idFactura) AS Saldo, F.RutaXML,
+           0 AS ImportePagado, F.Total AS Saldo, F.RutaXML,
            E.Nombre AS EmisorNombre, E.RFC AS RFCEmisor, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
       INNER JOIN Cliente C ON C.idCliente = F.idCliente
@@ -6107,10 +6112,11 @@ BEGIN
     -- Purchase orders of the period, by order status (0 = all).
     SELECT PE.idPedido, PE.idEmpresa, PE.NumeroPedido, PE.Fecha, PE.FechaPromesa, PE.idProveedor, ISNULL(PR.Nombre, PE.NombreProveedor) AS ProveedorNombre, PR.RFC,
            PE.PorcentajeDescuento, PE.SubTotal, PE.ImporteDescuento, PE.ImporteIVA, PE.ImporteIEPS, PE.Total, PE.idEstatus, PE.idUsuario,
-           CASE WHEN PE.idCompra IS NULL THEN 0 ELSE 1 END AS Color,
+           ISNULL(PT.Color, 0) AS Color, PT.ClaveProcesoTempladora AS Estatus,
            E.Nombre AS EmisorNombre, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
       FROM Pedidos PE
       LEFT JOIN Proveedor PR ON PR.idProveedor = PE.idProveedor
+      LEFT JOIN ProcesoTempladora PT ON PT.idProcesoTempladora = PE.idEstatus
       LEFT JOIN Empresa E ON E.idEmpresa = PE.idEmpresa
      WHERE PE.idEmpresa = @idEmpresa AND PE.Fecha BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59'
        AND (ISNULL(@idEstatus,0) = 0 OR PE.idEstatus = @idEstatus)
@@ -6316,10 +6322,11 @@ CREATE PROCEDURE dbo.SPCostoInventarioFamilia
     @idEmpresa int = NULL,
     @idTipoProducto int = NULL,
     @Filtro varchar(1) = NULL,
-    @idAlmacen int = NULL
+    @idAlmacen int = NULL,
+    @idUnidadMedida int = NULL
 AS
 BEGIN
-    -- Stock valued at cost and at sale price, by family; @Filtro C = with stock, S = without, empty = all.
+    -- Stock valued at cost and at sale price, by family and unit; @Filtro > = positive stock, < = negative (FillFiltroExistencias), empty = all.
     SELECT P.idProducto AS idProducto,
            P.idEmpresa AS idEmpresa,
            E.Nombre AS EmisorNombre,
@@ -6346,7 +6353,8 @@ BEGIN
        AND ISNULL(P.Estatus,'A') = 'A'
        AND (ISNULL(@idTipoProducto,0) = 0 OR P.idTipoProducto = @idTipoProducto)
        AND (ISNULL(@idAlmacen,0) = 0 OR P.idAlmacen = @idAlmacen)
-       AND (ISNULL(@Filtro,'') IN ('','0','T') OR (@Filtro = 'C' AND ISNULL(P.Existencia,0) > 0) OR (@Filtro = 'S' AND ISNULL(P.Existencia,0) <= 0))
+       AND (ISNULL(@Filtro,'') IN ('','0') OR (@Filtro = '>' AND ISNULL(P.Existencia,0) > 0) OR (@Filtro = '<' AND ISNULL(P.Existencia,0) < 0))
+       AND (ISNULL(@idUnidadMedida,0) = 0 OR P.idUnidadMedida = @idUnidadMedida)
      ORDER BY TP.TipoProducto, P.Producto
 END
 GO
@@ -7776,7 +7784,7 @@ CREATE PROCEDURE dbo.SPCotizacionesPorFecha
     @idGiro int = NULL
 AS
 BEGIN
-    -- Quotes of the period; @Facturado 1 = invoiced, 2 = not invoiced, 0 = all.
+    -- Quotes of the period; @Facturado as FillFacturado lists it: 1 = invoiced, 0 = not invoiced, -1 = all.
     SELECT CT.idCotizacion AS idCotizacion,
            CONVERT(int, CT.NumeroCotizacion) AS NumeroCotizacion,
            CT.Fecha AS Fecha,
@@ -7793,7 +7801,7 @@ BEGIN
            V.Nombre AS NombreVendedor,
            CT.idProcesoTempladora AS idProcesoTempladora,
            CT.Estatus AS Estatus,
-           PT.Color AS Color,
+           ISNULL(PT.Color, 0) AS Color,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
            CONVERT(datetime, @FechaFinal) AS FechaFinal,
            CT.RutaPDF AS RutaPDF
@@ -7808,7 +7816,7 @@ BEGIN
        AND (ISNULL(@idVendedor,0) = 0 OR CT.idVendedor = @idVendedor)
        AND (ISNULL(@CotizacionesListar,'') = '' OR ',' + REPLACE(@CotizacionesListar,' ','') + ',' LIKE '%,' + CONVERT(varchar(20), CT.idCotizacion) + ',%')
        AND (ISNULL(@idProceso,0) = 0 OR CT.idProcesoTempladora = @idProceso)
-       AND (ISNULL(@Facturado,0) = 0 OR (@Facturado = 1 AND CT.idFactura IS NOT NULL) OR (@Facturado = 2 AND CT.idFactura IS NULL))
+       AND (ISNULL(@Facturado,-1) = -1 OR (@Facturado = 1 AND ISNULL(CT.idFactura,0) <> 0) OR (@Facturado = 0 AND ISNULL(CT.idFactura,0) = 0))
        AND (ISNULL(@idCanal,0) = 0 OR CT.idCanal = @idCanal)
        AND (ISNULL(@idGiro,0) = 0 OR C.idGiroComercial = @idGiro)
      ORDER BY CT.Fecha
@@ -7852,7 +7860,7 @@ CREATE PROCEDURE dbo.SPPedidosPorFecha
     @idComisionista int = NULL
 AS
 BEGIN
-    -- Customer orders of the period; @Facturado 1 = invoiced, 2 = not invoiced, 0 = all.
+    -- Customer orders of the period; @Facturado as FillFacturado lists it: 1 = invoiced, 0 = not invoiced, -1 = all.
     SELECT PC.idPedidoCliente AS idPedidoCliente,
            PC.idEmpresa AS idEmpresa,
            PC.idCliente AS idCliente,
@@ -7884,7 +7892,7 @@ BEGIN
      WHERE PC.idEmpresa = @idEmpresa
        AND PC.Fecha BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59'
        AND (ISNULL(@idUsuario,'') IN ('','0') OR PC.idUsuario = @idUsuario)
-       AND (ISNULL(@Facturado,'') IN ('','0') OR (@Facturado = '1' AND PC.idFactura IS NOT NULL) OR (@Facturado = '2' AND PC.idFactura IS NULL))
+       AND (ISNULL(@Facturado,'') IN ('','-1') OR (@Facturado = '1' AND ISNULL(PC.idFactura,0) <> 0) OR (@Facturado = '0' AND ISNULL(PC.idFactura,0) = 0))
        AND (ISNULL(@idComisionista,0) = 0 OR PC.idVendedor = @idComisionista)
      ORDER BY PC.Fecha
 END

@@ -392,4 +392,192 @@ Partial Module ModuleGenerales
         Return If(r.Table.Columns.Contains(Columna) AndAlso Not IsDBNull(r(Columna)), r(Columna), "")
     End Function
 
+    ''' <summary>
+    ''' Adds the invoice's payments (FacturasComplementoPagos) to the first cfdi:Complemento of its XML
+    ''' (frmFactura33, frmFacturaAduana33). The database read swallows its errors and keeps any payments
+    ''' already read. An XML failure is shown but still returns True, so False comes only from a failure
+    ''' outside both inner blocks.
+    ''' </summary>
+    Public Function AgregarComplementoPagosVar(ByVal idFactura As String, ByVal RutaXML As String) As Boolean
+        Try
+            Dim pagosComplemento As New Pagos
+            pagosComplemento.Version = "1.0"
+            Dim listPagos As New List(Of PagosPago)
+
+            Using cnn As New SqlClient.SqlConnection(StringConection)
+                Try
+                    Using cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand
+                        With cmd
+                            .CommandType = CommandType.Text
+                            .CommandText = "SELECT idComplementoPago  ,idFactura  ,idFormaPago  ,Moneda  ,FechaPago  ,NumOperacion  ,Monto  ,isnull(TipoCambio,0) as TipoCambio  ,isnull(RfcEmisorCtaOrd,'') as  RfcEmisorCtaOrd  ,isnull(NomBancoOrdExt,'') as NomBancoOrdExt  ,isnull(CtaOrdenante,'') as CtaOrdenante  ,isnull(RfcEmisorCtaBen,'') as RfcEmisorCtaBen  ,isnull(CtaBeneficiario,'') as CtaBeneficiario  ,isnull(TipoCadenaPago,'0') as TipoCadenaPago  ,isnull(CertPago,'') as CertPago  ,isnull(CadPago,'') as CadPago  ,isnull(SelloPago,'') as SelloPago  FROM FacturasComplementoPagos " &
+                             " Where idFactura = @idFactura  "
+
+                            .Parameters.AddWithValue("@idFactura", idFactura)
+                            .Connection = cnn
+                            If .Connection.State = ConnectionState.Closed Then .Connection.Open()
+                            Using _SDR As SqlClient.SqlDataReader = .ExecuteReader
+                                Dim pagos As PagosPago
+                                Dim idComplementoPago As Integer
+                                Dim FechaPago As DateTime
+                                While _SDR.Read
+                                    pagos = New PagosPago
+                                    idComplementoPago = _SDR("idComplementoPago")
+                                    FechaPago = _SDR("FechaPago")
+                                    pagos.FechaPago = FechaPago
+                                    pagos.FormaDePagoP = _SDR("idFormaPago")
+                                    pagos.MonedaP = _SDR("Moneda")
+                                    ' The query maps a null TipoCambio to 0, which means the
+                                    ' attribute is omitted. Other values are rounded to two
+                                    ' decimals, for example 19.3456 becomes "19.35".
+                                    If CDbl(_SDR("TipoCambio")) > 0 Then
+                                        pagos.TipoCambioP = Format(CDbl(_SDR("TipoCambio")), "0.00")
+                                        pagos.TipoCambioPSpecified = True
+                                    Else
+                                        pagos.TipoCambioPSpecified = False
+                                    End If
+                                    pagos.Monto = Format(CDbl(_SDR("Monto")), "0.00")
+                                    pagos.NumOperacion = _SDR("NumOperacion")
+                                    ' The query turns nulls into empty strings, and an empty value
+                                    ' leaves the optional attribute unset so it is not serialized.
+                                    If _SDR("RfcEmisorCtaOrd") <> "" Then pagos.RfcEmisorCtaOrd = _SDR("RfcEmisorCtaOrd")
+                                    If _SDR("NomBancoOrdExt") <> "" Then pagos.NomBancoOrdExt = _SDR("NomBancoOrdExt")
+                                    If _SDR("CtaOrdenante") <> "" Then pagos.CtaOrdenante = _SDR("CtaOrdenante")
+                                    If _SDR("RfcEmisorCtaBen") <> "" Then pagos.RfcEmisorCtaBen = _SDR("RfcEmisorCtaBen")
+                                    If _SDR("CtaBeneficiario") <> "" Then pagos.CtaBeneficiario = _SDR("CtaBeneficiario")
+                                    ' '0' is the null marker for TipoCadenaPago; the attribute is
+                                    ' emitted only when another value is stored.
+                                    If _SDR("TipoCadenaPago") <> "0" Then
+                                        pagos.TipoCadPago = _SDR("TipoCadenaPago")
+                                        pagos.TipoCadPagoSpecified = True
+                                    Else
+                                        pagos.TipoCadPagoSpecified = False
+                                    End If
+                                    If _SDR("CertPago") <> "" Then pagos.CertPago = stringToBase64ByteArray(_SDR("CertPago"))
+                                    If _SDR("CadPago") <> "" Then pagos.CadPago = _SDR("CadPago")
+                                    If _SDR("SelloPago") <> "" Then pagos.SelloPago = stringToBase64ByteArray(_SDR("SelloPago"))
+
+                                    ' A second connection is needed because the outer reader still
+                                    ' holds cnn open. Without MARS, a connection cannot run
+                                    ' another command while a reader is open on it.
+                                    Using cnnDoctoRela As New SqlClient.SqlConnection(StringConection)
+                                        Using cmdDoctoRela As SqlClient.SqlCommand = New SqlClient.SqlCommand
+                                            With cmdDoctoRela
+                                                .CommandText = "SELECT idComplementoPagoDetalle  ,idComplementoPago  ,idFacturaRelacionada  ,UUID  ,isnull(Serie,'') as Serie  ,Folio  ,MonedaDR  ,isnull(TipoCambioDR,0) as TipoCambioDR  ,isnull(idMetodoDePagoDR,'0') as idMetodoDePagoDR  ,isnull(NumParcialidad,0) as NumParcialidad  ,isnull(ImpSaldoAnt,0) as ImpSaldoAnt  ,isnull(ImpPagado,0) as ImpPagado  ,isnull(ImpSaldoInsoluto,0) as ImpSaldoInsoluto  FROM FacturasComplementoPagosDetalle " &
+                 " Where idComplementoPago = @idComplementoPago  "
+
+                                                .Parameters.AddWithValue("@idComplementoPago", idComplementoPago)
+                                                .Connection = cnnDoctoRela
+                                                If .Connection.State = ConnectionState.Closed Then .Connection.Open()
+                                                Using _SDR2 As SqlClient.SqlDataReader = .ExecuteReader
+                                                    ' With no detail rows, DoctoRelacionado stays
+                                                    ' Nothing and no related-document elements are
+                                                    ' written for this payment.
+                                                    If _SDR2.HasRows Then
+                                                        Dim listDoctoRela As New List(Of PagosPagoDoctoRelacionado)
+                                                        Dim docto As PagosPagoDoctoRelacionado
+                                                        While _SDR2.Read
+                                                            docto = New PagosPagoDoctoRelacionado
+                                                            docto.IdDocumento = _SDR2("UUID")
+                                                            If _SDR2("Serie") <> "" Then docto.Serie = _SDR2("Serie")
+                                                            docto.Folio = _SDR2("Folio")
+                                                            docto.MonedaDR = _SDR2("MonedaDR")
+                                                            ' A zero exchange rate means none was stored, so
+                                                            ' TipoCambioDR is left unspecified.
+                                                            If CDbl(_SDR2("TipoCambioDR")) <> 0 Then
+                                                                docto.TipoCambioDR = _SDR2("TipoCambioDR")
+                                                                docto.TipoCambioDRSpecified = True
+                                                            End If
+                                                            docto.MetodoDePagoDR = _SDR2("idMetodoDePagoDR")
+                                                            ' NumParcialidad is omitted when it is zero,
+                                                            ' including the zero the query substitutes for null.
+                                                            If _SDR2("NumParcialidad") <> "0" Then docto.NumParcialidad = _SDR2("NumParcialidad")
+                                                            If CDbl(_SDR2("ImpSaldoAnt")) <> 0 Then
+                                                                docto.ImpSaldoAnt = Format(CDbl(_SDR2("ImpSaldoAnt")), "0.00")
+                                                                docto.ImpSaldoAntSpecified = True
+                                                            End If
+                                                            If CDbl(_SDR2("ImpPagado")) <> 0 Then
+                                                                docto.ImpPagado = Format(CDbl(_SDR2("ImpPagado")), "0.00")
+                                                                docto.ImpPagadoSpecified = True
+                                                            End If
+                                                            ' ImpSaldoInsoluto is written when it is nonzero.
+                                                            ' For a PPD document it is also written when zero,
+                                                            ' so a fully paid installment shows 0.00. The other
+                                                            ' amounts are left out entirely when zero.
+                                                            If CDbl(_SDR2("ImpSaldoInsoluto")) <> 0 Then
+                                                                docto.ImpSaldoInsoluto = Format(CDbl(_SDR2("ImpSaldoInsoluto")), "0.00")
+                                                                docto.ImpSaldoInsolutoSpecified = True
+                                                            ElseIf _SDR2("idMetodoDePagoDR") = "PPD" And CDbl(_SDR2("ImpSaldoInsoluto")) = 0 Then
+                                                                docto.ImpSaldoInsoluto = Format(CDbl(_SDR2("ImpSaldoInsoluto")), "0.00")
+                                                                docto.ImpSaldoInsolutoSpecified = True
+                                                            End If
+                                                            listDoctoRela.Add(docto)
+                                                        End While
+                                                        pagos.DoctoRelacionado = listDoctoRela.ToArray
+                                                    End If
+                                                    _SDR2.Close()
+                                                End Using
+                                            End With
+                                        End Using
+                                        If cnnDoctoRela.State = ConnectionState.Open Then cnnDoctoRela.Close()
+                                    End Using
+                                    listPagos.Add(pagos)
+                                End While
+                                _SDR.Close()
+                            End Using
+                        End With
+
+                    End Using
+                Catch ex As Exception
+
+                Finally
+                    If cnn.State = ConnectionState.Open Then cnn.Close()
+                End Try
+            End Using
+            ' The array is empty when the invoice has no payment rows or the read failed on its
+            ' first row.
+            pagosComplemento.Pago = listPagos.ToArray
+
+            Try
+                Dim xPag As System.Xml.XmlNode = serializarPagosVar(pagosComplemento)
+                Dim doc As Xml.XmlDocument = New Xml.XmlDocument
+                doc.Load(RutaXML)
+                Dim complemento As Xml.XmlNode = doc.GetElementsByTagName("cfdi:Complemento")(0)
+                ' ImportNode is required because xPag belongs to the serializer's own document.
+                complemento.AppendChild(doc.ImportNode(xPag, True))
+                doc.Save(RutaXML)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+            Return True
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Serializes the complement into a separate document, with the pago10 prefix bound to the SAT
+    ''' Pagos namespace, and returns its first node for import.
+    ''' </summary>
+    Private Function serializarPagosVar(ByVal fact As Pagos) As System.Xml.XmlNode
+        Dim xmlnsEsp As New System.Xml.Serialization.XmlSerializerNamespaces()
+        xmlnsEsp.Add("pago10", "http://www.sat.gob.mx/Pagos")
+
+        xmlnsEsp.Add("xsi", "http://www.w3.org/2001/XMLSchema-instance")
+        Dim writer As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(fact.GetType)
+        Dim doc As New System.Xml.XmlDocument
+        Dim nav As System.Xml.XPath.XPathNavigator = doc.CreateNavigator()
+
+        Using xwrite As System.Xml.XmlWriter = nav.AppendChild()
+            xwrite.WriteStartDocument()
+            writer.Serialize(xwrite, fact, xmlnsEsp)
+            xwrite.WriteEndDocument()
+            xwrite.Flush()
+        End Using
+
+        Return doc.FirstChild
+    End Function
+
 End Module

@@ -96,7 +96,6 @@ Public Class frmAddendaCostco33
             ' Any failure skips Save, so the file stays as DeleteAddenda left it.
             MsgBox(ex.GetType.ToString & vbNewLine & ex.Message.ToString)
         Finally
-            Console.Read()
         End Try
     End Sub
 

@@ -148,7 +148,6 @@ Public Class frmAddendaFEMSA33
         Catch ex As Exception
             MsgBox(ex.GetType.ToString & vbCrLf & ex.Message.ToString)
         Finally
-            Console.Read()
         End Try
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class frmAddendaGNPTalleres33
         dgDetalle.Rows.Clear()
         Using cn As New SqlConnection(StringConection)
             cn.Open()
-            Using cmd As New SqlCommand("SELECT F.RutaXML, isnull(F.Serie,'') as Serie, F.Folio, isnull(TD.TipoDocumento,'') as TipoDocumento, F.FechaSAT, isnull(F.idFormaPago,'') as FormaPago, F.idCliente, isnull(F.UUID,'') as UUID FROM Facturas F LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento WHERE F.idFactura = @idFactura", cn)
+            Using cmd As New SqlCommand("SELECT F.RutaXML, isnull(F.Serie,'') as Serie, F.Folio, isnull(TD.TipoDocumento,'') as TipoDocumento, F.FechaSAT, isnull(FP.FormaPago,'') as FormaPago, F.idCliente, isnull(F.UUID,'') as UUID FROM Facturas F LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento LEFT JOIN FormaPago33 FP ON FP.idFormaPago = F.idFormaPago WHERE F.idFactura = @idFactura", cn)
                 cmd.Parameters.AddWithValue("@idFactura", CInt(Val(txtidFactura.Text)))
                 Using dr As SqlDataReader = cmd.ExecuteReader()
                     If dr.Read() Then

@@ -191,7 +191,6 @@ Public Class frmAddendaIMSS33
         Catch ex As Exception
             MsgBox(ex.GetType.ToString & vbNewLine & ex.Message.ToString)
         Finally
-            Console.Read()
         End Try
     End Sub
 

@@ -98,7 +98,8 @@ Public Class frmAddendaZF33
                 Using sqlcmdDetalle As New SqlCommand
                     With sqlcmdDetalle
                         .CommandType = CommandType.Text
-                        .CommandText = "SELECT FD.idFacturaDetalle,FD.idFactura,FD.idProducto,FD.Cantidad,FD.PrecioFinal,FD.ImporteIVA, P.Producto,  UM.UnidadMedida FROM FacturasDetalle FD, Productos P, UnidadMedida UM Where FD.idFactura = @idFact and FD.idProducto = P.idProducto and P.idUnidadMedida=UM.idUnidadMedida "
+                        ' The unit value before taxes: PrecioFinal already holds the VAT that ImporteIVA adds.
+                        .CommandText = "SELECT FD.idFacturaDetalle,FD.idFactura,FD.idProducto,FD.Cantidad,FD.PrecioInicial as PrecioFinal,FD.ImporteIVA, P.Producto,  UM.UnidadMedida FROM FacturasDetalle FD, Productos P, UnidadMedida UM Where FD.idFactura = @idFact and FD.idProducto = P.idProducto and P.idUnidadMedida=UM.idUnidadMedida "
                         .Parameters.AddWithValue("@idFact", idFact)
                         .Connection = _sqlconn
                         .Connection.Open()

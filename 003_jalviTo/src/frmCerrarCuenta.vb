@@ -65,14 +65,16 @@ Public Class frmCerrarCuenta
         End If
     End Sub
 
-    ''' <summary>Los renglones de la cuenta entran a la venta como los del panel táctil: se abre el panel, se ponen y se agregan.</summary>
+    ''' <summary>Los renglones de la cuenta entran a la venta con el precio de la cuenta (con IVA, descuento del mesero incluido), como el cajero los agrega.</summary>
     Private Sub CargarCuentaEnVenta(sender As Object, e As EventArgs)
         Dim vVenta As frmPuntodeVenta = CType(sender, frmPuntodeVenta)
-        vVenta.btnTouch.PerformClick()
         For Each vRow As DataRow In CType(dgCuenta.DataSource, DataTable).Rows
-            vVenta.dgPanelProductos.Rows.Add(vRow("idProducto"), vRow("Cantidad"), vRow("Producto"))
+            vVenta.arrDatosProducto = vVenta.fnDatosProducto(vRow("idProducto").ToString)
+            vVenta.txtIdentificador.Text = vRow("Producto").ToString
+            vVenta.txtCantidad.Text = vRow("Cantidad").ToString
+            vVenta.txtPrecio.Text = vRow("Precio").ToString
+            vVenta.btnAgregar.PerformClick()
         Next
-        vVenta.RadButton1.PerformClick()
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click

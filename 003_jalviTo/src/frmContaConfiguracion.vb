@@ -69,4 +69,13 @@ Partial Public Class frmContaConfiguracion
 
     End Sub
 
+    ''' <summary>
+    ''' Names the point-of-sale tabs: as many as the tickets the configuration opens at once.
+    ''' </summary>
+    Private Sub btnNombrePestanaPtoventa_Click(sender As Object, e As EventArgs) Handles btnNombrePestanaPtoventa.Click
+        Dim frm As New frmNombrePestanaPuntoventa(Math.Max(1, CInt(Val(txtCantidadTickets.Text))))
+        frm.StartPosition = FormStartPosition.CenterScreen
+        frm.ShowDialog()
+    End Sub
+
 End Class

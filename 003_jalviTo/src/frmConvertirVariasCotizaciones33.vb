@@ -31,6 +31,7 @@ Public Class frmConvertirVariasCotizaciones33
         For Each vId As Integer In vIds
             vFactura.BuscarDetallesCotizacion(vId)
         Next
+        vFactura.vidCotizacionesFacturar = String.Join(",", vIds)
     End Sub
 
     Private Sub frmConvertir_Load(sender As Object, e As EventArgs) Handles MyBase.Load

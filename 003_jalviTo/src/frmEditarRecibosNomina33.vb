@@ -280,8 +280,7 @@ Partial Public Class frmEditarRecibosNomina33
                                                              reader("TipoDeduccion"),
                                                              reader("ClaveDeduccion"),
                                                              reader("ConceptoDeduccion"),
-                                                             reader("ImporteGravadoDeduccion"),
-                                                             reader("ImporteExentoDeduccion"))
+                                                             Val(reader("ImporteGravadoDeduccion")) + Val(reader("ImporteExentoDeduccion")), "")
                                 ActualizaTotal()
                             End While
                             reader.Close()

@@ -21,6 +21,8 @@ Partial Public Class frmFactura33
     Public WithEvents txtFechaVencimientoCredito As System.Windows.Forms.MaskedTextBox
 
     Public vidNotasDeVentaFacturar As String
+    ''' <summary>Las cotizaciones convertidas en esta factura (ids separados por coma).</summary>
+    Public vidCotizacionesFacturar As String = ""
 
     Private Sub CrearContratoRentaAnual(idFact As String)
         Dim vExitoso As Boolean, vRutaPdfCFDi As String

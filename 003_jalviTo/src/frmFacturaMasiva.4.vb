@@ -182,46 +182,11 @@ Partial Public Class frmFacturaMasiva
     ''' Exceptions are swallowed and the function then returns its default, 0.
     ''' </summary>
     Private Function DameFolio(ByVal idFact As String) As Integer
-        Using cn As New SqlConnection(StringConection)
-            cn.Open()
-            Using cmd As SqlCommand = cn.CreateCommand
-                Dim strSQL As String = ""
-                Dim vFolio As Integer
-                cmd.Connection = cn
-                Try
-                    cmd.CommandText = "select  Folio from facturas Where idFactura =  @idFactura"
-                    cmd.Parameters.AddWithValue("@idFactura", idFact)
-                    ' No row returns Nothing from ExecuteScalar, which converts to 0.
-                    vFolio = cmd.ExecuteScalar
-                    Return vFolio
-                Catch ex As Exception
-                Finally
-                    If cn.State = ConnectionState.Open Then cn.Close()
-                End Try
-            End Using
-        End Using
+        Return fnValorMasiva("select  Folio from facturas Where idFactura =  @idFactura", "@idFactura", idFact)
     End Function
 
     Private Function DameMailCliente(ByVal idCli As String) As String
-        Using cn As New SqlConnection(StringConection)
-            cn.Open()
-            Using cmd As SqlCommand = cn.CreateCommand
-                Dim strSQL As String = ""
-                Dim vMail As String
-                cmd.Connection = cn
-                Try
-                    ' IsNull turns a NULL email into an empty string. A missing customer still
-                    ' yields Nothing, and an exception returns Nothing too.
-                    cmd.CommandText = "select  isnull(email,'') from Cliente Where idCliente =  @idCliente"
-                    cmd.Parameters.AddWithValue("@idCliente", idCli)
-                    vMail = cmd.ExecuteScalar
-                    Return vMail
-                Catch ex As Exception
-                Finally
-                    If cn.State = ConnectionState.Open Then cn.Close()
-                End Try
-            End Using
-        End Using
+        Return fnValorMasiva("select  isnull(email,'') from Cliente Where idCliente =  @idCliente", "@idCliente", idCli)
     End Function
 
     ''' <summary>
@@ -507,42 +472,12 @@ Partial Public Class frmFacturaMasiva
     End Sub
 
     ''' <summary>
-    ''' Looks up the document type name for an invoice, using two queries on one connection. Any
-    ''' error returns "". An invoice with no row makes i 0 before the second lookup.
+    ''' Looks up the document type name for an invoice: its type id, then that type's name. An
+    ''' invoice with no row makes i 0 before the second lookup; an error gives "".
     ''' </summary>
     Public Function fnTipoDoc(ByVal idFac As Integer) As String
-        Dim i As Integer = 0
-        Dim query As String
-        Dim queryTD As String
-        Using sqlCnx As New SqlConnection(StringConection)
-            Try
-                query = "Select idTipoDocumento from Facturas Where idfactura = @idFactura"
-
-                Using sqlCmd As New SqlCommand(query, sqlCnx)
-                    sqlCmd.Parameters.AddWithValue("@idFactura", idFac)
-
-                    sqlCnx.Open()
-
-                    i = sqlCmd.ExecuteScalar
-                End Using
-
-                queryTD = "Select TipoDocumento from TipoDocumento Where idTipoDocumento = @idTipoDocumento"
-
-
-                Using sqlCmdTD As New SqlCommand(queryTD, sqlCnx)
-                    sqlCmdTD.Parameters.AddWithValue("@idTipoDocumento", i)
-
-                    Return sqlCmdTD.ExecuteScalar
-                End Using
-
-            Catch ex As Exception
-                Return ""
-
-            Finally
-                sqlCnx.Close()
-
-            End Try
-        End Using
+        Dim i As Object = fnValorMasiva("Select idTipoDocumento from Facturas Where idfactura = @idFactura", "@idFactura", idFac)
+        Return If(fnValorMasiva("Select TipoDocumento from TipoDocumento Where idTipoDocumento = @idTipoDocumento", "@idTipoDocumento", CInt(i)), "")
     End Function
 
     Function fnDameDatosPlantilla(idPlantilla As String) As String()
@@ -1185,23 +1120,21 @@ Partial Public Class frmFacturaMasiva
     ''' throws.
     ''' </summary>
     Private Function DameSello(ByVal idFact As String) As String
-        Using cn As New SqlConnection(StringConection)
-            cn.Open()
-            Using cmd As SqlCommand = cn.CreateCommand
-                Dim strSQL As String = ""
-                Dim vSello As String
-                cmd.Connection = cn
-                Try
-                    cmd.CommandText = "select  SelloDigital from facturas Where idFactura =  @idFactura"
-                    cmd.Parameters.AddWithValue("@idFactura", idFact)
-                    vSello = cmd.ExecuteScalar
-                    Return vSello
-                Catch ex As Exception
-                Finally
-                    If cn.State = ConnectionState.Open Then cn.Close()
-                End Try
+        Return fnValorMasiva("select  SelloDigital from facturas Where idFactura =  @idFactura", "@idFactura", idFact)
+    End Function
+
+    ''' <summary>The first value a one-parameter query returns; Nothing when it returns none, a null or fails.</summary>
+    Private Function fnValorMasiva(ByVal Consulta As String, ByVal Parametro As String, ByVal Valor As Object) As Object
+        Try
+            Using cn As New SqlConnection(StringConection), cmd As New SqlCommand(Consulta, cn)
+                cmd.Parameters.AddWithValue(Parametro, Valor)
+                cn.Open()
+                Dim v As Object = cmd.ExecuteScalar()
+                Return If(IsDBNull(v), Nothing, v)
             End Using
-        End Using
+        Catch ex As Exception
+            Return Nothing
+        End Try
     End Function
 
 End Class

@@ -218,6 +218,7 @@ Partial Public Class frmFacturaNotaria33
                             .Parameters.AddWithValue("@UUID", xUUID)
                             .Parameters.AddWithValue("@Estatus", "A")
                             .ExecuteNonQuery()
+                            oTrans.Commit()
                         Catch ex As Exception
                             oTrans.Rollback()
                             GoTo Continuar
@@ -227,7 +228,6 @@ Partial Public Class frmFacturaNotaria33
                             End If
                         End Try
                     End With
-                    oTrans.Commit()
 Continuar:
                 End Using
             End Using

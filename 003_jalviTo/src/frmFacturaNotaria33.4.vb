@@ -320,6 +320,7 @@ Partial Public Class frmFacturaNotaria33
         oComprobante.TipoDeComprobante = System.Enum.Parse(GetType(c_TipoDeComprobante), TipoComprobante33)
         oComprobante.NoCertificado = DatosEmpresaCertificado.Serie
         oComprobante.Certificado = DatosEmpresaCertificado.Certificado
+        oComprobante.Sello = ""
         If Val(cbCondicionesPago.SelectedValue) > 0 Then oComprobante.CondicionesDePago = cbCondicionesPago.Text
         Dim Descuento As Double = fnImporteVar(txtTotalDescuento.Text)
         oComprobante.DescuentoSpecified = Descuento <> 0

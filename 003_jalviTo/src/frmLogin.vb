@@ -57,6 +57,7 @@ Public Class frmLogin
         Try
             fnDatosEmpresa(CInt(cbEmpresa.SelectedValue))
             CargarDatosUsuario(vidUsuario)
+            FechaServidor = Format(fnFechaServidor(), "dd/MM/yyyy")
             Logged = True
             Me.Close()
         Catch ex As Exception

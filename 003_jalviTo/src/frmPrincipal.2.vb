@@ -243,7 +243,7 @@ Partial Public Class frmPrincipal
             If rs = DialogResult.Yes Then
                 ' The backup runs before Close, and only when the company flag is 1. vRespaldar is
                 ' read after the dialog closes.
-                If DatosEmpresa.MostrarMensajeRespaldo = 1 Then
+                If Val(DatosEmpresa.MostrarMensajeRespaldo) = 1 Then
                     frmRespaldar.ShowDialog()
                     If vRespaldar Then Respaldar()
                 End If

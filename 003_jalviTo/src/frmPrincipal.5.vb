@@ -396,4 +396,46 @@ Partial Public Class frmPrincipal
         End Using
     End Sub
 
+    Private Sub rmenuGraficas_Click(sender As Object, e As EventArgs) Handles rmenuGraficas.Click
+        frmGraficas.MdiParent = Me
+        frmGraficas.BringToFront()
+        frmGraficas.Show()
+    End Sub
+
+    Private Sub rmenuReporteEspecialUtilidad_Click(sender As Object, e As EventArgs) Handles rmenuReporteEspecialUtilidad.Click
+        frmReporteEspecialUtilidad.MdiParent = Me
+        frmReporteEspecialUtilidad.BringToFront()
+        frmReporteEspecialUtilidad.Show()
+    End Sub
+
+    Private Sub rmenuVentasParaRutas_Click(sender As Object, e As EventArgs) Handles rmenuVentasParaRutas.Click
+        frmReporteVentasParaRutas.MdiParent = Me
+        frmReporteVentasParaRutas.BringToFront()
+        frmReporteVentasParaRutas.Show()
+    End Sub
+
+    Private Sub rmenuClientesMejoresClientes_Click(sender As Object, e As EventArgs) Handles rmenuClientesMejoresClientes.Click
+        frmReporteMejoresClientes.MdiParent = Me
+        frmReporteMejoresClientes.BringToFront()
+        frmReporteMejoresClientes.Show()
+    End Sub
+
+    Private Sub rmenuOtrosAutofactura_Click(sender As Object, e As EventArgs) Handles rmenuOtrosAutofactura.Click
+        frmAutoFactura.MdiParent = Me
+        frmAutoFactura.BringToFront()
+        frmAutoFactura.Show()
+    End Sub
+
+    Private Sub rmenuReportesComplementoPagoPendientes_Click(sender As Object, e As EventArgs) Handles rmenuReportesComplementoPagoPendientes.Click
+        frmReporteComprobantesPagoPendientes.MdiParent = Me
+        frmReporteComprobantesPagoPendientes.BringToFront()
+        frmReporteComprobantesPagoPendientes.Show()
+    End Sub
+
+    Private Sub rmenuMotivoDescuento_Click(sender As Object, e As EventArgs) Handles rmenuMotivoDescuento.Click
+        frmMotivoDescuento.MdiParent = Me
+        frmMotivoDescuento.BringToFront()
+        frmMotivoDescuento.Show()
+    End Sub
+
 End Class

@@ -364,9 +364,9 @@ Public Class frmProveedores
 
     Private Sub cbEstado_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbEstado.SelectedIndexChanged
         If Not cargando Then
-            ' Index 0 is the placeholder. Picking it leaves the previous state name and key in the
-            ' hidden fields.
-            If cbEstado.SelectedIndex <> 0 Then
+            ' Index 0 is the placeholder, and -1 no entry while the list is refilled (Mono passes
+            ' through it). Either leaves the previous state name and key in the hidden fields.
+            If cbEstado.SelectedIndex > 0 Then
                 txtEstado.Text = cbEstado.Text
                 txtClaveEstado.Text = cbEstado.SelectedValue
             End If

@@ -7,7 +7,7 @@ Imports Telerik.WinControls.Enumerations
 Partial Public Class frmPuntodeVenta
     Inherits System.Windows.Forms.Form
 
-    Dim arrDatosProducto() As String
+    Friend arrDatosProducto() As String
 
     Friend WithEvents dgDetalle As System.Windows.Forms.DataGridView
     Friend WithEvents txtidTicketPendiente As Telerik.WinControls.UI.RadTextBox

@@ -67,11 +67,11 @@ Partial Public Class frmRecibosNomina33
                     For Each nodo As XmlNode In docFCBB.GetElementsByTagName("nomina12:Nomina")
                         'Quito los atributos xmlns:nomina12, xsi:schemaLocation y xmlns:xsi al nodo principal
                         Dim attr As XmlAttribute
-                        attr = nodo.Attributes.Item("xmlns:nomina12")
+                        attr = nodo.Attributes.ItemOf("xmlns:nomina12")
                         nodo.Attributes.Remove(attr)
-                        attr = nodo.Attributes.Item("xsi:schemaLocation")
+                        attr = nodo.Attributes.ItemOf("xsi:schemaLocation")
                         nodo.Attributes.Remove(attr)
-                        attr = nodo.Attributes.Item("xmlns:xsi")
+                        attr = nodo.Attributes.ItemOf("xmlns:xsi")
                         nodo.Attributes.Remove(attr)
                     Next
                     'Agrego atributos xmlns:nomina12, xsi:schemaLocation al nodo principal

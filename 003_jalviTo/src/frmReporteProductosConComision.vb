@@ -36,22 +36,22 @@ Public Class frmReporteProductosConComision
 
                 Me.dgFacturas.DataSource = datos.LoadDataSet(Sql.ToString, Conection)
                 ' Column names must match the stored procedure's result set; a missing column
-                ' throws and is reported by the Catch below. Name lookup ignores case, so
-                ' "utilidad" and "Utilidad" are the same column.
+                ' throws and is reported by the Catch below. The procedure returns "utilidad" in lower
+                ' case, and Mono's column lookup heeds case.
                 Me.dgFacturas.Columns("PorcentajeComision").HeaderText = "% Comisión"
                 Me.dgFacturas.Columns("utilidad").HeaderText = "Utilidad"
                 '*** Formateo de las columnas
                 Me.dgFacturas.Columns("Costo").DefaultCellStyle.Format = "c"
                 Me.dgFacturas.Columns("Precio").DefaultCellStyle.Format = "c"
                 Me.dgFacturas.Columns("PrecioVenta").DefaultCellStyle.Format = "c"
-                Me.dgFacturas.Columns("Utilidad").DefaultCellStyle.Format = "c"
+                Me.dgFacturas.Columns("utilidad").DefaultCellStyle.Format = "c"
                 Me.dgFacturas.Columns("ImporteComision").DefaultCellStyle.Format = "c"
 
                 '*** Alineacion de las columnas
                 Me.dgFacturas.Columns("Costo").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Me.dgFacturas.Columns("Precio").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Me.dgFacturas.Columns("PrecioVenta").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                Me.dgFacturas.Columns("Utilidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                Me.dgFacturas.Columns("utilidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Me.dgFacturas.Columns("ImporteComision").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Me.dgFacturas.Columns("PorcentajeComision").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Me.dgFacturas.Columns("Familia").Width = 120

@@ -58,8 +58,8 @@ Public Class frmReporteVendedorComisionesFamilia
                 sb.Append(",@idTipoProducto = ").Append(fidTipoProducto)
                 sb.Append(",@idUsuario = ").Append(fidUsuario)
                 ' Every column named below must come back from SPComisionesPorFamilia; a missing
-                ' one throws, and the Catch reports it. Name lookups ignore case, so "utilidad"
-                ' and "Utilidad" are the same column.
+                ' one throws, and the Catch reports it. It returns "utilidad" and "producto" in
+                ' lower case, and Mono's column lookup heeds case.
                 dgFacturas.DataSource = LoadDataSet(sb.ToString, cnn)
 
                 dgFacturas.Columns("TipoDocumento").HeaderText = "Familia"
@@ -83,7 +83,7 @@ Public Class frmReporteVendedorComisionesFamilia
                 dgFacturas.Columns("PrecioRealVenta").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("PrecioCompra").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("DescuentoDetalle").DefaultCellStyle.Format = "c"
-                dgFacturas.Columns("Utilidad").DefaultCellStyle.Format = "c"
+                dgFacturas.Columns("utilidad").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("Comision").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("TotalVenta").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("PorcentajeComision").DefaultCellStyle.Format = "P2"
@@ -91,14 +91,14 @@ Public Class frmReporteVendedorComisionesFamilia
                 dgFacturas.Columns("PrecioRealVenta").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("PrecioCompra").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("DescuentoDetalle").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                dgFacturas.Columns("Utilidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                dgFacturas.Columns("utilidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Comision").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("PorcentajeComision").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("TotalVenta").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Cantidad").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 dgFacturas.Columns("Fecha").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                 dgFacturas.Columns("TipoDocumento").Width = 120
-                dgFacturas.Columns("Producto").Width = 150
+                dgFacturas.Columns("producto").Width = 150
 
                 ' Clearing the selection raises SelectionChanged, which resets the three totals to
                 ' zero after each search.
@@ -171,7 +171,7 @@ Public Class frmReporteVendedorComisionesFamilia
         For Each dr As DataGridViewRow In dgFacturas.SelectedRows
             TotalComision += dr.Cells("Comision").Value
             TotalVenta += dr.Cells("TotalVenta").Value
-            TotalUtilidad += dr.Cells("Utilidad").Value
+            TotalUtilidad += dr.Cells("utilidad").Value
         Next
 
         Me.txtTotalComisiones.Text = Format(TotalComision, "c")

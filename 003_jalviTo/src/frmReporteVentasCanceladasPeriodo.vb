@@ -48,10 +48,9 @@ Public Class frmReporteVentasCanceladasPeriodo
                 ' One day is added so records from the chosen final day fall inside the range; a
                 ' final date of 25/06 is sent as 26/06.
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString())
-                ' Every "0" in the selected value is removed, so a selected value of "0" is sent
-                ' as an empty string. A missing selection throws here and is reported by the
-                ' Catch.
-                TipoDoc = cbTipoDocumento.SelectedValue.ToString.Replace("0", "")
+                ' A selected value of "0" is sent as an empty string (every type). A missing
+                ' selection throws here and is reported by the Catch.
+                TipoDoc = If(cbTipoDocumento.SelectedValue.ToString = "0", "", cbTipoDocumento.SelectedValue.ToString)
 
                 Dim strSQL As New Text.StringBuilder
                 strSQL.Append("EXEC SPCanceladasPorFecha ")

@@ -54,7 +54,7 @@ Public Class frmReporteVentasComisionista
                 fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
                 ' If no salesperson is selected, SelectedValue is Nothing and this line throws;
                 ' the Catch below turns that into an error message.
-                Usu = cbComisionista.SelectedValue.ToString().Replace("0", "")
+                Usu = If(cbComisionista.SelectedValue.ToString() = "0", "", cbComisionista.SelectedValue.ToString())
 
                 Sqlstr = New StringBuilder()
                 Sqlstr.Append("EXEC SPVentasPorComisionista ")
@@ -81,7 +81,7 @@ Public Class frmReporteVentasComisionista
                 dgFacturas.Columns("ImporteDescuento").HeaderText = "Desc."
                 dgFacturas.Columns("ImporteIVA").HeaderText = "IVA"
 
-                dgFacturas.Columns("Logotipo").Visible = False
+                If dgFacturas.Columns.Contains("Logotipo") Then dgFacturas.Columns("Logotipo").Visible = False
                 dgFacturas.Columns("EmisorNombre").Visible = False
                 dgFacturas.Columns("FechaInicial").Visible = False
                 dgFacturas.Columns("fechaFinal").Visible = False

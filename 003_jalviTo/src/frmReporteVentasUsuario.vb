@@ -44,7 +44,8 @@ Public Class frmReporteVentasUsuario
                 ' Only the short date text reaches FechaISO, so the time of day is dropped.
                 fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
                 fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
-                Usu = cbUsuario.SelectedValue.ToString.Replace("0", "")
+                ' "0" is the --TODOS-- row: every user.
+                Usu = If(cbUsuario.SelectedValue.ToString = "0", "", cbUsuario.SelectedValue.ToString)
                 Dim SQL = New StringBuilder()
                 SQL.Append("EXEC SPVentasPorUsuario ")
                 SQL.Append("@FechaInicial = '").Append(fInicial).Append("' ")

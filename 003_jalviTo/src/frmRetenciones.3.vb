@@ -383,7 +383,7 @@ Partial Public Class frmRetenciones
         ' "00" and "-1" are the values the tax and payment-type lists use for no selection.
         Me.cbImpuesto.SelectedValue = "00"
         Me.txtMontoRetenido.Text = ""
-        Me.cbTipoPagoRetenido.SelectedValue = "-1"
+        Me.cbTipoPagoRetenido.SelectedValue = -1
     End Sub
 
     Public Sub LimpiarGridImpuestos()

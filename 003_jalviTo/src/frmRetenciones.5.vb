@@ -178,8 +178,7 @@ Partial Public Class frmRetenciones
                     .Parameters.AddWithValue("@NumeroCertificado", objCDRe.NumCert)
                     .Parameters.AddWithValue("@Certificado", objCDRe.Cert)
 
-                    ' The date is sent as text, so its format follows the current culture.
-                    .Parameters.AddWithValue("@FechaExpedicion", objCDRe.FechaExp.ToString)
+                    .Parameters.AddWithValue("@FechaExpedicion", objCDRe.FechaExp)
                     .Parameters.AddWithValue("@ClaveRetencion", objCDRe.CveRetenc)
                     .Parameters.AddWithValue("@DescripcionRetencion", txtDescripcion.Text.Trim)
 

@@ -557,7 +557,9 @@ Public NotInheritable Class datos
                         strValue = "00:00"
                     End If
 
-                    dgData(arrField(0), dgData.CurrentRow.Index).Value = strValue.Replace("$", "")
+                    ' The cell is found by its column's name in the row: under Mono a row bound after an
+                    ' unbound designer column does not hold its cells at the columns' indexes.
+                    dgData.CurrentRow.Cells(arrField(0)).Value = strValue.Replace("$", "")
                 End If
 
             Next

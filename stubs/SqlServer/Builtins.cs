@@ -86,6 +86,7 @@ public static class Builtins
         F("like", a => N(a[0]) || N(a[1]) ? null : Like(S(a[1]), S(a[0]), a.Length > 2 ? S(a[2]) : null) ? 1L : 0L);
         F("encryptbypassphrase", a => N(a[0]) || N(a[1]) ? null : Passphrase(S(a[0]), a[1] as byte[] ?? System.Text.Encoding.Latin1.GetBytes(S(a[1])), true), false);
         F("decryptbypassphrase", a => N(a[0]) || a[1] is not byte[] b ? null : Passphrase(S(a[0]), b, false));
+        F("t_text", a => a[0] is double d ? Values.Coerce(d, TType.NVarChar) : a[0]); // a float stored in a text column reads "2", not "2.0"
         F("t_convert", a => ConvertTo(S(a[0]), a[1], a.Length > 2 && !N(a[2]) ? (int)L(a[2]) : -1, a.Length > 3 ? (int)L(a[3]) : -1));
     }
 

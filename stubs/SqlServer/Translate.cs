@@ -50,6 +50,8 @@ public sealed class Tx : TSqlFragmentVisitor
             if (rep.TryGetValue(i, out var r)) sb.Append(r);
             else sb.Append(TokenText(tok[i]));
             if (post.TryGetValue(i, out var q)) sb.Append(q);
+            // T-SQL reads "= 1order by" as a number and a keyword; SQLite needs the blank.
+            if (i < to && tok[i].TokenType is TSqlTokenType.Integer or TSqlTokenType.Numeric && char.IsLetter(tok[i + 1].Text[0])) sb.Append(' ');
         }
         return sb.ToString();
     }
@@ -165,7 +167,24 @@ public sealed class Tx : TSqlFragmentVisitor
 
     // A date that is not a plain column (ISNULL(a, b), DATEADD ...) has no collation of its own:
     // compared with text ('yyyyMMdd') it is compared as a date, as SQL Server converts the text.
-    public override void Visit(BooleanComparisonExpression b) => DateCollate(b.FirstExpression, b.SecondExpression);
+    public override void Visit(BooleanComparisonExpression b)
+    {
+        DateCollate(b.FirstExpression, b.SecondExpression);
+        TextAsNumber(b.FirstExpression, b.SecondExpression);
+        TextAsNumber(b.SecondExpression, b.FirstExpression);
+    }
+
+    // A number that is not a plain column (ISNULL(a, b), a literal ...) has no affinity either: compared
+    // with a text literal or parameter, the text is read as a number, as SQL Server converts it.
+    void TextAsNumber(ScalarExpression number, ScalarExpression text)
+    {
+        var typer = new Typer(session, frame);
+        if (number is ColumnReferenceExpression || !(text is StringLiteral || text is VariableReference && typer.Infer(text, current)?.IsText == true)) return;
+        var t = typer.Infer(number, current);
+        if (t == null || t.Kind is TK.NVarChar or TK.DateTime or TK.VarBinary) return;
+        Pre(text.FirstTokenIndex, "(");
+        Post(text.LastTokenIndex, "+0)");
+    }
     public override void Visit(BooleanTernaryExpression b) => DateCollate(b.FirstExpression, b.SecondExpression, b.ThirdExpression);
 
     void DateCollate(ScalarExpression first, params ScalarExpression[] others)
@@ -272,7 +291,8 @@ public sealed class Tx : TSqlFragmentVisitor
 
     void Convert(ScalarExpression e, TType t)
     {
-        if (t == null || t.IsText || t.Kind == TK.VarBinary || e is NullLiteral || e is DefaultLiteral) return;
+        if (t == null || t.Kind == TK.VarBinary || e is NullLiteral || e is DefaultLiteral) return;
+        if (t.IsText) { if (e is not (StringLiteral or IntegerLiteral)) { Pre(e.FirstTokenIndex, "t_text("); Post(e.LastTokenIndex, ")"); } return; }
         if (t.Kind != TK.DateTime && e is IntegerLiteral or NumericLiteral or RealLiteral or MoneyLiteral) return;
         Wrap(e, t.Name);
     }

@@ -151,6 +151,8 @@ Public Class CatalogosTests
         Using proveedores As New frmProveedores
             proveedores.Show()
             Application.DoEvents()
+            ' With a single supplier on file the form opens it; Limpiar starts a new one.
+            proveedores.btnLimpiar.PerformClick()
             proveedores.txtNombre.Text = "Proveedor " & rfc
             proveedores.txtRFC.Text = rfc
             Assert.Contains("Seleccione país.", String.Join("|", Mensajes.Atendiendo(Sub() proveedores.btnGuardar.PerformClick())))
@@ -169,6 +171,221 @@ Public Class CatalogosTests
             Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM Proveedor WHERE RFC = @r", New SqlParameter("@r", rfc))))
             proveedores.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierIsFoundUpdatedLinkedToAProductAndDeleted()
+        Dim rfc As String = Unico("V").PadRight(12, "C"c).Substring(0, 12)
+        Dim clave As String = Unico("W").Substring(0, 3)
+        programa.Valor("INSERT INTO Paises (ClavePais, Pais) VALUES (@c, @c)", New SqlParameter("@c", clave))
+        programa.Valor("INSERT INTO Estados (Descripcion, ClavePais, ClaveEstado) VALUES (@c, @c, @c)", New SqlParameter("@c", clave))
+        Dim idProveedor As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, idUsuario, Nombre, RFC, ClavePais, ClaveEstado) VALUES (@e, @u, @n, @r, @c, @c); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@u", idUsuario), New SqlParameter("@n", "Proveedor " & rfc), New SqlParameter("@r", rfc), New SqlParameter("@c", clave)))
+        Dim idProducto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio) VALUES (@e, @i, @i, 10); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@i", rfc)))
+
+        Using proveedores As New frmProveedores
+            proveedores.Show()
+            Application.DoEvents()
+            proveedores.txtNombre.Text = "Proveedor " & rfc
+            proveedores.btnBuscar.PerformClick()
+            Elegir(proveedores.dgProveedores, "RFC", rfc)
+            proveedores.txtTelefonos.Text = "555 0202"
+            Assert.Contains("Información guardada correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() proveedores.btnGuardar.PerformClick())))
+            Assert.Equal("555 0202", programa.Valor("SELECT Telefonos FROM Proveedor WHERE idProveedor = @id", New SqlParameter("@id", idProveedor)))
+
+            ' The product's suppliers are kept from the product, picking the supplier by its RFC.
+            Using productos As New frmProductos
+                productos.Show()
+                Application.DoEvents()
+                productos.txtIdentificador.Text = rfc
+                productos.btnBuscar.PerformClick()
+                Elegir(productos.dgProductos, "Identificador", rfc)
+                Mensajes.Atendiendo(Sub() productos.btnProveedores.PerformClick(), ventana:=
+                    Sub(f)
+                        Dim enlace As frmProductoProveedor = CType(f, frmProductoProveedor)
+                        enlace.txtProveedor.Text = rfc
+                        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                            Invoke(enlace.dgProveedor, {New DataGridViewCellEventArgs(1, 0)})
+                        enlace.btnGuardar.PerformClick()
+                    End Sub)
+                productos.Close()
+            End Using
+            Assert.Equal(idProveedor, CInt(programa.Valor("SELECT idProveedor FROM ProductoProveedor WHERE idProducto = @p", New SqlParameter("@p", idProducto))))
+
+            Elegir(proveedores.dgProveedores, "RFC", rfc)
+            Mensajes.Atendiendo(Sub() proveedores.btnEliminar.PerformClick(), "Yes")
+            Assert.Equal(0, CInt(programa.Valor("SELECT COUNT(*) FROM Proveedor WHERE idProveedor = @id", New SqlParameter("@id", idProveedor))))
+            proveedores.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The SAT and general catalogs: each saves a row typed in its fields, and refuses the same row
+    ''' again by its named unique index (combos take their last entry).
+    ''' </summary>
+    <Theory>
+    <InlineData("frmUnidadMedida", "txtClaveUnidadMedida txtUnidadMedida", "UnidadMedida", "UnidadMedida", "Unidad de medida existe.")>
+    <InlineData("frmTipoProducto", "txtDescripcion", "TipoProducto", "Descripcion", "Familia existe.")>
+    <InlineData("frmCondicionesPago", "txtCondicionesPago", "CondicionesPago", "CondicionesPago", "Condición de pago existe.")>
+    <InlineData("frmGiroComercial", "txtGiroComercial", "GiroComercial", "GiroComercial", "Giro comercial existe.")>
+    <InlineData("frmTipoGasto", "txtTipoGasto", "TipoGasto", "TipoGasto", "Tipo de gasto existe.")>
+    <InlineData("frmColores", "txtColor", "Colores", "Color", "Color existe.")>
+    <InlineData("frmMotivoDescuento", "txtMotivoDescuento", "MotivoDescuento", "MotivoDescuento", "MotivoDescuento existe.")>
+    <InlineData("frmAlmacenes", "txtAlmacen txtDireccion", "Almacenes", "Almacen", "Almacén existe.")>
+    <InlineData("frmCategoriaClienteObservacioneso", "txtCategoria txtDescripcionCategoria cbEstatus", "CategoriaClienteObservaciones", "Categoria", "Categoría existe.")>
+    <InlineData("frmNominaBanco", "txtClaveBanco txtBanco", "NOMINA_Banco", "ClaveBanco", "Banco existe.")>
+    <InlineData("frmEstados", "txtClaveEstado txtDescripcion cbPais", "Estados", "ClaveEstado", "Estado existe.")>
+    <InlineData("frmMonedas", "txtAbreviatura txtDescripcion", "Monedas", "Abreviatura", "Moneda existe.")>
+    <InlineData("frmClaveProdServ", "txtClaveProdServ txtDescripcionClaveProdServ", "ClaveProdServ", "ClaveProdServ", "Clave existe.")>
+    <InlineData("frmEntidadesFederativas", "txtClaveEntidadFederativa txtEntidadFederativa", "EntidadFederativa", "ClaveEntidadFederativa", "Entidad federativa existe.")>
+    <InlineData("frmRegimenFiscal", "txtClaveRegimenFiscal txtRegimenFiscal", "RegimenFiscal", "ClaveRegimenFiscal", "Régimen fiscal existe.")>
+    <InlineData("frmMetodoPago33", "txtClaveMetodoPago txtMetodoPago", "MetodoPago33", "ClaveMetodoPago", "Método de pago existe.")>
+    <InlineData("frmFormaPago33", "txtClaveFormaPago txtFormaPago", "FormaPago33", "ClaveFormaPago", "Forma de pago existe.")>
+    <InlineData("frmUsoCFDi", "txtClaveUsoCFDi txtUsoCFDi cbPersonaMoral", "CatalogoUsoCFDi", "ClaveUsoCFDi", "Uso CFDI existe.")>
+    <InlineData("frmTipoRelacion", "txtClaveTipoRelacion txtTipoRelacion", "CatalogoTipoRelacion", "ClaveTipoRelacion", "Tipo de relación existe.")>
+    Public Sub CatalogSavesARowAndRefusesItAgainByItsIndex(ByVal forma As String, ByVal campos As String, ByVal tabla As String, ByVal columna As String, ByVal mensaje As String)
+        Dim valor As String = Unico("K")
+        Using catalogo As Form = CType(Activator.CreateInstance(GetType(frmTallas).Assembly.GetType("jalviTo." & forma)), Form)
+            catalogo.Show()
+            Application.DoEvents()
+            For vez As Integer = 1 To 2
+                Dim limpiar As Control = catalogo.Controls.Find("btnLimpiar", True).FirstOrDefault()
+                If limpiar IsNot Nothing Then CType(limpiar, Button).PerformClick()
+                For Each campo As String In campos.Split(" "c)
+                    Dim control As Control = catalogo.Controls.Find(campo, True).Single()
+                    Dim lista As ComboBox = TryCast(control, ComboBox)
+                    If lista Is Nothing Then control.Text = valor Else lista.SelectedIndex = lista.Items.Count - 1
+                Next
+                Dim boton As Button = CType(catalogo.Controls.Find("btnGuardar", True).Single(), Button)
+                Dim avisos As String = String.Join("|", Mensajes.Atendiendo(Sub() boton.PerformClick()))
+                If vez = 1 Then Assert.DoesNotContain("rror", avisos) Else Assert.Contains(mensaje, avisos)
+                Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM " & tabla & " WHERE " & columna & " = @v", New SqlParameter("@v", valor))))
+            Next
+            catalogo.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProductListPricesFollowThePurchasePriceAndAPriceTypedWithVatIsStoredWithout()
+        Dim codigo As String = Unico("LP")
+        Dim unidad As Integer = CInt(programa.Valor("INSERT INTO UnidadMedida (ClaveUnidadMedida, UnidadMedida) VALUES (@c, @c); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo)))
+        Dim factor As Decimal = 1D + CDec(programa.Valor("SELECT dbo.fnIvaVigente(@e)", New SqlParameter("@e", DatosEmpresa.idEmpresa))) / 100D
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.txtProducto.Text = "Producto " & codigo
+            productos.cbUnidadMedida.SelectedValue = unidad
+            productos.txtPrecioCompra.Text = "80"
+            Salir(productos.txtPrecioCompra)
+            productos.txtPrecioPorcientoUtilidad.Text = "50"
+            Salir(productos.txtPrecioPorcientoUtilidad)
+            productos.txtPorcentajePrecio2.Text = "25"
+            Salir(productos.txtPorcentajePrecio2)
+            Assert.Equal("120.00", productos.txtPrecio.Text)
+            Assert.Equal((100D * factor).ToString("0.00"), productos.txtPrecioMayoristaCon.Text)
+            Assert.Contains("Producto guardado correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() productos.btnGuardar.PerformClick())))
+            Assert.Equal(120D, CDec(programa.Valor("SELECT Precio FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+            Assert.Equal(100D, CDec(programa.Valor("SELECT PrecioMayorista FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+            Assert.Equal(25D, CDec(programa.Valor("SELECT PorcentajePrecio2 FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+
+            ' The saved product stays loaded; its price is retyped with VAT.
+            productos.txtPrecioConIVA.Text = (150D * factor).ToString("0.00")
+            Salir(productos.txtPrecioConIVA)
+            Assert.Contains("Producto guardado correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() productos.btnGuardar.PerformClick())))
+            productos.Close()
+        End Using
+        Assert.Equal(150D, Math.Round(CDec(programa.Valor("SELECT Precio FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))), 2))
+        Assert.Equal(Math.Round(150D * factor, 2), CDec(programa.Valor("SELECT PrecioConIVA FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+    End Sub
+
+    <Fact>
+    Public Sub SupplierReportsOpenForTheSupplierFromItsRow()
+        Dim rfc As String = Unico("X").PadRight(12, "D"c).Substring(0, 12)
+        Dim id As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, idUsuario, Nombre, RFC) VALUES (@e, @u, @r, @r); SELECT SCOPE_IDENTITY()",
+                                                New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@u", idUsuario), New SqlParameter("@r", rfc)))
+        Using proveedores As New frmProveedores
+            proveedores.Show()
+            Application.DoEvents()
+            proveedores.txtNombre.Text = rfc
+            proveedores.btnBuscar.PerformClick()
+            Dim fila As Integer = proveedores.dgProveedores.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("RFC").Value) = rfc).Index
+            ' The row's "Compras" button opens the supplier's reports.
+            Assert.Equal({"frmReportesProveedor"}, Mensajes.Atendiendo(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                Invoke(proveedores.dgProveedores, {New DataGridViewCellEventArgs(0, fila)})).Select(Function(m) m.Substring(m.LastIndexOf(" ") + 1)).ToArray())
+        End Using
+        ' Each of its links opens its report of the supplier.
+        Using reportes As New frmReportesProveedor(id, rfc)
+            reportes.Show()
+            Application.DoEvents()
+            Dim abiertos As New List(Of String)
+            For Each enlace As LinkLabel In {reportes.lblReporteFacturasRecibidas, reportes.lblReporteFacturasPorPagar, reportes.lblReporteMovimientos}
+                abiertos.AddRange(Mensajes.Atendiendo(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
+                    Invoke(enlace, {New LinkLabelLinkClickedEventArgs(enlace.Links(0))})))
+            Next
+            Assert.Equal({"frmImprimirReportefacturasProveedor", "frmImprimirReporteFacturasPorPagar", "frmImprimirReporteMovimientosProveedor"},
+                         abiertos.Select(Function(m) m.Substring(m.LastIndexOf(" ") + 1)).ToArray())
+            reportes.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProductKeepsItsExtraBarcodes()
+        Dim codigo As String = Unico("CB")
+        Dim idProducto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio) VALUES (@e, @c, @c, 10); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo)))
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.btnBuscar.PerformClick()
+            Elegir(productos.dgProductos, "Identificador", codigo)
+            Mensajes.Atendiendo(Sub() productos.btnCodigos.PerformClick(), ventana:=
+                Sub(f)
+                    Dim codigos As frmProductoCodigo = CType(f, frmProductoCodigo)
+                    For Each barras As String In {"750" & codigo, "751" & codigo}
+                        codigos.txtCodigoDeBarras.Text = barras
+                        codigos.btnGuardar.PerformClick()
+                    Next
+                End Sub)
+            productos.Close()
+        End Using
+        Assert.Equal(2, CInt(programa.Valor("SELECT COUNT(*) FROM ProductoCodigo WHERE idProducto = @p AND CodigoDeBarras LIKE '75%'", New SqlParameter("@p", idProducto))))
+    End Sub
+
+    <Fact>
+    Public Sub ProductCostsAddUpToItsPurchasePrice()
+        Dim codigo As String = Unico("PC")
+        programa.Valor("INSERT INTO TipoGasto (TipoGasto) VALUES (@t)", New SqlParameter("@t", codigo))
+        programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio, PrecioCompra) VALUES (@e, @c, @c, 500, 0)",
+                       New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo))
+        ' The menu opens the form's default instance, which the costs dialog saves the price through.
+        Dim productos As frmProductos = jalviTo.My.MyProject.Forms.frmProductos
+        productos.Show()
+        Application.DoEvents()
+        productos.txtIdentificador.Text = codigo
+        productos.btnBuscar.PerformClick()
+        Elegir(productos.dgProductos, "Identificador", codigo)
+        Mensajes.Atendiendo(Sub() productos.btnCostos.PerformClick(), ventana:=
+            Sub(f)
+                Dim costos As frmProductoCostos = CType(f, frmProductoCostos)
+                For Each importe As String In {"150", "82"}
+                    costos.cbTipoGasto.SelectedIndex = costos.cbTipoGasto.FindStringExact(codigo)
+                    costos.txtPrecioImporte.Text = importe
+                    costos.btnGuardar.PerformClick()
+                Next
+                costos.btnActualizar.PerformClick()
+            End Sub)
+        productos.Close()
+        Assert.Equal(232D, CDec(programa.Valor("SELECT SUM(PC.Importe) FROM ProductosCostos PC INNER JOIN Productos P ON P.idProducto = PC.idProducto WHERE P.Identificador = @c", New SqlParameter("@c", codigo))))
+        ' The costs include VAT: the purchase price is their total without it.
+        Assert.Equal(200D, Math.Round(CDec(programa.Valor("SELECT PrecioCompra FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))), 2))
+    End Sub
+
+    ''' <summary>Leaves a field, as a user tabbing out of it.</summary>
+    Friend Shared Sub Salir(ByVal campo As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(campo, {EventArgs.Empty})
     End Sub
 
     ''' <summary>A short text of its own for each test run (the tests share one database).</summary>

@@ -196,6 +196,9 @@ Public Class ComprasInventariosTests
             t.txtCantidad.Text = "4"
             t.btnAgregar.PerformClick()
             Dialogos.Cerrando(Sub() t.btnGuardar.PerformClick())
+            Dim impreso As New List(Of String)
+            Respuestas.Aceptando(Sub() t.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Cantidad")))
+            Assert.Equal({4.0}, impreso.Select(Function(c) CDbl(c)))
         End Using
         Assert.Equal(6.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto1)))
         Assert.Equal(4.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto2)))
@@ -280,7 +283,7 @@ Public Class ComprasInventariosTests
     End Sub
 
     <Fact>
-    Public Sub UnaOrdenDeCompraSeGuardaYSeVuelveACargar()
+    Public Sub UnaOrdenDeCompraSeGuardaSeVuelveACargarYSeEnviaPorCorreo()
         Dim d As Datos = Sembrar()
         Dim o As frmOrdenCompra = jalviTo.My.MyProject.Forms.frmOrdenCompra
         o.Show()
@@ -315,10 +318,41 @@ Public Class ComprasInventariosTests
             If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
             Dialogos.Cerrando(Sub() o.btnImprimir.PerformClick())
             Assert.True(IO.File.Exists(pdf), pdf)
+            ' Mailed to the supplier with its PDF, through the company's mail (the SMTP stand-in).
+            Dim eml As String = Correo(Sub() Respuestas.Aceptando(Sub() o.btnMail.PerformClick(),
+                                                                  Sub(f)
+                                                                      Dim m As frmMailOrdenesCompra = CType(f, frmMailOrdenesCompra)
+                                                                      m.txtEmail.Text = "compras@proveedor.example"
+                                                                      m.btnEnviar.PerformClick()
+                                                                  End Sub))
+            Assert.Contains("compras@proveedor.example", eml)
+            Assert.Contains(IO.Path.GetFileName(pdf), eml)
         Finally
             o.Close()
         End Try
     End Sub
+
+    ''' <summary>Runs an action with the company's mail pointed at the SMTP stand-in; returns the message it sent.</summary>
+    Private Function Correo(ByVal action As Action) As String
+        Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-correo-" & Guid.NewGuid().ToString("N"))
+        Dim puerto As Integer = Programa.PuertoLibre()
+        Dim dll As String = GetType(Programa).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = "SmtpStandIn").Value
+        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False})
+            Try
+                Programa.EsperarPuerto(puerto, servidor)
+                Leer("DELETE FROM EmpresaMail WHERE idEmpresa = 1; INSERT INTO EmpresaMail (idEmpresa, DireccionCorreo, SMTPHost, SMTPPort, Usuario, Contrasena, HabilitarSSL) VALUES (1, 'compras@empresa.example', '127.0.0.1', @p0, 'u', 'c', 0)", CStr(puerto))
+                fnDatosEmpresaMail(1)
+                action()
+                Return IO.File.ReadAllText(IO.Directory.GetFiles(carpeta, "*.eml").Single())
+            Finally
+                servidor.Kill()
+                servidor.WaitForExit()
+                If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
+                Leer("DELETE FROM EmpresaMail WHERE idEmpresa = 1")
+                fnDatosEmpresaMail(1)
+            End Try
+        End Using
+    End Function
 
     <Fact>
     Public Sub LasComprasPorPagarSePaganJuntasYCambianDeTipoDeGasto()
@@ -341,6 +375,10 @@ Public Class ComprasInventariosTests
             Dim filas = r.dgComprasPagar.Rows.Cast(Of DataGridViewRow)().Where(Function(f) CStr(f.Cells("RFC").Value) = d.RFC).ToList()
             Assert.Equal(2, filas.Count)
             Assert.All(filas, Sub(f) Assert.Equal(69.6, CDbl(f.Cells("Saldo").Value), 2))
+            Dim impreso As New List(Of String)
+            Respuestas.Aceptando(Sub() r.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Folio")))
+            Assert.Contains("E500", impreso)
+            Assert.Contains("E501", impreso)
             r.dgComprasPagar.ClearSelection()
             filas.ForEach(Sub(f) f.Selected = True)
             Respuestas.Aceptando(Sub() r.btnPagos.PerformClick(),
@@ -387,6 +425,510 @@ Public Class ComprasInventariosTests
         End Using
         Assert.StartsWith("%PDF", IO.File.ReadAllText(pdf))
         IO.File.Delete(pdf)
+    End Sub
+
+    ''' <summary>A click on a cell of a grid's button column, as the user's click raises it.</summary>
+    Private Shared Sub Pulsar(ByVal grid As DataGridView, ByVal columna As String, ByVal fila As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(columna).Index, fila)})
+    End Sub
+
+    <Fact>
+    Public Sub UnaCompraRepartidaEnLotesYConPreciosExtrasLosGuarda()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "L600")
+            Dim avisos = Respuestas.Aceptando(Sub() Pulsar(c.dgDetalle, "clBtnLotes", 0),
+                                 Sub(f)
+                                     Dim l As frmCompraLotes = CType(f, frmCompraLotes)
+                                     l.dgLotes.Rows(0).Cells("clLote").Value = "A-" & d.Identificador
+                                     l.dgLotes.Rows(0).Cells("clCantidadLote").Value = "4"
+                                     l.btnGuardar.PerformClick()
+                                     l.btnAgregar.PerformClick()
+                                     l.dgLotes.Rows(1).Cells("clLote").Value = "B-" & d.Identificador
+                                     l.dgLotes.Rows(1).Cells("clCaducidad").Value = "31/12/2030"
+                                     l.dgLotes.Rows(1).Cells("clCantidadLote").Value = "6"
+                                     l.btnGuardar.PerformClick()
+                                 End Sub)
+            ' Lots that do not add up to the quantity bought are refused (a message after the dialog).
+            Assert.Equal(2, avisos.Count)
+            Assert.Matches("^\(\d+,\d+\);\(4,6\)$", CStr(c.dgDetalle.Rows(0).Cells("clidProductoSeries").Value))
+            Respuestas.Aceptando(Sub() Pulsar(c.dgDetalle, "clbtnPrecios", 0),
+                                 Sub(f)
+                                     Dim p As frmActualizaPreciosExtras = CType(f, frmActualizaPreciosExtras)
+                                     p.dgPrecios.Rows(1).Cells("clPrecio").Value = "15"
+                                     p.btnAceptar.PerformClick()
+                                 End Sub)
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+            Assert.NotEqual("", c.txtidCompra.Text)
+        End Using
+        Assert.Equal(4.0, CDbl(Leer("SELECT ExistenciaDetalle FROM ProductosDetalle WHERE Lote = @p0 AND idProducto = @p1", "A-" & d.Identificador, d.idProducto1)))
+        Assert.Equal(6.0, CDbl(Leer("SELECT ExistenciaDetalle FROM ProductosDetalle WHERE Lote = @p0 AND Caducidad = '20301231'", "B-" & d.Identificador)))
+        Assert.Equal(15.0, CDbl(Leer("SELECT Precio2 FROM Productos WHERE idProducto = @p0", d.idProducto1)))
+    End Sub
+
+    <Fact>
+    Public Sub LosPreciosSeCopianSoloAOtraSucursalConElMismoProducto()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET Precio = 12.5, PrecioConIVA = 14.5, Precio3 = 9 WHERE idProducto IN (@p0, @p1)", d.idProducto1, d.idProducto2)
+        Dim idSucursal As Integer = Id("INSERT INTO Empresa (Nombre, RFC) VALUES (@p0, @p1)", "Sucursal " & d.Identificador, d.RFC)
+        Dim enSucursal As Integer = Id("INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, Estatus) VALUES (@p0, @p1, @p1, 1, 'A')", idSucursal, d.Identificador)
+        Using f As New frmActualizacionPreciosSucursales
+            f.Show()
+            Application.DoEvents()
+            f.cbSucursal.SelectedValue = 1
+            Assert.NotEmpty(Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick()))
+            Assert.Equal(1.0, CDbl(Leer("SELECT Precio FROM Productos WHERE idProducto = @p0", enSucursal)))
+            f.cbSucursal.SelectedValue = idSucursal
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+            Assert.Contains(f.dgProductos.Rows.Cast(Of DataGridViewRow)(), Function(r) CInt(r.Cells("idDestino").Value) = enSucursal AndAlso CDbl(r.Cells("PrecioSucursal").Value) = 12.5)
+        End Using
+        Assert.Equal(14.5, CDbl(Leer("SELECT PrecioConIVA FROM Productos WHERE idProducto = @p0", enSucursal)))
+        Assert.Equal(9.0, CDbl(Leer("SELECT Precio3 FROM Productos WHERE idProducto = @p0", enSucursal)))
+    End Sub
+
+    <Fact>
+    Public Sub ElConteoCargadoDeUnLibroAjustaLaExistenciaDelAlmacen()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET Existencia = 3 WHERE idProducto IN (@p0, @p1)", d.idProducto1, d.idProducto2)
+        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "conteo" & d.Identificador & ".xlsx")
+        ' The workbook a count arrives in, written as the program writes its import templates.
+        Dim excel As Object = CreateObject("Excel.Application")
+        Dim libro As Object = excel.Workbooks.Add
+        Dim hoja As Object = libro.Worksheets(1)
+        hoja.Cells(1, 1).Value = "Identificador"
+        hoja.Cells(1, 2).Value = "Conteo"
+        hoja.Cells(2, 1).Value = d.Identificador
+        hoja.Cells(2, 2).Value = 7
+        hoja.Cells(3, 1).Value = "NO" & d.Identificador
+        hoja.Cells(3, 2).Value = 1
+        libro.SaveAs(archivo)
+        excel.Quit()
+        Using f As New frmCargarConteoInventarios
+            f.Show()
+            Application.DoEvents()
+            Assert.NotEmpty(Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick()))
+            f.cbAlmacen.SelectedValue = d.idAlmacen1
+            ' What btnAbrir does after its file dialog.
+            Dim datos As New DataSet
+            LeerHojaExcel(archivo, ObtenerNombrePrimeraHoja(archivo), datos)
+            f.dgConteo.DataSource = datos.Tables(0)
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+        End Using
+        IO.File.Delete(archivo)
+        Assert.Equal(7.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto1)))
+        Assert.Equal(3.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto2)))
+        Assert.Equal(4.0, CDbl(Leer("SELECT Cantidad FROM AjusteExistencias WHERE idProducto = @p0 AND Operacion = 1 AND Observaciones = 'CONTEO DE INVENTARIO'", d.idProducto1)))
+    End Sub
+
+    ''' <summary>The rows the viewer of a print form shows (its grid), and the form closed.</summary>
+    Private Shared Function Visor(ByVal impresion As Form, ByVal columna As String) As List(Of String)
+        Dim visible As New List(Of String)
+        For Each v As CrystalDecisions.Windows.Forms.CrystalReportViewer In impresion.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)()
+            visible.AddRange(v.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(columna).Value)))
+        Next
+        impresion.Close()
+        Return visible
+    End Function
+
+    <Fact>
+    Public Sub LosReportesDeComprasYDeAjustesListanLasDelPeriodoEImprimen()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "R700")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+        End Using
+        Dim impreso As New List(Of String)
+        Using r As New frmReporteComprasPeriodo
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            r.btnBuscar.PerformClick()
+            Dim fila As DataGridViewRow = Assert.Single(r.dgCompras.Rows.Cast(Of DataGridViewRow)())
+            Assert.Equal("R700", fila.Cells("Folio").Value)
+            fila.Selected = True
+            Assert.Equal(Format(69.6, "c"), r.txtTotal.Text)
+            Respuestas.Aceptando(Sub() r.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Folio")))
+            ' The first column opens the purchase itself (frmImprimirCompra).
+            Respuestas.Aceptando(Sub() Pulsar(r.dgCompras, r.dgCompras.Columns(0).Name, fila.Index), Sub(f) impreso.AddRange(Visor(f, "Folio")))
+        End Using
+        Assert.Equal({"R700", "R700"}, impreso)
+        Using r As New frmReporteCostoDeLoComprado
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoProducto.SelectedValue = d.idFamilia
+            r.btnBuscar.PerformClick()
+            Dim fila As DataGridViewRow = Assert.Single(r.dgFacturas.Rows.Cast(Of DataGridViewRow)())
+            Assert.Equal(60.0, CDbl(fila.Cells("CostoSinIva").Value), 2)
+        End Using
+
+        ' Adjustments: a loss and a gain this week, an old loss out of the dates.
+        For Each ajuste As Object() In {New Object() {-1, 2, Now}, New Object() {1, 5, Now}, New Object() {-1, 9, Now.AddMonths(-3)}}
+            Leer("INSERT INTO AjusteExistencias (idProducto, Fecha, Observaciones, Operacion, Cantidad, idUsuario) VALUES (@p0, @p1, 'Merma', @p2, @p3, 1)", d.idProducto1, ajuste(2), ajuste(0), ajuste(1))
+        Next
+        impreso.Clear()
+        Using r As New frmReporteAjustesProductos
+            r.Show()
+            Application.DoEvents()
+            r.cbOperacion.SelectedValue = "-1"
+            r.btnBuscar.PerformClick()
+            Dim mias = r.dgAjustes.Rows.Cast(Of DataGridViewRow)().Where(Function(f) CStr(f.Cells("Producto").Value) = "Tornillo " & d.Identificador.Substring(1)).ToList()
+            Assert.Equal({2.0}, mias.Select(Function(f) CDbl(f.Cells("Cantidad").Value)))
+            Respuestas.Aceptando(Sub() r.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Producto")))
+        End Using
+        Assert.Contains("Tornillo " & d.Identificador.Substring(1), impreso)
+    End Sub
+
+    <Fact>
+    Public Sub UnaCompraConSeriesLasRegistraSinRepetirlas()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "N650")
+            Dim avisos = Respuestas.Aceptando(Sub() Pulsar(c.dgDetalle, "clBtnSeries", 0),
+                                              Sub(f)
+                                                  Dim s As frmCompraSeries = CType(f, frmCompraSeries)
+                                                  For i As Integer = 0 To s.dgSeries.Rows.Count - 1
+                                                      s.dgSeries.Rows(i).Cells("clSerie").Value = d.Identificador & "-" & Math.Max(i, 1)
+                                                  Next
+                                                  ' One number twice is refused; then each of the 10 pieces has its own.
+                                                  s.btnGuardar.PerformClick()
+                                                  s.dgSeries.Rows(0).Cells("clSerie").Value = d.Identificador & "-0"
+                                                  s.btnGuardar.PerformClick()
+                                              End Sub)
+            Assert.Equal(2, avisos.Count)
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+            Assert.NotEqual("", c.txtidCompra.Text)
+        End Using
+        Assert.Equal(10, CInt(Leer("SELECT COUNT(*) FROM ProductosDetalle WHERE idProducto = @p0 AND Serie LIKE @p1 AND ExistenciaDetalle = 1", d.idProducto1, d.Identificador & "-%")))
+        Assert.Equal(10.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto1)))
+    End Sub
+
+    <Fact>
+    Public Sub UnaCompraPorTallasYColoresSeBuscaYSeImprimenSusEtiquetas()
+        Dim d As Datos = Sembrar()
+        Dim chica As Integer = Id("INSERT INTO Tallas (Talla) VALUES (@p0)", "CH " & d.Identificador)
+        Dim grande As Integer = Id("INSERT INTO Tallas (Talla) VALUES (@p0)", "G " & d.Identificador)
+        Dim rojo As Integer = Id("INSERT INTO Colores (Color) VALUES (@p0)", "Rojo " & d.Identificador)
+        Using c As frmCompras = NuevaCompra(d, "T800")
+            Dim avisos = Respuestas.Aceptando(Sub() Pulsar(c.dgDetalle, "clBtnTallas", 0),
+                                              Sub(f)
+                                                  Dim t As frmCompraTallas = CType(f, frmCompraTallas)
+                                                  For Each talla As Integer() In {New Integer() {chica, 4}, New Integer() {grande, 6}}
+                                                      t.cbTalla.SelectedValue = talla(0)
+                                                      t.cbColor.SelectedValue = rojo
+                                                      t.txtCantidad.Text = CStr(talla(1))
+                                                      t.btnAgregar.PerformClick()
+                                                      ' The first size alone does not make up the 10 bought: refused.
+                                                      If talla(1) = 4 Then t.btnGuardar.PerformClick()
+                                                  Next
+                                                  t.btnGuardar.PerformClick()
+                                              End Sub)
+            Assert.Equal(2, avisos.Count)
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+        End Using
+        Assert.Equal(6.0, CDbl(Leer("SELECT ExistenciaTallaColor FROM ProductosTallaColor WHERE idProducto = @p0 AND idTalla = @p1 AND idColor = @p2 AND idAlmacen = @p3", d.idProducto1, grande, rojo, d.idAlmacen1)))
+
+        Dim etiquetas As New List(Of String)
+        Using b As New frmBuscaTallasColores
+            b.Show()
+            Application.DoEvents()
+            b.txtIdentificador.Text = d.Identificador
+            b.btnBuscar.PerformClick()
+            Assert.Equal(2, b.dgTallasColores.RowCount)
+            Assert.Equal(Format(10D, "###,###,##0.0000"), b.txtSumaExistencias.Text)
+            Respuestas.Aceptando(Sub() b.btnImprimir.PerformClick(), Sub(f) etiquetas.AddRange(Visor(f, "Codigo")))
+        End Using
+        Assert.Equal({d.Identificador & chica & rojo, d.Identificador & grande & rojo}, etiquetas.OrderBy(Function(e) e.Length).ThenBy(Function(e) e))
+        Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM ProductosTallaColor WHERE idProducto = @p0 AND CodigoBarras IS NULL", d.idProducto1)))
+        Using r As New frmReporteExistenciaTallaColor
+            r.Show()
+            Application.DoEvents()
+            r.txtCodigo.Text = "Tornillo " & d.Identificador.Substring(1)
+            r.cbTalla.SelectedValue = grande
+            r.RadButton1.PerformClick()
+            Assert.Equal({6.0}, Visor(r, "ExistenciaTallaColor").Select(Function(e) CDbl(e)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElReporteDePagosListaLosDelTipoYElDeOrdenesCambiaSuEstatus()
+        Dim d As Datos = Sembrar()
+        Dim idCompra As Integer
+        Using c As frmCompras = NuevaCompra(d, "P900")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+            idCompra = CInt(c.txtidCompra.Text)
+        End Using
+        For Each cantidad As Double In {20.0, 30.5}
+            Leer("INSERT INTO Pagos (cantidad, idCompra, Fecha, FechaPago, idUsuario, idFormaPago) VALUES (@p0, @p1, GETDATE(), GETDATE(), 1, '01')", cantidad, idCompra)
+        Next
+        Dim impreso As New List(Of String)
+        Using r As New frmReportePagos
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            r.btnBuscar.PerformClick()
+            Assert.Equal(2, r.dgPagos.RowCount)
+            r.dgPagos.SelectAll()
+            Assert.Equal(Format(50.5, "c"), r.txtTotal.Text)
+            Respuestas.Aceptando(Sub() r.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Folio")))
+        End Using
+        Assert.Equal({"P900", "P900"}, impreso)
+
+        Dim idEstatus As Integer = Id("INSERT INTO ProcesoTempladora (ClaveProcesoTempladora, Color) VALUES (@p0, 255)", "Surtida " & d.Identificador)
+        Dim idPedido As Integer = Id("INSERT INTO Pedidos (idEmpresa, NumeroPedido, Fecha, idProveedor, Total) VALUES (1, 1, GETDATE(), @p0, 116)", d.idProveedor)
+        Dim o As frmReporteOrdenesCompraPeriodo = jalviTo.My.MyProject.Forms.frmReporteOrdenesCompraPeriodo
+        o.Show()
+        Application.DoEvents()
+        Try
+            Dim fila As DataGridViewRow = o.dgOrdenesCompra.Rows.Cast(Of DataGridViewRow)().Single(Function(f) CInt(f.Cells("idPedido").Value) = idPedido)
+            Respuestas.Aceptando(Sub() Pulsar(o.dgOrdenesCompra, o.dgOrdenesCompra.Columns(0).Name, fila.Index),
+                                 Sub(f)
+                                     Dim estatus As frmEstatusOrdenCompra = CType(f, frmEstatusOrdenCompra)
+                                     estatus.cbProcesoTempladora.SelectedValue = idEstatus
+                                     estatus.btnAceptar.PerformClick()
+                                 End Sub)
+            Assert.Equal(idEstatus, CInt(Leer("SELECT idEstatus FROM Pedidos WHERE idPedido = @p0", idPedido)))
+            Assert.Equal("Surtida " & d.Identificador, fila.Cells("Estatus").Value)
+            o.cbEstatus.SelectedValue = idEstatus
+            o.btnBuscar.PerformClick()
+            Assert.Equal({idPedido}, o.dgOrdenesCompra.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CInt(f.Cells("idPedido").Value)))
+        Finally
+            o.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LosReportesDeUnProveedorDanSusComprasSusSaldosYSusMovimientos()
+        Dim d As Datos = Sembrar()
+        Dim ids As New List(Of Integer)
+        For Each folio As String In {"S1", "S2"}
+            Using c As frmCompras = NuevaCompra(d, folio)
+                Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+                ids.Add(CInt(c.txtidCompra.Text))
+            End Using
+        Next
+        Leer("INSERT INTO Pagos (cantidad, idCompra, Fecha, FechaPago, idUsuario, idFormaPago) VALUES (69.6, @p0, GETDATE(), GETDATE(), 1, '01')", ids(0))
+        Dim vistos As New Dictionary(Of String, List(Of String))
+        Using r As New frmReportesProveedor(d.idProveedor, "Proveedor " & d.Identificador)
+            r.Show()
+            Application.DoEvents()
+            For Each liga As LinkLabel In {r.lblReporteFacturasPorPagar, r.lblReporteFacturasRecibidas, r.lblReporteMovimientos}
+                Dim nombre As String = liga.Name
+                Respuestas.Aceptando(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).
+                                         Invoke(liga, New Object() {New LinkLabelLinkClickedEventArgs(liga.Links(0))}),
+                                     Sub(f) vistos(nombre) = Visor(f, "Folio"))
+            Next
+        End Using
+        Assert.Equal({"S2"}, vistos("lblReporteFacturasPorPagar"))
+        Assert.Equal({"S1", "S2"}, vistos("lblReporteFacturasRecibidas"))
+        Assert.Equal({"S1", "S2"}, vistos("lblReporteMovimientos").Distinct().OrderBy(Function(f) f))
+    End Sub
+
+    <Fact>
+    Public Sub LosReportesDeExistenciasSeparanNegativosFaltantesYExcedentes()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET Existencia = -2 WHERE idProducto = @p0", d.idProducto1)
+        Leer("UPDATE Productos SET Existencia = 1, Minimo = 5 WHERE idProducto = @p0", d.idProducto2)
+        Dim excedido As Integer = Id("INSERT INTO Productos (idEmpresa, Producto, Identificador, Existencia, Maximo, Minimo, Estatus, idTipoProducto, idAlmacen, PrecioCompra) VALUES (1, @p0, @p0, 50, 10, 0, 'A', @p1, @p2, 2)", "Clavo " & d.Identificador, d.idFamilia, d.idAlmacen1)
+        Dim ids = Function(grid As DataGridView) grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("idProducto").Value)).ToList()
+        Using f As New frmReporteInventariosNegativos
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            f.btnBuscar.PerformClick()
+            Assert.Equal({d.idProducto1}, ids(f.dgMinimo))
+        End Using
+        Using f As New frmReporteInventariosMinimo
+            f.Show()
+            Application.DoEvents()
+            f.cbFamilia.SelectedValue = d.idFamilia
+            f.btnBuscar.PerformClick()
+            Assert.Equal({d.idProducto1, d.idProducto2}, ids(f.dgMinimo).OrderBy(Function(i) i))
+            Assert.Equal(4.0, CDbl(f.dgMinimo.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idProducto").Value) = d.idProducto2).Cells("Faltante").Value))
+        End Using
+        Using f As New frmReporteInventariosMaximo
+            f.Show()
+            Application.DoEvents()
+            f.cbFamilia.SelectedValue = d.idFamilia
+            f.btnBuscar.PerformClick()
+            Assert.Equal({excedido}, ids(f.dgMaximo))
+        End Using
+        Using f As New frmReporteInventariosInventarioGeneral
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            f.cbAlmacen.SelectedValue = d.idAlmacen1
+            f.btnBuscar.PerformClick()
+            Assert.Equal({d.idProducto1, excedido}, ids(f.dgInventario).OrderBy(Function(i) i))
+            Dim impreso As New List(Of String)
+            Respuestas.Aceptando(Sub() f.btnImprimir.PerformClick(), Sub(v) impreso.AddRange(Visor(v, "Producto")))
+            Assert.Contains("Clavo " & d.Identificador, impreso)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaCargaRapidaDeInventarioSumaEntradasYSalidasYRegistraLosAjustes()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET Identificador = @p0 WHERE idProducto = @p1", "S" & d.Identificador, d.idProducto2)
+        Using f As New frmCargarInventarios
+            f.Show()
+            Application.DoEvents()
+            For Each cantidad As String In {"0", "5", "-2"}
+                f.txtIdentificador.Text = d.Identificador
+                Tecla(f, "txtIdentificador_KeyPress", ChrW(13))
+                f.txtCantidad.Text = cantidad
+                Dim mensajes = Dialogos.Cerrando(Sub() f.btnAgregar.PerformClick())
+                Assert.Equal(cantidad = "0", mensajes.Any())
+            Next
+            Assert.Equal(2, f.dgDetalle.RowCount)
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+        End Using
+        Assert.Equal(3.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto1)))
+        Assert.Equal(0.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", d.idProducto2)))
+        Assert.Equal(3.0, CDbl(Leer("SELECT SUM(Cantidad * Operacion) FROM AjusteExistencias WHERE idProducto = @p0", d.idProducto1)))
+        Assert.Equal(3.0, CDbl(Leer("SELECT ExistenciaFinal FROM AjusteExistencias WHERE idProducto = @p0 AND Operacion = -1", d.idProducto1)))
+    End Sub
+
+    <Fact>
+    Public Sub LaListaDePreciosLasExistenciasSusCostosYLosLotesPorCaducarSeImprimenPorFamilia()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET Existencia = 4 WHERE idProducto = @p0; UPDATE Productos SET Existencia = -1 WHERE idProducto = @p1", d.idProducto1, d.idProducto2)
+        For Each lote As Object() In {New Object() {"Pronto", 10}, New Object() {"Lejano", 100}}
+            Leer("INSERT INTO ProductosDetalle (idProducto, Lote, Caducidad, ACTIVO, ExistenciaDetalle) VALUES (@p0, @p1, @p2, 1, 3)", d.idProducto1, lote(0) & d.Identificador, Today.AddDays(CInt(lote(1))))
+        Next
+        Dim vistos As New List(Of String)
+        Using f As New frmListadePrecios
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            For Each c As CheckBox In f.Controls.OfType(Of CheckBox)()
+                c.Checked = False
+            Next
+            Assert.NotEmpty(Dialogos.Cerrando(Sub() f.btnEnviar.PerformClick()))
+            f.chkPrecio1.Checked = True
+            Respuestas.Aceptando(Sub() f.btnEnviar.PerformClick(), Sub(v) vistos.AddRange(Visor(v, "Identificador")))
+        End Using
+        Assert.Equal({d.Identificador, d.Identificador}, vistos)
+        vistos.Clear()
+        Using f As New frmInventarioConExistencias
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            Respuestas.Aceptando(Sub() f.btnEnviar.PerformClick(), Sub(v) vistos.AddRange(Visor(v, "idProducto")))
+        End Using
+        Assert.Equal({CStr(d.idProducto1)}, vistos)
+        vistos.Clear()
+        Using f As New frmCostoInventarioFamilia
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            f.cbFiltroExistencias.SelectedValue = "<"
+            Respuestas.Aceptando(Sub() f.btnEnviar.PerformClick(), Sub(v) vistos.AddRange(Visor(v, "idProducto")))
+        End Using
+        Assert.Equal({CStr(d.idProducto2)}, vistos)
+        Using f As New frmReporteLotesCaducos
+            f.Show()
+            Application.DoEvents()
+            f.cbTipoProducto.SelectedValue = d.idFamilia
+            f.txtDiasAdelante.Text = "30"
+            f.RadButton1.PerformClick()
+            Assert.Equal({"Pronto" & d.Identificador}, Visor(f, "Lote"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoVendidoSeCuestaConGananciaOPerdidaYSeResumePorFamiliaJuntoALoComprado()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "V100")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+        End Using
+        Dim idFactura As Integer = Id("INSERT INTO Facturas (idEmpresa, idTipoDocumento, Folio, Fecha, Total, Estatus, idUsuario) VALUES (1, @p0, 1, GETDATE(), 54.52, 'A', 1)", d.idTipoDocumento)
+        ' Three pieces last bought at 6 (the purchase above) sold for 45: a gain of 27; one at 5 sold for 2: a loss of 3.
+        For Each linea As Object() In {New Object() {d.idProducto1, 3, 45}, New Object() {d.idProducto2, 1, 2}}
+            Leer("INSERT INTO FacturasDetalle (idFactura, idProducto, Cantidad, SubTotalConDescuentoDetalle, TotalDetalle) VALUES (@p0, @p1, @p2, @p3, @p3 * 1.16)", idFactura, linea(0), linea(1), linea(2))
+        Next
+        Using r As New frmReporteCostoDeLoVendido
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoProducto.SelectedValue = d.idFamilia
+            For Each ganancia As String In {"1", "-1"}
+                r.cbGanancia.SelectedValue = ganancia
+                r.btnBuscar.PerformClick()
+                Dim fila As DataGridViewRow = Assert.Single(r.dgFacturas.Rows.Cast(Of DataGridViewRow)())
+                Assert.Equal(If(ganancia = "1", 27.0, -3.0), CDbl(fila.Cells("Utilidad").Value), 2)
+            Next
+        End Using
+        Using r As New frmResumenPorFamilia
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoProducto.SelectedValue = d.idFamilia
+            r.btnBuscar.PerformClick()
+            Dim tipos = r.dgFacturas.Rows.Cast(Of DataGridViewRow)().Select(Function(f) CStr(f.Cells("Tipo").Value) & "=" & CDbl(f.Cells("Cantidad").Value)).OrderBy(Function(t) t)
+            Assert.Equal({"Compra=10", "Venta=1", "Venta=3"}, tipos)
+        End Using
+        Using r As New frmReporteMovimientoProductos
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoProducto.SelectedValue = d.idFamilia
+            r.cbAlmacen.SelectedValue = d.idAlmacen1
+            r.btnBuscar.PerformClick()
+            Dim fila As DataGridViewRow = Assert.Single(r.dgFacturas.Rows.Cast(Of DataGridViewRow)())
+            Assert.Equal(3.0, CDbl(fila.Cells("Cantidad").Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaPedaceriaSeDaDeAltaSaleSeBuscaYSeCancela()
+        Dim d As Datos = Sembrar()
+        Dim retazo As String = "Retazo " & d.Identificador
+        Using f As New frmPedaceriaInventario
+            f.Show()
+            Application.DoEvents()
+            For vez As Integer = 1 To 2
+                f.btnLimpiar.PerformClick()
+                f.txtIdentificador.Text = d.Identificador
+                Tecla(f, "txtIdentificador_KeyPress", ChrW(13))
+                f.txtDescripcion.Text = retazo
+                f.txtPrecioLargo.Text = "2"
+                f.txtPrecioAncho.Text = "1.5"
+                f.txtExistencia.Text = "4"
+                Dim mensajes = Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+                ' The same piece (product, length and width) twice is refused by idx_Pedaceria.
+                If vez = 2 Then Assert.NotEmpty(mensajes)
+            Next
+        End Using
+        Assert.Equal(1, CInt(Leer("SELECT COUNT(*) FROM ProductoPedaceria WHERE Descripcion = @p0 AND idProducto IN (@p1, @p2) AND Existencia = 4", retazo, d.idProducto1, d.idProducto2)))
+
+        Dim m As frmPedaceriaMovimiento = jalviTo.My.MyProject.Forms.frmPedaceriaMovimiento
+        m.Show()
+        Application.DoEvents()
+        Try
+            m.cbOperacion.SelectedValue = "-1"
+            m.txtIdentificador.Text = retazo
+            Tecla(m, "txtIdentificador_KeyPress", ChrW(13))
+            m.txtCantidad.Text = "3"
+            m.txtPrecio.Text = "58"
+            m.btnAgregar.PerformClick()
+            m.txtObservaciones.Text = retazo
+            Dialogos.Cerrando(Sub() m.btnGuardar.PerformClick())
+            Dim idMovimiento As Integer = CInt(m.txtidPedaceriaMovimiento.Text)
+            Assert.Equal(174.0, CDbl(Leer("SELECT Total FROM ProductoPedaceriaMovimiento WHERE idPedaceriaMovimiento = @p0", idMovimiento)), 2)
+            Assert.Equal(1.0, CDbl(Leer("SELECT Existencia FROM ProductoPedaceria WHERE Descripcion = @p0", retazo)))
+
+            m.LimpiaTodo()
+            Respuestas.Aceptando(Sub() m.btnBuscar.PerformClick(),
+                                 Sub(f)
+                                     Dim b As frmBuscarPedaceriaMovimiento = CType(f, frmBuscarPedaceriaMovimiento)
+                                     b.txtBuscar.Text = retazo
+                                     b.btnBuscar.PerformClick()
+                                     b.btnAceptar.PerformClick()
+                                 End Sub)
+            Assert.Equal(CStr(idMovimiento), m.txtidPedaceriaMovimiento.Text)
+            Assert.Equal(1, m.dgDetalle.RowCount)
+            Assert.Equal("-1", CStr(m.cbOperacion.SelectedValue))
+            Respuestas.Aceptando(Sub() m.btnEliminar.PerformClick())
+            Assert.Equal("C", CStr(Leer("SELECT Estatus FROM ProductoPedaceriaMovimiento WHERE idPedaceriaMovimiento = @p0", idMovimiento)))
+            Assert.Equal(4.0, CDbl(Leer("SELECT Existencia FROM ProductoPedaceria WHERE Descripcion = @p0", retazo)))
+        Finally
+            m.Close()
+        End Try
     End Sub
 
 End Class

@@ -197,3 +197,154 @@ Public Class ComprobantePagosTests
     End Function
 
 End Class
+
+''' <summary>
+''' The payments complement run from the program: a stamped PPD invoice paid in frmComplementoPagos33
+''' (opened by saving a payment document in frmFactura33) and in frmCrearComplementoPagosCobros (opened
+''' from the pending payments report), each stamped by the stand-in.
+''' </summary>
+<Collection("Programa")>
+Public Class ComplementoPagosProgramaTests
+    Implements IDisposable
+
+    Private ReadOnly fac As FacturacionTests
+
+    Public Sub New(ByVal programa As Programa)
+        fac = New FacturacionTests(programa)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        fac.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentDocumentPaysPartOfAStampedInvoiceAndIsStampedWithItsBalance()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Using timbrado As Process = fac.IniciarTimbrado()
+            Try
+                fac.CertificadoDePrueba()
+                Dim uuid As String = FacturaPPDTimbrada(d, Nothing)
+                Dim idTipoPago As Integer = TipoDocumentoPago()
+                Using frm As New frmFactura33
+                    frm.Show()
+                    Application.DoEvents()
+                    frm.cbTipoDocumento.SelectedValue = idTipoPago
+                    FacturacionTests.Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+                    frm.txtCodigoCliente.Text = d.RFC
+                    FacturacionTests.Manejador(frm, "dgClientes_CellContentClick", New DataGridViewCellEventArgs(0, 0), frm.dgClientes)
+                    ' Saving a payment document opens its complement, where the payment is captured.
+                    Dim textos As New List(Of String)
+                    FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick(), boton:="-", enDialogo:=Sub(f) textos = Pagar(CType(f, frmComplementoPagos33)))
+                    Assert.Equal({"Debe capturar al menos un CFDI relacionado.", "El importe pagado no puede ser mayor que el total de la factura.",
+                                  "Debe capturar el número de parcialidad", "Pago guardado correctamente. "}, textos)
+                    FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
+                    Assert.Matches("^[0-9A-F-]{36}$", CStr(fac.Leer("SELECT UUID FROM Facturas WHERE idFactura = @p0", CInt(frm.txtidFactura.Text))))
+                    Dim xml As New XmlDocument()
+                    xml.Load(frm.txtRutaXML.Text.Replace("\", "/"))
+                    Assert.Equal("P", xml.DocumentElement.GetAttribute("TipoDeComprobante"))
+                    Dim pago As XmlElement = CType(xml.GetElementsByTagName("pago10:Pago")(0), XmlElement)
+                    Assert.Equal("500.00", pago.GetAttribute("Monto"))
+                    Dim docto As XmlElement = CType(pago.GetElementsByTagName("pago10:DoctoRelacionado")(0), XmlElement)
+                    Assert.Equal({uuid, "PPD", "1", "1160.00", "500.00", "660.00"},
+                                 {"IdDocumento", "MetodoDePagoDR", "NumParcialidad", "ImpSaldoAnt", "ImpPagado", "ImpSaldoInsoluto"}.Select(Function(a) docto.GetAttribute(a)))
+                End Using
+            Finally
+                timbrado.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PendingPaymentReportStampsTheComplementThatSettlesACollectedInvoice()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Using timbrado As Process = fac.IniciarTimbrado()
+            Try
+                fac.CertificadoDePrueba()
+                TipoDocumentoPago()
+                Dim idFactura As Integer
+                ' The invoice's Cobros button records what was collected.
+                Dim uuid As String = FacturaPPDTimbrada(d, Sub(frm)
+                                                              idFactura = CInt(frm.txtidFactura.Text)
+                                                              FacturacionTests.Mensajes(Sub() frm.btnCobros.PerformClick(), boton:="-", enDialogo:=AddressOf Cobrar)
+                                                          End Sub)
+                Using rep As New frmReporteComprobantesPagoPendientes
+                    rep.Show()
+                    Application.DoEvents()
+                    Dim fila As DataGridViewRow = rep.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idFactura").Value) = idFactura)
+                    rep.dgFacturas.ClearSelection()
+                    fila.Selected = True
+                    Dim textos As New List(Of String)
+                    FacturacionTests.Mensajes(Sub() rep.btnTimbrar.PerformClick(), boton:="Yes", enDialogo:=Sub(f) textos = FacturacionTests.Mensajes(Sub() CType(f, frmCrearComplementoPagosCobros).btnCrear.PerformClick()))
+                    Assert.Contains("Complemento de pagos timbrado.", textos)
+                    Assert.DoesNotContain(rep.dgFacturas.Rows.Cast(Of DataGridViewRow)(), Function(r) CInt(r.Cells("idFactura").Value) = idFactura)
+                End Using
+                Dim ruta As String = CStr(fac.Leer("SELECT F.RutaXML FROM Facturas F JOIN FacturasComplementoPagos P ON P.idFactura = F.idFactura JOIN FacturasComplementoPagosDetalle D ON D.idComplementoPago = P.idComplementoPago WHERE D.idFacturaRelacionada = @p0 AND F.UUID IS NOT NULL", idFactura))
+                Dim xml As New XmlDocument()
+                xml.Load(ruta.Replace("\", "/"))
+                Assert.Equal("1160.00", CType(xml.GetElementsByTagName("pago10:Pago")(0), XmlElement).GetAttribute("Monto"))
+                Dim docto As XmlElement = CType(xml.GetElementsByTagName("pago10:DoctoRelacionado")(0), XmlElement)
+                Assert.Equal({uuid, "1160.00", "0.00"}, {"IdDocumento", "ImpPagado", "ImpSaldoInsoluto"}.Select(Function(a) docto.GetAttribute(a)))
+                Assert.NotEmpty(xml.GetElementsByTagName("tfd:TimbreFiscalDigital"))
+            Finally
+                timbrado.Kill()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>A 1,160.00 invoice (1,000 + VAT) to be paid later (PPD, form 99), saved and stamped; despues runs on the open form.</summary>
+    Private Function FacturaPPDTimbrada(ByVal d As FacturacionTests.Datos, ByVal despues As Action(Of frmFactura33)) As String
+        Using frm As frmFactura33 = fac.NuevaFactura(d, 1, 1000)
+            frm.cbFormaPago.SelectedValue = "99"
+            frm.cbMetodoPago.SelectedValue = "PPD"
+            Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
+            If despues IsNot Nothing Then despues(frm)
+            Return CStr(fac.Leer("SELECT UUID FROM Facturas WHERE idFactura = @p0", CInt(frm.txtidFactura.Text)))
+        End Using
+    End Function
+
+    ''' <summary>The payment document type (TipoComprobante 'pago') with its folio row, and the use P01; a name of its own
+    ''' keeps its files apart from an earlier run's (the program opens an existing PDF instead of printing).</summary>
+    Private Function TipoDocumentoPago() As Integer
+        fac.Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoUsoCFDi WHERE ClaveUsoCFDi = 'P01') INSERT INTO CatalogoUsoCFDi (ClaveUsoCFDi, UsoCFDi, PersonaMoral) VALUES ('P01','Por definir','1')")
+        Dim id As Object = fac.Leer("SELECT MIN(idTipoDocumento) FROM TipoDocumento WHERE TipoComprobante = 'pago'")
+        If IsDBNull(id) Then
+            id = fac.Leer("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'pago',1); SELECT CAST(SCOPE_IDENTITY() AS int)", "PAGO " & Guid.NewGuid().ToString("N").Substring(0, 8))
+            fac.Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'',1,0,'A')", id)
+        End If
+        Return CInt(id)
+    End Function
+
+    Private Shared Sub Cobrar(ByVal f As Form)
+        Dim cobros As frmCobros = CType(f, frmCobros)
+        cobros.txtImporte.Text = "1160"
+        cobros.txtNumeroDocumento.Text = "T-1"
+        Assert.Empty(FacturacionTests.Mensajes(Sub() cobros.btnGuardar.PerformClick()))
+        cobros.Close()
+    End Sub
+
+    ''' <summary>The user's capture in the complement: refusals first, then 500.00 of the 1,160.00 as instalment 1, saved;
+    ''' the texts of its messages (a dialog's own messages are closed by a Mensajes of its own).</summary>
+    Private Shared Function Pagar(ByVal p As frmComplementoPagos33) As List(Of String)
+        Dim textos As New List(Of String)
+        p.txtFecha.Text = Format(Now, "dd/MM/yyyy HH:mm:ss")
+        p.cbFormaPago.SelectedValue = "01"
+        p.txtMonto.Text = "500"
+        textos.AddRange(FacturacionTests.Mensajes(Sub() p.btnAgregarPago.PerformClick()))
+        p.txtFolio.Text = "1"
+        FacturacionTests.Manejador(p, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(1, 0), p.dgFacturas)
+        p.cbMetodoPagoDR.SelectedValue = "PPD"
+        p.txtImpPagado.Text = "2000"
+        textos.AddRange(FacturacionTests.Mensajes(Sub() p.btnAgregarDetalle.PerformClick()))
+        p.txtImpPagado.Text = "500"
+        textos.AddRange(FacturacionTests.Mensajes(Sub() p.btnAgregarDetalle.PerformClick()))
+        p.txtNumParcialidad.Text = "1"
+        p.txtImpSaldoAnt.Text = "1160"
+        p.txtImpSaldoInsoluto.Text = "660"
+        textos.AddRange(FacturacionTests.Mensajes(Sub() p.btnAgregarDetalle.PerformClick()))
+        textos.AddRange(FacturacionTests.Mensajes(Sub() p.btnAgregarPago.PerformClick()))
+        p.btnCerrar.PerformClick()
+        Return textos
+    End Function
+
+End Class

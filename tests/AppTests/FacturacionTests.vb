@@ -86,17 +86,342 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
-    Public Sub SaveRefusesPPDWithoutForm99AndAnInvoiceWithoutLines()
+    Public Sub SaveRefusesPPDWithoutForm99RequiredFieldsAndAnInvoiceWithoutLines()
         Dim d As Datos = Sembrar()
         Using frm As frmFactura33 = NuevaFactura(d, 1, 50)
             frm.cbFormaPago.SelectedValue = "01"
             frm.cbMetodoPago.SelectedValue = "PPD"
             Assert.Equal({"Cuando se tiene el valor PPD en el campo MetodoPago se debe registrar la clave 99 en el campo FormaPago."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
             frm.cbMetodoPago.SelectedValue = "PUE"
+            ' Required fields: the payment form and the CFDI use.
+            frm.cbFormaPago.SelectedValue = "0"
+            Assert.Equal({"Debe seleccionar el forma de pago."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbUsoCfdi.SelectedValue = "0"
+            Assert.Equal({"Debe seleccionar uso del CFDi"}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            frm.cbUsoCfdi.SelectedValue = "G03"
             frm.dgDetalle.Rows.Clear()
             Assert.Single(Mensajes(Sub() frm.btnGuardar.PerformClick()), Function(m) m.StartsWith("Debe agregar al comprobante a menos un concepto."))
         End Using
         Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM Facturas F JOIN Cliente C ON C.idCliente = F.idCliente WHERE C.RFC = @p0", d.RFC)))
+    End Sub
+
+    <Fact>
+    Public Sub LinePricedFromItsListAndEditedIsSavedWithDiscountAndTaxOnTheNextFolio()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET PrecioMayorista = 80 WHERE idProducto = @p0", d.idProducto)
+        Dim precioEditable As String = DatosUsuario.PtoVentaPrecio
+        DatosUsuario.PtoVentaPrecio = "1"
+        Try
+            Using primera As frmFactura33 = NuevaFactura(d, 1, 100)
+                Assert.Empty(Mensajes(Sub() primera.btnGuardar.PerformClick()))
+            End Using
+            Using frm As frmFactura33 = Encabezado(d)
+                ' The price link lists the product's prices; the wholesale one is taken.
+                Mensajes(Sub() Manejador(frm, "lnkPrecio_LinkClicked", New LinkLabelLinkClickedEventArgs(New LinkLabel.Link()), frm.lnkPrecio), enDialogo:=Sub(f)
+                                                                                                                                                         Dim lista As frmListaPrecios = CType(f, frmListaPrecios)
+                                                                                                                                                         lista.dgPrecios.CurrentCell = lista.dgPrecios.Rows(1).Cells("Nombre")
+                                                                                                                                                         lista.btnAceptar.PerformClick()
+                                                                                                                                                     End Sub)
+                Assert.Equal(80D, CDec(frm.txtPrecio.Text))
+                frm.txtCantidad.Text = "2"
+                frm.txtPorcentajeDescuento.Text = "10"
+                Assert.Empty(Mensajes(Sub() frm.btnAgregar.PerformClick()))
+                ' A double click on the quantity opens the line's editor: 3 instead of 2.
+                Dim textos As New List(Of String)
+                Mensajes(Sub() Manejador(frm, "dgDetalle_CellContentDoubleClick", New DataGridViewCellEventArgs(frm.dgDetalle.Columns("clCantidad").Index, 0), frm.dgDetalle), enDialogo:=Sub(f)
+                                                                                                                                                                                             Dim editor As frmEditarArticulo33 = CType(f, frmEditarArticulo33)
+                                                                                                                                                                                             editor.txtCantidad.Text = "0"
+                                                                                                                                                                                             textos = Mensajes(Sub() editor.btnAceptar.PerformClick())
+                                                                                                                                                                                             editor.txtCantidad.Text = "3"
+                                                                                                                                                                                             editor.btnAceptar.PerformClick()
+                                                                                                                                                                                         End Sub)
+                Assert.Equal({"La cantidad no puede ser ceros"}, textos)
+                frm.cbFormaPago.SelectedValue = "01"
+                frm.cbMetodoPago.SelectedValue = "PUE"
+                Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+                Dim id As Integer = CInt(frm.txtidFactura.Text)
+                ' 3 x 80 = 240, less 10% = 216, plus 16% VAT = 250.56; the folio follows the first invoice's.
+                Assert.Equal({3D, 24D, 250.56D}, {"Cantidad", "DescuentoDetalle", "TotalDetalle"}.Select(Function(c) Math.Round(CDec(Leer("SELECT " & c & " FROM FacturasDetalle WHERE idFactura = @p0", id)), 2)))
+                Assert.Equal(250.56D, CDec(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", id)))
+                Assert.Equal({2, 2}, {CInt(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", id)), CInt(Leer("SELECT UltimoFolioUsado FROM EmpresaFolios WHERE idTipoDocumento = @p0", d.idTipoDocumento))})
+            End Using
+        Finally
+            DatosUsuario.PtoVentaPrecio = precioEditable
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SellerIsChangedOnASavedInvoiceOnly()
+        Dim d As Datos = Sembrar()
+        Dim idVendedor As Integer = Id("INSERT INTO Comisionista (idEmpresa, Nombre, Estatus) VALUES (1, @p0, 'A')", "Vendedor " & d.Identificador)
+        Using frm As frmFactura33 = NuevaFactura(d, 1, 100)
+            Dim cambiar As New KeyEventArgs(Keys.Control Or Keys.Alt Or Keys.V)
+            Assert.Equal({"Debe seleccionar una factura"}, Mensajes(Sub() Manejador(frm, "frmFactura_KeyUp", cambiar)))
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Dim textos As New List(Of String)
+            Mensajes(Sub() Manejador(frm, "frmFactura_KeyUp", cambiar), enDialogo:=Sub(f)
+                                                                                         Dim vendedor As frmCambiarVendedor = CType(f, frmCambiarVendedor)
+                                                                                         vendedor.cbComisionista.SelectedValue = idVendedor
+                                                                                         textos = Mensajes(Sub() vendedor.btnGuardar.PerformClick())
+                                                                                     End Sub)
+            Assert.Equal({"Vendedor actualizado."}, textos)
+            Assert.Equal(idVendedor, CInt(Leer("SELECT idVendedor FROM Facturas WHERE idFactura = @p0", CInt(frm.txtidFactura.Text))))
+            Assert.Equal(idVendedor, CInt(frm.cbComisionista.SelectedValue))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Cotizaciones", "idCotizacion", "NumeroCotizacion", Keys.Control Or Keys.T)>
+    <InlineData("PedidosCliente", "idPedidoCliente", "NumeroPedidoCliente", Keys.Control Or Keys.D)>
+    Public Sub QuoteOrOrderOfTheClientBecomesTheInvoiceAndIsLinkedToIt(ByVal tabla As String, ByVal clave As String, ByVal numero As String, ByVal teclas As Keys)
+        Dim d As Datos = Sembrar()
+        Dim idCliente As Integer = CInt(Leer("SELECT idCliente FROM Cliente WHERE RFC = @p0", d.RFC))
+        Dim idDocumento As Integer = Id("INSERT INTO " & tabla & " (idEmpresa, idCliente, " & numero & ", Fecha, NombreCliente, Estatus) VALUES (1, @p0, 1, GETDATE(), 'Cliente', 'A')", idCliente)
+        Leer("INSERT INTO " & tabla & "Detalle (" & clave & ", idProducto, Cantidad, Precio, PrecioFinal, PorcentajeDescuento, DescuentoDetalle, IvaDetalle, IEPSDetalle, PorcientoIVA, PorcientoIEPS, Exento, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, TotalDetalle) VALUES (@p0, @p1, 2, 100, 116, 0, 0, 32, 0, 0.16, 0, 0, 200, 200, 232)", idDocumento, d.idProducto)
+        Using frm As New frmFactura33
+            frm.Show()
+            Application.DoEvents()
+            ' Ctrl+T (quotes) or Ctrl+D (orders) lists what is not yet invoiced; nothing is taken until one is chosen.
+            Dim textos As New List(Of String)
+            Mensajes(Sub() Manejador(frm, "frmFactura_KeyUp", New KeyEventArgs(teclas)), boton:="-", enDialogo:=Sub(f)
+                                                                                                               Dim lista As frmConvertirVariasCotizaciones33 = CType(f, frmConvertirVariasCotizaciones33)
+                                                                                                               textos = Mensajes(Sub() lista.btnAceptar.PerformClick())
+                                                                                                               lista.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("id").Value) = idDocumento).Cells("Seleccionar").Value = True
+                                                                                                               lista.btnAceptar.PerformClick()
+                                                                                                           End Sub)
+            Assert.Equal({"Seleccione al menos un documento."}, textos)
+            Assert.Equal(d.RFC, frm.txtCodigoCliente.Text)
+            frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+            frm.cbUsoCfdi.SelectedValue = "G03"
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbMetodoPago.SelectedValue = "PUE"
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Dim idFactura As Integer = CInt(frm.txtidFactura.Text)
+            Assert.Equal({2D, 232D}, {CDec(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)), CDec(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura))})
+            Assert.Equal(idCliente, CInt(Leer("SELECT idCliente FROM Facturas WHERE idFactura = @p0", idFactura)))
+            ' The converted document is now the invoice's and leaves the list.
+            Assert.Equal(idFactura, CInt(Leer("SELECT idFactura FROM " & tabla & " WHERE " & clave & " = @p0", idDocumento)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesNoteIsInvoicedAndMarkedAsInvoiced()
+        Dim d As Datos = Sembrar()
+        Dim nota As New Datos With {.RFC = d.RFC, .Identificador = d.Identificador, .idProducto = d.idProducto}
+        nota.idTipoDocumento = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'ingreso',0)", "NOTA DE VENTA " & d.Identificador)
+        Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'N',1,0,'A')", nota.idTipoDocumento)
+        Dim idNota As Integer
+        Using frm As frmFactura33 = NuevaFactura(nota, 2, 100)
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            idNota = CInt(frm.txtidFactura.Text)
+        End Using
+        Using frm As New frmFactura33
+            frm.Show()
+            Application.DoEvents()
+            ' Ctrl+N lists the notes not yet invoiced; the chosen one's lines and client come over.
+            Mensajes(Sub() Manejador(frm, "frmFactura_KeyUp", New KeyEventArgs(Keys.Control Or Keys.N)), boton:="-", enDialogo:=Sub(f)
+                                                                                                                                  Dim lista As frmConvertirVariasNotaVenta33 = CType(f, frmConvertirVariasNotaVenta33)
+                                                                                                                                  lista.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("id").Value) = idNota).Cells("Seleccionar").Value = True
+                                                                                                                                  lista.btnAceptar.PerformClick()
+                                                                                                                              End Sub)
+            frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+            frm.cbUsoCfdi.SelectedValue = "G03"
+            frm.txtCantidad.Text = "1"
+            Assert.Equal({"Esta factura corresponde a una nota de venta/ticket, no se puede modificar."}, Mensajes(Sub() frm.btnAgregar.PerformClick()))
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbMetodoPago.SelectedValue = "PUE"
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal(232D, CDec(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", CInt(frm.txtidFactura.Text))))
+            Assert.Equal({"1", CStr(idNota)}, {CStr(Leer("SELECT CAST(facturado AS int) FROM Facturas WHERE idFactura = @p0", idNota)), CStr(Leer("SELECT idNotaVenta FROM Facturas WHERE idFactura = @p0", idNota))})
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(Keys.Control Or Keys.G, "XAXX010101000", 1)>
+    <InlineData(Keys.Control Or Keys.R, Nothing, 0)>
+    Public Sub GlobalOrConsumptionInvoiceGathersTheNotes(ByVal teclas As Keys, ByVal rfc As String, ByVal esGlobal As Integer)
+        Dim d As Datos = Sembrar()
+        Dim restaurante As String = ContaConfiguracion.ModuloRestaurante
+        ContaConfiguracion.ModuloRestaurante = "1"
+        Try
+            Dim nota As New Datos With {.RFC = d.RFC, .Identificador = d.Identificador, .idProducto = d.idProducto}
+            nota.idTipoDocumento = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'ingreso',0)", "TICKET " & d.Identificador)
+            Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'T',1,0,'A')", nota.idTipoDocumento)
+            ' The generic concepts (Predeterminados.VENTAS / CONSUMO) and the general public client, which no screen writes.
+            Leer("IF NOT EXISTS (SELECT 1 FROM Cliente WHERE RFC = 'XAXX010101000' AND UPPER(Nombre) = 'PUBLICO EN GENERAL' AND idEmpresa = 1) INSERT INTO Cliente (idEmpresa, Nombre, RFC, CodigoPostal, Estatus, DiasCredito, LimiteCredito) VALUES (1,'PUBLICO EN GENERAL','XAXX010101000','45079','A',0,0)")
+            Leer("IF EXISTS (SELECT 1 FROM Predeterminados) UPDATE Predeterminados SET VENTAS = @p0, CONSUMO = @p0 " &
+                 "ELSE INSERT INTO Predeterminados (VENTAS, CONSUMO, idCliente) SELECT @p0, @p0, MIN(idCliente) FROM Cliente WHERE RFC = 'XAXX010101000' AND UPPER(Nombre) = 'PUBLICO EN GENERAL'", d.idProducto)
+            Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoUsoCFDi WHERE ClaveUsoCFDi = 'P01') INSERT INTO CatalogoUsoCFDi (ClaveUsoCFDi, UsoCFDi, PersonaMoral) VALUES ('P01','Por definir','1')")
+            Dim idNota As Integer
+            Using frm As frmFactura33 = NuevaFactura(nota, 2, 100)
+                Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+                idNota = CInt(frm.txtidFactura.Text)
+            End Using
+            Using frm As New frmFactura33
+                frm.Show()
+                Application.DoEvents()
+                Mensajes(Sub() Manejador(frm, "frmFactura_KeyUp", New KeyEventArgs(teclas)), boton:="-", enDialogo:=Sub(f)
+                                                                                                                                      Dim lista As frmConvertirFacturaGlobal33 = CType(f, frmConvertirFacturaGlobal33) ' or its consumption subclass
+                                                                                                                                      lista.chkDesglosaIVA.Checked = True
+                                                                                                                                      lista.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("id").Value) = idNota).Cells("Seleccionar").Value = True
+                                                                                                                                      lista.btnAceptar.PerformClick()
+                                                                                                                                  End Sub)
+                Assert.Equal(If(rfc, d.RFC), frm.txtCodigoCliente.Text)
+                frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+                Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+                frm.cbUsoCfdi.SelectedValue = "P01"
+                frm.cbFormaPago.SelectedValue = "01"
+                frm.cbMetodoPago.SelectedValue = "PUE"
+                Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+                Dim idFactura As Integer = CInt(frm.txtidFactura.Text)
+                ' One line per VAT rate, the note's folio as its identifier, with the note's total.
+                Assert.Equal({CStr(esGlobal), "232.00"}, {CStr(Leer("SELECT CAST(isnull(esFacturaGlobal,0) AS int) FROM Facturas WHERE idFactura = @p0", idFactura)), Format(CDec(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), "0.00")})
+                Assert.Equal("1", CStr(Leer("SELECT IdentificadorProducto FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
+                Assert.Equal("1", CStr(Leer("SELECT CAST(facturado AS int) FROM Facturas WHERE idFactura = @p0", idNota)))
+            End Using
+        Finally
+            ContaConfiguracion.ModuloRestaurante = restaurante
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CarrierDataOfATransferIsTakenOnceTheTransferIsSaved()
+        Dim d As Datos = Sembrar()
+        d.idTipoDocumento = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'traslado',1)", "TRASLADO " & d.Identificador)
+        Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'T',1,0,'A')", d.idTipoDocumento)
+        Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoUsoCFDi WHERE ClaveUsoCFDi = 'P01') INSERT INTO CatalogoUsoCFDi (ClaveUsoCFDi, UsoCFDi, PersonaMoral) VALUES ('P01','Por definir','1')")
+        Using frm As frmFactura33 = Encabezado(d)
+            frm.txtCantidad.Text = "1"
+            frm.txtPrecio.Text = "100"
+            Assert.Empty(Mensajes(Sub() frm.btnAgregar.PerformClick()))
+            Assert.True(frm.btnOtrosDatos.Visible)
+            Dim textos As New List(Of String)
+            Dim carta As Action(Of Form) = Sub(f)
+                                               Dim c As frmCartaPorteDetalle33 = CType(f, frmCartaPorteDetalle33)
+                                               c.txtRemitente.Text = "EMPRESA"
+                                               c.txtConductor.Text = "Juan Chofer"
+                                               c.txtPlacas.Text = "JAL-123"
+                                               textos.AddRange(Mensajes(Sub() c.btnGuardar.PerformClick()))
+                                           End Sub
+            Mensajes(Sub() frm.btnOtrosDatos.PerformClick(), boton:="-", enDialogo:=carta)
+            Assert.Equal({"Debe guardar el traslado antes de capturar la carta porte."}, textos)
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Mensajes(Sub() frm.btnOtrosDatos.PerformClick(), boton:="-", enDialogo:=carta)
+            Assert.Equal({"Juan Chofer", "JAL-123"}, {CStr(Leer("SELECT Conductor FROM FacturasCartaPorte WHERE idFactura = @p0", CInt(frm.txtidFactura.Text))), CStr(Leer("SELECT Placas FROM FacturasCartaPorte WHERE idFactura = @p0", CInt(frm.txtidFactura.Text)))})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceDetailOpensFromTheCommissionsToPay()
+        Dim d As Datos = Sembrar()
+        Dim idFactura As Integer
+        Using frm As frmFactura33 = NuevaFactura(d, 2, 100)
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            idFactura = CInt(frm.txtidFactura.Text)
+        End Using
+        Dim idVendedor As Integer = Id("INSERT INTO Comisionista (idEmpresa, Nombre, Estatus) VALUES (1, @p0, 'A')", "Vendedor " & d.Identificador)
+        Leer("INSERT INTO FacturaComisionista (idfactura, idComisionista, MontoOriginal, MontoBase, PorcentajeComision, ImporteComision, idUsuario, Fecha, Estatus, Nivel) VALUES (@p0, @p1, 232, 200, 10, 20, @p2, GETDATE(), 'A', '1')", idFactura, idVendedor, idUsuario)
+        Using rep As New frmReporteComisionesPorPagar
+            rep.Show()
+            Application.DoEvents()
+            rep.cbComisionista.SelectedValue = idVendedor
+            rep.btnBuscar.PerformClick()
+            Dim fila As Integer = rep.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idFactura").Value) = idFactura).Index
+            Dim detalle As frmBuscarFacturaDetalle33 = Nothing
+            Dim renglones As New List(Of String)
+            Mensajes(Sub() Manejador(rep, "dgFacturas_CellContentDoubleClick", New DataGridViewCellEventArgs(1, fila), rep.dgFacturas), boton:="-", enDialogo:=Sub(f)
+                                                                                                                                                                   detalle = CType(f, frmBuscarFacturaDetalle33)
+                                                                                                                                                                   renglones.AddRange(detalle.dgDetalle.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Identificador").Value) & "x" & CInt(r.Cells("Cantidad").Value)))
+                                                                                                                                                               End Sub)
+            Assert.Equal({d.Identificador & "x2"}, renglones)
+            Assert.Equal("Total: " & Format(232, "c"), detalle.lblTotal.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComplementsAreCapturedAndTheAddendaJoinsTheStampedXml()
+        Dim d As Datos = Sembrar()
+        Using timbrado As Process = IniciarTimbrado()
+            ' The menu opens the invoice's default instance, which the addenda screens read.
+            Dim frm As frmFactura33 = jalviTo.My.MyProject.Forms.frmFactura33
+            Try
+                CertificadoDePrueba()
+                Encabezado(d, frm)
+                frm.txtCantidad.Text = "1"
+                frm.txtPrecio.Text = "100"
+                Assert.Empty(Mensajes(Sub() frm.btnAgregar.PerformClick()))
+                frm.cbFormaPago.SelectedValue = "01"
+                frm.cbMetodoPago.SelectedValue = "PUE"
+                Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+                Dim idFactura As Integer = CInt(frm.txtidFactura.Text)
+                Complemento(frm, "LinkLabel3", Sub(g)
+                                                   Dim ine As frmComplementoINE33 = CType(g, frmComplementoINE33)
+                                                   ine.txtTipoProceso.Text = "Ordinario"
+                                                   ine.txtTipoComite.Text = "Ejecutivo Nacional"
+                                                   ine.btnGuardar.PerformClick()
+                                               End Sub)
+                Assert.Equal("Ejecutivo Nacional", Leer("SELECT TipoComite FROM FacturasComplementoINE WHERE idFactura = @p0", idFactura))
+                Dim textos As New List(Of String)
+                Complemento(frm, "LinkLabel4", Sub(g)
+                                                   Dim leyendas As frmComplementoLeyendasFiscales33 = CType(g, frmComplementoLeyendasFiscales33)
+                                                   leyendas.dgLeyendas.Rows.Add("Art. 1", "Norma 1", "")
+                                                   textos = Mensajes(Sub() leyendas.btnGuardar.PerformClick())
+                                                   leyendas.dgLeyendas.Rows(0).Cells("TextoLeyenda").Value = "Leyenda de prueba"
+                                                   leyendas.btnGuardar.PerformClick()
+                                               End Sub)
+                Assert.Equal({"Cada leyenda requiere su texto."}, textos)
+                Assert.Equal("Leyenda de prueba", Leer("SELECT TextoLeyenda FROM FacturasComplementoLeyendasFiscales WHERE idFactura = @p0", idFactura))
+                Complemento(frm, "LinkLabel9", Sub(g)
+                                                   CType(g, frmComplementoPagoEnEspecie33).txtCvePIC.Text = "PIC-1"
+                                                   CType(g, frmComplementoPagoEnEspecie33).btnGuardar.PerformClick()
+                                               End Sub)
+                Assert.Equal("PIC-1", frm.DatosComplementoPagoEspecies.CvePIC)
+
+                ' The addenda is written into the stamped XML.
+                Mensajes(Sub() frm.btnTimbrar.PerformClick())
+                textos = New List(Of String)
+                Mensajes(Sub() frm.btnAddendas.PerformClick(), boton:="-", enDialogo:=Sub(f)
+                                                                                          Mensajes(Sub() CType(f, frmAddendas33).btnCostco.PerformClick(), boton:="-", enDialogo:=Sub(g)
+                                                                                                                                                                                     Dim costco As frmAddendaCostco33 = CType(g, frmAddendaCostco33)
+                                                                                                                                                                                     costco.txtNoOrdenCompra.Text = "OC-77"
+                                                                                                                                                                                     textos = Mensajes(Sub() costco.btnGuardar.PerformClick())
+                                                                                                                                                                                     costco.Close()
+                                                                                                                                                                                 End Sub)
+                                                                                      End Sub)
+                Assert.Single(textos, Function(t) t.StartsWith("Addenda guardada correctamente"))
+                Dim xml As New XmlDocument()
+                xml.Load(frm.txtRutaXML.Text.Replace("\", "/"))
+                Assert.Equal("OC-77", xml.GetElementsByTagName("NoOc")(0).InnerText)
+                Assert.Equal("Addenda", xml.GetElementsByTagName("NoOc")(0).ParentNode.ParentNode.LocalName)
+                Assert.NotEmpty(xml.GetElementsByTagName("tfd:TimbreFiscalDigital"))
+                ' Another customer's addenda replaces it.
+                Mensajes(Sub() frm.btnAddendas.PerformClick(), boton:="-", enDialogo:=Sub(f)
+                                                                                          Mensajes(Sub() CType(f, frmAddendas33).btnIMSS.PerformClick(), boton:="-", enDialogo:=Sub(g)
+                                                                                                                                                                                   CType(g, frmAddendaIMSS33).txtnoProveedor.Text = "P-9"
+                                                                                                                                                                                   Mensajes(Sub() CType(g, frmAddendaIMSS33).btnGuardar.PerformClick())
+                                                                                                                                                                                   g.Close()
+                                                                                                                                                                               End Sub)
+                                                                                      End Sub)
+                xml.Load(frm.txtRutaXML.Text.Replace("\", "/"))
+                Assert.Equal({0, 1}, {xml.GetElementsByTagName("NoOc").Count, xml.GetElementsByTagName("cfdi:Addenda").Count})
+                Assert.Equal("P-9", CType(xml.GetElementsByTagName("Proveedor")(0), XmlElement).GetAttribute("noProveedor"))
+            Finally
+                frm.Close()
+                frm.Dispose()
+                timbrado.Kill()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Opens one complement from the invoice's Complementos screen (its link) and runs enPantalla on it.</summary>
+    Friend Shared Sub Complemento(ByVal frm As frmFactura33, ByVal enlace As String, ByVal enPantalla As Action(Of Form))
+        Mensajes(Sub() frm.btnComplementos.PerformClick(), boton:="-", enDialogo:=Sub(f)
+                                                                                      Dim liga As LinkLabel = CType(f.GetType().GetField("_" & enlace, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), LinkLabel)
+                                                                                      Mensajes(Sub() Manejador(f, enlace & "_LinkClicked", New LinkLabelLinkClickedEventArgs(New LinkLabel.Link()), liga), boton:="-", enDialogo:=enPantalla)
+                                                                                  End Sub)
     End Sub
 
     ' ---- data, servers and dialogs ----
@@ -144,7 +469,7 @@ Public Class FacturacionTests
     End Function
 
     ''' <summary>A throwaway CSD as the SAT issues it (DER .cer, PKCS#8 encrypted DER .key), saved through frmEmpresaCertificado.</summary>
-    Private Sub CertificadoDePrueba()
+    Friend Sub CertificadoDePrueba()
         Dim carpeta As String = Path.Combine(Path.GetTempPath(), "jalvito-csd-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(carpeta)
         Dim cer As String = Path.Combine(carpeta, "csd.cer"), key As String = Path.Combine(carpeta, "csd.key")
@@ -170,7 +495,7 @@ Public Class FacturacionTests
     End Sub
 
     ''' <summary>Starts the stamping stand-in, points the program at it and, as the test's own purchase, gives the company stamps.</summary>
-    Private Function IniciarTimbrado() As Process
+    Friend Function IniciarTimbrado() As Process
         Dim puerto As Integer = Programa.PuertoLibre()
         Dim dll As String = GetType(FacturacionTests).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = "TimbradoStandIn").Value
         Dim servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{Path.Combine(Path.GetTempPath(), "jalvito-timbrado-" & Guid.NewGuid().ToString("N"))}""") With {.UseShellExecute = False})
@@ -191,8 +516,21 @@ Public Class FacturacionTests
     End Function
 
     ''' <summary>An invoice of the test's type for its client with one line, filled as a user does, not yet saved.</summary>
-    Private Function NuevaFactura(ByVal d As Datos, ByVal cantidad As Integer, ByVal precio As Decimal) As frmFactura33
-        Dim frm As New frmFactura33
+    Friend Function NuevaFactura(ByVal d As Datos, ByVal cantidad As Integer, ByVal precio As Decimal) As frmFactura33
+        Dim frm As frmFactura33 = Encabezado(d)
+        Assert.Empty(Mensajes(Sub()
+                                  frm.txtCantidad.Text = CStr(cantidad)
+                                  frm.txtPrecio.Text = CStr(precio)
+                                  frm.btnAgregar.PerformClick()
+                              End Sub))
+        frm.cbFormaPago.SelectedValue = "01"
+        frm.cbMetodoPago.SelectedValue = "PUE"
+        Return frm
+    End Function
+
+    ''' <summary>A new invoice open with the test's type, client and product chosen, as a user picks them from the lists.</summary>
+    Friend Function Encabezado(ByVal d As Datos, Optional ByVal frm As frmFactura33 = Nothing) As frmFactura33
+        If frm Is Nothing Then frm = New frmFactura33
         frm.Show()
         Application.DoEvents()
         Assert.Empty(Mensajes(Sub()
@@ -203,12 +541,7 @@ Public Class FacturacionTests
                                   frm.cbUsoCfdi.SelectedValue = "G03"
                                   frm.txtIdentificador.Text = d.Identificador
                                   Manejador(frm, "dgProductos_CellContentClick", New DataGridViewCellEventArgs(0, 0), frm.dgProductos)
-                                  frm.txtCantidad.Text = CStr(cantidad)
-                                  frm.txtPrecio.Text = CStr(precio)
-                                  frm.btnAgregar.PerformClick()
                               End Sub))
-        frm.cbFormaPago.SelectedValue = "01"
-        frm.cbMetodoPago.SelectedValue = "PUE"
         Return frm
     End Function
 

@@ -55,22 +55,7 @@ Public Class InicioTests
         GuardarPermiso(id, 14)
         Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
         Try
-            Using principal As New frmPrincipal
-                ' Its Load shows frmLogin modally: the user signs in there as the new user.
-                Using t As New Timer() With {.Interval = 100}
-                    AddHandler t.Tick, Sub()
-                                           Dim login As frmLogin = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
-                                           If login Is Nothing Then Exit Sub
-                                           t.Stop()
-                                           login.UsernameTextBox.Text = usuario
-                                           login.PasswordTextBox.Text = "p"
-                                           login.cbEmpresa.SelectedIndex = 1
-                                           login.btnEnviar.PerformClick()
-                                       End Sub
-                    t.Start()
-                    Assert.Empty(Mensajes.Atendiendo(Sub() principal.Show()).Where(Function(m) Not m.StartsWith("frmLogin")))
-                End Using
-                Application.DoEvents()
+            Using principal As frmPrincipal = AbrirPrincipal(usuario, "p")
                 Assert.Equal(id, idUsuario)
                 Assert.Equal(Telerik.WinControls.ElementVisibility.Visible, principal.rMenuConfiguracion.Visibility)
                 Assert.Equal(Telerik.WinControls.ElementVisibility.Visible, principal.rmenuUsuarios.Visibility)
@@ -171,6 +156,13 @@ Public Class InicioTests
     <Fact>
     Public Sub ElSistemaDemoNoAceptaCodigoDeActivacion()
         Dim antes As Object = programa.Valor("SELECT esDEMO FROM Empresa WHERE idEmpresa = 1")
+        ' The company form's DEMO button refuses a company that already is one.
+        Using empresa As New frmDatosGeneralesEmpresa
+            empresa.Show()
+            Application.DoEvents()
+            Assert.Contains("ERROR: Este sistema YA es DEMO", String.Join("|", Mensajes.Atendiendo(Sub() empresa.btnDEMO.PerformClick())))
+            empresa.Close()
+        End Using
         Using demo As New frmSistemaDEMO(1)
             demo.Show()
             Application.DoEvents()
@@ -182,6 +174,212 @@ Public Class InicioTests
         Assert.Equal(antes, programa.Valor("SELECT esDEMO FROM Empresa WHERE idEmpresa = 1"))
         Assert.Equal("DEMO", CStr(antes))
     End Sub
+
+    <Fact>
+    Public Sub CadaMenuQueLosPermisosDelPrimerUsuarioMuestranAbreSuForma()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Using principal As frmPrincipal = AbrirPrincipal("a", "a")
+                Dim strip As MenuStrip = CType(principal.rmenuPrincipal, MenuStrip)
+                Dim hojas As List(Of Telerik.WinControls.UI.RadMenuItem) = HojasVisibles(principal.rmenuPrincipal.Items)
+                Assert.Equal({"rmenuDatosEmpresa", "rmenuSelloLlave", "rmenuFolios", "rmenuUsuarios", "rMenuAcerca", "rMenuSalir"}, hojas.Select(Function(h) h.Name).ToArray())
+                AbrenSusFormas(principal, hojas.Where(Function(h) h IsNot principal.rMenuSalir))
+                ' Salir asks first; the seeded company shows no backup reminder.
+                Mensajes.Atendiendo(Sub() Anfitrion(strip.Items, "rMenuSalir").PerformClick(), "Yes")
+                Assert.False(principal.Visible)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LosDatosDeLaEmpresaSeGuardanConSusRegistrosPatronalesYNoQuedanIncompletos()
+        Dim telefono As String = CatalogosTests.Unico("T")
+        Dim registro As String = CatalogosTests.Unico("R")
+        Using empresa As New frmDatosGeneralesEmpresa
+            empresa.Show()
+            Application.DoEvents()
+            Assert.Equal(DatosEmpresa.Nombre, empresa.txtNombre.Text)
+            Assert.Equal(DatosEmpresa.RFC, empresa.txtRFC.Text)
+            Dim calle As String = empresa.txtCalle.Text
+            empresa.txtCalle.Text = ""
+            Assert.Contains("no puede ser blanco", String.Join("|", Mensajes.Atendiendo(Sub() empresa.btnGuardar.PerformClick())))
+            Assert.Equal(calle, programa.Valor("SELECT Calle FROM Empresa WHERE idEmpresa = 1"))
+
+            empresa.txtCalle.Text = calle
+            empresa.txtTelefonos.Text = telefono
+            empresa.txtRegistroPatronal.Text = registro
+            empresa.txtDescripcionRegistroPatronal.Text = "Matriz"
+            empresa.btnRegistroPatronal.PerformClick()
+            Assert.Contains("Información guardada correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() empresa.btnGuardar.PerformClick())))
+            ' Its buttons open the company's expedition place, taxes and mail account.
+            Dim dialogos As New List(Of String)
+            For Each boton As Button In {empresa.btnExpedicion, empresa.btnImpuestos, empresa.btnConfigurarMail}
+                dialogos.AddRange(Mensajes.Atendiendo(Sub() boton.PerformClick()).Select(Function(m) m.Substring(m.LastIndexOf(" ") + 1)))
+            Next
+            Assert.Equal({"frmEmpresaExpedicion", "frmEmpresaImpuestos", "frmConfigurarMail"}, dialogos)
+            empresa.Close()
+        End Using
+        Assert.Equal(telefono, programa.Valor("SELECT Telefonos FROM Empresa WHERE idEmpresa = 1"))
+        Assert.Equal("Matriz", programa.Valor("SELECT Descripcion FROM EmpresaRegistroPatronal WHERE RegistroPatronal = @r AND idEmpresa = 1", New SqlParameter("@r", registro)))
+        ' The session's company is reloaded.
+        Assert.Equal(telefono, DatosEmpresa.Telefonos)
+    End Sub
+
+    <Fact>
+    Public Sub LaConfiguracionDeLaEmpresaSeGuardaYSeRecarga()
+        Dim antes As String = ContaConfiguracion.DiasVigenciaPedido
+        Dim dias As String = CStr(CInt(Val(antes)) + 7)
+        Using configuracion As New frmContaConfiguracion
+            configuracion.Show()
+            Application.DoEvents()
+            Assert.Equal(antes, configuracion.txtDiasVigenciaPedido.Text)
+            Try
+                configuracion.txtDiasVigenciaPedido.Text = dias
+                Assert.Contains("Información guardada correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() configuracion.btnGuardar.PerformClick())))
+                Assert.Equal(dias, CStr(programa.Valor("SELECT DiasVigenciaPedido FROM CONTA_Configuracion WHERE idEmpresa = 1")))
+                Assert.Equal(dias, ContaConfiguracion.DiasVigenciaPedido)
+                ' The point-of-sale tab names are kept from here too.
+                Assert.Contains(Mensajes.Atendiendo(Sub() configuracion.btnNombrePestanaPtoventa.PerformClick()), Function(m) m.EndsWith("frmNombrePestanaPuntoventa"))
+            Finally
+                configuracion.txtDiasVigenciaPedido.Text = antes
+                Mensajes.Atendiendo(Sub() configuracion.btnGuardar.PerformClick())
+                configuracion.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnRangoDeFoliosSeGuardaSinUsarNoSeRepiteYEnUsoNoSeElimina()
+        Dim tipo As String = CatalogosTests.Unico("TF")
+        Dim serie As String = CatalogosTests.Unico("S")
+        programa.Valor("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante) VALUES (@t, 'ingreso')", New SqlParameter("@t", tipo))
+        Using folios As New frmEmpresaFolios
+            folios.Show()
+            Application.DoEvents()
+            For vez As Integer = 1 To 2
+                folios.cbTipoDocumento.SelectedIndex = folios.cbTipoDocumento.FindStringExact(tipo)
+                folios.txtFolioSerie.Text = serie
+                folios.txtFolioInicial.Text = "100"
+                CatalogosTests.Salir(folios.txtFolioInicial)
+                folios.cbUsuarioUtiliza.SelectedIndex = 0
+                Dim avisos As String = String.Join("|", Mensajes.Atendiendo(Sub() folios.btnGuardar.PerformClick(), "Yes"))
+                If vez = 2 Then Assert.Contains("La combinación de Serie y Folio ya existe.", avisos)
+            Next
+            Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM EmpresaFolios WHERE Serie = @s", New SqlParameter("@s", serie))))
+            ' A new range counts as unused: its last folio is the one before the first.
+            Assert.Equal(99, CInt(programa.Valor("SELECT UltimoFolioUsado FROM EmpresaFolios WHERE Serie = @s", New SqlParameter("@s", serie))))
+
+            programa.Valor("UPDATE EmpresaFolios SET UltimoFolioUsado = 100 WHERE Serie = @s", New SqlParameter("@s", serie))
+            folios.btnBuscar.PerformClick()
+            VerticalesTests.Elegir(folios.dgFolios, "Serie", serie)
+            Assert.Contains("No puede eliminar este folio ya que está en uso", String.Join("|", Mensajes.Atendiendo(Sub() folios.btnEliminar.PerformClick(), "Yes")))
+            Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM EmpresaFolios WHERE Serie = @s", New SqlParameter("@s", serie))))
+            folios.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LosImpuestosDeLaEmpresaSeGuardanYSeRecargan()
+        programa.Valor("IF NOT EXISTS (SELECT 1 FROM EmpresaImpuestos WHERE idEmpresa = 1) INSERT INTO EmpresaImpuestos (idEmpresa, IVA) VALUES (1, 16)")
+        Using impuestos As New frmEmpresaImpuestos
+            impuestos.Show()
+            Application.DoEvents()
+            Assert.Equal(16D, CDec(impuestos.txtIVA.Text))
+            Dim antes As String = impuestos.txtISSH.Text
+            For Each campo As TextBox In {impuestos.txtRetencionISR, impuestos.txtRetencionIVA, impuestos.txtIMCD}
+                If campo.Text = "" Then campo.Text = "0"
+            Next
+            Try
+                impuestos.txtISSH.Text = "3"
+                Assert.Contains("Información guardada correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() impuestos.btnGuardar.PerformClick())))
+                Assert.Equal(3D, CDec(programa.Valor("SELECT ISSH FROM EmpresaImpuestos WHERE idEmpresa = 1")))
+                Assert.Equal(3.0, CDbl(DatosEmpresaImpuestos.ISSH))
+            Finally
+                impuestos.txtISSH.Text = If(antes = "", "0", antes)
+                Mensajes.Atendiendo(Sub() impuestos.btnGuardar.PerformClick())
+                impuestos.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LosMenusQueAbrenReportesGraficasYAutofacturaAbrenSusFormas()
+        Dim usuario As String = CatalogosTests.Unico("r")
+        Dim id As Integer = CInt(programa.Valor("INSERT INTO Usuarios (idEmpresa, Nombre, Usuario, Password, idTipoUsuario, Estatus) VALUES (1, @u, @u, 'p', 1, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@u", usuario)))
+        For Each tag As Integer In {4, 42, 44, 444, 4443, 46, 467, 47, 473, 474, 6, 612, 9, 916}
+            GuardarPermiso(id, tag)
+        Next
+        programa.Valor("UPDATE CONTA_Configuracion SET AutoFactura = '1' WHERE idEmpresa = 1")
+        ' The route sales report lists the sales notes: a document type that is no CFDI, with its folios.
+        Dim nota As Integer = CInt(programa.Valor("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@t, 'ingreso', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", usuario)))
+        programa.Valor("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1, @t, @s, 1, 0, 'A')", New SqlParameter("@t", nota), New SqlParameter("@s", usuario))
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Using principal As frmPrincipal = AbrirPrincipal(usuario, "p")
+                Dim hojas As List(Of Telerik.WinControls.UI.RadMenuItem) = HojasVisibles(principal.rmenuPrincipal.Items)
+                Dim nuevas As Telerik.WinControls.UI.RadMenuItem() = {principal.rmenuGraficas, principal.rmenuReporteEspecialUtilidad, principal.rmenuVentasParaRutas,
+                    principal.rmenuClientesMejoresClientes, principal.rmenuOtrosAutofactura, principal.rmenuReportesComplementoPagoPendientes, principal.rmenuMotivoDescuento}
+                Assert.Empty(nuevas.Except(hojas).Select(Function(h) h.Name))
+                ' The accounts-receivable panel shows with its report menu but has no form (none exists).
+                ' The reports search on opening, so what they say depends on the other tests' data.
+                AbrenSusFormas(principal, hojas.Where(Function(h) h IsNot principal.rmenuPanelCuentasCobrar), sinAvisos:=False)
+                principal.Close()
+            End Using
+        Finally
+            programa.Valor("UPDATE CONTA_Configuracion SET AutoFactura = '0' WHERE idEmpresa = 1")
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
+    ''' <summary>Clicks each menu item as a user would; each opens a form of its own (and shows no message).</summary>
+    Private Shared Sub AbrenSusFormas(ByVal principal As frmPrincipal, ByVal hojas As IEnumerable(Of Telerik.WinControls.UI.RadMenuItem), Optional ByVal sinAvisos As Boolean = True)
+        Dim strip As MenuStrip = CType(principal.rmenuPrincipal, MenuStrip)
+        For Each hoja In hojas
+            Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            Dim avisos As List(Of String) = Mensajes.Atendiendo(Sub() Anfitrion(strip.Items, hoja.Name).PerformClick())
+            Application.DoEvents()
+            Assert.True(avisos.Count = 0 OrElse Not sinAvisos, hoja.Name & ": " & String.Join("|", avisos))
+            Dim abierta As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not antes.Contains(f))
+            Assert.True(abierta IsNot Nothing, hoja.Name & " no abrió su forma " & String.Join("|", avisos))
+            For Each nueva As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not antes.Contains(f)).ToList()
+                nueva.Close()
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Shows frmPrincipal; its Load shows frmLogin modally, where the user signs in.</summary>
+    Private Shared Function AbrirPrincipal(ByVal usuario As String, ByVal password As String) As frmPrincipal
+        Dim principal As New frmPrincipal
+        Using t As New Timer() With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim login As frmLogin = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
+                                   If login Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   login.UsernameTextBox.Text = usuario
+                                   login.PasswordTextBox.Text = password
+                                   login.cbEmpresa.SelectedIndex = 1
+                                   login.btnEnviar.PerformClick()
+                               End Sub
+            t.Start()
+            Assert.Empty(Mensajes.Atendiendo(Sub() principal.Show()).Where(Function(m) Not m.StartsWith("frmLogin")))
+        End Using
+        Application.DoEvents()
+        Return principal
+    End Function
+
+    ''' <summary>The menu items a user can reach and click: shown, under shown parents, with no items of their own.</summary>
+    Private Shared Function HojasVisibles(ByVal items As Telerik.WinControls.RadItemCollection) As List(Of Telerik.WinControls.UI.RadMenuItem)
+        Dim hojas As New List(Of Telerik.WinControls.UI.RadMenuItem)
+        For Each item As Telerik.WinControls.UI.RadMenuItem In items
+            If item.Visibility <> Telerik.WinControls.ElementVisibility.Visible Then Continue For
+            If item.HasChildren Then hojas.AddRange(HojasVisibles(item.Items)) Else hojas.Add(item)
+        Next
+        Return hojas
+    End Function
 
     ''' <summary>The WinForms item that shows the named menu item, found through the strip's items.</summary>
     Private Shared Function Anfitrion(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripMenuItem

@@ -33,7 +33,7 @@ Public Class PuntoVentaTests
 
     ' ---- data ----
 
-    Private Function Leer(ByVal sql As String, ParamArray valores As Object()) As Object
+    Friend Function Leer(ByVal sql As String, ParamArray valores As Object()) As Object
         Dim parametros As New List(Of SqlParameter)
         For i As Integer = 0 To valores.Length - 1
             parametros.Add(New SqlParameter("@p" & i, valores(i)))
@@ -50,7 +50,7 @@ Public Class PuntoVentaTests
     ''' counter customer; then a ticket document of its own (the one the sale is made with) and a
     ''' product with 20 in stock at 10 + IVA. Returns the product's code and the document type.
     ''' </summary>
-    Private Function Sembrar(ByRef idTipoDocumento As Integer) As String
+    Friend Function Sembrar(ByRef idTipoDocumento As Integer) As String
         Leer("IF NOT EXISTS (SELECT 1 FROM CONTA_Configuracion WHERE idEmpresa = 1) INSERT INTO CONTA_Configuracion (idEmpresa) VALUES (1)")
         Leer("UPDATE CONTA_Configuracion SET PermiteVentaNegativos = ISNULL(PermiteVentaNegativos,'0'), VentaPrecioCeros = ISNULL(VentaPrecioCeros,'0'), " &
              "CantidadTickets = ISNULL(CantidadTickets,'1'), CantidadCaracteresBusqueda = ISNULL(CantidadCaracteresBusqueda,'3'), " &
@@ -67,6 +67,7 @@ Public Class PuntoVentaTests
         Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
         idTipoDocumento = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'ingreso',0)", "TICKET " & n)
         Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'T',1,0,'A')", idTipoDocumento)
+        Leer("IF NOT EXISTS (SELECT 1 FROM UnidadMedida) INSERT INTO UnidadMedida (UnidadMedida, ClaveUnidadMedida) VALUES ('Pieza', 'H87')")
         Dim unidad As Object = Leer("SELECT MIN(idUnidadMedida) FROM UnidadMedida")
         Leer("INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioConIVA, PrecioCompra, Existencia, Maximo, Minimo, idUnidadMedida, AplicaIVA, Estatus) " &
              "VALUES (1,@p0,@p1,10,11.6,5,20,1000,0,@p2,1,'A')", "Refresco " & n, "R" & n, If(unidad, DBNull.Value))
@@ -85,7 +86,7 @@ Public Class PuntoVentaTests
     ''' Runs an action; each modal form it opens is handed to the inspector, then closed unless the
     ''' inspector keeps it (True). Returns the captions of those forms, the text of a message box.
     ''' </summary>
-    Private Shared Function Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean)) As List(Of String)
+    Friend Shared Function Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean)) As List(Of String)
         Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim vistos As New HashSet(Of Form)
         Dim textos As New List(Of String)
@@ -107,12 +108,12 @@ Public Class PuntoVentaTests
     End Function
 
     ''' <summary>Closes every dialog but the ones the given inspectors take.</summary>
-    Private Shared Function Todos(ParamArray inspectores As Func(Of Form, Boolean)()) As Func(Of Form, Boolean)
+    Friend Shared Function Todos(ParamArray inspectores As Func(Of Form, Boolean)()) As Func(Of Form, Boolean)
         Return Function(f) inspectores.Any(Function(i) i(f))
     End Function
 
     ''' <summary>Works a dialog of type T later on its own message loop (the caller is inside ShowDialog).</summary>
-    Private Shared Function Con(Of T As Form)(ByVal accion As Action(Of T)) As Func(Of Form, Boolean)
+    Friend Shared Function Con(Of T As Form)(ByVal accion As Action(Of T)) As Func(Of Form, Boolean)
         Return Function(f)
                    Dim dialogo As T = TryCast(f, T)
                    If dialogo Is Nothing Then Return False
@@ -125,7 +126,7 @@ Public Class PuntoVentaTests
     End Function
 
     ''' <summary>Pays in frmCobroPuntoVenta with what is received (the total it offers when Nothing).</summary>
-    Private Shared Function Cobrando(ByVal recibido As String) As Func(Of Form, Boolean)
+    Friend Shared Function Cobrando(ByVal recibido As String) As Func(Of Form, Boolean)
         Return Con(Of frmCobroPuntoVenta)(Sub(c)
                                               If recibido IsNot Nothing Then c.txtRecibido.Text = recibido
                                               c.btnGuardar.PerformClick()
@@ -233,7 +234,7 @@ Public Class PuntoVentaTests
             frm.cbTipoDocumento.SelectedValue = idTipoDocumento
             frm.btnBuscar.PerformClick()
             Assert.Equal(2, frm.dgCorte.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-            Assert.StartsWith("2 tickets   Total: " & Format(30, "c"), frm.lblTotales.Text)
+            Assert.Equal("2 tickets   Total: " & Format(30, "c") & "   Cobrado: " & Format(30, "c") & "   Saldo: " & Format(0, "c"), frm.lblTotales.Text)
             Dim impreso As Form = Nothing
             Modales(Sub() frm.btnImprimir.PerformClick(), Function(f)
                                                               impreso = f
@@ -241,6 +242,154 @@ Public Class PuntoVentaTests
                                                           End Function)
             Assert.IsType(Of frmImprimirCorteZTicket)(impreso)
         End Using
+    End Sub
+
+    ''' <summary>Answers an InputBox (a modal form with one text box) with the text, or cancels it when Nothing.</summary>
+    Private Shared Function Respondiendo(ByVal texto As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim caja As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                   If caja Is Nothing OrElse TypeOf f Is frmPuntoVentareimprimir Then Return False
+                   f.BeginInvoke(Sub()
+                                     caja.Text = If(texto, "")
+                                     f.DialogResult = If(texto Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                                 End Sub)
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub UnTicketSeBuscaPorFolioSeReimprimeYSeCancelaConMotivoDevolviendoLaExistencia()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idFactura As Integer = VenderTicket(idTipoDocumento, codigo, "3")
+        Dim folio As Integer = CInt(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
+        Dim pdf As String = Path.ChangeExtension(CStr(Leer("SELECT RutaXML FROM Facturas WHERE idFactura = @p0", idFactura)), "pdf").Replace("\"c, Path.DirectorySeparatorChar)
+        File.Delete(pdf)
+        Assert.Equal(17.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() venta.btnImprimir.PerformClick(),
+                    Con(Of frmPuntoVentareimprimir)(Sub(r)
+                                                        r.txtBuscar.Text = CStr(folio)
+                                                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
+                                                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
+                                                        r.btnAceptar.PerformClick()
+                                                    End Sub))
+            Assert.Equal(CStr(idFactura), venta.txtidFactura.Text)
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+            Assert.True(File.Exists(pdf), pdf)
+
+            Assert.Contains("Factura NO cancelada. Debe escribir un motivo. Reintente.", Modales(Sub() venta.btnEliminar.PerformClick(), Respondiendo(Nothing)))
+            Assert.Equal("A", CStr(Leer("SELECT Estatus FROM Facturas WHERE idFactura = @p0", idFactura)))
+
+            Assert.Contains("Ticket cancelado correctamente.", Modales(Sub() venta.btnEliminar.PerformClick(), Respondiendo("Cliente se arrepintió")))
+            Assert.Equal("C", CStr(Leer("SELECT Estatus FROM Facturas WHERE idFactura = @p0", idFactura)))
+            Assert.Equal("Cliente se arrepintió", CStr(Leer("SELECT MotivoCancelacion FROM Facturas WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(20.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+            Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM OperacionCaja WHERE idFactura = @p0", idFactura)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaDevolucionSeHaceContraSuTicketRegresaLaExistenciaYSaleDeLaCaja()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idTicket As Integer = VenderTicket(idTipoDocumento, codigo, "2")
+        Dim folio As Integer = CInt(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idTicket))
+        Dim idDevolucion As Integer = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'egreso',0)", "DEVOLUCION " & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'D',1,0,'A')", idDevolucion)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idDevolucion
+            Agregar(venta, codigo, "2")
+            Dim textos = Modales(Sub() venta.btnGuardar.PerformClick(),
+                                 Todos(Con(Of frmPuntoVentabuscaDevolucion)(Sub(d)
+                                                                                d.cbTipoDocumento.SelectedValue = idTipoDocumento
+                                                                                d.txtFolioFactura.Text = CStr(folio + 1000)
+                                                                                d.btnAceptar.PerformClick()
+                                                                                d.txtFolioFactura.Text = CStr(folio)
+                                                                                d.btnAceptar.PerformClick()
+                                                                            End Sub), Cobrando(Nothing)))
+            Assert.Contains(textos, Function(t) t.EndsWith(" no existe."))
+        End Using
+        Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0 AND idDevolucion = @p1", idDevolucion, idTicket))
+        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+        Assert.Equal(20.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+        Assert.Equal(-1, CInt(Leer("SELECT Multiplicador FROM OperacionCaja WHERE idFactura = @p0", idFactura)))
+    End Sub
+
+    ''' <summary>The Efectivo of the cashier's day close (frmReporteCierreDia), as its report shows it.</summary>
+    Private Shared Function EfectivoDelDia() As Double
+        Using cierre As New frmReporteCierreDia
+            cierre.Show()
+            Application.DoEvents()
+            cierre.cbUsuario.SelectedValue = idUsuario
+            cierre.btnBuscar.PerformClick()
+            Dim grid As DataGridView = cierre.crCierreDia.Controls.OfType(Of DataGridView)().Single()
+            Return Val(grid.Rows(0).Cells("Efectivo").Value.ToString())
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub ElCierreDelDiaSumaElEfectivoCobradoMenosElCambio()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim antes As Double = EfectivoDelDia()
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Agregar(venta, codigo, "3")
+            Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando("100"))
+        End Using
+        Assert.Equal(antes + 30, EfectivoDelDia(), 2)
+    End Sub
+
+    <Fact>
+    Public Sub UnTicketSeFacturaDesdeLaCajaYQuedaFacturado()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idTicket As Integer = VenderTicket(idTipoDocumento, codigo, "2")
+        Dim factura As FacturacionTests.Datos
+        Using fac As New FacturacionTests(programa)
+            factura = fac.Sembrar()
+        End Using
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() venta.btnImprimir.PerformClick(),
+                    Con(Of frmPuntoVentareimprimir)(Sub(r)
+                                                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
+                                                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idTicket).Cells("Folio")
+                                                        r.btnAceptar.PerformClick()
+                                                    End Sub))
+            Modales(Sub() venta.btnCFDi.PerformClick(),
+                    Todos(Con(Of frmFactura33)(Sub(f)
+                                                   FacturacionTests.Manejador(f, "frmFactura_KeyUp", New KeyEventArgs(Keys.Control Or Keys.N))
+                                                   f.cbTipoDocumento.SelectedValue = factura.idTipoDocumento
+                                                   FacturacionTests.Manejador(f, "cbTipoDocumento_Leave", EventArgs.Empty)
+                                                   f.cbUsoCfdi.SelectedValue = "G03"
+                                                   f.cbFormaPago.SelectedValue = "01"
+                                                   f.cbMetodoPago.SelectedValue = "PUE"
+                                                   f.btnGuardar.PerformClick()
+                                               End Sub),
+                          Con(Of frmConvertirVariasNotaVenta33)(Sub(n)
+                                                                    n.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CInt(x.Cells("id").Value) = idTicket).Cells("Seleccionar").Value = True
+                                                                    n.btnAceptar.PerformClick()
+                                                                End Sub)))
+        End Using
+        ' The invoice screen is the program's default instance: the next one to open it starts anew.
+        jalviTo.My.MyProject.Forms.frmFactura33 = Nothing
+        Assert.True(CBool(Leer("SELECT facturado FROM Facturas WHERE idFactura = @p0", idTicket)))
+        Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0 AND idNotaVenta = @p1", factura.idTipoDocumento, idTicket))
+        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+        Assert.Equal(2.0, CDbl(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
     End Sub
 
     ''' <summary>A zone with one free table, and a waiter who may charge.</summary>
@@ -291,7 +440,57 @@ Public Class PuntoVentaTests
             Assert.NotNull(idFactura)
             Assert.Equal(idTipoDocumento, CInt(Leer("SELECT idTipoDocumento FROM Facturas WHERE idFactura = @p0", idFactura)))
             Assert.Equal(3.0, CDbl(Leer("SELECT SUM(Cantidad) FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(34.8, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
             Assert.Equal(0, CInt(Leer("SELECT dbo.fnRestaurantMesaOcupada(@p0)", idMesa)))
+        End Using
+    End Sub
+
+    ''' <summary>Answers Yes to a question box.</summary>
+    Private Shared Function ContestandoSi() As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim si As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                   If si Is Nothing Then Return False
+                   f.BeginInvoke(Sub() si.PerformClick())
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub UnaCuentaImpresaCierraLaMesaALasComandasYElAdministradorLaReabre()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idZona, idMesero As Integer
+        Dim idMesa As Integer = NuevaMesa(idZona, idMesero)
+        Leer("UPDATE RestaurantMeseros SET Administrador = 1 WHERE idMesero = @p0", idMesero)
+        Dim idCuenta As Integer = Id("INSERT INTO RestaurantCuenta (Estatus, idMesa, idFactura, Fecha, Total, idMesero) VALUES ('A', @p0, 0, GETDATE(), 23.2, @p1)", idMesa, idMesero)
+        Leer("INSERT INTO RestaurantComanda (idCuenta, Estatus, idProducto, Cantidad, PrecioFinal) SELECT @p0, 'A', idProducto, 2, 11.6 FROM Productos WHERE Identificador = @p1", idCuenta, codigo)
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero")
+            mesas.Show()
+            Application.DoEvents()
+            Boton(mesas.panelZonas, idZona).PerformClick()
+            Boton(mesas.panelMesas, idMesa).PerformClick()
+            Assert.True(mesas.btnComanda.Enabled)
+            Modales(Sub() mesas.btnCerrarCuenta.PerformClick(),
+                    Con(Of frmCerrarCuenta)(Sub(c)
+                                                Assert.Equal("Total: " & Format(23.2, "c"), c.lblTotal.Text)
+                                                c.btnImprimirCuenta.PerformClick()
+                                            End Sub))
+            Assert.Equal("P", CStr(Leer("SELECT Estatus FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)))
+            Boton(mesas.panelMesas, idMesa).PerformClick()
+            Assert.False(mesas.btnComanda.Enabled)
+
+            Modales(Sub() mesas.btnMasOpciones.PerformClick(),
+                    Todos(Con(Of frmMasOpciones)(Sub(o) o.btnReabrirMesa.PerformClick()),
+                          Con(Of frmreAbrirMesa)(Sub(r)
+                                                     r.dgOrigen.CurrentCell = r.dgOrigen.Rows.Cast(Of DataGridViewRow)().
+                                                         Single(Function(x) CInt(x.Cells("idCuenta").Value) = idCuenta).Cells("Mesa")
+                                                     r.btnGuardar.PerformClick()
+                                                 End Sub),
+                          ContestandoSi()))
+            Assert.Equal("A", CStr(Leer("SELECT Estatus FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)))
+            Boton(mesas.panelMesas, idMesa).PerformClick()
+            Assert.True(mesas.btnComanda.Enabled)
         End Using
     End Sub
 

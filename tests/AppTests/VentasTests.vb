@@ -96,39 +96,20 @@ Public Class VentasTests
 
     <Fact>
     Public Sub CollectionMailArrivesWithTheInvoiceAndIsLogged()
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "jalvito-correo-" & Guid.NewGuid().ToString("N"))
-        Dim puerto As Integer = Programa.PuertoLibre()
-        Dim dll As String = GetType(VentasTests).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().
-            First(Function(a) a.Key = "SmtpStandIn").Value
-        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False})
-            Try
-                Programa.EsperarPuerto(puerto, servidor)
-                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e; INSERT INTO EmpresaMail (idEmpresa, DireccionCorreo, SMTPHost, SMTPPort, Usuario, Contrasena, HabilitarSSL, Mensaje) " &
-                               "VALUES (@e, 'cobranza@empresa.example', '127.0.0.1', @p, 'u', 'c', 0, 'Estado de cuenta')",
-                               New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@p", CStr(puerto)))
-                fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
-                Dim xml As String = Path.Combine(carpeta, "A77.xml")
-                File.WriteAllText(xml, "<cfdi/>")
-                Dim idFactura As Integer = NuevaFactura(NuevoCliente("Correo"), 50)
-
-                Dim frm As New frmEnviarMailCobranza(xml, "cliente@correo.example", CStr(idFactura))
-                frm.Show()
-                Application.DoEvents()
-                frm.txtAsunto.Text = "Cobranza A77"
-                Assert.Equal({"Correo enviado con exito."}, Mensajes(Sub() frm.btnEnviar.PerformClick()))
-
-                Dim eml As String = File.ReadAllText(Directory.GetFiles(carpeta, "*.eml").Single())
-                Assert.Contains("cliente@correo.example", eml)
-                Assert.Contains("A77.xml", eml)
-                Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM CobranzaBitacora WHERE idFactura = @f", New SqlParameter("@f", idFactura))))
-            Finally
-                servidor.Kill()
-                servidor.WaitForExit()
-                If Directory.Exists(carpeta) Then Directory.Delete(carpeta, True)
-                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e", New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)))
-                fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
-            End Try
-        End Using
+        Dim xml As String = Path.Combine(Path.GetTempPath(), "A77.xml")
+        File.WriteAllText(xml, "<cfdi/>")
+        Dim idFactura As Integer = NuevaFactura(NuevoCliente("Correo"), 50)
+        Dim eml As String = Correo(Sub()
+                                       Using frm As New frmEnviarMailCobranza(xml, "cliente@correo.example", CStr(idFactura))
+                                           frm.Show()
+                                           Application.DoEvents()
+                                           frm.txtAsunto.Text = "Cobranza A77"
+                                           Assert.Equal({"Correo enviado con exito."}, Mensajes(Sub() frm.btnEnviar.PerformClick()))
+                                       End Using
+                                   End Sub)
+        Assert.Contains("cliente@correo.example", eml)
+        Assert.Contains("A77.xml", eml)
+        Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM CobranzaBitacora WHERE idFactura = @f", New SqlParameter("@f", idFactura))))
     End Sub
 
     <Fact>
@@ -299,6 +280,63 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub AgentDocumentNeedsADescriptionAndIsListed()
+        Dim nombre As String = "Docs" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idComisionista As Integer = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@n, @n, 1, @e, 'A'); SELECT SCOPE_IDENTITY()",
+                                                           New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        Dim idTipo As Integer = CInt(programa.Valor("INSERT INTO ObraTipoDocumento (ObraTipoDocumento) VALUES (@n); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", nombre)))
+        Dim textos As New List(Of String)
+        Dim frm As frmComisionista = jalviTo.My.MyProject.Forms.frmComisionista
+        Try
+            frm.Show()
+            frm.btnBuscar.PerformClick()
+            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            Modales(Sub() Evento(frm.dgComisionistas, "OnCellContentClick", New DataGridViewCellEventArgs(frm.dgComisionistas.Columns("clDocumentos").Index, fila)),
+                    Function(f)
+                        Dim documentos As frmComisionistaDocumentos = TryCast(f, frmComisionistaDocumentos)
+                        If documentos Is Nothing Then Return False
+                        documentos.cbComisionistaTipoDocumento.SelectedValue = idTipo
+                        documentos.cbRevisado.SelectedValue = "1"
+                        textos.AddRange(Mensajes(Sub() documentos.btnGuardar.PerformClick()))
+                        documentos.txtDescripcion.Text = "Contrato firmado"
+                        textos.AddRange(Mensajes(Sub() documentos.btnGuardar.PerformClick()))
+                        textos.AddRange(Celdas(documentos.dgComisionistaDocumento, "Descripcion"))
+                        Return False
+                    End Function)
+        Finally
+            frm.Close()
+        End Try
+        Assert.Contains("Descripcion no puede ser blanco", String.Join("|", textos))
+        Assert.Contains("Contrato firmado", textos)
+        Assert.Equal(idTipo, CInt(programa.Valor("SELECT idComisionistaTipoDocumento FROM ComisionistaDocumentos WHERE idComisionista = @c", New SqlParameter("@c", idComisionista))))
+    End Sub
+
+    <Fact>
+    Public Sub AgentTypeAddedFromTheAgentScreenIsOfferedAndADuplicateRefused()
+        Dim tipo As String = "Tipo" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim textos As New List(Of String)
+        Dim frm As frmComisionista = jalviTo.My.MyProject.Forms.frmComisionista
+        Try
+            frm.Show()
+            Modales(Sub() frm.btnTipoComisionista.PerformClick(), Function(f)
+                                                                     Dim tipos As frmTipoComisionista = TryCast(f, frmTipoComisionista)
+                                                                     If tipos Is Nothing Then Return False
+                                                                     For vez As Integer = 1 To 2
+                                                                         tipos.txtTipoComisionista.Text = tipo
+                                                                         textos.AddRange(Mensajes(Sub() tipos.btnGuardar.PerformClick()))
+                                                                     Next
+                                                                     Mensajes(Sub() tipos.btnCerrar.PerformClick(), "Yes")
+                                                                     Return True
+                                                                 End Function)
+            Assert.Contains("Tipo de producto existe.", textos)
+            Assert.Equal(tipo, frm.cbTipoComisionista.Text)
+        Finally
+            frm.Close()
+        End Try
+        Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM TipoComisionista WHERE TipoComisionista = @t", New SqlParameter("@t", tipo))))
+    End Sub
+
+    <Fact>
     Public Sub BankAddedFromTheAccountsScreenTakesANewAccount()
         Dim banco As String = "ZZ Banco " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cuenta As String = CStr(New Random().Next(100000, 999999))
@@ -340,7 +378,7 @@ Public Class VentasTests
     End Sub
 
     <Fact>
-    Public Sub CommissionsGeneratedReportTotalsTheAgentAndPrints()
+    Public Sub AgentsCommissionsReportFromTheCatalogTotalsAndPrints()
         Dim nombre As String = "Generada" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim idComisionista As Integer = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@n, @n, 10, @e, 'A'); SELECT SCOPE_IDENTITY()",
                                                            New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
@@ -349,16 +387,29 @@ Public Class VentasTests
                            "VALUES (@f, @c, 100, 100, 10, @i, @u, GETDATE(), 'A', '1')",
                            New SqlParameter("@f", NuevaFactura(NuevoCliente(nombre), 116)), New SqlParameter("@c", idComisionista), New SqlParameter("@i", importe), New SqlParameter("@u", idUsuario))
         Next
-        Using frm As New frmReporteComisionesGeneradas(idComisionista)
-            Assert.Empty(Mensajes(Sub() frm.Show()))
-            Assert.Equal(2, frm.dgFacturas.Rows.Count)
-            Assert.Equal(Format(19.75, "c"), frm.txtTotal.Text)
-            Assert.Equal({nombre, nombre}, ImpresoDesde(frm.btnImprimir, "Comisionista"))
-        End Using
+        Dim catalogo As frmComisionista = jalviTo.My.MyProject.Forms.frmComisionista
+        Dim reporte As frmComisionistaReporte = Nothing
+        Try
+            catalogo.Show()
+            catalogo.btnBuscar.PerformClick()
+            Dim fila As Integer = catalogo.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            Modales(Sub() Evento(catalogo.dgComisionistas, "OnCellContentClick", New DataGridViewCellEventArgs(catalogo.dgComisionistas.Columns("clReporte").Index, fila)),
+                    Function(f)
+                        reporte = TryCast(f, frmComisionistaReporte)
+                        If reporte Is Nothing Then Return False
+                        Assert.Equal(2, reporte.dgFacturas.Rows.Count)
+                        Assert.Equal(Format(19.75, "c"), reporte.txtTotal.Text)
+                        Assert.Equal({nombre, nombre}, ImpresoDesde(reporte.btnImprimir, "Comisionista"))
+                        Return False
+                    End Function)
+        Finally
+            catalogo.Close()
+        End Try
+        Assert.Equal("Comisiones de " & nombre, reporte.Text)
     End Sub
 
     <Fact>
-    Public Sub TransferBetweenAccountsIsLimitedToTheOriginBalance()
+    Public Sub TransferBetweenAccountsIsLimitedToTheOriginBalanceAndPrinted()
         Dim idBanco As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@b); SELECT SCOPE_IDENTITY()", New SqlParameter("@b", "Banco " & Guid.NewGuid().ToString("N").Substring(0, 8))))
         Dim cuentas As New List(Of Integer)
         For Each saldo As Decimal In {500D, 0D}
@@ -380,6 +431,41 @@ Public Class VentasTests
         End Using
         Assert.Equal(200D, CDec(programa.Valor("SELECT SUM(Retiro) FROM MovimientosCuentaBanco WHERE idCuentaBanco = @c", New SqlParameter("@c", cuentas(0)))))
         Assert.Equal(200D, CDec(programa.Valor("SELECT SUM(Deposito) FROM MovimientosCuentaBanco WHERE idCuentaBanco = @c", New SqlParameter("@c", cuentas(1)))))
+
+        ' The origin account's movements print with the balance left.
+        Using impresion As New frmImprimirMovimientosCuentaBancos
+            impresion.Show()
+            Application.DoEvents()
+            impresion.cbBanco.SelectedValue = idBanco
+            Evento(impresion.cbBanco, "OnLeave", EventArgs.Empty)
+            impresion.cbCuentaBanco.SelectedValue = cuentas(0)
+            Assert.Empty(Mensajes(Sub() impresion.btnImprimir.PerformClick()))
+            Assert.Equal({"Traspaso|300"}, Celdas(impresion, "Observaciones").Zip(Celdas(impresion, "Saldo"), Function(o, v) o & "|" & Val(v)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChequeInTransitIsMarkedCashedAndLeavesTheList()
+        Dim idBanco As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@b); SELECT SCOPE_IDENTITY()", New SqlParameter("@b", "Banco " & Guid.NewGuid().ToString("N").Substring(0, 8))))
+        Dim idCuenta As Integer = CInt(programa.Valor("INSERT INTO CuentasBancos (idEmpresa, idBanco, NumeroCuenta, Saldo, FechaApertura, Estatus) VALUES (@e, @b, 'CH', 0, GETDATE(), 'A'); SELECT SCOPE_IDENTITY()",
+                                                     New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@b", idBanco)))
+        Dim idCheque As Integer = CInt(programa.Valor("INSERT INTO ChequesTransito (idCuentaBanco, NumeroCheque, Importe, Fecha, Cobrado, NombreBeneficiario, RFCBeneficiario) VALUES (@c, '1001', 250, GETDATE(), 0, 'Proveedor', 'XAXX010101000'); SELECT SCOPE_IDENTITY()",
+                                                      New SqlParameter("@c", idCuenta)))
+        Using frm As New frmChequesTransito
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            frm.cbBanco.SelectedValue = idBanco
+            Evento(frm.cbBanco, "OnLeave", EventArgs.Empty)
+            frm.cbCuentaBanco.SelectedValue = idCuenta
+            frm.btnBuscar.PerformClick()
+            Assert.Equal({"1001"}, Celdas(frm.dgChequesTransito, "NumeroCheque"))
+            frm.dgChequesTransito.CurrentCell = frm.dgChequesTransito.Rows(0).Cells("NumeroCheque")
+            Evento(frm.dgChequesTransito, "OnCellClick", New DataGridViewCellEventArgs(frm.dgChequesTransito.Columns("NumeroCheque").Index, 0))
+            frm.txtFechaCobro.Text = Format(Today, "dd/MM/yyyy")
+            Mensajes(Sub() frm.btnGuardar.PerformClick())
+            frm.btnBuscar.PerformClick()
+            Assert.Empty(Celdas(frm.dgChequesTransito, "NumeroCheque"))
+        End Using
+        Assert.Equal(1, CInt(programa.Valor("SELECT Cobrado FROM ChequesTransito WHERE idChequeTransito = @c", New SqlParameter("@c", idCheque))))
     End Sub
 
     <Fact>
@@ -402,6 +488,365 @@ Public Class VentasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub QuoteIsSavedFoundPrintedMailedAndCopied()
+        Dim nombre As String = "Cotiza" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        programa.Valor("UPDATE Cliente SET email = 'compras@cliente.example' WHERE idCliente = @c", New SqlParameter("@c", NuevoCliente(nombre)))
+        Dim producto As String = NuevoProducto()
+        Dim frm As frmCotizaciones = jalviTo.My.MyProject.Forms.frmCotizaciones
+        Try
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Assert.Equal({"Información incompleta en los datos de la Cotización."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
+            Assert.Equal(nombre, frm.txtNombreCliente.Text)
+            Elegir(frm.txtIdentificador, producto, frm.dgProductos)
+            frm.txtCantidad.Text = "2"
+            frm.btnAgregar.PerformClick()
+            Assert.Equal(Format(232, "c"), frm.txtTotal.Text)
+            Assert.Equal({"Cotización guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Dim idCotizacion As Integer = CInt(frm.txtidCotizacion.Text)
+            Assert.Equal(232D, CDec(programa.Valor("SELECT Total FROM Cotizaciones WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))))
+            Assert.Equal(2D, CDec(programa.Valor("SELECT Cantidad FROM CotizacionesDetalle WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))))
+
+            frm.btnLimpiar.PerformClick()
+            Buscar(frm.btnBuscar, nombre)
+            Assert.Equal(CStr(idCotizacion), frm.txtidCotizacion.Text)
+            Assert.Equal("NO Facturada", frm.lblFacturado.Text)
+            Assert.Equal(1, frm.dgDetalle.Rows.Count)
+            Assert.Equal(Format(232, "c"), frm.txtTotal.Text)
+            frm.txtObservaciones.Text = "Entrega en obra"
+            Assert.Equal({"Cotización guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal("Entrega en obra", programa.Valor("SELECT Observaciones FROM Cotizaciones WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion)))
+            Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM CotizacionesDetalle WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))))
+
+            Dim pdf As String = frm.txtRutaPDF.Text
+            Assert.Contains(nombre, ImpresoDesde(frm.btnImprimir, "NombreCliente"))
+            Assert.True(File.Exists(pdf))
+            Dim eml As String = Enviado(frm.btnMail, Nothing)
+            Assert.Contains("compras@cliente.example", eml)
+            Assert.Contains(Path.GetFileName(pdf), eml)
+
+            programa.Valor("UPDATE Cotizaciones SET idFactura = @c WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))
+            frm.btnLimpiar.PerformClick()
+            Buscar(frm.btnBuscar, nombre)
+            Assert.Equal({"Cotización  ya está facturada."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+
+            ' Ctrl+F copies a quote, found by its number, into a new one.
+            Dim numero As String = frm.txtNumeroCotizacion.Text
+            Modales(Sub() Evento(frm, "OnKeyUp", New KeyEventArgs(Keys.Control Or Keys.F)), Function(f)
+                                                                                                Dim copia As frmPreCargarCotizacion = TryCast(f, frmPreCargarCotizacion)
+                                                                                                If copia Is Nothing Then Return False
+                                                                                                copia.txtFolioCotizacion.Text = numero
+                                                                                                copia.btnAceptar.PerformClick()
+                                                                                                Return True
+                                                                                            End Function)
+            Assert.Equal({"", nombre, "1"}, {frm.txtidCotizacion.Text, frm.txtNombreCliente.Text, CStr(frm.dgDetalle.Rows.Count)})
+            Assert.Equal({"Cotización guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal(232D, CDec(programa.Valor("SELECT Total FROM Cotizaciones WHERE idCotizacion = @c", New SqlParameter("@c", CInt(frm.txtidCotizacion.Text)))))
+        Finally
+            Mensajes(Sub() frm.Close(), "No")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CustomerOrderNeedsACustomerIsNumberedFoundPrintedCancelledAndCopied()
+        Dim nombre As String = "Pedido" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        NuevoCliente(nombre)
+        Dim producto As String = NuevoProducto()
+        Dim siguiente As Integer = CInt(programa.Valor("SELECT ISNULL(MAX(NumeroPedidoCliente),0) + 1 FROM PedidosCliente WHERE idEmpresa = @e", New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        Dim frm As frmPedidosCliente = jalviTo.My.MyProject.Forms.frmPedidosCliente
+        Try
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Assert.Equal({"Debe seleccionar un Pedido."}, Mensajes(Sub() frm.btnEliminar.PerformClick()))
+            Elegir(frm.txtIdentificador, producto, frm.dgProductos)
+            frm.txtCantidad.Text = "3"
+            frm.btnAgregar.PerformClick()
+            Assert.Equal(Format(348, "c"), frm.txtTotal.Text)
+            Assert.Equal({"Información incompleta en los datos del Pedido."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
+            Assert.Equal({"Pedido guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal(CStr(siguiente), frm.txtNumeroPedidoCliente.Text)
+            Dim idPedido As Integer = CInt(frm.txtidPedidoCliente.Text)
+            Assert.Equal(3D, CDec(programa.Valor("SELECT Cantidad FROM PedidosClienteDetalle WHERE idPedidoCliente = @p", New SqlParameter("@p", idPedido))))
+            Assert.Equal(48D, CDec(programa.Valor("SELECT ImporteIVA FROM PedidosCliente WHERE idPedidoCliente = @p", New SqlParameter("@p", idPedido))))
+
+            frm.btnLimpiar.PerformClick()
+            Buscar(frm.btnBuscar, nombre)
+            Assert.Equal(CStr(idPedido), frm.txtidPedidoCliente.Text)
+            Assert.Equal(1, frm.dgDetalle.Rows.Count)
+            Assert.Equal(Format(348, "c"), frm.txtTotal.Text)
+            Assert.Contains(nombre, ImpresoDesde(frm.btnImprimir, "ClienteNombre"))
+            Assert.True(File.Exists(frm.txtRutaPDF.Text))
+            Dim eml As String = Enviado(frm.btnMail, "pedidos@cliente.example")
+            Assert.Contains("pedidos@cliente.example", eml)
+            Assert.Contains(Path.GetFileName(frm.txtRutaPDF.Text), eml)
+
+            Mensajes(Sub() frm.btnEliminar.PerformClick(), "Yes")
+            Assert.Equal("C", programa.Valor("SELECT Estatus FROM PedidosCliente WHERE idPedidoCliente = @p", New SqlParameter("@p", idPedido)))
+            frm.btnLimpiar.PerformClick()
+            Buscar(frm.btnBuscar, nombre)
+            Assert.False(frm.btnGuardar.Enabled)
+
+            ' Ctrl+F copies an order, found by its number, into a new one.
+            Dim textos As New List(Of String)
+            Modales(Sub() Evento(frm, "OnKeyUp", New KeyEventArgs(Keys.Control Or Keys.F)), Function(f)
+                                                                                                Dim copia As frmPreCargarPedidoCliente = TryCast(f, frmPreCargarPedidoCliente)
+                                                                                                If copia Is Nothing Then Return False
+                                                                                                copia.txtFolioPedido.Text = "999999999"
+                                                                                                textos = Mensajes(Sub() copia.btnAceptar.PerformClick())
+                                                                                                copia.txtFolioPedido.Text = CStr(siguiente)
+                                                                                                copia.btnAceptar.PerformClick()
+                                                                                                Return True
+                                                                                            End Function)
+            Assert.Equal({"Pedido no existe."}, textos)
+            Assert.Equal({"", nombre, 1}, {frm.txtidPedidoCliente.Text, frm.txtNombreCliente.Text, CObj(frm.dgDetalle.Rows.Count)})
+            Assert.Equal({"Pedido guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal(CStr(siguiente + 1), frm.txtNumeroPedidoCliente.Text)
+        Finally
+            Mensajes(Sub() frm.Close(), "No")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuoteLineQuantityIsEditedAndTheTotalsFollow()
+        Dim nombre As String = "Editar" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        NuevoCliente(nombre)
+        Dim producto As String = NuevoProducto()
+        Dim frm As frmCotizaciones = jalviTo.My.MyProject.Forms.frmCotizaciones
+        Dim editar = Function(cantidad As String) As List(Of String)
+                         Dim textos As New List(Of String)
+                         Modales(Sub() Evento(frm.dgDetalle, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(frm.dgDetalle.Columns("clCantidad").Index, 0)),
+                                 Function(f)
+                                     Dim dialogo As frmEditarArticuloCotizaciones = TryCast(f, frmEditarArticuloCotizaciones)
+                                     If dialogo Is Nothing Then Return False
+                                     dialogo.txtCantidad.Text = cantidad
+                                     textos = Mensajes(Sub() dialogo.btnAceptar.PerformClick())
+                                     Return False
+                                 End Function)
+                         Return textos
+                     End Function
+        Try
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
+            Elegir(frm.txtIdentificador, producto, frm.dgProductos)
+            frm.txtCantidad.Text = "2"
+            frm.btnAgregar.PerformClick()
+            Assert.Equal({"La cantidad no puede ser ceros"}, editar("0"))
+            Assert.Equal(Format(232, "c"), frm.txtTotal.Text)
+            Assert.Empty(editar("3"))
+            Assert.Equal(3D, CDec(frm.dgDetalle.Rows(0).Cells("clCantidad").Value))
+            Assert.Equal(Format(348, "c"), frm.txtTotal.Text)
+            Assert.Equal(Format(48, "c"), frm.txtTotalIVA.Text)
+        Finally
+            Mensajes(Sub() frm.Close(), "No")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GlassQuoteTakesTheAreaAsQuantityIsSavedFoundAndPrinted()
+        Dim nombre As String = "Cristal" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        NuevoCliente(nombre)
+        Dim producto As String = NuevoProducto()
+        Dim frm As frmCotizacionesCristal = jalviTo.My.MyProject.Forms.frmCotizacionesCristal
+        Try
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
+            Elegir(frm.txtIdentificador, producto, frm.dgProductos)
+            frm.txtLargo.Text = "2.5"
+            frm.txtAncho.Text = "1.2"
+            Assert.Equal(3D, CDec(frm.txtCantidad.Text))
+            frm.btnAgregar.PerformClick()
+            Assert.Equal(Format(348, "c"), frm.txtTotal.Text)
+            Assert.Equal({"Cotización guardada correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Dim idCotizacion As String = frm.txtidCotizacion.Text
+            Assert.Equal(2.5D, CDec(programa.Valor("SELECT LargoCristal FROM CotizacionesDetalle WHERE idCotizacion = @c", New SqlParameter("@c", CInt(idCotizacion)))))
+
+            frm.btnLimpiar.PerformClick()
+            Buscar(frm.btnBuscar, nombre)
+            Assert.Equal(idCotizacion, frm.txtidCotizacion.Text)
+            Assert.Equal(1.2D, CDec(frm.dgDetalle.Rows(0).Cells("clAnchoCristal").Value))
+            Dim impresos As New List(Of String)
+            Modales(Sub() frm.btnImprimir.PerformClick(), Function(f)
+                                                             Dim impresion As frmImprimirCotizacionCristal = TryCast(f, frmImprimirCotizacionCristal)
+                                                             If impresion Is Nothing Then Return False
+                                                             impresion.cbFormato.SelectedIndex = 1
+                                                             impresion.btnImprimir.PerformClick()
+                                                             impresos = Celdas(impresion, "NombreCliente")
+                                                             Return False
+                                                         End Function)
+            Assert.Contains(nombre, impresos)
+            Assert.True(File.Exists(frm.txtRutaPDF.Text))
+        Finally
+            Mensajes(Sub() frm.Close(), "No")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuoteOfACustomerBecomesAnOrderAndIsMarkedTaken()
+        Dim nombre As String = "Convertir" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idProducto As Object = programa.Valor("SELECT idProducto FROM Productos WHERE Identificador = @c", New SqlParameter("@c", NuevoProducto()))
+        Dim idCotizacion As Integer = CInt(programa.Valor("INSERT INTO Cotizaciones (idEmpresa, idCliente, NumeroCotizacion, Fecha, NombreCliente, Total) VALUES (@e, @c, 0, GETDATE(), @n, 116); " &
+            "DECLARE @i int = SCOPE_IDENTITY(); INSERT INTO CotizacionesDetalle (idCotizacion, idProducto, Cantidad, Precio, PrecioFinal, PorcentajeDescuento, DescuentoDetalle, IvaDetalle, IEPSDetalle, " &
+            "PorcientoIVA, PorcientoIEPS, Exento, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, TotalDetalle) VALUES (@i, @p, 1, 100, 116, 0, 0, 16, 0, 0.16, 0, 0, 100, 100, 116); SELECT @i",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", NuevoCliente(nombre)), New SqlParameter("@n", nombre), New SqlParameter("@p", idProducto)))
+        Dim frm As frmPedidosCliente = jalviTo.My.MyProject.Forms.frmPedidosCliente
+        Try
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Modales(Sub() Evento(frm, "OnKeyUp", New KeyEventArgs(Keys.Control Or Keys.T)), Function(f)
+                                                                                                Dim lista As frmConvertirVariasCotizacionesPedidoCliente = TryCast(f, frmConvertirVariasCotizacionesPedidoCliente)
+                                                                                                If lista Is Nothing Then Return False
+                                                                                                lista.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("id").Value) = idCotizacion).Cells("Seleccionar").Value = True
+                                                                                                lista.btnAceptar.PerformClick()
+                                                                                                Return True
+                                                                                            End Function)
+            Assert.Equal(nombre, frm.txtNombreCliente.Text)
+            Assert.Equal(Format(116, "c"), frm.txtTotal.Text)
+            Assert.Equal({"Pedido guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Assert.Equal(CInt(frm.txtidPedidoCliente.Text), CInt(programa.Valor("SELECT idFactura FROM Cotizaciones WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))))
+        Finally
+            Mensajes(Sub() frm.Close(), "No")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuotesOfThePeriodTotalTheSelectionAndPrintOnlyIt()
+        Dim nombre As String = "Periodo" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idCliente As Integer = NuevoCliente(nombre)
+        For Each total As Decimal In {116D, 58D, 29D}
+            programa.Valor("INSERT INTO Cotizaciones (idEmpresa, idCliente, NumeroCotizacion, Fecha, NombreCliente, SubTotalAntesDescuento, ImporteDescuento, ImporteIVA, Total) " &
+                           "VALUES (@e, @c, 0, GETDATE(), @n, @t / 1.16, 0, @t - @t / 1.16, @t)",
+                           New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", idCliente), New SqlParameter("@n", nombre & "-" & CInt(total)), New SqlParameter("@t", total))
+        Next
+        programa.Valor("UPDATE Cotizaciones SET idFactura = idCotizacion WHERE NombreCliente = @n", New SqlParameter("@n", nombre & "-29"))
+        Using frm As New frmReporteCotizacionesPeriodo
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Dim filas As List(Of DataGridViewRow) = frm.dgCotizaciones.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("ClienteNombre").Value).StartsWith(nombre)).ToList()
+            Assert.Equal(3, filas.Count)
+            For Each fila As DataGridViewRow In filas.Where(Function(r) CDec(r.Cells("Total").Value) > 50)
+                fila.Selected = True
+            Next
+            Assert.Equal(Format(174, "c"), frm.txtTotal.Text)
+            Assert.Equal({nombre & "-116", nombre & "-58"}, ImpresoDesde(frm.btnImprimir, "ClienteNombre").OrderByDescending(Function(n) n.Length).ThenBy(Function(n) n))
+            For Each facturado As Integer In {0, 1}
+                frm.cbFacturado.SelectedValue = facturado
+                frm.btnBuscar.PerformClick()
+                Assert.Equal(If(facturado = 1, 1, 2), Celdas(frm.dgCotizaciones, "ClienteNombre").Where(Function(n) n.StartsWith(nombre)).Count())
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrdersOfThePeriodAreListedTotalledAndPrinted()
+        Dim nombre As String = "PedidosMes" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idCliente As Integer = NuevoCliente(nombre)
+        For Each subtotal As Decimal In {100D, 50D}
+            programa.Valor("INSERT INTO PedidosCliente (idEmpresa, idCliente, NumeroPedidoCliente, Fecha, NombreCliente, SubTotalAntesDescuento, ImporteDescuento, ImporteIVA, ImporteIEPS, idUsuario) " &
+                           "VALUES (@e, @c, 0, GETDATE(), @n, @s, 0, @s * 0.16, 0, @u)",
+                           New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", idCliente), New SqlParameter("@n", nombre), New SqlParameter("@s", subtotal), New SqlParameter("@u", idUsuario))
+        Next
+        Using frm As New frmReportePedidosPeriodo
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Dim filas As List(Of DataGridViewRow) = frm.dgPedidos.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("NombreCliente").Value) = nombre).ToList()
+            Assert.Equal(2, filas.Count)
+            filas.ForEach(Sub(r) r.Selected = True)
+            Assert.Equal(Format(174, "c"), frm.txtTotal.Text)
+            Assert.Equal(2, ImpresoDesde(frm.btnImprimir, "NombreCliente").Where(Function(n) n = nombre).Count())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CommissionPaymentsOfThePeriodAreListedAndPrinted()
+        Dim nombre As String = "Pagos" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idComisionista As Integer = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@n, @n, 10, @e, 'A'); SELECT SCOPE_IDENTITY()",
+                                                           New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        programa.Valor("INSERT INTO FacturaComisionista (idfactura, idComisionista, ImporteComision, idUsuario, Fecha, Estatus, Nivel) VALUES (@f, @c, 20, @u, GETDATE(), 'A', '1'); " &
+                       "INSERT INTO PagosComisiones (idFacturaComision, NumeroDocumento, Cantidad, Fecha, idUsuario) VALUES (SCOPE_IDENTITY(), @n, 15, GETDATE(), @u)",
+                       New SqlParameter("@f", NuevaFactura(NuevoCliente(nombre), 116)), New SqlParameter("@c", idComisionista), New SqlParameter("@n", nombre), New SqlParameter("@u", idUsuario))
+        Using frm As New frmReportePagoComisiones
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Dim fila As DataGridViewRow = frm.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("NumeroDocumento").Value) = nombre)
+            Assert.Equal(nombre, fila.Cells("Comisionista").Value)
+            Assert.Equal(15D, CDec(fila.Cells("Cantidad").Value))
+            Assert.Contains(nombre, ImpresoDesde(frm.btnImprimir, "Comisionista"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesOfAnAgentWhoseIdHasAZeroListOnlyItsInvoices()
+        Dim idComisionista As Integer
+        Do ' until an id ends in 0, the digit the agent filter once dropped (20 read as 2)
+            idComisionista = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@n, @n, 1, @e, 'A'); SELECT SCOPE_IDENTITY()",
+                                                 New SqlParameter("@n", "Ventas" & Guid.NewGuid().ToString("N").Substring(0, 8)), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        Loop Until idComisionista Mod 10 = 0
+        Dim nombre As String = CStr(programa.Valor("SELECT Nombre FROM Comisionista WHERE idComisionista = @c", New SqlParameter("@c", idComisionista)))
+        programa.Valor("UPDATE Facturas SET idVendedor = @c WHERE idFactura = @f", New SqlParameter("@c", idComisionista), New SqlParameter("@f", NuevaFactura(NuevoCliente(nombre), 580)))
+        Using frm As New frmReporteVentasComisionista
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            frm.cbComisionista.SelectedValue = idComisionista
+            Assert.Empty(Mensajes(Sub() frm.btnBuscar.PerformClick()))
+            Assert.Equal({nombre}, Celdas(frm.dgFacturas, "ClienteNombre"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CommissionsToPayArePrintedAndPaidTogetherUpToTheirBalance()
+        Dim nombre As String = "PorPagar" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idComisionista As Integer = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@n, @n, 10, @e, 'A'); SELECT SCOPE_IDENTITY()",
+                                                           New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        For Each importe As Decimal In {30D, 20D}
+            programa.Valor("INSERT INTO FacturaComisionista (idfactura, idComisionista, MontoOriginal, MontoBase, PorcentajeComision, ImporteComision, idUsuario, Fecha, Estatus, Nivel) " &
+                           "VALUES (@f, @c, 100, 100, 10, @i, @u, GETDATE(), 'A', CASE WHEN @i = 30 THEN '2' ELSE '1' END)",
+                           New SqlParameter("@f", NuevaFactura(NuevoCliente(nombre), 116)), New SqlParameter("@c", idComisionista), New SqlParameter("@i", importe), New SqlParameter("@u", idUsuario))
+        Next
+        programa.Valor("INSERT INTO TipoOperacion (TipoOperacion) VALUES (@n); INSERT INTO Bancos (Banco) VALUES (@n)", New SqlParameter("@n", nombre))
+        Using frm As New frmReporteComisionesPorPagar
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Assert.Equal({"Debe seleccionar una Factura"}, Mensajes(Sub() frm.btnPagos.PerformClick()))
+            For Each fila As DataGridViewRow In frm.dgFacturas.Rows
+                fila.Selected = True
+            Next
+            If frm.dgFacturas.Rows.Count > 1 Then Assert.Equal({"Debe filtrar por solo un comisionista"}, Mensajes(Sub() frm.btnPagos.PerformClick()))
+
+            frm.cbComisionista.SelectedValue = idComisionista
+            frm.btnBuscar.PerformClick()
+            Assert.Equal({nombre, nombre}, ImpresoDesde(frm.btnImprimir, "Comisionista"))
+            For Each fila As DataGridViewRow In frm.dgFacturas.Rows
+                fila.Selected = True
+            Next
+            Assert.Equal(Format(50, "c"), frm.txtTotal.Text)
+            Modales(Sub() frm.btnPagos.PerformClick(), Function(f)
+                                                          Dim pago As frmPagosComisionesMultiples = TryCast(f, frmPagosComisionesMultiples)
+                                                          If pago Is Nothing Then Return False
+                                                          pago.cbTipoOperacion.SelectedIndex = pago.cbTipoOperacion.FindStringExact(nombre)
+                                                          pago.txtImporte.Text = "50.01"
+                                                          Assert.Equal({"Revise la cantidad. No puede ser mayor al total pendiente de las comisiones."}, Mensajes(Sub() pago.btnGuardar.PerformClick()))
+                                                          pago.txtImporte.Text = "40"
+                                                          Assert.Equal({"Pago registrado."}, Mensajes(Sub() pago.btnGuardar.PerformClick()))
+                                                          Return True
+                                                      End Function)
+            Assert.Equal(1, frm.dgFacturas.Rows.Count)
+            Dim resto As DataGridViewRow = frm.dgFacturas.Rows(0)
+            Assert.Equal(10D, CDec(resto.Cells("ImporteComision").Value) - CDec(resto.Cells("Pagado").Value))
+
+            ' One row alone is paid in the payments form of its level (frmPagosComisiones2 for level 2).
+            resto.Selected = True
+            Modales(Sub() frm.btnPagos.PerformClick(), Function(f)
+                                                          Dim pago As frmPagosComisiones = TryCast(f, frmPagosComisiones)
+                                                          If pago Is Nothing Then Return False
+                                                          Assert.Equal(CStr(resto.Cells("Nivel").Value) = "2", TypeOf pago Is frmPagosComisiones2)
+                                                          pago.cbTipoOperacion.SelectedIndex = pago.cbTipoOperacion.FindStringExact(nombre)
+                                                          pago.txtImporte.Text = "10"
+                                                          pago.txtNumeroDocumento.Text = "T-2"
+                                                          pago.cbBanco.SelectedIndex = pago.cbBanco.FindStringExact(nombre)
+                                                          Assert.Empty(Mensajes(Sub() pago.btnGuardar.PerformClick()))
+                                                          Return False
+                                                      End Function)
+            Assert.Equal(0, frm.dgFacturas.Rows.Count)
+        End Using
+        Assert.Equal(50D, CDec(programa.Valor("SELECT SUM(P.Cantidad) FROM PagosComisiones P JOIN FacturaComisionista F ON F.idFacturaComisionista = P.idFacturaComision WHERE F.idComisionista = @c",
+                                              New SqlParameter("@c", idComisionista))))
+    End Sub
+
     ' ---- data and dialogs ----
 
     ''' <summary>Presses a report form's print button and returns a column of the report its print form shows.</summary>
@@ -412,6 +857,74 @@ Public Class VentasTests
                                                 Return False
                                             End Function)
         Return textos
+    End Function
+
+    ''' <summary>Types a text in a search box and clicks the first row of the list it fills, as a user picks a customer or a product.</summary>
+    Private Shared Sub Elegir(ByVal caja As TextBox, ByVal texto As String, ByVal lista As DataGridView)
+        Assert.Empty(Mensajes(Sub() caja.Text = texto))
+        Assert.Equal(1, lista.Rows.Count)
+        Evento(lista, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+    End Sub
+
+    ''' <summary>Presses a search button and, in the search dialog it opens, finds the text and accepts the first row.</summary>
+    Private Shared Sub Buscar(ByVal boton As Telerik.WinControls.UI.RadButton, ByVal texto As String)
+        Modales(Sub() boton.PerformClick(), Function(f)
+                                                Dim caja As TextBox = f.Controls.Find("txtBuscar", True).OfType(Of TextBox)().FirstOrDefault()
+                                                If caja Is Nothing Then Return False
+                                                caja.Text = texto
+                                                CType(f.Controls.Find("btnBuscar", True)(0), Button).PerformClick()
+                                                CType(f.Controls.Find("btnAceptar", True)(0), Button).PerformClick()
+                                                Return True
+                                            End Function)
+    End Sub
+
+    ''' <summary>Presses a form's mail button and sends its PDF from the mail dialog (to the address given, else the one it proposes); returns the message sent.</summary>
+    Private Function Enviado(ByVal boton As Telerik.WinControls.UI.RadButton, ByVal direccion As String) As String
+        Return Correo(Sub() Modales(Sub() boton.PerformClick(), Function(f)
+                                                                   Dim mail As frmMailCotizaciones = TryCast(f, frmMailCotizaciones)
+                                                                   If mail Is Nothing Then Return False
+                                                                   If direccion IsNot Nothing Then mail.txtEmail.Text = direccion
+                                                                   Assert.Equal({"Correo enviado con exito."}, Mensajes(Sub() mail.btnEnviar.PerformClick()))
+                                                                   Return True
+                                                               End Function))
+    End Function
+
+    ''' <summary>Runs an action with the company's mail pointed at the SMTP stand-in and returns the one message it sent.</summary>
+    Private Function Correo(ByVal action As Action) As String
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "jalvito-correo-" & Guid.NewGuid().ToString("N"))
+        Dim puerto As Integer = Programa.PuertoLibre()
+        Dim dll As String = GetType(VentasTests).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().
+            First(Function(a) a.Key = "SmtpStandIn").Value
+        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False})
+            Try
+                Programa.EsperarPuerto(puerto, servidor)
+                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e; INSERT INTO EmpresaMail (idEmpresa, DireccionCorreo, SMTPHost, SMTPPort, Usuario, Contrasena, HabilitarSSL, Mensaje) " &
+                               "VALUES (@e, 'ventas@empresa.example', '127.0.0.1', @p, 'u', 'c', 0, 'Estado de cuenta')",
+                               New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@p", CStr(puerto)))
+                fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
+                action()
+                Return File.ReadAllText(Directory.GetFiles(carpeta, "*.eml").Single())
+            Finally
+                servidor.Kill()
+                servidor.WaitForExit()
+                If Directory.Exists(carpeta) Then Directory.Delete(carpeta, True)
+                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e", New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)))
+                fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
+            End Try
+        End Using
+    End Function
+
+    ''' <summary>A product at 100 plus IVA (the company's rate set to 16), with a unit and a family, under a new code.</summary>
+    Private Function NuevoProducto() As String
+        Dim codigo As String = "PV" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        programa.Valor("IF NOT EXISTS (SELECT 1 FROM EmpresaImpuestos WHERE idEmpresa = @e) INSERT INTO EmpresaImpuestos (idEmpresa, IVA) VALUES (@e, 16); " &
+                       "IF NOT EXISTS (SELECT 1 FROM UnidadMedida WHERE ClaveUnidadMedida = 'H87') INSERT INTO UnidadMedida (UnidadMedida, ClaveUnidadMedida, Estatus) VALUES ('Pieza', 'H87', 'A'); " &
+                       "IF NOT EXISTS (SELECT 1 FROM TipoProducto WHERE idEmpresa = @e) INSERT INTO TipoProducto (Descripcion, TipoProducto, idEmpresa) VALUES ('General', 'General', @e); " &
+                       "INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioCompra, Existencia, idUnidadMedida, AplicaIVA, Estatus, idTipoProducto) " &
+                       "VALUES (@e, @c, @c, 100, 0, 100, (SELECT MIN(idUnidadMedida) FROM UnidadMedida WHERE ClaveUnidadMedida = 'H87'), 1, 'A', (SELECT MIN(idTipoProducto) FROM TipoProducto WHERE idEmpresa = @e))",
+                       New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo))
+        fnCargarDatosEmpresaImpuestos(DatosEmpresa.idEmpresa)
+        Return codigo
     End Function
 
     ''' <summary>Raises a control's event as Windows does (its protected On... method).</summary>
@@ -425,8 +938,8 @@ Public Class VentasTests
     End Function
 
     Private Function NuevaFactura(ByVal idCliente As Integer, ByVal total As Decimal) As Integer
-        Return CInt(programa.Valor("INSERT INTO Facturas (Fecha, idTipoDocumento, Estatus, Folio, idCliente, idEmpresa, Serie, Total, idUsuario) VALUES (GETDATE(), 1, 'A', 1, @c, @e, 'A', @t, @u); " &
-                                   "DECLARE @f int = SCOPE_IDENTITY(); INSERT INTO FacturasDetalle (idFactura, Cantidad, DescripcionProducto) VALUES (@f, 1, 'Servicio'); SELECT @f",
+        Return CInt(programa.Valor("INSERT INTO Facturas (Fecha, idTipoDocumento, Estatus, Folio, idCliente, idEmpresa, Serie, SubTotalConDescuento, ImporteIVA, Total, idUsuario) VALUES (GETDATE(), 1, 'A', 1, @c, @e, 'A', @t, 0, @t, @u); " &
+                                   "DECLARE @f int = SCOPE_IDENTITY(); INSERT INTO FacturasDetalle (idFactura, Cantidad, DescripcionProducto, PrecioFinal, SubTotalConDescuentoDetalle, TotalDetalle) VALUES (@f, 1, 'Servicio', @t, @t, @t); SELECT @f",
                                    New SqlParameter("@c", idCliente), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@t", total), New SqlParameter("@u", idUsuario)))
     End Function
 
@@ -462,15 +975,20 @@ Public Class VentasTests
         Return textos
     End Function
 
-    ''' <summary>Runs an action; each modal form it opens is handed to the inspector, then closed unless the inspector closed it.</summary>
+    ''' <summary>Runs an action; each modal form it opens is handed to the inspector, then closed unless the inspector closed it
+    ''' (the dialogs the inspector itself opens are left to it).</summary>
     Private Shared Sub Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean))
         Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim vistos As New HashSet(Of Form)
+        Dim ocupado As Boolean = False
         Using t As New Timer() With {.Interval = 100}
             AddHandler t.Tick, Sub()
+                                   If ocupado Then Return
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If Not antes.Contains(f) AndAlso f.Modal AndAlso vistos.Add(f) Then
+                                           ocupado = True
                                            If Not inspector(f) Then f.Close()
+                                           ocupado = False
                                        End If
                                    Next
                                End Sub
