@@ -559,6 +559,17 @@ Public Class ComprasInventariosTests
             Dim fila As DataGridViewRow = Assert.Single(r.dgFacturas.Rows.Cast(Of DataGridViewRow)())
             Assert.Equal(60.0, CDbl(fila.Cells("CostoSinIva").Value), 2)
         End Using
+        impreso.Clear()
+        Using r As New frmReporteComprasMensuales
+            r.Show()
+            Application.DoEvents()
+            r.cbTipoProducto.SelectedValue = d.idFamilia
+            r.dtpFechaFinal.Value = Now.AddDays(1)
+            r.btnBuscar.PerformClick()
+            Assert.Equal(10.0, CDbl(Assert.Single(r.dgFacturas.Rows.Cast(Of DataGridViewRow)()).Cells("Cantidad").Value))
+            Respuestas.Aceptando(Sub() r.btnImprimir.PerformClick(), Sub(f) impreso.AddRange(Visor(f, "Producto")))
+        End Using
+        Assert.Equal({"Tornillo " & d.Identificador.Substring(1)}, impreso)
 
         ' Adjustments: a loss and a gain this week, an old loss out of the dates.
         For Each ajuste As Object() In {New Object() {-1, 2, Now}, New Object() {1, 5, Now}, New Object() {-1, 9, Now.AddMonths(-3)}}

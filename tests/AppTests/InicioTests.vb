@@ -352,8 +352,8 @@ Public Class InicioTests
     End Sub
 
     ''' <summary>Shows frmPrincipal; its Load shows frmLogin modally, where the user signs in.</summary>
-    Private Shared Function AbrirPrincipal(ByVal usuario As String, ByVal password As String) As frmPrincipal
-        Dim principal As New frmPrincipal
+    Friend Shared Function AbrirPrincipal(ByVal usuario As String, ByVal password As String, Optional ByVal principal As frmPrincipal = Nothing) As frmPrincipal
+        If principal Is Nothing Then principal = New frmPrincipal
         Using t As New Timer() With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    Dim login As frmLogin = Application.OpenForms.OfType(Of frmLogin)().FirstOrDefault(Function(f) f.Visible)
@@ -372,7 +372,7 @@ Public Class InicioTests
     End Function
 
     ''' <summary>The menu items a user can reach and click: shown, under shown parents, with no items of their own.</summary>
-    Private Shared Function HojasVisibles(ByVal items As Telerik.WinControls.RadItemCollection) As List(Of Telerik.WinControls.UI.RadMenuItem)
+    Friend Shared Function HojasVisibles(ByVal items As Telerik.WinControls.RadItemCollection) As List(Of Telerik.WinControls.UI.RadMenuItem)
         Dim hojas As New List(Of Telerik.WinControls.UI.RadMenuItem)
         For Each item As Telerik.WinControls.UI.RadMenuItem In items
             If item.Visibility <> Telerik.WinControls.ElementVisibility.Visible Then Continue For
@@ -382,7 +382,7 @@ Public Class InicioTests
     End Function
 
     ''' <summary>The WinForms item that shows the named menu item, found through the strip's items.</summary>
-    Private Shared Function Anfitrion(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripMenuItem
+    Friend Shared Function Anfitrion(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripMenuItem
         For Each item As ToolStripItem In items
             If item.Name = nombre Then Return CType(item, ToolStripMenuItem)
             Dim menu As ToolStripMenuItem = TryCast(item, ToolStripMenuItem)
@@ -394,7 +394,7 @@ Public Class InicioTests
         Return Nothing
     End Function
 
-    Private Shared Function Nodos(ByVal lista As TreeNodeCollection) As List(Of TreeNode)
+    Friend Shared Function Nodos(ByVal lista As TreeNodeCollection) As List(Of TreeNode)
         Dim todos As New List(Of TreeNode)
         For Each nodo As TreeNode In lista
             todos.Add(nodo)

@@ -5,9 +5,10 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Point of sale (area POS): a ticket sold and paid, cash withdrawals, the day's close (corte Z),
-''' a restaurant table ordered and closed to a ticket, and a phone top-up sold through the
-''' top-ups stand-in; and the rules they rest on.
+''' Point of sale (area POS): a ticket sold and paid, found again, cancelled, returned and invoiced,
+''' a quote sold, cash withdrawals, the day's close and the corte Z, restaurant tables ordered,
+''' printed, reopened and closed to a ticket, and a phone top-up sold through the top-ups
+''' stand-in; and the rules they rest on.
 ''' </summary>
 <Collection("Programa")>
 Public Class PuntoVentaTests
@@ -134,7 +135,7 @@ Public Class PuntoVentaTests
     End Function
 
     ''' <summary>Sells one ticket of the product through the till and returns its idFactura.</summary>
-    Private Function VenderTicket(ByVal idTipoDocumento As Integer, ByVal codigo As String, ByVal cantidad As String) As Integer
+    Friend Function VenderTicket(ByVal idTipoDocumento As Integer, ByVal codigo As String, ByVal cantidad As String) As Integer
         Using caja As New frmContenedorPuntoVenta
             caja.Show()
             Application.DoEvents()
@@ -390,6 +391,34 @@ Public Class PuntoVentaTests
         Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0 AND idNotaVenta = @p1", factura.idTipoDocumento, idTicket))
         Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
         Assert.Equal(2.0, CDbl(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
+    End Sub
+
+    <Fact>
+    Public Sub UnaCotizacionPasaALaCajaYQuedaLigadaAlTicket()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idCliente As Integer = CInt(Leer("SELECT TOP 1 idCliente FROM Predeterminados"))
+        Dim idCotizacion As Integer = Id("INSERT INTO Cotizaciones (idEmpresa, idCliente, NumeroCotizacion, Fecha, Total, Estatus) VALUES (1, @p0, 77, GETDATE(), 23.2, 'A')", idCliente)
+        Leer("INSERT INTO CotizacionesDetalle (idCotizacion, idProducto, Cantidad, Precio, PorcentajeDescuento, IvaDetalle, PorcientoIVA, PrecioFinal, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, DescuentoDetalle, TotalDetalle) " &
+             "SELECT @p0, idProducto, 2, 10, 0, 3.2, 0.16, 11.6, 20, 20, 0, 23.2 FROM Productos WHERE Identificador = @p1", idCotizacion, codigo)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() GetType(frmPuntodeVenta).GetMethod("frmPuntodeVenta_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(venta, {venta, New KeyEventArgs(Keys.Control Or Keys.T)}),
+                    Con(Of frmConvertirVariasCotizacionesTicket)(Sub(c)
+                                                                     c.dgDocumentos.ClearSelection()
+                                                                     c.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idCotizacion").Value) = idCotizacion).Selected = True
+                                                                     c.btnAceptar.PerformClick()
+                                                                 End Sub))
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando(Nothing))
+        End Using
+        Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Cotizaciones WHERE idCotizacion = @p0", idCotizacion))
+        Assert.Equal(idTipoDocumento, CInt(Leer("SELECT idTipoDocumento FROM Facturas WHERE idFactura = @p0", idFactura)))
+        Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+        Assert.Equal(18.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
     End Sub
 
     ''' <summary>A zone with one free table, and a waiter who may charge.</summary>

@@ -5,8 +5,9 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The industry modules (issue 12): the works' document types, the dental work orders, the annual
-''' rents' policies and the notary's data.
+''' The industry modules (issue 12): works (from a quote, materials, expenses, travel allowances),
+''' the notary's data and stamped invoice, dental orders, annual rents' policies, transport orders,
+''' vehicle holograms, pharmacy prescriptions, glass tempering processes and the gym report.
 ''' </summary>
 <Collection("Programa")>
 Public Class VerticalesTests
@@ -402,7 +403,7 @@ Public Class VerticalesTests
     End Sub
 
     <Fact>
-    Public Sub HologramBatchIsRegisteredOnceAndTheTillSellsOnlyItsUnusedFolios()
+    Public Sub HologramBatchIsRegisteredOnceAndTheTillSellsOnlyItsUnusedUndamagedFolios()
         Using pos As New PuntoVentaTests(programa)
             Dim idTipoDocumento As Integer
             Dim codigo As String = pos.Sembrar(idTipoDocumento)
@@ -424,6 +425,16 @@ Public Class VerticalesTests
             Assert.Empty(registrar())
             Assert.Equal(folio + 99, CInt(pos.Leer("SELECT FolioFinal FROM Hologramas H JOIN Productos P ON P.idProducto = H.idProducto WHERE H.FolioInicial = @p0 AND P.Identificador = @p1", folio, codigo)))
             Assert.Equal({"El rango de folios ya existe."}, registrar())
+            hologramas.btnBuscar.PerformClick()
+            Dim lote As DataGridViewRow = hologramas.dgHolograma.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("FolioInicial").Value) = folio)
+            PuntoVentaTests.Modales(Sub() FacturacionTests.Manejador(hologramas, "dgHolograma_CellContentClick", New DataGridViewCellEventArgs(0, lote.Index), hologramas.dgHolograma),
+                                    PuntoVentaTests.Con(Of frmHologramasDanados)(Sub(d)
+                                                                                     d.txtFolioDanado.Text = CStr(folio + 2)
+                                                                                     d.txtObservaciones.Text = "Roto al pegarlo"
+                                                                                     d.txtFechaCaptura.Text = "05/12/2026"
+                                                                                     d.btnGuardar.PerformClick()
+                                                                                 End Sub))
+            Assert.Equal(1, CInt(pos.Leer("SELECT COUNT(*) FROM HologramasDanados WHERE FolioDanado = @p0", folio + 2)))
             hologramas.Close()
 
             Dim vehicular As String = ContaConfiguracion.ModuloVehicular
@@ -444,6 +455,7 @@ Public Class VerticalesTests
                                                                                      venta.btnAgregar.PerformClick()
                                                                                  End Sub, PuntoVentaTests.Todos())
                     Assert.Equal({"Este folio no se encuentra registrado."}, agregar(folio + 100))
+                    Assert.Equal({"Este folio se encuentra registrado como dañado."}, agregar(folio + 2))
                     Assert.Empty(agregar(folio + 1))
                     PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
                     Assert.Equal("JAL1234", CStr(pos.Leer("SELECT Placas FROM FacturasDetalle WHERE FolioHolograma = @p0", CStr(folio + 1))))
@@ -600,6 +612,35 @@ Public Class VerticalesTests
                                                                                    Return False
                                                                                End Function)
             Assert.Equal({"C-" & n}, impreso)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlassSaleIsMarkedWithItsProcessColouredAndFilteredByIt()
+        Using pos As New PuntoVentaTests(programa)
+            Dim idTipoDocumento As Integer
+            Dim codigo As String = pos.Sembrar(idTipoDocumento)
+            Dim idFactura As Integer = pos.VenderTicket(idTipoDocumento, codigo, "1")
+            Dim otra As Integer = pos.VenderTicket(idTipoDocumento, codigo, "1")
+            Dim proceso As Integer = CInt(pos.Leer("INSERT INTO ProcesoTempladora (ClaveProcesoTempladora, Color) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", CatalogosTests.Unico("Templado "), Color.Orange.ToArgb()))
+            Dim reporte As frmReporteVentasPeriodo = jalviTo.My.MyProject.Forms.frmReporteVentasPeriodo
+            reporte.Show()
+            Application.DoEvents()
+            reporte.cbTipoDocumento.SelectedValue = idTipoDocumento
+            reporte.btnBuscar.PerformClick()
+            Dim fila As DataGridViewRow = reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idFactura").Value) = idFactura)
+            PuntoVentaTests.Modales(Sub() FacturacionTests.Manejador(reporte, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(1, fila.Index), reporte.dgFacturas),
+                                    PuntoVentaTests.Con(Of frmEstatusProceso)(Sub(p)
+                                                                                  p.cbProcesoTempladora.SelectedValue = proceso
+                                                                                  p.btnAceptar.PerformClick()
+                                                                              End Sub))
+            Assert.Equal(proceso, CInt(pos.Leer("SELECT idProcesoTempladora FROM Facturas WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(Color.Orange.ToArgb(), fila.DefaultCellStyle.BackColor.ToArgb())
+            reporte.cbProcesoTempladora.SelectedValue = proceso
+            reporte.btnBuscar.PerformClick()
+            Dim ids As List(Of Integer) = reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("idFactura").Value)).ToList()
+            Assert.Equal({idFactura}, ids)
+            reporte.Close()
         End Using
     End Sub
 
