@@ -1701,7 +1701,7 @@ GO
 
 CREATE TABLE dbo.ObrasGasto (
     idObraGasto int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    Folio int NULL,
+    Folio varchar(50) NULL,
     idObra int NULL,
     Fecha datetime NULL,
     idEmpleado int NULL,

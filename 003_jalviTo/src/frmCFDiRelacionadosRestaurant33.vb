@@ -194,9 +194,9 @@ Public Class frmCFDiRelacionadosRestaurant33
     Private Sub dgFacturas_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         Dim rowIndex As Integer = e.RowIndex
         If rowIndex >= 0 Then
-            txtFolio.Text = sender.Rows(rowIndex).Cells("Folio").Value
             txtidFacturaRelacionada.Text = sender.Rows(rowIndex).Cells("idFactura").Value
             txtUUID.Text = sender.Rows(rowIndex).Cells("UUID").Value
+            txtFolio.Text = sender.Rows(rowIndex).Cells("Folio").Value
         End If
 
         btnAgregar.Focus()

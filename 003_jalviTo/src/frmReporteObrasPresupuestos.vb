@@ -8,7 +8,8 @@ Public Class frmReporteObrasPresupuestos
 
     Dim fInicial As String
     Dim fFinal As String
-    Dim fidTipoProducto As String
+    ' The form has no family filter: 0 asks the procedure for every family.
+    Dim fidTipoProducto As String = "0"
 
     Public Sub New()
         Me.Shape = New Telerik.WinControls.RoundRectShape(12)

@@ -185,7 +185,12 @@ public sealed class Tx : TSqlFragmentVisitor
         Pre(text.FirstTokenIndex, "(");
         Post(text.LastTokenIndex, "+0)");
     }
-    public override void Visit(BooleanTernaryExpression b) => DateCollate(b.FirstExpression, b.SecondExpression, b.ThirdExpression);
+    public override void Visit(BooleanTernaryExpression b)
+    {
+        DateCollate(b.FirstExpression, b.SecondExpression, b.ThirdExpression);
+        TextAsNumber(b.FirstExpression, b.SecondExpression);
+        TextAsNumber(b.FirstExpression, b.ThirdExpression);
+    }
 
     void DateCollate(ScalarExpression first, params ScalarExpression[] others)
     {

@@ -132,7 +132,42 @@ Public Class ConfiguracionTests
                 Dim eml As String = IO.File.ReadAllText(IO.Directory.GetFiles(carpeta, "*.eml").Single())
                 Assert.Contains("cliente@destino.example", eml)
                 Assert.Contains(direccion, eml)
+
+                ' The signed-in user's own account (frmUsuarios, Mail) goes before the company's in a quote's send.
+                Dim propia As String = "a." & direccion
+                Using usuarios As New frmUsuarios
+                    usuarios.Show()
+                    Application.DoEvents()
+                    usuarios.txtNombre.Text = CStr(programa.Valor("SELECT Nombre FROM Usuarios WHERE idUsuario = @id", New SqlParameter("@id", CInt(idUsuario))))
+                    usuarios.btnBuscar.PerformClick()
+                    VerticalesTests.Elegir(usuarios.dgUsuarios, "Usuario", "a")
+                    Respuestas.Aceptando(Sub() usuarios.btnMail.PerformClick(),
+                                         Sub(f)
+                                             Dim cuenta As frmUsuarioMail = CType(f, frmUsuarioMail)
+                                             cuenta.txtDireccionCorreo.Text = propia
+                                             cuenta.txtSMTPHost.Text = "127.0.0.1"
+                                             cuenta.txtSMTPPort.Text = CStr(puerto)
+                                             cuenta.txtUsuario.Text = "a"
+                                             cuenta.txtContrasena.Text = "clave"
+                                             cuenta.cbSSL.SelectedValue = "0"
+                                             cuenta.btnGuardar.PerformClick()
+                                             cuenta.Close()
+                                         End Sub)
+                    Assert.Equal(CStr(puerto), programa.Valor("SELECT SMTPPort FROM UsuarioMail WHERE idUsuario = @id AND DireccionCorreo = @d", New SqlParameter("@id", CInt(idUsuario)), New SqlParameter("@d", propia)))
+                    usuarios.Close()
+                End Using
+                Dim pdf As String = IO.Path.Combine(carpeta, "cotizacion.pdf")
+                IO.File.WriteAllText(pdf, "%PDF-1.4")
+                Using envio As New frmMailCotizaciones(pdf)
+                    envio.Show()
+                    Application.DoEvents()
+                    envio.txtEmail.Text = "cliente@destino.example"
+                    Assert.Contains(Mensajes.Atendiendo(Sub() envio.btnEnviar.PerformClick()), Function(m) m.EndsWith("Correo enviado con exito."))
+                    envio.Close()
+                End Using
+                Assert.Contains(IO.Directory.GetFiles(carpeta, "*.eml").Select(Function(f) IO.File.ReadAllText(f)), Function(t) t.Contains("cotizacion.pdf") AndAlso t.Contains(propia))
             Finally
+                programa.Valor("DELETE FROM UsuarioMail WHERE idUsuario = @id", New SqlParameter("@id", CInt(idUsuario)))
                 servidor.Kill()
                 servidor.WaitForExit()
                 If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
@@ -165,6 +200,7 @@ Public Class ConfiguracionTests
         Finally
             programa.Valor("UPDATE Empresa SET MostrarMensajeRespaldo = @m WHERE idEmpresa = 1", New SqlParameter("@m", If(antes, DBNull.Value)))
             If respaldo IsNot Nothing AndAlso IO.File.Exists(respaldo) Then IO.File.Delete(respaldo)
+            If respaldo IsNot Nothing AndAlso Not IO.Directory.EnumerateFileSystemEntries(IO.Path.GetDirectoryName(respaldo)).Any() Then IO.Directory.Delete(IO.Path.GetDirectoryName(respaldo))
             Threading.Thread.CurrentThread.CurrentCulture = cultura
             Programa.IniciarSesion("a", "a")
         End Try

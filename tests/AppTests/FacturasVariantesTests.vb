@@ -151,6 +151,8 @@ Public Class FacturasVariantesTests
                           ' goes into the new invoice's XML.
                           fac.Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoTipoRelacion WHERE ClaveTipoRelacion = '04') INSERT INTO CatalogoTipoRelacion (ClaveTipoRelacion, TipoRelacion) VALUES ('04', 'Sustitución de los CFDI previos')")
                           Dim uuid As String = CStr(fac.Leer("SELECT UUID FROM Facturas WHERE idFactura = @p0", idFactura))
+                          ' An older stamped invoice with the same folio: the pick must keep the row clicked, not the first one of the folio.
+                          fac.Leer("INSERT INTO Facturas (idEmpresa, idTipoDocumento, Folio, Fecha, UUID, Estatus, Total) VALUES (1, @p0, 1, '20200101', @p1, 'A', 1)", d.idTipoDocumento, Guid.NewGuid().ToString().ToUpper())
                           Dim nueva As frmFacturaRestaurant33 = jalviTo.My.MyProject.Forms.frmFacturaRestaurant33
                           Try
                               nueva.Show()
@@ -161,7 +163,6 @@ Public Class FacturasVariantesTests
                                                                                                                    rel.cbTipoRelacion.SelectedValue = "04"
                                                                                                                    rel.txtFolio.Text = uuid
                                                                                                                    FacturacionTests.Manejador(rel, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(0, 0), rel.dgFacturas)
-                                                                                                                   IO.File.AppendAllText("/tmp/facvar-diag.txt", "id=" & nueva.txtidFactura.Text & " vis=" & nueva.Visible & " filas=" & rel.dgFacturas.Rows.Count & " uuid0=" & CStr(rel.dgFacturas.Rows(0).Cells("UUID").Value) & " want=" & uuid & " txtUUID=" & rel.txtUUID.Text & " det=" & rel.dgDetalle.Rows.Count & vbLf) 'DIAG
                                                                                                                    rel.btnAgregar.PerformClick()
                                                                                                                    rel.btnGuardar.PerformClick()
                                                                                                                End Sub)

@@ -421,6 +421,56 @@ Public Class PuntoVentaTests
         Assert.Equal(18.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
     End Sub
 
+    <Fact>
+    Public Sub UnPedidoDelClientePasaALaCajaYQuedaLigadoAlTicket()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idPedido As Integer = Id("INSERT INTO PedidosCliente (idEmpresa, idCliente, NumeroPedidoCliente, Fecha, SubTotalAntesDescuento, ImporteDescuento, ImporteIVA, ImporteIEPS, Estatus) " &
+                                    "SELECT 1, idCliente, 88, GETDATE(), 30, 0, 4.8, 0, 'A' FROM Predeterminados")
+        Leer("INSERT INTO PedidosClienteDetalle (idPedidoCliente, idProducto, Cantidad, Precio, PorcentajeDescuento, IvaDetalle, PorcientoIVA, PrecioFinal, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, DescuentoDetalle, TotalDetalle) " &
+             "SELECT @p0, idProducto, 3, 10, 0, 4.8, 0.16, 11.6, 30, 30, 0, 34.8 FROM Productos WHERE Identificador = @p1", idPedido, codigo)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() GetType(frmPuntodeVenta).GetMethod("frmPuntodeVenta_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(venta, {venta, New KeyEventArgs(Keys.Control Or Keys.D)}),
+                    Con(Of frmConvertirPedidoClienteEnTicket)(Sub(c)
+                                                                  c.dgDocumentos.CurrentCell = c.dgDocumentos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idPedidoCliente").Value) = idPedido).Cells("Pedido")
+                                                                  c.btnAceptar.PerformClick()
+                                                              End Sub))
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando(Nothing))
+        End Using
+        Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM PedidosCliente WHERE idPedidoCliente = @p0", idPedido))
+        Assert.Equal(34.8, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0 AND idTipoDocumento = @p1", idFactura, idTipoDocumento)), 2)
+        Assert.Equal(17.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+    End Sub
+
+    <Fact>
+    Public Sub UnTicketAnteriorSePrecargaYSeVendeOtraVez()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim idAnterior As Integer = VenderTicket(idTipoDocumento, codigo, "2")
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() GetType(frmPuntodeVenta).GetMethod("frmPuntodeVenta_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(venta, {venta, New KeyEventArgs(Keys.Control Or Keys.F)}),
+                    Con(Of frmPreCargarTicket)(Sub(p)
+                                                   p.cbTipoDocumento.SelectedValue = idTipoDocumento
+                                                   p.txtFolioFactura.Text = CStr(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idAnterior))
+                                                   p.btnAceptar.PerformClick()
+                                               End Sub))
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando(Nothing))
+        End Using
+        Dim idNuevo As Integer = CInt(Leer("SELECT MAX(idFactura) FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento))
+        Assert.NotEqual(idAnterior, idNuevo)
+        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idNuevo)), 2)
+        Assert.Equal(16.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
+    End Sub
+
     ''' <summary>A zone with one free table, and a waiter who may charge.</summary>
     Private Function NuevaMesa(ByRef idZona As Integer, ByRef idMesero As Integer) As Integer
         Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)

@@ -556,7 +556,7 @@ Public Class ReportesTests
         documento.Export(opciones)
     End Sub
 
-    Private Function NuevoCliente(ByVal nombre As String, Optional ByVal registro As Date = #1/1/2000#) As Integer
+    Friend Function NuevoCliente(ByVal nombre As String, Optional ByVal registro As Date = #1/1/2000#) As Integer
         Dim rfc As String = CatalogosTests.Unico("R").PadRight(12, "X"c).Substring(0, 12)
         programa.Valor("INSERT INTO Cliente (idEmpresa, Nombre, RFC, Estatus, FechaRegistro) VALUES (@e, @n, @r, 'A', @f)",
                        New SqlParameter("@e", DatosEmpresa.idEmpresa), New SqlParameter("@n", nombre & " " & rfc), New SqlParameter("@r", rfc), New SqlParameter("@f", registro))
@@ -564,7 +564,7 @@ Public Class ReportesTests
     End Function
 
     ''' <summary>A sale of the signed-in user (or the one given), with a folio, of the document type given or none.</summary>
-    Private Function NuevaVenta(ByVal idCliente As Integer, ByVal fecha As Date, ByVal total As Decimal, Optional ByVal estatus As String = "A",
+    Friend Function NuevaVenta(ByVal idCliente As Integer, ByVal fecha As Date, ByVal total As Decimal, Optional ByVal estatus As String = "A",
                                 Optional ByVal tipo As Integer = 0, Optional ByVal usuario As Integer = 0, Optional ByVal vendedor As Integer = 0) As Integer
         Return CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, idCliente, Fecha, Total, SubTotalConDescuento, Estatus, Folio, idTipoDocumento, idUsuario, idVendedor) VALUES (@e, @c, @f, @t, @t, @s, 1, @d, @u, @v); SELECT CAST(SCOPE_IDENTITY() AS int)",
                        New SqlParameter("@e", DatosEmpresa.idEmpresa), New SqlParameter("@c", idCliente), New SqlParameter("@f", fecha),
@@ -572,7 +572,7 @@ Public Class ReportesTests
                        New SqlParameter("@u", If(usuario = 0, idUsuario, usuario)), New SqlParameter("@v", If(vendedor = 0, DBNull.Value, CObj(vendedor)))))
     End Function
 
-    Private Function NuevoAgente() As Integer
+    Friend Function NuevoAgente() As Integer
         Return CInt(programa.Valor("INSERT INTO Comisionista (idEmpresa, Nombre, Porcentaje, Estatus) VALUES (@e, @n, 5, 'A'); SELECT CAST(SCOPE_IDENTITY() AS int)",
                                    New SqlParameter("@e", DatosEmpresa.idEmpresa), New SqlParameter("@n", CatalogosTests.Unico("Agente"))))
     End Function
@@ -582,13 +582,13 @@ Public Class ReportesTests
                        New SqlParameter("@f", idFactura), New SqlParameter("@p", idProducto), New SqlParameter("@c", cantidad), New SqlParameter("@u", precio))
     End Sub
 
-    Private Function NuevaFamilia(ByVal nombre As String) As Integer
+    Friend Function NuevaFamilia(ByVal nombre As String) As Integer
         Dim unico As String = CatalogosTests.Unico(nombre)
         Return CInt(programa.Valor("INSERT INTO TipoProducto (idEmpresa, Descripcion, TipoProducto) VALUES (@e, @n, @n); SELECT CAST(SCOPE_IDENTITY() AS int)",
                                    New SqlParameter("@e", DatosEmpresa.idEmpresa), New SqlParameter("@n", unico)))
     End Function
 
-    Private Function NuevoProducto(ByVal familia As Integer, ByVal precio As Decimal, ByVal costo As Decimal) As Integer
+    Friend Function NuevoProducto(ByVal familia As Integer, ByVal precio As Decimal, ByVal costo As Decimal) As Integer
         Dim clave As String = CatalogosTests.Unico("P")
         Return CInt(programa.Valor("IF NOT EXISTS (SELECT 1 FROM UnidadMedida WHERE ClaveUnidadMedida = 'H87') INSERT INTO UnidadMedida (UnidadMedida, ClaveUnidadMedida) VALUES ('Pieza','H87'); " &
                                    "INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioCompra, idTipoProducto, Estatus, idUnidadMedida) VALUES (@e, @n, @n, @p, @c, @t, 'A', (SELECT MIN(idUnidadMedida) FROM UnidadMedida WHERE ClaveUnidadMedida = 'H87')); SELECT CAST(SCOPE_IDENTITY() AS int)",
@@ -606,7 +606,7 @@ Public Class ReportesTests
     End Function
 
     ''' <summary>Shows a report form as its menu item does; the search its Load runs for the current month may say nothing.</summary>
-    Private Shared Sub Abrir(ByVal frm As Form)
+    Friend Shared Sub Abrir(ByVal frm As Form)
         Mensajes.Atendiendo(Sub()
                                 frm.Show()
                                 Application.DoEvents()
@@ -650,7 +650,7 @@ Public Class ReportesTests
     End Function
 
     ''' <summary>Picks the item of a filled combo whose value is the one given, as a user picks it from the list.</summary>
-    Private Shared Sub Elegir(ByVal combo As ComboBox, ByVal valor As Integer)
+    Friend Shared Sub Elegir(ByVal combo As ComboBox, ByVal valor As Integer)
         combo.SelectedIndex = combo.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r(combo.ValueMember)) = CStr(valor))
         Assert.NotEqual(-1, combo.SelectedIndex)
     End Sub

@@ -312,6 +312,34 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub AgentGoalShowsTheMonthsCommissionsAgainstTheGoal()
+        Dim nombre As String = "Meta" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim idComisionista As Integer = CInt(programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus, Meta, PorcientoPagoComisiones) VALUES (@n, @n, 1, @e, 'A', 100, 80); SELECT SCOPE_IDENTITY()",
+                                                           New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        programa.Valor("INSERT INTO FacturaComisionista (idfactura, idComisionista, ImporteComision, idUsuario, Fecha, Estatus, Nivel) VALUES (@f, @c, 90, @u, GETDATE(), 'A', '1')",
+                       New SqlParameter("@f", NuevaFactura(NuevoCliente(nombre), 116)), New SqlParameter("@c", idComisionista), New SqlParameter("@u", idUsuario))
+        Dim textos As New List(Of String)
+        Dim frm As frmComisionista = jalviTo.My.MyProject.Forms.frmComisionista
+        Try
+            frm.Show()
+            Assert.Equal({"Seleccione vendedor"}, Mensajes(Sub() Evento(frm.txtPrecioMeta, "OnDoubleClick", EventArgs.Empty)))
+            frm.btnBuscar.PerformClick()
+            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            frm.dgComisionistas.CurrentCell = frm.dgComisionistas.Rows(fila).Cells("Nombre")
+            Evento(frm.dgComisionistas, "OnCellClick", New DataGridViewCellEventArgs(frm.dgComisionistas.Columns("Nombre").Index, fila))
+            Modales(Sub() Evento(frm.txtPrecioMeta, "OnDoubleClick", EventArgs.Empty), Function(f)
+                                                                                          Dim meta As frmComisionistaMeta = TryCast(f, frmComisionistaMeta)
+                                                                                          If meta Is Nothing Then Return False
+                                                                                          textos.AddRange({meta.lblAcumulado.Text, meta.lblMensaje.Text})
+                                                                                          Return False
+                                                                                      End Function)
+        Finally
+            frm.Close()
+        End Try
+        Assert.Equal({Format(90, "c"), "META NO ALCANZADA PERO SUPERA EL 80%"}, textos)
+    End Sub
+
+    <Fact>
     Public Sub AgentTypeAddedFromTheAgentScreenIsOfferedAndADuplicateRefused()
         Dim tipo As String = "Tipo" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim textos As New List(Of String)
