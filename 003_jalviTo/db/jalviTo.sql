@@ -3237,8 +3237,10 @@ CREATE PROCEDURE dbo.SPRestaurantMeseroPermiso
     @idMesero int
 AS
 BEGIN
-    SELECT ISNULL(PuedeCobrar,0) AS PuedeCobrar, ISNULL(EditarArticulo,0) AS EditarArticulo, ISNULL(EliminarArticulo,0) AS EliminarArticulo,
-           ISNULL(Administrador,0) AS Administrador, ISNULL(PuedeImprimirCuenta,0) AS PuedeImprimirCuenta
+    -- As text: the permission combos (FillSiNo) hold '0' and '1'.
+    SELECT CONVERT(varchar(1), ISNULL(PuedeCobrar,0)) AS PuedeCobrar, CONVERT(varchar(1), ISNULL(EditarArticulo,0)) AS EditarArticulo,
+           CONVERT(varchar(1), ISNULL(EliminarArticulo,0)) AS EliminarArticulo, CONVERT(varchar(1), ISNULL(Administrador,0)) AS Administrador,
+           CONVERT(varchar(1), ISNULL(PuedeImprimirCuenta,0)) AS PuedeImprimirCuenta
       FROM RestaurantMeseros WHERE idMesero = @idMesero
 END
 GO
@@ -7799,8 +7801,8 @@ BEGIN
            C.RFC AS RFC,
            E.Nombre AS EmisorNombre,
            V.Nombre AS NombreVendedor,
-           CT.idProcesoTempladora AS idProcesoTempladora,
-           CT.Estatus AS Estatus,
+           CT.idProceso AS idProcesoTempladora,
+           PT.ClaveProcesoTempladora AS Estatus,
            ISNULL(PT.Color, 0) AS Color,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
            CONVERT(datetime, @FechaFinal) AS FechaFinal,
@@ -7810,12 +7812,12 @@ BEGIN
       LEFT JOIN Empresa E ON E.idEmpresa = CT.idEmpresa
       LEFT JOIN Comisionista V ON V.idComisionista = CT.idVendedor
       LEFT JOIN Facturas F ON F.idFactura = CT.idFactura
-      LEFT JOIN ProcesoTempladora PT ON PT.idProcesoTempladora = CT.idProcesoTempladora
+      LEFT JOIN ProcesoTempladora PT ON PT.idProcesoTempladora = CT.idProceso
      WHERE CT.idEmpresa = @idEmpresa
        AND CT.Fecha BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59'
        AND (ISNULL(@idVendedor,0) = 0 OR CT.idVendedor = @idVendedor)
        AND (ISNULL(@CotizacionesListar,'') = '' OR ',' + REPLACE(@CotizacionesListar,' ','') + ',' LIKE '%,' + CONVERT(varchar(20), CT.idCotizacion) + ',%')
-       AND (ISNULL(@idProceso,0) = 0 OR CT.idProcesoTempladora = @idProceso)
+       AND (ISNULL(@idProceso,0) = 0 OR CT.idProceso = @idProceso)
        AND (ISNULL(@Facturado,-1) = -1 OR (@Facturado = 1 AND ISNULL(CT.idFactura,0) <> 0) OR (@Facturado = 0 AND ISNULL(CT.idFactura,0) = 0))
        AND (ISNULL(@idCanal,0) = 0 OR CT.idCanal = @idCanal)
        AND (ISNULL(@idGiro,0) = 0 OR C.idGiroComercial = @idGiro)

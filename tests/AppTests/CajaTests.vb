@@ -141,8 +141,11 @@ Public Class CajaTests
         Dim folio As String = CStr(pv.Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
         Dim reporte As frmReporteTicketReimprimir = jalviTo.My.MyProject.Forms.frmReporteTicketReimprimir
         Try
-            reporte.Show()
-            Application.DoEvents()
+            ' Its first search takes the type named "Ticket", which these tests' types are not: its message is closed.
+            Dialogos.Cerrando(Sub()
+                                  reporte.Show()
+                                  Application.DoEvents()
+                              End Sub)
             reporte.cbTipoDocumento.SelectedValue = idTipoDocumento
             Assert.Empty(Dialogos.Cerrando(Sub() reporte.btnBuscar.PerformClick()))
             Assert.Equal(2, reporte.dgFacturas.Rows.Count)
@@ -161,6 +164,305 @@ Public Class CajaTests
             Assert.Equal({CObj(idFactura)}, impresos.Select(Function(x) CObj(CInt(x))).ToArray())
         Finally
             reporte.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnCobroDelTicketDesdeLaCajaSaleEnElReporteDeCobrosDelPuntoDeVenta()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idFactura As Integer = pv.VenderTicket(idTipoDocumento, codigo, "2")
+        Dim folio As String = CStr(pv.Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            PuntoVentaTests.Modales(Sub() venta.btnImprimir.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentareimprimir)(
+                    Sub(r)
+                        r.txtBuscar.Text = folio
+                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
+                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
+                        r.btnAceptar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnCobros.PerformClick(),
+                PuntoVentaTests.Con(Of frmCobros)(
+                    Sub(c)
+                        c.txtImporte.Text = "5"
+                        c.btnGuardar.PerformClick()
+                    End Sub))
+        End Using
+        Assert.Equal(idFactura, CInt(pv.Leer("SELECT idNotaVenta FROM Cobros WHERE idFactura = @p0 AND Cantidad = 5", idFactura)))
+
+        Dim reporte As frmReporteCobrosPuntoVenta = jalviTo.My.MyProject.Forms.frmReporteCobrosPuntoVenta
+        Try
+            Dialogos.Cerrando(Sub()
+                                  reporte.Show()
+                                  Application.DoEvents()
+                              End Sub)
+            reporte.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Assert.Empty(Dialogos.Cerrando(Sub() reporte.btnBuscar.PerformClick()))
+            Dim fila As DataGridViewRow = reporte.dgCobros.Rows.Cast(Of DataGridViewRow)().Single()
+            Assert.Equal(idFactura, CInt(fila.Cells("idFactura").Value))
+            Assert.Equal(5.0, CDbl(fila.Cells("Cantidad").Value))
+            Dim impresos As New List(Of Object)
+            PuntoVentaTests.Modales(Sub() reporte.btnImprimir.PerformClick(),
+                PuntoVentaTests.Con(Of frmImprimirReporteCobros)(
+                    Sub(i) impresos.AddRange(Vista(i.crCobros).Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Cantidad").Value))))
+            Assert.Equal({5.0}, impresos.Select(Function(x) CDbl(x)).ToArray())
+        Finally
+            reporte.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElReporteDeRecargasMuestraLosMovimientosDelDiaDeLaCuenta()
+        Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-recargas-" & Guid.NewGuid().ToString("N"))
+        Dim puerto As Integer = Programa.PuertoLibre()
+        Dim dll As String = GetType(CajaTests).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().
+            First(Function(a) a.Key = "RecargasStandIn").Value
+        Dim ajustes = jalviTo.My.MySettings.Default
+        Dim url As Object = ajustes("RecargasURL")
+        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False})
+            Try
+                Programa.EsperarPuerto(puerto, servidor)
+                ajustes("RecargasURL") = $"http://127.0.0.1:{puerto}/app/api/"
+                ' A new service knows no account: the company's earlier registration is dropped, so it registers again.
+                Using cn As New SqlClient.SqlConnection(StringConeccionTAyServicios)
+                    Using cmd As New SqlClient.SqlCommand("DELETE FROM SERVICIOS_Configuracion", cn)
+                        cn.Open()
+                        cmd.ExecuteNonQuery()
+                    End Using
+                End Using
+                Dim filas As New List(Of String)
+                Using cuenta As New frmRecargas
+                    cuenta.Show()
+                    Application.DoEvents()
+                    PuntoVentaTests.Modales(Sub() cuenta.btnRegistrar.PerformClick(),
+                        PuntoVentaTests.Con(Of frmRecargasRegistro)(
+                            Sub(r)
+                                r.txtNombre.Text = "Ana"
+                                r.txtApellidos.Text = "Pérez"
+                                r.txteMail.Text = "ana@tienda.example"
+                                r.txtTelefono.Text = "5512345678"
+                                r.btnRegistrarCuenta.PerformClick()
+                            End Sub))
+                    cuenta.cbBolsa.SelectedIndex = 0
+                    cuenta.txtImporte.Text = "80"
+                    Assert.Empty(PuntoVentaTests.Modales(Sub() cuenta.btnAbonar.PerformClick(), PuntoVentaTests.Todos()))
+                    Dim reporte = PuntoVentaTests.Modales(Sub() cuenta.btnReporte.PerformClick(),
+                        PuntoVentaTests.Con(Of frmRecargasReporte)(
+                            Sub(r)
+                                r.cbBolsa.SelectedValue = "1"
+                                r.btnBuscar.PerformClick()
+                                filas.AddRange(r.dgRecargaReporte.Rows.Cast(Of DataGridViewRow)().
+                                    Select(Function(x) $"{x.Cells("clCarrier").Value} {x.Cells("clAbono").Value} {x.Cells("clSaldoFinal").Value}"))
+                            End Sub))
+                    Assert.True(filas.Count = 1, String.Join(" | ", reporte.Concat(filas)))
+                End Using
+                Assert.Matches("^Abono 80(\.00?)? 80(\.00?)?$", filas.Single())
+            Finally
+                ajustes("RecargasURL") = url
+                servidor.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElAdministradorDelComanderoCargaYCambiaLosPermisosDeUnMesero()
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim mesero = Function(nombre As String, admin As Integer) CInt(pv.Leer("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) " &
+                                                                         "VALUES (@p0, 'A', 0, 1, @p1, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS int)", nombre, admin))
+        Dim idAdmin As Integer = mesero("Jefe " & n, 1)
+        Dim idMesero As Integer = mesero("Mesero " & n, 0)
+        fnDatosMesero(idAdmin)
+        Dim cargados As String = ""
+        Using mesas As New frmZonasMesas(idAdmin, "Jefe " & n)
+            mesas.Show()
+            Application.DoEvents()
+            Assert.True(mesas.btnMasOpciones.Visible)
+            PuntoVentaTests.Modales(Sub() mesas.btnMasOpciones.PerformClick(),
+                PuntoVentaTests.Todos(
+                    PuntoVentaTests.Con(Of frmMasOpciones)(
+                        Sub(o)
+                            o.cbMesero.SelectedValue = idMesero
+                            o.btnPermisos.PerformClick()
+                        End Sub),
+                    PuntoVentaTests.Con(Of frmMeserosPermisos)(
+                        Sub(p)
+                            cargados = $"{p.cbPuedeCobrar.Text} {p.cbPuedeImprimirCuenta.Text} {p.cbAdministrador.Text}"
+                            p.cbPuedeCobrar.SelectedValue = "1"
+                            p.cbEliminarArticulo.SelectedValue = "1"
+                            p.btnGuardarMenu.PerformClick()
+                        End Sub)))
+        End Using
+        Assert.Equal("No Si No", cargados)
+        Assert.Equal(1, CInt(pv.Leer("SELECT PuedeCobrar FROM RestaurantMeseros WHERE idMesero = @p0", idMesero)))
+        Assert.Equal(1, CInt(pv.Leer("SELECT EliminarArticulo FROM RestaurantMeseros WHERE idMesero = @p0", idMesero)))
+        Assert.Equal(0, CInt(pv.Leer("SELECT EditarArticulo FROM RestaurantMeseros WHERE idMesero = @p0", idMesero)))
+        Assert.Equal("1", DatosMesero.Administrador)
+    End Sub
+
+    <Fact>
+    Public Sub UnaComandaLlevaLaNotaDelPlatilloYSuModificadorSinPrecio()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idModificador As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", pv.Sembrar(idTipoDocumento)))
+        pv.Leer("INSERT INTO RestaurantModificadores (idProducto) VALUES (@p0)", idModificador)
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim nuevo = Function(sql As String, valores As Object()) CInt(pv.Leer(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", valores))
+        Dim idZona As Integer = nuevo("INSERT INTO RestaurantZonaMesas (Nombre, Estatus) VALUES (@p0, 'A')", {"Patio " & n})
+        Dim idMesero As Integer = nuevo("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) VALUES (@p0, 'A', 1, 1, 0, 0, 0)", {"Mesero " & n})
+        Dim idMesa As Integer = nuevo("INSERT INTO RestaurantMesas (Nombre, Estatus, idZona, cantidadPersonas) VALUES (@p0, 'A', @p1, 0)", {"Mesa " & n, idZona})
+        Dim boton = Function(panel As Control, tag As Integer) panel.Controls.OfType(Of Button)().Single(Function(b) CInt(b.Tag) = tag)
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero " & n)
+            mesas.Show()
+            Application.DoEvents()
+            boton(mesas.panelZonas, idZona).PerformClick()
+            boton(mesas.panelMesas, idMesa).PerformClick()
+            PuntoVentaTests.Modales(Sub() mesas.btnComanda.PerformClick(),
+                PuntoVentaTests.Todos(
+                    PuntoVentaTests.Con(Of frmCantidadPersonas)(Sub(p) p.btnAceptar.PerformClick()),
+                    PuntoVentaTests.Con(Of frmComandero)(
+                        Sub(c)
+                            c.txtBuscar.Text = codigo
+                            c.txtCantidad.Text = "3"
+                            c.btnAgregar.PerformClick()
+                            c.dgComanda.CurrentCell = c.dgComanda.Rows(0).Cells("clCantidad")
+                            c.btnObservaciones.PerformClick()
+                            c.btnModificadores.PerformClick()
+                            c.btnEnviar.PerformClick()
+                        End Sub),
+                    PuntoVentaTests.Con(Of frmRestaurantObservaciones)(
+                        Sub(o)
+                            o.txtReferencia.Text = "SIN HIELO"
+                            o.btnCerrar.PerformClick()
+                        End Sub),
+                    PuntoVentaTests.Con(Of frmRestaurantModificador)(Sub(m) boton(m.panelProductos, idModificador).PerformClick())))
+        End Using
+        Dim idCuenta As Integer = CInt(pv.Leer("SELECT idCuenta FROM RestaurantCuenta WHERE idMesa = @p0 AND Estatus = 'A'", idMesa))
+        Assert.Equal("SIN HIELO", CStr(pv.Leer("SELECT Observaciones FROM RestaurantComanda WHERE idCuenta = @p0 AND idProducto <> @p1", idCuenta, idModificador)))
+        Assert.Equal(0.0, CDbl(pv.Leer("SELECT PrecioFinal FROM RestaurantComanda WHERE idCuenta = @p0 AND idProducto = @p1", idCuenta, idModificador)))
+        Assert.Equal(34.8, CDbl(pv.Leer("SELECT Total FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub UnProductoConLotesSeVendePorLoteYSoloConLaCantidadCompleta()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+        Dim loteA As String = "LA" & codigo, loteB As String = "LB" & codigo
+        pv.Leer("INSERT INTO ProductosDetalle (idProducto, ACTIVO, Lote, ExistenciaDetalle, Caducidad) VALUES (@p0, 1, @p1, 5, '20300101'), (@p0, 1, @p2, 5, '20300101')", idProducto, loteA, loteB)
+        Dim dialogos As List(Of String)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            venta.txtIdentificador.Text = codigo
+            Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            venta.txtCantidad.Text = "3"
+            dialogos = PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaDetalleLote)(
+                    Sub(l)
+                        l.txtIdentificador.Text = loteA
+                        l.txtCantidad.Text = "2"
+                        l.btnGuardar.PerformClick()
+                        l.btnCerrar.PerformClick()
+                        l.txtIdentificador.Text = loteB
+                        l.txtCantidad.Text = "1"
+                        l.btnGuardar.PerformClick()
+                        l.btnCerrar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
+        End Using
+        Assert.Contains("No coinciden las cantidades ", dialogos)
+        Assert.Equal(3.0, CDbl(pv.Leer("SELECT ExistenciaDetalle FROM ProductosDetalle WHERE Lote = @p0", loteA)))
+        Assert.Equal(4.0, CDbl(pv.Leer("SELECT ExistenciaDetalle FROM ProductosDetalle WHERE Lote = @p0", loteB)))
+        Assert.Equal(17.0, CDbl(pv.Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", idProducto)))
+    End Sub
+
+    <Fact>
+    Public Sub LasSeriesVendidasQuedanInactivasConSuTicket()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+        Dim series As String() = {"S1" & codigo, "S2" & codigo, "S3" & codigo}
+        For Each serie As String In series
+            pv.Leer("INSERT INTO ProductosDetalle (idProducto, ACTIVO, Serie, FechaCapturaSerie) VALUES (@p0, 1, @p1, GETDATE())", idProducto, serie)
+        Next
+        Dim idFactura As Integer
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            venta.txtIdentificador.Text = codigo
+            Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            venta.txtCantidad.Text = "2"
+            PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaDetalleSerie)(
+                    Sub(d)
+                        For Each serie As String In series.Take(2)
+                            d.txtIdentificador.Text = serie
+                            d.btnGuardar.PerformClick()
+                        Next
+                        d.btnCerrar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
+            idFactura = CInt(pv.Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento))
+        End Using
+        Dim estado = Function(serie As String) $"{pv.Leer("SELECT ACTIVO FROM ProductosDetalle WHERE Serie = @p0", serie)} {pv.Leer("SELECT ISNULL(idFactura,0) FROM ProductosDetalle WHERE Serie = @p0", serie)}"
+        Assert.Equal({$"0 {idFactura}", $"0 {idFactura}", "1 0"}, series.Select(estado).ToArray())
+    End Sub
+
+    ''' <summary>Answers an InputBox with the text.</summary>
+    Private Shared Function Respondiendo(ByVal texto As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim caja As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                   If caja Is Nothing Then Return False
+                   f.BeginInvoke(Sub()
+                                     caja.Text = texto
+                                     f.DialogResult = DialogResult.OK
+                                 End Sub)
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub ElMeseroEntraAlComanderoConSuNumeroYUnNumeroDesconocidoSeRechaza()
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim idMesero As Integer = CInt(pv.Leer("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) " &
+                                               "VALUES (@p0, 'A', 0, 0, 0, 0, 0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Mesero " & n))
+        Dim restaurante As String = CStr(pv.Leer("SELECT ISNULL(ModuloRestaurante,'0') FROM CONTA_Configuracion WHERE idEmpresa = 1"))
+        pv.Leer("UPDATE CONTA_Configuracion SET ModuloRestaurante = '1' WHERE idEmpresa = 1")
+        ' The user is given the Punto de venta menu (tag 7) and its Comandero item (tag 78).
+        Dim usuario As Integer = idUsuario
+        Dim dados As New List(Of Integer)
+        For Each tag As Integer In {7, 78}
+            If CInt(pv.Leer("SELECT COUNT(*) FROM UsuarioPermisos WHERE idUsuario = @p0 AND tagMenu = @p1", usuario, tag)) = 0 Then
+                pv.Leer("INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@p0, @p1)", usuario, tag)
+                dados.Add(tag)
+            End If
+        Next
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal("a", "a")
+                Assert.Equal(Telerik.WinControls.ElementVisibility.Visible, principal.rmenuComandero.Visibility)
+                Assert.Contains("Mesero no existe.", PuntoVentaTests.Modales(Sub() InicioTests.Anfitrion(CType(principal.rmenuPrincipal, MenuStrip).Items, "rmenuComandero").PerformClick(), Respondiendo("999999")))
+                Dim mesas As String = Nothing
+                PuntoVentaTests.Modales(Sub() InicioTests.Anfitrion(CType(principal.rmenuPrincipal, MenuStrip).Items, "rmenuComandero").PerformClick(),
+                    PuntoVentaTests.Todos(Respondiendo(CStr(idMesero)),
+                                          PuntoVentaTests.Con(Of frmZonasMesas)(Sub(z) mesas = $"{z.btnMasOpciones.Visible} {z.btnCerrarCuenta.Visible}")))
+                Assert.Equal("False False", mesas)
+                Assert.Equal(CStr(idMesero), CStr(DatosMesero.idMesero))
+            End Using
+        Finally
+            pv.Leer("UPDATE CONTA_Configuracion SET ModuloRestaurante = @p0 WHERE idEmpresa = 1", restaurante)
+            ContaConfiguracion.ModuloRestaurante = restaurante
+            For Each tag As Integer In dados
+                pv.Leer("DELETE FROM UsuarioPermisos WHERE idUsuario = @p0 AND tagMenu = @p1", usuario, tag)
+            Next
         End Try
     End Sub
 

@@ -60,7 +60,7 @@ Public Class ObrasRentasTests
         Dim proveedor As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, RFC, Nombre) VALUES (1, @r, @n); SELECT SCOPE_IDENTITY()", New SqlParameter("@r", "PRO" & n), New SqlParameter("@n", "Cementera " & n)))
         Dim familia As Integer = CInt(programa.Valor("INSERT INTO TipoProducto (Descripcion, TipoProducto, idEmpresa) VALUES ('Materiales', 'Materiales', 1); SELECT SCOPE_IDENTITY()"))
         Dim producto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, idTipoProducto, Estatus) VALUES (1, @i, 'Varilla', @f, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@i", "VAR" & n), New SqlParameter("@f", familia)))
-        Dim documento As Integer = CInt(programa.Valor("INSERT INTO TipoDocumento (TipoDocumento) VALUES ('FACTURA'); SELECT SCOPE_IDENTITY()"))
+        Dim documento As Integer = CInt(programa.Valor("INSERT INTO TipoDocumento (TipoDocumento) VALUES (@t); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", "FACTURA " & n)))
         Dim compra As Integer = CInt(programa.Valor("INSERT INTO Compras (idEmpresa, idProveedor, idTipoDocumento, folio, Fecha, Total, Estatus, idObra) VALUES (1, @p, @d, 'C1', GETDATE(), 3000, 'A', @o); SELECT SCOPE_IDENTITY()",
                                                     New SqlParameter("@p", proveedor), New SqlParameter("@d", documento), New SqlParameter("@o", idObra)))
         programa.Valor("INSERT INTO ComprasDetalle (idCompra, idProducto, ImporteCompra) VALUES (@c, @p, 3000)", New SqlParameter("@c", compra), New SqlParameter("@p", producto))
@@ -169,7 +169,7 @@ Public Class ObrasRentasTests
         reporte.Show()
         Application.DoEvents()
         EnMexico(Sub() Assert.Empty(PuntoVentaTests.Modales(Sub() reporte.btnBuscar.PerformClick(), PuntoVentaTests.Todos())))
-        Dim fila As DataGridViewRow = reporte.dgPresupuestos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("identificador").Value) = "PRE" & n)
+        Dim fila As DataGridViewRow = reporte.dgPresupuestos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Convert.ToString(r.Cells("identificador").Value) = "PRE" & n)
         Assert.Equal(580.0, CDbl(fila.Cells("Total").Value))
         Assert.Equal(12.0, CDbl(fila.Cells("Existencia").Value))
         reporte.Close()
@@ -190,13 +190,285 @@ Public Class ObrasRentasTests
             Dim impreso As New List(Of String)
             PuntoVentaTests.Modales(Sub() ordenes.btnImprimir.PerformClick(), Function(f)
                                                                                   For Each v As CrystalDecisions.Windows.Forms.CrystalReportViewer In f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)()
-                                                                                      impreso.AddRange(v.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("NumeroOrdenTrabajo").Value & " " & r.Cells("ClienteNombre").Value))
+                                                                                      impreso.AddRange(v.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("NumeroOrdenTrabajo").Value) & " " & CStr(r.Cells("ClienteNombre").Value)))
                                                                                   Next
                                                                                   Return False
                                                                               End Function)
             Assert.Equal({orden & " Dentista " & orden}, impreso)
             ordenes.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ContractsDueReportListsOnlyTheLinesEndingInThePeriodAndPrintsThem()
+        EnMexico(AddressOf ContractsDueReportListsOnlyTheLinesEndingInThePeriodAndPrintsThemCuerpo)
+    End Sub
+
+    Private Sub ContractsDueReportListsOnlyTheLinesEndingInThePeriodAndPrintsThemCuerpo()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim cliente As Integer = CInt(programa.Valor("INSERT INTO Cliente (idEmpresa, Nombre, RFC) VALUES (1, @n, 'XAXX010101000'); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Arrendatario " & n)))
+        Dim factura As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, idCliente, Folio, Fecha, Total, Estatus) VALUES (1, @c, 3, GETDATE(), 2000, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", cliente)))
+        For Each fin As String In {"20310315", "20310415"}
+            Dim producto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Estatus) VALUES (1, @i, 'Renta', 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@i", fin & n)))
+            programa.Valor("INSERT INTO FacturasDetalle (idFactura, idProducto, Cantidad, TotalDetalle, FechaInicialContrato, FechaFinalContrato) VALUES (@f, @p, 1, 1000, '20300101', @fin)",
+                           New SqlParameter("@f", factura), New SqlParameter("@p", producto), New SqlParameter("@fin", fin))
+        Next
+        Dim reporte As frmReporteContratosProximosVencer = jalviTo.My.MyProject.Forms.frmReporteContratosProximosVencer
+        reporte.Show()
+        Application.DoEvents()
+        reporte.dtpFechaInicial.Value = New Date(2031, 3, 1)
+        reporte.dtpFechaFinal.Value = New Date(2031, 3, 31)
+        reporte.btnBuscar.PerformClick()
+        Dim listados = Function(g As DataGridView) g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("Identificador").Value)).Where(Function(i) i.EndsWith(n)).ToList()
+        Assert.Equal({"20310315" & n}, listados(reporte.dgCotizaciones))
+        Dim impreso As New List(Of String)
+        PuntoVentaTests.Modales(Sub() reporte.btnImprimir.PerformClick(), Function(f)
+                                                                             For Each v As CrystalDecisions.Windows.Forms.CrystalReportViewer In f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)()
+                                                                                 impreso.AddRange(listados(v.Controls.OfType(Of DataGridView)().Single()))
+                                                                             Next
+                                                                             Return False
+                                                                         End Function)
+        Assert.Equal({"20310315" & n}, impreso)
+        reporte.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PolicyIsMailedWithItsPdfOnlyOnceItIsPrinted()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim cliente As Integer = CInt(programa.Valor("INSERT INTO Cliente (idEmpresa, Nombre) VALUES (1, @n); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Asegurado " & n)))
+        Dim factura As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, idCliente, Serie, Folio, Estatus) VALUES (1, @c, 'P', 5, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", cliente)))
+        Dim pdf As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-polizas-" & n, "Poliza_" & n & ".pdf")
+        Dim numero As Integer = New Random().Next(100000, 999999)
+        programa.Valor("INSERT INTO Polizas (idFactura, Numero, FechaInicio, FechaFin, RutaPDF, Estatus) VALUES (@f, @n, '20260101', '20261231', @r, 'A')",
+                       New SqlParameter("@f", factura), New SqlParameter("@n", numero), New SqlParameter("@r", pdf))
+        Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-correo-" & n)
+        Dim puerto As Integer = Programa.PuertoLibre()
+        Dim dll As String = GetType(Programa).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = "SmtpStandIn").Value
+        Using servidor As Process = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {puerto} ""{carpeta}""") With {.UseShellExecute = False}),
+              renta As New frmRentaAnual
+            Try
+                Programa.EsperarPuerto(puerto, servidor)
+                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = 1; INSERT INTO EmpresaMail (idEmpresa, DireccionCorreo, SMTPHost, SMTPPort, Usuario, Contrasena, HabilitarSSL) VALUES (1, 'polizas@empresa.example', '127.0.0.1', @p, 'u', 'c', 0)",
+                               New SqlParameter("@p", CStr(puerto)))
+                fnDatosEmpresaMail(1)
+                renta.Show()
+                Application.DoEvents()
+                VerticalesTests.Elegir(renta.dgPolizas, "Numero", CStr(numero))
+                Dim enviar = Function() PuntoVentaTests.Modales(Sub() renta.btnMail.PerformClick(),
+                    PuntoVentaTests.Con(Of frmMailRentaAnual)(Sub(m)
+                                                                  m.txtEmail.Text = "asegurado@cliente.example"
+                                                                  m.btnEnviar.PerformClick()
+                                                              End Sub))
+                Assert.Contains("No se encuentra el archivo .pdf asociado a esta póliza. Mensaje no enviado", enviar())
+                Assert.False(IO.Directory.Exists(carpeta) AndAlso IO.Directory.GetFiles(carpeta, "*.eml").Any())
+                PuntoVentaTests.Modales(Sub() renta.btnImprimir.PerformClick(), PuntoVentaTests.Todos())
+                Assert.True(IO.File.Exists(pdf), pdf)
+                Assert.Contains("Correo enviado con exito.", enviar())
+                Dim eml As String = IO.File.ReadAllText(IO.Directory.GetFiles(carpeta, "*.eml").Single())
+                Assert.Contains("asegurado@cliente.example", eml)
+                Assert.Contains("Poliza_" & n & ".pdf", eml)
+            Finally
+                servidor.Kill()
+                servidor.WaitForExit()
+                programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = 1")
+                fnDatosEmpresaMail(1)
+                For Each d As String In {carpeta, IO.Path.GetDirectoryName(pdf)}
+                    If IO.Directory.Exists(d) Then IO.Directory.Delete(d, True)
+                Next
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TripOfATransportOrderNeedsItsOriginAndIsSavedForTheOrder()
+        EnMexico(AddressOf TripOfATransportOrderNeedsItsOriginAndIsSavedForTheOrderCuerpo)
+    End Sub
+
+    Private Sub TripOfATransportOrderNeedsItsOriginAndIsSavedForTheOrderCuerpo()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim proveedor As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, RFC, Nombre) VALUES (1, @r, @n); SELECT SCOPE_IDENTITY()", New SqlParameter("@r", "FLE" & n), New SqlParameter("@n", "Fletes " & n)))
+        Dim pedido As Integer = CInt(programa.Valor("INSERT INTO Pedidos (idEmpresa, idProveedor, NombreProveedor, NumeroPedido, Fecha, Total) VALUES (1, @p, @n, 1, GETDATE(), 0); SELECT SCOPE_IDENTITY()",
+                                                    New SqlParameter("@p", proveedor), New SqlParameter("@n", "Fletes " & n)))
+        Dim unidad As Integer = CInt(programa.Valor("INSERT INTO TransportistaUnidades (Unidad) VALUES (@u); SELECT SCOPE_IDENTITY()", New SqlParameter("@u", "Torton " & n)))
+        Dim orden As frmTransporteOrdenCompra = jalviTo.My.MyProject.Forms.frmTransporteOrdenCompra
+        orden.Show()
+        Application.DoEvents()
+        Mensajes.Atendiendo(Sub() orden.btnBuscar.PerformClick(), ventana:=Sub(f)
+                                                                                Dim b As frmBuscarTransporteOrdenCompra = CType(f, frmBuscarTransporteOrdenCompra)
+                                                                                b.txtBuscar.Text = "Fletes " & n
+                                                                                b.btnBuscar.PerformClick()
+                                                                                b.dgPedidos.CurrentCell = b.dgPedidos.Rows(0).Cells("NumeroPedido")
+                                                                                b.btnAceptar.PerformClick()
+                                                                            End Sub)
+        Assert.Equal(CStr(pedido), orden.txtidPedido.Text)
+        Dim viajes = Function() CInt(programa.Valor("SELECT COUNT(*) FROM PedidoViaje WHERE idPedido = @p", New SqlParameter("@p", pedido)))
+        Dim antes As Integer = -1
+        Dim avisos = PuntoVentaTests.Modales(Sub() orden.btnViajes.PerformClick(),
+            PuntoVentaTests.Con(Of frmPedidoViaje)(Sub(v)
+                                                       v.cbUnidad.SelectedValue = unidad
+                                                       v.txtDestino.Text = "Saltillo"
+                                                       v.txtFechaViaje.Text = "15/12/2026"
+                                                       Mensajes.Atendiendo(Sub() v.btnGuardar.PerformClick())
+                                                       antes = viajes()
+                                                       v.txtOrigen.Text = "Monterrey"
+                                                       v.txtDestino.Text = "Saltillo"
+                                                       v.txtFechaViaje.Text = "15/12/2026"
+                                                       v.cbUnidad.SelectedValue = unidad
+                                                       Mensajes.Atendiendo(Sub() v.btnGuardar.PerformClick())
+                                                       Assert.Equal({"Torton " & n}, v.dgPedidoViaje.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Unidad").Value)))
+                                                   End Sub))
+        Assert.Equal(0, antes)
+        Assert.Contains(avisos, Function(t) t.StartsWith("Por favor, revise la siguiente información"))
+        Assert.Equal("Saltillo", programa.Valor("SELECT Destino FROM PedidoViaje WHERE idPedido = @p AND idUnidad = @u", New SqlParameter("@p", pedido), New SqlParameter("@u", unidad)))
+        Assert.Equal(1, viajes())
+        orden.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VehicleReportsShowThePeriodsSoldAndDamagedHolograms()
+        EnMexico(AddressOf VehicleReportsShowThePeriodsSoldAndDamagedHologramsCuerpo)
+    End Sub
+
+    Private Sub VehicleReportsShowThePeriodsSoldAndDamagedHologramsCuerpo()
+        Dim folio As Integer = New Random().Next(10000000, 99999999)
+        Dim producto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Estatus) VALUES (1, @i, 'Holograma 00', 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@i", "HOL" & folio)))
+        Dim venta As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, Folio, Fecha, Total, Estatus) VALUES (1, 1, GETDATE(), 500, 'A'); SELECT SCOPE_IDENTITY()"))
+        programa.Valor("INSERT INTO FacturasDetalle (idFactura, idProducto, Cantidad, TotalDetalle, FolioHolograma) VALUES (@f, @p, 1, 500, @h)", New SqlParameter("@f", venta), New SqlParameter("@p", producto), New SqlParameter("@h", folio))
+        Dim lote As Integer = CInt(programa.Valor("INSERT INTO Hologramas (idEmpresa, idProducto, FechaEntrada, FolioInicial, FolioFinal) VALUES (1, @p, GETDATE(), @h, @h + 10); SELECT SCOPE_IDENTITY()", New SqlParameter("@p", producto), New SqlParameter("@h", folio)))
+        programa.Valor("INSERT INTO HologramasDanados (idHolograma, FolioDanado) VALUES (@l, @h + 1)", New SqlParameter("@l", lote), New SqlParameter("@h", folio))
+        Dim reportes As frmVehicularReportes = jalviTo.My.MyProject.Forms.frmVehicularReportes
+        reportes.Show()
+        Application.DoEvents()
+        Dim columna = Function(link As String, col As String) As List(Of String)
+                          Assert.Empty(PuntoVentaTests.Modales(Sub() FacturacionTests.Manejador(reportes, link, New LinkLabelLinkClickedEventArgs(Nothing)), PuntoVentaTests.Todos()))
+                          Dim grid As DataGridView = reportes.crVehicularReportes.Controls.OfType(Of DataGridView)().Single()
+                          Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) If(col Is Nothing, "", Convert.ToString(r.Cells(col).Value))).ToList()
+                      End Function
+        Assert.Contains(CStr(folio), columna("lnkDetalleHologramas_LinkClicked", "FolioHolograma"))
+        Assert.Contains(CStr(folio), columna("lnkCorteCaja_LinkClicked", "FolioHolograma"))
+        Assert.Contains(CStr(folio + 1), columna("lblHologramasDanados_LinkClicked", "FolioDanado"))
+        For Each link As String In {"lnkResumen_LinkClicked", "lnkConsolidado_LinkClicked", "lblReporteCartaMensual_LinkClicked"}
+            Assert.NotEmpty(columna(link, Nothing))
+        Next
+        reportes.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NotaryInvoiceIsSavedWithItsProvisionAndItsRelatedCfdi()
+        Using fac As New FacturacionTests(programa)
+            Dim d As FacturacionTests.Datos = fac.Sembrar()
+            fac.Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoTipoRelacion WHERE ClaveTipoRelacion = '04') INSERT INTO CatalogoTipoRelacion (ClaveTipoRelacion, TipoRelacion) VALUES ('04', 'Sustitución de los CFDI previos')")
+            fac.Leer("IF NOT EXISTS (SELECT 1 FROM NOTARIA_TipoInmueble WHERE ClaveTipoInmueble = '01') INSERT INTO NOTARIA_TipoInmueble (ClaveTipoInmueble, TipoInmueble) VALUES ('01', 'Terreno')")
+            Dim uuid As String = Guid.NewGuid().ToString().ToUpper()
+            Dim previa As Integer = CInt(fac.Leer("INSERT INTO Facturas (idEmpresa, Folio, Fecha, Total, Estatus, UUID) VALUES (1, 88, GETDATE(), 100, 'A', @p0); SELECT SCOPE_IDENTITY()", uuid))
+            Dim frm As frmFacturaNotaria33 = jalviTo.My.MyProject.Forms.frmFacturaNotaria33
+            frm.Show()
+            Application.DoEvents()
+            FacturacionTests.Mensajes(Sub()
+                                          frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+                                          FacturacionTests.Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+                                          frm.txtCodigoCliente.Text = d.RFC
+                                          FacturacionTests.Manejador(frm, "txtCodigoCliente_KeyPress", New KeyPressEventArgs(ChrW(13)), frm.txtCodigoCliente)
+                                          frm.cbUsoCfdi.SelectedValue = "G03"
+                                          frm.txtIdentificador.Text = d.Identificador
+                                          FacturacionTests.Manejador(frm, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)), frm.txtIdentificador)
+                                          frm.txtCantidad.Text = "1"
+                                          frm.btnAgregar.PerformClick()
+                                      End Sub)
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbMetodoPago.SelectedValue = "PUE"
+            frm.txtEscritura.Text = "7788"
+            PuntoVentaTests.Modales(Sub() FacturacionTests.Manejador(frm, "dgDetalle_CellContentClick", New DataGridViewCellEventArgs(frm.dgDetalle.Columns("clComplemento").Index, 0), frm.dgDetalle),
+                PuntoVentaTests.Con(Of frmComplementoNotaria33)(Sub(c)
+                                                                    c.cbTipoInmueble.SelectedValue = "01"
+                                                                    c.txtCalle.Text = "Hidalgo" : c.txtMunicipio.Text = "Zapopan" : c.txtEstado.Text = "14" : c.txtCodigoPostal.Text = "45100"
+                                                                    c.txtNumInstrumentoNotarial.Text = "7788" : c.txtFechaInstNotarial.Text = "10/12/2026"
+                                                                    c.txtMontoOperacion.Text = "900000" : c.txtSubtotal.Text = "100" : c.txtIVA.Text = "16"
+                                                                    c.txtNombreEnajenante.Text = "Vendedor" : c.txtRFCEnajenante.Text = "VEND010101AB1"
+                                                                    c.txtNombreAdquiriente.Text = "Comprador" : c.txtRFCAdquiriente.Text = "COMP010101AB1"
+                                                                    c.btnAceptar.PerformClick()
+                                                                End Sub))
+            PuntoVentaTests.Modales(Sub() frm.btnProvision.PerformClick(),
+                PuntoVentaTests.Con(Of frmFacturaNotariaProvision33)(Sub(p)
+                                                                         p.txtDerecho_Reg_Pub_Propiedad.Text = "3500" : p.txtAvaluos_Gastos.Text = "1200"
+                                                                         p.txtImpuesto_Traslado_Dominio.Text = "18000" : p.txtISR.Text = "0" : p.txtIVA.Text = "0"
+                                                                         p.txtTotal.Text = "22700"
+                                                                         p.btnGuardar.PerformClick()
+                                                                     End Sub))
+            Dim relacion As New List(Of String)
+            relacion.AddRange(PuntoVentaTests.Modales(Sub() frm.btnCFDiRelacionados.PerformClick(),
+                PuntoVentaTests.Con(Of frmCFDiRelacionadosNotaria33)(Sub(r)
+                                                                         r.btnAgregar.PerformClick()
+                                                                         r.cbTipoRelacion.SelectedValue = "0"
+                                                                         r.btnGuardar.PerformClick()
+                                                                         r.cbTipoRelacion.SelectedValue = "04"
+                                                                         r.txtFolio.Text = "88"
+                                                                         FacturacionTests.Manejador(r, "txtFolio_Enter", EventArgs.Empty, r.txtFolio)
+                                                                         Dim fila As DataGridViewRow = r.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells("UUID").Value) = uuid)
+                                                                         FacturacionTests.Manejador(r, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(0, fila.Index), r.dgFacturas)
+                                                                         r.btnAgregar.PerformClick()
+                                                                         r.btnGuardar.PerformClick()
+                                                                     End Sub)))
+            Assert.Contains("Debe seleccionar un comprobante", relacion)
+            Assert.Contains("Debe seleccionar el tipo de relación.", relacion)
+            Assert.Equal("04", frm.txtTipoRelacion.Text)
+
+            Assert.DoesNotContain(FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()), Function(m) m.Contains("Error"))
+            Dim idFactura As Integer = CInt(frm.txtidFacturaNotaria.Text)
+            Assert.Equal(22700D, CDec(fac.Leer("SELECT Total FROM FacturasNotaria_DatosProvision WHERE idFactura = @p0", idFactura)))
+            Assert.Equal(uuid, CStr(fac.Leer("SELECT UUID FROM FacturasCFDiRelacionados WHERE idFactura = @p0 AND idFacturaRelacionada = @p1", idFactura, previa)))
+            frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProcessNoteOfASaleNeedsItsTextAndIsListedWithItsUser()
+        Using pos As New PuntoVentaTests(programa)
+            Dim idTipoDocumento As Integer
+            Dim codigo As String = pos.Sembrar(idTipoDocumento)
+            Dim idFactura As Integer = pos.VenderTicket(idTipoDocumento, codigo, "1")
+            Dim reporte As frmReporteVentasPeriodo = jalviTo.My.MyProject.Forms.frmReporteVentasPeriodo
+            reporte.Show()
+            Application.DoEvents()
+            reporte.cbTipoDocumento.SelectedValue = idTipoDocumento
+            reporte.btnBuscar.PerformClick()
+            Dim fila As DataGridViewRow = reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idFactura").Value) = idFactura)
+            Dim notas = Function() CInt(programa.Valor("SELECT COUNT(*) FROM ObservacionesProcesos WHERE idFactura = @f", New SqlParameter("@f", idFactura)))
+            Dim antes As Integer = -1
+            Dim listadas As New List(Of String)
+            Dim avisos = PuntoVentaTests.Modales(Sub() FacturacionTests.Manejador(reporte, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(2, fila.Index), reporte.dgFacturas),
+                PuntoVentaTests.Con(Of frmObservacionesProceso)(Sub(o)
+                                                                    Mensajes.Atendiendo(Sub() o.btnGuardar.PerformClick())
+                                                                    antes = notas()
+                                                                    o.txtObservaciones.Text = "Vidrio con ralladura, repetir templado"
+                                                                    Mensajes.Atendiendo(Sub() o.btnGuardar.PerformClick())
+                                                                    listadas.AddRange(o.dgObservacionesProceso.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Observaciones").Value) & " / " & CStr(r.Cells("NombreCompleto").Value)))
+                                                                End Sub))
+            Assert.Equal(0, antes)
+            Assert.Contains(avisos, Function(t) t.StartsWith("Por favor, revise la siguiente información"))
+            Assert.Equal(1, notas())
+            Dim usuario As String = CStr(programa.Valor("SELECT NombreCompleto FROM Usuarios WHERE idUsuario = @u", New SqlParameter("@u", CInt(idUsuario))))
+            Assert.Equal({"Vidrio con ralladura, repetir templado / " & usuario}, listadas)
+            reporte.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PolicyClientIsFoundByNameAndTakenFromTheList()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim cliente As Integer = CInt(programa.Valor("INSERT INTO Cliente (idEmpresa, Nombre, RFC) VALUES (1, @n, @r); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Contratante " & n), New SqlParameter("@r", "CON" & n.Substring(0, 6) & "AB1")))
+        Dim polizas As frmPolizasCliente = jalviTo.My.MyProject.Forms.frmPolizasCliente
+        polizas.Show()
+        Application.DoEvents()
+        Assert.Equal({"Debe seleccionar una cotización."}, PuntoVentaTests.Modales(Sub() polizas.btnImprimir.PerformClick(), PuntoVentaTests.Todos()))
+        polizas.txtCodigoCliente.Text = "Contratante " & n
+        Dim fila As DataGridViewRow = polizas.dgClientes.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.Equal(cliente, CInt(fila.Cells("idCliente").Value))
+        FacturacionTests.Manejador(polizas, "dgClientes_CellContentClick", New DataGridViewCellEventArgs(1, fila.Index), polizas.dgClientes)
+        Assert.Equal("CON" & n.Substring(0, 6) & "AB1", polizas.txtCodigoCliente.Text)
+        Assert.Equal("Contratante " & n, polizas.txtNombreCliente.Text)
+        Assert.Equal(CStr(cliente), polizas.arrDatosCliente(0))
+        polizas.Close()
     End Sub
 
 End Class

@@ -956,7 +956,7 @@ Public Class VentasTests
     End Function
 
     ''' <summary>Raises a control's event as Windows does (its protected On... method).</summary>
-    Private Shared Sub Evento(ByVal control As Control, ByVal metodo As String, ByVal args As EventArgs)
+    Friend Shared Sub Evento(ByVal control As Control, ByVal metodo As String, ByVal args As EventArgs)
         control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
     End Sub
 
@@ -976,7 +976,7 @@ Public Class VentasTests
     End Function
 
     ''' <summary>The texts of a grid column in a form (the report viewer's grid included).</summary>
-    Private Shared Function Celdas(ByVal raiz As Control, ByVal columna As String) As List(Of String)
+    Friend Shared Function Celdas(ByVal raiz As Control, ByVal columna As String) As List(Of String)
         Dim textos As New List(Of String)
         Dim g As DataGridView = TryCast(raiz, DataGridView)
         If g IsNot Nothing AndAlso g.Columns.Contains(columna) Then
@@ -989,7 +989,7 @@ Public Class VentasTests
     End Function
 
     ''' <summary>Runs an action and returns the texts of the message boxes it shows, answering each with the button given or its first one.</summary>
-    Private Shared Function Mensajes(ByVal action As Action, Optional ByVal boton As String = Nothing) As List(Of String)
+    Friend Shared Function Mensajes(ByVal action As Action, Optional ByVal boton As String = Nothing) As List(Of String)
         Dim textos As New List(Of String)
         Modales(action, Function(f)
                             Dim campo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -1005,7 +1005,7 @@ Public Class VentasTests
 
     ''' <summary>Runs an action; each modal form it opens is handed to the inspector, then closed unless the inspector closed it
     ''' (the dialogs the inspector itself opens are left to it).</summary>
-    Private Shared Sub Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean))
+    Friend Shared Sub Modales(ByVal action As Action, ByVal inspector As Func(Of Form, Boolean))
         Dim antes As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim vistos As New HashSet(Of Form)
         Dim ocupado As Boolean = False
