@@ -92,7 +92,7 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
-    Public Sub LaCuentaDeCorreoDeLaEmpresaSeGuardaYEnviaElCorreoDePrueba()
+    Public Sub LasCuentasDeCorreoDeLaEmpresaYDelUsuarioSeGuardanYEnvianDesdeEllas()
         Dim direccion As String = CatalogosTests.Unico("ventas").ToLower() & "@empresa.example"
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-correo-" & Guid.NewGuid().ToString("N"))
         Dim puerto As Integer = Programa.PuertoLibre()
