@@ -388,6 +388,8 @@ public sealed class Typer
         {
             SelectScalarExpression x when x.ColumnName != null => x.ColumnName.Value,
             SelectScalarExpression { Expression: ColumnReferenceExpression c } => c.MultiPartIdentifier.Identifiers[^1].Value,
+            // A column in parentheses, as in DISTINCT(BolsaID), keeps the column's name.
+            SelectScalarExpression { Expression: ParenthesisExpression { Expression: ColumnReferenceExpression pc } } => pc.MultiPartIdentifier.Identifiers[^1].Value,
             _ => ""
         }).ToArray();
     }

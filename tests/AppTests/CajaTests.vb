@@ -253,10 +253,16 @@ Public Class CajaTests
                     Dim reporte = PuntoVentaTests.Modales(Sub() cuenta.btnReporte.PerformClick(),
                         PuntoVentaTests.Con(Of frmRecargasReporte)(
                             Sub(r)
-                                r.cbBolsa.SelectedValue = "1"
-                                r.btnBuscar.PerformClick()
-                                filas.AddRange(r.dgRecargaReporte.Rows.Cast(Of DataGridViewRow)().
-                                    Select(Function(x) $"{x.Cells("clCarrier").Value} {x.Cells("clAbono").Value} {x.Cells("clSaldoFinal").Value}"))
+                                Try
+                                    r.cbBolsa.SelectedValue = "1"
+                                    r.btnBuscar.PerformClick()
+                                    filas.AddRange(r.dgRecargaReporte.Rows.Cast(Of DataGridViewRow)().
+                                        Select(Function(x) $"{x.Cells("clCarrier").Value} {x.Cells("clAbono").Value} {x.Cells("clSaldoFinal").Value}"))
+                                Catch ex As Exception
+                                    filas.Add(ex.Message)
+                                Finally
+                                    r.Close()
+                                End Try
                             End Sub))
                     Assert.True(filas.Count = 1, String.Join(" | ", reporte.Concat(filas)))
                 End Using

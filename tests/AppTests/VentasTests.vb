@@ -256,7 +256,7 @@ Public Class VentasTests
 
             frm.btnLimpiar.PerformClick()
             frm.btnBuscar.PerformClick()
-            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = codigo).Index
+            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) codigo.Equals(r.Cells("CodigoComisionista").Value)).Index
             frm.dgComisionistas.CurrentCell = frm.dgComisionistas.Rows(fila).Cells("Nombre")
             Evento(frm.dgComisionistas, "OnCellClick", New DataGridViewCellEventArgs(frm.dgComisionistas.Columns("Nombre").Index, fila))
             Modales(Sub() Evento(frm, "OnKeyDown", New KeyEventArgs(Keys.F5)), Function(f)
@@ -290,7 +290,7 @@ Public Class VentasTests
         Try
             frm.Show()
             frm.btnBuscar.PerformClick()
-            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) nombre.Equals(r.Cells("CodigoComisionista").Value)).Index
             Modales(Sub() Evento(frm.dgComisionistas, "OnCellContentClick", New DataGridViewCellEventArgs(frm.dgComisionistas.Columns("clDocumentos").Index, fila)),
                     Function(f)
                         Dim documentos As frmComisionistaDocumentos = TryCast(f, frmComisionistaDocumentos)
@@ -324,7 +324,7 @@ Public Class VentasTests
             frm.Show()
             Assert.Equal({"Seleccione vendedor"}, Mensajes(Sub() Evento(frm.txtPrecioMeta, "OnDoubleClick", EventArgs.Empty)))
             frm.btnBuscar.PerformClick()
-            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            Dim fila As Integer = frm.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) nombre.Equals(r.Cells("CodigoComisionista").Value)).Index
             frm.dgComisionistas.CurrentCell = frm.dgComisionistas.Rows(fila).Cells("Nombre")
             Evento(frm.dgComisionistas, "OnCellClick", New DataGridViewCellEventArgs(frm.dgComisionistas.Columns("Nombre").Index, fila))
             Modales(Sub() Evento(frm.txtPrecioMeta, "OnDoubleClick", EventArgs.Empty), Function(f)
@@ -420,7 +420,7 @@ Public Class VentasTests
         Try
             catalogo.Show()
             catalogo.btnBuscar.PerformClick()
-            Dim fila As Integer = catalogo.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("CodigoComisionista").Value) = nombre).Index
+            Dim fila As Integer = catalogo.dgComisionistas.Rows.Cast(Of DataGridViewRow)().First(Function(r) nombre.Equals(r.Cells("CodigoComisionista").Value)).Index
             Modales(Sub() Evento(catalogo.dgComisionistas, "OnCellContentClick", New DataGridViewCellEventArgs(catalogo.dgComisionistas.Columns("clReporte").Index, fila)),
                     Function(f)
                         reporte = TryCast(f, frmComisionistaReporte)
