@@ -472,4 +472,123 @@ Public Class CajaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnMeseroSinPermisoNoEditaNiEliminaLoEnviadoYConElPermisoLoCancela()
+        Dim idTipoDocumento As Integer
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", pv.Sembrar(idTipoDocumento)))
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim nuevo = Function(sql As String, valores As Object()) CInt(pv.Leer(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", valores))
+        Dim idZona As Integer = nuevo("INSERT INTO RestaurantZonaMesas (Nombre, Estatus) VALUES (@p0, 'A')", {"Terraza " & n})
+        Dim idMesero As Integer = nuevo("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) VALUES (@p0, 'A', 0, 0, 0, 0, 0)", {"Mesero " & n})
+        Dim idMesa As Integer = nuevo("INSERT INTO RestaurantMesas (Nombre, Estatus, idZona, cantidadPersonas) VALUES (@p0, 'A', @p1, 2)", {"Mesa " & n, idZona})
+        Dim idCuenta As Integer = nuevo("INSERT INTO RestaurantCuenta (Estatus, idMesa, idFactura, Fecha, NumeroCuenta, Total, idMesero, NombreTicket, idUsuario) VALUES ('A', @p0, 0, GETDATE(), '', 20, @p1, '', 1)", {idMesa, idMesero})
+        Dim idComanda As Integer = nuevo("INSERT INTO RestaurantComanda (idCuenta, Estatus, idProducto, Cantidad, PrecioFinal, Observaciones) VALUES (@p0, 'A', @p1, 2, 10, '')", {idCuenta, idProducto})
+        Dim boton = Function(panel As Control, tag As Integer) panel.Controls.OfType(Of Button)().Single(Function(b) CInt(b.Tag) = tag)
+        ' The waiter opens the table's comanda and, on its sent line, presses Editar and Eliminar (or Eliminar and Enviar).
+        Dim comanda = Function(botones As Func(Of frmComandero, Telerik.WinControls.UI.RadButton())) As List(Of String)
+                          fnDatosMesero(idMesero)
+                          Using mesas As New frmZonasMesas(idMesero, "Mesero " & n)
+                              mesas.Show()
+                              Application.DoEvents()
+                              boton(mesas.panelZonas, idZona).PerformClick()
+                              boton(mesas.panelMesas, idMesa).PerformClick()
+                              Return PuntoVentaTests.Modales(Sub() mesas.btnComanda.PerformClick(),
+                                  PuntoVentaTests.Con(Of frmComandero)(
+                                      Sub(c)
+                                          c.dgComanda.CurrentCell = c.dgComanda.Rows(0).Cells("clCantidad")
+                                          For Each b As Telerik.WinControls.UI.RadButton In botones(c)
+                                              b.PerformClick()
+                                          Next
+                                          If c.Visible Then c.btnCerrar.PerformClick()
+                                      End Sub))
+                          End Using
+                      End Function
+        Dim negados As List(Of String) = comanda(Function(c) {c.btnEditar, c.btnEliminar})
+        Assert.Contains("No tiene permiso para editar artículos enviados.", negados)
+        Assert.Contains("No tiene permiso para eliminar artículos enviados.", negados)
+        Assert.Equal("A", CStr(pv.Leer("SELECT Estatus FROM RestaurantComanda WHERE idComanda = @p0", idComanda)))
+        pv.Leer("UPDATE RestaurantMeseros SET EliminarArticulo = 1 WHERE idMesero = @p0", idMesero)
+        comanda(Function(c) {c.btnEliminar, c.btnEnviar})
+        Assert.Equal("C", CStr(pv.Leer("SELECT Estatus FROM RestaurantComanda WHERE idComanda = @p0", idComanda)))
+        Assert.Equal(0.0, CDbl(pv.Leer("SELECT Total FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)))
+    End Sub
+
+    <Fact>
+    Public Sub LasOperacionesDeCajaDelDiaSeImprimen()
+        Dim idTipoDocumento As Integer
+        pv.Sembrar(idTipoDocumento)
+        Dim concepto As String = "Retiro " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim impresos As New List(Of String)
+        Using frm As New frmOperacionesCaja
+            frm.Show()
+            Application.DoEvents()
+            frm.cbOperacion.SelectedIndex = frm.cbOperacion.FindStringExact("Retiro de efectivo")
+            frm.txtConcepto.Text = concepto
+            frm.txtImporte.Text = "42.50"
+            Assert.Empty(PuntoVentaTests.Modales(Sub() frm.btnGuardar.PerformClick(), PuntoVentaTests.Todos()))
+            PuntoVentaTests.Modales(Sub() frm.btnImprimir.PerformClick(),
+                PuntoVentaTests.Con(Of frmImprimirOperacionesCaja)(
+                    Sub(i) impresos.AddRange(Vista(i.crPedidoCliente).Rows.Cast(Of DataGridViewRow)().
+                        Where(Function(r) CStr(r.Cells("NotaVenta").Value) = concepto).
+                        Select(Function(r) $"{r.Cells("Operacion").Value} {CDbl(r.Cells("ImporteNeto").Value)}"))))
+        End Using
+        Assert.Equal({"Retiro de efectivo -42.5"}, impresos.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub UnProductoConTallasSeVendePorTallaYColorYSoloConLaCantidadCompleta()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+        Dim nuevo = Function(talla As String) CInt(pv.Leer("INSERT INTO ProductosTallaColor (idProducto, idTalla, idColor, ExistenciaTallaColor) VALUES (@p0, @p1, 'Rojo', 5); SELECT CAST(SCOPE_IDENTITY() AS int)", idProducto, talla))
+        Dim chica As Integer = nuevo("CH"), mediana As Integer = nuevo("M")
+        Dim dialogos As List(Of String)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            venta.txtIdentificador.Text = codigo
+            Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            venta.txtCantidad.Text = "3"
+            dialogos = PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaDetalleTalla)(
+                    Sub(t)
+                        t.dgDocumentos.Rows(0).Cells("Cantidad").Value = 2
+                        t.btnAceptar.PerformClick()
+                        t.dgDocumentos.Rows(1).Cells("Cantidad").Value = 1
+                        t.btnAceptar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
+        End Using
+        Assert.Contains("No coinciden las cantidades ", dialogos)
+        Dim existencia = Function(id As Integer) CDbl(pv.Leer("SELECT ExistenciaTallaColor FROM ProductosTallaColor WHERE idProductoTallaColor = @p0", id))
+        Assert.Equal({3.0, 4.0}, {existencia(chica), existencia(mediana)})
+        Assert.Equal(17.0, CDbl(pv.Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", idProducto)))
+    End Sub
+
+    <Fact>
+    Public Sub LaCuentaDelTicketEnCursoSeImprimeConSusRenglones()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Agregar(venta, codigo, "2")
+            Dim idTicket As Integer = CInt(venta.txtidTicketPendiente.Text)
+            Assert.Equal(2.0, CDbl(pv.Leer("SELECT Cantidad FROM TicketPendienteDetalle WHERE idTicketPendiente = @p0", idTicket)))
+            ' F10: frmImprimirCuentaTicket reads the account (SPCuentaTicket) and prints it without a dialog; the
+            ' till skips it for the RFC AAA010101AAA, the test company's, so another is set meanwhile.
+            Dim rfc As String = DatosEmpresa.RFC
+            DatosEmpresa.RFC = "BBB010101BBB"
+            Try
+                Assert.Empty(PuntoVentaTests.Modales(Sub() Evento(venta, "frmPuntodeVenta_KeyUp", New KeyEventArgs(Keys.F10)), PuntoVentaTests.Todos()))
+            Finally
+                DatosEmpresa.RFC = rfc
+            End Try
+        End Using
+    End Sub
+
 End Class
