@@ -591,4 +591,142 @@ Public Class CajaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnComplementoSeCobraEnLaCuentaAlPrecioDeSuProducto()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idComplemento As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", pv.Sembrar(idTipoDocumento)))
+        pv.Leer("INSERT INTO RestaurantComplementos (idProducto) VALUES (@p0)", idComplemento)
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim nuevo = Function(sql As String, valores As Object()) CInt(pv.Leer(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", valores))
+        Dim idZona As Integer = nuevo("INSERT INTO RestaurantZonaMesas (Nombre, Estatus) VALUES (@p0, 'A')", {"Terraza " & n})
+        Dim idMesero As Integer = nuevo("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) VALUES (@p0, 'A', 1, 1, 0, 0, 0)", {"Mesero " & n})
+        Dim idMesa As Integer = nuevo("INSERT INTO RestaurantMesas (Nombre, Estatus, idZona, cantidadPersonas) VALUES (@p0, 'A', @p1, 0)", {"Mesa " & n, idZona})
+        Dim boton = Function(panel As Control, tag As Integer) panel.Controls.OfType(Of Button)().Single(Function(b) CInt(b.Tag) = tag)
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero " & n)
+            mesas.Show()
+            Application.DoEvents()
+            boton(mesas.panelZonas, idZona).PerformClick()
+            boton(mesas.panelMesas, idMesa).PerformClick()
+            PuntoVentaTests.Modales(Sub() mesas.btnComanda.PerformClick(),
+                PuntoVentaTests.Todos(
+                    PuntoVentaTests.Con(Of frmCantidadPersonas)(Sub(p) p.btnAceptar.PerformClick()),
+                    PuntoVentaTests.Con(Of frmComandero)(
+                        Sub(c)
+                            c.txtBuscar.Text = codigo
+                            c.txtCantidad.Text = "2"
+                            c.btnAgregar.PerformClick()
+                            c.dgComanda.CurrentCell = c.dgComanda.Rows(0).Cells("clCantidad")
+                            c.btnComplementos.PerformClick()
+                            c.btnEnviar.PerformClick()
+                        End Sub),
+                    PuntoVentaTests.Con(Of frmRestaurantComplemento)(Sub(m) boton(m.panelProductos, idComplemento).PerformClick())))
+        End Using
+        Dim idCuenta As Integer = CInt(pv.Leer("SELECT idCuenta FROM RestaurantCuenta WHERE idMesa = @p0 AND Estatus = 'A'", idMesa))
+        Assert.Equal(11.6, CDbl(pv.Leer("SELECT PrecioFinal FROM RestaurantComanda WHERE idCuenta = @p0 AND idProducto = @p1", idCuenta, idComplemento)), 2)
+        Assert.Equal(34.8, CDbl(pv.Leer("SELECT Total FROM RestaurantCuenta WHERE idCuenta = @p0", idCuenta)), 2)
+    End Sub
+
+    <Fact>
+    Public Sub UnSimilarSustituyeAlProductoDelRenglonConSuPrecio()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+        Dim idSimilar As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", pv.Sembrar(idTipoDocumento)))
+        pv.Leer("UPDATE Productos SET Precio = 20, PrecioConIVA = 23.2 WHERE idProducto = @p0", idSimilar)
+        pv.Leer("INSERT INTO ProductoSimilar (idProducto, idProductoSimilarHijo) VALUES (@p0, @p1)", idProducto, idSimilar)
+        Dim dialogos As List(Of String)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            Agregar(venta, codigo, "2")
+            venta.dgDetalle.CurrentCell = venta.dgDetalle.Rows(0).Cells("clProducto")
+            dialogos = PuntoVentaTests.Modales(Sub() venta.btnSimilares.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaProductoSimilares)(
+                    Sub(f)
+                        f.btnAgregar.PerformClick()
+                        f.dgProductoSimilar.Rows(0).Selected = True
+                        f.btnAgregar.PerformClick()
+                    End Sub))
+            Assert.Equal(1, venta.dgDetalle.Rows.Count)
+            Assert.Equal(idSimilar, CInt(venta.dgDetalle.Rows(0).Cells("clidProducto").Value))
+            Assert.Equal(2.0, CDbl(venta.dgDetalle.Rows(0).Cells("clCantidad").Value))
+            Assert.Equal(40.0, CDbl(venta.dgDetalle.Rows(0).Cells("clTotal").Value), 2)
+        End Using
+        Assert.Contains("Debe seleccionar un similar.", dialogos)
+    End Sub
+
+    <Fact>
+    Public Sub LasPestanasDeLaCajaTomanSusNombresSoloConUnoPorPestana()
+        Dim idTipoDocumento As Integer
+        pv.Sembrar(idTipoDocumento)
+        pv.Leer("DELETE FROM NombrePestanaPuntoventa")
+        Dim antes As String = ContaConfiguracion.CantidadTickets
+        Dim dialogos As List(Of String)
+        Dim pestanas As String()
+        Try
+            ContaConfiguracion.CantidadTickets = "2"
+            Using caja As New frmContenedorPuntoVenta
+                caja.Show()
+                Application.DoEvents()
+                dialogos = PuntoVentaTests.Modales(Sub() caja.btnNombres.PerformClick(),
+                    PuntoVentaTests.Con(Of frmNombrePestanaPuntoventa)(
+                        Sub(f)
+                            For Each nombre As String In {"Mostrador", "Barra"}
+                                f.btnLimpiar.PerformClick()
+                                f.txtNombrePestanaPuntoventa.Text = nombre
+                                f.btnGuardar.PerformClick()
+                                f.btnCerrar.PerformClick()
+                            Next
+                        End Sub))
+                pestanas = caja.tabVentas.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToArray()
+            End Using
+        Finally
+            ContaConfiguracion.CantidadTickets = antes
+            pv.Leer("DELETE FROM NombrePestanaPuntoventa")
+        End Try
+        Assert.Contains("Debe capturar un nombre para cada pestaña. Son 2", dialogos)
+        Assert.Equal({"Mostrador", "Barra"}, pestanas)
+    End Sub
+
+    <Fact>
+    Public Sub ElConteoDeBilletesSumaLasDenominacionesYSeGuarda()
+        Dim idTipoDocumento As Integer
+        pv.Sembrar(idTipoDocumento)
+        Dim total As String
+        Using billetes As New Billetes
+            billetes.Show()
+            Application.DoEvents()
+            billetes.txt1000.Text = "2"
+            billetes.txt50.Text = "3"
+            billetes.txtc50.Text = "3"
+            billetes.btnImprimir.PerformClick()
+            total = billetes.txtTotal.Text
+        End Using
+        Assert.Equal(Format(2151.5D, "$#,####.00"), total)
+        Assert.Equal(2000.0, CDbl(pv.Leer("SELECT TOP 1 MilTotal FROM Billetes ORDER BY idBillete DESC")))
+        Assert.Equal(1.5, CDbl(pv.Leer("SELECT TOP 1 [50CtvTotal] FROM Billetes ORDER BY idBillete DESC")))
+    End Sub
+
+    <Fact>
+    Public Sub F1EnLaCajaAbreLaAyudaDeSusTeclas()
+        Dim idTipoDocumento As Integer
+        pv.Sembrar(idTipoDocumento)
+        Dim ayuda As String = ""
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            PuntoVentaTests.Modales(Sub() Evento(caja.VentaActiva, "frmPuntodeVenta_KeyUp", New KeyEventArgs(Keys.F1)),
+                PuntoVentaTests.Con(Of frmAyudaPuntoVenta)(
+                    Sub(a)
+                        ayuda = a.txtAyuda.Text
+                        a.btnCerrar.PerformClick()
+                    End Sub))
+        End Using
+        Assert.Contains("F3      Verificador de precios", ayuda)
+    End Sub
+
 End Class
