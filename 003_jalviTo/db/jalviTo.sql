@@ -2355,6 +2355,19 @@ CREATE TABLE dbo.RestaurantZonasImpresion (
 )
 GO
 
+CREATE UNIQUE INDEX idx_RestaurantZonaMesas ON dbo.RestaurantZonaMesas (Nombre)
+GO
+CREATE UNIQUE INDEX idx_RestaurantMesas ON dbo.RestaurantMesas (idZona, Nombre)
+GO
+CREATE UNIQUE INDEX idx_RestaurantMeseros ON dbo.RestaurantMeseros (Nombre)
+GO
+CREATE UNIQUE INDEX idx_RestaurantZonasImpresion ON dbo.RestaurantZonasImpresion (Nombre)
+GO
+CREATE UNIQUE INDEX idx_RestaurantComplementos ON dbo.RestaurantComplementos (idProducto)
+GO
+CREATE UNIQUE INDEX idx_RestaurantModificadores ON dbo.RestaurantModificadores (idProducto)
+GO
+
 CREATE TABLE dbo.RET_CatalogoRetencion (
     ClaveRetencion varchar(20) NOT NULL PRIMARY KEY,
     DescripcionRetencion varchar(250) NULL

@@ -144,6 +144,21 @@ Partial Module ModuleGenerales
         End Using
     End Sub
 
+    ''' <summary>The company's active products, for the restaurant's complement and modifier catalogs.</summary>
+    Public Sub FillProductos(ctrlList As ListControl)
+        Using cn As New SqlConnection(ModuleGenerales.StringConection)
+            Try
+                ctrlList.DataSource = LoadDataSet("select 0 as idProducto,'--Seleccione Producto--' as Producto UNION " &
+                    "select idProducto,Producto from Productos with (NOLOCK) Where idEmpresa = @idEmpresa and Estatus ='A' order by Producto",
+                    {New SqlParameter("@idEmpresa", DatosEmpresa.idEmpresa)}, cn)
+                ctrlList.DisplayMember = "Producto"
+                ctrlList.ValueMember = "idProducto"
+            Catch ex As Exception
+                ShowErrorMessage("Error", DatosEmpresa.Nombre)
+            End Try
+        End Using
+    End Sub
+
     Public Sub FillTipoUsuario(ctrlList As ListControl)
         Using cn As New SqlConnection(ModuleGenerales.StringConection)
             Try

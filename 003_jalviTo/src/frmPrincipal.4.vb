@@ -379,6 +379,43 @@ Partial Public Class frmPrincipal
 
     End Sub
 
+    ' Catálogos > Restaurante: the tables the comandero and its pickers read.
+    Private Sub rmenuRestaurantZonasMesas_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantZonasMesas.Click
+        frmRestaurantZonasMesas.MdiParent = Me
+        frmRestaurantZonasMesas.BringToFront()
+        frmRestaurantZonasMesas.Show()
+    End Sub
+
+    Private Sub rmenuRestaurantMesas_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantMesas.Click
+        frmRestaurantMesas.MdiParent = Me
+        frmRestaurantMesas.BringToFront()
+        frmRestaurantMesas.Show()
+    End Sub
+
+    Private Sub rmenuRestaurantZonasImpresion_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantZonasImpresion.Click
+        frmRestaurantZonasImpresion.MdiParent = Me
+        frmRestaurantZonasImpresion.BringToFront()
+        frmRestaurantZonasImpresion.Show()
+    End Sub
+
+    Private Sub rmenuRestaurantMeseros_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantMeseros.Click
+        frmRestaurantMeseros.MdiParent = Me
+        frmRestaurantMeseros.BringToFront()
+        frmRestaurantMeseros.Show()
+    End Sub
+
+    Private Sub rmenuRestaurantComplementos_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantComplementos.Click
+        frmRestaurantComplementos.MdiParent = Me
+        frmRestaurantComplementos.BringToFront()
+        frmRestaurantComplementos.Show()
+    End Sub
+
+    Private Sub rmenuRestaurantModificadores_Click(sender As Object, e As EventArgs) Handles rmenuRestaurantModificadores.Click
+        frmRestaurantModificadores.MdiParent = Me
+        frmRestaurantModificadores.BringToFront()
+        frmRestaurantModificadores.Show()
+    End Sub
+
 #End Region
 
 #Region "Menu Funciones"

@@ -593,6 +593,169 @@ Public Class PuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Opens Catálogos > Restaurante > the item in the main window, for a user given the restaurant
+    ''' module and its catalogs, and works the catalog it shows.
+    ''' </summary>
+    Private Sub EnElCatalogo(Of T As Form)(ByVal item As String, ByVal accion As Action(Of T))
+        Dim restaurante As String = CStr(Leer("SELECT ISNULL(ModuloRestaurante,'0') FROM CONTA_Configuracion WHERE idEmpresa = 1"))
+        Leer("UPDATE CONTA_Configuracion SET ModuloRestaurante = '1' WHERE idEmpresa = 1")
+        Dim usuario As Integer = idUsuario
+        Dim dados As New List(Of Integer)
+        For Each tag As Integer In {9, 910, 9101, 9102, 9103, 9104, 9105, 9106}
+            If CInt(Leer("SELECT COUNT(*) FROM UsuarioPermisos WHERE idUsuario = @p0 AND tagMenu = @p1", usuario, tag)) = 0 Then
+                Leer("INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@p0, @p1)", usuario, tag)
+                dados.Add(tag)
+            End If
+        Next
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal("a", "a")
+                Dim opcion As ToolStripMenuItem = InicioTests.Anfitrion(CType(principal.rmenuPrincipal, MenuStrip).Items, item)
+                Assert.True(opcion.Available)
+                opcion.PerformClick()
+                accion(principal.MdiChildren.OfType(Of T)().Single())
+            End Using
+        Finally
+            Leer("UPDATE CONTA_Configuracion SET ModuloRestaurante = @p0 WHERE idEmpresa = 1", restaurante)
+            ContaConfiguracion.ModuloRestaurante = restaurante
+            For Each tag As Integer In dados
+                Leer("DELETE FROM UsuarioPermisos WHERE idUsuario = @p0 AND tagMenu = @p1", usuario, tag)
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>Saves what the catalog holds and returns the messages shown.</summary>
+    Private Shared Function Guardando(ByVal guardar As Button) As List(Of String)
+        Return Modales(Sub() guardar.PerformClick(), Todos())
+    End Function
+
+    <Fact>
+    Public Sub UnaZonaDelCatalogoSaleEnElComanderoYNoSeRepite()
+        Dim otra, idMesero As Integer
+        NuevaMesa(otra, idMesero)
+        Dim zona As String = "Salón " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        EnElCatalogo(Of frmRestaurantZonasMesas)("rmenuRestaurantZonasMesas",
+            Sub(c)
+                For i As Integer = 1 To 2
+                    c.txtNombre.Text = zona
+                    c.cbEstatus.SelectedValue = "A"
+                    Assert.Equal(If(i = 1, {}, {"Zona existe."}), Guardando(c.btnGuardar))
+                Next
+            End Sub)
+        Dim idZona As Integer = CInt(Leer("SELECT idZona FROM RestaurantZonaMesas WHERE Nombre = @p0", zona))
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero")
+            mesas.Show()
+            Application.DoEvents()
+            Assert.Equal(zona, Boton(mesas.panelZonas, idZona).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaMesaDelCatalogoSaleEnSuZonaYNoSeRepiteEnElla()
+        Dim idZona, idMesero As Integer
+        NuevaMesa(idZona, idMesero)
+        Dim mesa As String = "Mesa " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        EnElCatalogo(Of frmRestaurantMesas)("rmenuRestaurantMesas",
+            Sub(c)
+                For i As Integer = 1 To 2
+                    c.txtNombre.Text = mesa
+                    c.cbZona.SelectedIndex = c.cbZona.FindStringExact(CStr(Leer("SELECT Nombre FROM RestaurantZonaMesas WHERE idZona = @p0", idZona)))
+                    c.cbEstatus.SelectedValue = "A"
+                    Assert.Equal(If(i = 1, {}, {"Mesa existe en la zona."}), Guardando(c.btnGuardar))
+                Next
+            End Sub)
+        Dim idMesa As Integer = CInt(Leer("SELECT idMesa FROM RestaurantMesas WHERE Nombre = @p0 AND idZona = @p1", mesa, idZona))
+        fnDatosMesero(idMesero)
+        Using mesas As New frmZonasMesas(idMesero, "Mesero")
+            mesas.Show()
+            Application.DoEvents()
+            Boton(mesas.panelZonas, idZona).PerformClick()
+            Assert.Equal(mesa, Boton(mesas.panelMesas, idMesa).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaZonaDeImpresionDelCatalogoSeOfreceYNoSeRepite()
+        Dim zona As String = "Cocina " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        EnElCatalogo(Of frmRestaurantZonasImpresion)("rmenuRestaurantZonasImpresion",
+            Sub(c)
+                For i As Integer = 1 To 2
+                    c.txtNombre.Text = zona
+                    Assert.Equal(If(i = 1, {}, {"Zona de impresión existe."}), Guardando(c.btnGuardar))
+                Next
+            End Sub)
+        Using lista As New ComboBox
+            FillZonaImpresion(lista)
+            Assert.Contains(zona, CType(lista.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Nombre"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnMeseroDelCatalogoRecibeSusPermisosYNoSeRepite()
+        Dim nombre As String = "Mesero " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim abierto As String = Nothing
+        EnElCatalogo(Of frmRestaurantMeseros)("rmenuRestaurantMeseros",
+            Sub(c)
+                For i As Integer = 1 To 2
+                    c.txtNombre.Text = nombre
+                    c.cbEstatus.SelectedValue = "A"
+                    Assert.Equal(If(i = 1, {}, {"Mesero existe."}), Guardando(c.btnGuardar))
+                Next
+                c.btnLimpiar.PerformClick()
+                Dim fila As DataGridViewRow = c.dgMeseros.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Nombre").Value) = nombre)
+                c.dgMeseros.CurrentCell = fila.Cells("Nombre")
+                GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                    Invoke(c.dgMeseros, {New DataGridViewCellEventArgs(fila.Cells("Nombre").ColumnIndex, fila.Index)})
+                Modales(Sub() c.btnPermisos.PerformClick(),
+                        Todos(Con(Of frmMeserosPermisos)(Sub(p)
+                                                             abierto = p.txtidMesero.Text & " " & p.txtNombreMesero.Text
+                                                             p.cbPuedeCobrar.SelectedValue = "1"
+                                                             p.btnGuardarMenu.PerformClick()
+                                                         End Sub)))
+            End Sub)
+        Dim idMesero As Integer = CInt(Leer("SELECT idMesero FROM RestaurantMeseros WHERE Nombre = @p0", nombre))
+        Assert.Equal(idMesero & " " & nombre, abierto)
+        fnDatosMesero(idMesero)
+        Assert.Equal("1", CStr(DatosMesero.PuedeCobrar))
+    End Sub
+
+    ''' <summary>Puts a new product in the complement or modifier catalog twice; returns its id.</summary>
+    Private Function ProductoEnCatalogo(Of T As Form)(ByVal item As String, ByVal repetido As String) As Integer
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim producto As String = CStr(Leer("SELECT Producto FROM Productos WHERE Identificador = @p0", codigo))
+        EnElCatalogo(Of T)(item,
+            Sub(c)
+                Dim lista As ComboBox = CType(c.Controls("cbProducto"), ComboBox)
+                For i As Integer = 1 To 2
+                    lista.SelectedIndex = lista.FindStringExact(producto)
+                    Assert.Equal(If(i = 1, {}, {repetido}), Guardando(CType(c.Controls.Find("btnGuardar", True)(0), Button)))
+                Next
+            End Sub)
+        Return CInt(Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+    End Function
+
+    <Fact>
+    Public Sub UnComplementoDelCatalogoSeOfreceEnLaComandaYNoSeRepite()
+        Dim idProducto As Integer = ProductoEnCatalogo(Of frmRestaurantComplementos)("rmenuRestaurantComplementos", "El producto ya es complemento.")
+        Using complementos As New frmRestaurantComplemento(idProducto)
+            complementos.Show()
+            Application.DoEvents()
+            Assert.NotNull(Boton(complementos.panelProductos, idProducto))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnModificadorDelCatalogoSeOfreceEnLaComandaYNoSeRepite()
+        Dim idProducto As Integer = ProductoEnCatalogo(Of frmRestaurantModificadores)("rmenuRestaurantModificadores", "El producto ya es modificador.")
+        Using modificadores As New frmRestaurantModificador(idProducto)
+            modificadores.Show()
+            Application.DoEvents()
+            Assert.NotNull(Boton(modificadores.panelProductos, idProducto))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UnaRecargaSeVendeConSaldoYSinSaldoSeRechaza()
         Dim idTipoDocumento As Integer
