@@ -2867,6 +2867,12 @@ GO
 CREATE UNIQUE INDEX idx_GiroComercial ON dbo.GiroComercial (GiroComercial)
 GO
 
+CREATE UNIQUE INDEX idx_Canal ON dbo.Canal (Canal)
+GO
+
+CREATE UNIQUE INDEX idx_SERVICIOS_Productos ON dbo.SERVICIOS_Productos (Carrier, Codigo)
+GO
+
 CREATE UNIQUE INDEX idx_TipoGasto ON dbo.TipoGasto (TipoGasto)
 GO
 

@@ -257,8 +257,19 @@ Partial Public Class frmClientes
         cbGiroComercial.SelectedValue = giro
     End Sub
 
+    Private Sub btnCanal_Click(sender As Object, e As EventArgs) Handles btnCanal.Click
+        Dim canal As Object = cbCanal.SelectedValue
+        Using catalogo As New frmCanal
+            catalogo.StartPosition = FormStartPosition.CenterScreen
+            catalogo.ShowDialog()
+        End Using
+        FillCanal(cbCanal)
+        cbCanal.SelectedValue = canal
+    End Sub
+
     Private Sub cbPais_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPais.SelectedIndexChanged
-        If Not cargando Then
+        ' Index 0 is the placeholder; picking it keeps the country saved before.
+        If Not cargando AndAlso cbPais.SelectedIndex > 0 Then
             FillEstados(cbEstado, cbPais.SelectedValue)
             txtPais.Text = cbPais.Text
             txtClavePais.Text = cbPais.SelectedValue

@@ -7,6 +7,8 @@ Imports System.Data.SqlClient
 ''' </summary>
 Partial Public Class frmDatosGeneralesEmpresa
 
+    Public HuboCambios As Boolean
+
     Private Sub frmDatosGeneralesEmpresa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cargando = True
         FillSiNo(cbesGas)
@@ -51,6 +53,7 @@ Partial Public Class frmDatosGeneralesEmpresa
         btnPagoServicios.Visible = ContaConfiguracion.PagoServicios = "1"
         txtRFC_Leave(txtRFC, EventArgs.Empty)
         cargando = False
+        HuboCambios = False
     End Sub
 
     Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
@@ -100,13 +103,22 @@ Partial Public Class frmDatosGeneralesEmpresa
                 End Using
                 fnDatosEmpresa(idEmpresa)
             End Using
+            HuboCambios = False
         Catch ex As Exception
             ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         End Try
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
+        ' Esc also lands here because btnCerrar is the CancelButton.
+        If HuboCambios Then
+            If MessageBox.Show("Existen cambios sin guardar." & Chr(13) & "¿Seguro desea salir y perder los cambios?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        End If
         Me.Close()
+    End Sub
+
+    Private Sub opHuboCambios(sender As Object, e As EventArgs) Handles txtCalle.TextChanged, txtCodigoPostal.TextChanged, txtColonia.TextChanged, txtEmail.TextChanged, txtEstado.TextChanged, txtLocalidad.TextChanged, txtLogo.TextChanged, txtMunicipio.TextChanged, txtNombre.TextChanged, txtNumeroExterior.TextChanged, txtNumeroInterior.TextChanged, txtPaginaWeb.TextChanged, txtPais.TextChanged, txtRFC.TextChanged, txtReferencia.TextChanged, txtRepresentanteLegal.TextChanged, txtTelefonos.TextChanged
+        HuboCambios = True
     End Sub
 
     Private Sub btnExpedicion_Click(sender As Object, e As EventArgs) Handles btnExpedicion.Click

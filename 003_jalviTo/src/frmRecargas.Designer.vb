@@ -13,6 +13,7 @@ Partial Class frmRecargas
         Me.txtReferencia = New System.Windows.Forms.TextBox
         Me.btnAbonar = New Telerik.WinControls.UI.RadButton
         Me.btnReporte = New Telerik.WinControls.UI.RadButton
+        Me.btnProductos = New Telerik.WinControls.UI.RadButton
         Me.btnCerrar = New Telerik.WinControls.UI.RadButton
         Me.SuspendLayout()
         Me.lblCuenta.Location = New System.Drawing.Point(12, 12) : Me.lblCuenta.Size = New System.Drawing.Size(460, 36) : Me.lblCuenta.Name = "lblCuenta"
@@ -34,9 +35,11 @@ Partial Class frmRecargas
         Me.btnAbonar.Location = New System.Drawing.Point(380, 154) : Me.btnAbonar.Size = New System.Drawing.Size(92, 35)
         Me.btnReporte.Text = "Reporte" : Me.btnReporte.Name = "btnReporte"
         Me.btnReporte.Location = New System.Drawing.Point(302, 204) : Me.btnReporte.Size = New System.Drawing.Size(83, 35)
+        Me.btnProductos.Text = "Productos" : Me.btnProductos.Name = "btnProductos"
+        Me.btnProductos.Location = New System.Drawing.Point(215, 204) : Me.btnProductos.Size = New System.Drawing.Size(83, 35)
         Me.btnCerrar.Text = "C&errar" : Me.btnCerrar.Name = "btnCerrar"
         Me.btnCerrar.Location = New System.Drawing.Point(389, 204) : Me.btnCerrar.Size = New System.Drawing.Size(83, 35)
-        Me.Controls.AddRange(New Control() {Me.lblCuenta, Me.btnRegistrar, Me.btnAbonar, Me.btnReporte, Me.btnCerrar})
+        Me.Controls.AddRange(New Control() {Me.lblCuenta, Me.btnRegistrar, Me.btnAbonar, Me.btnReporte, Me.btnProductos, Me.btnCerrar})
         Me.ClientSize = New System.Drawing.Size(484, 250)
         Me.Name = "frmRecargas"
         Me.Text = "Pago de servicios y tiempo aire"
@@ -49,5 +52,6 @@ Partial Class frmRecargas
     Friend WithEvents txtReferencia As System.Windows.Forms.TextBox
     Friend WithEvents btnAbonar As Telerik.WinControls.UI.RadButton
     Friend WithEvents btnReporte As Telerik.WinControls.UI.RadButton
+    Friend WithEvents btnProductos As Telerik.WinControls.UI.RadButton
     Friend WithEvents btnCerrar As Telerik.WinControls.UI.RadButton
 End Class

@@ -69,6 +69,13 @@ Public Class frmRecargas
         frm.ShowDialog()
     End Sub
 
+    ''' <summary>The products that the till sells (frmRecargasCaptura).</summary>
+    Private Sub btnProductos_Click(sender As Object, e As EventArgs) Handles btnProductos.Click
+        Dim frm As New frmRecargasProductos
+        frm.StartPosition = FormStartPosition.CenterScreen
+        frm.ShowDialog()
+    End Sub
+
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub

@@ -275,6 +275,36 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub UnProductoDeRecargaSeCapturaEnSuCatalogoUnaVezYLaCajaLoOfrece()
+        Dim carrier As String = CatalogosTests.Unico("Carrier ")
+        Dim avisos As List(Of String)
+        Using cuenta As New frmRecargas
+            cuenta.Show()
+            Application.DoEvents()
+            avisos = PuntoVentaTests.Modales(Sub() cuenta.btnProductos.PerformClick(),
+                PuntoVentaTests.Con(Of frmRecargasProductos)(
+                    Sub(p)
+                        For vez As Integer = 1 To 2
+                            p.cbBolsa.SelectedValue = "1"
+                            p.cbCarrier.Text = carrier
+                            p.txtCodigo.Text = "R100"
+                            p.txtDescripcion.Text = "Recarga 100"
+                            p.txtPrecio.Text = "100"
+                            p.btnGuardar.PerformClick()
+                        Next
+                    End Sub))
+        End Using
+        Assert.Equal({"Código de producto existe."}, avisos.Skip(1))
+        Using captura As New frmRecargasCaptura
+            captura.Show()
+            Application.DoEvents()
+            captura.cbBolsa.SelectedValue = "1"
+            Dim fila As DataGridViewRow = captura.dgProductos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Carrier").Value) = carrier)
+            Assert.Equal(100D, CDec(fila.Cells("Precio").Value))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ElAdministradorDelComanderoCargaYCambiaLosPermisosDeUnMesero()
         Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim mesero = Function(nombre As String, admin As Integer) CInt(pv.Leer("INSERT INTO RestaurantMeseros (Nombre, Estatus, PuedeCobrar, PuedeImprimirCuenta, Administrador, EditarArticulo, EliminarArticulo) " &

@@ -206,6 +206,27 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LosDatosDeLaEmpresaPreguntanAlCerrarSoloConCambiosSinGuardar()
+        Using empresa As New frmDatosGeneralesEmpresa
+            empresa.Show()
+            Application.DoEvents()
+            ' The data loaded are no change.
+            Assert.Empty(Mensajes.Atendiendo(Sub() empresa.btnCerrar.PerformClick()))
+            Assert.False(empresa.Visible)
+        End Using
+        Using empresa As New frmDatosGeneralesEmpresa
+            empresa.Show()
+            Application.DoEvents()
+            empresa.txtPaginaWeb.Text = CatalogosTests.Unico("www.") & ".example"
+            Assert.Contains("Existen cambios sin guardar", String.Join("|", Mensajes.Atendiendo(Sub() empresa.btnCerrar.PerformClick())))
+            Assert.True(empresa.Visible)
+            Mensajes.Atendiendo(Sub() empresa.btnGuardar.PerformClick())
+            Assert.Empty(Mensajes.Atendiendo(Sub() empresa.btnCerrar.PerformClick()))
+            Assert.False(empresa.Visible)
+        End Using
+    End Sub
+
     Private Shared Function Boton(ByVal control As Control, ByVal texto As String) As Button
         For Each hijo As Control In control.Controls
             If TypeOf hijo Is Button AndAlso hijo.Text = texto Then Return CType(hijo, Button)

@@ -365,6 +365,49 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub ChannelAddedFromTheClientScreenIsOfferedKeepingTheChoiceAndADuplicateRefused()
+        Dim elegido As String = CatalogosTests.Unico("Canal ")
+        Dim canal As String = CatalogosTests.Unico("Canal ")
+        Dim idElegido As Integer = CInt(programa.Valor("INSERT INTO Canal (Canal) VALUES (@c); SELECT CAST(SCOPE_IDENTITY() AS int)", New SqlParameter("@c", elegido)))
+        Dim textos As New List(Of String)
+        Using frm As New frmClientes
+            frm.Show()
+            Application.DoEvents()
+            frm.cbCanal.SelectedValue = idElegido
+            Modales(Sub() frm.btnCanal.PerformClick(), Function(f)
+                                                           Dim canales As frmCanal = TryCast(f, frmCanal)
+                                                           If canales Is Nothing Then Return False
+                                                           For vez As Integer = 1 To 2
+                                                               canales.txtCanal.Text = canal
+                                                               textos.AddRange(Mensajes(Sub() canales.btnGuardar.PerformClick()))
+                                                           Next
+                                                           Mensajes(Sub() canales.btnCerrar.PerformClick(), "Yes")
+                                                           Return True
+                                                       End Function)
+            Assert.Equal({"Canal publicitario existe."}, textos)
+            Assert.Equal(elegido, frm.cbCanal.Text)
+            Assert.Contains(canal, CType(frm.cbCanal.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Canal"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientSavedAfterClearingHasNoPlaceholderAsItsCountry()
+        Dim rfc As String = CatalogosTests.Unico("P").PadRight(12, "A"c).Substring(0, 12)
+        programa.Valor("INSERT INTO Paises (ClavePais, Pais) VALUES (@c, 'País ' + @c)", New SqlParameter("@c", rfc.Substring(0, 6)))
+        Using clientes As New frmClientes
+            clientes.Show()
+            Application.DoEvents()
+            ' The country of the client before is cleared for the new one.
+            clientes.cbPais.SelectedValue = rfc.Substring(0, 6)
+            clientes.btnLimpiar.PerformClick()
+            clientes.txtNombre.Text = "Cliente " & rfc
+            clientes.txtRFC.Text = rfc
+            Assert.Contains("Cliente guardado correctamente.", Mensajes(Sub() clientes.btnGuardar.PerformClick()))
+        End Using
+        Assert.Equal("", programa.Valor("SELECT ISNULL(Pais,'') FROM Cliente WHERE RFC = @r", New SqlParameter("@r", rfc)))
+    End Sub
+
+    <Fact>
     Public Sub BankAddedFromTheAccountsScreenTakesANewAccount()
         Dim banco As String = "ZZ Banco " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cuenta As String = CStr(New Random().Next(100000, 999999))
