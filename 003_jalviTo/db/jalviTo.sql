@@ -9887,12 +9887,14 @@ INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 14)
 INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 15)
 INSERT INTO UsuarioPermisos (idUsuario, tagMenu) VALUES (@idUsuario, 16)
 -- The company's configuration (CONTA_Configuracion), with the defaults the program assumes when
--- a flag is unset: every 0/1 switch off ("0"; Premium, the paid cancellation service, too), 2
+-- a flag is unset: every 0/1 switch off ("0"; Premium, the paid cancellation service, too) but
+-- AplicaIVA, on, so that an invoice carries the IVA its lines charge; 2
 -- decimals for quantities and prices (fnCantidadCerosParaFormat's "0.00"), the product search from
 -- the 4th character (CantidadCaracteresBusqueda 3), one ticket tab and one copy of each ticket, no
 -- order expiry, no web products account and the standard ticket layout (idFormatoTicket 0, not the
--- 58mm 6). The default payment, use, format and scale-port columns name catalog rows or devices a
--- new install does not have, and stay empty.
+-- 58mm 6). The default payment form, method, terms and use are '0', the lists' "select" entry that
+-- the screens refuse; the format and scale-port columns name rows or devices a new install does
+-- not have, and stay empty.
 INSERT INTO CONTA_Configuracion (
     idEmpresa, DecimalesCantidad, DecimalesPrecio, CantidadCaracteresBusqueda,
     CantidadCopiasTicket, CantidadCopiasTicketPedido, CantidadTickets, DiasVigenciaPedido,
@@ -9910,11 +9912,12 @@ INSERT INTO CONTA_Configuracion (
     ModuloRestaurante, FacturarNotasVenta, EliminaImpuestosFacturaGlobal, EliminaPartePaquete,
     ListarProductosClientes, MostrarTara, ModificarCosto, ConectaInternet, AutoFactura,
     PermiteExportarCambioPrecios, BaseDatosNube, ConvertiraPesos, PrecioPorNumero,
-    CantidadLetrasIngles, VendedorPorUsuario, PagoServicios, VentaPrecioCeros, HuellaDigital, GYM)
+    CantidadLetrasIngles, VendedorPorUsuario, PagoServicios, VentaPrecioCeros, HuellaDigital, GYM,
+    idFormaPagoDefault, idMetodoPagoDefault, idCondicionesPagoDefault, idUsoCFDiDefault)
 VALUES (
     @idEmpresa, '2', '2', '3', '1', '1', '1', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
+    '0', '0', '0', '0', '0', '0', '0', '0', '1', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
     '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
     '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
-    '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
-    '0', '0')
+    '0', '0', '0', '0', '0', '0')
 GO

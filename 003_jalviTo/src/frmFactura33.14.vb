@@ -645,8 +645,8 @@ Partial Public Class frmFactura33
 
                     For Each vRenglon As DataGridViewRow In dgDetalle.Rows
                         If vRenglon.IsNewRow Then Continue For
-                        Using cmd As New SqlCommand("INSERT INTO FacturasDetalle (idFactura,idProducto,IdentificadorProducto,DescripcionProducto,Cantidad,PrecioInicial,PrecioFinal,PorcentajeDescuento,DescuentoDetalle,ImporteIVA,IEPS,RetIVA,ISR,IMCD,ISSH,SubTotalSinDescuentoDetalle,SubTotalConDescuentoDetalle,TotalDetalle,Observaciones,nombreAlumno,CURP,nivelEducativo,autRVOE,ComplementoAduana,ComplementoFechaPedimento,ComplementoPedimento,CuentaPredial,ExistenciaFinal,idProductoSeries,idProductoLotes,idProductoTallas,PorcientoIEPS,DescImpLocalTrasladado,PorcientoIVA,PorcientoRetIVA,PorcientoISR,Exento,esPaquete,FactorExistencia,Placas,FolioHolograma,PrecioCompra) " &
-                                                    "VALUES (@idFactura,@idProducto,@Identificador,@Producto,@Cantidad,@PrecioInicial,@PrecioFinal,@PorcentajeDescuento,@Descuento,@IVA,@IEPS,@RetIVA,@ISR,@IMCD,@ISSH,@SubTotalSinDesc,@SubTotalConDesc,@Total,@Observaciones,@NombreAlumno,@CURP,@nivelEducativo,@autRVOE,@ComplementoAduana,@ComplementoFechaPedimento,@ComplementoPedimento,@Predial,@ExistenciaFinal,@Series,@Lotes,@Tallas,@PorcientoIEPS,@DescImpLocal,@PorcientoIVA,@PorcientoRetIVA,@PorcientoISR,@Exento,@esPaquete,@FactorExistencia,@Placas,@FolioHolograma,@PrecioCompra)", cn, tr)
+                        Using cmd As New SqlCommand("INSERT INTO FacturasDetalle (idFactura,idProducto,IdentificadorProducto,DescripcionProducto,Cantidad,PrecioInicial,PrecioFinal,PorcentajeDescuento,DescuentoDetalle,ImporteIVA,IEPS,RetIVA,ISR,IMCD,ISSH,SubTotalSinDescuentoDetalle,SubTotalConDescuentoDetalle,TotalDetalle,Observaciones,nombreAlumno,CURP,nivelEducativo,autRVOE,ComplementoAduana,ComplementoFechaPedimento,ComplementoPedimento,CuentaPredial,ExistenciaFinal,idProductoSeries,idProductoLotes,idProductoTallas,PorcientoIEPS,DescImpLocalTrasladado,PorcientoIVA,PorcientoRetIVA,PorcientoISR,Exento,esPaquete,FactorExistencia,Placas,FolioHolograma,PrecioCompra,FechaInicialContrato,FechaFinalContrato) " &
+                                                    "VALUES (@idFactura,@idProducto,@Identificador,@Producto,@Cantidad,@PrecioInicial,@PrecioFinal,@PorcentajeDescuento,@Descuento,@IVA,@IEPS,@RetIVA,@ISR,@IMCD,@ISSH,@SubTotalSinDesc,@SubTotalConDesc,@Total,@Observaciones,@NombreAlumno,@CURP,@nivelEducativo,@autRVOE,@ComplementoAduana,@ComplementoFechaPedimento,@ComplementoPedimento,@Predial,@ExistenciaFinal,@Series,@Lotes,@Tallas,@PorcientoIEPS,@DescImpLocal,@PorcientoIVA,@PorcientoRetIVA,@PorcientoISR,@Exento,@esPaquete,@FactorExistencia,@Placas,@FolioHolograma,@PrecioCompra,@FechaInicialContrato,@FechaFinalContrato)", cn, tr)
                             Dim c = Function(n As String) As Object
                                         Dim v As Object = vRenglon.Cells(n).Value
                                         Return If(v Is Nothing OrElse IsDBNull(v), "", v)
@@ -691,6 +691,9 @@ Partial Public Class frmFactura33
                                 .AddWithValue("@Placas", CStr(c("clPlacasHolograma")))
                                 .AddWithValue("@FolioHolograma", d("clFolioHolograma"))
                                 .AddWithValue("@PrecioCompra", d("clPrecioCompra"))
+                                For Each vFecha As String In {"FechaInicialContrato", "FechaFinalContrato"}
+                                    .AddWithValue("@" & vFecha, If(IsDate(c("cl" & vFecha)), CObj(CDate(c("cl" & vFecha))), DBNull.Value))
+                                Next
                             End With
                             cmd.ExecuteNonQuery()
                         End Using

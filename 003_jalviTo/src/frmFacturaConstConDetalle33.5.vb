@@ -158,7 +158,7 @@ Partial Public Class frmFacturaConstConDetalle33
             Exit Sub
         End If
         ActualizaTotal()
-        Dim enc As Dictionary(Of String, Object) = fnEncabezadoFacturaVar(cbTipoDocumento.SelectedValue, arrDatosCliente(0), If(cbSerie.Visible, CStr(cbSerie.SelectedValue), ""), CDate(txtFecha.Text), TipoComprobante33)
+        Dim enc As Dictionary(Of String, Object) = fnEncabezadoFacturaVar(cbTipoDocumento.SelectedValue, arrDatosCliente(0), If(cbSerie.Items.Count > 0, CStr(cbSerie.SelectedValue), ""), CDate(txtFecha.Text), TipoComprobante33)
         enc("idFormaPago") = cbFormaPago.SelectedValue
         enc("idMetodoPago") = cbMetodoPago.SelectedValue
         enc("idCondicionesPago") = cbCondicionesPago.SelectedValue

@@ -235,7 +235,7 @@ Partial Public Class frmFacturaNotaria33
     ''' provision; shows the id, series, folio and the XML path.
     ''' </summary>
     Private Function GuardarFactura() As Boolean
-        Dim vSerie As String = If(cbSerie.Visible, CStr(cbSerie.SelectedValue), "")
+        Dim vSerie As String = If(cbSerie.Items.Count > 0, CStr(cbSerie.SelectedValue), "")
         Dim enc As Dictionary(Of String, Object) = fnEncabezadoFacturaVar(cbTipoDocumento.SelectedValue, arrDatosCliente(0), vSerie, CDate(txtFecha.Text), TipoComprobante33)
         enc("idFormaPago") = CStr(cbFormaPago.SelectedValue)
         enc("idMetodoPago") = CStr(cbMetodoPago.SelectedValue)

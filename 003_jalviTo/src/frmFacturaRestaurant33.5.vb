@@ -58,7 +58,7 @@ Partial Public Class frmFacturaRestaurant33
             Exit Sub
         End If
         ActualizaTotal()
-        Dim vSerie As String = If(cbSerie.Visible, CStr(cbSerie.SelectedValue), "")
+        Dim vSerie As String = If(cbSerie.Items.Count > 0, CStr(cbSerie.SelectedValue), "")
         Dim enc As Dictionary(Of String, Object) = fnEncabezadoFacturaVar(cbTipoDocumento.SelectedValue, arrDatosCliente(0), vSerie, CDate(txtFecha.Text), TipoComprobante33)
         enc("idFormaPago") = CStr(cbFormaPago.SelectedValue)
         enc("idMetodoPago") = CStr(cbMetodoPago.SelectedValue)

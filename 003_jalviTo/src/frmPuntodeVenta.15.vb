@@ -165,7 +165,7 @@ Partial Public Class frmPuntodeVenta
     End Sub
 
     ''' <summary>
-    ''' Datos del producto en 61 posiciones; deja su nombre, precio (de la lista del cliente),
+    ''' Datos del producto en 61 posiciones; deja su nombre, precio con impuestos (de la lista del cliente),
     ''' IVA e IEPS en la captura.
     ''' </summary>
     Public Function fnDatosProducto(ByVal idProd As String) As String()
@@ -235,9 +235,7 @@ Partial Public Class frmPuntodeVenta
             Case 2 To 4 : precioP = CDbl(arrProd(11 + vLista))
             Case 5 To 19 : precioP = CDbl(arrProd(24 + vLista))
         End Select
-        If ContaConfiguracion.MostrarPreciosConImpuestos = "1" Then
-            precioP = fnPrecioConIVA(precioP, CDbl(DatosEmpresaImpuestos.IVA) * CInt(arrProd(11)) / 100, CDbl(arrProd(22)) / 100, "")
-        End If
+        precioP = fnPrecioConIVA(precioP, CDbl(DatosEmpresaImpuestos.IVA) * CInt(arrProd(11)) / 100, CDbl(arrProd(22)) / 100, "")
         txtPrecio.Text = precioP
         arrProd(4) = precioP
         txtIVA.Text = CDbl(DatosEmpresaImpuestos.IVA) * CInt(arrProd(11))

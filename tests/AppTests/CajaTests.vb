@@ -88,10 +88,10 @@ Public Class CajaTests
             venta.txtCantidad.Text = "2"
             venta.txtPorcentajeDescuento.Text = "10"
             Dialogos.Cerrando(Sub() venta.btnAgregar.PerformClick())
-            Assert.Equal(Format(18, "c"), venta.txtTotal.Text)
+            Assert.Equal(Format(20.88, "c"), venta.txtTotal.Text)
             PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
         End Using
-        Assert.Equal(18.0, CDbl(pv.Leer("SELECT Total FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento)), 2)
+        Assert.Equal(20.88, CDbl(pv.Leer("SELECT Total FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento)), 2)
     End Sub
 
     <Fact>
@@ -116,11 +116,11 @@ Public Class CajaTests
                     End Sub)
                 Dim dialogos = PuntoVentaTests.Modales(dobleClic, editando("0"))
                 Assert.Contains("La cantidad no puede ser ceros", dialogos)
-                Assert.Equal(Format(20, "c"), venta.txtTotal.Text)
+                Assert.Equal(Format(23.2, "c"), venta.txtTotal.Text)
 
                 PuntoVentaTests.Modales(dobleClic, editando("3"))
                 Assert.Equal(3.0, CDbl(venta.dgDetalle.Rows(0).Cells("clCantidad").Value))
-                Assert.Equal(Format(30, "c"), venta.txtTotal.Text)
+                Assert.Equal(Format(34.8, "c"), venta.txtTotal.Text)
             End Using
         Finally
             DatosUsuario.PtoVentaPrecio = permiso
@@ -155,7 +155,7 @@ Public Class CajaTests
             Assert.Equal(idFactura, CInt(fila.Cells("idFactura").Value))
             Assert.Equal(Format(0, "c"), reporte.txtTotal.Text)
             fila.Selected = True
-            Assert.Equal(Format(20, "c"), reporte.txtTotal.Text)
+            Assert.Equal(Format(23.2, "c"), reporte.txtTotal.Text)
 
             Dim impresos As New List(Of Object)
             PuntoVentaTests.Modales(Sub() reporte.btnImprimir.PerformClick(),
@@ -654,7 +654,7 @@ Public Class CajaTests
             Assert.Equal(1, venta.dgDetalle.Rows.Count)
             Assert.Equal(idSimilar, CInt(venta.dgDetalle.Rows(0).Cells("clidProducto").Value))
             Assert.Equal(2.0, CDbl(venta.dgDetalle.Rows(0).Cells("clCantidad").Value))
-            Assert.Equal(40.0, CDbl(venta.dgDetalle.Rows(0).Cells("clTotal").Value), 2)
+            Assert.Equal(46.4, CDbl(venta.dgDetalle.Rows(0).Cells("clTotal").Value), 2)
         End Using
         Assert.Contains("Debe seleccionar un similar.", dialogos)
     End Sub

@@ -78,14 +78,14 @@ Public Class ComprasInventariosTests
     End Sub
 
     ''' <summary>A purchase of 10 pieces at 6 with the header and one line filled as a user does, not yet saved.</summary>
-    Private Function NuevaCompra(ByVal d As Datos, ByVal folio As String) As frmCompras
+    Private Function NuevaCompra(ByVal d As Datos, ByVal folio As String, Optional ByVal conFormaPago As Boolean = True) As frmCompras
         Dim c As New frmCompras
         c.Show()
         Application.DoEvents()
         Dim mensajes = Dialogos.Cerrando(Sub()
                                              c.cbTipoDocumento.SelectedValue = d.idTipoDocumento
                                              c.cbAlmacen.SelectedValue = d.idAlmacen1
-                                             c.cbFormaPago.SelectedValue = "01"
+                                             If conFormaPago Then c.cbFormaPago.SelectedValue = "01"
                                              c.cbMetodoPago.SelectedValue = "PUE"
                                              c.txtCodigoProveedor.Text = d.RFC
                                              Tecla(c, "txtCodigoProveedor_KeyPress", ChrW(13))
@@ -130,8 +130,8 @@ Public Class ComprasInventariosTests
     <Fact>
     Public Sub UnaCompraSinFormaDePagoOConFolioRepetidoSeRechaza()
         Dim d As Datos = Sembrar()
-        Using c As frmCompras = NuevaCompra(d, "B200")
-            c.cbFormaPago.SelectedValue = "0"
+        ' The payment form left as the screen opens it, on a new install's default.
+        Using c As frmCompras = NuevaCompra(d, "B200", conFormaPago:=False)
             Dim mensajes = Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
             Assert.Contains(mensajes, Function(m) m.StartsWith("Información incompleta."))
             Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM Compras WHERE idProveedor = @p0", d.idProveedor)))
@@ -244,7 +244,7 @@ Public Class ComprasInventariosTests
         Dim folio As String = "X" & d.Identificador
         Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), folio & ".xml")
         Dim cfdi As New Comprobante With {.Version = "3.3", .Folio = folio, .Fecha = Now, .FormaPago = "01", .FormaPagoSpecified = True,
-            .MetodoPago = "PUE", .SubTotal = "30.00", .Total = "34.80", .Moneda = "MXN", .LugarExpedicion = "45079",
+            .MetodoPago = "PUE", .MetodoPagoSpecified = True, .SubTotal = "30.00", .Total = "34.80", .Moneda = "MXN", .LugarExpedicion = "45079",
             .TipoDeComprobante = [Enum].Parse(GetType(c_TipoDeComprobante), "I")}
         cfdi.Emisor = New ComprobanteEmisor With {.Rfc = d.RFC, .Nombre = "Proveedor", .RegimenFiscal = "601"}
         cfdi.Receptor = New ComprobanteReceptor With {.Rfc = "AAA010101AAA", .UsoCFDI = "G01"}

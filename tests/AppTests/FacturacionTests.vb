@@ -54,6 +54,8 @@ Public Class FacturacionTests
                     Assert.Equal(uuid, CType(xml.GetElementsByTagName("tfd:TimbreFiscalDigital")(0), XmlElement).GetAttribute("UUID"))
                     Assert.Equal(DatosEmpresaCertificado.Serie, xml.DocumentElement.GetAttribute("NoCertificado"))
                     Assert.NotEqual("", xml.DocumentElement.GetAttribute("Sello"))
+                    ' The line's 16% IVA (32 on 200) is declared, as the total of 232 charges it.
+                    Assert.Equal(32D, CDec(xml.DocumentElement("cfdi:Impuestos").GetAttribute("TotalImpuestosTrasladados")))
                     Assert.True(File.Exists(frm.txtRutaXML.Text.Replace(".xml", ".pdf").Replace("\", "/")))
 
                     ' Mailed with the XML and the PDF, as the Mail button opens it.
@@ -149,6 +151,25 @@ Public Class FacturacionTests
         Finally
             DatosUsuario.PtoVentaPrecio = precioEditable
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ContractDatesOfALineAreSavedAndTheContractShowsAsComingDue()
+        Dim d As Datos = Sembrar()
+        Using frm As frmFactura33 = NuevaFactura(d, 1, 100)
+            ' The contract's dates, typed into the line's cells.
+            frm.dgDetalle.Rows(0).Cells("clFechaInicialContrato").Value = "01/01/2031"
+            frm.dgDetalle.Rows(0).Cells("clFechaFinalContrato").Value = "15/03/2031"
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        End Using
+        Using reporte As New frmReporteContratosProximosVencer
+            reporte.Show()
+            Application.DoEvents()
+            reporte.dtpFechaInicial.Value = New Date(2031, 3, 1)
+            reporte.dtpFechaFinal.Value = New Date(2031, 3, 31)
+            reporte.btnBuscar.PerformClick()
+            Assert.Contains(d.Identificador, reporte.dgCotizaciones.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("Identificador").Value)))
+        End Using
     End Sub
 
     <Fact>

@@ -73,6 +73,8 @@ Public Class FacturasVariantesTests
                               Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
                               Dim idFactura As Integer = CInt(frm.txtidFactura.Text)
                               Assert.Equal(232D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              ' Saved in the type's one series, F, though its list is hidden.
+                              Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                               ' The customs data (traffic, customs entry, goods, expenses) from the Aduana button.
                               FacturacionTests.Mensajes(Sub() frm.btnAduana.PerformClick(), enDialogo:=Sub(f)
                                                                                                         Dim aduana As frmAduanaDetalle33 = CType(f, frmAduanaDetalle33)
@@ -120,6 +122,7 @@ Public Class FacturasVariantesTests
                               Assert.Equal({"Guardado correctamente."}, FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
                               idFactura = CInt(frm.txtidFactura.Text)
                               Assert.Equal(200D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                               ' Stamping prints the PDF beside the XML.
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
                               Timbrada(frm.txtRutaXML.Text, idFactura)
@@ -225,6 +228,7 @@ Public Class FacturasVariantesTests
                               Assert.Equal({"Guardado correctamente."}, FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
                               Dim idFactura As Integer = CInt(frm.txtidFactura.Text)
                               Assert.Equal(1155D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                               Assert.Equal("R", fac.Leer("SELECT DescImpLocalTrasladado FROM FacturasDetalle WHERE idFactura = @p0 AND DescripcionProducto = 'Cinco al millar'", idFactura))
                               ' The partial construction services complement, from Complementos.
                               FacturacionTests.Mensajes(Sub() frm.btnComplementos.PerformClick(), enDialogo:=Sub(f)

@@ -168,18 +168,19 @@ Public Class PuntoVentaTests
             venta.cbTipoDocumento.SelectedValue = idTipoDocumento
             Agregar(venta, codigo, "2")
             Assert.Equal(1, venta.dgDetalle.Rows.Count)
-            Assert.Equal(Format(20, "c"), venta.txtTotal.Text)
+            ' 2 at 10 + IVA: the till works with the price with taxes (11.60).
+            Assert.Equal(Format(23.2, "c"), venta.txtTotal.Text)
 
             Dim dialogos = Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando("50"))
             Dim idFactura As Object = Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento)
             Assert.True(idFactura IsNot Nothing, String.Join(" | ", dialogos))
-            Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+            Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
             Assert.Equal(2.0, CDbl(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
             Assert.Equal(18.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
-            Assert.Equal(30, CDbl(Leer("SELECT Cambio FROM OperacionCaja WHERE idFactura = @p0", idFactura)), 2)
+            Assert.Equal(26.8, CDbl(Leer("SELECT Cambio FROM OperacionCaja WHERE idFactura = @p0", idFactura)), 2)
             Dim ruta As String = CStr(Leer("SELECT RutaXML FROM Facturas WHERE idFactura = @p0", idFactura))
             Assert.True(File.Exists(Path.ChangeExtension(ruta, "pdf").Replace("\"c, Path.DirectorySeparatorChar)), ruta)
-            Assert.Equal(Format(30, "c"), venta.txtUltimoCambioEntregado.Text)
+            Assert.Equal(Format(26.8, "c"), venta.txtUltimoCambioEntregado.Text)
             Assert.Equal(0, venta.dgDetalle.Rows.Count)
         End Using
     End Sub
@@ -235,7 +236,7 @@ Public Class PuntoVentaTests
             frm.cbTipoDocumento.SelectedValue = idTipoDocumento
             frm.btnBuscar.PerformClick()
             Assert.Equal(2, frm.dgCorte.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-            Assert.Equal("2 tickets   Total: " & Format(30, "c") & "   Cobrado: " & Format(30, "c") & "   Saldo: " & Format(0, "c"), frm.lblTotales.Text)
+            Assert.Equal("2 tickets   Total: " & Format(34.8, "c") & "   Cobrado: " & Format(34.8, "c") & "   Saldo: " & Format(0, "c"), frm.lblTotales.Text)
             Dim impreso As Form = Nothing
             Modales(Sub() frm.btnImprimir.PerformClick(), Function(f)
                                                               impreso = f
@@ -318,7 +319,7 @@ Public Class PuntoVentaTests
             Assert.Contains(textos, Function(t) t.EndsWith(" no existe."))
         End Using
         Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0 AND idDevolucion = @p1", idDevolucion, idTicket))
-        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+        Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
         Assert.Equal(20.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
         Assert.Equal(-1, CInt(Leer("SELECT Multiplicador FROM OperacionCaja WHERE idFactura = @p0", idFactura)))
     End Sub
@@ -348,7 +349,7 @@ Public Class PuntoVentaTests
             Agregar(venta, codigo, "3")
             Modales(Sub() venta.btnGuardar.PerformClick(), Cobrando("100"))
         End Using
-        Assert.Equal(antes + 30, EfectivoDelDia(), 2)
+        Assert.Equal(antes + 34.8, EfectivoDelDia(), 2)
     End Sub
 
     <Fact>
@@ -389,7 +390,7 @@ Public Class PuntoVentaTests
         jalviTo.My.MyProject.Forms.frmFactura33 = Nothing
         Assert.True(CBool(Leer("SELECT facturado FROM Facturas WHERE idFactura = @p0", idTicket)))
         Dim idFactura As Integer = CInt(Leer("SELECT idFactura FROM Facturas WHERE idTipoDocumento = @p0 AND idNotaVenta = @p1", factura.idTipoDocumento, idTicket))
-        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
+        Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
         Assert.Equal(2.0, CDbl(Leer("SELECT Cantidad FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
     End Sub
 
@@ -467,7 +468,7 @@ Public Class PuntoVentaTests
         End Using
         Dim idNuevo As Integer = CInt(Leer("SELECT MAX(idFactura) FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento))
         Assert.NotEqual(idAnterior, idNuevo)
-        Assert.Equal(20.0, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idNuevo)), 2)
+        Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idNuevo)), 2)
         Assert.Equal(16.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
     End Sub
 
@@ -641,7 +642,10 @@ Public Class PuntoVentaTests
                                                                                            r.txtReferencia2.Text = "5598765432"
                                                                                            r.btnAceptar.PerformClick()
                                                                                        End Sub),
-                                                          Con(Of frmCobroRecarga)(Sub(c) c.btnGuardar.PerformClick())))
+                                                          Con(Of frmCobroRecarga)(Sub(c)
+                                                                                      c.cbFormaPago.SelectedValue = "01"
+                                                                                      c.btnGuardar.PerformClick()
+                                                                                  End Sub)))
                     Dim consulta As String = "SELECT COUNT(*) FROM OperacionCaja WHERE Operacion = 'Recarga' AND NotaVenta LIKE @p0"
                     Assert.DoesNotContain(vender(), Function(t) t.StartsWith("Saldo"))
                     Assert.Equal(1, CInt(Leer(consulta, "Carrier " & n & " 5598765432 Folio %")))
