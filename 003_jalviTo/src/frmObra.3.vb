@@ -170,6 +170,9 @@ Partial Public Class frmObra
         datos.AddItem(dgObra, hsFields, Me)
         strOptType = String.Empty
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
+        ' A works typed by hand has no quote nor product: "0", as btnGuardar and BuscarDetallesCotizacion write.
+        txtidPresupuesto.Text = "0"
+        txtidProducto.Text = "0"
         dgPresupuesto.Rows.Clear()
         txtRFCCliente.Text = ""
         lblNombreCliente.Text = ""

@@ -642,9 +642,9 @@ Public NotInheritable Class datos
             strTypetemp = frm.Controls(item).ToString.ToLower()
 
             If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
-                ' A bound list moves back to its first item on the first -1; the second one stays.
-                CType(frm.Controls(item), ListControl).SelectedIndex = -1
-                CType(frm.Controls(item), ListControl).SelectedIndex = -1
+                ' A list goes back to its first row, the placeholder the Fill methods put first
+                ' ("0", "..Pais.."); an empty list has none.
+                CType(frm.Controls(item), ListControl).SelectedIndex = If(frm.Controls(item).Items.Count > 0, 0, -1)
             ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 Then
                 frm.Controls(item).Value = Date.Today
             ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then

@@ -267,6 +267,22 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
+    Public Sub StatesGridListsEveryCountryAfterASave()
+        Dim clave As String = Unico("G")
+        Using estados As New frmEstados
+            estados.Show()
+            Application.DoEvents()
+            estados.txtClaveEstado.Text = clave
+            estados.txtDescripcion.Text = clave
+            estados.cbPais.SelectedIndex = estados.cbPais.Items.Count - 1
+            Assert.DoesNotContain("rror", String.Join("|", Mensajes.Atendiendo(Sub() estados.btnGuardar.PerformClick())))
+            ' Guardar ends with Limpiar and Buscar: the country goes back to "..Pais..", which filters nothing.
+            Assert.Equal(CInt(programa.Valor("SELECT COUNT(*) FROM Estados")), estados.dgEstados.RowCount)
+            estados.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProductListPricesFollowThePurchasePriceAndAPriceTypedWithVatIsStoredWithout()
         Dim codigo As String = Unico("LP")
         Dim unidad As Integer = CInt(programa.Valor("INSERT INTO UnidadMedida (ClaveUnidadMedida, UnidadMedida) VALUES (@c, @c); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo)))

@@ -84,7 +84,12 @@ Public Class FacturasVariantesTests
                                                                                                         Assert.Equal({"Correcto!"}, FacturacionTests.Mensajes(Sub() aduana.btnGuardar.PerformClick()))
                                                                                                     End Sub)
                               Assert.Equal("24 47 3807 4001234", fac.Leer("SELECT Pedimento FROM FacturasAduanaDetalle WHERE idFactura = @p0", idFactura))
+                              ' The closed dialog is left to the finalizer: bring it on around the stamping.
+                              GC.Collect()
+                              GC.WaitForPendingFinalizers()
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
+                              GC.Collect()
+                              GC.WaitForPendingFinalizers()
                               Timbrada(frm.txtRutaXML.Text, idFactura)
                               Dim pdf As String = frm.txtRutaXML.Text.Replace(".xml", ".pdf").Replace("\", "/")
                               File.Delete(pdf)

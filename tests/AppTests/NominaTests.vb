@@ -95,6 +95,21 @@ Public Class NominaTests
     End Sub
 
     <Fact>
+    Public Sub LimpiarDejaElEmpleadoNuevoConSusListasEnBlanco()
+        SembrarCatalogos()
+        Using f As New frmEmpleados
+            f.Show()
+            Application.DoEvents()
+            LlenarEmpleado(f, "L1", "LAXX800101AAA")
+            f.btnLimpiar.PerformClick()
+            Assert.Equal("", f.txtNumeroEmpleado.Text)
+            Assert.StartsWith("..", f.cbTipoRegimen.Text)
+            Assert.Equal("0", f.cbPais.SelectedValue)
+            Assert.Equal("0.00", f.txtPrecioSalarioBaseCotApor.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LaChecadaDeEntradaSeRegistraUnaVezAlDia()
         Using f As New frmChecador
             f.Show()

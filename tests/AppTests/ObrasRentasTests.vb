@@ -54,6 +54,34 @@ Public Class ObrasRentasTests
     End Function
 
     <Fact>
+    Public Sub NewWorkIsSavedWithItsClientManagerDatesAndBudget()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim tipo As Integer = CInt(programa.Valor("INSERT INTO TipoObra (TipoObra) VALUES (@n); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Tipo " & n)))
+        Dim empleado As Integer = CInt(programa.Valor("INSERT INTO Empleados (idEmpresa, NombreEmpleado, Estatus) VALUES (1, @n, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Residente " & n)))
+        Dim cliente As Integer = CInt(programa.Valor("INSERT INTO Cliente (idEmpresa, Nombre, RFC) VALUES (1, @n, 'XAXX010101000'); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", "Cliente " & n)))
+        EnMexico(Sub()
+                     Dim obra As frmObra = jalviTo.My.MyProject.Forms.frmObra
+                     obra.Show()
+                     Application.DoEvents()
+                     obra.txtDescripcion.Text = "Nueva " & n
+                     ' The client is typed by name and picked in the list that opens under it.
+                     obra.txtRFCCliente.Text = "Cliente " & n
+                     GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(obra.dgClientes, {New DataGridViewCellEventArgs(1, 0)})
+                     obra.cbTipoObra.SelectedValue = tipo
+                     obra.cbEmpleadoResponsable.SelectedValue = empleado
+                     obra.txtFechaInicioContrato.Text = "01/03/2026"
+                     obra.txtFechaFinContrato.Text = "31/07/2026"
+                     obra.txtPrecioPresupuesto.Text = "90000"
+                     obra.cbEstatus.SelectedValue = "A"
+                     obra.txtAnno.Text = "2026"
+                     Assert.Contains("Obra guardada correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() obra.btnGuardar.PerformClick())))
+                     obra.Close()
+                 End Sub)
+        Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM Obras WHERE Descripcion = @d AND idCliente = @c AND idEmpleadoResponsable = @r AND Presupuesto = 90000",
+                                            New SqlParameter("@d", "Nueva " & n), New SqlParameter("@c", cliente), New SqlParameter("@r", empleado))))
+    End Sub
+
+    <Fact>
     Public Sub WorkPurchasesAndExpensesShowWithWhatIsPaidAndOwed()
         Dim n As String = CatalogosTests.Unico("")
         Dim idObra As Integer = NuevaObra(n)

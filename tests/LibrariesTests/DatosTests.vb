@@ -54,7 +54,7 @@ Public Class DatosTests
         Assert.Equal("", txtIdBanco.Text)
         Assert.True(txtIdBanco.Enabled)
         Assert.Equal("", txtBanco.Text)
-        Assert.Equal(-1, cbPais.SelectedIndex)
+        Assert.Equal(0, cbPais.SelectedIndex)
         Assert.Equal(0, dgBanco.SelectedCells.Count)
     End Sub
 
