@@ -1284,6 +1284,17 @@ CREATE TABLE dbo.MovimientosCuentaBanco (
 )
 GO
 
+CREATE TRIGGER dbo.trMovimientosCuentaBancoSaldo ON dbo.MovimientosCuentaBanco AFTER INSERT
+AS
+BEGIN
+    SET NOCOUNT ON
+    -- The account's balance (CuentasBancos.Saldo) grows by each deposit and shrinks by each withdrawal (frmTransferenciasCuentasBanco fills one of the two).
+    UPDATE CuentasBancos
+       SET Saldo = ISNULL(Saldo,0) + (SELECT SUM(ISNULL(I.Deposito,0) - ISNULL(I.Retiro,0)) FROM inserted I WHERE I.idCuentaBanco = CuentasBancos.idCuentaBanco)
+     WHERE idCuentaBanco IN (SELECT idCuentaBanco FROM inserted)
+END
+GO
+
 CREATE TABLE dbo.MovimientosTimbres (
     idMovimientoTimbre int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     Estatus varchar(1) NULL DEFAULT 'A',
@@ -2201,6 +2212,22 @@ CREATE TABLE dbo.Productos (
     PorcentajeComision decimal(18,6) NULL,
     ImporteComision decimal(18,6) NULL
 )
+GO
+
+CREATE TRIGGER dbo.trProductosHistoricoPrecio ON dbo.Productos AFTER UPDATE
+AS
+BEGIN
+    SET NOCOUNT ON
+    -- Each change of a list price (Precio, PrecioMayorista) is kept in ProductoHistoricoPrecio under the list's name, with the user who saved the product.
+    INSERT INTO ProductoHistoricoPrecio (idProducto, Lista, Fecha, PrecioAnterior, PrecioNuevo, idUsuario)
+    SELECT I.idProducto, 'Precio', GETDATE(), D.Precio, I.Precio, I.idUsuario
+      FROM inserted I INNER JOIN deleted D ON D.idProducto = I.idProducto
+     WHERE ISNULL(I.Precio,0) <> ISNULL(D.Precio,0)
+    UNION ALL
+    SELECT I.idProducto, 'PrecioMayorista', GETDATE(), D.PrecioMayorista, I.PrecioMayorista, I.idUsuario
+      FROM inserted I INNER JOIN deleted D ON D.idProducto = I.idProducto
+     WHERE ISNULL(I.PrecioMayorista,0) <> ISNULL(D.PrecioMayorista,0)
+END
 GO
 
 CREATE TABLE dbo.ProductosCostos (
@@ -4805,19 +4832,21 @@ CREATE PROCEDURE dbo.SPReporteEspecialUtilidad
     @idAlmacen int = NULL
 AS
 BEGIN
+    -- Each line sold: unit cost and price without and with VAT (the price without VAT is the line's subtotal after discount
+    -- over the quantity, since PrecioFinal carries the taxes), the profit a piece and its percentage over the cost.
     SELECT P.Producto AS Producto,
            TP.TipoProducto AS Familia,
            P.Identificador AS Identificador,
            ISNULL(P.PrecioCompra,0) * (1 + ISNULL(P.AplicaIVA,0) * dbo.fnIvaVigente(F.idEmpresa) / 100) AS CostoUnitarioConIVA,
            ISNULL(P.PrecioCompra,0) AS CostoUnitarioSinIVA,
-           FD.PrecioFinal * (1 + ISNULL(FD.PorcientoIVA,0)) AS PrecioConIVA,
-           FD.PrecioFinal AS PrecioSinIVA,
-           FD.PrecioFinal - ISNULL(P.PrecioCompra,0) AS GananciaPieza,
+           FD.SubTotalConDescuentoDetalle / NULLIF(FD.Cantidad,0) * (1 + ISNULL(FD.PorcientoIVA,0)) AS PrecioConIVA,
+           FD.SubTotalConDescuentoDetalle / NULLIF(FD.Cantidad,0) AS PrecioSinIVA,
+           FD.SubTotalConDescuentoDetalle / NULLIF(FD.Cantidad,0) - ISNULL(P.PrecioCompra,0) AS GananciaPieza,
            FD.Cantidad AS Cantidad,
            FD.Cantidad * ISNULL(P.PrecioCompra,0) AS CostoExtendido,
            FD.SubTotalConDescuentoDetalle AS VentaExtendida,
            FD.SubTotalConDescuentoDetalle - FD.Cantidad * ISNULL(P.PrecioCompra,0) AS UtilidadBruta,
-           P.PorcientoUtilidad AS PorcientoUtilidad,
+           (FD.SubTotalConDescuentoDetalle / NULLIF(FD.Cantidad,0) - ISNULL(P.PrecioCompra,0)) * 100 / NULLIF(P.PrecioCompra,0) AS PorcientoUtilidad,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
            CONVERT(datetime, @FechaFinal) AS fechaFinal
       FROM Facturas F
@@ -5760,10 +5789,10 @@ CREATE PROCEDURE dbo.SPMovimientosCuenta
     @idBanco int = NULL
 AS
 BEGIN
-    -- Deposits and withdrawals of a bank account in the period, with the running balance and the cheques still in transit.
+    -- Deposits and withdrawals of a bank account in the period, with the running balance (the account's balance less the later movements) and the cheques still in transit.
     SELECT B.Banco, CTA.NumeroCuenta, MC.Fecha, ISNULL(MC.Deposito,0) AS Deposito, ISNULL(MC.Retiro,0) AS Retiro,
-           ISNULL(CTA.Saldo,0) + (SELECT ISNULL(SUM(ISNULL(M2.Deposito,0) - ISNULL(M2.Retiro,0)),0) FROM MovimientosCuentaBanco M2
-                                   WHERE M2.idCuentaBanco = MC.idCuentaBanco AND (M2.Fecha < MC.Fecha OR (M2.Fecha = MC.Fecha AND M2.idMovimientoCuentaBanco <= MC.idMovimientoCuentaBanco))) AS Saldo,
+           ISNULL(CTA.Saldo,0) - (SELECT ISNULL(SUM(ISNULL(M2.Deposito,0) - ISNULL(M2.Retiro,0)),0) FROM MovimientosCuentaBanco M2
+                                   WHERE M2.idCuentaBanco = MC.idCuentaBanco AND (M2.Fecha > MC.Fecha OR (M2.Fecha = MC.Fecha AND M2.idMovimientoCuentaBanco > MC.idMovimientoCuentaBanco))) AS Saldo,
            (SELECT ISNULL(SUM(CT.Importe),0) FROM ChequesTransito CT WHERE CT.idCuentaBanco = MC.idCuentaBanco AND ISNULL(CT.Cobrado,0) = 0) AS ChequesTransito,
            MC.Observaciones, CONVERT(datetime, @FechaInicial) AS FechaInicial, CONVERT(datetime, @FechaFinal) AS FechaFinal
       FROM MovimientosCuentaBanco MC
@@ -6456,7 +6485,8 @@ CREATE PROCEDURE dbo.SPKardex
     @idEmpresa int = NULL
 AS
 BEGIN
-    -- Every movement of the company's products: sales and returns (FacturasDetalle), purchases (ComprasDetalle) and adjustments (AjusteExistencias).
+    -- Every movement of the company's products: sales and returns (FacturasDetalle), the stock log (AjusteExistencias: adjustments, and purchases
+    -- and cancellations, which frmCompras logs there) and transfers, out of the origin warehouse's product and into the destination's (same Identificador).
     SELECT FD.idFacturaDetalle, F.idFactura, P.idProducto, P.Identificador AS identificador, P.Producto, P.Precio, UM.UnidadMedida, F.idCliente, F.idTipoDocumento,
            TD.TipoDocumento, C.Nombre, F.Serie, CONVERT(varchar(20), F.Folio) AS Folio, F.Fecha,
            CASE WHEN ISNULL(FD.FactorExistencia,-1) > 0 THEN FD.Cantidad ELSE 0 END AS Entrada,
@@ -6471,16 +6501,19 @@ BEGIN
       LEFT JOIN Empresa E ON E.idEmpresa = F.idEmpresa
      WHERE F.idEmpresa = @idEmpresa AND ISNULL(F.Estatus,'A') = 'A'
     UNION ALL
-    SELECT CD.idCompraDetalle, CM.idCompra, P.idProducto, P.Identificador, P.Producto, P.Precio, UM.UnidadMedida, CM.idProveedor, CM.idTipoDocumento,
-           TD.TipoDocumento, PR.Nombre, '', CM.folio, CM.Fecha, CD.Cantidad, 0, CD.PrecioCompra, E.Nombre
-      FROM ComprasDetalle CD
-      INNER JOIN Compras CM ON CM.idCompra = CD.idCompra
-      INNER JOIN Productos P ON P.idProducto = CD.idProducto
+    SELECT TR.idTransferenciaDetalle, T.idTransferencia, P.idProducto, P.Identificador, P.Producto, P.Precio, UM.UnidadMedida, 0, 0,
+           'Transferencia', ISNULL(AO.Almacen,'') + ' - ' + ISNULL(AD.Almacen,''), '', CONVERT(varchar(20), T.NumeroTransferencia), T.Fecha,
+           CASE WHEN P.idProducto = TR.idProducto THEN 0 ELSE TR.Cantidad END, CASE WHEN P.idProducto = TR.idProducto THEN TR.Cantidad ELSE 0 END, P.PrecioCompra, E.Nombre
+      FROM TransferenciasDetalle TR
+      INNER JOIN Transferencias T ON T.idTransferencia = TR.idTransferencia
+      INNER JOIN Productos PO ON PO.idProducto = TR.idProducto
+      INNER JOIN Productos P ON P.idProducto = PO.idProducto
+                             OR (P.idEmpresa = T.idEmpresa AND P.Identificador = PO.Identificador AND P.idAlmacen = T.idAlmacenDestino AND ISNULL(P.Estatus,'A') = 'A')
       LEFT JOIN UnidadMedida UM ON UM.idUnidadMedida = P.idUnidadMedida
-      LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = CM.idTipoDocumento
-      LEFT JOIN Proveedor PR ON PR.idProveedor = CM.idProveedor
-      LEFT JOIN Empresa E ON E.idEmpresa = CM.idEmpresa
-     WHERE CM.idEmpresa = @idEmpresa AND ISNULL(CM.Estatus,'A') = 'A'
+      LEFT JOIN Almacenes AO ON AO.idAlmacen = T.idAlmacenOrigen
+      LEFT JOIN Almacenes AD ON AD.idAlmacen = T.idAlmacenDestino
+      LEFT JOIN Empresa E ON E.idEmpresa = T.idEmpresa
+     WHERE T.idEmpresa = @idEmpresa AND ISNULL(T.Estatus,'A') = 'A'
     UNION ALL
     SELECT AJ.idAjusteExistencia, 0, P.idProducto, P.Identificador, P.Producto, P.Precio, UM.UnidadMedida, 0, 0,
            'Ajuste', AJ.Observaciones, '', '', AJ.Fecha,
@@ -9209,7 +9242,7 @@ CREATE PROCEDURE dbo.SPModificarCompra
     @FolioCompra varchar(250) = NULL,
     @FormaPago varchar(250) = NULL,
     @MetodoPago varchar(250) = NULL,
-    @Folio int = NULL,
+    @Folio varchar(50) = NULL,
     @Observaciones varchar(250) = NULL,
     @idUsuario int = NULL,
     @idMoneda int = NULL,
@@ -9839,7 +9872,7 @@ BEGIN
            (SELECT ISNULL(SUM(PG.cantidad),0) FROM Pagos PG INNER JOIN Compras CM ON CM.idCompra = PG.idCompra
              WHERE CM.idEmpresa = E.idEmpresa AND PG.Fecha BETWEEN @FechaInicial AND @FechaFinal + ' 23:59:59') AS Pagos,
            ISNULL(B.Banco,'') + ' ' + ISNULL(CTA.NumeroCuenta,'') AS Cuenta,
-           ISNULL(CTA.Saldo,0) + (SELECT ISNULL(SUM(ISNULL(MC.Deposito,0) - ISNULL(MC.Retiro,0)),0) FROM MovimientosCuentaBanco MC WHERE MC.idCuentaBanco = CTA.idCuentaBanco) AS Saldo
+           ISNULL(CTA.Saldo,0) AS Saldo
       FROM Empresa E
       LEFT JOIN CuentasBancos CTA ON CTA.idEmpresa = E.idEmpresa
       LEFT JOIN Bancos B ON B.idBanco = CTA.idBanco

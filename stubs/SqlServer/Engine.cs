@@ -1,5 +1,5 @@
 // SQL Server stand-in: one client session on a catalog's SQLite file. Runs T-SQL statement by
-// statement (batches, procedure and function bodies), sends result sets with SQL Server types,
+// statement (batches, procedure, function and AFTER trigger bodies), sends result sets with SQL Server types,
 // and keeps the client's transaction. All sessions of a catalog share one SQLite connection and
 // run one request at a time; a session's transaction is a savepoint on it, so a second session
 // writing while a transaction is open joins it instead of waiting for a lock.
@@ -109,11 +109,11 @@ public sealed class Session
     {
         if (seenVersion == server.Version) return;
         seenVersion = server.Version;
-        columns.Clear(); routines.Clear();
+        columns.Clear(); routines.Clear(); triggers = null;
         foreach (var r in Query("SELECT name FROM __routines WHERE kind = 'F'")) RegisterFunction((string)r[0]);
     }
 
-    void Changed() { columns.Clear(); seenVersion = ++server.Version; }
+    void Changed() { columns.Clear(); triggers = null; seenVersion = ++server.Version; }
 
     public void Batch(string sql, TokenWriter writer)
     {
@@ -339,6 +339,7 @@ public sealed class Session
                 Changed();
                 break;
             case ProcedureStatementBody p: SaveRoutine(p.ProcedureReference.Name.BaseIdentifier.Value, "P", p); break;
+            case TriggerStatementBody t when t.TriggerType != TriggerType.InsteadOf: SaveRoutine(t.Name.BaseIdentifier.Value, "R", t); break;
             case FunctionStatementBody fn:
                 SaveRoutine(fn.Name.BaseIdentifier.Value, fn.ReturnType is ScalarFunctionReturnType ? "F" : "T", fn);
                 if (fn.ReturnType is ScalarFunctionReturnType) RegisterFunction(fn.Name.BaseIdentifier.Value);
@@ -347,7 +348,7 @@ public sealed class Session
                 foreach (var o in d.Objects)
                 {
                     var n = o.BaseIdentifier.Value;
-                    if (d is DropProcedureStatement or DropFunctionStatement) { Exec("DELETE FROM __routines WHERE name = @n", ("@n", n)); routines.Remove(n); }
+                    if (d is DropProcedureStatement or DropFunctionStatement or DropTriggerStatement) { Exec("DELETE FROM __routines WHERE name = @n", ("@n", n)); routines.Remove(n); }
                     else if (d is DropViewStatement) Exec($"DROP VIEW IF EXISTS {Q(n)}");
                     else if (d is DropTableStatement) Exec($"DROP TABLE {(d.IsIfExists ? "IF EXISTS " : "")}{Q(n)}");
                 }
@@ -786,11 +787,58 @@ public sealed class Session
         else if (spec is InsertSpecification { InsertSource: ExecuteInsertSource } ins)
             throw new SqlError(40000, "INSERT ... EXEC is not run by the stand-in.");
         else sql = Tx.Sql(st, this, f);
-        int n = Exec(sql, f);
+        var table = (spec.Target as NamedTableReference)?.SchemaObject.BaseIdentifier.Value;
+        if (spec is UpdateDeleteSpecificationBase { FromClause: { } from })
+            table = Tx.NamedTables(from.TableReferences).FirstOrDefault(r => r.Alias?.Value.Equals(table, StringComparison.OrdinalIgnoreCase) == true)?.SchemaObject.BaseIdentifier.Value ?? table;
+        int n = WithTriggers(table, st switch { InsertStatement => TriggerActionType.Insert, UpdateStatement => TriggerActionType.Update, _ => TriggerActionType.Delete }, () =>
+        {
+            int k = Exec(sql, f);
+            if (st is InsertStatement && k > 0) lastIdentity = (long)Query("SELECT last_insert_rowid()")[0][0];
+            return k;
+        });
         rowCount = n;
-        if (st is InsertStatement && n > 0) lastIdentity = (long)Query("SELECT last_insert_rowid()")[0][0];
         ushort cmd = st switch { InsertStatement => 0xC3, UpdateStatement => 0xC5, _ => 0xC4 };
         w.Done(f.InProc ? (byte)0xFF : (byte)0xFD, 0x11, cmd, n);
+    }
+
+    List<TriggerStatementBody> triggers;
+    readonly HashSet<string> firing = new(StringComparer.OrdinalIgnoreCase);
+
+    /// <summary>Runs a statement, then the table's AFTER triggers for its action as SQL Server does: once, quietly,
+    /// keeping SCOPE_IDENTITY, not again for the table they fire on. A temporary SQLite trigger copies the rows
+    /// (NEW, OLD) into tables that the T-SQL bodies read as inserted and deleted.</summary>
+    int WithTriggers(string table, TriggerActionType action, Func<int> statement)
+    {
+        triggers ??= Query("SELECT name FROM __routines WHERE kind = 'R'").Select(r => (TriggerStatementBody)Routine((string)r[0])).ToList();
+        var fired = triggers.Where(t => t.TriggerObject.Name.BaseIdentifier.Value.Equals(table, StringComparison.OrdinalIgnoreCase) && t.TriggerActions.Any(a => a.TriggerActionType == action)).ToList();
+        if (fired.Count == 0 || !firing.Add(table)) return statement();
+        var f = new Frame { InProc = true };
+        var ddl = (string)Query("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = @t COLLATE NOCASE", ("@t", table))[0][0];
+        var cols = Query($"SELECT name FROM pragma_table_info({Values.Literal(table)})").Select(r => Q((string)r[0])).ToList();
+        var capture = "capture" + (++Server.Seq);
+        bool quiet = w.Quiet;
+        try
+        {
+            var copies = new StringBuilder();
+            foreach (var (pseudo, row) in new[] { ("inserted", "NEW"), ("deleted", "OLD") })
+            {
+                f.Tables[pseudo] = pseudo + capture;
+                f.Temp.Add(pseudo + capture);
+                Exec($"CREATE TEMP TABLE {Q(pseudo + capture)} {ddl[ddl.IndexOf('(')..]}");
+                if (action != (row == "NEW" ? TriggerActionType.Delete : TriggerActionType.Insert))
+                    copies.Append($"INSERT INTO {Q(pseudo + capture)} ({string.Join(", ", cols)}) VALUES ({string.Join(", ", cols.Select(c => row + "." + c))}); ");
+            }
+            Exec($"CREATE TEMP TRIGGER {Q(capture)} AFTER {action.ToString().ToUpperInvariant()} ON main.{Q(table)} BEGIN {copies}END");
+            int n;
+            try { n = statement(); }
+            finally { Exec($"DROP TRIGGER IF EXISTS temp.{Q(capture)}"); }
+            long identity = lastIdentity;
+            w.Quiet = true;
+            foreach (var t in fired) { rowCount = n; RunList(t.StatementList?.Statements ?? [], f); }
+            lastIdentity = identity;
+            return n;
+        }
+        finally { w.Quiet = quiet; firing.Remove(table); DropTemp(f); }
     }
 
     static readonly bool Trace = Environment.GetEnvironmentVariable("SQLSTANDIN_TRACE") == "1";

@@ -201,6 +201,9 @@ public sealed class Tx : TSqlFragmentVisitor
 
     public override void Visit(NamedTableReference n)
     {
+        // A trigger's inserted and deleted tables.
+        if (n.SchemaObject.Count == 1 && frame != null && frame.Tables.TryGetValue(n.SchemaObject.BaseIdentifier.Value.ToLowerInvariant(), out var copy))
+            Replace(n.SchemaObject, "\"" + copy + "\"" + (n.Alias == null ? " AS " + n.SchemaObject.BaseIdentifier.Value : ""));
         if (n.TableHints.Count == 0) return;
         int start = Prev(n.TableHints[0].FirstTokenIndex, TSqlTokenType.LeftParenthesis);
         for (int i = start - 1; i > n.SchemaObject.LastTokenIndex; i--)

@@ -301,6 +301,31 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
+    Public Sub AChangedSalePriceShowsInItsHistoryWithTheUser()
+        Dim codigo As String = Unico("HP")
+        Dim unidad As Integer = CInt(programa.Valor("INSERT INTO UnidadMedida (ClaveUnidadMedida, UnidadMedida) VALUES (@c, @c); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo)))
+        Dim historia As New List(Of String)
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.txtProducto.Text = "Producto " & codigo
+            productos.cbUnidadMedida.SelectedValue = unidad
+            For Each precio As String In {"40.00", "46.40"}
+                productos.txtPrecio.Text = precio
+                Salir(productos.txtPrecio)
+                Assert.Contains("Producto guardado correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() productos.btnGuardar.PerformClick())))
+            Next
+            Mensajes.Atendiendo(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(productos.txtPrecioConIVA, {EventArgs.Empty}),
+                ventana:=Sub(f) historia.AddRange(CType(f, frmHistoricoPrecioVenta).dgHistorico.Rows.Cast(Of DataGridViewRow)().
+                    Select(Function(r) CDec(r.Cells("PrecioAnterior").Value).ToString("0.00") & " > " & CDec(r.Cells("PrecioNuevo").Value).ToString("0.00") & " " & CStr(r.Cells("Usuario").Value))))
+            productos.Close()
+        End Using
+        Dim usuario As String = CStr(programa.Valor("SELECT NombreCompleto FROM Usuarios WHERE idUsuario = @u", New SqlParameter("@u", idUsuario)))
+        Assert.Equal({"40.00 > 46.40 " & usuario}, historia)
+    End Sub
+
+    <Fact>
     Public Sub SupplierReportsOpenForTheSupplierFromItsRow()
         Dim rfc As String = Unico("X").PadRight(12, "D"c).Substring(0, 12)
         Dim id As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, idUsuario, Nombre, RFC) VALUES (@e, @u, @r, @r); SELECT SCOPE_IDENTITY()",

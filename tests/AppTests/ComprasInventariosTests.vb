@@ -181,6 +181,44 @@ Public Class ComprasInventariosTests
     End Sub
 
     <Fact>
+    Public Sub UnaCompraGuardadaSeModificaConElFolioDeTextoDelProveedor()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "F-E9D25")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+            c.txtObservaciones.Text = "Revisada"
+            Assert.Contains(Mensajes.Atendiendo(Sub() c.btnGuardar.PerformClick()), Function(m) m.EndsWith("modificada correctamente."))
+            Assert.Equal("Revisada", CStr(Leer("SELECT Observaciones FROM Compras WHERE idCompra = @p0", CInt(c.txtidCompra.Text))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElKardexDaLaCompraUnaVezYLaTransferenciaEnAmbosAlmacenes()
+        Dim d As Datos = Sembrar()
+        Using c As frmCompras = NuevaCompra(d, "K750")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+        End Using
+        Using t As New frmTransferenciasAlmacen
+            t.Show()
+            Application.DoEvents()
+            t.cbAlmacenOrigen.SelectedValue = d.idAlmacen1
+            t.cbAlmacenDestino.SelectedValue = d.idAlmacen2
+            t.txtIdentificador.Text = d.Identificador
+            t.txtCantidad.Text = "4"
+            t.btnAgregar.PerformClick()
+            Dialogos.Cerrando(Sub() t.btnGuardar.PerformClick())
+        End Using
+        Using k As New frmImprimirReporteInventariosInventarioKardex
+            k.Show()
+            Application.DoEvents()
+            Dim filas = k.crKardex.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)()
+            Dim movimientos = Function(id As Integer) filas.Where(Function(r) CInt(r.Cells("idProducto").Value) = id).
+                Select(Function(r) CDbl(r.Cells("Entrada").Value) & " / " & CDbl(r.Cells("Salida").Value)).OrderBy(Function(m) m).ToList()
+            Assert.Equal({"0 / 4", "10 / 0"}, movimientos(d.idProducto1))
+            Assert.Equal({"4 / 0"}, movimientos(d.idProducto2))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnaTransferenciaMueveExistenciaEntreAlmacenesSinPasarDeLaExistencia()
         Dim d As Datos = Sembrar()
         Leer("UPDATE Productos SET Existencia = 10 WHERE idProducto = @p0", d.idProducto1)

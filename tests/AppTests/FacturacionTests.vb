@@ -152,6 +152,22 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub UtilityReportGivesTheInvoicedUnitPriceWithoutVatAndItsProfit()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET PrecioCompra = 15 WHERE idProducto = @p0", d.idProducto)
+        Using frm As frmFactura33 = NuevaFactura(d, 2, 40)
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        End Using
+        Using reporte As New frmReporteEspecialUtilidad
+            reporte.Show()
+            Application.DoEvents()
+            Dim fila As DataGridViewRow = reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) d.Identificador.Equals(r.Cells("Identificador").Value))
+            ' Sold at 40 + 16% VAT, bought at 15: 25 a piece, 166.67% over the cost.
+            Assert.Equal({40D, 46.4D, 25D, 166.67D, 50D}, {"PrecioSinIVA", "PrecioConIVA", "GananciaPieza", "PorcientoUtilidad", "UtilidadBruta"}.Select(Function(c) Math.Round(CDec(fila.Cells(c).Value), 2)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SellerIsChangedOnASavedInvoiceOnly()
         Dim d As Datos = Sembrar()
         Dim idVendedor As Integer = Id("INSERT INTO Comisionista (idEmpresa, Nombre, Estatus) VALUES (1, @p0, 'A')", "Vendedor " & d.Identificador)

@@ -473,6 +473,34 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub DepositsAndWithdrawalsMoveTheBalanceATransferMayTake()
+        Dim idBanco As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@b); SELECT SCOPE_IDENTITY()", New SqlParameter("@b", "Banco " & Guid.NewGuid().ToString("N").Substring(0, 8))))
+        Dim cuentas As New List(Of Integer)
+        For Each numero As String In {"ORIGEN", "DESTINO"}
+            cuentas.Add(CInt(programa.Valor("INSERT INTO CuentasBancos (idEmpresa, idBanco, NumeroCuenta, FechaApertura, Estatus) VALUES (@e, @b, @n, @f, 'A'); SELECT SCOPE_IDENTITY()",
+                                            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@b", idBanco), New SqlParameter("@n", numero), New SqlParameter("@f", Today.AddDays(-1)))))
+        Next
+        Using frm As New frmTransferenciasCuentasBanco
+            frm.Show()
+            Application.DoEvents()
+            For Each movimiento As String() In {New String() {"1", "5000"}, New String() {"2", "1200"}, New String() {"3", "1000"}}
+                frm.cbOperacion.SelectedIndex = CInt(movimiento(0))
+                frm.cbCuentaOrigen.SelectedValue = cuentas(0)
+                frm.cbCuentaDestino.SelectedValue = If(movimiento(0) = "3", cuentas(1), cuentas(0))
+                frm.txtObservaciones.Text = "Movimiento " & movimiento(0)
+                frm.txtImporte.Text = movimiento(1)
+                Assert.Equal({"Cobros guardados correctamente"}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Next
+        End Using
+        Using catalogo As New frmCuentasBancos
+            catalogo.Show()
+            Application.DoEvents()
+            Dim saldos = catalogo.dgCuentasBancos.Rows.Cast(Of DataGridViewRow)().Where(Function(r) cuentas.Contains(CInt(r.Cells("idCuentaBanco").Value)))
+            Assert.Equal({2800D, 1000D}, saldos.OrderBy(Function(r) CInt(r.Cells("idCuentaBanco").Value)).Select(Function(r) CDec(r.Cells("Saldo").Value)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChequeInTransitIsMarkedCashedAndLeavesTheList()
         Dim idBanco As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@b); SELECT SCOPE_IDENTITY()", New SqlParameter("@b", "Banco " & Guid.NewGuid().ToString("N").Substring(0, 8))))
         Dim idCuenta As Integer = CInt(programa.Valor("INSERT INTO CuentasBancos (idEmpresa, idBanco, NumeroCuenta, Saldo, FechaApertura, Estatus) VALUES (@e, @b, 'CH', 0, GETDATE(), 'A'); SELECT SCOPE_IDENTITY()",
