@@ -2861,6 +2861,14 @@ GO
 CREATE UNIQUE INDEX idx_TipoProducto ON dbo.TipoProducto (idEmpresa, Descripcion)
 GO
 
+CREATE UNIQUE INDEX idx_TipoProductoDetalle ON dbo.TipoProductoDetalle (idTipoProducto, TipoProductoDetalle)
+GO
+
+-- A product's code is its own within the company; each warehouse keeps its own row of the product
+-- (frmTransferenciasAlmacen), and products saved without a code (a purchase's new ones) are left out.
+CREATE UNIQUE INDEX idx_ProductoIdentificador ON dbo.Productos (idEmpresa, idAlmacen, Identificador) WHERE Identificador IS NOT NULL
+GO
+
 CREATE UNIQUE INDEX idx_CondicionesPago ON dbo.CondicionesPago (CondicionesPago)
 GO
 

@@ -75,6 +75,7 @@ Partial Public Class frmProductos
         hsFields.Add("txtPrecio", {"Precio", "M", "N", principal})
         hsFields.Add("txtPrecioConIVA", {"PrecioConIVA", "", "N", principal})
         hsFields.Add("txtIEPS", {"IEPS", "", "N", principal})
+        hsFields.Add("txtPrecioPorcientoIEPS", {"PorcientoIEPS", "", "N", principal})
         hsFields.Add("txtExistencia", {"Existencia", "", "N", principal})
         hsFields.Add("cbAplicaIVA", {"AplicaIVA", "M", "N", principal})
         hsFields.Add("cbTipoProducto", {"idTipoProducto", "M", "N", principal})
@@ -98,6 +99,9 @@ Partial Public Class frmProductos
             hsFields.Add("txt" & campo, {campo, "", "V", ubicacion})
         Next
 
+        ' Read-only, but it takes the double click that details the stock.
+        txtExistencia.Enabled = True
+
         btnLimpiar.PerformClick()
         btnBuscar.PerformClick()
         cargando = False
@@ -111,6 +115,7 @@ Partial Public Class frmProductos
             dgProductos.Rows(fila).Selected = True
             FillControlsOnSelectRowLocal(dgProductos, hsFields, TabControlProductos)
             chkRequiereReceta.Checked = txtRequiereReceta.Text = "1"
+            cbPorcientoIEPS.Text = Format(Val(txtPrecioPorcientoIEPS.Text), "0.######")
             ' The grid shows no column for the image bytes; they are read from the bound row.
             Dim imagen As Object = CType(dgProductos.Rows(fila).DataBoundItem, DataRowView)("Imagen")
             PictureImagen.Image = If(TypeOf imagen Is Byte(), Image.FromStream(New IO.MemoryStream(CType(imagen, Byte()))), Nothing)
@@ -147,7 +152,7 @@ Partial Public Class frmProductos
                 sql.Append("ISNULL(Estatus,'A') AS Estatus,ISNULL(AplicaIVA,1) AS AplicaIVA,ISNULL(idMoneda,1) AS idMoneda,ISNULL(Facturable,1) AS Facturable,")
                 ' Numbers come back as 0, not NULL: a saved row is copied back into the grid's typed
                 ' columns (UpdateGridRowLocal), where an empty text does not fit.
-                Dim numeros As New List(Of String) From {"idUsuario", "idTipoProducto", "idTipoProductoDetalle", "idUnidadMedida", "idAlmacen", "TienePredial", "RequiereReceta", "Precio", "PrecioConIVA", "Existencia", "IEPS", "PrecioCompra", "PorcientoUtilidad", "PorcentajeDescuento", "PorcentajeComision", "ImporteComision", "Maximo", "Minimo", "Peso", "Puntos", "UnidadConversion", "PrecioMayorista"}
+                Dim numeros As New List(Of String) From {"idUsuario", "idTipoProducto", "idTipoProductoDetalle", "idUnidadMedida", "idAlmacen", "TienePredial", "RequiereReceta", "Precio", "PrecioConIVA", "Existencia", "IEPS", "PorcientoIEPS", "PrecioCompra", "PorcientoUtilidad", "PorcentajeDescuento", "PorcentajeComision", "ImporteComision", "Maximo", "Minimo", "Peso", "Puntos", "UnidadConversion", "PrecioMayorista"}
                 For n As Integer = 2 To 20
                     If n > 2 Then numeros.Add("Precio" & n)
                     numeros.Add("PorcentajePrecio" & n)
@@ -197,6 +202,7 @@ Partial Public Class frmProductos
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
         txtidUsuario.Text = idUsuario
         chkRequiereReceta.Checked = False
+        cbPorcientoIEPS.Text = ""
         PictureImagen.Image = Nothing
         For Each precio As TextBox() In Precios()
             precio(1).Text = ""
@@ -245,7 +251,12 @@ Partial Public Class frmProductos
             HuboCambios = False
             datos.ShowMessage("Producto guardado correctamente.", DatosEmpresa.Nombre)
         Catch ex As Exception
-            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            ' A code already used in the company breaks the unique index named here.
+            If InStr(ex.Message, "idx_ProductoIdentificador") > 0 Then
+                datos.ShowErrorMessage("Identificador de producto ya existe.", DatosEmpresa.Nombre)
+            Else
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            End If
         End Try
     End Sub
 
@@ -306,6 +317,25 @@ Partial Public Class frmProductos
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The sub-families of the family chosen, kept in their catalog; the list is refilled keeping
+    ''' the sub-family chosen.
+    ''' </summary>
+    Private Sub btnSubFamilia_Click(sender As Object, e As EventArgs) Handles btnSubFamilia.Click
+        If Val(CStr(cbTipoProducto.SelectedValue)) = 0 Then
+            datos.ShowErrorMessage("Seleccione familia.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        Dim familia As String = cbTipoProducto.SelectedValue.ToString
+        Dim subfamilia As Object = cbTipoProductoDetalle.SelectedValue
+        Using catalogo As New frmTipoProductoDetalle(CInt(familia), cbTipoProducto.Text)
+            catalogo.StartPosition = FormStartPosition.CenterScreen
+            catalogo.ShowDialog()
+        End Using
+        FillTipoProductoDetalle(cbTipoProductoDetalle, familia)
+        cbTipoProductoDetalle.SelectedValue = subfamilia
+    End Sub
+
     Private Sub cbTipoProducto_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTipoProducto.SelectedIndexChanged
         If cbTipoProducto.SelectedValue IsNot Nothing Then FillTipoProductoDetalle(cbTipoProductoDetalle, cbTipoProducto.SelectedValue.ToString)
     End Sub
@@ -345,7 +375,11 @@ Partial Public Class frmProductos
         End Using
     End Sub
 
-    Private Sub btnExtras_Click(sender As Object, e As EventArgs) Handles btnCodigos.Click, btnCostos.Click, btnDocumentos.Click, btnProveedores.Click
+    ''' <summary>
+    ''' The product's extras: its forms, and the sizes and colours with their stock.
+    ''' </summary>
+    Private Sub btnExtras_Click(sender As Object, e As EventArgs) Handles btnCodigos.Click, btnCostos.Click, btnDocumentos.Click, btnProveedores.Click,
+        btnSimilares.Click, btnPresentaciones.Click, btnPromociones.Click, btnPaquete.Click, btnLotes.Click, btnSeries.Click, btnTallaColor.Click
         If txtidProducto.Text = "" Then
             datos.ShowErrorMessage("Seleccione un producto.", DatosEmpresa.Nombre)
             Exit Sub
@@ -358,8 +392,16 @@ Partial Public Class frmProductos
             extra = New frmProductoCostos(id, dgProductos.CurrentRow.Index, txtPrecioCompra.Text, txtPrecio.Text, txtPrecioPorcentajeComision.Text, txtPrecioImporteComision.Text)
         ElseIf sender Is btnDocumentos Then
             extra = New frmProductoDocumentos(id)
-        Else
+        ElseIf sender Is btnProveedores Then
             extra = New frmProductoProveedor(id)
+        ElseIf sender Is btnTallaColor Then
+            Dim tallas As New frmBuscaTallasColores
+            tallas.txtIdentificador.Text = txtIdentificador.Text
+            AddHandler tallas.Shown, Sub() tallas.btnBuscar.PerformClick()
+            extra = tallas
+        Else
+            ' btnSimilares, btnPresentaciones ...: the kind is the button's name.
+            extra = New frmProductoExtras(id, txtProducto.Text, CType(sender, Control).Name.Substring(3))
         End If
         extra.StartPosition = FormStartPosition.CenterScreen
         extra.ShowDialog()
@@ -416,12 +458,21 @@ Partial Public Class frmProductos
     End Function
 
     ''' <summary>
-    ''' Shows every price with VAT.
+    ''' 1 plus the IEPS rate, times FactorIVA: VAT is paid on the price with its IEPS, as a purchase's
+    ''' new products are priced (frmCompras).
+    ''' </summary>
+    Private Function FactorImpuestos() As Decimal
+        Return (1D + CDec(Val(txtPrecioPorcientoIEPS.Text)) / 100D) * FactorIVA()
+    End Function
+
+    ''' <summary>
+    ''' Shows every price with its taxes; the IEPS amount follows the price at its rate.
     ''' </summary>
     Private Sub CalcularConIVA()
-        txtPrecioConIVA.Text = If(txtPrecio.Text.Trim = "", "", Format(Val(txtPrecio.Text) * FactorIVA(), "0.00"))
+        If Not cargando AndAlso Val(txtPrecioPorcientoIEPS.Text) <> 0 Then txtIEPS.Text = Format(Val(txtPrecio.Text) * Val(txtPrecioPorcientoIEPS.Text) / 100, "0.00")
+        txtPrecioConIVA.Text = If(txtPrecio.Text.Trim = "", "", Format(Val(txtPrecio.Text) * FactorImpuestos(), "0.00"))
         For Each precio As TextBox() In Precios()
-            precio(1).Text = If(precio(0).Text.Trim = "", "", Format(Val(precio(0).Text) * FactorIVA(), "0.00"))
+            precio(1).Text = If(precio(0).Text.Trim = "", "", Format(Val(precio(0).Text) * FactorImpuestos(), "0.00"))
         Next
     End Sub
 
@@ -431,13 +482,13 @@ Partial Public Class frmProductos
     End Sub
 
     ''' <summary>
-    ''' A price typed with VAT is stored without it.
+    ''' A price typed with its taxes is stored without them.
     ''' </summary>
     Private Sub PrecioConIVA_Leave(sender As Object, e As EventArgs) Handles txtPrecioConIVA.Leave, txtPrecioMayoristaCon.Leave, txtPrecio3Con.Leave, txtPrecio4Con.Leave, txtPrecio5Con.Leave, txtPrecio6Con.Leave, txtPrecio7Con.Leave, txtPrecio8Con.Leave, txtPrecio9Con.Leave, txtPrecio10Con.Leave, txtPrecio11Con.Leave, txtPrecio12Con.Leave, txtPrecio13Con.Leave, txtPrecio14Con.Leave, txtPrecio15Con.Leave, txtPrecio16Con.Leave, txtPrecio17Con.Leave, txtPrecio18Con.Leave, txtPrecio19Con.Leave, txtPrecio20Con.Leave
         Dim conIVA As TextBox = CType(sender, TextBox)
         If conIVA.Text.Trim = "" Then Exit Sub
         Dim sinIVA As TextBox = If(conIVA Is txtPrecioConIVA, txtPrecio, Precios().First(Function(p) p(1) Is conIVA)(0))
-        sinIVA.Text = Format(Val(conIVA.Text) / FactorIVA(), "0.000000")
+        sinIVA.Text = Format(Val(conIVA.Text) / FactorImpuestos(), "0.000000")
         CalcularConIVA()
     End Sub
 
@@ -464,6 +515,26 @@ Partial Public Class frmProductos
         CType(sender, TextBox).SelectAll()
     End Sub
 
+    ''' <summary>
+    ''' The IEPS rate (in percent, PorcientoIEPS) gives the IEPS amount of the price, and the prices
+    ''' with taxes carry it.
+    ''' </summary>
+    Private Sub cbPorcientoIEPS_Leave(sender As Object, e As EventArgs) Handles cbPorcientoIEPS.Leave
+        txtPrecioPorcientoIEPS.Text = Format(Val(cbPorcientoIEPS.Text), "0.######")
+        txtIEPS.Text = Format(Val(txtPrecio.Text) * Val(txtPrecioPorcientoIEPS.Text) / 100, "0.00")
+        CalcularConIVA()
+    End Sub
+
+    ''' <summary>
+    ''' An IEPS amount typed gives its rate over the price.
+    ''' </summary>
+    Private Sub txtIEPS_Leave(sender As Object, e As EventArgs) Handles txtIEPS.Leave
+        If Val(txtPrecio.Text) = 0 Then Exit Sub
+        txtPrecioPorcientoIEPS.Text = Format(Val(txtIEPS.Text) / Val(txtPrecio.Text) * 100, "0.######")
+        cbPorcientoIEPS.Text = txtPrecioPorcientoIEPS.Text
+        CalcularConIVA()
+    End Sub
+
     Private Sub txtIEPS_TextChanged(sender As Object, e As EventArgs) Handles txtIEPS.TextChanged
         If Not cargando Then HuboCambios = True
     End Sub
@@ -474,6 +545,36 @@ Partial Public Class frmProductos
         Using conn As New SqlConnection(StringConection)
             Dim enPedido As Decimal = CDec(Val(datos.LoadDataSet("SELECT dbo.fnExistenciaBloqueada(@idProducto)", {New SqlParameter("@idProducto", CInt(txtidProducto.Text))}, conn).Rows(0)(0).ToString))
             datos.ShowMessage("En pedido: " & Format(enPedido, "#,##0.##") & vbCrLf & "Disponible: " & Format(Val(txtExistencia.Text) - enPedido, "#,##0.##"), DatosEmpresa.Nombre)
+        End Using
+    End Sub
+
+    Private Sub txtPrecioPorcentajeDescuento_Leave(sender As Object, e As EventArgs) Handles txtPrecioPorcentajeDescuento.Leave
+        SoloPorcientos(txtPrecioPorcentajeDescuento)
+    End Sub
+
+    Private Sub txtFechaCaducidad_Leave(sender As Object, e As EventArgs) Handles txtFechaCaducidad.Leave
+        ' The blank mask trims to "/  /"; a date typed must be whole and real.
+        If txtFechaCaducidad.Text.Trim = "/  /" Then Exit Sub
+        If txtFechaCaducidad.Text.Trim.Replace(" ", "").Length <> 10 OrElse Not IsDate(txtFechaCaducidad.Text) Then
+            datos.ShowErrorMessage("Formato de fecha no válido.", DatosEmpresa.Nombre)
+            txtFechaCaducidad.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The stock of a product kept by sizes, lots or series is detailed in its extras form.
+    ''' </summary>
+    Private Sub txtExistencia_DoubleClick(sender As Object, e As EventArgs) Handles txtExistencia.DoubleClick
+        If txtidProducto.Text = "" Then Exit Sub
+        Using conn As New SqlConnection(StringConection)
+            Dim tiene As DataRow = datos.LoadDataSet("SELECT dbo.fnProductoTieneTallas(@id), dbo.fnProductoTieneLote(@id), dbo.fnProductoTieneSerie(@id)", {New SqlParameter("@id", CInt(txtidProducto.Text))}, conn).Rows(0)
+            Dim detalle As Telerik.WinControls.UI.RadButton() = {btnTallaColor, btnLotes, btnSeries}
+            For i As Integer = 0 To 2
+                If CInt(tiene(i)) = 1 Then
+                    detalle(i).PerformClick()
+                    Exit For
+                End If
+            Next
         End Using
     End Sub
 

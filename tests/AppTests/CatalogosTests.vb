@@ -383,6 +383,131 @@ Public Class CatalogosTests
         Assert.Equal(200D, Math.Round(CDec(programa.Valor("SELECT PrecioCompra FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))), 2))
     End Sub
 
+    <Fact>
+    Public Sub ProductSubFamilyIsAddedForTheChosenFamilyOnceAndListedInTheProduct()
+        Dim familia As String = Unico("F")
+        Dim id As Integer = CInt(programa.Valor("INSERT INTO TipoProducto (Descripcion, idEmpresa) VALUES (@d, @e); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@d", familia), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.cbTipoProducto.SelectedValue = id
+            Dim avisos As New List(Of String)
+            Mensajes.Atendiendo(Sub() productos.btnSubFamilia.PerformClick(), ventana:=
+                Sub(f)
+                    Dim catalogo As frmTipoProductoDetalle = CType(f, frmTipoProductoDetalle)
+                    For vez As Integer = 1 To 2
+                        catalogo.txtTipoProductoDetalle.Text = "Sub " & familia
+                        avisos.AddRange(Mensajes.Atendiendo(Sub() catalogo.btnGuardar.PerformClick()))
+                    Next
+                End Sub)
+            Assert.Equal({"Sub familia existe."}, avisos.Select(Function(m) m.Substring(m.IndexOf(": ") + 2)).ToArray())
+            Assert.Equal({"Sub " & familia}, productos.cbTipoProductoDetalle.Items.Cast(Of DataRowView)().Skip(1).Select(Function(r) CStr(r("TipoProductoDetalle"))).ToArray())
+            productos.Close()
+        End Using
+        Assert.Equal(id, CInt(programa.Valor("SELECT idTipoProducto FROM TipoProductoDetalle WHERE TipoProductoDetalle = @s", New SqlParameter("@s", "Sub " & familia))))
+    End Sub
+
+    <Fact>
+    Public Sub ProductExtrasOpenForTheProductAndItsPackageKeepsTheProductsTypedByCode()
+        Dim codigo As String = Unico("EX")
+        Dim idProducto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio) VALUES (@e, @c, @c, 10); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo)))
+        Dim idHijo As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio) VALUES (@e, @c, @c, 4); SELECT SCOPE_IDENTITY()",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo & "H")))
+        programa.Valor("INSERT INTO ProductosDetalle (idProducto, Serie, ACTIVO) VALUES (@p, 'S1', 1)", New SqlParameter("@p", idProducto))
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.btnBuscar.PerformClick()
+            Elegir(productos.dgProductos, "Identificador", codigo)
+            Dim abiertos As New List(Of String)
+            Dim ventana As Action(Of Form) = Sub(f) abiertos.Add(If(TypeOf f Is frmProductoExtras, CType(f, frmProductoExtras).Label9.Text, CType(f, frmBuscaTallasColores).txtIdentificador.Text))
+            For Each boton As Telerik.WinControls.UI.RadButton In {productos.btnSimilares, productos.btnPresentaciones, productos.btnPromociones, productos.btnPaquete, productos.btnLotes, productos.btnSeries, productos.btnTallaColor}
+                Mensajes.Atendiendo(Sub() boton.PerformClick(), ventana:=ventana)
+            Next
+            ' A double click on the stock of a product kept by series shows them.
+            Mensajes.Atendiendo(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(productos.txtExistencia, {EventArgs.Empty}), ventana:=ventana)
+            Assert.Equal({"Similares", "Presentaciones", "Promociones", "Paquete", "Lotes", "Series"}.Select(Function(k) k & ": " & codigo).Concat({codigo, "Series: " & codigo}), abiertos)
+
+            ' The package's products are typed by their code; an unknown one is refused.
+            Dim avisos As New List(Of String)
+            Mensajes.Atendiendo(Sub() productos.btnPaquete.PerformClick(), ventana:=
+                Sub(f)
+                    Dim paquete As frmProductoExtras = CType(f, frmProductoExtras)
+                    For Each hijo As String In {"NO" & codigo, codigo & "H"}
+                        paquete.txtCodigo.Text = hijo
+                        paquete.txtCampo1.Text = "3"
+                        avisos.AddRange(Mensajes.Atendiendo(Sub() paquete.btnGuardar.PerformClick()))
+                    Next
+                End Sub)
+            Assert.Contains("Producto no existe.", String.Join("|", avisos))
+            productos.Close()
+        End Using
+        Assert.Equal(3D, CDec(programa.Valor("SELECT Cantidad FROM ProductoPaquete WHERE idProducto = @p AND idProductoHijo = @h", New SqlParameter("@p", idProducto), New SqlParameter("@h", idHijo))))
+        Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM ProductoPaquete WHERE idProducto = @p", New SqlParameter("@p", idProducto))))
+    End Sub
+
+    <Fact>
+    Public Sub ProductCodeIsRefusedTwiceInTheCompanyButKeptByAnotherWarehouse()
+        Dim codigo As String = Unico("HAR")
+        Dim unidad As Integer = CInt(programa.Valor("INSERT INTO UnidadMedida (ClaveUnidadMedida, UnidadMedida) VALUES (@c, @c); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo)))
+        ' Each warehouse keeps its own row of a product (frmTransferenciasAlmacen).
+        Dim almacen As Integer = CInt(programa.Valor("INSERT INTO Almacenes (Almacen, idEmpresa) VALUES (@c, @e); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        programa.Valor("INSERT INTO Productos (idEmpresa, idAlmacen, Identificador, Producto, Precio) VALUES (@e, @a, @c, @c, 10)",
+            New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@a", almacen), New SqlParameter("@c", codigo))
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            For Each esperado As String In {"Producto guardado correctamente.", "Identificador de producto ya existe."}
+                productos.btnLimpiar.PerformClick()
+                productos.txtIdentificador.Text = codigo
+                productos.txtProducto.Text = "Producto " & codigo
+                productos.cbUnidadMedida.SelectedValue = unidad
+                productos.txtPrecio.Text = "10"
+                Assert.Contains(esperado, String.Join("|", Mensajes.Atendiendo(Sub() productos.btnGuardar.PerformClick())))
+            Next
+            productos.Close()
+        End Using
+        Assert.Equal(2, CInt(programa.Valor("SELECT COUNT(*) FROM Productos WHERE Identificador = @c AND idEmpresa = @e", New SqlParameter("@c", codigo), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)))))
+    End Sub
+
+    <Fact>
+    Public Sub ProductIepsRateGivesItsAmountAndThePricesWithTaxesAndFieldsAreCheckedOnLeaving()
+        Dim codigo As String = Unico("IE")
+        Dim unidad As Integer = CInt(programa.Valor("INSERT INTO UnidadMedida (ClaveUnidadMedida, UnidadMedida) VALUES (@c, @c); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", codigo)))
+        Dim factor As Decimal = 1D + CDec(programa.Valor("SELECT dbo.fnIvaVigente(@e)", New SqlParameter("@e", DatosEmpresa.idEmpresa))) / 100D
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.txtProducto.Text = "Producto " & codigo
+            productos.cbUnidadMedida.SelectedValue = unidad
+            productos.txtPrecio.Text = "100"
+            productos.cbPorcientoIEPS.Text = "8"
+            Salir(productos.cbPorcientoIEPS)
+            Assert.Equal("8.00", productos.txtIEPS.Text)
+            Assert.Equal((108D * factor).ToString("0.00"), productos.txtPrecioConIVA.Text)
+            ' An amount typed gives its rate.
+            productos.txtIEPS.Text = "6"
+            Salir(productos.txtIEPS)
+            Assert.Equal("6", productos.cbPorcientoIEPS.Text)
+            Assert.Equal((106D * factor).ToString("0.00"), productos.txtPrecioConIVA.Text)
+
+            productos.txtPrecioPorcentajeDescuento.Text = "150"
+            Salir(productos.txtPrecioPorcentajeDescuento)
+            Assert.Equal("0", productos.txtPrecioPorcentajeDescuento.Text)
+            productos.txtFechaCaducidad.Text = "31022020"
+            Assert.Contains("Formato de fecha no válido.", String.Join("|", Mensajes.Atendiendo(Sub() Salir(productos.txtFechaCaducidad))))
+
+            Assert.Contains("Producto guardado correctamente.", String.Join("|", Mensajes.Atendiendo(Sub() productos.btnGuardar.PerformClick())))
+            productos.Close()
+        End Using
+        Assert.Equal(6D, CDec(programa.Valor("SELECT PorcientoIEPS FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+        Assert.Equal(6D, CDec(programa.Valor("SELECT IEPS FROM Productos WHERE Identificador = @c", New SqlParameter("@c", codigo))))
+    End Sub
+
     ''' <summary>Leaves a field, as a user tabbing out of it.</summary>
     Friend Shared Sub Salir(ByVal campo As Control)
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(campo, {EventArgs.Empty})
