@@ -1,7 +1,7 @@
 -- PedidosWEB.sql: the web orders database (StringConeccionPedidosWEB), in T-SQL, in its plainest
 -- working form. ModuleGenerales.AsignarConexiones builds its connection string from the main one
 -- with Initial Catalog PedidosWEB. The program reads the web users of its branch, the orders they
--- placed with their products, marks an order as downloaded, and exports its clients here
+-- placed with their products, marks an order as downloaded, and exports its clients and products here
 -- (frmPedidosCliente, frmPrincipal, ModuleGenerales). Batches are separated by GO lines.
 
 -- A web user (seller) of a branch; CreadoPor is the web user that created it.
@@ -39,11 +39,16 @@ CREATE TABLE dbo.cliente (
     FechaRegistro datetime NULL DEFAULT GETDATE()
 )
 GO
--- A product offered on the web; IdProducto is its idProducto in the desktop program.
+-- A product offered on the web; IdProducto is its idProducto in the desktop program, which exports
+-- the active products of its web branch (SucursalWEB) and their stock.
 CREATE TABLE dbo.Producto (
     Id int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    SucursalWEB varchar(50) NULL,
+    UsuarioId int NULL,
     IdProducto int NULL,
     Nombre varchar(250) NULL,
+    Precio decimal(18,6) NULL,
+    Existencia decimal(18,6) NULL,
     PorcientoIva decimal(18,6) NULL,
     PorcientoIeps decimal(18,6) NULL
 )

@@ -4877,7 +4877,9 @@ BEGIN
            C.CodigoPostal AS CodigoPostal,
            E.Nombre AS EmisorNombre,
            CONVERT(datetime, @FechaInicial) AS FechaInicial,
-           CONVERT(datetime, @FechaFinal) AS FechaFinal
+           CONVERT(datetime, @FechaFinal) AS FechaFinal,
+           F.idCliente AS idCliente,
+           FD.idProducto AS idProducto
       FROM Facturas F
       LEFT JOIN TipoDocumento TD ON TD.idTipoDocumento = F.idTipoDocumento
       LEFT JOIN Cliente C ON C.idCliente = F.idCliente

@@ -77,6 +77,19 @@ Partial Public Class frmBuscarFactura33
         dgFacturas.DataSource = Nothing
     End Sub
 
+    ''' <summary>Obra: moves the chosen document to another works (frmCambiarObra, Tipo 0 for Facturas).</summary>
+    Private Sub btnObra_Click(sender As Object, e As EventArgs) Handles btnObra.Click
+        If Val(txtIdFactura.Text) = 0 Then
+            datos.ShowErrorMessage("Debe seleccionar un documento.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        Dim idObra As Object = fnEjecutaINV("SELECT ISNULL(idObra,0) FROM Facturas WHERE idFactura = @idFactura", "@idFactura", CInt(txtIdFactura.Text))
+        Using frmObra As New frmCambiarObra(CInt(txtIdFactura.Text), CInt(If(idObra, 0)), 0)
+            frmObra.StartPosition = FormStartPosition.CenterScreen
+            frmObra.ShowDialog()
+        End Using
+    End Sub
+
     ''' <summary>Doble clic en un comprobante: lo elige y lo pasa a la factura.</summary>
     Private Sub dgFacturas_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgFacturas.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub

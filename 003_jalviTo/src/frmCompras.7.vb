@@ -452,6 +452,14 @@ Partial Public Class frmCompras
             datos.ShowErrorMessage("Debe seleccionar una compra.", DatosEmpresa.Nombre)
             Exit Sub
         End If
+        ' A return to the supplier (an egreso document) prints as a return.
+        If fnGetTipoComprobante(cbTipoDocumento.SelectedValue) = "egreso" Then
+            Using frmDevolucion As New frmImprimirDevolucion(CInt(txtidCompra.Text))
+                frmDevolucion.StartPosition = FormStartPosition.CenterScreen
+                frmDevolucion.ShowDialog()
+            End Using
+            Exit Sub
+        End If
         Dim frm As New frmImprimirCompra(CInt(txtidCompra.Text), txtRutaPDF.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()

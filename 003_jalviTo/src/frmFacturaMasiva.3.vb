@@ -149,7 +149,11 @@ Partial Public Class frmFacturaMasiva
     End Sub
 
     Private Sub dgDetalle_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgDetalle.RowHeaderMouseClick
-
+        ' The row's document, once made, gets its PDF beside its XML (frmImprimirFacturaMasiva).
+        If e.RowIndex < 0 OrElse Val(dgDetalle.Rows(e.RowIndex).Cells("clidFactura").Value) = 0 Then Exit Sub
+        Using frmPDF As New frmImprimirFacturaMasiva(CInt(dgDetalle.Rows(e.RowIndex).Cells("clidFactura").Value), CStr(dgDetalle.Rows(e.RowIndex).Cells("clRutaXML").Value).Replace(".xml", ".pdf"))
+            frmPDF.ShowDialog()
+        End Using
     End Sub
 
 

@@ -138,6 +138,7 @@ Partial Public Class frmPrincipal
             End If
 
             If DatosUsuario.idVendedor = "0" Then RadMenuItem14.Visibility = Telerik.WinControls.ElementVisibility.Hidden
+            fnAlertaMetaVendedor()
 
         Catch ex As Exception
             ' Any failure in this setup is shown and the form still opens, with the menus in

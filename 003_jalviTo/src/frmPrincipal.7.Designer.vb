@@ -300,7 +300,7 @@ Partial Class frmPrincipal
         '
         'rMenuConfiguracion
         '
-        Me.rMenuConfiguracion.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuDatosEmpresa, Me.rmenuSelloLlave, Me.rmenuFolios, Me.rmenuUsuarios, Me.rmenuTimbres, Me.MenuConsumoFinkok, Me.rmenuRespaldo, Me.rmenuRemoto, Me.rMenuAcerca, Me.rMenuSalir})
+        Me.rMenuConfiguracion.Items.AddRange(New Telerik.WinControls.RadItem() {Me.rmenuDatosEmpresa, Me.rmenuSelloLlave, Me.rmenuFolios, Me.rmenuUsuarios, Me.rmenuTimbres, Me.MenuConsumoFinkok, Me.rmenuRespaldo, Me.rmenuRemoto, Me.RadMenuItem6, Me.rMenuAcerca, Me.rMenuSalir})
         Me.rMenuConfiguracion.Name = "rMenuConfiguracion"
         Me.rMenuConfiguracion.Tag = "1"
         Me.rMenuConfiguracion.Text = "Configuración"
@@ -365,6 +365,12 @@ Partial Class frmPrincipal
         Me.rmenuRemoto.Name = "rmenuRemoto"
         Me.rmenuRemoto.Tag = "19"
         Me.rmenuRemoto.Text = "Soporte remoto"
+        '
+        'RadMenuItem6
+        '
+        Me.RadMenuItem6.Name = "RadMenuItem6"
+        Me.RadMenuItem6.Tag = "110"
+        Me.RadMenuItem6.Text = "Inicializar sistema"
         '
         'rMenuAcerca
         '
@@ -1384,7 +1390,7 @@ Partial Class frmPrincipal
         '
         'rmenuReporteProductos
         '
-        Me.rmenuReporteProductos.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem83, Me.RadMenuItem84, Me.RadMenuItem85, Me.RadMenuItem86, Me.RadMenuItem87, Me.RadMenuItem88, Me.RadMenuItem89, Me.RadMenuItem90, Me.RadMenuItem91, Me.RadMenuItem92, Me.RadMenuItem93, Me.RadMenuItem2, Me.RadMenuItem21})
+        Me.rmenuReporteProductos.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem83, Me.RadMenuItem75, Me.RadMenuItem84, Me.RadMenuItem85, Me.RadMenuItem86, Me.RadMenuItem87, Me.RadMenuItem88, Me.RadMenuItem89, Me.RadMenuItem90, Me.RadMenuItem91, Me.RadMenuItem92, Me.RadMenuItem93, Me.RadMenuItem94, Me.RadMenuItem2, Me.RadMenuItem21})
         Me.rmenuReporteProductos.Name = "rmenuReporteProductos"
         Me.rmenuReporteProductos.Tag = "41"
         Me.rmenuReporteProductos.Text = "Productos e inventarios"
@@ -1394,6 +1400,12 @@ Partial Class frmPrincipal
         Me.RadMenuItem83.Name = "RadMenuItem83"
         Me.RadMenuItem83.Tag = "411"
         Me.RadMenuItem83.Text = "Inventario general"
+        '
+        'RadMenuItem75
+        '
+        Me.RadMenuItem75.Name = "RadMenuItem75"
+        Me.RadMenuItem75.Tag = "424"
+        Me.RadMenuItem75.Text = "Kardex"
         '
         'RadMenuItem84
         '
@@ -1454,6 +1466,12 @@ Partial Class frmPrincipal
         Me.RadMenuItem93.Name = "RadMenuItem93"
         Me.RadMenuItem93.Tag = "421"
         Me.RadMenuItem93.Text = "Costo de inventario por familia"
+        '
+        'RadMenuItem94
+        '
+        Me.RadMenuItem94.Name = "RadMenuItem94"
+        Me.RadMenuItem94.Tag = "425"
+        Me.RadMenuItem94.Text = "Inventarios para contabilidad"
         '
         'RadMenuItem2
         '
@@ -1863,15 +1881,12 @@ Partial Class frmPrincipal
         '
         ' Items whose role is unknown: created, in no menu.
         '
-        Me.RadMenuItem6.Name = "RadMenuItem6"
-        Me.RadMenuItem75.Name = "RadMenuItem75"
         Me.RadMenuItem76.Name = "RadMenuItem76"
         Me.RadMenuItem77.Name = "RadMenuItem77"
         Me.RadMenuItem78.Name = "RadMenuItem78"
         Me.RadMenuItem79.Name = "RadMenuItem79"
         Me.RadMenuItem80.Name = "RadMenuItem80"
         Me.RadMenuItem81.Name = "RadMenuItem81"
-        Me.RadMenuItem94.Name = "RadMenuItem94"
         '
         'RadStatusStrip1
         '

@@ -20,4 +20,13 @@ Partial Class frmPrincipal
         frmReporteProductosConComision.Show()
     End Sub
 
+    ''' <summary>A user who is a seller with a monthly goal sees how far along it is on entering.</summary>
+    Private Sub fnAlertaMetaVendedor()
+        Dim idComisionista As Integer = CInt(Val(DatosUsuario.idVendedor))
+        If idComisionista = 0 OrElse CDbl(If(fnEjecutaINV("SELECT ISNULL(Meta,0) FROM Comisionista WHERE idComisionista = @id", "@id", idComisionista), 0)) <= 0 Then Exit Sub
+        Dim alerta As New frmComisionistaAlerta(idComisionista)
+        alerta.MdiParent = Me
+        alerta.Show()
+    End Sub
+
 End Class

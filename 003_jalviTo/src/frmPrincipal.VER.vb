@@ -44,6 +44,14 @@ Partial Class frmPrincipal
         frmReporteContratosProximosVencer.Show()
     End Sub
 
+    ''' <summary>The document search, whose Obra button moves the chosen document to another works.</summary>
+    Private Sub rmenuObraAsignarObra_Click(sender As Object, e As EventArgs) Handles rmenuObraAsignarObra.Click
+        Using frmBuscar As New frmBuscarFactura33
+            frmBuscar.StartPosition = FormStartPosition.CenterScreen
+            frmBuscar.ShowDialog()
+        End Using
+    End Sub
+
     Private Sub RadMenuItemClientePoliza_Click(sender As Object, e As EventArgs) Handles RadMenuItemClientePoliza.Click
         frmPolizasCliente.MdiParent = Me
         frmPolizasCliente.BringToFront()

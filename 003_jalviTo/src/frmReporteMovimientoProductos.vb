@@ -69,6 +69,8 @@ Partial Public Class frmReporteMovimientoProductos
                 dgFacturas.Columns("EmisorNombre").Visible = False
                 dgFacturas.Columns("FechaInicial").Visible = False
                 dgFacturas.Columns("FechaFinal").Visible = False
+                dgFacturas.Columns("idCliente").Visible = False
+                dgFacturas.Columns("idProducto").Visible = False
 
                 ' "c" formats as currency in the current culture.
                 dgFacturas.Columns("SubTotal").DefaultCellStyle.Format = "c"
@@ -120,6 +122,23 @@ Partial Public Class frmReporteMovimientoProductos
         '**** Limpiar memoria ocupada por el reporte
         GC.Collect()
 
+    End Sub
+
+    ''' <summary>
+    ''' Double click on a line prints the movements of its product in the searched period, or on
+    ''' its client's cell, the products that client bought in it.
+    ''' </summary>
+    Private Sub dgFacturas_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgFacturas.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim fila As DataGridViewRow = dgFacturas.Rows(e.RowIndex)
+        Dim frmMovimientos As Form
+        If e.ColumnIndex >= 0 AndAlso dgFacturas.Columns(e.ColumnIndex).Name = "Cliente" Then
+            frmMovimientos = New frmImprimirReporteMovimientosProductosCliente(fInicial, fFinal, fila.Cells("idCliente").Value.ToString)
+        Else
+            frmMovimientos = New frmImprimirMovimientosProducto(fInicial, fFinal, fila.Cells("idProducto").Value.ToString, 0)
+        End If
+        frmMovimientos.StartPosition = FormStartPosition.CenterScreen
+        frmMovimientos.ShowDialog()
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click

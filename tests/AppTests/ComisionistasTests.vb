@@ -134,6 +134,25 @@ Public Class ComisionistasTests
         Assert.Equal(idProceso, CInt(programa.Valor("SELECT idProceso FROM Cotizaciones WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))))
     End Sub
 
+    <Fact>
+    Public Sub ElVendedorConMetaVeAlEntrarCuantoLlevaDelMes()
+        Dim vendedor As Integer = CInt(programa.Valor("INSERT INTO Comisionista (idEmpresa, Nombre, Meta, PorcientoPagoComisiones, Estatus) VALUES (1, @n, 1000, 50, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", CatalogosTests.Unico("Meta"))))
+        Dim factura As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, Fecha, Total, Estatus) VALUES (1, GETDATE(), 20000, 'A'); SELECT SCOPE_IDENTITY()"))
+        programa.Valor("INSERT INTO FacturaComisionista (idfactura, idComisionista, ImporteComision) VALUES (@f, @v, 1200)", New SqlParameter("@f", factura), New SqlParameter("@v", vendedor))
+        Dim usuario As String = InicioTests.NuevoUsuario(programa, 1)
+        programa.Valor("UPDATE Usuarios SET idVendedor = @v WHERE Usuario = @u", New SqlParameter("@v", vendedor), New SqlParameter("@u", usuario))
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal(usuario, "p")
+                Dim alerta As frmComisionistaAlerta = principal.MdiChildren.OfType(Of frmComisionistaAlerta)().Single()
+                Assert.Equal({Format(1000, "c"), Format(1200, "c"), "120.00%"}, {alerta.lblMeta.Text, alerta.lblAcumulado.Text, alerta.lblPorciento.Text.Replace(" ", "")})
+                Assert.StartsWith("Lo lograste", alerta.lblMensaje.Text)
+                principal.Close()
+            End Using
+        Finally
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
     ''' <summary>A product of a new family of the same name.</summary>
     Private Function Producto(ByVal nombre As String) As Integer
         Return CInt(programa.Valor("INSERT INTO TipoProducto (Descripcion, TipoProducto, idEmpresa) VALUES (@n, @n, @e); " &

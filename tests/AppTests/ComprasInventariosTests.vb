@@ -521,6 +521,19 @@ Public Class ComprasInventariosTests
     End Sub
 
     ''' <summary>The rows the viewer of a print form shows (its grid), and the form closed.</summary>
+    <Fact>
+    Public Sub UnaDevolucionAlProveedorSeImprimeComoDevolucion()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE TipoDocumento SET TipoComprobante = 'egreso' WHERE idTipoDocumento = @p0", d.idTipoDocumento)
+        Leer("UPDATE Productos SET Existencia = 20 WHERE idProducto = @p0", d.idProducto1)
+        Using c As frmCompras = NuevaCompra(d, "DV1")
+            Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+            Dim impreso As New List(Of String)
+            Respuestas.Aceptando(Sub() c.btnImprimir.PerformClick(), Sub(f) impreso.AddRange({f.GetType().Name}.Concat(Visor(f, "Cantidad"))))
+            Assert.Equal({"frmImprimirDevolucion", "10"}, impreso.Select(Function(s) If(IsNumeric(s), CStr(CDbl(s)), s)))
+        End Using
+    End Sub
+
     Private Shared Function Visor(ByVal impresion As Form, ByVal columna As String) As List(Of String)
         Dim visible As New List(Of String)
         For Each v As CrystalDecisions.Windows.Forms.CrystalReportViewer In impresion.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)()

@@ -206,6 +206,40 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Only the path that answers No to its confirmation is run here: Yes empties every company's data
+    ''' and ends the program (Application.Exit), which would stop this test run and spoil the shared data.
+    ''' </summary>
+    <Fact>
+    Public Sub InicializarSistemaAbreDesdeConfiguracionYNoBorraNadaSinConfirmar()
+        Dim usuario As String = InicioTests.NuevoUsuario(programa, 1, 110)
+        Dim factura As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, Fecha, Total, Estatus) VALUES (1, GETDATE(), 1, 'A'); SELECT SCOPE_IDENTITY()"))
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal(usuario, "p")
+                Dim inicializar = PuntoVentaTests.Con(Of frmInicializarSistema)(Sub(i)
+                                                                                    i.ckFacturas.Checked = True
+                                                                                    i.btnEjecutar.PerformClick()
+                                                                                End Sub)
+                ' Its confirmation is answered No.
+                Dim avisos As List(Of String) = PuntoVentaTests.Modales(Sub() InicioTests.Anfitrion(CType(principal.rmenuPrincipal, MenuStrip).Items, "RadMenuItem6").PerformClick(),
+                    Function(f)
+                        Dim no As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "No")
+                        If no Is Nothing Then Return inicializar(f)
+                        no.PerformClick()
+                        Return True
+                    End Function)
+                Assert.Equal({"frmInicializarSistema", "¿Seguro desea inicializar todo? " & vbCr & "No hay vuelta atrás!"}, avisos)
+                Assert.False(DesdeInicializar)
+                Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM Facturas WHERE idFactura = @f", New SqlParameter("@f", factura))))
+                principal.Close()
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
     Private Shared Function Boton(ByVal control As Control, ByVal texto As String) As Button
         For Each hijo As Control In control.Controls
             If TypeOf hijo Is Button AndAlso hijo.Text = texto Then Return CType(hijo, Button)

@@ -328,6 +328,11 @@ Public Class FacturasVariantesTests
                               File.Delete(pdf)
                               FacturacionTests.Mensajes(Sub() frm.btnImprimir.PerformClick(), boton:="Yes")
                               Assert.True(File.Exists(pdf))
+                              ' One document's PDF, again, from its row header (frmImprimirFacturaMasiva).
+                              File.Delete(pdf)
+                              Assert.Empty(FacturacionTests.Mensajes(Sub() GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                                  Invoke(frm.dgDetalle, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})).Where(Function(m) m <> "frmImprimirFactura"))
+                              Assert.True(File.Exists(pdf))
                               ' The batch found again by its name (Buscar) shows each client's invoice with its stamp.
                               frm.btnLimpiar.PerformClick()
                               FacturacionTests.Mensajes(Sub() frm.btnBuscar.PerformClick(), enDialogo:=Sub(f)

@@ -351,6 +351,58 @@ Public Class InicioTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub LosProductosYSusExistenciasSeCopianALaSucursalDePedidosWEB()
+        Dim sucursal As String = CStr(New Random().Next(100000, 999999))
+        Dim usuario As String = NuevoUsuario(programa, 3, 316, 317)
+        Dim antes As Object = programa.Valor("SELECT ProductosWEB FROM CONTA_Configuracion WHERE idEmpresa = 1")
+        Dim producto As Integer = CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Producto, Precio, Existencia, AplicaIVA, PorcientoIEPS, Estatus) VALUES (1, @n, 100, 7, 1, 8, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", usuario)))
+        programa.Valor("UPDATE CONTA_Configuracion SET ProductosWEB = @s WHERE idEmpresa = 1", New SqlParameter("@s", sucursal))
+        Try
+            Using principal As frmPrincipal = AbrirPrincipal(usuario, "p")
+                Dim strip As MenuStrip = CType(principal.rmenuPrincipal, MenuStrip)
+                ' With no web user for the branch nothing is copied.
+                Assert.Contains("No esta registrado ningun usuario", String.Join("|", Mensajes.Atendiendo(Sub() Anfitrion(strip.Items, "rmenuExportarProductosWEB").PerformClick())))
+                Dim web As Func(Of String, Object) = Function(sql) PedidosWEB(sql, sucursal, producto)
+                web("INSERT INTO usuario (Nombre, SucursalWEB) VALUES ('Sucursal', @s)")
+                ' Exported twice, the product is there once, with its price, stock and taxes as fractions.
+                For i As Integer = 1 To 2
+                    Assert.Contains("Carga de productos completada", String.Join("|", Mensajes.Atendiendo(Sub() Anfitrion(strip.Items, "rmenuExportarProductosWEB").PerformClick())))
+                Next
+                Assert.Equal(1, CInt(web("SELECT COUNT(*) FROM Producto WHERE SucursalWEB = @s AND IdProducto = @p")))
+                Assert.Equal({100D, 7D, 0.16D, 0.08D}, {"Precio", "Existencia", "PorcientoIva", "PorcientoIeps"}.Select(Function(c) Math.Round(CDec(web("SELECT " & c & " FROM Producto WHERE SucursalWEB = @s AND IdProducto = @p")), 2)).ToArray())
+                programa.Valor("UPDATE Productos SET Existencia = 3 WHERE idProducto = @p", New SqlParameter("@p", producto))
+                Assert.Contains("Existencias de pedidos WEB actualizadas", String.Join("|", Mensajes.Atendiendo(Sub() Anfitrion(strip.Items, "rmenuActualizarExistenciasPedidosWEB").PerformClick())))
+                Assert.Equal(3D, CDec(web("SELECT Existencia FROM Producto WHERE SucursalWEB = @s AND IdProducto = @p")))
+                principal.Close()
+            End Using
+        Finally
+            programa.Valor("UPDATE CONTA_Configuracion SET ProductosWEB = @s WHERE idEmpresa = 1", New SqlParameter("@s", If(antes, DBNull.Value)))
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
+    Private Shared Function PedidosWEB(ByVal sql As String, ByVal sucursal As String, ByVal producto As Integer) As Object
+        Using cn As New SqlConnection(StringConeccionPedidosWEB)
+            Using cmd As New SqlCommand(sql, cn)
+                cmd.Parameters.AddWithValue("@s", sucursal)
+                cmd.Parameters.AddWithValue("@p", producto)
+                cn.Open()
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A new user of the first company, password "p", holding the menu permissions given; returns its name.</summary>
+    Friend Shared Function NuevoUsuario(ByVal programa As Programa, ByVal ParamArray tags As Integer()) As String
+        Dim usuario As String = CatalogosTests.Unico("u")
+        Dim id As Integer = CInt(programa.Valor("INSERT INTO Usuarios (idEmpresa, Nombre, Usuario, Password, idTipoUsuario, Estatus) VALUES (1, @u, @u, 'p', 1, 'A'); SELECT SCOPE_IDENTITY()", New SqlParameter("@u", usuario)))
+        For Each tag As Integer In tags
+            GuardarPermiso(id, tag)
+        Next
+        Return usuario
+    End Function
+
     ''' <summary>Shows frmPrincipal; its Load shows frmLogin modally, where the user signs in.</summary>
     Friend Shared Function AbrirPrincipal(ByVal usuario As String, ByVal password As String, Optional ByVal principal As frmPrincipal = Nothing) As frmPrincipal
         If principal Is Nothing Then principal = New frmPrincipal

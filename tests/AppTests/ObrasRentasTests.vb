@@ -54,6 +54,43 @@ Public Class ObrasRentasTests
     End Function
 
     <Fact>
+    Public Sub AsignarObraMueveElDocumentoElegidoAOtraObra()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim origen As Integer = NuevaObra(n & "a")
+        Dim destino As Integer = NuevaObra(n & "b")
+        Dim factura As Integer = CInt(programa.Valor("INSERT INTO Facturas (idEmpresa, Serie, Folio, Fecha, Total, Estatus, idObra) VALUES (1, @s, 1, GETDATE(), 100, 'A', @o); SELECT SCOPE_IDENTITY()", New SqlParameter("@s", n), New SqlParameter("@o", origen)))
+        Dim usuario As String = InicioTests.NuevoUsuario(programa, 6, 6145)
+        Dim antes As Object = programa.Valor("SELECT ControlObras FROM CONTA_Configuracion WHERE idEmpresa = 1")
+        programa.Valor("UPDATE CONTA_Configuracion SET ControlObras = '1' WHERE idEmpresa = 1")
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal(usuario, "p")
+                ' Works > Reports > Asignar obra: the document search, the document found by its series, Obra, the other works, Guardar.
+                Dim obraMostrada As Object = Nothing
+                Dim buscar = PuntoVentaTests.Con(Of frmBuscarFactura33)(Sub(b)
+                                                                            b.txtSerie.Text = n
+                                                                            b.btnBuscar.PerformClick()
+                                                                            VerticalesTests.Elegir(b.dgFacturas, "Serie", n)
+                                                                            b.btnObra.PerformClick()
+                                                                        End Sub)
+                Dim cambiar = PuntoVentaTests.Con(Of frmCambiarObra)(Sub(c)
+                                                                         obraMostrada = c.cbObra.SelectedValue
+                                                                         c.cbObra.SelectedValue = destino
+                                                                         c.btnGuardar.PerformClick()
+                                                                     End Sub)
+                Dim vistos As List(Of String) = PuntoVentaTests.Modales(Sub() InicioTests.Anfitrion(CType(principal.rmenuPrincipal, MenuStrip).Items, "rmenuObraAsignarObra").PerformClick(),
+                                                                        Function(f) buscar(f) OrElse cambiar(f))
+                Assert.Equal(2, vistos.Count)
+                Assert.Equal(origen, CInt(obraMostrada))
+                Assert.Equal(destino, CInt(programa.Valor("SELECT idObra FROM Facturas WHERE idFactura = @f", New SqlParameter("@f", factura))))
+                principal.Close()
+            End Using
+        Finally
+            programa.Valor("UPDATE CONTA_Configuracion SET ControlObras = @c WHERE idEmpresa = 1", New SqlParameter("@c", If(antes, DBNull.Value)))
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WorkPurchasesAndExpensesShowWithWhatIsPaidAndOwed()
         Dim n As String = CatalogosTests.Unico("")
         Dim idObra As Integer = NuevaObra(n)

@@ -547,6 +547,65 @@ Public Class ReportesTests
     End Sub
 
     ''' <summary>Writes the report shown in a print form's viewer to a PDF file, as its Export_Click does.</summary>
+    <Fact>
+    Public Sub ElKardexYElInventarioParaContabilidadAbrenDesdeLosReportesDeInventarios()
+        Dim producto As Integer = NuevoProducto(0, 20, 10)
+        Dim nombre As String = CStr(programa.Valor("SELECT Producto FROM Productos WHERE idProducto = @p", New SqlParameter("@p", producto)))
+        programa.Valor("UPDATE Productos SET Existencia = 5 WHERE idProducto = @p; INSERT INTO AjusteExistencias (idProducto, Cantidad, Operacion, Fecha) VALUES (@p, 5, 1, GETDATE())", New SqlParameter("@p", producto))
+        Dim usuario As String = InicioTests.NuevoUsuario(programa, 4, 41, 424, 425)
+        Try
+            Using principal As frmPrincipal = InicioTests.AbrirPrincipal(usuario, "p")
+                Dim strip As MenuStrip = CType(principal.rmenuPrincipal, MenuStrip)
+                ' Kardex: its print lists the product's adjustment as an entry.
+                Dim entradas As New List(Of Decimal)
+                Mensajes.Atendiendo(Sub() InicioTests.Anfitrion(strip.Items, "RadMenuItem75").PerformClick(), ventana:=
+                    Sub(f)
+                        Dim tabla As DataGridView = CType(f, frmImprimirReporteInventariosInventarioKardex).crKardex.Controls.OfType(Of DataGridView)().Single()
+                        entradas.AddRange(tabla.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("Producto").Value) = nombre).Select(Function(r) CDec(r.Cells("Entrada").Value)))
+                    End Sub)
+                Assert.Equal({5D}, entradas)
+                ' Inventarios para contabilidad, this month: nothing at its start, the entry, the stock valued at cost.
+                InicioTests.Anfitrion(strip.Items, "RadMenuItem94").PerformClick()
+                Dim reporte As frmReporteContabilidadInventarios = principal.MdiChildren.OfType(Of frmReporteContabilidadInventarios)().Single()
+                Assert.Empty(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
+                Dim fila As DataGridViewRow = reporte.dgContabilidadInventarios.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idProducto").Value) = producto)
+                Assert.Equal({0D, 5D, 5D, 50D}, {"InvInicial", "Entradas", "Kardex", "Valor"}.Select(Function(c) CDec(fila.Cells(c).Value)).ToArray())
+                reporte.Close()
+                principal.Close()
+            End Using
+        Finally
+            Programa.IniciarSesion("a", "a")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnRenglonDelMovimientoDeProductosImprimeLosMovimientosDeSuProductoODeSuCliente()
+        Dim cliente As Integer = NuevoCliente("Movimientos")
+        Dim producto As Integer = NuevoProducto(0, 20, 10)
+        Dim venta As Integer = NuevaVenta(cliente, #5/6/1993#, 60)
+        programa.Valor("INSERT INTO FacturasDetalle (idFactura, idProducto, Cantidad, PrecioFinal, TotalDetalle, FactorExistencia) VALUES (@f, @p, 3, 20, 60, -1)", New SqlParameter("@f", venta), New SqlParameter("@p", producto))
+        Using reporte As New frmReporteMovimientoProductos
+            reporte.Show()
+            Application.DoEvents()
+            reporte.dtpFechaInicial.Value = #5/1/1993#
+            reporte.dtpFechaFinal.Value = #5/31/1993#
+            Assert.Empty(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
+            Dim fila As DataGridViewRow = Assert.Single(reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)())
+            ' Double click on the product prints its movements of the period; on the client, what it bought in it.
+            For Each columna As String In {"Producto", "Cliente"}
+                Dim visor As New List(Of String)
+                Mensajes.Atendiendo(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                                        Invoke(reporte.dgFacturas, {New DataGridViewCellEventArgs(reporte.dgFacturas.Columns(columna).Index, 0)}), ventana:=
+                    Sub(f)
+                        Dim tabla As DataGridView = f.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)().Single().Controls.OfType(Of DataGridView)().Single()
+                        visor.AddRange(tabla.Rows.Cast(Of DataGridViewRow)().Select(Function(r) f.GetType().Name & ":" & CInt(r.Cells("idProducto").Value) & "x" & Val(r.Cells("Cantidad").Value)))
+                    End Sub)
+                Assert.Equal({If(columna = "Producto", "frmImprimirMovimientosProducto", "frmImprimirReporteMovimientosProductosCliente") & ":" & producto & "x3"}, visor)
+            Next
+            reporte.Close()
+        End Using
+    End Sub
+
     Private Shared Sub Exportar(ByVal fuente As Object, ByVal archivo As String)
         Dim documento As ReportDocument = CType(fuente, ReportDocument)
         Dim opciones As ExportOptions = documento.ExportOptions
