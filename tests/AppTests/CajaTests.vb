@@ -614,7 +614,8 @@ Public Class CajaTests
             Dim rfc As String = DatosEmpresa.RFC
             DatosEmpresa.RFC = "BBB010101BBB"
             Try
-                Assert.Empty(PuntoVentaTests.Modales(Sub() Evento(venta, "frmPuntodeVenta_KeyUp", New KeyEventArgs(Keys.F10)), PuntoVentaTests.Todos()))
+                ' The print form closes itself in its Load; under Mono it may still be seen for a moment, but no message.
+                Assert.All(PuntoVentaTests.Modales(Sub() Evento(venta, "frmPuntodeVenta_KeyUp", New KeyEventArgs(Keys.F10)), PuntoVentaTests.Todos()), Sub(t) Assert.Equal("Imprimir cuenta", t))
             Finally
                 DatosEmpresa.RFC = rfc
             End Try
