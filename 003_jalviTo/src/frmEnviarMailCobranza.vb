@@ -13,7 +13,7 @@ Public Class frmEnviarMailCobranza
         ' Element 7 holds the company's own message text. When it is empty, a fixed default text
         ' is used.
         If arrEmpresaMail(7) = "" Then
-            txtMensaje.Text = "Sistema de Facturación Electrónica, www.facturacion-ejemplo.example Tel. (555) 1.23.45.67" & vbCr & "NOTA: La cuenta de correo de Facturación de Empresa Ejemplo, no es monitoreada por ningún miembro de soporte por lo que todos los correos electrónicos que sean respondidos a dicha cuenta serán ignorados en su totalidad."
+            txtMensaje.Text = "Sistema de Facturación Electrónica, www.facturacion-ejemplo.example Tel. (555) 1.23.45.67" & vbCrLf & "NOTA: La cuenta de correo de Facturación de Empresa Ejemplo, no es monitoreada por ningún miembro de soporte por lo que todos los correos electrónicos que sean respondidos a dicha cuenta serán ignorados en su totalidad."
         Else
             txtMensaje.Text = arrEmpresaMail(7)
         End If

@@ -24,7 +24,7 @@ Public Class frmMailRentaAnual
 
     Private Sub frmMail_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.txtEmisor.Text = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
-        Me.txtMensaje.Text = "Sistema de Facturación Electrónica, www.facturas.example Tel. (555) 0.00.00.00" & Chr(13) & _
+        Me.txtMensaje.Text = "Sistema de Facturación Electrónica, www.facturas.example Tel. (555) 0.00.00.00" & vbCrLf & _
                             "NOTA: La cuenta de correo de Facturación de DEMOSA, no es monitoreada por ningún miembro " & _
                             "de soporte por lo que todos los correos electrónicos que sean respondidos a dicha cuenta " & _
                             "serán ignorados en su totalidad."

@@ -319,12 +319,16 @@ Public Class ObrasRentasTests
                 renta.Show()
                 Application.DoEvents()
                 VerticalesTests.Elegir(renta.dgPolizas, "Numero", CStr(numero))
+                Dim mensaje As String = Nothing
                 Dim enviar = Function() PuntoVentaTests.Modales(Sub() renta.btnMail.PerformClick(),
                     PuntoVentaTests.Con(Of frmMailRentaAnual)(Sub(m)
+                                                                  mensaje = m.txtMensaje.Text
                                                                   m.txtEmail.Text = "asegurado@cliente.example"
                                                                   m.btnEnviar.PerformClick()
                                                               End Sub))
                 Assert.Contains("No se encuentra el archivo .pdf asociado a esta póliza. Mensaje no enviado", enviar())
+                ' A lone CR in a TextBox overruns a buffer in Mono's libgdiplus, which later crashes the process.
+                Assert.DoesNotMatch("\r(?!\n)", mensaje)
                 Assert.False(IO.Directory.Exists(carpeta) AndAlso IO.Directory.GetFiles(carpeta, "*.eml").Any())
                 PuntoVentaTests.Modales(Sub() renta.btnImprimir.PerformClick(), PuntoVentaTests.Todos())
                 Assert.True(IO.File.Exists(pdf), pdf)

@@ -100,9 +100,13 @@ Public Class VentasTests
         File.WriteAllText(xml, "<cfdi/>")
         Dim idFactura As Integer = NuevaFactura(NuevoCliente("Correo"), 50)
         Dim eml As String = Correo(Sub()
+                                       ' A company with no message of its own gets the default text.
+                                       arrEmpresaMail(7) = ""
                                        Using frm As New frmEnviarMailCobranza(xml, "cliente@correo.example", CStr(idFactura))
                                            frm.Show()
                                            Application.DoEvents()
+                                           ' A lone CR in a TextBox overruns a buffer in Mono's libgdiplus, which later crashes the process.
+                                           Assert.DoesNotMatch("\r(?!\n)", frm.txtMensaje.Text)
                                            frm.txtAsunto.Text = "Cobranza A77"
                                            Assert.Equal({"Correo enviado con exito."}, Mensajes(Sub() frm.btnEnviar.PerformClick()))
                                        End Using
