@@ -60,6 +60,7 @@ Public Class frmRestaurantMesas
         Try
             Using conn As New SqlConnection(StringConection)
                 If Not datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then Exit Sub
+                If cbZona.SelectedValue = 0 Then datos.ShowErrorMessage("Seleccione zona.", DatosEmpresa.Nombre) : Exit Sub
                 If String.IsNullOrEmpty(strOptType) Then
                     datos.CreateItem(hsFields, "RestaurantMesas", Me, conn)
                 Else

@@ -55,6 +55,7 @@ Public Class frmRestaurantModificadores
         Try
             Using conn As New SqlConnection(StringConection)
                 If Not datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then Exit Sub
+                If cbProducto.SelectedValue = 0 Then datos.ShowErrorMessage("Seleccione producto.", DatosEmpresa.Nombre) : Exit Sub
                 If String.IsNullOrEmpty(strOptType) Then
                     datos.CreateItem(hsFields, "RestaurantModificadores", Me, conn)
                 Else

@@ -758,6 +758,20 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub LosCatalogosDelRestauranteNoGuardanUnaListaSinElegir()
+        Dim mesa As String = "Mesa " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        EnElCatalogo(Of frmRestaurantMesas)("rmenuRestaurantMesas",
+            Sub(c)
+                c.txtNombre.Text = mesa
+                c.cbEstatus.SelectedValue = "A"
+                Assert.Equal({"Seleccione zona."}, Guardando(c.btnGuardar))
+            End Sub)
+        EnElCatalogo(Of frmRestaurantComplementos)("rmenuRestaurantComplementos", Sub(c) Assert.Equal({"Seleccione producto."}, Guardando(c.btnGuardar)))
+        EnElCatalogo(Of frmRestaurantModificadores)("rmenuRestaurantModificadores", Sub(c) Assert.Equal({"Seleccione producto."}, Guardando(c.btnGuardar)))
+        Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM RestaurantMesas WHERE Nombre = @p0", mesa)))
+    End Sub
+
+    <Fact>
     Public Sub UnaRecargaSeVendeConSaldoYSinSaldoSeRechaza()
         Dim idTipoDocumento As Integer
         Sembrar(idTipoDocumento)
