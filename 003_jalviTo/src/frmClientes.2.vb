@@ -268,11 +268,11 @@ Partial Public Class frmClientes
     End Sub
 
     Private Sub cbPais_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPais.SelectedIndexChanged
-        ' Index 0 is the placeholder; picking it keeps the country saved before.
-        If Not cargando AndAlso cbPais.SelectedIndex > 0 Then
+        ' Index 0 is the placeholder; picking it saves no country.
+        If Not cargando Then
             FillEstados(cbEstado, cbPais.SelectedValue)
-            txtPais.Text = cbPais.Text
-            txtClavePais.Text = cbPais.SelectedValue
+            txtPais.Text = If(cbPais.SelectedIndex > 0, cbPais.Text, "")
+            txtClavePais.Text = If(cbPais.SelectedIndex > 0, cbPais.SelectedValue, "")
         End If
     End Sub
 

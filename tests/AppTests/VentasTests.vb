@@ -412,6 +412,23 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub ClientsCountryPutBackOnThePlaceholderIsSavedAsNone()
+        Dim rfc As String = CatalogosTests.Unico("Q").PadRight(12, "A"c).Substring(0, 12)
+        programa.Valor("INSERT INTO Paises (ClavePais, Pais) VALUES (@c, 'País ' + @c)", New SqlParameter("@c", rfc.Substring(0, 6)))
+        Using clientes As New frmClientes
+            clientes.Show()
+            Application.DoEvents()
+            clientes.txtNombre.Text = "Cliente " & rfc
+            clientes.txtRFC.Text = rfc
+            clientes.cbPais.SelectedValue = rfc.Substring(0, 6)
+            Assert.Contains("Cliente guardado correctamente.", Mensajes(Sub() clientes.btnGuardar.PerformClick()))
+            clientes.cbPais.SelectedIndex = 0
+            Assert.Contains("Cliente guardado correctamente.", Mensajes(Sub() clientes.btnGuardar.PerformClick()))
+        End Using
+        Assert.Equal("", programa.Valor("SELECT ISNULL(Pais,'') + ISNULL(ClavePais,'') FROM Cliente WHERE RFC = @r", New SqlParameter("@r", rfc)))
+    End Sub
+
+    <Fact>
     Public Sub BankAddedFromTheAccountsScreenTakesANewAccount()
         Dim banco As String = "ZZ Banco " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim cuenta As String = CStr(New Random().Next(100000, 999999))
