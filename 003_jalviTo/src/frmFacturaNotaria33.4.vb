@@ -90,7 +90,7 @@ Partial Public Class frmFacturaNotaria33
         txtIdentificador.Focus()
     End Sub
 
-    ''' <summary>Enter in the code box reads the product: name, price and its VAT rate.</summary>
+    ''' <summary>Enter in the code box reads the product: name, price with its VAT and the VAT rate.</summary>
     Private Sub txtIdentificador_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIdentificador.KeyPress
         If e.KeyChar <> ChrW(Keys.Enter) Then Exit Sub
         arrDatosProducto = fnLeerDatosProducto33(txtIdentificador.Text.Trim)
@@ -99,7 +99,7 @@ Partial Public Class frmFacturaNotaria33
             ShowErrorMessage("No existe el producto.", DatosEmpresa.Nombre)
             Exit Sub
         End If
-        txtPrecio.Text = arrDatosProducto(4)
+        txtPrecio.Text = Math.Round(CDbl(arrDatosProducto(4)) * (1 + Val(DatosEmpresaImpuestos.IVA) * Val(arrDatosProducto(11)) / 100), 2)
         txtIVA.Text = Val(DatosEmpresaImpuestos.IVA) * Val(arrDatosProducto(11))
         txtCantidad.Focus()
     End Sub

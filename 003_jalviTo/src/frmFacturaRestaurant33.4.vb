@@ -19,7 +19,7 @@ Partial Public Class frmFacturaRestaurant33
         Return arrCte
     End Function
 
-    ''' <summary>The product's data by id or identifier; fills the price from the client's price list.</summary>
+    ''' <summary>The product's data by id or identifier; fills the price with its VAT from the client's price list.</summary>
     Public Function fnDatosProducto(ByVal idProd As String) As String()
         Dim arrProd() As String = fnLeerDatosProducto33(idProd)
         If arrProd(0) = "" Then
@@ -29,7 +29,7 @@ Partial Public Class frmFacturaRestaurant33
         lblNombreProducto.Text = arrProd(3)
         txtPorcentajeDescuento.Text = If(Val(arrProd(25)) <> 0, arrProd(25), "0")
         arrProd(4) = fnPrecioLista33(arrProd, If(arrDatosCliente Is Nothing, "0", arrDatosCliente(20)))
-        txtPrecio.Text = arrProd(4)
+        txtPrecio.Text = Math.Round(CDbl(arrProd(4)) * (1 + Val(DatosEmpresaImpuestos.IVA) * Val(arrProd(11)) / 100), 2)
         txtIVA.Text = Val(DatosEmpresaImpuestos.IVA) * Val(arrProd(11))
         Return arrProd
     End Function

@@ -126,7 +126,8 @@ Public Class FacturasVariantesTests
                               Assert.Empty(FacturacionTests.Mensajes(Sub() Llenar(frm, d, 2)))
                               Assert.Equal({"Guardado correctamente."}, FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
                               idFactura = CInt(frm.txtidFactura.Text)
-                              Assert.Equal(200D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              ' 2 x 100 plus 16% VAT.
+                              Assert.Equal(232D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
                               Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                               ' Stamping prints the PDF beside the XML.
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())

@@ -331,7 +331,8 @@ Public Class VerticalesTests
 
                         Assert.DoesNotContain(FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()), Function(m) m.Contains("Error"))
                         Dim idFactura As Integer = CInt(frm.txtidFacturaNotaria.Text)
-                        Assert.Equal(100D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                        ' 100 plus 16% VAT.
+                        Assert.Equal(116D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
                         Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                         Assert.Equal("4521", CStr(fac.Leer("SELECT NotariaEscritura FROM Facturas WHERE idFactura = @p0", idFactura)))
                         Assert.Equal("COMP010101AB1", CStr(fac.Leer("SELECT RFC FROM FacturasNotaria_DatosAdquiriente WHERE idFactura = @p0", idFactura)))
