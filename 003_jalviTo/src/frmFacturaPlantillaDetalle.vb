@@ -32,7 +32,7 @@ Public Class frmFacturaPlantillaDetalle
                 cn.Open()
                 Using dr As SqlDataReader = cmd.ExecuteReader()
                     While dr.Read()
-                        AgregaRenglon(CStr(dr("idProducto")), CStr(dr("Identificador")), CStr(dr("Producto")), CDbl(dr("Cantidad")), CDbl(dr("PrecioInicial")), CDbl(dr("PorcentajeDescuento")), CDbl(dr("PorcientoIVA")), CStr(dr("Observaciones")))
+                        AgregaRenglon(CStr(dr("idProducto")), CStr(dr("Identificador")), CStr(dr("Producto")), CDbl(dr("Cantidad")), CDbl(dr("PrecioInicial")), CDbl(dr("PorcentajeDescuento")), CDbl(dr("PorcientoIVA")) * 100, CStr(dr("Observaciones")))
                     End While
                 End Using
             End Using
@@ -111,7 +111,7 @@ Public Class frmFacturaPlantillaDetalle
                             .AddWithValue("@Descuento", CDbl(r.Cells("clDescuento").Value))
                             .AddWithValue("@SubTotalSinDesc", CDbl(r.Cells("clSubTotalSinDesc").Value))
                             .AddWithValue("@SubTotalConDesc", CDbl(r.Cells("clSubTotalConDesc").Value))
-                            .AddWithValue("@PorcientoIVA", CDbl(r.Cells("clPorcientoIVA").Value))
+                            .AddWithValue("@PorcientoIVA", CDbl(r.Cells("clPorcientoIVA").Value) / 100)
                             .AddWithValue("@IVA", CDbl(r.Cells("clIVA").Value))
                             .AddWithValue("@Total", CDbl(r.Cells("clTotal").Value))
                             .AddWithValue("@Observaciones", CStr(If(r.Cells("clObservaciones").Value, "")))

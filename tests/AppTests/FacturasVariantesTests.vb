@@ -333,6 +333,10 @@ Public Class FacturasVariantesTests
                               FacturacionTests.Manejador(frm, "chkTodos_Click", EventArgs.Empty, frm.chkTodos)
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
                               Timbrada(CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value), idFactura)
+                              ' The line's and the document's VAT: rate 0.160000 (CFDI 3.3), 16% of 300.
+                              Dim xml As New XmlDocument()
+                              xml.LoadXml(File.ReadAllText(CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value)))
+                              Assert.Equal({"0.160000 48.00", "0.160000 48.00"}, xml.GetElementsByTagName("cfdi:Traslado").Cast(Of XmlElement)().Select(Function(t) t.GetAttribute("TasaOCuota") & " " & t.GetAttribute("Importe")))
                               ' Printed after the printer prompt: one PDF beside each stamped XML.
                               Dim pdf As String = CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value).Replace(".xml", ".pdf").Replace("\", "/")
                               File.Delete(pdf)
