@@ -126,7 +126,8 @@ Public Class FacturasVariantesTests
                               Assert.Empty(FacturacionTests.Mensajes(Sub() Llenar(frm, d, 2)))
                               Assert.Equal({"Guardado correctamente."}, FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
                               idFactura = CInt(frm.txtidFactura.Text)
-                              Assert.Equal(200D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              ' 2 x 100 plus 16% VAT.
+                              Assert.Equal(232D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
                               Assert.Equal("F", fac.Leer("SELECT Serie FROM Facturas WHERE idFactura = @p0", idFactura))
                               ' Stamping prints the PDF beside the XML.
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
@@ -332,6 +333,10 @@ Public Class FacturasVariantesTests
                               FacturacionTests.Manejador(frm, "chkTodos_Click", EventArgs.Empty, frm.chkTodos)
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
                               Timbrada(CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value), idFactura)
+                              ' The line's and the document's VAT: rate 0.160000 (CFDI 3.3), 16% of 300.
+                              Dim xml As New XmlDocument()
+                              xml.LoadXml(File.ReadAllText(CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value)))
+                              Assert.Equal({"0.160000 48.00", "0.160000 48.00"}, xml.GetElementsByTagName("cfdi:Traslado").Cast(Of XmlElement)().Select(Function(t) t.GetAttribute("TasaOCuota") & " " & t.GetAttribute("Importe")))
                               ' Printed after the printer prompt: one PDF beside each stamped XML.
                               Dim pdf As String = CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value).Replace(".xml", ".pdf").Replace("\", "/")
                               File.Delete(pdf)
