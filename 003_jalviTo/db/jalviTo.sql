@@ -6514,12 +6514,13 @@ CREATE PROCEDURE dbo.SPKardex
     @idEmpresa int = NULL
 AS
 BEGIN
-    -- Every movement of the company's products: sales and returns (FacturasDetalle), the stock log (AjusteExistencias: adjustments, and purchases
+    -- Every movement of the company's products: sales (ingreso documents, out) and returns (egreso, in) in stock units (Cantidad * FactorExistencia)
+    -- at the time the document was made (FechaSAT; Fecha holds only the day), the stock log (AjusteExistencias: adjustments, and purchases
     -- and cancellations, which frmCompras logs there) and transfers, out of the origin warehouse's product and into the destination's (same Identificador).
     SELECT FD.idFacturaDetalle, F.idFactura, P.idProducto, P.Identificador AS identificador, P.Producto, P.Precio, UM.UnidadMedida, F.idCliente, F.idTipoDocumento,
-           TD.TipoDocumento, C.Nombre, F.Serie, CONVERT(varchar(20), F.Folio) AS Folio, F.Fecha,
-           CASE WHEN ISNULL(FD.FactorExistencia,-1) > 0 THEN FD.Cantidad ELSE 0 END AS Entrada,
-           CASE WHEN ISNULL(FD.FactorExistencia,-1) > 0 THEN 0 ELSE FD.Cantidad END AS Salida,
+           TD.TipoDocumento, C.Nombre, F.Serie, CONVERT(varchar(20), F.Folio) AS Folio, ISNULL(F.FechaSAT, F.Fecha) AS Fecha,
+           CASE WHEN TD.TipoComprobante = 'egreso' THEN FD.Cantidad * ISNULL(FD.FactorExistencia,1) ELSE 0 END AS Entrada,
+           CASE WHEN TD.TipoComprobante = 'ingreso' THEN FD.Cantidad * ISNULL(FD.FactorExistencia,1) ELSE 0 END AS Salida,
            FD.PrecioFinal, E.Nombre AS EmisorNombre
       FROM FacturasDetalle FD
       INNER JOIN Facturas F ON F.idFactura = FD.idFactura

@@ -192,10 +192,17 @@ Public Class ComprasInventariosTests
     End Sub
 
     <Fact>
-    Public Sub ElKardexDaLaCompraUnaVezYLaTransferenciaEnAmbosAlmacenes()
+    Public Sub ElKardexDaLaCompraUnaVezLaVentaComoSalidaYLaTransferenciaEnAmbosAlmacenes()
         Dim d As Datos = Sembrar()
         Using c As frmCompras = NuevaCompra(d, "K750")
             Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
+        End Using
+        ' A ticket of 6 through the till (it keeps its time to the second, so a second later), then the other 4 go to the second warehouse.
+        Threading.Thread.Sleep(1000)
+        Using pos As New PuntoVentaTests(programa)
+            Dim idTicket As Integer
+            pos.Sembrar(idTicket)
+            pos.VenderTicket(idTicket, d.Identificador, "6")
         End Using
         Using t As New frmTransferenciasAlmacen
             t.Show()
@@ -211,10 +218,19 @@ Public Class ComprasInventariosTests
             k.Show()
             Application.DoEvents()
             Dim filas = k.crKardex.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)()
-            Dim movimientos = Function(id As Integer) filas.Where(Function(r) CInt(r.Cells("idProducto").Value) = id).
-                Select(Function(r) CDbl(r.Cells("Entrada").Value) & " / " & CDbl(r.Cells("Salida").Value)).OrderBy(Function(m) m).ToList()
-            Assert.Equal({"0 / 4", "10 / 0"}, movimientos(d.idProducto1))
-            Assert.Equal({"4 / 0"}, movimientos(d.idProducto2))
+            ' Each product's running balance, row by row as the report lists them, ends at its stock.
+            Dim saldos = Function(id As Integer)
+                             Dim saldo As Double = 0
+                             Dim lista As New List(Of Double)
+                             For Each r In filas.Where(Function(f) CInt(f.Cells("idProducto").Value) = id)
+                                 saldo += CDbl(r.Cells("Entrada").Value) - CDbl(r.Cells("Salida").Value)
+                                 lista.Add(saldo)
+                             Next
+                             Return lista
+                         End Function
+            Assert.Equal({10.0, 4.0, 0.0}, saldos(d.idProducto1))
+            Assert.Equal({4.0}, saldos(d.idProducto2))
+            Assert.Equal({0.0, 4.0}, {d.idProducto1, d.idProducto2}.Select(Function(p) CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", p))))
         End Using
     End Sub
 
