@@ -579,6 +579,37 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub ElInventarioParaContabilidadCuadraLasEntradasYSalidasConLaExistencia()
+        ' This month: a purchase of 10 at 6 and a return of 2 to the supplier, each logged as frmCompras logs it, a ticket
+        ' of 6 at 20 and a transfer of 1 to the product in another warehouse: 1 is left in each.
+        Dim producto As Integer = NuevoProducto(0, 20, 6)
+        Dim ticket As Integer = CInt(programa.Valor("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@n, 'ingreso', 0); SELECT CAST(SCOPE_IDENTITY() AS int)", New SqlParameter("@n", CatalogosTests.Unico("TICKET"))))
+        Dim venta As Integer = NuevaVenta(NuevoCliente("Contabilidad"), Today, 120, tipo:=ticket)
+        Dim otro As Integer = CInt(programa.Valor(
+            "UPDATE Productos SET idAlmacen = 1, Existencia = 1 WHERE idProducto = @p; INSERT INTO FacturasDetalle (idFactura, idProducto, Cantidad, PrecioFinal, FactorExistencia) VALUES (@f, @p, 6, 20, 1); " &
+            "INSERT INTO Compras (idEmpresa, Fecha, Estatus) VALUES (@e, GETDATE(), 'A'); INSERT INTO ComprasDetalle (idCompra, idProducto, Cantidad, PrecioCompra) VALUES (SCOPE_IDENTITY(), @p, 10, 6); " &
+            "INSERT INTO Compras (idEmpresa, Fecha, Estatus) VALUES (@e, GETDATE(), 'A'); INSERT INTO ComprasDetalle (idCompra, idProducto, Cantidad, PrecioCompra) VALUES (SCOPE_IDENTITY(), @p, 2, 6); " &
+            "INSERT INTO AjusteExistencias (idProducto, Cantidad, Operacion, Fecha) VALUES (@p, 10, 1, GETDATE()); INSERT INTO AjusteExistencias (idProducto, Cantidad, Operacion, Fecha) VALUES (@p, 2, -1, GETDATE()); " &
+            "INSERT INTO Transferencias (idEmpresa, idAlmacenOrigen, idAlmacenDestino, Fecha, Estatus) VALUES (@e, 1, 2, GETDATE(), 'A'); INSERT INTO TransferenciasDetalle (idTransferencia, idProducto, Cantidad) VALUES (SCOPE_IDENTITY(), @p, 1); " &
+            "INSERT INTO Productos (idEmpresa, Producto, Identificador, PrecioCompra, Estatus, idAlmacen, Existencia) SELECT idEmpresa, Producto, Identificador, PrecioCompra, Estatus, 2, 1 FROM Productos WHERE idProducto = @p; SELECT CAST(SCOPE_IDENTITY() AS int)",
+            New SqlParameter("@p", producto), New SqlParameter("@e", DatosEmpresa.idEmpresa), New SqlParameter("@f", venta)))
+        Using reporte As New frmReporteContabilidadInventarios
+            Abrir(reporte)
+            Dim cifras = Function(id As Integer)
+                             Assert.Empty(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
+                             Dim fila As DataGridViewRow = reporte.dgContabilidadInventarios.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("idProducto").Value) = id)
+                             Return String.Join(" ", {"InvInicial", "Entradas", "Salidas", "Kardex", "VentaPromedio"}.Select(Function(c) CDec(fila.Cells(c).Value).ToString("0.##")))
+                         End Function
+            ' Opening + entries - exits = stock, with the month's average sale price; a later period opens with the stock.
+            Assert.Equal("0 10 9 1 20", cifras(producto))
+            Assert.Equal("0 1 0 1 0", cifras(otro))
+            reporte.txtAnno.Text = CStr(CInt(reporte.txtAnno.Text) + 1)
+            Assert.Equal("1 0 0 1 0", cifras(producto))
+            reporte.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnRenglonDelMovimientoDeProductosImprimeLosMovimientosDeSuProductoODeSuCliente()
         Dim cliente As Integer = NuevoCliente("Movimientos")
         Dim producto As Integer = NuevoProducto(0, 20, 10)
