@@ -6826,7 +6826,7 @@ CREATE PROCEDURE dbo.SPHistoricoPrecioMayoreo
 AS
 BEGIN
     -- The recorded changes of the product's PrecioMayorista list price, newest first.
-    SELECT H.idProductoHistoricoPrecio, H.idProducto, H.Fecha, H.PrecioAnterior, H.PrecioNuevo, H.idUsuario, U.NombreCompleto AS Usuario
+    SELECT H.idProductoHistoricoPrecio, H.idProducto, H.Fecha, H.PrecioAnterior, H.PrecioNuevo, H.idUsuario AS idusuario, U.NombreCompleto AS Usuario
       FROM ProductoHistoricoPrecio H
       LEFT JOIN Usuarios U ON U.idUsuario = H.idUsuario
      WHERE H.idProducto = @idProducto AND ISNULL(H.Lista,'Precio') = 'PrecioMayorista'

@@ -342,6 +342,32 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
+    Public Sub AChangedWholesalePriceShowsInItsHistory()
+        Dim codigo As String = Unico("HM")
+        programa.Valor("INSERT INTO Productos (idEmpresa, Identificador, Producto, Precio, PrecioMayorista) VALUES (@e, @c, @c, 10, 8); UPDATE Productos SET PrecioMayorista = 9 WHERE Identificador = @c",
+                       New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@c", codigo))
+        Dim historia As New List(Of String)
+        Using productos As New frmProductos
+            productos.Show()
+            Application.DoEvents()
+            productos.txtIdentificador.Text = codigo
+            productos.btnBuscar.PerformClick()
+            Elegir(productos.dgProductos, "Identificador", codigo)
+            ' Double click on the wholesale price opens its history, with no message.
+            Dim abiertos = Mensajes.Atendiendo(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(productos.txtPrecioMayoristaCon, {EventArgs.Empty}),
+                ventana:=Sub(f)
+                             historia.AddRange(CType(f, frmHistoricoPrecioMayoreo).dgHistorico.Rows.Cast(Of DataGridViewRow)().
+                                 Select(Function(r) CDec(r.Cells("PrecioAnterior").Value).ToString("0.00") & " > " & CDec(r.Cells("PrecioNuevo").Value).ToString("0.00")))
+                             ' A message in its Load would keep it open past the helper's Close: it closes once its own loop runs.
+                             f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                         End Sub)
+            Assert.Equal({"frmHistoricoPrecioMayoreo"}, abiertos.Select(Function(m) m.Substring(m.LastIndexOf(" ") + 1)).ToArray())
+            productos.Close()
+        End Using
+        Assert.Equal({"8.00 > 9.00"}, historia)
+    End Sub
+
+    <Fact>
     Public Sub SupplierReportsOpenForTheSupplierFromItsRow()
         Dim rfc As String = Unico("X").PadRight(12, "D"c).Substring(0, 12)
         Dim id As Integer = CInt(programa.Valor("INSERT INTO Proveedor (idEmpresa, idUsuario, Nombre, RFC) VALUES (@e, @u, @r, @r); SELECT SCOPE_IDENTITY()",
