@@ -197,11 +197,16 @@ Public Class ComprasInventariosTests
         Using c As frmCompras = NuevaCompra(d, "K750")
             Dialogos.Cerrando(Sub() c.btnGuardar.PerformClick())
         End Using
-        ' A ticket of 6 through the till (it keeps its time to the second, so a second later), then the other 4 go to the second warehouse.
-        Threading.Thread.Sleep(1000)
+        ' A ticket of 6 through the till, cancelled, then sold again (each keeps its time to the second, so a second apart);
+        ' then the other 4 go to the second warehouse.
         Using pos As New PuntoVentaTests(programa)
             Dim idTicket As Integer
             pos.Sembrar(idTicket)
+            Threading.Thread.Sleep(1000)
+            Dim idFactura As Integer = pos.VenderTicket(idTicket, d.Identificador, "6")
+            Threading.Thread.Sleep(1000)
+            pos.CancelarTicket(idFactura)
+            Threading.Thread.Sleep(1000)
             pos.VenderTicket(idTicket, d.Identificador, "6")
         End Using
         Using t As New frmTransferenciasAlmacen
@@ -228,7 +233,7 @@ Public Class ComprasInventariosTests
                              Next
                              Return lista
                          End Function
-            Assert.Equal({10.0, 4.0, 0.0}, saldos(d.idProducto1))
+            Assert.Equal({10.0, 4.0, 10.0, 4.0, 0.0}, saldos(d.idProducto1))
             Assert.Equal({4.0}, saldos(d.idProducto2))
             Assert.Equal({0.0, 4.0}, {d.idProducto1, d.idProducto2}.Select(Function(p) CDbl(Leer("SELECT Existencia FROM Productos WHERE idProducto = @p0", p))))
         End Using

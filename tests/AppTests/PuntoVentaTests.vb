@@ -147,6 +147,23 @@ Public Class PuntoVentaTests
         Return CInt(Leer("SELECT MAX(idFactura) FROM Facturas WHERE idTipoDocumento = @p0", idTipoDocumento))
     End Function
 
+    ''' <summary>Cancels a ticket as the cashier does: Imprimir, find it by folio, Eliminar with a reason.</summary>
+    Friend Sub CancelarTicket(ByVal idFactura As Integer)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            Modales(Sub() venta.btnImprimir.PerformClick(),
+                    Con(Of frmPuntoVentareimprimir)(Sub(r)
+                                                        r.txtBuscar.Text = CStr(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
+                                                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
+                                                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
+                                                        r.btnAceptar.PerformClick()
+                                                    End Sub))
+            Modales(Sub() venta.btnEliminar.PerformClick(), Respondiendo("Devuelto"))
+        End Using
+    End Sub
+
     ''' <summary>Puts a product on the ticket as the cashier does: its code, Enter, the quantity, Agregar.</summary>
     Private Shared Sub Agregar(ByVal venta As frmPuntodeVenta, ByVal codigo As String, ByVal cantidad As String)
         venta.txtIdentificador.Text = codigo
