@@ -9,6 +9,29 @@ Imports Telerik.WinControls
 ''' </summary>
 Public Class frmLogin
 
+    ' Under Mono a message box is a form, owned by the dialog it is shown from and never disposed. A
+    ' closed dialog that nobody disposes keeps owning it; when both are finalized, Mono's
+    ' Form.Dispose(False) lets go of it by laying the dialog out on the finalizer thread, where the
+    ' dialog's fonts may be freed already, and the GDI+ error there ended the program. So every form lets
+    ' go of the forms it owns when it closes, on its own thread; the sign-in, which every start passes,
+    ' joins that to the open forms whenever the program is idle. On Windows no form here owns another.
+    Shared Sub New()
+        AddHandler Application.Idle, AddressOf UnirCierre
+    End Sub
+
+    Private Shared Sub UnirCierre(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            RemoveHandler f.FormClosed, AddressOf SoltarPropias
+            AddHandler f.FormClosed, AddressOf SoltarPropias
+        Next
+    End Sub
+
+    Private Shared Sub SoltarPropias(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        For Each propia As Form In CType(sender, Form).OwnedForms
+            CType(sender, Form).RemoveOwnedForm(propia)
+        Next
+    End Sub
+
     Public Sub New()
 
         Me.Shape = New RoundRectShape(12)

@@ -382,6 +382,36 @@ Public Class InicioTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A dialog closed and never disposed (New frmX + ShowDialog) is finalized without being laid out on
+    ''' the finalizer thread: under Mono that layout read fonts already freed, and the GDI+ error ended the
+    ''' program. The test host runs with the legacy exception policy and outlives it, so the thread is checked.
+    ''' </summary>
+    <Fact>
+    Public Sub UnDialogoCerradoSinLiberarSeFinalizaSinTumbarElPrograma()
+        Dim hilos As New List(Of Integer)
+        Using factura As New frmFacturaAduana33
+            factura.Show()
+            Application.DoEvents()
+            MostrarAduana(factura, hilos)
+        End Using
+        For i As Integer = 1 To 3
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+        Next
+        Assert.All(hilos, Sub(h) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, h))
+    End Sub
+
+    ''' <summary>The customs data dialog over its invoice: Guardar shows its message box and closes it.</summary>
+    Private Shared Sub MostrarAduana(ByVal factura As Form, ByVal hilos As List(Of Integer))
+        Dim aduana As New frmAduanaDetalle33("0")
+        AddHandler aduana.Layout, Sub() hilos.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        FacturacionTests.Mensajes(Sub() aduana.ShowDialog(factura), enDialogo:=Sub(f)
+                                                                                 aduana.txtFechaPedimento.Text = Format(Today, "dd/MM/yyyy")
+                                                                                 Assert.Equal({"Correcto!"}, FacturacionTests.Mensajes(Sub() aduana.btnGuardar.PerformClick()))
+                                                                             End Sub)
+    End Sub
+
     Private Shared Function PedidosWEB(ByVal sql As String, ByVal sucursal As String, ByVal producto As Integer) As Object
         Using cn As New SqlConnection(StringConeccionPedidosWEB)
             Using cmd As New SqlCommand(sql, cn)
