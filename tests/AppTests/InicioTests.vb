@@ -390,27 +390,33 @@ Public Class InicioTests
     <Fact>
     Public Sub UnDialogoCerradoSinLiberarSeFinalizaSinTumbarElPrograma()
         Dim hilos As New List(Of Integer)
-        Using factura As New frmFacturaAduana33
-            factura.Show()
-            Application.DoEvents()
-            MostrarAduana(factura, hilos)
-        End Using
-        For i As Integer = 1 To 3
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
+        ' Mono's GC scans stacks conservatively and may keep a dialog alive: another is shown until one is finalized.
+        For intento As Integer = 1 To 8
+            Dim aduana As WeakReference
+            Using factura As New frmFacturaAduana33
+                factura.Show()
+                Application.DoEvents()
+                aduana = MostrarAduana(factura, hilos)
+            End Using
+            For i As Integer = 1 To 3
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
+            Next
+            If Not aduana.IsAlive Then Exit For
         Next
         Assert.All(hilos, Sub(h) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, h))
     End Sub
 
     ''' <summary>The customs data dialog over its invoice: Guardar shows its message box and closes it.</summary>
-    Private Shared Sub MostrarAduana(ByVal factura As Form, ByVal hilos As List(Of Integer))
+    Private Shared Function MostrarAduana(ByVal factura As Form, ByVal hilos As List(Of Integer)) As WeakReference
         Dim aduana As New frmAduanaDetalle33("0")
         AddHandler aduana.Layout, Sub() hilos.Add(Threading.Thread.CurrentThread.ManagedThreadId)
         FacturacionTests.Mensajes(Sub() aduana.ShowDialog(factura), enDialogo:=Sub(f)
                                                                                  aduana.txtFechaPedimento.Text = Format(Today, "dd/MM/yyyy")
                                                                                  Assert.Equal({"Correcto!"}, FacturacionTests.Mensajes(Sub() aduana.btnGuardar.PerformClick()))
                                                                              End Sub)
-    End Sub
+        Return New WeakReference(aduana)
+    End Function
 
     Private Shared Function PedidosWEB(ByVal sql As String, ByVal sucursal As String, ByVal producto As Integer) As Object
         Using cn As New SqlConnection(StringConeccionPedidosWEB)
