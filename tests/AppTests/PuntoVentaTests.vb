@@ -153,15 +153,20 @@ Public Class PuntoVentaTests
             caja.Show()
             Application.DoEvents()
             Dim venta As frmPuntodeVenta = caja.VentaActiva
-            Modales(Sub() venta.btnImprimir.PerformClick(),
-                    Con(Of frmPuntoVentareimprimir)(Sub(r)
-                                                        r.txtBuscar.Text = CStr(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
-                                                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
-                                                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
-                                                        r.btnAceptar.PerformClick()
-                                                    End Sub))
+            AbrirTicket(venta, idFactura)
             Modales(Sub() venta.btnEliminar.PerformClick(), Respondiendo("Devuelto"))
         End Using
+    End Sub
+
+    ''' <summary>Opens a saved ticket in the till: Imprimir, find it by its folio, Aceptar.</summary>
+    Private Sub AbrirTicket(ByVal venta As frmPuntodeVenta, ByVal idFactura As Integer)
+        Modales(Sub() venta.btnImprimir.PerformClick(),
+                Con(Of frmPuntoVentareimprimir)(Sub(r)
+                                                    r.txtBuscar.Text = CStr(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
+                                                    r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
+                                                        Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
+                                                    r.btnAceptar.PerformClick()
+                                                End Sub))
     End Sub
 
     ''' <summary>Puts a product on the ticket as the cashier does: its code, Enter, the quantity, Agregar.</summary>
@@ -281,7 +286,6 @@ Public Class PuntoVentaTests
         Dim idTipoDocumento As Integer
         Dim codigo As String = Sembrar(idTipoDocumento)
         Dim idFactura As Integer = VenderTicket(idTipoDocumento, codigo, "3")
-        Dim folio As Integer = CInt(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idFactura))
         Dim pdf As String = Path.ChangeExtension(CStr(Leer("SELECT RutaXML FROM Facturas WHERE idFactura = @p0", idFactura)), "pdf").Replace("\"c, Path.DirectorySeparatorChar)
         File.Delete(pdf)
         Assert.Equal(17.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
@@ -289,13 +293,7 @@ Public Class PuntoVentaTests
             caja.Show()
             Application.DoEvents()
             Dim venta As frmPuntodeVenta = caja.VentaActiva
-            Modales(Sub() venta.btnImprimir.PerformClick(),
-                    Con(Of frmPuntoVentareimprimir)(Sub(r)
-                                                        r.txtBuscar.Text = CStr(folio)
-                                                        r.dgDocumentos.CurrentCell = r.dgDocumentos.Rows.Cast(Of DataGridViewRow)().
-                                                            Single(Function(x) CInt(x.Cells("idFactura").Value) = idFactura).Cells("Folio")
-                                                        r.btnAceptar.PerformClick()
-                                                    End Sub))
+            AbrirTicket(venta, idFactura)
             Assert.Equal(CStr(idFactura), venta.txtidFactura.Text)
             Assert.Equal(1, venta.dgDetalle.Rows.Count)
             Assert.True(File.Exists(pdf), pdf)

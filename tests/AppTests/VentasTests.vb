@@ -407,19 +407,8 @@ Public Class VentasTests
             clientes.txtNombre.Text = "Cliente " & rfc
             clientes.txtRFC.Text = rfc
             Assert.Contains("Cliente guardado correctamente.", Mensajes(Sub() clientes.btnGuardar.PerformClick()))
-        End Using
-        Assert.Equal("", programa.Valor("SELECT ISNULL(Pais,'') FROM Cliente WHERE RFC = @r", New SqlParameter("@r", rfc)))
-    End Sub
-
-    <Fact>
-    Public Sub ClientsCountryPutBackOnThePlaceholderIsSavedAsNone()
-        Dim rfc As String = CatalogosTests.Unico("Q").PadRight(12, "A"c).Substring(0, 12)
-        programa.Valor("INSERT INTO Paises (ClavePais, Pais) VALUES (@c, 'País ' + @c)", New SqlParameter("@c", rfc.Substring(0, 6)))
-        Using clientes As New frmClientes
-            clientes.Show()
-            Application.DoEvents()
-            clientes.txtNombre.Text = "Cliente " & rfc
-            clientes.txtRFC.Text = rfc
+            Assert.Equal("", programa.Valor("SELECT ISNULL(Pais,'') FROM Cliente WHERE RFC = @r", New SqlParameter("@r", rfc)))
+            ' A country picked and saved, then put back on the placeholder, is saved as none.
             clientes.cbPais.SelectedValue = rfc.Substring(0, 6)
             Assert.Contains("Cliente guardado correctamente.", Mensajes(Sub() clientes.btnGuardar.PerformClick()))
             clientes.cbPais.SelectedIndex = 0
