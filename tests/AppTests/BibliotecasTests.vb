@@ -205,6 +205,8 @@ Public Class BibliotecasTests
         Using ms As New MemoryStream(imagen), dibujo As New Bitmap(ms)
             Dim lector As New ZXing.BarcodeReader()
             lector.Options.PossibleFormats = {ZXing.BarcodeFormat.QR_CODE}
+            ' The image is the symbol alone; ZXing's finder search misses about 1 in 200 such symbols.
+            lector.Options.PureBarcode = True
             Dim leido As ZXing.Result = lector.Decode(dibujo)
             Assert.NotNull(leido)
             Assert.Equal("https://verificacfdi.facturaelectronica.sat.gob.mx/default.aspx?&id=" & uuid & "&re=" & DatosEmpresa.RFC & "&rr=" & d.RFC & "&tt=232.00&fe=ABCD1234", leido.Text)
