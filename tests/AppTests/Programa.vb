@@ -79,6 +79,13 @@ Public Class Programa
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The forms left open, and the fonts and images of every form, are freed here, while GDI+ is
+        ' still up; left to the unloading of the test domain, a Font's finalizer could crash the host.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         SqlConnection.ClearAllPools()
         If Not server.HasExited Then server.Kill()
         server.WaitForExit()
