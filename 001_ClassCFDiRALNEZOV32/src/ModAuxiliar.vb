@@ -46,6 +46,7 @@ Friend Module ModAuxiliar
         If miprs.HasExited Then
             codigosal = miprs.ExitCode
         End If
+        miprs.Dispose()
     End Sub
 
     Public Function LimpiarCadena(ByRef text As String, ByRef ValidChars As String) As String
