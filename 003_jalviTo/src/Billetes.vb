@@ -143,6 +143,8 @@ Public Class Billetes
         txttotalc20.Text = "0"
 
         txtTotal.Text = "0"
+        Mil = 0 : Quinientos = 0 : Doscientos = 0 : Cien = 0 : Cincuenta = 0 : Veinte = 0
+        Diez = 0 : Cinco = 0 : Dos = 0 : Uno = 0 : Ccincuenta = 0 : Cveinte = 0
         ' The subtotal boxes must hold "0" before this runs, since decimales parses each one with
         ' CDec.
         decimales()
@@ -154,7 +156,7 @@ Public Class Billetes
     Private Sub Billetes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Clicking Limpiar on load fills every box with "0" and formats the subtotals before any
         ' typing. The Op methods and decimales need that text to parse.
-        btnLimpiar.PerformClick()
+        btnLimpiar_Click(btnLimpiar, EventArgs.Empty)
     End Sub
 
     Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
@@ -185,12 +187,20 @@ Public Class Billetes
     End Sub
 
 
+    Private Function PegadoNoNumerico(ByVal c As Char) As Boolean
+        If c <> ChrW(22) Then Return False
+        For Each _c As Char In Clipboard.GetText()
+            If Not Char.IsDigit(_c) Then Return True
+        Next
+        Return False
+    End Function
+
     Private Sub txt1000_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt1000.KeyPress
         ' Only digits and control keys such as Backspace get through, so a count typed here cannot
         ' hold a sign, a decimal point or a separator.
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -220,7 +230,7 @@ Public Class Billetes
     Private Sub txt500_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt500.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -245,7 +255,7 @@ Public Class Billetes
     Private Sub txt200_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt200.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -270,7 +280,7 @@ Public Class Billetes
     Private Sub txt100_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt100.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -295,7 +305,7 @@ Public Class Billetes
     Private Sub txt50_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt50.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -320,7 +330,7 @@ Public Class Billetes
     Private Sub txt20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt20.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -346,7 +356,7 @@ Public Class Billetes
     Private Sub txt10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt10.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -373,7 +383,7 @@ Public Class Billetes
     Private Sub txt5_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt5.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -399,7 +409,7 @@ Public Class Billetes
     Private Sub txt2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt2.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -424,7 +434,7 @@ Public Class Billetes
     Private Sub txt1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt1.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -450,7 +460,7 @@ Public Class Billetes
     Private Sub txtc50_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtc50.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -476,7 +486,7 @@ Public Class Billetes
     Private Sub txtc20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtc20.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Char.IsControl(e.KeyChar) Then
+        ElseIf Char.IsControl(e.KeyChar) AndAlso Not PegadoNoNumerico(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -596,12 +606,15 @@ Public Class Billetes
             StrTable(0) = "tbl"
             ClassDatos.SqlHelper.FillDataset(_Conexion, CommandType.StoredProcedure, "SPBilletes", ds, StrTable)
 
+            rd.Dispose()
             rd = New crBilletes()
             rd.SetDataSource(ds.Tables("tbl"))
             ' Sends one copy, uncollated, with 0 and 0 for the page range, which prints every page
             ' straight to the default printer without a preview.
             rd.PrintToPrinter(1, False, 0, 0)
 
+            rd.Close()
+            rd.Dispose()
             rd = Nothing
 
         End Using
