@@ -46,17 +46,31 @@ Public Class frmImprimirReporteVentasGlobalesAgrupadasPorCliente
             FillDataset(Cnn, CommandType.StoredProcedure, "SPVentasGlobalesAgrupadasPorCliente", dtsConsultaGastos, arrTablas, myParams)
 
             'add the datasource to the preconfigured report
+            Dim reporteAnterior As ReportDocument = TryCast(Me.crVentasGlobalesAgrupadasPorCliente.ReportSource, ReportDocument)
             cryGastosPorSucursal = New crVentasGlobalesAgrupadasPorCliente
             cryGastosPorSucursal.SetDataSource(dtsConsultaGastos.Tables("tbl"))
 
             'fill report viewer
             Me.crVentasGlobalesAgrupadasPorCliente.ReportSource = cryGastosPorSucursal
             Me.crVentasGlobalesAgrupadasPorCliente.Show()
+            If reporteAnterior IsNot Nothing Then
+                reporteAnterior.Close()
+                reporteAnterior.Dispose()
+            End If
 
         Finally
             ' Disposes the connection even when filling or binding throws.
             If Not Cnn Is Nothing Then Cnn.Dispose()
         End Try
+    End Sub
+
+    Private Sub frmImprimirReporteVentasGlobalesAgrupadasPorCliente_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim reporte As ReportDocument = TryCast(Me.crVentasGlobalesAgrupadasPorCliente.ReportSource, ReportDocument)
+        If reporte IsNot Nothing Then
+            Me.crVentasGlobalesAgrupadasPorCliente.ReportSource = Nothing
+            reporte.Close()
+            reporte.Dispose()
+        End If
     End Sub
 
     Private Sub RadButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadButton1.Click
