@@ -138,10 +138,14 @@ Public Class frmNominaTipoContrato
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidTipoContrato.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cn)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgTipoContrato, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             Finally
