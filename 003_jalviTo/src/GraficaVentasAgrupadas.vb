@@ -18,7 +18,7 @@ Public Class GraficaVentasAgrupadas
         dtAnio.Value = Now
         dtMes.Value = Now
         ' Draws the current month on open; only Year and Month of the pickers are used.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
 
     End Sub
     
