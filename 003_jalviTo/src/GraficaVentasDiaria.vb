@@ -18,7 +18,7 @@ Public Class GraficaVentasDiaria
         Call FillComisionista(cbComisionista)
         dtAnio.Value = Now
         ' Loads the chart on open for the current year and month.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
 
     End Sub
 
@@ -53,7 +53,7 @@ Public Class GraficaVentasDiaria
                 End While
                 ' Dias counts the rows returned, not calendar days: 15,000 over 6 rows gives
                 ' 2,500.
-                Promedio = Total / Dias
+                If Dias > 0 Then Promedio = Total / Dias Else Promedio = 0
                 tot.Text = "Total :  " & Format(Total, "$ #,##0.00")
                 Prom.Text = "Promedio Diario :  " & Format(Promedio, "$ #,##0.00")
             End Using
