@@ -7,7 +7,7 @@ Public Class GraficaVentasMensuales
         FillComisionista(cbComisionista)
         dtAnio.Value = Now
         ' FillComisionista must run first so the automatic search has an agent selection to read.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
     End Sub
     Sub New()
         ' The company is read once, when the form is built.
