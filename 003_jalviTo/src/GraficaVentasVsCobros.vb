@@ -15,7 +15,7 @@ Public Class GraficaVentasVsCobros
         dtAnio.ShowUpDown = True
         dtAnio.Value = Now
         ' The current year is charted as soon as the form opens.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
     End Sub
 
     Private Sub Graficar2(Anio As Integer, Empresa As Integer)
