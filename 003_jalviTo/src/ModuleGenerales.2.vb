@@ -48,6 +48,7 @@ Partial Module ModuleGenerales
         If File.Exists(RutaAplicacion + NomCertificado + ".pem") Then : File.Delete(RutaAplicacion + NomCertificado + ".pem") : End If
         If File.Exists(RutaAplicacion + "pkey.key.pem") Then : File.Delete(RutaAplicacion + "pkey.key.pem") : End If
 
+        Try
         If File.Exists(RutaAplicacion + "pkey.key.pem") = False Then
             ' openssl rsa reads PEM input by default, so LlavePrivada must already hold PEM text.
             Using SW1 As StreamWriter = New StreamWriter(RutaAplicacion + "pkey.key.pem")
@@ -85,12 +86,14 @@ Partial Module ModuleGenerales
             SR.Close()
         End Using
 
-        ' This cleanup runs only if both reads succeed. An exception above leaves the plain key
-        ' and the batch file on disk.
+        Finally
+        ' This cleanup also runs when a step above throws, so the plain key and the batch file
+        ' are not left on disk.
         If File.Exists(RutaAplicacion + NomCertificado + ".pem") Then : File.Delete(RutaAplicacion + NomCertificado + ".pem") : End If
         If File.Exists(RutaAplicacion + "pkey.key.pem") Then : File.Delete(RutaAplicacion + "pkey.key.pem") : End If
         If File.Exists(RutaAplicacion + "pkey.key.pem.enc") Then : File.Delete(RutaAplicacion + "pkey.key.pem.enc") : End If
         If File.Exists(RutaAplicacion + "Certificado.bat") Then : File.Delete(RutaAplicacion + "Certificado.bat") : End If
+        End Try
     End Sub
 
     ''' <summary>
@@ -186,6 +189,7 @@ Partial Module ModuleGenerales
                     Command.ExecuteNonQuery()
                 End Using
             Catch ex As Exception
+                ShowErrorMessage("Error", "")
             Finally
                 SqlCon.Close()
             End Try
