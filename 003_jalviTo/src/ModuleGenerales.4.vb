@@ -81,6 +81,11 @@ Partial Module ModuleGenerales
                     End If
                 End If
             Catch ex As Exception
+                If XL IsNot Nothing Then
+                    XL.DisplayAlerts = False
+                    XL.quit()
+                    XL = Nothing
+                End If
                 ' Exception details are not shown; the user always gets the same fixed text titled
                 ' with the company name.
                 ShowErrorMessage("Error", DatosEmpresa.Nombre)
@@ -98,7 +103,7 @@ Partial Module ModuleGenerales
             Try
                 ' An empty grid does nothing and no dialog is shown.
                 If dgData.RowCount > 0 Then
-                    DialogSave.Filter = "XLS files (*.xls)|*.xls"
+                    DialogSave.Filter = "XML files (*.xml)|*.xml"
                     DialogSave.FilterIndex = 2
                     DialogSave.RestoreDirectory = True
                     If DialogSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -326,7 +331,7 @@ Partial Module ModuleGenerales
                 objSQL.Append("select TipoDocumento.idTipoDocumento,TipoDocumento ")
                 objSQL.Append("from TipoDocumento   with (NOLOCK) ")
                 objSQL.Append("inner join EmpresaFolios  with (NOLOCK) on EmpresaFolios.idTipoDocumento = TipoDocumento.idTipoDocumento ")
-                objSQL.Append("where esCFD =1 and TipoDocumento like '%NOMINA%' or TipoDocumento like '%REMANENTE%' and EmpresaFolios.idEmpresa = ")
+                objSQL.Append("where esCFD =1 and (TipoDocumento like '%NOMINA%' or TipoDocumento like '%REMANENTE%') and EmpresaFolios.idEmpresa = ")
                 objSQL.Append(DatosEmpresa.idEmpresa)
                 objSQL.Append(" order by idTipoDocumento")
 

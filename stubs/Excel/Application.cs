@@ -1,6 +1,6 @@
 // Stand-in for the Excel automation server (no COM here): Mono's CreateObject("Excel.Application")
 // makes this class through its ProgId. It has the members the program calls late-bound
-// (Workbooks.Add, Worksheets(n), Cells(row, column).Value, SaveAs, Quit) and writes the workbook
+// (Workbooks.Add, Worksheets(n), Cells(row, column).Value, SaveAs, DisplayAlerts, Quit) and writes the workbook
 // with NPOI: .xls as BIFF8, .xlsx as Office Open XML.
 using System;
 using System.Collections.Generic;
@@ -16,6 +16,9 @@ namespace ExcelAutomation
     public class Application
     {
         public Workbooks Workbooks { get; } = new Workbooks();
+
+        /// <summary>Kept as set; this stand-in never asks the user anything.</summary>
+        public bool DisplayAlerts { get; set; } = true;
 
         /// <summary>Closes the open workbooks without saving them.</summary>
         public void Quit()
