@@ -180,7 +180,7 @@ Partial Module ModuleGenerales
 
                     ElseIf strControls(1).Equals("A") Then
                         strFields.Append(strControls(0))
-                        strFields.Append(" = ").Append(AgregarParametro(sqlCmd, strValue))
+                        strFields.Append(" = ").Append(AgregarParametro(sqlCmd, strValue)).Append(",")
                     End If
                 End If
             Next
@@ -265,7 +265,7 @@ Partial Module ModuleGenerales
                     Next
 
                     If strTipoObjeto.IndexOf("textbox") >= 0 Or strTipoObjeto.IndexOf("maskededit") >= 0 Then
-                        If strControls(2).Equals("NC") Then
+                        If strControls(2).Equals("NC") AndAlso tbPage.Controls(key).Text.Trim().Length > 0 Then
                             strRowValue = (CDbl(tbPage.Controls(key).Text.Trim()) / 100).ToString
                         Else
                             strRowValue = tbPage.Controls(key).Text.Trim()
@@ -274,7 +274,7 @@ Partial Module ModuleGenerales
                         strRowValue = CType(tbPage.Controls(key), System.Windows.Forms.ListControl).SelectedValue.ToString().Trim()
                     ElseIf strTipoObjeto.IndexOf("groupbox") >= 0 Then
                         For i As Integer = 0 To tbPage.Controls(key).Controls.Count - 1
-                            If CType(frmForm.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Checked Then
+                            If CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Checked Then
                                 strRowValue = CStr(CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Tag)
                                 If String.IsNullOrEmpty(strRowValue) Then
                                     strRowValue = CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Name
@@ -284,6 +284,8 @@ Partial Module ModuleGenerales
 
                     ElseIf strTipoObjeto.IndexOf("numericupdown") >= 0 Then
                         strRowValue = CType(tbPage.Controls(key), System.Windows.Forms.NumericUpDown).Value.ToString()
+                    Else
+                        strRowValue = tbPage.Controls(key).Text.Trim()
                     End If
 
                     strRowValue = strRowValue.Replace(",", "")
@@ -351,7 +353,7 @@ Partial Module ModuleGenerales
                             If strControls(1).Equals("K") Or strControls(1).Equals("KA") Then
                                 ' 1 = key / value to search and delete only a register
                                 strCommandUpdWhere.Append(strControls(0)).Append(" = ")
-                                If strControls(2).ToUpper = "V" Or strControls(2).ToUpper = "D" Then
+                                If strControls(2).ToUpper = "V" Or strControls(2).ToUpper = "D" Or strControls(2).ToUpper = "T" Then
                                     strCommandUpdWhere.Append(AgregarParametro(sqlCmd, strValue))
                                 ElseIf strControls(2).ToUpper.Equals("N") Or strControls(2).ToUpper.Equals("NC") Then
                                     strCommandUpdWhere.Append(AgregarParametro(sqlCmd, CDec(strValue.Replace(",", ""))))
@@ -364,7 +366,7 @@ Partial Module ModuleGenerales
                                     strCommandUpd.Append(strControls(0)).Append(" = ")
                                     ' For deletion, A values come from the grid cell, not from the
                                     ' form controls.
-                                    strCommandUpd.Append(AgregarParametro(sqlCmd, strValue)).Append(" ")
+                                    strCommandUpd.Append(AgregarParametro(sqlCmd, strValue)).Append(",")
                                 End If
                             End If
                         Next
@@ -372,6 +374,7 @@ Partial Module ModuleGenerales
                         strCommandUpdWhere.Replace(" AND ", "", strCommandUpdWhere.Length - 5, 5)
 
                         If strCommandUpd.Length > 0 Then
+                            strCommandUpd.Replace(",", " ", strCommandUpd.Length - 1, 1)
                             strCommandUpd.Insert(0, "UPDATE " & strTableName & " SET ")
                             ' Both statements use the same WHERE text and therefore the same
                             ' parameter names. The UPDATE of A columns runs before the DELETE in a
