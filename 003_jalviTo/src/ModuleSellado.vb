@@ -20,8 +20,8 @@ Module ModuleSellado
         BatArchivo = New StreamWriter(RutaAplicacion & "sello.bat")
         ' The second command encodes the binary signature the first writes, so they must stay in
         ' this order.
-        BatArchivo.WriteLine(RutaAplicacion & "openssl dgst -sha256 -sign " & RutaAplicacion & "pkey.key.pem  -out " & RutaAplicacion & "sha1.txt " & RutaAplicacion & "utf8.txt")
-        BatArchivo.WriteLine(RutaAplicacion & "openssl enc -base64 -in " & RutaAplicacion & "sha1.txt -out " & RutaAplicacion & "sello.txt")
+        BatArchivo.WriteLine(ControlChars.Quote & RutaAplicacion & "openssl" & ControlChars.Quote & " dgst -sha256 -sign " & ControlChars.Quote & RutaAplicacion & "pkey.key.pem" & ControlChars.Quote & "  -out " & ControlChars.Quote & RutaAplicacion & "sha1.txt" & ControlChars.Quote & " " & ControlChars.Quote & RutaAplicacion & "utf8.txt" & ControlChars.Quote)
+        BatArchivo.WriteLine(ControlChars.Quote & RutaAplicacion & "openssl" & ControlChars.Quote & " enc -base64 -in " & ControlChars.Quote & RutaAplicacion & "sha1.txt" & ControlChars.Quote & " -out " & ControlChars.Quote & RutaAplicacion & "sello.txt" & ControlChars.Quote)
 
         BatArchivo.Close()
 
@@ -33,9 +33,9 @@ Module ModuleSellado
         IO.File.Delete(RutaAplicacion & "sello.bat")
         IO.File.Delete(RutaAplicacion & "utf8.txt")
 
-        ' openssl enc wraps Base64 output across lines; removing line feeds joins it into the
+        ' openssl enc wraps Base64 output across lines; removing line breaks joins it into the
         ' single-line seal.
-        Sello = My.Computer.FileSystem.ReadAllText(RutaAplicacion & "sello.txt").Trim().Replace(ControlChars.Lf, "")
+        Sello = My.Computer.FileSystem.ReadAllText(RutaAplicacion & "sello.txt").Trim().Replace(ControlChars.Cr, "").Replace(ControlChars.Lf, "")
 
         Return Sello
     End Function
