@@ -53,7 +53,9 @@ Friend Class RoundedButton
 
             ' Points outside the region are neither painted nor hit by the mouse, so the cut-off
             ' corners do not respond to clicks.
+            Dim oldRegion As Region = Me.Region
             Me.Region = New Region(GraPath)
+            If oldRegion IsNot Nothing Then oldRegion.Dispose()
 
             Using pen As New Pen(Color.Transparent, 0)
                 pen.Alignment = PenAlignment.Inset
@@ -66,6 +68,7 @@ Friend Class RoundedButton
     Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
         ' This raises Click, not DoubleClick, so Click handlers also run on a double-click.
         MyBase.OnClick(e)
+        MyBase.OnMouseDoubleClick(e)
         ' Nothing in this class sets the border back, so it stays until other code changes it.
         Me.FlatAppearance.BorderSize = 8
         Me.FlatAppearance.BorderColor = Color.DarkRed
