@@ -43,7 +43,7 @@ Partial Public Class frmAddendaQualitaTalleres33
                         .CommandType = CommandType.Text
                         ' Inner joins drop any line whose product or unit of measure is missing.
                         ' Only ISSH, IMCD and Observaciones are null-coalesced. A null in another
-                        ' numeric column raises in the Double assignment, the empty Catch swallows
+                        ' numeric column raises in the Double assignment, the Catch reports
                         ' it, and loading stops with the rows added so far.
                         .CommandText = "SELECT FD.idFacturaDetalle,FD.idFactura,FD.idProducto,FD.Cantidad,FD.PrecioInicial,FD.PrecioFinal,FD.PorcentajeDescuento,FD.ImporteIVA,FD.IEPS,FD.RetIVA,FD.ISR,isnull(FD.ISSH,0) as ISSH,isnull(FD.IMCD,0) as IMCD,isnull(FD.Observaciones,'') as Observaciones, P.Producto, UM.UnidadMedida " & _
                             "FROM FacturasDetalle FD, Productos P, UnidadMedida UM " & _
@@ -76,7 +76,7 @@ Partial Public Class frmAddendaQualitaTalleres33
                                 vRetencionIVA = iReader.Item("RetIVA")
                                 ' Withholdings are subtracted from the line total. For example,
                                 ' 95.00 + 15.20 IVA − 1.00 RetIVA − 0.50 ISR = 108.70.
-                                vTotal = vSubTotalConDescuento + vImporteIVA - vRetencionIVA - vISR - vIMCD - vISSH
+                                vTotal = vSubTotalConDescuento + vImporteIVA - vRetencionIVA - vISR - vIMCD + vISSH
                                 uMedida = iReader.Item("UnidadMedida")
                                 vObservaciones = iReader.Item("Observaciones")
                                 ' Values are added by position, so this order must match the
@@ -112,7 +112,7 @@ Partial Public Class frmAddendaQualitaTalleres33
                 End Using
 
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 ' The Using block also disposes the connection. This close only matters while
                 ' still inside it.
@@ -154,15 +154,19 @@ Partial Public Class frmAddendaQualitaTalleres33
                 End Using
                 sentencia = Nothing
             Catch ex As Exception
+                txtRutaXML.Text = ""
+                txtSerie.Text = ""
+                txtFolio.Text = ""
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
             End Try
         End Using
-        ' This runs even when the header query found no row or failed. CInt needs numeric text
-        ' here and is outside the Try.
-        If CInt(txtidFactura.Text) > 0 Then
+        ' This runs even when the header query found no row or failed. CInt is reached only
+        ' when the text is numeric.
+        If IsNumeric(txtidFactura.Text) AndAlso CInt(txtidFactura.Text) > 0 Then
             BuscarDetalles(CInt(txtidFactura.Text))
         Else
             datos.ShowErrorMessage("Teclee numero de factura correcto.", DatosEmpresa.Nombre)
@@ -199,7 +203,7 @@ Partial Public Class frmAddendaQualitaTalleres33
         txtSubTotalConDesc.Text = Format(vAcumulaTotalConDescuento, "c")
         txtTotalIVA.Text = Format(vAcumuladoImporteIVA, "c")
         txtTotalIEPS.Text = Format(vAcumulaTotalIEPS, "c")
-        txtTotal.Text = Format(vAcumulaTotalConDescuento + vAcumuladoImporteIVA + vAcumulaTotalIEPS - vAcumulaRetencionIVA - vAcumulaISR + vAcumulaISSH - vAcumulaIMCD, "c")
+        txtTotal.Text = Format(vAcumulaTotalConDescuento + vAcumuladoImporteIVA - vAcumulaRetencionIVA - vAcumulaISR + vAcumulaISSH - vAcumulaIMCD, "c")
         txtTotalRetIVA.Text = Format(vAcumulaRetencionIVA, "c")
         txtTotalISR.Text = Format(vAcumulaISR, "c")
         txtTotalIMCD.Text = Format(vAcumulaIMCD, "c")
@@ -225,10 +229,15 @@ Partial Public Class frmAddendaQualitaTalleres33
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         If ValidaCamposEncabezado() Then
-            ' The existing addenda is removed from the XML first. The form-level header fields are
-            ' then loaded before actXML runs.
+            ' The form-level header fields are loaded first. The existing addenda is then
+            ' removed from the XML before actXML runs.
+            Try
+                Call datosGeneralesFactura()
+            Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Return
+            End Try
             Call DeleteAddenda(txtRutaXML.Text)
-            Call datosGeneralesFactura()
             Call actXML()
             btnMail.Enabled = True
         Else
@@ -256,7 +265,7 @@ Partial Public Class frmAddendaQualitaTalleres33
     Private Sub TpoCdgIntEmi_MouseEnter(sender As Object, e As EventArgs) Handles TpoCdgIntEmi.MouseEnter
         Dim titulo As String = "Clave que la aseguradora asigna al proveedor, " & Chr(13) & _
                                "para su identificación." & Chr(13)
-        ToolTip1.SetToolTip(NumeroInterno, titulo)
+        ToolTip1.SetToolTip(TpoCdgIntEmi, titulo)
     End Sub
     Private Sub datosGeneralesFactura()
         Dim com As String = ""
@@ -306,6 +315,7 @@ Partial Public Class frmAddendaQualitaTalleres33
                 End If
                 sentencia = Nothing
             Catch ex As Exception
+                Throw
             Finally
                 If con.State = ConnectionState.Open Then
                     con.Close()
