@@ -103,7 +103,7 @@ Partial Public Class frmAddendaTordatra33
                                 ISSH = CDbl(oRsConcepto("ISSH"))
                                 RetIVA = CDbl(oRsConcepto("RetIVA"))
 
-                                Total = SubTotal + IVA - RetIVA - ISR - IMCD - ISSH
+                                Total = SubTotal + IVA - RetIVA - ISR - IMCD + ISSH
                                 UnidadMedida = CStr(oRsConcepto("UnidadMedida"))
                                 Observaciones = CStr(oRsConcepto("Observaciones"))
 
@@ -120,6 +120,7 @@ Partial Public Class frmAddendaTordatra33
                     End With
                 End Using
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
 
             Finally
                 If oConn.State = ConnectionState.Open Then
@@ -160,6 +161,10 @@ Partial Public Class frmAddendaTordatra33
                 End Using
                 sbSQL = Nothing
             Catch ex As Exception
+                txtRutaXML.Text = ""
+                txtSerie.Text = ""
+                txtFolio.Text = ""
+                MessageBox.Show(ex.Message)
 
             Finally
                 If oConn.State = ConnectionState.Open Then
@@ -167,9 +172,13 @@ Partial Public Class frmAddendaTordatra33
                 End If
             End Try
         End Using
-        ' Runs after the header lookup whether or not it found an invoice, so the grid is always
-        ' cleared and reloaded.
-        BuscarDetalles(CInt(txtidFactura.Text))
+        ' Runs after the header lookup whether or not it found an invoice, so the grid is cleared
+        ' and reloaded whenever the id is a valid number.
+        Try
+            BuscarDetalles(CInt(txtidFactura.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -208,7 +217,7 @@ Partial Public Class frmAddendaTordatra33
         txtTotalIVA.Text = Format(IVA, "c")
         txtTotalIEPS.Text = Format(IEPS, "c")
         ' The grand total is rebuilt from the summed components. The clTotal sum is not shown.
-        txtTotal.Text = Format(SubTotalDesc + IVA + IEPS - RetIVA - ISR + ISSH - IMCD, "c")
+        txtTotal.Text = Format(SubTotalDesc + IVA - RetIVA - ISR + ISSH - IMCD, "c")
         txtTotalRetIVA.Text = Format(RetIVA, "c")
         txtTotalISR.Text = Format(ISR, "c")
         txtTotalIMCD.Text = Format(IMCD, "c")
