@@ -63,11 +63,13 @@ Partial Public Class frmAddendaTordatra33
     End Function
 
     Public Sub actXML()
+        Dim guardado As Boolean = True
         For i = 0 To dgTordatra.Rows.Count - 1
             Dim cfdi As AddendaTORDATRA = New AddendaTORDATRA
-            ' Brand and every other cell are read outside the Try. A brand text that is not
-            ' exactly an AddendaTORDATRABrand member name throws out of actXML. The remaining rows
-            ' are then skipped, and earlier rows stay in the file.
+            ' Brand and every other cell are read inside the Try. A brand text that is not
+            ' exactly an AddendaTORDATRABrand member name fails only this row, and the remaining
+            ' rows are still written.
+            Try
             cfdi.Brand = [Enum].Parse(GetType(AddendaTORDATRABrand), dgTordatra.Rows(i).Cells("cl2").Value)
             cfdi.retencion = ModuleGenerales.GetCode(Of AddendaTORDATRARetencion)(dgTordatra.Rows(i).Cells("cl1").Value)
             cfdi.Vendor = dgTordatra.Rows(i).Cells("cl3").Value
@@ -94,7 +96,6 @@ Partial Public Class frmAddendaTordatra33
             ' The file is loaded and saved once per row, so each row becomes its own node under
             ' the first cfdi:Addenda. A failure here is only shown in a message box, and the loop
             ' goes on to the next row.
-            Try
                 Dim xmlNodoSerializado As XmlNode = serializar(cfdi)
                 Dim xmlDoc As New XmlDocument
                 xmlDoc.Load(txtRutaXML.Text)
@@ -105,11 +106,14 @@ Partial Public Class frmAddendaTordatra33
                 xmlDoc.Save(txtRutaXML.Text)
 
             Catch ex As Exception
+                guardado = False
                 MessageBox.Show(ex.Message)
             End Try
         Next
-        ' This message appears whether or not any row failed inside the loop.
-        datos.ShowMessage("Addenda guardada correctamente en el archivo " + txtRutaXML.Text, DatosEmpresa.Nombre)
+        ' This message appears only when no row failed inside the loop.
+        If guardado Then
+            datos.ShowMessage("Addenda guardada correctamente en el archivo " + txtRutaXML.Text, DatosEmpresa.Nombre)
+        End If
     End Sub
 
     ''' <summary>
@@ -166,7 +170,7 @@ Partial Public Class frmAddendaTordatra33
     End Sub
 
     Private Sub dgTordatra_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTordatra.CellContentClick
-        If dgTordatra.Columns(e.ColumnIndex).Name = "EliminarTordatra" Then
+        If e.RowIndex >= 0 AndAlso dgTordatra.Columns(e.ColumnIndex).Name = "EliminarTordatra" Then
             dgTordatra.Rows.RemoveAt(e.RowIndex)
             ActualizaTotal()
         End If
@@ -175,10 +179,14 @@ Partial Public Class frmAddendaTordatra33
     ''' <summary>
     ''' VAT is order value times percentage over 100, to two decimals. For example, 1000 at 16 gives
     ''' 160.00. It is recalculated only when this box loses focus, so a later change to the
-    ''' percentage is not applied. Non-numeric text makes CDbl throw.
+    ''' percentage is not applied. Non-numeric text shows an error message.
     ''' </summary>
     Private Sub txtorder_value_Leave(sender As System.Object, e As System.EventArgs) Handles txtorder_value.Leave
         If txtorder_value.Text <> "" Then
+            If Not IsNumeric(txtorder_value.Text) OrElse Not IsNumeric(txtporcentaje_iva.Text) Then
+                datos.ShowErrorMessage("Valor no numérico.", DatosEmpresa.Nombre)
+                Exit Sub
+            End If
             Dim importe As Double = CDbl(txtorder_value.Text)
             Dim porciva As Double = CDbl(txtporcentaje_iva.Text) / 100
             Dim iva As Double = importe * porciva
