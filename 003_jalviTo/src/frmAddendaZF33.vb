@@ -65,7 +65,8 @@ Public Class frmAddendaZF33
                 sqlQuery = Nothing
 
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Return
             Finally
                 If _sqlconn.State = ConnectionState.Open Then
                     _sqlconn.Close()
@@ -74,8 +75,9 @@ Public Class frmAddendaZF33
             End Try
         End Using
         ' Details load only for a positive invoice id.
-        If CInt(txtidFactura.Text) > 0 Then
-            BuscarDetalles(CInt(txtidFactura.Text))
+        Dim idFactura As Integer
+        If Integer.TryParse(txtidFactura.Text, idFactura) AndAlso idFactura > 0 Then
+            BuscarDetalles(idFactura)
         Else
             datos.ShowErrorMessage("Teclee numero de factura correcto.", DatosEmpresa.Nombre)
         End If
@@ -131,7 +133,9 @@ Public Class frmAddendaZF33
                 End Using
 
             Catch ex As Exception
-
+                dgDetalle.RowCount = 0
+                ActualizaTotal()
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If _sqlconn.State = ConnectionState.Open Then
                     _sqlconn.Close()
@@ -186,6 +190,7 @@ Public Class frmAddendaZF33
 
     Private Sub datosGeneralesFactura()
         Dim tipo As String
+        Moneda = Nothing
         Using _sqlconn As New SqlConnection(StringConection)
             Try
 
@@ -227,7 +232,8 @@ Public Class frmAddendaZF33
                 sqlQuery = Nothing
 
             Catch ex As Exception
-
+                Moneda = Nothing
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If _sqlconn.State = ConnectionState.Open Then
                     _sqlconn.Close()
@@ -247,8 +253,9 @@ Public Class frmAddendaZF33
             End If
             ' datosGeneralesFactura must run before actXML, because actXML reads Moneda, serie and
             ' folio from the fields it fills.
-            DeleteAddenda(txtRutaXML.Text)
             datosGeneralesFactura()
+            If Moneda Is Nothing Then Return
+            DeleteAddenda(txtRutaXML.Text)
             actXML()
         Else
             datos.ShowErrorMessage("Información incompleta.", DatosEmpresa.Nombre)
