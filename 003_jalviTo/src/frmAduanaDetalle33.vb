@@ -120,6 +120,8 @@ Public Class frmAduanaDetalle33
                 End Using
 
             Catch ex As Exception
+                MsgBox(ex.Message)
+                btnGuardar.Enabled = False
             Finally
                 ' The connection is closed here even if the read fails.
                 If con.State = ConnectionState.Open Then con.Close()
