@@ -146,7 +146,9 @@ Public Class frmAgregarEmpresa
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             With PictureLogo
                 ' Image.FromFile keeps the file open until the image is disposed.
+                Dim oldImage As Image = .Image
                 .Image = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 txtLogo.Text = OpenFileDialog1.FileName
                 .SizeMode = PictureBoxSizeMode.StretchImage
                 .BorderStyle = BorderStyle.Fixed3D
@@ -214,6 +216,7 @@ Public Class frmAgregarEmpresa
         ' Checking the box discards both the preview and the stored path. The box starts checked,
         ' so the logo button starts disabled.
         If chkLogo.Checked Then
+            If PictureLogo.Image IsNot Nothing Then PictureLogo.Image.Dispose()
             PictureLogo.Image = Nothing
             txtLogo.Text = ""
         End If
