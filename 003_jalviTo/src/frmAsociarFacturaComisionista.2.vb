@@ -99,6 +99,8 @@ Partial Public Class frmAsociarFacturaComisionista
                     Return dblResultado
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return Double.NaN
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -133,6 +135,8 @@ Partial Public Class frmAsociarFacturaComisionista
                     Return dblResultado
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return Double.NaN
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -166,6 +170,8 @@ Partial Public Class frmAsociarFacturaComisionista
                     Return dblResultado
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return Double.NaN
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -199,6 +205,8 @@ Partial Public Class frmAsociarFacturaComisionista
                     Return dblResultado
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return Double.NaN
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -232,6 +240,8 @@ Partial Public Class frmAsociarFacturaComisionista
                     Return dblResultado
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return Double.NaN
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -394,7 +404,7 @@ Partial Public Class frmAsociarFacturaComisionista
     Private Sub txtMontoBase2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMontoBase2.TextChanged, txtPorcentajeComision2.TextChanged
         ' An empty percentage, or a base of "0" or empty, skips the calculation and leaves
         ' txtMontoBase3 unchanged.
-        If txtPorcentajeComision2.Text <> "" And txtMontoBase2.Text <> "0" And txtMontoBase2.Text <> "" Then
+        If IsNumeric(txtPorcentajeComision2.Text) And txtMontoBase2.Text <> "0" And IsNumeric(txtMontoBase2.Text) Then
             txtImporteComision2.Text = Format(CDbl(txtMontoBase2.Text) * (CDbl(txtPorcentajeComision2.Text) / 100), "c")
             ' CDbl parses the currency-formatted commission text back into a number before it is
             ' subtracted. The result is rounded to 2 decimals.
