@@ -132,7 +132,7 @@ Partial Public Class frmAsociarFacturaComisionista
     Private Sub txtMontoBase3_TextChanged(sender As Object, e As EventArgs) Handles txtPorcentajeComision3.TextChanged, txtMontoBase3.TextChanged
         ' If the percent is empty or the base is empty or "0", the commission shows 0 and the next
         ' base keeps its last value.
-        If txtPorcentajeComision3.Text <> "" And txtMontoBase3.Text <> "0" And txtMontoBase3.Text <> "" Then
+        If IsNumeric(txtPorcentajeComision3.Text) And txtMontoBase3.Text <> "0" And IsNumeric(txtMontoBase3.Text) Then
             txtImporteComision3.Text = Format(CDbl(txtMontoBase3.Text) * (CDbl(txtPorcentajeComision3.Text) / 100), "c")
             ' Writing the next base raises its TextChanged event, so slots 4 and 5 are recomputed
             ' in turn. Example: base 1000 at 10% gives 100 and base 900; at 5% that gives 45 and
@@ -144,7 +144,7 @@ Partial Public Class frmAsociarFacturaComisionista
     End Sub
 
     Private Sub txtMontoBase4_TextChanged(sender As Object, e As EventArgs) Handles txtPorcentajeComision4.TextChanged, txtMontoBase4.TextChanged
-        If txtPorcentajeComision4.Text <> "" And txtMontoBase4.Text <> "0" And txtMontoBase4.Text <> "" Then
+        If IsNumeric(txtPorcentajeComision4.Text) And txtMontoBase4.Text <> "0" And IsNumeric(txtMontoBase4.Text) Then
             txtImporteComision4.Text = Format(CDbl(txtMontoBase4.Text) * (CDbl(txtPorcentajeComision4.Text) / 100), "c")
             txtMontoBase5.Text = Math.Round(CDbl(txtMontoBase4.Text) - CDbl(txtImporteComision4.Text), 2)
         Else
@@ -154,7 +154,7 @@ Partial Public Class frmAsociarFacturaComisionista
 
     Private Sub txtMontoBase5_TextChanged(sender As Object, e As EventArgs) Handles txtPorcentajeComision5.TextChanged, txtMontoBase5.TextChanged
         ' Slot 5 is the last, so no later base is updated.
-        If txtPorcentajeComision5.Text <> "" And txtMontoBase5.Text <> "0" And txtMontoBase5.Text <> "" Then
+        If IsNumeric(txtPorcentajeComision5.Text) And txtMontoBase5.Text <> "0" And IsNumeric(txtMontoBase5.Text) Then
             txtImporteComision5.Text = Format(CDbl(txtMontoBase5.Text) * (CDbl(txtPorcentajeComision5.Text) / 100), "c")
         Else
             txtImporteComision5.Text = "0"
