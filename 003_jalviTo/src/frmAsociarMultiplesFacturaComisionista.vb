@@ -119,7 +119,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
         dgFacturas.Columns("Serie").Width = 50
         dgFacturas.Columns("Comisionista").Width = 120
       Catch ex As Exception
-
+        ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
       Finally
         If cn.State = ConnectionState.Open Then
           cn.Close()
@@ -146,8 +146,10 @@ Public Class frmAsociarMultiplesFacturaComisionista
   Private Sub txtCodigoComisionista_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCodigoComisionista.KeyPress
     If e.KeyChar = Convert.ToChar(Keys.Return) Then
       ' This must run first: it sets slot 0 to the id only when exactly one agent matches. Zero
-      ' matches leave the previous id in place.
-      fnBuscarComisionista(txtCodigoComisionista.Text)
+      ' matches clear it.
+      If fnBuscarComisionista(txtCodigoComisionista.Text) = 0 Then
+        arrDatosComisionista(0) = ""
+      End If
       arrDatosComisionista = fnDatosComisionista(arrDatosComisionista(0))
       dgFacturas.Visible = True
       dgFacturas.Focus()
@@ -401,6 +403,11 @@ Public Class frmAsociarMultiplesFacturaComisionista
     txtComentarios.Text = ""
     txtCodigoComisionista.Text = ""
     lblNombreComisionista.Text = ""
+    For Each fila As DataGridViewRow In dgFacturas.Rows
+      If Not fila.Cells(0).ReadOnly Then
+        fila.Cells(0).Value = False
+      End If
+    Next
 
     For i = 0 To 10
       arrDatosComisionista(i) = ""
@@ -429,6 +436,10 @@ Public Class frmAsociarMultiplesFacturaComisionista
   End Sub
 
   Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+    If String.IsNullOrEmpty(arrDatosComisionista(0)) Then
+      ShowErrorMessage("Seleccione el comisionista.", DatosEmpresa.Nombre)
+      Exit Sub
+    End If
     If MessageBox.Show("¿Están todos los datos correctos?", "Guardar", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
       For i = 0 To dgFacturas.Rows.Count() - 1
         ' Only newly ticked rows are saved. Rows that were already commissioned were loaded
@@ -439,7 +450,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
           ' gives 125.
           Dim totalComisiones As Double = MontoSubtotal * (txtPorcentajeComision.Text / 100)
           ' Each invoice gets its own connection, with no transaction. A failing insert is
-          ' swallowed by the empty Catch, and the remaining rows are still sent.
+          ' reported, and the remaining rows are still sent.
           Using cn As New SqlConnection(StringConection)
             cn.Open()
             Using cmd = cn.CreateCommand
@@ -465,7 +476,7 @@ Public Class frmAsociarMultiplesFacturaComisionista
                   cmd.ExecuteNonQuery()
                 End With
               Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
               Finally
                 If cn.State = ConnectionState.Open Then
                   cn.Close()
