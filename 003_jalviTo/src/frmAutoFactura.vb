@@ -175,7 +175,7 @@ Public Class frmAutoFactura
                         End With
                     End Using
                 Catch ex As Exception
-
+                    Throw
                 Finally
                     If conn.State = ConnectionState.Open Then
                         conn.Close()
@@ -219,7 +219,7 @@ Public Class frmAutoFactura
                 doc.Save(nombreXML)
 
             Catch ex As Exception
-                MessageBox.Show(ex.Message)
+                Throw
             End Try
         Next
     End Sub
