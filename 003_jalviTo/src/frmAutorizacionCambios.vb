@@ -45,6 +45,7 @@ Public Class frmAutorizacionCambios
 
 
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
                     Finally
