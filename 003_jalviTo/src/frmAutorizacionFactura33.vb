@@ -35,6 +35,7 @@ Public Class frmAutorizacionFactura33
                     cmd.Parameters.AddWithValue("@Pass", pass)
                     fnUsuarioCorrecto = cmd.ExecuteScalar
                 Catch ex As Exception
+                    MessageBox.Show("Error al validar la autorización: " & ex.Message)
                 Finally
                     If cnn.State = ConnectionState.Open Then cnn.Close()
                 End Try
