@@ -127,10 +127,12 @@ Public Class frmBuscaTallasColores
             Dim CodigoProd As String = dgTallasColores.Rows(i).Cells("Codigo").Value
             If CodigoProd <> "" Then
                 Barcode1.DataToEncode = CodigoProd
+                Dim imagenAnterior As Image = PictureBox1.Image
                 PictureBox1.Image = Barcode1.IndependentEMF
+                If imagenAnterior IsNot Nothing AndAlso imagenAnterior IsNot PictureBox1.Image Then imagenAnterior.Dispose()
                 Dim ms As New MemoryStream
                 PictureBox1.Image.Save(ms, Imaging.ImageFormat.Jpeg)
-                Dim byteImage As Byte() = ms.GetBuffer()
+                Dim byteImage As Byte() = ms.ToArray()
                 ActualizaLogo(idProd, byteImage)
             End If
         Next
