@@ -71,7 +71,7 @@ Public Class frmCFDiRelacionados33
                         End With
                     End Using
                 Catch ex As Exception
-
+                    ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
                 Finally
                     If Conexion.State = ConnectionState.Open Then Conexion.Close()
                 End Try
@@ -306,6 +306,7 @@ Public Class frmCFDiRelacionados33
         ' No DTD is processed and no external resource is fetched while the file is read.
         rdr.DtdProcessing = Xml.DtdProcessing.Ignore
         rdr.XmlResolver = Nothing
+        Try
         While rdr.Read
             ' Si tiene atributos
             If rdr.NodeType = Xml.XmlNodeType.Element Then
@@ -339,7 +340,11 @@ Public Class frmCFDiRelacionados33
         If UUID <> "" And RFC = ModuleGenerales.DatosEmpresa.RFC Then
             txtUUID.Text = UUID
         End If
-        rdr.Close()
+        Catch ex As Exception
+            ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
+        Finally
+            rdr.Close()
+        End Try
     End Sub
 
 
