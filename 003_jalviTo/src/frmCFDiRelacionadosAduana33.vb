@@ -75,6 +75,8 @@ Public Class frmCFDiRelacionadosAduana33
 
                     End Using
                 Catch ex As Exception
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
@@ -123,6 +125,7 @@ Public Class frmCFDiRelacionadosAduana33
                     Next
                 Catch ex As Exception
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    Exit Sub
                 End Try
             End Using
         End If
@@ -251,7 +254,7 @@ Public Class frmCFDiRelacionadosAduana33
     Private Sub dgFacturas_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgFacturas.Leave
         If dgFacturas.RowCount > 0 Then
             If dgFacturas.SelectedCells.Count > 0 Then
-                Dim Renglon As Integer = dgFacturas.SelectedCells(1).RowIndex
+                Dim Renglon As Integer = dgFacturas.SelectedCells(0).RowIndex
                 If Renglon >= 0 Then
                     txtidFacturaRelacionada.Text = sender.Rows(Renglon).Cells("idFactura").Value
                     txtUUID.Text = sender.Rows(Renglon).Cells("UUID").Value
