@@ -74,7 +74,8 @@ Public Class frmCFDiRelacionadosEstimaciones33
                     End Using
 
                 Catch ex As Exception
-
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If conn.State = ConnectionState.Open Then conn.Close()
                 End Try
@@ -308,6 +309,7 @@ Public Class frmCFDiRelacionadosEstimaciones33
         Dim UUID As String = ""
         Dim Rfc As String = ""
         Dim oXml As New System.Xml.XmlTextReader(RutaXML)
+        Try
         ' A DOCTYPE is skipped instead of stopping the read.
         oXml.DtdProcessing = Xml.DtdProcessing.Ignore
 
@@ -343,7 +345,11 @@ Public Class frmCFDiRelacionadosEstimaciones33
         If UUID <> "" Then
             Me.txtUUID.Text = UUID
         End If
-        oXml.Close()
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        Finally
+            oXml.Close()
+        End Try
     End Sub
 
 End Class
