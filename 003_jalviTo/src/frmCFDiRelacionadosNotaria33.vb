@@ -43,8 +43,8 @@ Public Class frmCFDiRelacionadosNotaria33
             End If
         Else
             Using cnn As New Data.SqlClient.SqlConnection(StringConection)
-                ' Any error while reading is ignored, so the grid keeps whatever rows were added
-                ' before it.
+                ' Any error while reading is shown and saving is turned off, so the rows added
+                ' before it cannot replace the stored ones.
                 Try
                     Using cmd As New SqlClient.SqlCommand
                         With cmd
@@ -68,6 +68,8 @@ Public Class frmCFDiRelacionadosNotaria33
                     End Using
 
                 Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
@@ -200,9 +202,9 @@ Public Class frmCFDiRelacionadosNotaria33
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         Dim RowIndex As Integer = e.RowIndex
         If RowIndex >= 0 Then
-            txtFolio.Text = sender.Rows(RowIndex).Cells("Folio").Value
             txtidFacturaRelacionada.Text = sender.Rows(RowIndex).Cells("idFactura").Value
             txtUUID.Text = sender.Rows(RowIndex).Cells("UUID").Value
+            txtFolio.Text = sender.Rows(RowIndex).Cells("Folio").Value
         End If
         btnAgregar.Focus()
     End Sub
@@ -291,6 +293,7 @@ Public Class frmCFDiRelacionadosNotaria33
         Dim RFCI As String = ""
         'En la variable "Archivo", escribir la ruta del XML a leer.
         Dim Archivo As New Xml.XmlTextReader(RutaXML)
+        Try
         ' A DOCTYPE in the file is skipped instead of being processed.
         Archivo.DtdProcessing = Xml.DtdProcessing.Ignore
         While Archivo.Read()
@@ -323,6 +326,8 @@ Public Class frmCFDiRelacionadosNotaria33
         If UUID <> "" And RFCI = DatosEmpresa.RFC Then
             txtUUID.Text = UUID
         End If
-        Archivo.Close()
+        Finally
+            Archivo.Close()
+        End Try
     End Sub
 End Class
