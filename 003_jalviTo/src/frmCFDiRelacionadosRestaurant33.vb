@@ -72,6 +72,8 @@ Public Class frmCFDiRelacionadosRestaurant33
                         End With
                     End Using
                 Catch ex As Exception
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If cn.State = ConnectionState.Open Then
                         cn.Close()
@@ -291,6 +293,7 @@ Public Class frmCFDiRelacionadosRestaurant33
         Dim oXmlDtReader As New Xml.XmlTextReader(RutaXML)
         ' With no resolver, external DTDs and entities referenced by the file are not fetched.
         oXmlDtReader.XmlResolver = Nothing
+        Try
         While oXmlDtReader.Read
             If oXmlDtReader.NodeType = Xml.XmlNodeType.Element Then
                 ' Element names are compared with their prefixes as written, so a file using other
@@ -327,7 +330,11 @@ Public Class frmCFDiRelacionadosRestaurant33
             txtUUID.Text = UUID
         End If
 
-        oXmlDtReader.Close()
+        Catch ex As Exception
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        Finally
+            oXmlDtReader.Close()
+        End Try
     End Sub
 
 End Class
