@@ -37,15 +37,19 @@ Public Class frmCantidadProductos
     Private Sub btnMas_Click(sender As Object, e As EventArgs) Handles btnMas.Click
         ' vCantidadProductos keeps the starting amount until Aceptar stores the new count, so it
         ' caps the plus button. Starting at 4, the count stops at 4.
-        If CInt(txtCantidadProductos.Text) < vCantidadProductos Then
-            txtCantidadProductos.Text = CInt(txtCantidadProductos.Text) + 1
+        Dim cantidad As Integer
+        Integer.TryParse(txtCantidadProductos.Text, cantidad)
+        If cantidad < vCantidadProductos Then
+            txtCantidadProductos.Text = cantidad + 1
         End If
     End Sub
 
     Private Sub btnMenos_Click(sender As Object, e As EventArgs) Handles btnMenos.Click
         ' Minus stops at one, so the count never reaches zero.
-        If CInt(txtCantidadProductos.Text) > 1 Then
-            txtCantidadProductos.Text = CInt(txtCantidadProductos.Text) - 1
+        Dim cantidad As Integer
+        Integer.TryParse(txtCantidadProductos.Text, cantidad)
+        If cantidad > 1 Then
+            txtCantidadProductos.Text = cantidad - 1
         End If
     End Sub
 End Class
