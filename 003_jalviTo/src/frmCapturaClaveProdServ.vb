@@ -23,6 +23,7 @@ Public Class frmCapturaClaveProdServ
         frmManagerCPS.ShowDialog()
 
         txtClaveProdServ.Text = ld_ClaveProdServ
+        frmManagerCPS.Dispose()
         frmManagerCPS = Nothing
         txtClaveProdServ.Focus()
     End Sub
