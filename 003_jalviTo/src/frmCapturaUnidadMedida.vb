@@ -21,6 +21,7 @@ Public Class frmCapturaUnidadMedida
         Dim ifrm As New frmUnidadMedida
         ifrm.StartPosition = FormStartPosition.CenterScreen
         ifrm.ShowDialog()
+        ifrm.Dispose()
         ifrm = Nothing
 
         txtClaveUnidadMedida.Text = ld_ClaveUnidadMedida
@@ -29,7 +30,7 @@ Public Class frmCapturaUnidadMedida
     End Sub
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
 
-        If txtClaveUnidadMedida.Text = "" Then
+        If txtClaveUnidadMedida.Text = "" OrElse txtClaveUnidadMedida.Text <> ld_ClaveUnidadMedida OrElse ld_idUnidadMedida = "" Then
             datos.ShowErrorMessage("Capture una clave válida.", DatosEmpresa.Nombre)
             Exit Sub
         End If
