@@ -384,9 +384,10 @@ Public Class frmCargarInventarios
  " VALUES (" & idProd & ",'" & fecha & "','" & observaciones & "'," & _Movimiento & "," & Math.Abs(cantidad) & "," & idUsuario & "," & existencia & ")"
                 EjecutarQuerySinResultados(query)
             Next
+            MessageBox.Show("Terminado")
         Catch ex As Exception
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         End Try
-        MessageBox.Show("Terminado")
         Cursor.Current = Cursors.Default
     End Sub
 
@@ -588,7 +589,8 @@ Public Class frmCargarInventarios
         If String.IsNullOrEmpty(txtCantidad.Text) Then
             txtCantidad.Text = "0"
         End If
-        If CDbl(txtCantidad.Text) = 0 Then
+        Dim valorCantidad As Double
+        If Not Double.TryParse(txtCantidad.Text, valorCantidad) OrElse valorCantidad = 0 Then
             ShowErrorMessage("El valor de cantidad no puede ser ceros", DatosEmpresa.Nombre)
             Exit Sub
         End If
