@@ -122,6 +122,8 @@ Public Class frmCategoriaClienteObservacioneso
                         ' with the fields as Limpiar leaves them.
                         Me.btnLimpiar.PerformClick()
                         Me.btnBuscar.PerformClick()
+                        ' Cleared only once the row has been written.
+                        Me.HuboCambios = False
                     End If
                 Else
                     If Me.strOptType = "U" Then
@@ -129,13 +131,11 @@ Public Class frmCategoriaClienteObservacioneso
                             datos.UpdateItem(Me.dgCategoriaClienteObservaciones, Me.hsFields, Me.strTableName, Me, cnt, DatosEmpresa.Nombre)
                             Me.btnLimpiar.PerformClick()
                             Me.btnBuscar.PerformClick()
+                            Me.HuboCambios = False
                         End If
                     End If
                 End If
             End Using
-            ' Reached after every branch, including failed validation, so the flag is cleared
-            ' even when nothing was written.
-            Me.HuboCambios = False
 
         Catch exc As Exception
 
