@@ -71,9 +71,10 @@ Public Class frmChecador
                                      "convert(VARCHAR(10),Fecha,103) = CONVERT(VARCHAR(10), @Fecha, 103)"
                     Cm.Parameters.AddWithValue("@idUsuario", idUsuario)
                     Cm.Parameters.AddWithValue("@Operacion", Operacion)
-                    Cm.Parameters.AddWithValue("@Fecha", CStr(CType(lblReloj.Text, Date)))
+                    Cm.Parameters.AddWithValue("@Fecha", Date.ParseExact(lblReloj.Text, "dd/MM/yyyy HH:mm:ss", Globalization.CultureInfo.CurrentCulture))
                     fnTraeChecada = Cm.ExecuteScalar
                 Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
                 Finally
                     If MyConnection.State = ConnectionState.Open Then MyConnection.Close()
@@ -100,9 +101,10 @@ Public Class frmChecador
                                      "convert(VARCHAR(10),Fecha,103) = CONVERT(VARCHAR(10), @Fecha, 103)"
                     Cm.Parameters.AddWithValue("@idUsuario", idUsuario)
                     Cm.Parameters.AddWithValue("@Operacion", Operacion)
-                    Cm.Parameters.AddWithValue("@Fecha", CStr(CType(lblReloj.Text, Date)))
+                    Cm.Parameters.AddWithValue("@Fecha", Date.ParseExact(lblReloj.Text, "dd/MM/yyyy HH:mm:ss", Globalization.CultureInfo.CurrentCulture))
                     n = Cm.ExecuteScalar
                 Catch ex As Exception
+                    Throw
 
                 Finally
                     If MyConnection.State = ConnectionState.Open Then MyConnection.Close()
@@ -124,11 +126,15 @@ Public Class frmChecador
         Operacion = btn.Tag
         msjOperacion = btn.Text
         ' Keeps at most one record per punch code, user and day.
-        If Not fnCheco(Operacion) Then
-            EjecutarQuerySinResultados("INSERT INTO Checador (idUsuario, fecha, TipoOperacion) VALUES (" & idUsuario & ",'" & FechaISOconHora(lblReloj.Text) & "','" & Operacion & "')")
-        Else
-            datos.ShowErrorMessage("Ya checó " & msjOperacion & " el día de hoy.", DatosEmpresa.Nombre)
-        End If
+        Try
+            If Not fnCheco(Operacion) Then
+                EjecutarQuerySinResultados("INSERT INTO Checador (idUsuario, fecha, TipoOperacion) VALUES (" & idUsuario & ",'" & FechaISOconHora(lblReloj.Text) & "','" & Operacion & "')")
+            Else
+                datos.ShowErrorMessage("Ya checó " & msjOperacion & " el día de hoy.", DatosEmpresa.Nombre)
+            End If
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
         Me.Close()
     End Sub
 End Class
