@@ -158,8 +158,8 @@ Public Class frmChequesTransito
                         ' The grid is emptied after saving, so the user has to search again to see
                         ' the updated list.
                         dgChequesTransito.DataSource = Nothing
+                        strOptType = String.Empty
                     End If
-                    strOptType = String.Empty
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, DatosEmpresa.Nombre, MessageBoxButtons.OK, MessageBoxIcon.Stop)
