@@ -128,10 +128,14 @@ Public Class frmClaveProdServ
                         ' New entries always send id 0.
                         Me.txtidClaveProdServ.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, sqlCnx)
+                    Else
+                        Return
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(Me.dgClaveProdServ, hsFields, strTableName, Me, sqlCnx, DatosEmpresa.Nombre)
+                    Else
+                        Return
                     End If
                 End If
                 ' Limpiar resets strOptType before Buscar reloads the grid.
@@ -176,16 +180,17 @@ Public Class frmClaveProdServ
     End Sub
 
     Private Sub btnEliminar_Click(sender As Object, e As System.EventArgs) Handles btnEliminar.Click
-        ' This button is captioned "Seleccionar". The key is stored before any prompt, so it is
-        ' set even if the user answers No.
-        ld_ClaveProdServ = Me.txtClaveProdServ.Text
+        ' This button is captioned "Seleccionar". The key is stored only once the form closes.
         If HuboCambios = True Then
             If MessageBox.Show("Existen cambios sin guardar." & Chr(13) + "¿Seguro desea salir y perder los cambios?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Me.Close()
+            Else
+                Return
             End If
         Else
             Me.Close()
         End If
+        ld_ClaveProdServ = Me.txtClaveProdServ.Text
         If Not CheckForm(frmProductos) Is Nothing Then
             frmProductos.txtClaveProdServ.Text = Me.txtClaveProdServ.Text
         End If
