@@ -34,9 +34,20 @@ Public Class frmClienteFotoCaptura
 
     Private Sub CAPTURAR(ByVal sender As System.Object,
                          ByVal eventArgs As NewFrameEventArgs)
-        BMP = DirectCast(eventArgs.Frame.Clone(), Bitmap)
-        ' AForge disposes the frame once this handler returns, so each kept image is its own copy.
-        imagenFoto.Image = CType(DirectCast(eventArgs.Frame.Clone(), Bitmap), Image)
+        ' AForge disposes the frame once this handler returns, so the kept image is its own copy.
+        Dim copia As Bitmap = DirectCast(eventArgs.Frame.Clone(), Bitmap)
+        Me.BeginInvoke(New Action(Of Bitmap)(AddressOf MostrarFoto), copia)
+    End Sub
+
+    Private Sub MostrarFoto(ByVal foto As Bitmap)
+        If CAMARA Is Nothing OrElse Not CAMARA.IsRunning Then
+            foto.Dispose()
+            Return
+        End If
+        Dim anterior As Bitmap = BMP
+        BMP = foto
+        imagenFoto.Image = CType(BMP, Image)
+        If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 
     Private Sub frmClienteFotoCaptura_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -35,6 +35,9 @@ namespace AForge.Video.DirectShow
         {
         }
 
+        /// <summary>With no camera the capture never runs.</summary>
+        public bool IsRunning => false;
+
         protected virtual void OnNewFrame(Bitmap frame)
         {
             NewFrame?.Invoke(this, new NewFrameEventArgs(frame));
