@@ -25,7 +25,9 @@ Partial Public Class frmClientes
                 With PictureFoto
                     ' A Bitmap built from a path keeps that file open until the Bitmap is
                     ' disposed.
+                    Dim anterior As System.Drawing.Image = .Image
                     .Image = New Bitmap(OpenFileDialog1.FileName)
+                    If anterior IsNot Nothing Then anterior.Dispose()
                     .SizeMode = PictureBoxSizeMode.Zoom
                     .BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
                 End With
@@ -34,7 +36,9 @@ Partial Public Class frmClientes
                 ' only the PictureBox, not the Foto column.
                 If PictureFoto.Image IsNot Nothing Then
                     If MessageBox.Show("No seleccionó ninguna Foto. Desea eliminar la existente?", "Foto del cliente.", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                        Dim anterior As System.Drawing.Image = PictureFoto.Image
                         PictureFoto.Image = Nothing
+                        anterior.Dispose()
                     End If
                 End If
 
@@ -152,7 +156,7 @@ Partial Public Class frmClientes
             ' Other exceptions, such as CInt or CBool failing on the settings, escape after
             ' Finally restores the cursor.
             Try
-                Dim _message As New System.Net.Mail.MailMessage(arrEmpresaMail(1), email)
+                Using _message As New System.Net.Mail.MailMessage(arrEmpresaMail(1), email)
                 With _message
                     .Subject = DatosEmpresa.Nombre & " le envia Saludos y una información muy importante."
                     .IsBodyHtml = True
@@ -168,7 +172,7 @@ Partial Public Class frmClientes
 
                 End With
                 'Creamos el objeto SmtpClient con los datos del SMTP
-                Dim _smtp As New System.Net.Mail.SmtpClient
+                Using _smtp As New System.Net.Mail.SmtpClient
                 With _smtp
                     .Host = arrEmpresaMail(2)
                     .Port = CInt(arrEmpresaMail(3))
@@ -177,7 +181,10 @@ Partial Public Class frmClientes
                     .Credentials = New System.Net.NetworkCredential(arrEmpresaMail(5), arrEmpresaMail(6))
                     .Send(_message)
                 End With
+                End Using
+                End Using
             Catch ex As SmtpException
+                MessageBox.Show("No se pudo enviar el correo a " & email & ": " & ex.Message)
             Finally
                 Cursor.Current = Cursors.Default
             End Try
