@@ -51,8 +51,7 @@ Public Class frmCobranzaBitacora
             Using connection As New SqlConnection(StringConection)
                 If String.IsNullOrEmpty(strOptType) Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
-                        ' The hidden key box can still hold a selected row's id, because a
-                        ' rejected edit resets the mode without clearing the fields. It is reset
+                        ' The hidden key box could still hold a selected row's id. It is reset
                         ' before every insert.
                         txtidCobranzaBitacora.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, connection)
@@ -65,9 +64,10 @@ Public Class frmCobranzaBitacora
                 Else
                     If strOptType = "U" Then
                         datos.ShowErrorMessage("No es posible editar. Capture una nueva observación.", DatosEmpresa.Nombre)
-                        ' The mode goes back to insert while the selected row's values stay in the
-                        ' controls. A second Guardar would save them as a new note.
+                        ' The mode goes back to insert and the controls are cleared, so the
+                        ' selected row's values are not saved again as a new note.
                         strOptType = String.Empty
+                        btnLimpiar.PerformClick()
                     End If
                 End If
             End Using
