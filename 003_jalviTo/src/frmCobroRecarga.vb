@@ -68,7 +68,8 @@ Public Class frmCobroRecarga
             MessageBox.Show("Debe seleccionar la forma de pago.", "Información incompleta.", MessageBoxButtons.OK, MessageBoxIcon.Error)
             cbFormaPago.Focus()
         Else
-            Dim Recibido As Double = txtRecibido.Text
+            Dim Recibido As Double
+            Double.TryParse(txtRecibido.Text, Recibido)
             ' A negative change means less was received than is due, for example 40 against 50
             ' gives -10.00.
             If txtCambio.Text < 0 Then
@@ -102,15 +103,16 @@ Public Class frmCobroRecarga
 
     Private Sub txtRecibido_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecibido.TextChanged
         Try
-            ' A zero amount received shows 0.00 change rather than a negative amount.
+            ' A zero amount received shows the whole total as a negative change.
             If txtRecibido.Text = 0 Then
-                txtCambio.Text = Format(0, "0.00")
+                txtCambio.Text = Format(0 - vTotal, "0.00")
             Else
-                ' Text that cannot be converted throws, and the empty catch then leaves the
-                ' previous change in place. For example, 100 received against 85 due gives 15.00.
+                ' Text that cannot be converted throws, and the catch then treats it as zero
+                ' received. For example, 100 received against 85 due gives 15.00.
                 txtCambio.Text = Format(txtRecibido.Text - txtTotal.Text, "0.00")
             End If
         Catch ex As Exception
+            txtCambio.Text = Format(0 - vTotal, "0.00")
 
         End Try
     End Sub
