@@ -164,13 +164,12 @@ Public Class frmComisionista
                 If String.IsNullOrEmpty(strOptType) Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidComisionista.Text = "0"
-                        ' The box keeps the doubled quotes only until Limpiar runs below.
-                        txtNombre.Text = txtNombre.Text.Replace("'", "''")
                         CreateItem(hsFields, strTableName, Me, con)
                         ' Limpiar runs before Buscar so the refresh is not filtered by the values
                         ' just saved.
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 ElseIf strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
@@ -178,10 +177,10 @@ Public Class frmComisionista
                         ' The edit boxes double as search filters, so after an update the grid may
                         ' show only rows that match the edited values.
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 End If
             End Using
-            HuboCambios = False
         Catch e1 As Exception
             ' The unique index name in the server message is turned into a readable duplicate-code
             ' error.
