@@ -58,7 +58,7 @@ Public Class frmComisionistaAlerta
 
                 End Using
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
 
                 If cnSQl.State = ConnectionState.Open Then
@@ -99,7 +99,11 @@ Public Class frmComisionistaAlerta
         ' This equals accumulated minus target, so a negative value means sales are behind, and it
         ' is shown in red below.
         Me.lblDiferenciaDia.Text = Format((((CDbl(lblMetaDia.Text) - CDbl(lblAcumuladoDia.Text)) * -1)), "c")
-        Me.lblPorcientoDia.Text = (CDbl(lblAcumuladoDia.Text) / CDbl(lblMetaDia.Text)).ToString("P")
+        If CDbl(lblMetaDia.Text) <> 0 Then
+            Me.lblPorcientoDia.Text = (CDbl(lblAcumuladoDia.Text) / CDbl(lblMetaDia.Text)).ToString("P")
+        Else
+            Me.lblPorcientoDia.Text = (0.0).ToString("P")
+        End If
 
         If CDbl(lblDiferenciaDia.Text) < 0 Then
             Me.lblDiferenciaDia.BackColor = Panel5.BackColor
@@ -118,7 +122,11 @@ Public Class frmComisionistaAlerta
     Private Sub ActualizaValoresMensual()
 
         Me.lblDiferencia.Text = Format((((CDbl(lblMeta.Text) - CDbl(lblAcumulado.Text)) * -1)), "c")
-        Me.lblPorciento.Text = (CDbl(lblAcumulado.Text) / CDbl(lblMeta.Text)).ToString("P")
+        If CDbl(lblMeta.Text) <> 0 Then
+            Me.lblPorciento.Text = (CDbl(lblAcumulado.Text) / CDbl(lblMeta.Text)).ToString("P")
+        Else
+            Me.lblPorciento.Text = (0.0).ToString("P")
+        End If
 
         If CDbl(lblDiferencia.Text) < 0 Then
             Me.lblDiferencia.BackColor = Panel5.BackColor
