@@ -63,8 +63,8 @@ Public Class frmComisionistaDocumentos
                         ClassDatos.datos.UpdateItem(dgComisionistaDocumento, hsFields, strTableName, Me, Conn, DatosEmpresa.Nombre)
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
+                        strOptType = String.Empty
                     End If
-                    strOptType = String.Empty
                 End If
             End Using
         Catch ex As Exception
