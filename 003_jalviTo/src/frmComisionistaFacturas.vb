@@ -122,9 +122,9 @@ Public Class frmComisionistaFacturas
         If e.ColumnIndex = 0 Then
             Dim rowIndex As Integer = e.RowIndex
             Dim rutacfdi As String = sender.Rows(rowIndex).Cells("RutaXML").Value
-            ' The PDF is expected next to the XML, under the same name with "xml" replaced by
-            ' "pdf".
-            rutacfdi = rutacfdi.Replace("xml", "pdf")
+            ' The PDF is expected next to the XML, under the same name with the extension
+            ' changed to "pdf".
+            rutacfdi = Path.ChangeExtension(rutacfdi, ".pdf")
             If File.Exists(rutacfdi) Then
                 System.Diagnostics.Process.Start(rutacfdi)
             Else
@@ -132,6 +132,7 @@ Public Class frmComisionistaFacturas
                 Dim frm As New frmVisualizarFactura(CInt(idfactura))
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
                 ' This message shows only after the viewer is closed, because ShowDialog blocks
