@@ -120,9 +120,12 @@ Public Class frmComisionistaMeta
         ' Acumulado minus Meta: a meta of 10,000 and an acumulado of 7,500 give -2,500, shown in
         ' red.
         lblDiferencia.Text = Format((CDbl(lblMeta.Text) - CDbl(lblAcumulado.Text)) * -1, "c")
-        ' 7,500 / 10,000 = 0.75, which "P" shows as 75.00 %. A meta of zero gives a non-finite
-        ' Double here, not an exception.
-        lblPorciento.Text = (CDbl(lblAcumulado.Text) / CDbl(lblMeta.Text)).ToString("P")
+        ' 7,500 / 10,000 = 0.75, which "P" shows as 75.00 %. A meta of zero shows 0.00 %.
+        If CDbl(lblMeta.Text) <> 0 Then
+            lblPorciento.Text = (CDbl(lblAcumulado.Text) / CDbl(lblMeta.Text)).ToString("P")
+        Else
+            lblPorciento.Text = (0.0).ToString("P")
+        End If
         If CDbl(lblDiferencia.Text) < 0 Then
             lblDiferencia.BackColor = Me.BackColor
             lblDiferencia.ForeColor = Color.Red
@@ -219,6 +222,7 @@ Public Class frmComisionistaMeta
                     End With
                 End Using
             Catch ex As System.Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
             End Try
@@ -282,8 +286,8 @@ Public Class frmComisionistaMeta
                         Next
                         .Connection = oConn
                         ' When HAVING drops the row (no lines, or a total of zero or less),
-                        ' ExecuteScalar returns Nothing.
-                        lblAcumulado.Text = Format(.ExecuteScalar(), "c")
+                        ' ExecuteScalar returns Nothing, which is shown as zero.
+                        lblAcumulado.Text = Format(If(.ExecuteScalar(), 0), "c")
                     End With
                 End Using
             Catch ex As System.Exception
@@ -327,7 +331,7 @@ Public Class frmComisionistaMeta
     Private Sub dgFamilias_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFamilias.CellContentClick
         ' Column 0 is clFacturas. ColumnIndex is the column's Index, not its DisplayIndex, so
         ' letting users reorder columns does not move the button.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim frmFacturas As frmComisionistaFacturas
             Dim idVendedor As String
             Dim mes As String
