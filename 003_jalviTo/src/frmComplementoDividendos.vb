@@ -33,6 +33,10 @@ Public Class frmComplementoDividendos
         ' The catalog value is lowered by one before the cast, so catalog value 1 becomes enum
         ' value 0.
         DividOUtil.CveTipDivOUtil = CType(cbCveTipDivOUtil.SelectedValue - 1, DividendosDividOUtilCveTipDivOUtil)
+        If txtMontISRAcredRetMexico.Text.Trim = "" OrElse txtMontISRAcredRetExtranjero.Text.Trim = "" Then
+            datos.ShowErrorMessage("Debe capturar los montos de ISR acreditable retenido", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
         DividOUtil.MontISRAcredRetMexico = CDec(txtMontISRAcredRetMexico.Text.Trim)
         DividOUtil.MontISRAcredRetExtranjero = CDec(txtMontISRAcredRetExtranjero.Text.Trim)
         ' The XML serializer writes an optional amount only when its Specified flag is True, so a
@@ -66,6 +70,11 @@ Public Class frmComplementoDividendos
         ''complemento remanente
         If txtRemanente.Text <> "0" AndAlso txtRemanente.Text.Trim <> "" Then
             Remanente.ProporcionRem = CDec(txtRemanente.Text.Trim)
+            If Remanente.ProporcionRem < 0 Or Remanente.ProporcionRem > 100 Then
+                datos.ShowErrorMessage("Debe ser un valor entre 0 y 100", DatosEmpresa.Nombre)
+                txtRemanente.Focus()
+                Exit Sub
+            End If
             Remanente.ProporcionRemSpecified = True
             ComplementoCFDi.Remanente = Remanente
         Else
