@@ -77,6 +77,7 @@ Public Class frmComplementoDivisas33
                         End With
                     End Using
                 Catch ex As Exception
+                    datos.ShowErrorMessage("Error", DatosEmpresa.Nombre)
                 Finally
                     If cnx.State = ConnectionState.Open Then cnx.Close()
                 End Try
