@@ -56,7 +56,8 @@ Public Class frmComplementoDonativo33
                     End Using
 
                 Catch ex01 As Exception
-
+                    MsgBox(ex01.Message)
+                    btnGuardar.Enabled = False
                 Finally
                     If Cnn.State = ConnectionState.Open Then Cnn.Close()
                 End Try
@@ -67,27 +68,37 @@ Public Class frmComplementoDonativo33
     Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
         If vidFact <> "" Then
             Dim fech As String
+            Dim tran As SqlClient.SqlTransaction = Nothing
 
             Using Cnn As New SqlClient.SqlConnection(StringConection)
                 Try
                     Cnn.Open()
+                    tran = Cnn.BeginTransaction()
                     ' Deleting first means each save replaces whatever complement rows the invoice
                     ' had with the single row inserted below.
-                    Using Cmd As New SqlClient.SqlCommand("DELETE FROM FacturasComplementoDonatarias WHERE idFactura = @idFact", Cnn)
+                    Using Cmd As New SqlClient.SqlCommand("DELETE FROM FacturasComplementoDonatarias WHERE idFactura = @idFact", Cnn, tran)
                         Cmd.Parameters.AddWithValue("@idFact", vidFact)
                         Cmd.ExecuteNonQuery()
                     End Using
 
                     fech = FechaISO(txtFechaAutorizacion.Text)
-                    Using Cmd As New SqlClient.SqlCommand("INSERT INTO FacturasComplementoDonatarias(idFactura,NumeroAutorizacion,fechaAutorizacion,leyenda) VALUES (@idFact,@NumeroAutorizacion,@fechaAutorizacion,@leyenda);", Cnn)
+                    Using Cmd As New SqlClient.SqlCommand("INSERT INTO FacturasComplementoDonatarias(idFactura,NumeroAutorizacion,fechaAutorizacion,leyenda) VALUES (@idFact,@NumeroAutorizacion,@fechaAutorizacion,@leyenda);", Cnn, tran)
                         Cmd.Parameters.AddWithValue("@idFact", vidFact)
                         Cmd.Parameters.AddWithValue("@NumeroAutorizacion", txtNumeroAutorizacion.Text)
                         Cmd.Parameters.AddWithValue("@fechaAutorizacion", fech)
                         Cmd.Parameters.AddWithValue("@leyenda", txtLeyenda.Text)
                         Cmd.ExecuteNonQuery()
                     End Using
+                    tran.Commit()
                 Catch ex As Exception
+                    If tran IsNot Nothing Then
+                        Try
+                            tran.Rollback()
+                        Catch
+                        End Try
+                    End If
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
             End Using
         End If
