@@ -13,7 +13,7 @@ Public Class frmComplementoIEDU33
     Private Sub btnEnviar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnviar.Click
         ' Unanchored, but the pattern needs 18 characters and the box allows 18, so the whole
         ' entry must match.
-        If Not Regex.IsMatch(txtCURP.Text, "[A-Z][A,E,I,O,U,X][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][M,H][A-Z]{2}[B,C,D,F,G,H,J,K,L,M,N,Ñ,P,Q,R,S,T,V,W,X,Y,Z]{3}[0-9,A-Z][0-9]") Then
+        If Not Regex.IsMatch(txtCURP.Text, "[A-Z][AEIOUX][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][MH][A-Z]{2}[BCDFGHJKLMNÑPQRSTVWXYZ]{3}[0-9A-Z][0-9]") Then
             MessageBox.Show("Teclee un CURP valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCURP.Focus()
             Exit Sub
