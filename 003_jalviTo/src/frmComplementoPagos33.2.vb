@@ -86,13 +86,13 @@ Partial Public Class frmComplementoPagos33
                 cmd.Connection = cn
                 Try
 
-                    ' Any failure, including a NULL RFC that CStr cannot convert, is swallowed
+                    ' Any failure, including a NULL RFC that CStr cannot convert, is reported
                     ' here. The function then returns Nothing.
                     cmd.CommandText = "Select C.RFC from Facturas F, Cliente C Where C.idCliente=F.idCliente and idFactura =  " & idfactura
                     Dim rfc As String = CStr(cmd.ExecuteScalar())
                     Return rfc
                 Catch ex As Exception
-
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
@@ -208,7 +208,7 @@ Partial Public Class frmComplementoPagos33
                     End With
                 End Using
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
             End Try
@@ -220,6 +220,7 @@ Partial Public Class frmComplementoPagos33
     Private Sub dgLeyendasFiscales_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgPagosDetalle.CellContentClick
         ' Only the clEliminar button column removes a row, and the paid total is then recomputed
         ' so it stays in step with the grid.
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If dgPagosDetalle.Columns(e.ColumnIndex).Name = "clEliminar" Then
             dgPagosDetalle.Rows.RemoveAt(e.RowIndex)
             ActualizaTotalPagado()
