@@ -54,7 +54,7 @@ Partial Public Class frmComplementoPagos33
             If dgFacturas.SelectedCells.Count > 0 Then
                 Dim RowIndex As Integer
                 ' Takes the row from the selected cells, not from the current cell.
-                RowIndex = dgFacturas.SelectedCells(1).RowIndex
+                RowIndex = dgFacturas.SelectedCells(0).RowIndex
                 If RowIndex >= 0 Then
 
                     '//Actualizar los datos del grid en la parte superior del registro
@@ -91,7 +91,7 @@ Partial Public Class frmComplementoPagos33
         ' passes.
         If txtTotalFactura.Text = "" Then txtTotalFactura.Text = txtImpPagado.Text
 
-        If txtImpPagado.Text = "0" Then
+        If CDbl(txtImpPagado.Text) = 0 Then
             datos.ShowErrorMessage("Pagado no puede ser ceros", DatosEmpresa.Nombre)
             txtImpPagado.Focus()
             Exit Sub
@@ -211,7 +211,7 @@ Partial Public Class frmComplementoPagos33
         Return Existe
     End Function
     Private Sub dgPagos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgPagos.CellContentClick
-        If dgPagos.Columns(e.ColumnIndex).Name = "clEliminarPago" Then
+        If e.RowIndex >= 0 AndAlso dgPagos.Columns(e.ColumnIndex).Name = "clEliminarPago" Then
             Dim idPago As String = sender.Rows(e.RowIndex).Cells("clidComplementoPago").Value
             Dim idPagoNumerico As Integer
             Integer.TryParse(idPago, idPagoNumerico)
