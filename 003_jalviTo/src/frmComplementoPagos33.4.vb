@@ -90,12 +90,12 @@ Partial Public Class frmComplementoPagos33
                     " VALUES ( " &
                         "" & idComplementoPago & "," &  'idComplementoPago 
                             "" & idFacturaRelacionada & "," &  ',idFacturaRelacionada 
-                            "'" & UUID & "'," &  ',UUID 
-                            "'" & Serie & "'," &  ',Serie 
-                            "'" & Folio & "'," &  ',Folio
-                            "'" & MonedaDR & "'," & 'MonedaDR 
+                            "'" & UUID.Replace("'", "''") & "'," &  ',UUID 
+                            "'" & Serie.Replace("'", "''") & "'," &  ',Serie 
+                            "'" & Folio.Replace("'", "''") & "'," &  ',Folio
+                            "'" & MonedaDR.Replace("'", "''") & "'," & 'MonedaDR 
                             "" & TipoCambioDR.Replace(",", "").Replace("$", "") & "," & 'TipoCambioDR 
-                            "'" & MetodoDePagoDR & "'," &  ',idMetodoDePagoDR 
+                            "'" & MetodoDePagoDR.Replace("'", "''") & "'," &  ',idMetodoDePagoDR 
                             "" & NumParcialidad.Replace(",", "").Replace("$", "") & "," &  ',NumParcialidad 
                             "" & ImpSaldoAnt.Replace(",", "").Replace("$", "") & "," &  ',ImpSaldoAnt 
                             "" & ImpPagado.Replace(",", "").Replace("$", "") & "," &  ',ImpPagado  
@@ -310,7 +310,7 @@ Partial Public Class frmComplementoPagos33
                     End Using
 
                 Catch ex As Exception
-
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
@@ -400,6 +400,7 @@ Partial Public Class frmComplementoPagos33
 
         Dim xmlReader As New XmlTextReader(RutaXML)
         xmlReader.XmlResolver = Nothing
+        Try
 
         While xmlReader.Read
             Select Case xmlReader.NodeType
@@ -460,19 +461,24 @@ Partial Public Class frmComplementoPagos33
                     End If
             End Select
         End While
-        xmlReader.Close()
+        Finally
+            xmlReader.Close()
+        End Try
 
         Dim idFactura As Integer
         Dim Importe As Double
         If UUID <> "" And (Tipo = "I" Or Tipo.ToUpper = "INGRESO") Then
             idFactura = DameidFactura(UUID)
             Dim TotalCobrado As Double = DameFacturaTotalCobrado(idFactura)
+            If Double.IsNaN(TotalCobrado) Then
+                Exit Sub
+            End If
             If UUIDExiste(UUID) Then
                 Exit Sub
             End If
             If TotalCobrado < Total Then
                 Importe = Total - TotalCobrado
-                Me.txtidFacturaRelacionada.Text = "0"
+                Me.txtidFacturaRelacionada.Text = idFactura.ToString
 
                 Me.txtFolio.Text = Folio
                 Me.txtSerie.Text = Serie
@@ -495,6 +501,9 @@ Partial Public Class frmComplementoPagos33
                     command.CommandText = "Select  dbo.fnFacturaTotalCobrado(idFactura) from Facturas Where idFactura = @idFactura"
                     command.Parameters.AddWithValue("@idFactura", id)
                     resultado = command.ExecuteScalar()
+                Catch ex As SqlException
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    resultado = Double.NaN
                 Catch ex As Exception
 
                 Finally
