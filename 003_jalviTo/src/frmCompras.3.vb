@@ -182,6 +182,7 @@ Partial Public Class frmCompras
         ' If no supplier matches the returned id, every slot comes back as "" and header
         ' validation fails.
         arrDatosProveedor = fnDatosProveedorXID(BProveedor.txtidProveedor.Text)
+        BProveedor.Dispose()
 
         txtIdentificador.Focus()
 
@@ -244,6 +245,10 @@ Partial Public Class frmCompras
                     End With
                 End Using
             Catch ex As Exception
+                For i As Integer = 0 To 18
+                    arrDatosProve(i) = ""
+                Next
+                MessageBox.Show(ex.Message)
 
             Finally
                 If Conexión.State = ConnectionState.Open Then Conexión.Close()
@@ -357,6 +362,8 @@ Partial Public Class frmCompras
                     End With
                 End Using
             Catch ex As Exception
+                arrDatosProveedor(0) = ""
+                MessageBox.Show(ex.Message)
 
             Finally
                 If Conexion.State = ConnectionState.Open Then Conexion.Close()
@@ -482,6 +489,7 @@ Partial Public Class frmCompras
                     End With
                 End Using
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
 
             Finally
                 If Conexion.State = ConnectionState.Open Then Conexion.Close()
