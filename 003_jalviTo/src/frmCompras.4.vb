@@ -173,6 +173,7 @@ Partial Public Class frmCompras
 
                         Dim precioExistente As Double = 0
                         Dim descuentoExistente As Double = 0
+                        Dim descuentoEsperado As Double = 0
 
                         For i As Integer = 0 To dgDetalle.RowCount - 1
 
@@ -188,6 +189,7 @@ Partial Public Class frmCompras
 
                                 precioExistente = CDbl(dgDetalle.Rows(indice).Cells("clPrecioInicial").Value)
                                 descuentoExistente = CDbl(dgDetalle.Rows(indice).Cells("clDescuento").Value)
+                                descuentoEsperado = Math.Round(Math.Round(CDbl(dgDetalle.Rows(indice).Cells("clCantidad").Value) * precio, 2) * (porcentajeDescuento / 100), 2)
 
                                 Exit For
 
@@ -195,11 +197,11 @@ Partial Public Class frmCompras
 
                         Next
 
-                        ' Merging needs the same price, the same discount amount for the new
-                        ' quantity (not the same percentage) and the SumarProductosIguales
-                        ' setting. An existing 2 units with 2.00 off merges with a new 2 units
-                        ' at 10%; a new 3 units gives 3.00 off and becomes a separate row.
-                        If indice > -1 And precioExistente = precio And descuentoExistente = descuento And ContaConfiguracion.SumarProductosIguales = "1" Then
+                        ' Merging needs the same price, the same discount percentage (the
+                        ' existing row's discount must match the new percentage applied to its
+                        ' own quantity) and the SumarProductosIguales setting. An existing 2
+                        ' units with 2.00 off merges with a new 3 units at 10%.
+                        If indice > -1 And precioExistente = precio And descuentoExistente = descuentoEsperado And ContaConfiguracion.SumarProductosIguales = "1" Then
 
                             Dim cantidadFinal As Decimal
                             Dim idProducto As Integer
