@@ -27,6 +27,7 @@ Partial Public Class frmCompras
                     cmd.CommandText = "Select count(0) From Pagos Where  idCompra= " + idCom.ToString()
                     Return CInt(CDbl(cmd.ExecuteScalar()))
                 Catch ex As Exception
+                    Throw
                 Finally
                     If (Conexion.State = ConnectionState.Open) Then Conexion.Close()
                 End Try
@@ -43,13 +44,17 @@ Partial Public Class frmCompras
 
         ' A purchase with any row in Pagos cannot be cancelled. Only purchases with no recorded
         ' payments get past this check.
-        If fnTienePago(CInt(txtidCompra.Text)) > 0 Then
-            ShowErrorMessage("No se puede cancelar porque ya está registrada como cobrado.", DatosEmpresa.Nombre)
+        Try
+            If fnTienePago(CInt(txtidCompra.Text)) > 0 Then
+                ShowErrorMessage("No se puede cancelar porque ya está registrada como cobrado.", DatosEmpresa.Nombre)
+                Exit Sub
+            End If
+        Catch ex As Exception
+            ShowErrorMessage("NO CANCELADO " & ex.Message, DatosEmpresa.Nombre)
             Exit Sub
-        End If
+        End Try
 
         If MessageBox.Show("¿Seguro desea cancelar esta " + cbTipoDocumento.Text + "?", "Cancelar documento", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-            TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
             Using Conexion As New SqlClient.SqlConnection(StringConection)
                 Conexion.Open()
                 Using cmd As SqlCommand = Conexion.CreateCommand()
@@ -63,6 +68,7 @@ Partial Public Class frmCompras
                     cmd.Transaction = myTrans
 
                     Try
+                        TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
                         With cmd
                             .CommandType = CommandType.Text
                             ' Marks the purchase cancelled instead of deleting it. The
@@ -227,6 +233,7 @@ Partial Public Class frmCompras
                 End Using
 
             Catch ex As Exception
+                Throw
             Finally
                 If Conexion.State = ConnectionState.Open Then Conexion.Close()
             End Try
@@ -247,10 +254,9 @@ Partial Public Class frmCompras
             Exit Sub
         End If
 
-        ' The pattern has no anchors, so the text passes if a matching run appears anywhere in it.
-        ' The run is three or four letters, six digits in date-like ranges, then three letters or
-        ' digits.
-        If Not Regex.IsMatch(txtCodigoProveedor.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+        ' The whole text must be three or four letters, six digits in date-like ranges, then three
+        ' letters or digits.
+        If Not Regex.IsMatch(txtCodigoProveedor.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigoProveedor.Focus()
             Exit Sub
@@ -267,10 +273,15 @@ Partial Public Class frmCompras
             ' An empty id means a new purchase. The duplicate-folio check only runs for new
             ' purchases, never for edits.
             If txtidCompra.Text = "" Then
-                If fnFacturaExiste() Then
-                    MessageBox.Show("Factura con ese folio para el proveedor seleccionado ya existe.", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Try
+                    If fnFacturaExiste() Then
+                        MessageBox.Show("Factura con ese folio para el proveedor seleccionado ya existe.", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                     Exit Sub
-                End If
+                End Try
                 If GuardarCompra() Then
                     ShowMessage(cbTipoDocumento.Text + " guardada correctamente.", DatosEmpresa.Nombre)
                     btnImprimir.Enabled = True
@@ -380,6 +391,7 @@ Partial Public Class frmCompras
                 End Using
 
             Catch ex As Exception
+                Throw
             Finally
                 If Conexion.State = ConnectionState.Open Then Conexion.Close()
             End Try

@@ -115,12 +115,12 @@ Partial Public Class frmCompras
     ''' one transaction.
     ''' </summary>
     Private Function GuardarCompra() As Boolean
-        TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
-        Dim Signo As Integer = If(TipoComprobante = "ingreso" Or TipoComprobante = "traslado", 1, -1)
         Using cn As New SqlConnection(StringConection)
             cn.Open()
             Dim trans As SqlTransaction = cn.BeginTransaction
             Try
+                TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
+                Dim Signo As Integer = If(TipoComprobante = "ingreso" Or TipoComprobante = "traslado", 1, -1)
                 Using cmd As SqlCommand = cn.CreateCommand
                     cmd.Transaction = trans
                     cmd.CommandText = "INSERT INTO Compras (Estatus, Fecha, idProveedor, folio, idEmpresa, idTipoDocumento, idObra, Descuento, FechaVencimientoCredito, FolioCompra, FormaPago, idAlmacen, idCondicionesPago, idMoneda, idTipoGasto, IEPS, IVA, MetodoPago, Observaciones, PorcientoUtilidad, RutaPDF, RutaXML, SubTotal, Total, idUsuario) " &
@@ -404,7 +404,11 @@ Partial Public Class frmCompras
 #End Region
 
     Private Sub cbTipoDocumento_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTipoDocumento.Leave
-        TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
+        Try
+            TipoComprobante = fnGetTipoComprobante(cbTipoDocumento.SelectedValue)
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        End Try
     End Sub
 
     ''' <summary>Payment terms with days (such as "30 DIAS") give the credit due date; cash terms have none.</summary>
