@@ -27,6 +27,7 @@ Partial Public Class frmCompras
         Dim vRutaEnvio As String
         vRutaEnvio = OpenFileDialog1.FileName
         Dim r As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(vRutaEnvio)
+        Try
         While r.Read()
             Select Case r.NodeType
                 Case System.Xml.XmlNodeType.Element
@@ -89,8 +90,10 @@ Partial Public Class frmCompras
 
             End Select
         End While
+        Finally
         ' Closes the reader before XDocument.Load opens the same file a second time.
         r.Close()
+        End Try
 
         'AQUI COMIENZA LA PARTE DEL DETALLE
         Dim xml33 As XDocument
@@ -166,7 +169,7 @@ Partial Public Class frmCompras
                     End Try
 
                     ' These attributes are read without a guard. A missing one throws, and the
-                    ' outer Catch ends processing of the remaining lines without a message.
+                    ' outer Catch ends processing of the remaining lines with a message.
                     vDescripcion = XNode.Attribute("Descripcion").Value
                     vclaveProdServ = XNode.Attribute("ClaveProdServ").Value
                     vCantidad = XNode.Attribute("Cantidad").Value
@@ -385,6 +388,7 @@ Partial Public Class frmCompras
                 ClassDatos.datos.ShowMessage("Se agregaron " & vcont.ToString & " productos nuevos.", DatosEmpresa.Nombre)
 
             Catch ex As Exception
+                ShowErrorMessage("No se pudieron cargar todas las partidas del XML: " & ex.Message, DatosEmpresa.Nombre)
             End Try
 
         ElseIf LeerXML = "2" Then
@@ -592,6 +596,7 @@ Partial Public Class frmCompras
                 ClassDatos.datos.ShowMessage("Se agregaron " & vcont.ToString & " productos nuevos.", DatosEmpresa.Nombre)
 
             Catch ex As Exception
+                ShowErrorMessage("No se pudieron cargar todas las partidas del XML: " & ex.Message, DatosEmpresa.Nombre)
             End Try
         End If
 
