@@ -89,8 +89,12 @@ Public Class frmConfigurarFTP
                     Dim blnValid As Boolean = datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre)
                     If blnValid Then
                         datos.CreateItem(hsFields, strTableName, Me, Conn)
-                        ' Reloads the grid so it holds the new row, but strOptType stays empty.
+                        ' Reloads the grid so it holds the new row; with exactly one row, later saves update it.
                         btnBuscar.PerformClick()
+                        If dgFTP.RowCount = 1 Then
+                            dgFTP.Rows(0).Selected = True
+                            strOptType = "U"
+                        End If
                         datos.ShowMessage("Información guardada correctamente.", DatosEmpresa.Nombre)
                     End If
                 ElseIf strOptType = "U" Then
