@@ -98,6 +98,10 @@ Public Class frmConfigurarMail
                         CreateItem(hsFields, strTableName, Me, connWork)
                         ' Reloads the grid so it shows the row just inserted.
                         btnBuscar.PerformClick()
+                        If (dgMail.RowCount = 1) Then
+                            dgMail.Rows.Item(0).Selected = True
+                            strOptType = "U"
+                        End If
                         ShowMessage("Información guardada correctamente.", DatosEmpresa.Nombre)
                     End If
                 Else
@@ -151,7 +155,7 @@ Public Class frmConfigurarMail
             Try
                 Try
                     ' The recipient argument accepts several addresses separated by commas.
-                    Dim Mensaje As New Mail.MailMessage(txtDireccionCorreo.Text, email) 'separar con coma(,) si varios correos.
+                    Using Mensaje As New Mail.MailMessage(txtDireccionCorreo.Text, email) 'separar con coma(,) si varios correos.
                     With Mensaje
                         .Subject = "Correo prueba"
                         .IsBodyHtml = True
@@ -159,7 +163,7 @@ Public Class frmConfigurarMail
                         .From = New Mail.MailAddress(txtDireccionCorreo.Text)
                     End With
 
-                    Dim Smtp As New Mail.SmtpClient
+                    Using Smtp As New Mail.SmtpClient
                     With Smtp
                         .Host = txtSMTPHost.Text
                         ' The port text must parse as an integer. A key filter restricts typing in
@@ -174,7 +178,11 @@ Public Class frmConfigurarMail
                         ' The window closes only after a successful send.
                         Me.Close()
                     End With
+                    End Using
+                    End Using
                 Catch ex As System.Net.Mail.SmtpException
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Catch ex As Exception
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 End Try
             Finally
