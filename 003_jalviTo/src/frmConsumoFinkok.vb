@@ -168,7 +168,7 @@ Public Class frmConsumoFinkok
         Dim line As String = ""
 
         If System.IO.File.Exists(oDir) Then
-            Dim objReader As New StreamReader(oDir)
+            Using objReader As New StreamReader(oDir)
 
             Do While objReader.Peek() <> -1
                 line = objReader.ReadLine
@@ -181,6 +181,7 @@ Public Class frmConsumoFinkok
                 End If
 
             Loop
+            End Using
         Else
             MsgBox("File Does Not Exist")
         End If
@@ -258,7 +259,7 @@ Public Class frmConsumoFinkok
                     Dim line As String = ""
 
                     If System.IO.File.Exists(oDir) Then
-                        Dim objReader As New StreamReader(oDir)
+                        Using objReader As New StreamReader(oDir)
 
                         Do While objReader.Peek() <> -1
                             line = objReader.ReadLine
@@ -282,6 +283,7 @@ Public Class frmConsumoFinkok
                             End If
 
                         Loop
+                        End Using
                     Else
                         MsgBox("File Does Not Exist")
                     End If
