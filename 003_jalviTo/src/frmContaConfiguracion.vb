@@ -36,8 +36,10 @@ Partial Public Class frmContaConfiguracion
             frm = New frmVistaPreviaFormatoCompra(idCompra, ReporteImp)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
         End If
+        ReporteImp.Dispose()
     End Sub
 
     Private Sub cbBaseDatosNube_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbBaseDatosNube.SelectedIndexChanged
@@ -61,6 +63,7 @@ Partial Public Class frmContaConfiguracion
         Dim fg = New frmConfigurarFTP()
         fg.StartPosition = FormStartPosition.CenterScreen
         fg.ShowDialog()
+        fg.Dispose()
         fg = Nothing
         GC.Collect()
         ' Reloads the company's transfer settings after the dialog closes so changes made there
