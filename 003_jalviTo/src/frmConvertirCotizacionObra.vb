@@ -88,12 +88,13 @@ Public Class frmConvertirCotizacionObra
                 End Using
 
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Return
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
             End Try
         End Using
-        ' With no detail rows or a failed query, this writes an empty name and an id of "0".
+        ' With no detail rows, this writes an empty name and an id of "0".
         frmObra.txtLugarDos.Text = NombreProducto
         frmObra.txtidProducto.Text = CStr(idProducto)
     End Sub
@@ -180,6 +181,7 @@ Public Class frmConvertirCotizacionObra
                 lblCantidadLetras.Text = Numalet.ToCardinal(CDbl(txtTotal.Text.Replace("$", "").Replace(",", ""))).ToUpper
                 ActualizaTotal()
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
