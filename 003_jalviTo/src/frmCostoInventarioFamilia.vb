@@ -19,6 +19,7 @@ Public Class frmCostoInventarioFamilia
         obj.StartPosition = FormStartPosition.CenterScreen
         ' Blocks until the report closes, so the reference is dropped only afterwards.
         obj.ShowDialog()
+        obj.Dispose()
         obj = Nothing
         GC.Collect()
     End Sub
