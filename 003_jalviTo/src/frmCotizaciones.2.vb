@@ -192,7 +192,9 @@ Partial Public Class frmCotizaciones
                     End With
                 End Using
             Catch ex As Exception
-
+                For j = 0 To 60
+                    arrProd(j) = ""
+                Next
             Finally
                 If conn.State = ConnectionState.Open Then conn.Close()
             End Try
@@ -444,7 +446,7 @@ Partial Public Class frmCotizaciones
 
     Private Sub btnBuscarCliente_Click(sender As Object, e As EventArgs) Handles btnBuscarCliente.Click
 
-        Dim frm As New frmClientes
+        Using frm As New frmClientes
 
         frm.StartPosition = FormStartPosition.CenterScreen
         ' The customer code is passed in as a search value and read back afterwards. The customer
@@ -454,6 +456,7 @@ Partial Public Class frmCotizaciones
 
         txtCodigoCliente.Text = frm.txtRFC.Text
         arrDatosCliente = fnDatosCliente(frm.txtidCliente.Text)
+        End Using
         txtNombreCliente.Focus()
 
     End Sub
