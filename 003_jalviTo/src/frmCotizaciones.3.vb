@@ -175,6 +175,7 @@ Partial Public Class frmCotizaciones
                     End With
                 End Using
             Catch ex As Exception
+                ClassDatos.datos.ShowErrorMessage("Error al cargar los detalles de la cotización. " & ex.Message, DatosEmpresa.Nombre)
             Finally
                 If sqlConn.State = ConnectionState.Open Then
                     sqlConn.Close()
@@ -199,7 +200,7 @@ Partial Public Class frmCotizaciones
         txtPrecio.Focus()
         ' A stored purchase price above the sale price asks for confirmation, and answering No
         ' drops the line. A purchase price of 0 skips the check.
-        If arrDatosProducto(28) <> 0 Then 'PrecioCompra
+        If Not String.IsNullOrEmpty(arrDatosProducto(28)) AndAlso arrDatosProducto(28) <> 0 Then 'PrecioCompra
             If CDbl(arrDatosProducto(28)) > CDbl(txtPrecio.Text) Then
                 If MessageBox.Show("El precio de venta es menor al precio de compra que es " & Format(CDbl(arrDatosProducto(28)), "c") & ". " & "¿Desea continuar?", "Control de existencias.", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
                     Exit Sub
@@ -352,6 +353,7 @@ Partial Public Class frmCotizaciones
                     End With
                 End Using
             Catch ex As Exception
+                ClassDatos.datos.ShowErrorMessage("Error al agregar los componentes del paquete. " & ex.Message, DatosEmpresa.Nombre)
             Finally
                 If sqlConn.State = ConnectionState.Open Then
                     sqlConn.Close()
