@@ -258,11 +258,13 @@ Partial Public Class frmCotizaciones
 				Try
 					cmm.CommandText = "select dbo.fnCotizacionTotalCobrado(@idCotizacion) "
 					cmm.Parameters.AddWithValue("@idCotizacion", txtidCotizacion.Text)
-					Dim tmp As Double = cmm.ExecuteScalar
+					Dim res As Object = cmm.ExecuteScalar
+					If res Is Nothing OrElse IsDBNull(res) Then Return 0
+					Dim tmp As Double = res
 					Return tmp
 
 				Catch ex As Exception
-
+					datos.ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
 				Finally
 					If cnn.State = ConnectionState.Open Then
 						cnn.Close()
@@ -345,9 +347,8 @@ Partial Public Class frmCotizaciones
 
 			introw = e.RowIndex
 
-			id = sender.Rows(introw).Cells("idCliente").Value
-
 			If introw >= 0 Then
+				id = sender.Rows(introw).Cells("idCliente").Value
 				Me.txtCodigoCliente.Text = sender.Rows(introw).Cells("RFC").Value
 				Me.arrDatosCliente = fnDatosCliente(id)
 			End If
