@@ -149,8 +149,8 @@ Partial Public Class frmCotizaciones
             Dim idProducto As Integer
             Dim rowIndex As Integer
             rowIndex = e.RowIndex
-            idProducto = sender.Rows(rowIndex).Cells("idProducto").Value
             If rowIndex >= 0 Then
+                idProducto = sender.Rows(rowIndex).Cells("idProducto").Value
                 txtIdentificador.Text = sender.Rows(rowIndex).Cells("Identificador").Value
                 arrDatosProducto = fnDatosProducto(idProducto)
             End If
@@ -518,7 +518,7 @@ Partial Public Class frmCotizaciones
     End Function
 
     Private Sub txtCantidad_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCantidad.Leave
-        If txtCantidad.Text <> "" Then
+        If txtCantidad.Text <> "" AndAlso IsNumeric(txtCantidad.Text) Then
             ' A promotional price is looked up only when element 45 of the product data is a
             ' positive number.
             If arrDatosProducto(45) <> "" Then
@@ -529,7 +529,8 @@ Partial Public Class frmCotizaciones
 
                 End If
             End If
-            ' The text must parse as a number here. An empty box is stored as "0" instead.
+            ' The text must parse as a number here. An empty or non-numeric box is stored as "0"
+            ' instead.
             txtCantidad.Text = Format(CDbl(txtCantidad.Text), CantidadCerosParaFormatCantidad)
         Else
             txtCantidad.Text = "0"
