@@ -102,8 +102,8 @@ Partial Public Class frmCotizaciones
             Dim sqlComm As SqlCommand
             Dim Reader As SqlDataReader
 
-            ' Any exception ends the search silently, and the count read so far is returned: zero
-            ' if the connection or command fails.
+            ' Any exception ends the search with a message and clears the customer id, so an
+            ' earlier customer is not loaded in its place.
             Try
                 sqlComm = New SqlClient.SqlCommand
                 Using sqlComm
@@ -134,6 +134,8 @@ Partial Public Class frmCotizaciones
                     End With
                 End Using
             Catch ex As Exception
+                arrDatosCliente(0) = ""
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conn.State = ConnectionState.Open Then
                     conn.Close()
