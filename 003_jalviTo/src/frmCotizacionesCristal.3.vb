@@ -120,8 +120,8 @@ Partial Public Class frmCotizacionesCristal
         Dim idProducto As Integer
         Try
             FilaSelec = e.RowIndex
-            idProducto = CInt(sender.Rows(FilaSelec).Cells("idProducto").Value)
             If FilaSelec >= 0 Then
+                idProducto = CInt(sender.Rows(FilaSelec).Cells("idProducto").Value)
                 Me.txtIdentificador.Text = sender.Rows(FilaSelec).Cells("Identificador").Value
                 arrDatosProducto = fnDatosProducto(idProducto)
             End If
@@ -161,7 +161,7 @@ Partial Public Class frmCotizacionesCristal
         Try
             If dgProductos.RowCount > 0 Then
                 If dgProductos.SelectedCells.Count > 0 Then
-                    row = dgProductos.SelectedCells(1).RowIndex
+                    row = dgProductos.SelectedCells(0).RowIndex
                     idProducto = CInt(dgProductos.Rows(row).Cells("idProducto").Value)
                     If row >= 0 Then
                         Me.txtIdentificador.Text = dgProductos.Rows(row).Cells("Identificador").Value
@@ -384,7 +384,7 @@ Partial Public Class frmCotizacionesCristal
 
     Private Sub txtLargo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAncho.TextChanged, txtLargo.TextChanged
         Dim sTxt As TextBox = DirectCast(sender, TextBox)
-        If sTxt.Text <> "" And sTxt.Text <> "0" Then
+        If sTxt.Text <> "" And sTxt.Text <> "0" And Me.txtLargo.Text <> "" And Me.txtAncho.Text <> "" Then
             ' Quantity becomes an area. For example, 2.5 × 1.2 = 3.00.
             Me.txtCantidad.Text = Math.Round(CDbl(Me.txtLargo.Text) * CDbl(Me.txtAncho.Text), 2)
         End If
@@ -392,7 +392,7 @@ Partial Public Class frmCotizacionesCristal
 
     Private Sub txtLado1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLado3.TextChanged, txtLado2.TextChanged, txtLado1.TextChanged, txtLado4.TextChanged
         Dim sTxt As TextBox = DirectCast(sender, TextBox)
-        If sTxt.Text <> "" And sTxt.Text <> "0" Then
+        If sTxt.Text <> "" And sTxt.Text <> "0" And Me.txtLado1.Text <> "" And Me.txtLado2.Text <> "" And Me.txtLado3.Text <> "" And Me.txtLado4.Text <> "" Then
             ' Quantity becomes the sum of the four sides. For example, 1.2 + 0.8 + 1.2 + 0.8 =
             ' 4.00.
             Me.txtCantidad.Text = Math.Round(CDbl(Me.txtLado1.Text) + CDbl(Me.txtLado2.Text) + CDbl(Me.txtLado3.Text) + CDbl(Me.txtLado4.Text), 2)
