@@ -133,9 +133,11 @@ Partial Public Class frmCotizacionesCristal
                     End With
                 End Using
             Catch ex As Exception
+                arrDatosCliente(0) = ""
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
-                ' Runs on error too. A failed read is caught here and the count reached before the
-                ' failure is still returned.
+                ' Runs on error too. A failed read is reported and clears the id, so an earlier
+                ' customer is not loaded in its place.
                 If sqlConector.State = ConnectionState.Open Then
                     sqlConector.Close()
                 End If
