@@ -109,8 +109,8 @@ Public Class frmCuentasBancos
                     datos.UpdateItem(dgCuentasBancos, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
                     Me.btnLimpiar.PerformClick()
                     Me.btnBuscar.PerformClick()
+                    Me.strOptType = String.Empty
                 End If
-                Me.strOptType = String.Empty
 
             End If
         Catch ex As Exception
