@@ -59,10 +59,12 @@ Partial Public Class frmDatosGeneralesEmpresa
                 Dim fa As New frmAgregarEmpresa
                 fa.StartPosition = FormStartPosition.CenterScreen
                 fa.ShowDialog()
+                fa.Dispose()
             Case Keys.Control Or Keys.K
                 Dim fa As New frmMensajesProveedor
                 fa.StartPosition = FormStartPosition.CenterScreen
                 fa.ShowDialog()
+                fa.Dispose()
             Case Keys.Escape
                 Me.Close()
         End Select
@@ -98,6 +100,7 @@ Partial Public Class frmDatosGeneralesEmpresa
         Dim fContaConfiguracion = New frmContaConfiguracion
         fContaConfiguracion.StartPosition = FormStartPosition.CenterScreen
         fContaConfiguracion.ShowDialog()
+        fContaConfiguracion.Dispose()
         ' Visibility is read again after the dialog closes because the accounting settings may
         ' have changed there.
         btnPagoServicios.Visible = CBool(ContaConfiguracion.PagoServicios)
@@ -126,7 +129,7 @@ Partial Public Class frmDatosGeneralesEmpresa
     Private Sub dgRegistroPatronal_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRegistroPatronal.CellContentClick
         ' Only the delete column removes a row. The row is removed from the grid only, with no
         ' confirmation.
-        If dgRegistroPatronal.Columns(e.ColumnIndex).Name = "clEliminar" Then
+        If e.RowIndex >= 0 AndAlso Not dgRegistroPatronal.Rows(e.RowIndex).IsNewRow AndAlso dgRegistroPatronal.Columns(e.ColumnIndex).Name = "clEliminar" Then
             dgRegistroPatronal.Rows.RemoveAt(e.RowIndex)
         End If
     End Sub
@@ -183,6 +186,7 @@ Partial Public Class frmDatosGeneralesEmpresa
         Dim fRecargas As New frmRecargas
         fRecargas.StartPosition = FormStartPosition.CenterScreen
         fRecargas.ShowDialog()
+        fRecargas.Dispose()
     End Sub
 
     Private Sub btnDEMO_Click(sender As Object, e As EventArgs) Handles btnDEMO.Click
