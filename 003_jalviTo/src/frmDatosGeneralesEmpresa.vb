@@ -102,6 +102,7 @@ Partial Public Class frmDatosGeneralesEmpresa
                     End With
                 End Using
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 ' Closing here also covers the error path. The Using block still disposes the
                 ' connection afterwards.
