@@ -68,7 +68,7 @@ Public Class frmDatosNomina33
         If txtFechaFinalPago.Text.Trim.Replace(" ", "").Length = 10 And _
                     txtFechaInicialPago.Text.Trim.Replace(" ", "").Length = 10 Then
             NumDiasPagados = DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text.ToString), CDate(txtFechaFinalPago.Text.ToString)) + 1
-            If NumDiasPagados < 0 Then
+            If NumDiasPagados <= 0 Then
                 ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", DatosEmpresa.Nombre)
                 Exit Sub
             Else
@@ -120,8 +120,8 @@ Public Class frmDatosNomina33
                             dgNomina.Select()
                             btnLimpiar.PerformClick()
                             btnBuscar.PerformClick()
+                            strOptType = String.Empty
                         End If
-                        strOptType = String.Empty
                     End If
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, DatosEmpresa.Nombre, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -145,6 +145,8 @@ Public Class frmDatosNomina33
 
         If ContaConfiguracion.TieneNomina = "1" And DatosEmpresa.RFC.Length = 13 And Not DatosEmpresa.CURP.Length = 18 Then
             ShowErrorMessage("La CURP es obligatoria para persona física.", DatosEmpresa.Nombre)
+            cargando = False
+            Me.Close()
             Exit Sub
         End If
 
