@@ -154,7 +154,7 @@ Partial Public Class frmDividirFactura33
     Private Sub txtImporteDescuento_TextChanged(sender As Object, e As EventArgs) Handles txtImporteDescuento.TextChanged
 
         If txtCantidad.Text <> "" And txtPrecio.Text <> "" Then
-            If txtImporteDescuento.Text <> "" Then
+            If IsNumeric(txtImporteDescuento.Text) Then
                 ' A zero discount leaves the percentage as it is.
                 If CDbl(txtImporteDescuento.Text) <> "0" Then
                     Dim ImporteGlobal As Double
