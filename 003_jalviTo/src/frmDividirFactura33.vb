@@ -157,7 +157,8 @@ Partial Public Class frmDividirFactura33
                         End With
                     End Using
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
                     If cnnCloud.State = ConnectionState.Open Then cnnCloud.Close()
                 End Try
@@ -425,7 +426,7 @@ Partial Public Class frmDividirFactura33
             Dim ComImpuestos As New ComprobanteImpuestos
 
             ' This total is the IVA of non-exempt rows plus the IEPS of every grid row, part rows
-            ' included. The header Traslados list below holds only IVA, grouped by rate.
+            ' included. It is replaced below by the sum of the header Traslados list.
             Dim vTotalTraslados As Double = dameTotalTrasladados()
             Dim vTotalRetenidos As Double = 0.0
             Dim vExisteIVA As Boolean = False
@@ -469,17 +470,44 @@ Partial Public Class frmDividirFactura33
                             End With
                         End Using
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message)
+                        Return False
                     Finally
                         If cnnCloud2.State = ConnectionState.Open Then cnnCloud2.Close()
                     End Try
                 End Using
             End If
 
+            ' IEPS de los conceptos, agrupado por tasa
+            For Each c As ComprobanteConcepto In Comprobante.Conceptos
+                If c.Impuestos Is Nothing OrElse c.Impuestos.Traslados Is Nothing Then Continue For
+                For Each t As ComprobanteConceptoImpuestosTraslado In c.Impuestos.Traslados
+                    If t.Impuesto <> "003" Then Continue For
+                    Dim vIEPS As ComprobanteImpuestosTraslado = Nothing
+                    For Each x As ComprobanteImpuestosTraslado In Trasladados
+                        If x.Impuesto = t.Impuesto And x.TasaOCuota = t.TasaOCuota Then vIEPS = x
+                    Next
+                    If vIEPS Is Nothing Then
+                        vIEPS = New ComprobanteImpuestosTraslado
+                        vIEPS.Impuesto = t.Impuesto
+                        vIEPS.TasaOCuota = t.TasaOCuota
+                        vIEPS.TipoFactor = t.TipoFactor
+                        vIEPS.Importe = 0
+                        Trasladados.Add(vIEPS)
+                    End If
+                    vIEPS.Importe += t.Importe
+                Next
+            Next
+
+            vTotalTraslados = 0.0
+            For Each vTras As ComprobanteImpuestosTraslado In Trasladados
+                vTotalTraslados += vTras.Importe
+            Next
+
             If Trasladados.Count > 0 Then ComImpuestos.Traslados = Trasladados.ToArray
 
-            ' TotalImpuestosTrasladados is written only when at least one IVA rate row was read.
-            If vExisteIVA = True And ContaConfiguracion.AplicaIVA = 1 Then
+            ' TotalImpuestosTrasladados is written only when the header Traslados list is not empty.
+            If Trasladados.Count > 0 Then
                 ComImpuestos.TotalImpuestosTrasladados = CDec(Format(vTotalTraslados, "0.00"))
                 ComImpuestos.TotalImpuestosTrasladadosSpecified = True
             Else
@@ -487,6 +515,29 @@ Partial Public Class frmDividirFactura33
             End If
 
             '************IMPUESTOS RETENIDOS
+            Dim Retenidos As New List(Of ComprobanteImpuestosRetencion)
+            For Each c As ComprobanteConcepto In Comprobante.Conceptos
+                If c.Impuestos Is Nothing OrElse c.Impuestos.Retenciones Is Nothing Then Continue For
+                For Each r As ComprobanteConceptoImpuestosRetencion In c.Impuestos.Retenciones
+                    Dim vRet As ComprobanteImpuestosRetencion = Nothing
+                    For Each x As ComprobanteImpuestosRetencion In Retenidos
+                        If x.Impuesto = r.Impuesto Then vRet = x
+                    Next
+                    If vRet Is Nothing Then
+                        vRet = New ComprobanteImpuestosRetencion
+                        vRet.Impuesto = r.Impuesto
+                        vRet.Importe = 0
+                        Retenidos.Add(vRet)
+                    End If
+                    vRet.Importe += r.Importe
+                    vTotalRetenidos += r.Importe
+                Next
+            Next
+            If Retenidos.Count > 0 Then
+                ComImpuestos.Retenciones = Retenidos.ToArray
+                ComImpuestos.TotalImpuestosRetenidos = CDec(Format(vTotalRetenidos, "0.00"))
+                ComImpuestos.TotalImpuestosRetenidosSpecified = True
+            End If
 
             If Not ComImpuestos.Retenciones Is Nothing Or Not ComImpuestos.Traslados Is Nothing Or ComImpuestos.TotalImpuestosTrasladadosSpecified = True Or ComImpuestos.TotalImpuestosRetenidosSpecified = True Then
                 Comprobante.Impuestos = ComImpuestos
