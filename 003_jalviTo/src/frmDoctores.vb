@@ -102,24 +102,23 @@ Public Class frmDoctores
                     'Insertar la información en la tabla de Doctores
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidDoctor.Text = "0"
-                        txtNombre.Text = txtNombre.Text.Replace("'", "''")
 
                         datos.CreateItem(hsFields, strTableName, Me, con)
                         ' Limpiar clears strOptType, so the next save inserts again. Buscar then
                         ' reloads the grid with the new row.
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 ElseIf strOptType = "U" Then
                     'Modificar la información en la tabla de Doctores
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgComisionistas, hsFields, strTableName, Me, con, DatosEmpresa.Nombre)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 End If
             End Using
-
-            HuboCambios = False
         Catch ex As Exception
             ' A duplicate is recognised by the index name appearing in the database error text.
             If InStr(ex.Message, "idx_Doctor") > 0 Then
@@ -164,7 +163,7 @@ Public Class frmDoctores
         End Try
     End Sub
 
-    Private Sub opHuboCambios(ByVal sender As Object, ByVal e As EventArgs) Handles txtCedula.TextChanged, txtNombre.TextChanged, txtTelefonos.TextChanged
+    Private Sub opHuboCambios(ByVal sender As Object, ByVal e As EventArgs) Handles txtCedula.TextChanged, txtNombre.TextChanged, txtTelefonos.TextChanged, txtDireccion.TextChanged
         HuboCambios = True
     End Sub
 
