@@ -39,7 +39,7 @@ Public Class frmEditarArticuloCotizaciones
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         ' The comparison converts the text to a number, so "0", "00" and "0.0" all count as zero.
-        If String.IsNullOrEmpty(txtCantidad.Text) OrElse txtCantidad.Text = 0 Then
+        If String.IsNullOrEmpty(txtCantidad.Text) OrElse Not IsNumeric(txtCantidad.Text) OrElse txtCantidad.Text = 0 Then
             ShowMessageLocal("La cantidad no puede ser ceros", DatosEmpresa.Nombre)
         Else
             ' The flag must be set so the quote screen applies the two values written below.
@@ -273,6 +273,7 @@ Public Class frmEditarArticuloCotizaciones
         Dim datosProd As String() = New String(60) {}
         'Obtener los datos del producto
         datosProd = fnDatosProducto(idProd)
+        If datosProd(4) = "" Then Return txtPrecio.Text
         ' Runs the product query and the tier query on every change of the quantity text,
         ' including each partial keystroke.
         idprecio = fndameidPrecioPromocion(idProd, cant)
