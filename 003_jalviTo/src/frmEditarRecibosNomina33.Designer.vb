@@ -965,7 +965,7 @@ Partial Class frmEditarRecibosNomina33
         'clDiasHorasExtra
         '
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle8.Format = "c2"
+        DataGridViewCellStyle8.Format = "N0"
         DataGridViewCellStyle8.NullValue = Nothing
         Me.clDiasHorasExtra.DefaultCellStyle = DataGridViewCellStyle8
         Me.clDiasHorasExtra.HeaderText = "Días"
