@@ -128,10 +128,10 @@ Partial Public Class frmEmpleados
             datos.ShowErrorMessage("Seleccione estado.", DatosEmpresa.Nombre)
         ElseIf cbClaveEntFed.SelectedValue = "0" Then
             datos.ShowErrorMessage("Seleccione entidad federativa donde el empleado presta servicio.", DatosEmpresa.Nombre)
-        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtRFC.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtRFC.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtRFC.Focus()
-        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtCURP.Text, "[A-Z][A,E,I,O,U,X][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][M,H][A-Z]{2}[B,C,D,F,G,H,J,K,L,M,N,Ñ,P,Q,R,S,T,V,W,X,Y,Z]{3}[0-9,A-Z][0-9]") Then
+        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtCURP.Text, "^[A-Z][AEIOUX][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][MH][A-Z]{2}[BCDFGHJKLMNÑPQRSTVWXYZ]{3}[0-9A-Z][0-9]$") Then
             MessageBox.Show("Teclee un CURP valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCURP.Focus()
         Else
@@ -140,16 +140,15 @@ Partial Public Class frmEmpleados
             If Not ValidaCuentaBanco() Then Return
 
             Try
+                Dim _guardado As Boolean = False
                 Using _sqlConn As New SqlClient.SqlConnection(StringConection)
                     ' An empty strOptType means insert. "U" means update of the row selected in
                     ' the grid, and the row-selection handlers set it.
                     If String.IsNullOrEmpty(strOptType) Then
                         If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                             txtidEmpleado.Text = "0"
-                            ' Each apostrophe is doubled before the insert, so O'Neil becomes
-                            ' O''Neil. The textbox shows the doubled form afterwards.
-                            txtNombreEmpleado.Text = txtNombreEmpleado.Text.Replace("'", "''")
                             datos.CreateItem(hsFields, strTableName, Me, _sqlConn)
+                            _guardado = True
                             ' Runs the search again so the grid lists the new record.
                             btnBuscar.PerformClick()
                         End If
@@ -160,6 +159,7 @@ Partial Public Class frmEmpleados
                             Dim intRow As Integer = dgEmpleados.SelectedCells.Item(1).RowIndex
 
                             datos.UpdateItem(dgEmpleados, hsFields, strTableName, Me, _sqlConn, DatosEmpresa.Nombre)
+                            _guardado = True
 
                             dgEmpleados.Rows(intRow).Selected = True
                             dgEmpleados.CurrentCell = dgEmpleados.Rows(intRow).Cells(0)
@@ -169,9 +169,9 @@ Partial Public Class frmEmpleados
                     End If
                 End Using
 
-                ' This runs only when no exception was thrown. The Catch leaves HuboCambios as it
-                ' was.
-                HuboCambios = False
+                ' This runs only when no exception was thrown and a record was saved. The Catch
+                ' leaves HuboCambios as it was.
+                If _guardado Then HuboCambios = False
 
             Catch ex As Exception
                 ' Unique-index violations are found by index name in the message text. The
@@ -312,7 +312,7 @@ Partial Public Class frmEmpleados
 
         ' Column 0 opens the receipts report for that row's idEmpleado and NombreEmpleado. The
         ' report is modal, so the grid is resized only after it closes.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim _indice As Integer = e.RowIndex
             Dim frmR As New frmReporteRecibosEmpleado(sender.Rows(_indice).Cells("idEmpleado").Value, sender.Rows(_indice).Cells("NombreEmpleado").Value)
             frmR.StartPosition = FormStartPosition.CenterScreen
