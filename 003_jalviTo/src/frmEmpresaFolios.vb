@@ -266,8 +266,8 @@ Public Class frmEmpresaFolios
     End Sub
 
     Private Sub txtFolioInicial_Leave(sender As Object, e As EventArgs) Handles txtFolioInicial.Leave
-        If Me.txtFolioInicial.Text <> "" Then
-            ' Keeps the last used number one below the first while the range is typed, matching
+        If Me.txtFolioInicial.Text <> "" AndAlso String.IsNullOrEmpty(Me.strOptType) Then
+            ' Keeps the last used number one below the first while a new range is typed, matching
             ' what a save will store.
             Me.txtUltimoFolioUsado.Text = (CInt(Me.txtFolioInicial.Text) - 1)
         End If
