@@ -127,18 +127,22 @@ Public Class frmEmpresaImpuestos
                         datos.CreateItem(hsFields, strTableName, Me, cn)
                         'Refrescamos el grid
                         btnBuscar.PerformClick()
+                        If dgEmpresaImpuesto.RowCount = 1 Then
+                            dgEmpresaImpuesto.Rows(0).Selected = True
+                            strOptType = "U"
+                        End If
+                        HuboCambios = False
                         datos.ShowMessage("Información guardada correctamente.", DatosEmpresa.Nombre)
                     End If
                 ElseIf strOptType = "U" Then
                     'Estamos modificando un registro existente
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgEmpresaImpuesto, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
+                        HuboCambios = False
                     End If
                 End If
 
             End Using
-
-            HuboCambios = False
 
             'Volvemos a cargar los datos
             fnDatosEmpresaImpuestos(CInt(DatosEmpresa.idEmpresa))
@@ -163,7 +167,9 @@ Public Class frmEmpresaImpuestos
     ''' </summary>
     Private Sub opHuboCambios(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIVA.TextChanged, _
                                                                                                   txtRetencionISR.TextChanged, _
-                                                                                                  txtRetencionIVA.TextChanged
+                                                                                                  txtRetencionIVA.TextChanged, _
+                                                                                                  txtISSH.TextChanged, _
+                                                                                                  txtIMCD.TextChanged
         HuboCambios = True
     End Sub
 
