@@ -51,10 +51,13 @@ Public Class frmEnviarMailCobranza
             txtEmail.Text = txtEmail.Text.Replace(";", ",")
             ' A sender address in element 1 selects the company's server. Elements 2 to 6 are then
             ' the host, port, SSL flag, user and password.
+            Dim enviado As Boolean = False
             If Not arrEmpresaMail(1) = "" Then
+                Dim mmessage As System.Net.Mail.MailMessage = Nothing
+                Dim smtp As System.Net.Mail.SmtpClient = Nothing
                 Try
                     ' sets the from address, to address, and subject.
-                    Dim mmessage As New System.Net.Mail.MailMessage(arrEmpresaMail(1), txtEmail.Text)
+                    mmessage = New System.Net.Mail.MailMessage(arrEmpresaMail(1), txtEmail.Text)
                     With mmessage
                         .Subject = txtAsunto.Text
                         .IsBodyHtml = True
@@ -87,7 +90,7 @@ Public Class frmEnviarMailCobranza
 
 
                     ' create the SMTP client
-                    Dim smtp As New System.Net.Mail.SmtpClient()
+                    smtp = New System.Net.Mail.SmtpClient()
                     smtp.Host = arrEmpresaMail(2)
                     ' Element 3 must convert to an Integer and element 4 to a Boolean.
                     smtp.Port = arrEmpresaMail(3)
@@ -97,6 +100,7 @@ Public Class frmEnviarMailCobranza
 
                     ' send the message
                     smtp.Send(mmessage)
+                    enviado = True
 
                     ShowValidationMessage("Correo enviado con exito.", DatosEmpresa.Nombre)
                     ' Close does not end this handler. Execution continues to the log insert
@@ -104,12 +108,18 @@ Public Class frmEnviarMailCobranza
                     Me.Close()
                 Catch smtpex As System.Net.Mail.SmtpException
                     ShowErrorMessage(smtpex.Message, DatosEmpresa.Nombre)
+                Catch fex As System.FormatException
+                    ShowErrorMessage(fex.Message, DatosEmpresa.Nombre)
                 Finally
+                    If mmessage IsNot Nothing Then mmessage.Dispose()
+                    If smtp IsNot Nothing Then smtp.Dispose()
                     Cursor.Current = Cursors.Default
                 End Try
             Else
+                Dim mmessage As System.Net.Mail.MailMessage = Nothing
+                Dim smtp As System.Net.Mail.SmtpClient = Nothing
                 Try
-                    Dim mmessage As New System.Net.Mail.MailMessage("facturacion@correo-ejemplo.example", txtEmail.Text)
+                    mmessage = New System.Net.Mail.MailMessage("facturacion@correo-ejemplo.example", txtEmail.Text)
                     With mmessage
                         .Subject = txtAsunto.Text
                         .IsBodyHtml = True
@@ -140,7 +150,7 @@ Public Class frmEnviarMailCobranza
 
 
                     ' create the SMTP client with gmail ssl parameters
-                    Dim smtp As New System.Net.Mail.SmtpClient()
+                    smtp = New System.Net.Mail.SmtpClient()
                     ' This is the fixed account used when no company sender address is configured.
                     smtp.Host = "smtp.gmail.com"
                     smtp.Port = 587
@@ -150,18 +160,24 @@ Public Class frmEnviarMailCobranza
 
                     ' send the message
                     smtp.Send(mmessage)
+                    enviado = True
 
                     ShowValidationMessage("Correo enviado con exito.", DatosEmpresa.Nombre)
                     Me.Close()
 
                 Catch smtpex As System.Net.Mail.SmtpException
                     ShowErrorMessage(smtpex.Message, DatosEmpresa.Nombre)
+                Catch fex As System.FormatException
+                    ShowErrorMessage(fex.Message, DatosEmpresa.Nombre)
                 Finally
+                    If mmessage IsNot Nothing Then mmessage.Dispose()
+                    If smtp IsNot Nothing Then smtp.Dispose()
                     Cursor.Current = Cursors.Default
                 End Try
             End If
-            ' This runs after whichever branch was taken, once a recipient address has been
-            ' entered.
+            ' This runs after whichever branch was taken, once the email has been
+            ' sent.
+            If enviado Then
             Dim Qry As String = "INSERT INTO CobranzaBitacora (idFactura " & _
                                ",Fecha " & _
                                " ,Observaciones " & _
@@ -169,6 +185,7 @@ Public Class frmEnviarMailCobranza
                                "VALUES ( " & txtidFactura.Text & _
                                  ",'" & FechaISOconHora(Format(Now, "dd/MM/yyyy HH:mm")) & "','Envio de correo de cobranza'," & idUsuario & ")"
             EjecutarQuerySinResultados(Qry)
+            End If
 
         End If
 
