@@ -126,18 +126,21 @@ Public Class frmEstados
                         txtidEstado.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, sqlConn)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
+                        btnLimpiar.PerformClick()
+                        btnBuscar.PerformClick()
                     End If
                 ElseIf strOptType = "U" Then
                     ' si hay un registro seleccionado entonces es UPDATE
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgEstados, hsFields, strTableName, Me, sqlConn, DatosEmpresa.Nombre)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
+                        btnLimpiar.PerformClick()
+                        btnBuscar.PerformClick()
                     End If
                 End If
             End Using
-            HuboCambios = False
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
         Catch ex As Exception
             ' Duplicates are recognised by the index name appearing in the database error text, so
             ' renaming the idx_Estados index turns this message into the raw error.
