@@ -174,8 +174,9 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
-                ' Errors end the load without a message, and rows added before the error stay in
+                ' Errors end the load with a message, and rows added before the error stay in
                 ' the grid.
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Exit Sub
 
             Finally
