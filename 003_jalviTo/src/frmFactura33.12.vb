@@ -165,7 +165,7 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conexion.State = ConnectionState.Open Then
                     Conexion.Close()
@@ -302,7 +302,7 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conexion.State = ConnectionState.Open Then
                     Conexion.Close()
@@ -567,7 +567,7 @@ Partial Public Class frmFactura33
 
 
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conexion.State = ConnectionState.Open Then
                     Conexion.Close()
