@@ -212,7 +212,7 @@ Partial Public Class frmFactura33
                         CalcularExistenciaCancelaciones(txtidFactura.Text)
                     End If
                 Catch ex As Exception
-                    Transaction.Rollback()
+                    If Transaction.Connection IsNot Nothing Then Transaction.Rollback()
                     MessageBox.Show(ex.Message)
                 Finally
                     If Connection.State = ConnectionState.Open Then Connection.Close()
@@ -266,6 +266,7 @@ Partial Public Class frmFactura33
                 End Using
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             Finally
                 If Connection.State = ConnectionState.Open Then Connection.Close()
             End Try
@@ -319,7 +320,14 @@ Partial Public Class frmFactura33
         ' aquí timbra
         Dim facturacion As New FacturacionRALNEZO()
 
-        Dim resultadoTimbrado = facturacion.TimbrarCFDI(documentoTimbrar.OuterXml, DatosEmpresa.RFC, "<SERVICE_PASSWORD>", "<SERVICE_USER>", 1, "1")
+        Dim resultadoTimbrado() As String
+        Try
+            resultadoTimbrado = facturacion.TimbrarCFDI(documentoTimbrar.OuterXml, DatosEmpresa.RFC, "<SERVICE_PASSWORD>", "<SERVICE_USER>", 1, "1")
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            Exit Function
+        End Try
 
 
         Try
@@ -381,6 +389,8 @@ Partial Public Class frmFactura33
                         Transaction.Commit()
                     Catch ex As Exception
                         Transaction.Rollback()
+                        vExitoso = False
+                        datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                     Finally
                         If Connection.State = ConnectionState.Open Then Connection.Close()
                     End Try
