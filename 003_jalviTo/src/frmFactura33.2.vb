@@ -46,6 +46,7 @@ Partial Public Class frmFactura33
         If txtIMCD.Text <> "" Then
             lblPorcientoImpLocRet.Text = txtIMCD.Text & "%"
         End If
+        If String.IsNullOrEmpty(txtIMCD.Text) Then txtIMCD.Text = "0"
         ' The text is compared as a number, so it must hold a numeric value.
         If txtCantidad.Text <> 0 Then
             txtPrecio.Focus()
