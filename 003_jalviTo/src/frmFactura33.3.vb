@@ -82,11 +82,15 @@ Partial Public Class frmFactura33
 
         ' Credit terms are found by the text of the terms. Both accent spellings are tested
         ' because ToUpper keeps the accent.
-        If cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO") Then 'Validacion de limite de credito -- - - - - - - - 
+        If arrDatosCliente(0) <> "" AndAlso (cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO")) Then 'Validacion de limite de credito -- - - - - - - - 
             diasVigencia = CInt(CDbl(arrDatosCliente(19))) ' Dias de vigencia
             diasTranscurridos = fnDiasVencidos(arrDatosCliente(0))
             ' Zero validity days turns off the overdue check.
             If diasVigencia <> 0 Then
+                If diasTranscurridos = Int32.MinValue Then
+                    datos.ShowErrorMessage("No fue posible consultar el saldo vencido del cliente.", DatosEmpresa.Nombre)
+                    Exit Sub
+                End If
                 ' Example: 30 days allowed and the oldest open invoice 45 days old give 30 - 45 =
                 ' -15, so the sale is blocked.
                 If diasVigencia - diasTranscurridos < 0 Then
@@ -96,7 +100,7 @@ Partial Public Class frmFactura33
             End If
         End If
 
-        If cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO") Then 'Validacion de limite de credito -- - - - - - - - 
+        If arrDatosCliente(0) <> "" AndAlso (cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO")) Then 'Validacion de limite de credito -- - - - - - - - 
             limiteCredito = CDbl(arrDatosCliente(22)) 'Limite de crédito
             saldo = 0 'Saldo del cliente
 
@@ -132,7 +136,7 @@ Partial Public Class frmFactura33
         ElseIf LimiteMaximo > 0 And LimiteMaximo < CDbl(txtTotal.Text.Replace("$", "").Replace(",", "")) Then 'Se validan los precios 
             MessageBox.Show("El monto excede el limite autorizado.", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
-        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then 'TXTRFC
+        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then 'TXTRFC
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigoCliente.Focus()
             Exit Sub
@@ -183,6 +187,7 @@ Partial Public Class frmFactura33
                     Dim AbrirFactura As New frmComplementoPagos33(txtidFactura.Text)
                     AbrirFactura.StartPosition = FormStartPosition.CenterScreen
                     AbrirFactura.ShowDialog()
+                    AbrirFactura.Dispose()
                 End If
 
                 ' Transfers are detected by the shown text of the document type, so renaming that
@@ -211,6 +216,7 @@ Partial Public Class frmFactura33
     ''' <summary>
     ''' Returns the age in days of the customer's oldest active income invoice that still has an
     ''' unpaid amount. MAX picks the oldest because the age is measured against the current date.
+    ''' With no such invoice it returns 0; if the query fails, Int32.MinValue.
     ''' </summary>
     Private Function fnDiasVencidos(ByVal idCli As String) As Int32
 
@@ -223,10 +229,12 @@ Partial Public Class frmFactura33
                     vCmd.CommandText = "select  max(DATEDIFF(day, fecha, getdate())) " _
                         & "from facturas F, Tipodocumento TD Where (Total - dbo.fnFacturaTotalCobrado(idfactura) >0) and Estatus ='A' And F.idTipoDocumento=TD.idTipodocumento and TD.Tipocomprobante ='ingreso' AND idCliente = @idCliente"
                     vCmd.Parameters.AddWithValue("@idCliente", idCli)
-                    Dim R As Int32 = CInt(vCmd.ExecuteScalar())
+                    Dim vResultado As Object = vCmd.ExecuteScalar()
+                    If vResultado Is Nothing OrElse IsDBNull(vResultado) Then Return 0
+                    Dim R As Int32 = CInt(vResultado)
                     Return R
                 Catch ex As Exception
-
+                    Return Int32.MinValue
                 Finally
                     If vCnx.State = ConnectionState.Open Then vCnx.Close()
                 End Try
