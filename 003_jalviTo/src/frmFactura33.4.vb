@@ -55,6 +55,7 @@ Partial Public Class frmFactura33
 					Return False
 
 				Catch ex As Exception
+					Throw
 				Finally
 					If cnn.State = ConnectionState.Open Then
 						cnn.Close()
@@ -82,7 +83,7 @@ Partial Public Class frmFactura33
             writer.Flush()
         End Using
 
-        Return doc.FirstChild
+        Return doc
     End Function
 
     Private Function AgregarComplementoIEDU(ByVal vNombreAlumno As String,ByVal vCURP As String,ByVal vnivelEducativo As String,ByVal vautRVOE As String ) As XmlElement
