@@ -150,6 +150,8 @@ Partial Public Class frmFactura33
                     End Using
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
 
                     If con.State = ConnectionState.Open Then
@@ -253,7 +255,7 @@ Partial Public Class frmFactura33
                 ' Unit value is derived from the already formatted Importe and Cantidad strings,
                 ' so it uses the values as written to the file, rounded to 6 places. For example,
                 ' Importe "100.00" and Cantidad "3" give 33.333333.
-                vVlrUnitario = Math.Round((myConceptos.Importe / myConceptos.Cantidad), 6)
+                vVlrUnitario = If(CDbl(myConceptos.Cantidad) = 0, 0, Math.Round((myConceptos.Importe / myConceptos.Cantidad), 6))
                 myConceptos.ValorUnitario = Format(vVlrUnitario, CantidadCerosParaFormatPrecio)
 
                 ' Discount, customs, property account, tuition complement and per-line taxes are
@@ -466,6 +468,8 @@ Partial Public Class frmFactura33
                         End Using
 
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                        Return False
                     Finally
 
                         If con.State = ConnectionState.Open Then
@@ -518,6 +522,8 @@ Partial Public Class frmFactura33
                         End Using
 
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                        Return False
                     Finally
 
                         If con.State = ConnectionState.Open Then
@@ -586,6 +592,8 @@ Partial Public Class frmFactura33
                             End Using
 
                         Catch ex As Exception
+                            MessageBox.Show(ex.Message)
+                            Return False
                         Finally
 
                             If con.State = ConnectionState.Open Then
@@ -632,6 +640,8 @@ Partial Public Class frmFactura33
 
 
                         Catch ex As Exception
+                            MessageBox.Show(ex.Message)
+                            Return False
                         Finally
                             If con.State = ConnectionState.Open Then
                                 con.Close()
