@@ -181,7 +181,7 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
-
+                Throw
             Finally
                 If sConn.State = ConnectionState.Open Then sConn.Close()
 
@@ -255,7 +255,8 @@ Partial Public Class frmFactura33
                                 guardaarchivoEnBD(imagen, CInt(txtidFactura.Text))
                             End If
                         Catch ex As Exception
-
+                            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                            Exit Sub
                         Finally
                             If cn.State = ConnectionState.Open Then cn.Close()
                         End Try
@@ -281,9 +282,9 @@ Partial Public Class frmFactura33
                 If cbTipoDocumento.Text.ToUpper.Contains("REMISION") Then
                     If Not Directory.Exists(RutaAplicacion & "ArchivosPDF\" & mesActual) Then Directory.CreateDirectory(RutaAplicacion & "ArchivosPDF\" & mesActual)
                     rutaFichero = RutaAplicacion & "ArchivosPDF\" & mesActual & "\" & cbTipoDocumento.Text & "_" & DatosEmpresa.RFC & "_" & txtSerie.Text & txtFolio.Text & ".pdf"
+                Else
+                    rutaFichero = txtRutaXML.Text.Replace(".xml", ".pdf")
                 End If
-
-                rutaFichero = txtRutaXML.Text.Replace(".xml", ".pdf")
                 If EsCFD And txtUUID.Text.Length = 0 Then
                     rutaFichero = ""
                 End If
@@ -328,7 +329,8 @@ Partial Public Class frmFactura33
                                     guardaarchivoEnBD(imagen, CInt(txtidFactura.Text))
                                 End If
                             Catch ex As Exception
-
+                                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                                Exit Sub
                             Finally
                                 If cn.State = ConnectionState.Open Then cn.Close()
                             End Try
