@@ -367,6 +367,7 @@ Partial Public Class frmFactura33
                     Dim totalcobros As Double = CDbl(comm.ExecuteScalar)
                     Return CInt(totalcobros)
                 Catch ex As Exception
+                    Return 1
                 Finally
                     If cnx.State = ConnectionState.Open Then
                         cnx.Close()
