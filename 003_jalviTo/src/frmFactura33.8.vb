@@ -231,7 +231,7 @@ Partial Public Class frmFactura33
                     frmfg = Nothing
                     GC.Collect()
                     ActualizaTotal()
-                    cbTipoDocumento.SelectedValue = cbTipoDocumento.FindStringExact("FACTURA")
+                    cbTipoDocumento.SelectedIndex = cbTipoDocumento.FindStringExact("FACTURA")
                     SalirDelTipoDocumento()
                     ' XAXX010101000 is the generic SAT RFC for sales to the general public.
                     fnBuscarClientePublicoGeneral("XAXX010101000")
