@@ -168,6 +168,7 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cnn.State = ConnectionState.Open Then
                     cnn.Close()
@@ -321,7 +322,7 @@ Partial Public Class frmFactura33
         Else
             If DatosUsuario.PtoVentaPrecio = "1" Then
 
-                If dgDetalle.Columns(e.ColumnIndex).Name = "clCantidad" Or dgDetalle.Columns(e.ColumnIndex).Name = "clPrecioInicial" Then
+                If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso (dgDetalle.Columns(e.ColumnIndex).Name = "clCantidad" Or dgDetalle.Columns(e.ColumnIndex).Name = "clPrecioInicial") Then
                     If vidNotaVenta <> 0 Then
                         datos.ShowErrorMessage("Esta factura corresponde a una nota de venta/ticket, no se puede modificar.", DatosEmpresa.Nombre)
                         Exit Sub
