@@ -66,7 +66,7 @@ Partial Public Class frmFactura33 : Inherits ShapedForm
 
     ''' <summary>
     ''' With no row for the document type, the result falls back to "ingreso". If the query throws,
-    ''' the error is swallowed and the function returns Nothing, not "ingreso".
+    ''' the error is shown and the function returns Nothing, not "ingreso".
     ''' </summary>
     Public Function fnGetTipoComprobante(ByVal TipoDoc As String) As String
 
@@ -95,6 +95,7 @@ Partial Public Class frmFactura33 : Inherits ShapedForm
                 End Using
 
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
             Finally
                 If cn.State = ConnectionState.Open Then
@@ -183,6 +184,7 @@ Partial Public Class frmFactura33 : Inherits ShapedForm
                 End Using
 
             Catch ex As Exception
+                Throw
 
             Finally
                 If cn.State = ConnectionState.Open Then
@@ -211,7 +213,7 @@ Partial Public Class frmFactura33 : Inherits ShapedForm
 
                         Using dr As SqlDataReader = .ExecuteReader()
                             While dr.Read()
-
+                                cont += 1
                                 arrDatosCliente(0) = dr.Item("idCliente")
                             End While
                         End Using
