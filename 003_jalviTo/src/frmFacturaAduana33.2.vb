@@ -129,6 +129,8 @@ Partial Public Class frmFacturaAduana33
                         End With
                     End Using
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return False
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -520,6 +522,8 @@ Partial Public Class frmFacturaAduana33
                             End With
                         End Using
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                        Return False
 
                     Finally
                         If cnn.State = ConnectionState.Open Then
@@ -568,6 +572,8 @@ Partial Public Class frmFacturaAduana33
                             End With
                         End Using
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                        Return False
 
                     Finally
                         If cnn.State = ConnectionState.Open Then
@@ -620,6 +626,8 @@ Partial Public Class frmFacturaAduana33
                                 End With
                             End Using
                         Catch ex As Exception
+                            MessageBox.Show(ex.Message)
+                            Return False
 
                         Finally
                             If cnn.State = ConnectionState.Open Then
@@ -661,6 +669,8 @@ Partial Public Class frmFacturaAduana33
                                 End With
                             End Using
                         Catch ex As Exception
+                            MessageBox.Show(ex.Message)
+                            Return False
 
                         Finally
                             If cnn.State = ConnectionState.Open Then
