@@ -224,6 +224,7 @@ Partial Public Class frmFacturaAduana33
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If cn.State = ConnectionState.Open Then
                     cn.Close()
@@ -281,6 +282,8 @@ Partial Public Class frmFacturaAduana33
                                 guardaarchivoEnBD(imagen, txtidFactura.Text)
                             End If
                         Catch ex As Exception
+                            ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                            Exit Sub
                         Finally
                             If cn.State = ConnectionState.Open Then
                                 cn.Close()
@@ -338,7 +341,7 @@ Partial Public Class frmFacturaAduana33
                         Return Complemento
                     End If
                 Catch ex As Exception
-
+                    Throw
                 Finally
                     If cn.State = ConnectionState.Open Then
                         cn.Close()
