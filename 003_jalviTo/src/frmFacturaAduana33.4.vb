@@ -200,7 +200,10 @@ Partial Public Class frmFacturaAduana33
             'Facturacion electrónica 3.3: Se evalúa que el comprobante tenga al menos un impuesto local, antes de agregar la información de los impuestos al complemento 
             If TieneDatosImpuestosLocales(txtidFactura.Text.Trim) Then
                 'Agregamos el complemento de impuestos locales 
-                AgregarComplementoImpuestosLocales(strXmlFile)
+                If Not AgregarComplementoImpuestosLocales(strXmlFile) Then
+                    datos.ShowErrorMessage("Error al agregar el complemento de impuestos locales", DatosEmpresa.Nombre)
+                    Exit Sub
+                End If
             End If
 
             'necesita el path completo de la aplicacion para buscar el .xslt de la cadena original
@@ -225,6 +228,8 @@ Partial Public Class frmFacturaAduana33
                         cmd1.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
+                        datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                        Exit Sub
 
                     Finally
                         If cnn.State = ConnectionState.Open Then
@@ -297,7 +302,13 @@ Partial Public Class frmFacturaAduana33
 
         ' Result layout: 0 stamped XML, 1 UUID, 2 stamp date, 3 SAT seal, 4 SAT certificate
         ' number, 5 RFC_PAC.
-        resTimbrado = servicio.TimbrarCFDI(xmlDoc_.OuterXml, DatosEmpresa.RFC, "YOUR_PASSWORD", "WebUser", 1, "1")
+        Try
+            resTimbrado = servicio.TimbrarCFDI(xmlDoc_.OuterXml, DatosEmpresa.RFC, "YOUR_PASSWORD", "WebUser", 1, "1")
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Cursor.Current = Cursors.Default
+            Return False
+        End Try
 
         Try
             strselloSAT = resTimbrado(3)
@@ -365,6 +376,8 @@ Partial Public Class frmFacturaAduana33
                         dtrTrans.Commit()
                     Catch ex As Exception
                         dtrTrans.Rollback()
+                        bError = False
+                        datos.ShowErrorMessage(ex.Message & " UUID: " & strUUID, DatosEmpresa.Nombre)
                     Finally
                         If cnn.State = ConnectionState.Open Then
                             cnn.Close()
@@ -374,8 +387,10 @@ Partial Public Class frmFacturaAduana33
             End Using
         End If
 
-        btnTimbrar.Enabled = False
-        btnCobros.Enabled = True
+        If bError Then
+            btnTimbrar.Enabled = False
+            btnCobros.Enabled = True
+        End If
         btnImprimir.Focus()
         frmPrincipal.Text = MensajeTimbresPrincipal(DatosEmpresa.esDEMO)
         Cursor.Current = Cursors.Default
@@ -390,13 +405,15 @@ Partial Public Class frmFacturaAduana33
 
                 cmd.Connection = cnn
                 Try
-                    ' isnull makes the result 0 when no rows exist. The Catch also leaves the
-                    ' function at 0 when the query fails. Any non-zero value blocks cancellation.
+                    ' isnull makes the result 0 when no rows exist. The Catch sets the
+                    ' function to -1 when the query fails. Any non-zero value blocks cancellation.
                     cmd.CommandText = "SELECT isnull(sum(idFacturaComisionista),0) FROM FacturaComisionista where idfactura = @idfactura"
                     cmd.Parameters.AddWithValue("@idfactura", idfactura)
                     Dim iRes As Integer = cmd.ExecuteScalar
                     fnAsignadaComisionista = iRes
                 Catch ex As Exception
+                    fnAsignadaComisionista = -1
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -420,6 +437,7 @@ Partial Public Class frmFacturaAduana33
                     cmd.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
                 Finally
                     If cnn.State = ConnectionState.Open Then
@@ -437,7 +455,7 @@ Partial Public Class frmFacturaAduana33
         End If
 
         'Tiene cobros, agregado 21/Julio/2012 ixdato-51
-        If fnTieneCobro(txtidFactura.Text) > 0 Then
+        If fnTieneCobro(txtidFactura.Text) <> 0 Then
             datos.ShowErrorMessage("No se puede cancelar porque ya está registrada como cobrado.", DatosEmpresa.Nombre)
             Exit Sub
         End If
