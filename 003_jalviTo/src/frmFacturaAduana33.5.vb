@@ -103,6 +103,7 @@ Partial Public Class frmFacturaAduana33
                             vidNotasDeVentaFacturar = vidNotasDeVentaFacturar.Remove(vidNotasDeVentaFacturar.Trim.LastIndexOf(","), 1)
                         End If
                         vidNotasDeVentaFacturar &= ")"
+                        If vidNotasDeVentaFacturar <> "()" Then
                         ' Reopens each grouped note as active and unbilled so it can be invoiced
                         ' again.
                         cmd.CommandText = "Update Facturas Set facturado = 0, Estatus='A', FechaCancelacion=NULL  Where idEmpresa = " & DatosEmpresa.idEmpresa & "  and idFactura in " & vidNotasDeVentaFacturar
@@ -111,6 +112,7 @@ Partial Public Class frmFacturaAduana33
                         ' note id and idNotaVenta returns to 0.
                         cmd.CommandText = "Update Cobros Set idFactura = idNotaventa, idNotaVenta=0  Where idNotaVenta in " & vidNotasDeVentaFacturar
                         cmd.ExecuteNonQuery()
+                        End If
                     End If
                     'Activa Series
                     Dim lasSeries As ArrayList
@@ -158,8 +160,10 @@ Partial Public Class frmFacturaAduana33
                         File.Delete(rutapdf)
                     End If
                 Catch ex As Exception
-                    ' On failure nothing is committed and the label keeps its previous status.
-                    tr.Rollback()
+                    ' On a failure before commit nothing is committed and the label keeps its previous status.
+                    If tr.Connection IsNot Nothing Then
+                        tr.Rollback()
+                    End If
                     MessageBox.Show(ex.Message)
                 Finally
                     If cn.State = ConnectionState.Open Then
@@ -286,11 +290,13 @@ Partial Public Class frmFacturaAduana33
                 Try
 
                     ' Counts only payments booked directly against the invoice (idNotaVenta = 0).
-                    ' Errors yield 0, the same as no payments.
+                    ' Errors yield -1, which also blocks cancellation.
                     cmd.CommandText = "Select count(0) From Cobros Where idNotaVenta=0 and idFactura= " & idFact.ToString
                     Dim intTieneCobros As Double = cmd.ExecuteScalar()
                     Return CInt(intTieneCobros)
                 Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    Return -1
                 Finally
                     If cn.State = ConnectionState.Open Then
                         cn.Close()
