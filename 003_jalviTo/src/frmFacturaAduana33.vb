@@ -74,7 +74,7 @@ Partial Public Class frmFacturaAduana33
         Else
             ' Credit terms are recognised by the displayed text, with either spelling of CREDITO,
             ' or by APARTADO.
-            If cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO") Then
+            If arrDatosCliente(0) <> "" AndAlso (cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO")) Then
                 ' Index 22 holds the limit and index 21 the balance. A limit of 0 skips the check.
                 ' Example: balance 8,000 plus total 3,000 exceeds a limit of 10,000, so the save
                 ' is refused.
@@ -104,7 +104,7 @@ Partial Public Class frmFacturaAduana33
                 txtIdentificador.Focus()
             ElseIf LimiteMaximo > 0 And LimiteMaximo < txtTotal.Text.Replace("$", "").Replace(",", "") Then
                 MessageBox.Show("El monto excede el limite autorizado.", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ElseIf Not RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+            ElseIf Not RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
                 MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtCodigoCliente.Focus()
             ElseIf IsConnectionAvailable() = False Then
@@ -140,6 +140,7 @@ Partial Public Class frmFacturaAduana33
                             Dim frmComplPago As New frmComplementoPagos33(txtidFactura.Text)
                             frmComplPago.StartPosition = FormStartPosition.CenterScreen
                             frmComplPago.ShowDialog()
+                            frmComplPago.Dispose()
                         End If
                     Else
                         datos.ShowErrorMessage("Error al guardar la " & cbTipoDocumento.Text, DatosEmpresa.Nombre)
