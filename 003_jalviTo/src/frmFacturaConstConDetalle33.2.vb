@@ -70,7 +70,7 @@ Partial Public Class frmFacturaConstConDetalle33
                         ' por cada traslado
                         Dim xmlTRAS As XmlElement = doc.CreateElement("implocal", "TrasladosLocales", "http://www.sat.gob.mx/implocal")
                         xmlTRAS.SetAttribute("ImpLocTrasladado", dgDetalle.Rows(j).Cells("clConcepto").Value)
-                        xmlTRAS.SetAttribute("TasadeTraslado", Format(CDbl(dgDetalle.Rows(j).Cells("clTasaTrasladado").Value), "0.00"))
+                        xmlTRAS.SetAttribute("TasadeTraslado", Format(CDbl(dgDetalle.Rows(j).Cells("clTasaTrasladado").Value), "0.00####"))
                         xmlTRAS.SetAttribute("Importe", Format(CDbl(dgDetalle.Rows(j).Cells("clImporte").Value), "0.00"))
 
                         xmlComprobante.AppendChild(xmlTRAS)
@@ -196,11 +196,13 @@ Partial Public Class frmFacturaConstConDetalle33
                 Try
                     cmd.CommandText = "select dbo.fnFacturaTotalCobrado(@idFactura) "
                     cmd.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
-                    ' A NULL result makes CDbl throw. The empty catch then lets the function end
-                    ' without a Return, which yields 0, so any failure shows a zero amount.
-                    Dim Ventas As Double = CDbl(cmd.ExecuteScalar)
+                    ' A NULL result counts as 0. A failure shows its message and the function
+                    ' ends without a Return, which yields 0.
+                    Dim res As Object = cmd.ExecuteScalar
+                    Dim Ventas As Double = If(res Is Nothing OrElse IsDBNull(res), 0, CDbl(res))
                     Return Ventas
                 Catch ex As Exception
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
