@@ -89,8 +89,7 @@ Partial Public Class frmFacturaConstConDetalle33
         ' TipoCambio is never written.
         comprobante.TipoCambioSpecified = False
         ' "0" means no relation type. Otherwise the UUIDs come from FacturasCFDiRelacionados for
-        ' this invoice id. A failing query is caught silently, and the node is still attached with
-        ' whatever UUIDs were read, possibly none.
+        ' this invoice id. A failing query is shown to the user and reported as False.
         If txtTipoRelacion.Text.Trim <> "0" Then
             Dim ComprobanteCfdiRelacionados As New ComprobanteCfdiRelacionados
             ComprobanteCfdiRelacionados.TipoRelacion = txtTipoRelacion.Text.Trim
@@ -116,7 +115,8 @@ Partial Public Class frmFacturaConstConDetalle33
                         End With
                     End Using
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
                     ' The connection is closed whether or not the read succeeded.
                     If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
@@ -160,6 +160,7 @@ Partial Public Class frmFacturaConstConDetalle33
             concepto.ValorUnitario = Format(0, "0")
             concepto.Importe = Format(0, "0")
             arrConceptos.Add(concepto)
+            comprobante.Conceptos = arrConceptos.ToArray
         Else
             Dim concepto As New ComprobanteConcepto
 
@@ -230,8 +231,8 @@ Partial Public Class frmFacturaConstConDetalle33
                 End If
                 concepto.Impuestos = ConceptoImpuestos
 
-                arrConceptos.Add(concepto)
             End If
+            arrConceptos.Add(concepto)
             comprobante.Conceptos = arrConceptos.ToArray
 
             Dim comprobanteImpuestos As New ComprobanteImpuestos
