@@ -12,8 +12,8 @@ Partial Public Class frmFacturaConstConDetalle33
     Public TipoComprobante33 As String
 
     ''' <summary>
-    ''' The database read swallows its errors and keeps any payments already read. An XML failure is
-    ''' shown but still returns True, so False comes only from a failure outside both inner blocks.
+    ''' A database read failure is shown and returns False. An XML failure is
+    ''' shown but still returns True.
     ''' </summary>
     Private Function AgregarComplementoPagos(ByVal vArchivoXML As String) As Boolean
         Try
@@ -145,13 +145,13 @@ Partial Public Class frmFacturaConstConDetalle33
 
                     End Using
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
                     If cnn.State = ConnectionState.Open Then cnn.Close()
                 End Try
             End Using
-            ' The array is empty when the invoice has no payment rows or the read failed on its
-            ' first row.
+            ' The array is empty when the invoice has no payment rows.
             pagosComplemento.Pago = listPagos.ToArray
 
             Try
@@ -229,7 +229,10 @@ Partial Public Class frmFacturaConstConDetalle33
             ' seal are built.
             If TipoComprobante33 = "P" Then
                 If TieneComplementoPago = True Then
-                    AgregarComplementoPagos(nombreArchivoXML)
+                    If AgregarComplementoPagos(nombreArchivoXML) = False Then
+                        File.Delete(RutaAplicacion & "pkey.key.pem")
+                        Exit Sub
+                    End If
                     Dim doc As New Xml.XmlDocument
                     doc.Load(nombreArchivoXML)
                     ' The serializer puts the pago10 and xsi declarations and its own
@@ -250,13 +253,18 @@ Partial Public Class frmFacturaConstConDetalle33
                     doc.Save(nombreArchivoXML)
                 Else
                     ShowErrorMessage("El comprobante de Pagos no tiene ningun pago asociado. Revise.", DatosEmpresa.Nombre)
+                    File.Delete(RutaAplicacion & "pkey.key.pem")
                     Exit Sub
                 End If
             End If
 
 
             If TieneDatosImpuestosLocales(txtidFactura.Text.Trim) Then
-                AgregarComplementoImpuestosLocales(nombreArchivoXML)
+                If Not AgregarComplementoImpuestosLocales(nombreArchivoXML) Then
+                    ShowErrorMessage("Error al agregar el complemento de impuestos locales", DatosEmpresa.Nombre)
+                    File.Delete(RutaAplicacion & "pkey.key.pem")
+                    Exit Sub
+                End If
             End If
 
             ' The original chain is built only after every complement has been added, so the seal
@@ -264,6 +272,7 @@ Partial Public Class frmFacturaConstConDetalle33
             ' would no longer match the stored seal.
             txtCadenaOriginal.Text = GeneraCadenaOriginal33(nombreArchivoXML, CadenaSAT)
             Dim selloCFDI As String = CrearSello33()
+            File.Delete(RutaAplicacion & "pkey.key.pem")
             ' Line feeds are removed so that the seal applied to the XML and the one stored in the
             ' database are a single continuous Base64 string.
             txtSelloDigital.Text = selloCFDI.Replace(vbLf, "")
@@ -281,6 +290,8 @@ Partial Public Class frmFacturaConstConDetalle33
                             cmd.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
+                            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                            Exit Sub
 
                         Finally
                             If cnn.State = ConnectionState.Open Then cnn.Close()
@@ -291,6 +302,7 @@ Partial Public Class frmFacturaConstConDetalle33
 
         Else
             ShowErrorMessage("Error al crear archivo XML", DatosEmpresa.Nombre)
+            File.Delete(RutaAplicacion & "pkey.key.pem")
             Exit Sub
         End If
 
@@ -350,7 +362,13 @@ Partial Public Class frmFacturaConstConDetalle33
         Dim objFacturar As New com.talbezo.timbradodcs.FacturacionRALNEZO
         Dim respt() As String
 
-        respt = objFacturar.TimbrarCFDI(xmlCfdi.OuterXml, DatosEmpresa.RFC, "YOUR_SERVICE_PASSWORD", "WebUser", 1, CInt("1"))
+        Try
+            respt = objFacturar.TimbrarCFDI(xmlCfdi.OuterXml, DatosEmpresa.RFC, "YOUR_SERVICE_PASSWORD", "WebUser", 1, CInt("1"))
+        Catch ex As Exception
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Cursor.Current = Cursors.Default
+            Return False
+        End Try
         ' The response array is read by position: 0 is the stamped XML (or the error text on
         ' failure), 1 the UUID, 2 the stamp date, 3 the SAT seal, 4 the certificate number, 5 the
         ' PAC RFC. A shorter array throws here, and the catch shows respt(0).
@@ -408,6 +426,7 @@ Partial Public Class frmFacturaConstConDetalle33
                             Tran.Commit()
                         Catch ex As Exception
                             Tran.Rollback()
+                            ShowErrorMessage("El comprobante se timbro con UUID " & uuid & " pero no se pudo guardar en la base de datos: " & ex.Message, DatosEmpresa.Nombre)
                         Finally
                             If cnn.State = ConnectionState.Open Then
                                 cnn.Close()
@@ -417,11 +436,12 @@ Partial Public Class frmFacturaConstConDetalle33
                 End Using
             End Using
         End If
-        ' This runs whether or not stamping succeeded, so the stamp button is disabled after any
-        ' attempt that reached the service.
+        ' The stamp button is disabled only after a successful stamp, so a failed one can be retried.
         txtidPAC.Text = fnDameidPAC(rfcPac)
-        btnTimbrar.Enabled = False
-        btnCobros.Enabled = True
+        If Resultado Then
+            btnTimbrar.Enabled = False
+            btnCobros.Enabled = True
+        End If
         btnImprimir.Focus()
         frmPrincipal.Text = MensajeTimbresPrincipal(DatosEmpresa.esDEMO)
         Cursor.Current = Cursors.Default
