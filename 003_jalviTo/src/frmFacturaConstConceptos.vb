@@ -122,15 +122,16 @@ Public Class frmFacturaConstConceptos
                         txtidFacturaConstConcepto.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cnn)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgConcepto, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 End If
             End Using
-            HuboCambios = False
         Catch ex As Exception
             ' The duplicate-key message is chosen by finding the index name in the database error
             ' text, so renaming that index drops this message back to the raw error.
