@@ -58,7 +58,7 @@ Public Class frmFacturaDetalleSerie
                         ' The series list arrives as "(12,15,20)": parentheses are dropped, the
                         ' rest is split on commas and blank pieces are skipped, so "(12,15,)"
                         ' gives @id0 and @id1. With no ids the IN list is empty, the query fails,
-                        ' the empty Catch swallows it and the grid stays empty.
+                        ' the Catch shows no message and the grid stays empty.
                         Dim vIds() As String = (ListaSeries & "").Replace("(", "").Replace(")", "").Split(","c)
                         For i As Integer = 0 To vIds.Length - 1 Step 1
                             If vIds(i).Trim <> "" Then
@@ -80,6 +80,9 @@ Public Class frmFacturaDetalleSerie
                     End With
                 End Using
             Catch ex As Exception
+                If (ListaSeries & "").Replace("(", "").Replace(")", "").Replace(",", "").Trim <> "" Then
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                End If
             Finally
                 If dataConnection.State = ConnectionState.Open Then
                     dataConnection.Close()
@@ -338,6 +341,7 @@ Public Class frmFacturaDetalleSerie
                     End With
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If dataConnection.State = ConnectionState.Open Then
                     dataConnection.Close()
@@ -348,10 +352,25 @@ Public Class frmFacturaDetalleSerie
         Return vdatosSerie
     End Function
 
+    Private Function SerieYaCapturada(ByVal vidSerie As String) As Boolean
+        For i As Integer = 0 To dgProductoSerie.Rows.Count - 1 Step 1
+            If (dgProductoSerie.Rows(i).Cells("clidSerie").Value & "") = vidSerie Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
     Private Sub btnGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btnGuardar.Click
         If txtIdentificador.Text <> "" Then
             arrDatosSerie = fnDatosSerie(txtIdentificador.Text)
-            dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2))
+            If arrDatosSerie(1) = "" Then
+                datos.ShowErrorMessage("Serie no encontrada ", DatosEmpresa.Nombre)
+            ElseIf SerieYaCapturada(arrDatosSerie(1)) Then
+                datos.ShowErrorMessage("La serie ya fue capturada ", DatosEmpresa.Nombre)
+            Else
+                dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2))
+            End If
         Else
             datos.ShowErrorMessage("Seleccione la serie ", DatosEmpresa.Nombre)
         End If
