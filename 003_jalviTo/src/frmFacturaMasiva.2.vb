@@ -331,9 +331,9 @@ Partial Public Class frmFacturaMasiva
         For index = 0 To dgDetalle.Rows.Count() - 1 Step 1
 
 
-            ' Only rows checked in clFacturar whose UUID cell is empty are mailed. Any other row
+            ' Only rows checked in clFacturar that already carry a UUID are mailed. Any other row
             ' is skipped silently.
-            If CBool(dgDetalle.Rows(index).Cells("clFacturar").Value) And dgDetalle.Rows(index).Cells("clUUID").Value.ToString = "" Then
+            If CBool(dgDetalle.Rows(index).Cells("clFacturar").Value) And Convert.ToString(dgDetalle.Rows(index).Cells("clUUID").Value) <> "" Then
                 idCliente = dgDetalle.Rows(index).Cells("clidCliente").Value
                 Dim vl_EmailCliente As String = DameMailCliente(idCliente)
                 If vl_EmailCliente <> "" Then
@@ -344,7 +344,7 @@ Partial Public Class frmFacturaMasiva
                     vl_EmailCliente = vl_EmailCliente.Replace(";", ",")
 
                     'Armar el envío de mail.
-                    Dim message As MailMessage = New MailMessage(arrEmpresaMail(1), vl_EmailCliente)
+                    Using message As MailMessage = New MailMessage(arrEmpresaMail(1), vl_EmailCliente)
                     With message
                         .Subject = String.Concat(DatosEmpresa.RFC, " - ", DatosEmpresa.Nombre)
                         .IsBodyHtml = True
@@ -373,7 +373,7 @@ Partial Public Class frmFacturaMasiva
                         End If
 
                     End With
-                    Dim Smtp As SmtpClient = New SmtpClient
+                    Using Smtp As SmtpClient = New SmtpClient
                     With Smtp
                         .Host = arrEmpresaMail(2)
                         .Port = CInt(arrEmpresaMail(3))
@@ -389,6 +389,8 @@ Partial Public Class frmFacturaMasiva
                             ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                         End Try
                     End With
+                    End Using
+                    End Using
                 End If
             End If
 
@@ -537,6 +539,7 @@ Partial Public Class frmFacturaMasiva
                     End With
                 End Using
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If connection.State = ConnectionState.Open Then
                     connection.Close()
