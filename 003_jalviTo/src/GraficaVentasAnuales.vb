@@ -18,7 +18,7 @@ Public Class GraficaVentasAnuales
         dtAnio.Value = Now
         dtanio2.Value = Now
         ' Runs the first search on open, for the current year.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
 
     End Sub
 
