@@ -79,6 +79,11 @@ namespace CrystalDecisions.CrystalReports.Engine
         {
         }
 
+        /// <summary>There is no report engine job or temporary file here: nothing to release.</summary>
+        public void Close()
+        {
+        }
+
         internal IList<ReportDocument> OpenedSubreports { get { return subreports; } }
 
         internal virtual string Title
