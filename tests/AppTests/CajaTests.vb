@@ -743,6 +743,25 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub LimpiarElConteoDeBilletesPoneElTotalEnCero()
+        Dim idTipoDocumento As Integer
+        pv.Sembrar(idTipoDocumento)
+        Dim totales As String()
+        Using billetes As New Billetes
+            billetes.Show()
+            Application.DoEvents()
+            billetes.txt500.Text = "4"
+            billetes.btnImprimir.PerformClick()
+            Dim contado As String = billetes.txtTotal.Text
+            billetes.btnLimpiar.PerformClick()
+            Dim limpio As String = billetes.txtTotal.Text
+            billetes.btnGuardar.PerformClick()
+            totales = {contado, limpio, billetes.txtTotal.Text}
+        End Using
+        Assert.Equal({Format(2000D, "$#,####.00"), Format(0D, "$#,####.00"), Format(0D, "$#,####.00")}, totales)
+    End Sub
+
+    <Fact>
     Public Sub F1EnLaCajaAbreLaAyudaDeSusTeclas()
         Dim idTipoDocumento As Integer
         pv.Sembrar(idTipoDocumento)

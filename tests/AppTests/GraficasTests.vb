@@ -53,6 +53,10 @@ Public Class GraficasTests
             grafica.btnBuscar.PerformClick()
             Assert.Equal({"=0", "Día 3=150", "Día 20=300"}, puntos(grafica.GraficaVentasDiarias.Series(0)))
             Assert.Equal({"Total :  " & Format(450, "$ #,##0.00"), "Promedio Diario :  " & Format(225, "$ #,##0.00")}, {grafica.tot.Text, grafica.Prom.Text})
+            ' A month without sales averages zero.
+            grafica.dtMes.Value = #4/1/1961#
+            grafica.btnBuscar.PerformClick()
+            Assert.Equal({"Total :  " & Format(0, "$ #,##0.00"), "Promedio Diario :  " & Format(0, "$ #,##0.00")}, {grafica.tot.Text, grafica.Prom.Text})
             grafica.Close()
         End Using
 
