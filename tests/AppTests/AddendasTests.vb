@@ -115,6 +115,26 @@ Public Class AddendasTests
     End Sub
 
     <Fact>
+    Public Sub GarageAndTordatraAddendaShowTheInvoicesTotalWithItsIeps()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        fac.Leer("UPDATE Productos SET PorcientoIEPS = 8 WHERE idProducto = @p0", d.idProducto)
+        Using frm As frmFactura33 = fac.NuevaFactura(d, 1, 100)
+            Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Dim totales As New List(Of String)
+            Addenda(frm, Function(a) a.btnQualitaTalleres, Function(g)
+                                                               totales.Add(CType(g, frmAddendaQualitaTalleres33).txtTotal.Text)
+                                                               Return New List(Of String)
+                                                           End Function)
+            Addenda(frm, Function(a) a.btnTordatra, Function(g)
+                                                        totales.Add(CType(g, frmAddendaTordatra33).txtTotal.Text)
+                                                        Return New List(Of String)
+                                                    End Function)
+            Assert.NotEqual(Format(0, "c"), frm.txtTotalIEPS.Text)
+            Assert.Equal({frm.txtTotal.Text, frm.txtTotal.Text}, totales)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DiscountedLineTakesItsReasonOrIsRefused()
         Dim d As FacturacionTests.Datos = fac.Sembrar()
         Dim idMotivo As Integer = CInt(fac.Leer("INSERT INTO MotivoDescuento (MotivoDescuento) VALUES (@p0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Motivo " & d.Identificador))
