@@ -252,7 +252,7 @@ Partial Public Class frmAsociarFacturaComisionista
     ''' the base of the second agent.
     ''' </summary>
     Private Sub txtMontoBase_TextChanged(sender As Object, e As EventArgs) Handles txtMontoBase.TextChanged, txtPorcentajeComision.TextChanged
-        If txtPorcentajeComision.Text <> "" And txtMontoBase.Text <> "0" And txtMontoBase.Text <> "" Then
+        If IsNumeric(txtPorcentajeComision.Text) And txtMontoBase.Text <> "0" And IsNumeric(txtMontoBase.Text) Then
             txtImporteComision.Text = Format(CDbl(txtMontoBase.Text) * (CDbl(txtPorcentajeComision.Text) / 100), "c")
             txtMontoBase2.Text = Math.Round(CDbl(txtMontoBase.Text) - CDbl(txtImporteComision.Text), 2)
         Else
