@@ -570,10 +570,15 @@ Public Class VentasTests
             frm.dgChequesTransito.CurrentCell = frm.dgChequesTransito.Rows(0).Cells("NumeroCheque")
             Evento(frm.dgChequesTransito, "OnCellClick", New DataGridViewCellEventArgs(frm.dgChequesTransito.Columns("NumeroCheque").Index, 0))
             frm.txtFechaCobro.Text = Format(Today, "dd/MM/yyyy")
+            ' A save refused for a missing beneficiary keeps the edit: once typed, the next save stores it.
+            frm.txtNombreBeneficiario.Text = ""
+            Assert.NotEmpty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            frm.txtNombreBeneficiario.Text = "Proveedor Uno"
             Mensajes(Sub() frm.btnGuardar.PerformClick())
             frm.btnBuscar.PerformClick()
             Assert.Empty(Celdas(frm.dgChequesTransito, "NumeroCheque"))
         End Using
+        Assert.Equal("Proveedor Uno", CStr(programa.Valor("SELECT NombreBeneficiario FROM ChequesTransito WHERE idChequeTransito = @c", New SqlParameter("@c", idCheque))))
         Assert.Equal(1, CInt(programa.Valor("SELECT Cobrado FROM ChequesTransito WHERE idChequeTransito = @c", New SqlParameter("@c", idCheque))))
     End Sub
 
