@@ -234,6 +234,27 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub InvoicesTickedBeforeClearingAreNotCommissionedToTheNextAgent()
+        Dim codigo As String = "M" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        programa.Valor("INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@c, 'Vendedor', 5, @e, 'A')",
+                       New SqlParameter("@c", codigo), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)))
+        Dim primera As Integer = NuevaFactura(NuevoCliente("Limpiar"), 1160)
+        Dim segunda As Integer = NuevaFactura(NuevoCliente("Limpiar"), 2320)
+        Using frm As New frmAsociarMultiplesFacturaComisionista
+            Assert.Empty(Mensajes(Sub() frm.Show()))
+            Dim filas = frm.dgFacturas.Rows.Cast(Of DataGridViewRow)().ToDictionary(Function(r) CInt(r.Cells("idFactura").Value))
+            filas(primera).Cells(0).Value = True
+            frm.btnLimpiar.PerformClick()
+            frm.txtCodigoComisionista.Text = codigo
+            Evento(frm.txtCodigoComisionista, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+            filas(segunda).Cells(0).Value = True
+            Mensajes(Sub() frm.btnGuardar.PerformClick(), "Yes")
+        End Using
+        Assert.Equal(0, Filas("FacturaComisionista", primera))
+        Assert.Equal(1, Filas("FacturaComisionista", segunda))
+    End Sub
+
+    <Fact>
     Public Sub AgentIsCatalogedOnceAndItsLogIsKeptReportedAndPrinted()
         Dim codigo As String = "V" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim nombre As String = "Agente " & codigo
