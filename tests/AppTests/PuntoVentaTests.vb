@@ -853,4 +853,19 @@ Public Class PuntoVentaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnCobroDeRecargaSinImporteRecibidoSeRechaza()
+        Using cobro As New frmCobroRecarga(50)
+            cobro.Show()
+            Application.DoEvents()
+            cobro.cbFormaPago.SelectedValue = "01"
+            cobro.txtRecibido.Text = ""
+            ' The refusal puts 0.00 in the received box; saving that again is refused too.
+            For vez As Integer = 1 To 2
+                Assert.Equal({"Fondo insuficiente."}, Modales(Sub() cobro.btnGuardar.PerformClick(), Function(f) False))
+                Assert.False(PagoRecargaCorrecto)
+            Next
+        End Using
+    End Sub
+
 End Class
