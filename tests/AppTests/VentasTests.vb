@@ -117,6 +117,29 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub CollectionMailThatCannotBeSentIsNotLogged()
+        Dim idFactura As Integer = NuevaFactura(NuevoCliente("Sin correo"), 50)
+        ' Nothing listens on this port, so the mail server cannot be reached.
+        programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e; INSERT INTO EmpresaMail (idEmpresa, DireccionCorreo, SMTPHost, SMTPPort, Usuario, Contrasena, HabilitarSSL, Mensaje) " &
+                       "VALUES (@e, 'ventas@empresa.example', '127.0.0.1', @p, 'u', 'c', 0, 'Estado de cuenta')",
+                       New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@p", CStr(Programa.PuertoLibre())))
+        fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
+        Try
+            Using frm As New frmEnviarMailCobranza("", "cliente@correo.example", CStr(idFactura))
+                frm.Show()
+                Application.DoEvents()
+                Dim textos As List(Of String) = Mensajes(Sub() frm.btnEnviar.PerformClick())
+                Assert.Single(textos)
+                Assert.NotEqual("Correo enviado con exito.", textos(0))
+            End Using
+        Finally
+            programa.Valor("DELETE FROM EmpresaMail WHERE idEmpresa = @e", New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)))
+            fnDatosEmpresaMail(CInt(DatosEmpresa.idEmpresa))
+        End Try
+        Assert.Equal(0, CInt(programa.Valor("SELECT COUNT(*) FROM CobranzaBitacora WHERE idFactura = @f", New SqlParameter("@f", idFactura))))
+    End Sub
+
+    <Fact>
     Public Sub CustomerNoteIsLoggedReportedAndPrinted()
         Dim nombre As String = "Bitacora" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim idCliente As Integer = NuevoCliente(nombre)
@@ -302,6 +325,32 @@ Public Class VentasTests
             Assert.Contains(nombre, Celdas(reporte, "Nombre"))
             Assert.Contains(nombre, ImpresoDesde(reporte.btnImprimir, "Nombre"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AgentNameWithAnApostropheIsStoredAsTyped()
+        Dim codigo As String = "V" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim nombre As String = "Agente D'Angelo " & codigo
+        programa.Valor("INSERT INTO Bancos (Banco) VALUES (@b)", New SqlParameter("@b", "Banco " & codigo))
+        Dim frm As frmComisionista = jalviTo.My.MyProject.Forms.frmComisionista
+        Try
+            frm.Show()
+            Application.DoEvents()
+            frm.txtCodigoComisionista.Text = codigo
+            frm.txtNombre.Text = nombre
+            frm.txtTelefonos.Text = "5550000"
+            frm.txteMail.Text = "agente@correo.example"
+            frm.txtPorcentaje.Text = "3"
+            frm.cbUsuarios.SelectedValue = idUsuario
+            frm.cbEstatus.SelectedValue = "A"
+            frm.cbBanco.SelectedIndex = frm.cbBanco.FindStringExact("Banco " & codigo)
+            frm.cbLiderUDN.SelectedValue = "0"
+            frm.cbTipoComisionista.SelectedIndex = 0
+            Assert.Empty(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        Finally
+            frm.Close()
+        End Try
+        Assert.Equal(nombre, programa.Valor("SELECT Nombre FROM Comisionista WHERE CodigoComisionista = @c", New SqlParameter("@c", codigo)))
     End Sub
 
     <Fact>
