@@ -140,6 +140,22 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub CollectionNoteIsNotSavedAgainAfterItsEditIsRefused()
+        Dim idFactura As Integer = NuevaFactura(NuevoCliente("Nota"), 50)
+        Using frm As New frmCobranzaBitacora(CStr(idFactura))
+            frm.Show()
+            Application.DoEvents()
+            frm.txtObservaciones.Text = "Promete pagar el viernes"
+            Mensajes(Sub() frm.btnGuardar.PerformClick())
+            frm.dgObservaciones.CurrentCell = frm.dgObservaciones.Rows(0).Cells("Observaciones")
+            Evento(frm.dgObservaciones, "OnCellClick", New DataGridViewCellEventArgs(frm.dgObservaciones.Columns("Observaciones").Index, 0))
+            Assert.Equal({"No es posible editar. Capture una nueva observación."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            Mensajes(Sub() frm.btnGuardar.PerformClick())
+        End Using
+        Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM CobranzaBitacora WHERE idFactura = @f", New SqlParameter("@f", idFactura))))
+    End Sub
+
+    <Fact>
     Public Sub CustomerNoteIsLoggedReportedAndPrinted()
         Dim nombre As String = "Bitacora" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim idCliente As Integer = NuevoCliente(nombre)
