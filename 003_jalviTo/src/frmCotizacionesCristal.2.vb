@@ -287,7 +287,7 @@ Partial Public Class frmCotizacionesCristal
 
     ''' <summary>
     ''' Returns 0 when the query fails or returns NULL. The function value is never assigned on
-    ''' those paths, and the Catch swallows the error.
+    ''' those paths, and the Catch shows the error.
     ''' </summary>
     Private Function fnTotalPagado() As Double
         Using ConexionSQL As New SqlConnection(StringConection)
@@ -303,6 +303,7 @@ Partial Public Class frmCotizacionesCristal
                     ' Leaving from inside Try still runs Finally, so the connection is closed.
                     Exit Function
                 Catch ex As Exception
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If ConexionSQL.State = ConnectionState.Open Then
                         ConexionSQL.Close()
@@ -384,10 +385,9 @@ Partial Public Class frmCotizacionesCristal
         'Si cambia el registro seleccionado actualiza variables
         Try
             rowI = e.RowIndex
-            ' A header click gives RowIndex -1. This lookup then throws before the check below,
-            ' and the Catch shows the prompt.
-            idCliente = sender.Rows(rowI).Cells("idCliente").Value
+            ' A header click gives RowIndex -1 and loads nothing.
             If rowI >= 0 Then
+                idCliente = sender.Rows(rowI).Cells("idCliente").Value
                 ' Setting the text fires TextChanged, which runs BuscarClientes again unless
                 ' Buscando is True.
                 txtCodigoCliente.Text = sender.Rows(rowI).Cells("RFC").Value
