@@ -699,6 +699,9 @@ Public Class VentasTests
             Assert.Equal({"Información incompleta en los datos de la Cotización."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
             Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
             Assert.Equal(nombre, frm.txtNombreCliente.Text)
+            ' A quantity added before any product is looked up is refused, not a crash.
+            frm.txtCantidad.Text = "2"
+            Assert.Equal({"Información incompleta en los datos del producto."}, Mensajes(Sub() frm.btnAgregar.PerformClick()))
             Elegir(frm.txtIdentificador, producto, frm.dgProductos)
             frm.txtCantidad.Text = "2"
             frm.btnAgregar.PerformClick()
@@ -852,6 +855,8 @@ Public Class VentasTests
             Assert.Empty(Mensajes(Sub() frm.Show()))
             Elegir(frm.txtCodigoCliente, nombre, frm.dgClientes)
             Elegir(frm.txtIdentificador, producto, frm.dgProductos)
+            ' The length is typed while the width box is still cleared.
+            frm.txtAncho.Text = ""
             frm.txtLargo.Text = "2.5"
             frm.txtAncho.Text = "1.2"
             Assert.Equal(3D, CDec(frm.txtCantidad.Text))
