@@ -158,12 +158,13 @@ Partial Public Class frmCotizacionesCristal
     End Sub
 
     Private Sub btnBuscarCliente_Click(sender As Object, e As EventArgs) Handles btnBuscarCliente.Click
-        Dim frm As New frmClientes
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.txtRFC.Text = txtCodigoCliente.Text
-        frm.ShowDialog()
-        txtCodigoCliente.Text = frm.txtRFC.Text
-        arrDatosCliente = fnDatosCliente(frm.txtidCliente.Text)
+        Using frm As New frmClientes
+            frm.StartPosition = FormStartPosition.CenterScreen
+            frm.txtRFC.Text = txtCodigoCliente.Text
+            frm.ShowDialog()
+            txtCodigoCliente.Text = frm.txtRFC.Text
+            arrDatosCliente = fnDatosCliente(frm.txtidCliente.Text)
+        End Using
         dgClientes.Visible = False
         txtNombreCliente.Focus()
     End Sub
