@@ -124,10 +124,14 @@ Public Class frmNominaTipoDeduccion
                         ' remains.
                         txtidTipoDeduccion.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cnSqlS)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgTipoDeduccion, hsFields, strTableName, Me, cnSqlS, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             End Using
