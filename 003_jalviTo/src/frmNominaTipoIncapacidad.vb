@@ -141,10 +141,14 @@ Public Class frmNominaTipoIncapacidad
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidTipoIncapacidad.Text = "0"
                         CreateItem(hsFields, strTableName, Me, conn)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgTipoIncapacidad, hsFields, strTableName, Me, conn, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             End Using
