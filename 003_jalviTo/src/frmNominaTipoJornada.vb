@@ -131,10 +131,14 @@ Public Class frmNominaTipoJornada
                         ' The hidden id is set to "0" before an insert.
                         txtidTipoJornada.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cn)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgTipoJornada, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             End Using
