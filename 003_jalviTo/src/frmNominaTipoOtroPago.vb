@@ -127,11 +127,15 @@ Public Class frmNominaTipoOtroPago
                         ' previous selection is sent.
                         txtidTipoOtroPago.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cnSAT)
+                    Else
+                        Exit Sub
                     End If
                 Else
                     If strOptType = "U" Then
                         If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                             datos.UpdateItem(dgTipoOtroPago, hsFields, strTableName, Me, cnSAT, DatosEmpresa.Nombre)
+                        Else
+                            Exit Sub
                         End If
                     End If
                 End If
