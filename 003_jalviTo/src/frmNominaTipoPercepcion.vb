@@ -118,11 +118,15 @@ Public Class frmNominaTipoPercepcion
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidTipoPercepcion.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, conn)
+                    Else
+                        Exit Sub
                     End If
                 Else
                     If strOptType = "U" Then
                         If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                             datos.UpdateItem(dgTipoPercepcion, hsFields, strTableName, Me, conn, DatosEmpresa.Nombre)
+                        Else
+                            Exit Sub
                         End If
                     End If
                 End If
@@ -131,8 +135,7 @@ Public Class frmNominaTipoPercepcion
                     conn.Dispose()
                 End If
             End Try
-            ' These steps run whenever nothing threw, including when validation failed, so the
-            ' form is cleared and the grid reloaded either way.
+            ' These steps run only after a save, so the form is cleared and the grid reloaded.
             btnLimpiar.PerformClick()
             btnBuscar.PerformClick()
             HuboCambios = False
