@@ -122,10 +122,14 @@ Public Class frmNominaTipoRegimen
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         txtidTipoRegimen.Text = "0"
                         CreateItem(hsFields, strTableName, Me, dbConection)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(dgTipoRegimen, hsFields, strTableName, Me, dbConection, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             End Using
