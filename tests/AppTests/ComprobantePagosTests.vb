@@ -255,6 +255,48 @@ Public Class ComplementoPagosProgramaTests
     End Sub
 
     <Fact>
+    Public Sub AnInvoiceLoadedFromItsXmlIsPaidAgainstThatInvoice()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Using timbrado As Process = fac.IniciarTimbrado()
+            Try
+                fac.CertificadoDePrueba()
+                Dim uuid As String = FacturaPPDTimbrada(d, Nothing)
+                Dim idFactura As Integer = CInt(fac.Leer("SELECT idFactura FROM Facturas WHERE UUID = @p0", uuid))
+                Dim ruta As String = CStr(fac.Leer("SELECT RutaXML FROM Facturas WHERE idFactura = @p0", idFactura)).Replace("\", "/")
+                Dim idTipoPago As Integer = TipoDocumentoPago()
+                Using frm As New frmFactura33
+                    frm.Show()
+                    Application.DoEvents()
+                    frm.cbTipoDocumento.SelectedValue = idTipoPago
+                    FacturacionTests.Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+                    frm.txtCodigoCliente.Text = d.RFC
+                    FacturacionTests.Manejador(frm, "dgClientes_CellContentClick", New DataGridViewCellEventArgs(0, 0), frm.dgClientes)
+                    FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick(), boton:="-",
+                                              enDialogo:=Sub(f)
+                                                             Dim p As frmComplementoPagos33 = CType(f, frmComplementoPagos33)
+                                                             p.txtFecha.Text = Format(Now, "dd/MM/yyyy HH:mm:ss")
+                                                             p.cbFormaPago.SelectedValue = "01"
+                                                             p.txtMonto.Text = "500"
+                                                             ' The invoice's XML file, as the load button reads each file the user picks.
+                                                             GetType(frmComplementoPagos33).GetMethod("LeeXML", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(p, {ruta})
+                                                             p.cbMetodoPagoDR.SelectedValue = "PPD"
+                                                             p.txtImpPagado.Text = "500"
+                                                             p.txtNumParcialidad.Text = "1"
+                                                             p.txtImpSaldoAnt.Text = "1160"
+                                                             p.txtImpSaldoInsoluto.Text = "660"
+                                                             FacturacionTests.Mensajes(Sub() p.btnAgregarDetalle.PerformClick())
+                                                             FacturacionTests.Mensajes(Sub() p.btnAgregarPago.PerformClick())
+                                                             p.btnCerrar.PerformClick()
+                                                         End Sub)
+                End Using
+                Assert.Equal(idFactura, CInt(fac.Leer("SELECT idFacturaRelacionada FROM FacturasComplementoPagosDetalle WHERE UUID = @p0", uuid)))
+            Finally
+                timbrado.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PendingPaymentReportStampsTheComplementThatSettlesACollectedInvoice()
         Dim d As FacturacionTests.Datos = fac.Sembrar()
         Using timbrado As Process = fac.IniciarTimbrado()

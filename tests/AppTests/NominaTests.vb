@@ -95,6 +95,29 @@ Public Class NominaTests
     End Sub
 
     <Fact>
+    Public Sub UnNombreConApostrofeSeGuardaTalCualAunqueElPrimerIntentoFalle()
+        SembrarCatalogos()
+        Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+        Using f As New frmEmpleados
+            f.Show()
+            Application.DoEvents()
+            LlenarEmpleado(f, "A" & n, "OAXX800101" & n.Substring(0, 3))
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+        End Using
+        Using f As New frmEmpleados
+            f.Show()
+            Application.DoEvents()
+            ' The number is taken, so the save is refused; the user gives another and saves again.
+            LlenarEmpleado(f, "A" & n, "ONXX800101" & n.Substring(0, 3))
+            f.txtNombreEmpleado.Text = "O'Neil " & n
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+            f.txtNumeroEmpleado.Text = "B" & n
+            Dialogos.Cerrando(Sub() f.btnGuardar.PerformClick())
+        End Using
+        Assert.Equal("O'Neil " & n, CStr(Leer("SELECT NombreEmpleado FROM Empleados WHERE NumeroEmpleado = @p0 AND idEmpresa = 1", "B" & n)))
+    End Sub
+
+    <Fact>
     Public Sub LimpiarDejaElEmpleadoNuevoConSusListasEnBlanco()
         SembrarCatalogos()
         Using f As New frmEmpleados
