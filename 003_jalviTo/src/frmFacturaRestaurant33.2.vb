@@ -62,9 +62,14 @@ Partial Public Class frmFacturaRestaurant33
         servicioTimbrado = New com.talbezo.timbradodcs.FacturacionRALNEZO()
         ' The service returns an array. Index 0 holds the stamped XML (or the provider message
         ' when stamping fails), 1 the UUID, 2 the stamping date, 3 the SAT seal, 4 the SAT
-        ' certificate number and 5 the PAC RFC. This call sits outside the Try, so a service
-        ' exception goes to the caller.
-        resTimbre = servicioTimbrado.TimbrarCFDI(EmpresaTimbre.OuterXml, DatosEmpresa.RFC, "PAC_PASSWORD", "PAC_USER", 1, "1")
+        ' certificate number and 5 the PAC RFC.
+        Try
+            resTimbre = servicioTimbrado.TimbrarCFDI(EmpresaTimbre.OuterXml, DatosEmpresa.RFC, "PAC_PASSWORD", "PAC_USER", 1, "1")
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Cursor.Current = Cursors.Default
+            Return False
+        End Try
 
         Try
 
@@ -136,9 +141,9 @@ Partial Public Class frmFacturaRestaurant33
                         End With
                         tr.Commit()
                     Catch ex As Exception
-                        ' The error is not rethrown or shown, so the function still returns True
-                        ' after a rollback.
                         tr.Rollback()
+                        exito = False
+                        datos.ShowErrorMessage(ex.Message & " UUID: " & uuidTimbrado, DatosEmpresa.Nombre)
                     Finally
                         If cn.State = ConnectionState.Open Then
                             cn.Close()
@@ -149,10 +154,9 @@ Partial Public Class frmFacturaRestaurant33
                 End Using
             End Using
         End If
-        ' These steps run whether stamping succeeded or not, so the stamp button is disabled after
-        ' any attempt that gets this far.
+        ' These steps run whether stamping succeeded or not; the caller disables the stamp button
+        ' only after a successful stamp.
         txtidPAC.Text = fnDameidPAC(rfcPac)
-        btnTimbrar.Enabled = False
         btnImprimir.Focus()
         frmPrincipal.Text = MensajeTimbresPrincipal(DatosEmpresa.esDEMO)
         Cursor.Current = Cursors.Default
