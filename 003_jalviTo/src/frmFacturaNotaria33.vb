@@ -239,7 +239,7 @@ Partial Public Class frmFacturaNotaria33
 
         ' Both accented and unaccented spellings are checked because the match is on the displayed
         ' text.
-        If cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO") Then
+        If arrDatosCliente(0) <> "" AndAlso (cbCondicionesPago.Text.ToUpper.Contains("CREDITO") Or cbCondicionesPago.Text.ToUpper.Contains("CRÉDITO") Or cbCondicionesPago.Text.ToUpper.Contains("APARTADO")) Then
             Dim limitedecredito As Double = CDbl(arrDatosCliente(22))
             Dim saldo As Double = CDbl(arrDatosCliente(21))
 
@@ -272,9 +272,8 @@ Partial Public Class frmFacturaNotaria33
             Exit Sub
         End If
 
-        ' This looks for an RFC-shaped sequence anywhere in the field: 3–4 letters, a six-digit
-        ' date, then three alphanumerics.
-        If (System.Text.RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") = False) Then
+        ' The whole field must be an RFC: 3–4 letters, a six-digit date, then three alphanumerics.
+        If (System.Text.RegularExpressions.Regex.IsMatch(txtCodigoCliente.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") = False) Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigoCliente.Focus()
             Exit Sub
@@ -344,6 +343,7 @@ Partial Public Class frmFacturaNotaria33
                     Dim frmNuevoC As New frmComplementoPagos33(txtidFacturaNotaria.Text)
                     frmNuevoC.StartPosition = FormStartPosition.CenterScreen
                     frmNuevoC.ShowDialog()
+                    frmNuevoC.Dispose()
 
                 End If
             Else
