@@ -346,7 +346,10 @@ Partial Public Class frmFacturaNotaria33
             QuitarComplemento(archivoXML)
             AgregarComplemento(archivoXML)
             If TieneDatosImpuestosLocales(txtidFacturaNotaria.Text.Trim) Then
-                AgregarComplementoImpuestosLocales(archivoXML)
+                If Not AgregarComplementoImpuestosLocales(archivoXML) Then
+                    datos.ShowErrorMessage("Error al agregar el complemento de impuestos locales", DatosEmpresa.Nombre)
+                    Exit Sub
+                End If
             End If
             ' The notary complement is added only when all four data lists have entries. The lists
             ' must be assigned before this handler runs, because Count is read on each.
@@ -482,7 +485,9 @@ Partial Public Class frmFacturaNotaria33
                         File.Delete(rutaPDF)
                     End If
                 Catch ex As Exception
-                    tran.Rollback()
+                    If tran.Connection IsNot Nothing Then
+                        tran.Rollback()
+                    End If
                 Finally
                     If cn.State = ConnectionState.Open Then
                         cn.Close()
