@@ -148,7 +148,14 @@ Partial Public Class frmFacturaNotaria33
         ' The returned array is read by position: 0 is the stamped XML (or the error text on
         ' failure), 1 the UUID, 2 the stamp date, 3 the SAT seal, 4 the SAT certificate serial, 5
         ' the PAC's RFC.
-        Dim resultadoTimbrado As String() = wsTimbradoRALNEZO.TimbrarCFDI(xmlDocumento.OuterXml, DatosEmpresa.RFC, "YOUR_PASSWORD", "WebUser", 1, "1")
+        Dim resultadoTimbrado As String()
+        Try
+            resultadoTimbrado = wsTimbradoRALNEZO.TimbrarCFDI(xmlDocumento.OuterXml, DatosEmpresa.RFC, "YOUR_PASSWORD", "WebUser", 1, "1")
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Cursor.Current = Cursors.Default
+            Return False
+        End Try
 
         Try
             xSelloSat = resultadoTimbrado(3)
@@ -221,6 +228,8 @@ Partial Public Class frmFacturaNotaria33
                             oTrans.Commit()
                         Catch ex As Exception
                             oTrans.Rollback()
+                            bTimbrado = False
+                            datos.ShowErrorMessage(ex.Message & " UUID: " & xUUID, DatosEmpresa.Nombre)
                             GoTo Continuar
                         Finally
                             If cnConexion.State = ConnectionState.Open Then
@@ -234,12 +243,12 @@ Continuar:
         End If
 
 
-        ' These lines run whether or not the stamp succeeded, so btnTimbrar is disabled after any
-        ' attempt that gets this far.
+        ' btnTimbrar is disabled only after a successful stamp, so a failed one can be retried.
         Me.txtidPAC.Text = fnDameidPAC(xRFC_PAC_Timbrado)
-        Me.btnTimbrar.Enabled = False
-
-        Me.btnCobros.Enabled = True
+        If bTimbrado Then
+            Me.btnTimbrar.Enabled = False
+            Me.btnCobros.Enabled = True
+        End If
         Me.btnImprimir.Focus()
         frmPrincipal.Text = MensajeTimbresPrincipal(DatosEmpresa.esDEMO)
 
