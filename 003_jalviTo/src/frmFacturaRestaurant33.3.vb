@@ -73,7 +73,10 @@ Partial Public Class frmFacturaRestaurant33
                     If System.IO.File.Exists(sasX) Then System.IO.File.Delete(sasX)
                 Catch ex As Exception
                     ' The exception is not rethrown or shown, so a failed cancellation is silent.
-                    trn.Rollback()
+                    ' A failure after the commit (the PDF delete) has nothing to roll back.
+                    If trn.Connection IsNot Nothing Then
+                        trn.Rollback()
+                    End If
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
