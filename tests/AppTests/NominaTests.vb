@@ -625,6 +625,16 @@ Public Class NominaTests
     End Sub
 
     <Fact>
+    Public Sub UnComplementoDeDividendosSinElISRAcreditableLoPide()
+        Using dividendos As New frmComplementoDividendos
+            dividendos.Show()
+            Application.DoEvents()
+            dividendos.txtMontISRAcredRetMexico.Text = "300"
+            Assert.Equal({"Debe capturar los montos de ISR acreditable retenido"}, FacturacionTests.Mensajes(Sub() dividendos.btnGuardar.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnaRetencionPideRFCValidoYElMontoYTipoDePagoDeCadaImpuesto()
         Dim f As frmRetenciones = jalviTo.My.MyProject.Forms.frmRetenciones
         Try
