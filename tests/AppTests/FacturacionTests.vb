@@ -453,6 +453,22 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheDonationComplementKeepsItsStoredDataWhenASaveFails()
+        Dim idFactura As Integer = 900000 + New Random().Next(99999)
+        Leer("INSERT INTO FacturasComplementoDonatarias (idFactura, NumeroAutorizacion, fechaAutorizacion, leyenda) VALUES (@p0, 'AUT-1', '20200115', 'Donativo')", idFactura)
+        Using frm As New frmComplementoDonativo33(CStr(idFactura))
+            frm.Show()
+            Application.DoEvents()
+            Assert.Equal("AUT-1", frm.txtNumeroAutorizacion.Text)
+            ' A save with the authorization date cleared fails, and the stored row stays.
+            frm.txtFechaAutorizacion.Text = ""
+            frm.txtNumeroAutorizacion.Text = "AUT-2"
+            Assert.Single(Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        End Using
+        Assert.Equal("AUT-1", Leer("SELECT NumeroAutorizacion FROM FacturasComplementoDonatarias WHERE idFactura = @p0", idFactura))
+    End Sub
+
     ''' <summary>Opens one complement from the invoice's Complementos screen (its link) and runs enPantalla on it.</summary>
     Friend Shared Sub Complemento(ByVal frm As frmFactura33, ByVal enlace As String, ByVal enPantalla As Action(Of Form))
         Mensajes(Sub() frm.btnComplementos.PerformClick(), boton:="-", enDialogo:=Sub(f)
