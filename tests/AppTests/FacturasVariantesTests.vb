@@ -116,6 +116,23 @@ Public Class FacturasVariantesTests
     End Sub
 
     <Fact>
+    Public Sub CustomsInvoiceOnCreditWithNoClientAsksForTheClient()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        fac.Leer("IF NOT EXISTS (SELECT 1 FROM CondicionesPago WHERE CondicionesPago = 'CREDITO 30 DIAS') INSERT INTO CondicionesPago (CondicionesPago) VALUES ('CREDITO 30 DIAS')")
+        Using frm As New frmFacturaAduana33
+            frm.Show()
+            Application.DoEvents()
+            frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            FacturacionTests.Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+            frm.cbUsoCfdi.SelectedValue = "G03"
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbMetodoPago.SelectedValue = "PUE"
+            frm.cbCondicionesPago.SelectedIndex = frm.cbCondicionesPago.FindStringExact("CREDITO 30 DIAS")
+            Assert.Equal({"Debe seleccionar el cliente."}, FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RestaurantInvoiceIsSavedStampedMailedCancelledAndReplaced()
         Dim d As FacturacionTests.Datos = fac.Sembrar()
         ConServidores(Sub(correo)
