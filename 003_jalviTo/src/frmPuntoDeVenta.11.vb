@@ -216,9 +216,7 @@ Partial Public Class frmPuntodeVenta
             If txtDescuento.Text = "" Then
                 txtDescuento.Text = "0"
             End If
-            ' The pattern is not anchored, so it passes when an RFC-shaped run appears anywhere in
-            ' the text.
-            If Regex.IsMatch(txtCodigoCliente.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") = False Then
+            If Regex.IsMatch(txtCodigoCliente.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") = False Then
                 MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtCodigoCliente.Focus()
             Else
