@@ -211,8 +211,7 @@ Partial Public Class frmPuntodeVenta
         End If
 
         ' Checks for 3 or 4 letters, a YYMMDD-shaped date and 3 alphanumerics, e.g. ABCD850312XY1.
-        ' The pattern is not anchored, so it can match anywhere in the text.
-        If Not Regex.IsMatch(txtCodigoCliente.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+        If Not Regex.IsMatch(txtCodigoCliente.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtCodigoCliente.Focus()
             Exit Sub
