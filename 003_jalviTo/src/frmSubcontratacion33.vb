@@ -132,7 +132,7 @@ Public Class frmSubcontratacion33
 
     Private Sub btnAgregarSubcontratacion_Click(sender As Object, e As EventArgs) Handles btnAgregarSubcontratacion.Click
         'Valida RFC
-        If Not System.Text.RegularExpressions.Regex.IsMatch(txtRFCLabora.Text, "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtRFCLabora.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtRFCLabora.Focus()
         ElseIf CInt(txtPorcentajeTiempo.Text) = 0 Or CInt(txtPorcentajeTiempo.Text) > 100 Then
