@@ -51,9 +51,9 @@ Partial Public Class frmRetenciones
         ' All checks below, including the month checks, run only while the RFC box is enabled.
         ' With it disabled, the form saves without them.
         If Me.txtRFCReceptor.Enabled = True Then
-            ' An empty RFC passes. A filled one must contain 3 or 4 letters, then six digits laid
+            ' An empty RFC passes. A filled one must be 3 or 4 letters, then six digits laid
             ' out as year, month and day, then three letters or digits.
-            If txtRFCReceptor.Text.Trim <> "" And Not Regex.IsMatch(Trim(txtRFCReceptor.Text), "[A-Z,Ñ,&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z,0-9][A-Z,0-9][0-9,A-Z]") Then
+            If txtRFCReceptor.Text.Trim <> "" And Not Regex.IsMatch(Trim(txtRFCReceptor.Text), "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
                 MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtRFCReceptor.Focus()
                 Exit Sub
@@ -71,7 +71,7 @@ Partial Public Class frmRetenciones
 
             ' An empty CURP passes. A filled one is checked the same way: initials, a six-digit
             ' birth date, M or H, and consonant and digit groups.
-            If txtCURPReceptor.Text.Trim <> "" And Not Regex.IsMatch(Trim(txtCURPReceptor.Text), "[A-Z][A,E,I,O,U,X][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][M,H][A-Z]{2}[B,C,D,F,G,H,J,K,L,M,N,Ñ,P,Q,R,S,T,V,W,X,Y,Z]{3}[0-9,A-Z][0-9]") Then
+            If txtCURPReceptor.Text.Trim <> "" And Not Regex.IsMatch(Trim(txtCURPReceptor.Text), "^[A-Z][AEIOUX][A-Z]{2}[0-9]{2}[0-1][0-9][0-3][0-9][MH][A-Z]{2}[BCDFGHJKLMNÑPQRSTVWXYZ]{3}[0-9A-Z][0-9]$") Then
                 MessageBox.Show("Teclee un CURP valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtCURPReceptor.Focus()
                 Exit Sub
