@@ -15,7 +15,7 @@ Public Class GraficaCobrosVsPagos
         dtAnio.Value = DateSerial(Year(Now), Month(Now), 1)
         dtanio2.Value = Now
 
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
     End Sub
 
     Private Sub Graficar(Anio As String, Anio2 As String, Empresa As Integer)
