@@ -25,7 +25,7 @@ Public Class GraficaComprasAgrupadas
 
         ' Runs the search once on open so the current month is shown. The pickers' values must be
         ' set first.
-        btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
 
 
     End Sub
