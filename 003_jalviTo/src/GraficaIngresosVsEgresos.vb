@@ -18,7 +18,7 @@ Public Class GraficaIngresosVsEgresos
         dtAnio.Value = Now
         ' Loading the form runs the search once for the current year. The picker is set up first,
         ' because the click reads its Year.
-        Me.btnBuscar.PerformClick()
+        btnBuscar_Click(btnBuscar, EventArgs.Empty)
     End Sub
 #End Region
 
