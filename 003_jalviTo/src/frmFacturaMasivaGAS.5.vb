@@ -187,10 +187,8 @@ Partial Public Class frmFacturaMasivaGAS
         Dim varchPDF As String = ""
 
         For i As Integer = 0 To dgDetalle.Rows.Count - 1
-            ' A row is mailed only when its Facturar box is checked and it has no UUID. On a
-            ' reloaded batch Facturar starts checked only for rows that already have a UUID, so
-            ' those rows are skipped here.
-            If CBool(dgDetalle.Rows(i).Cells("clFacturar").Value) And dgDetalle.Rows(i).Cells("clUUID").Value.ToString = "" Then
+            ' A row is mailed only when its Facturar box is checked and it already has a UUID.
+            If CBool(dgDetalle.Rows(i).Cells("clFacturar").Value) And Convert.ToString(dgDetalle.Rows(i).Cells("clUUID").Value) <> "" Then
                 idCliente = dgDetalle.Rows(i).Cells("clidCliente").Value
                 Dim sMail As String = DameMailCliente(idCliente)
 
@@ -205,7 +203,7 @@ Partial Public Class frmFacturaMasivaGAS
                     ' string, so semicolon lists from the customer record are converted first.
                     sMail = sMail.Replace(";", ",")
 
-                    Dim nuevoMail As New Net.Mail.MailMessage(arrEmpresaMail(1), sMail)
+                    Using nuevoMail As New Net.Mail.MailMessage(arrEmpresaMail(1), sMail)
 
 
                     With nuevoMail
@@ -235,7 +233,7 @@ Partial Public Class frmFacturaMasivaGAS
                         End If
 
                     End With
-                    Dim smtp As New SmtpClient
+                    Using smtp As New SmtpClient
                     With smtp
                         .Host = arrEmpresaMail(2)
                         .Port = arrEmpresaMail(3)
@@ -248,6 +246,8 @@ Partial Public Class frmFacturaMasivaGAS
                             ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                         End Try
                     End With
+                    End Using
+                    End Using
                 End If
             End If
         Next
