@@ -364,6 +364,10 @@ Public Class FacturasVariantesTests
                               Assert.Empty(FacturacionTests.Mensajes(Sub() GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
                                   Invoke(frm.dgDetalle, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})).Where(Function(m) m <> "frmImprimirFactura"))
                               Assert.True(File.Exists(pdf))
+                              ' Mail: the stamped row goes to its client, with its XML and PDF.
+                              fnDatosEmpresaMail(1)
+                              Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnMail.PerformClick()))
+                              Assert.Contains("masiva@correo.example", File.ReadAllText(Directory.GetFiles(correo, "*.eml").Single()))
                               ' The batch found again by its name (Buscar) shows each client's invoice with its stamp.
                               frm.btnLimpiar.PerformClick()
                               FacturacionTests.Mensajes(Sub() frm.btnBuscar.PerformClick(), enDialogo:=Sub(f)
@@ -422,6 +426,11 @@ Public Class FacturasVariantesTests
                               File.Delete(pdf)
                               FacturacionTests.Mensajes(Sub() frm.btnImprimir.PerformClick())
                               Assert.True(File.Exists(pdf))
+                              ' Mail: the stamped row goes to its client, with its XML and PDF.
+                              fac.Leer("UPDATE Cliente SET Email = 'gas@correo.example' WHERE RFC = @p0", d.RFC)
+                              fnDatosEmpresaMail(1)
+                              Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnMail.PerformClick()))
+                              Assert.Contains("gas@correo.example", File.ReadAllText(Directory.GetFiles(correo, "*.eml").Single()))
                               ' The batch found again by its name (Buscar) shows each client's invoice with its stamp.
                               frm.btnLimpiar.PerformClick()
                               FacturacionTests.Mensajes(Sub() frm.btnBuscar.PerformClick(), enDialogo:=Sub(f)
