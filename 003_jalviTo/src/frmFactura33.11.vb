@@ -242,7 +242,7 @@ Partial Public Class frmFactura33
                     End With
                 End Using
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If vConexionSQL.State = ConnectionState.Open Then vConexionSQL.Close()
             End Try
