@@ -87,6 +87,7 @@ Partial Public Class frmFacturaMasivaGAS
                     End With
                 End Using
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cnn2.State = ConnectionState.Open Then cnn2.Close()
             End Try
