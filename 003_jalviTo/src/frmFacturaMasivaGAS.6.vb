@@ -441,6 +441,7 @@ Partial Public Class frmFacturaMasivaGAS
                     End Using
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If (cnn.State = ConnectionState.Open) Then
                     cnn.Close()
