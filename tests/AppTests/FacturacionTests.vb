@@ -154,6 +154,20 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub LineIsAddedWithTheLocalTaxBoxLeftEmpty()
+        Dim d As Datos = Sembrar()
+        Using frm As frmFactura33 = Encabezado(d)
+            ' The local tax box is cleared by the user, as the other tax boxes may be.
+            frm.txtIMCD.Text = ""
+            frm.txtCantidad.Text = "2"
+            frm.txtPrecio.Text = "100"
+            Assert.Empty(Mensajes(Sub() frm.btnAgregar.PerformClick()))
+            ' 2 x 100 plus 16% VAT, with no local tax.
+            Assert.Equal(232D, CDec(frm.txtTotal.Text.Replace("$", "").Replace(",", "")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ContractDatesOfALineAreSavedAndTheContractShowsAsComingDue()
         Dim d As Datos = Sembrar()
         Using frm As frmFactura33 = NuevaFactura(d, 1, 100)
