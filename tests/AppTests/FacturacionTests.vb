@@ -154,6 +154,23 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickOnAHeaderOfTheLinesEditsNoLine()
+        Dim d As Datos = Sembrar()
+        Dim precioEditable As String = DatosUsuario.PtoVentaPrecio
+        DatosUsuario.PtoVentaPrecio = "1"
+        Try
+            Using frm As frmFactura33 = NuevaFactura(d, 2, 100)
+                ' The quantity column's header, then the line's row header.
+                Assert.Empty(Mensajes(Sub() Manejador(frm, "dgDetalle_CellContentDoubleClick", New DataGridViewCellEventArgs(frm.dgDetalle.Columns("clCantidad").Index, -1), frm.dgDetalle)))
+                Assert.Empty(Mensajes(Sub() Manejador(frm, "dgDetalle_CellContentDoubleClick", New DataGridViewCellEventArgs(-1, 0), frm.dgDetalle)))
+                Assert.Equal(2D, CDec(frm.dgDetalle.Rows(0).Cells("clCantidad").Value))
+            End Using
+        Finally
+            DatosUsuario.PtoVentaPrecio = precioEditable
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LineIsAddedWithTheLocalTaxBoxLeftEmpty()
         Dim d As Datos = Sembrar()
         Using frm As frmFactura33 = Encabezado(d)
