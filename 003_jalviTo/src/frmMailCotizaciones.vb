@@ -76,7 +76,7 @@ Public Class frmMailCotizaciones
             datos.ShowErrorMessage("No  tiene configurado el correo.", DatosEmpresa.Nombre)
             Exit Sub
         End If
-        If txtEmail.Text <> frmCotizaciones.arrDatosCliente(17) Then
+        If frmCotizaciones.arrDatosCliente(0) <> "" AndAlso txtEmail.Text <> frmCotizaciones.arrDatosCliente(17) Then
             Dim queryUpdate As String
             queryUpdate = "Update cliente set email = '" & txtEmail.Text.Replace("'", "''") & "' Where idCliente = " & frmCotizaciones.arrDatosCliente(0)
             EjecutarQuerySinResultados(queryUpdate)
