@@ -455,11 +455,10 @@ Public NotInheritable Class datos
                     End If
                     strWhere.Append(" AND ")
                 ElseIf arrField(1).Equals("A") Then
-                    ' The A assignment is added after the changed columns with no comma of its
-                    ' own. The last changed column's trailing comma separates the two, so the trim
-                    ' below finds no comma to remove when an A column is present.
+                    ' Each A assignment is added after the changed columns with a comma of its
+                    ' own. The trim below turns the last comma into a blank.
                     strQuery.Append(arrField(0))
-                    strQuery.Append(" = '").Append(strNewControlValue.Replace("'", "''")).Append("'")
+                    strQuery.Append(" = '").Append(strNewControlValue.Replace("'", "''")).Append("',")
                 End If
             Next
 
@@ -516,7 +515,7 @@ Public NotInheritable Class datos
                     ' "numbartextbox" also contains "textbox", so those controls land here. The NC
                     ' check comes before the Value read.
                     If strTypetemp.IndexOf("textbox") >= 0 Or strTypetemp.IndexOf("maskededit") >= 0 Then
-                        If arrField(2).Equals("NC") Then
+                        If arrField(2).Equals("NC") AndAlso frmForm.Controls(item).Text.Trim().Length > 0 Then
                             ' Stores the NC value divided by 100, as CreateItem and UpdateItem
                             ' write it.
                             strValue = CType(frmForm.Controls(item).Text.Trim(), Double) / 100
@@ -688,7 +687,7 @@ Public NotInheritable Class datos
                         'La condición where se arma usando campos llave y para el campo de borrado con vigencia únicamente
                         If arrField(1).Equals("K") Or arrField(1).Equals("KA") Then 'Llaves y vigencia son campos del where
                             strWhere.Append(arrField(0)).Append(" = ")
-                            If arrField(2).ToUpper() = "V" Or arrField(2).ToUpper() = "D" Then
+                            If arrField(2).ToUpper() = "V" Or arrField(2).ToUpper() = "D" Or arrField(2).ToUpper() = "T" Then
                                 strWhere.Append("'").Append(strValue.Replace("'", "''")).Append("'")
                             ElseIf arrField(2).ToUpper().Equals("N") Or arrField(2).ToUpper().Equals("NC") Then
                                 strWhere.Append(NumericLiteral(strValue))
@@ -697,7 +696,7 @@ Public NotInheritable Class datos
                         ElseIf arrField(1).Equals("A") Then 'Campo para borrado afecta también set de la actualización  
                             If arrField(2).ToUpper() = "V" Then
                                 strQueryDel.Append(arrField(0)).Append(" = '")
-                                strQueryDel.Append(strValue.Replace("'", "''")).Append("' ")
+                                strQueryDel.Append(strValue.Replace("'", "''")).Append("',")
                             End If
                         End If
                     Next
@@ -707,6 +706,7 @@ Public NotInheritable Class datos
                         ' The UPDATE goes before the DELETE in one batch and uses the same WHERE,
                         ' so the A column is written on the row just before it is removed.
                         ' Example: "UPDATE t SET c = 'x'  WHERE k = 1;DELETE FROM t WHERE k = 1".
+                        strQueryDel.Replace(",", " ", strQueryDel.Length - 1, 1)
                         strQueryDel.Insert(0, "UPDATE " & strTableName & " SET ")
                         strQueryDel.Append(" WHERE ").Append(strWhere).Append(";")
                         strQuery.Insert(0, strQueryDel)
