@@ -250,17 +250,17 @@ Partial Public Class frmRetenciones
         ' signature. CadenaOriginaRetenciones.txt must already exist
         ' (GeneraCadenaOriginalRetenciones writes it), and the file names must match exactly,
         ' including "Origina".
-        EscribirArchivo.WriteLine(RutaAplicacion & "openssl dgst -sha1 -sign " & RutaAplicacion & "pkey.key.pem  -out " & RutaAplicacion & "sha1Retenciones.txt " & RutaAplicacion & "CadenaOriginaRetenciones.txt")
-        EscribirArchivo.WriteLine(RutaAplicacion & "openssl enc -base64 -in " & RutaAplicacion & "sha1Retenciones.txt -out " & RutaAplicacion & "selloRetenciones.txt")
+        EscribirArchivo.WriteLine(ControlChars.Quote & RutaAplicacion & "openssl" & ControlChars.Quote & " dgst -sha1 -sign " & ControlChars.Quote & RutaAplicacion & "pkey.key.pem" & ControlChars.Quote & "  -out " & ControlChars.Quote & RutaAplicacion & "sha1Retenciones.txt" & ControlChars.Quote & " " & ControlChars.Quote & RutaAplicacion & "CadenaOriginaRetenciones.txt" & ControlChars.Quote)
+        EscribirArchivo.WriteLine(ControlChars.Quote & RutaAplicacion & "openssl" & ControlChars.Quote & " enc -base64 -in " & ControlChars.Quote & RutaAplicacion & "sha1Retenciones.txt" & ControlChars.Quote & " -out " & ControlChars.Quote & RutaAplicacion & "selloRetenciones.txt" & ControlChars.Quote)
         EscribirArchivo.Close()
         Threading.Thread.Sleep(1000)
         EjecutarPrograma(modulegenerales.RutaAplicacion & "selloRetenciones.bat")
         System.IO.File.Delete(RutaAplicacion & "sha1Retenciones.txt")
         System.IO.File.Delete(RutaAplicacion & "selloRetenciones.bat")
         System.IO.File.Delete(RutaAplicacion & "CadenaOriginaRetenciones.txt")
-        ' openssl enc -base64 breaks its output into 64-character lines. Removing the line feeds
+        ' openssl enc -base64 breaks its output into 64-character lines. Removing the line breaks
         ' joins the seal back into one string before it goes into the Sello attribute.
-        selloCFDI = My.Computer.FileSystem.ReadAllText(RutaAplicacion & "selloRetenciones.txt").Trim.Replace(vbLf, "")
+        selloCFDI = My.Computer.FileSystem.ReadAllText(RutaAplicacion & "selloRetenciones.txt").Trim.Replace(vbCr, "").Replace(vbLf, "")
         Return selloCFDI
     End Function
 
