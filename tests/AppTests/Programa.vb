@@ -25,6 +25,8 @@ Public Class Programa
         Dim schema As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db")
         server = Process.Start(New ProcessStartInfo("dotnet", $"""{dll}"" {Puerto} ""{dataFolder}"" ""{schema}""") With {.UseShellExecute = False})
         EsperarPuerto(Puerto, server)
+        ' Several file dialogs open on the user's Desktop; where there is none, Mono's dialog stops on a message.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim ajustes = jalviTo.My.MySettings.Default
         ajustes("jalviToConnectionString") = $"Data Source=127.0.0.1,{Puerto};Initial Catalog=jalviTo;User ID=sa;Password=sa"
         ajustes("ixdaToRALNEZO_CFDiConnectionString") = $"Data Source=127.0.0.1,{Puerto};Initial Catalog=ixdaToRALNEZO_CFDi;User ID=sa;Password=sa"
