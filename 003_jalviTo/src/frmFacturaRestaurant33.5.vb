@@ -273,7 +273,8 @@ Partial Public Class frmFacturaRestaurant33
                         End With
                     End Using
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
                     If cnnCloud.State = ConnectionState.Open Then cnnCloud.Close()
                 End Try
@@ -526,7 +527,8 @@ Partial Public Class frmFacturaRestaurant33
                             End With
                         End Using
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message)
+                        Return False
                     Finally
                         If cnnCloud2.State = ConnectionState.Open Then cnnCloud2.Close()
                     End Try
@@ -542,6 +544,29 @@ Partial Public Class frmFacturaRestaurant33
                 ComImpuestos.TotalImpuestosTrasladadosSpecified = False
             End If
 
+            Dim Retenidos As New List(Of ComprobanteImpuestosRetencion)
+            For Each c As ComprobanteConcepto In Comprobante.Conceptos
+                If c.Impuestos Is Nothing OrElse c.Impuestos.Retenciones Is Nothing Then Continue For
+                For Each r As ComprobanteConceptoImpuestosRetencion In c.Impuestos.Retenciones
+                    Dim vRet As ComprobanteImpuestosRetencion = Nothing
+                    For Each x As ComprobanteImpuestosRetencion In Retenidos
+                        If x.Impuesto = r.Impuesto Then vRet = x
+                    Next
+                    If vRet Is Nothing Then
+                        vRet = New ComprobanteImpuestosRetencion
+                        vRet.Impuesto = r.Impuesto
+                        vRet.Importe = 0
+                        Retenidos.Add(vRet)
+                    End If
+                    vRet.Importe += r.Importe
+                    vTotalRetenidos += r.Importe
+                Next
+            Next
+            If Retenidos.Count > 0 Then
+                ComImpuestos.Retenciones = Retenidos.ToArray
+                ComImpuestos.TotalImpuestosRetenidos = CDec(Format(vTotalRetenidos, "0.00"))
+                ComImpuestos.TotalImpuestosRetenidosSpecified = True
+            End If
 
             If Not ComImpuestos.Retenciones Is Nothing Or Not ComImpuestos.Traslados Is Nothing Or ComImpuestos.TotalImpuestosTrasladadosSpecified = True Or ComImpuestos.TotalImpuestosRetenidosSpecified = True Then
                 Comprobante.Impuestos = ComImpuestos
