@@ -84,7 +84,7 @@ Public Class frmNominaCFDiRelacionados33
                     End Using ' Command
 
                 Catch ex As Exception
-
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
@@ -313,6 +313,7 @@ Public Class frmNominaCFDiRelacionados33
         xmlReader = New System.Xml.XmlTextReader(RutaXML)
         ' Prevents the reader from fetching external resources referenced by the file.
         xmlReader.XmlResolver = Nothing
+        Try
         Do While (xmlReader.Read())
             Select Case xmlReader.NodeType
                 'Buscamos el nodo "cfdi:Emisor"
@@ -345,7 +346,11 @@ Public Class frmNominaCFDiRelacionados33
         If UUID <> "" And RFCEmisor = DatosEmpresa.RFC Then
             txtUUID.Text = UUID
         End If
-        xmlReader.Close()
+        Catch ex As Exception
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        Finally
+            xmlReader.Close()
+        End Try
     End Sub
 
 
