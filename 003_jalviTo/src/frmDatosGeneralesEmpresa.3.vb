@@ -144,7 +144,9 @@ Partial Public Class frmDatosGeneralesEmpresa
         OpenFileDialog1.FilterIndex = 2
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            Dim oldImage As Image = PictureLogo.Image
             PictureLogo.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             PictureLogo.SizeMode = PictureBoxSizeMode.StretchImage
             txtLogo.Text = OpenFileDialog1.FileName
         End If
@@ -154,6 +156,7 @@ Partial Public Class frmDatosGeneralesEmpresa
         ' Checking the box drops the logo; it is cleared in Empresa on the next save.
         If cargando Then Exit Sub
         If chkLogo.Checked Then
+            If PictureLogo.Image IsNot Nothing Then PictureLogo.Image.Dispose()
             PictureLogo.Image = Nothing
             txtLogo.Text = ""
         End If
