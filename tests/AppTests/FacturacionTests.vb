@@ -109,6 +109,25 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub InvoiceOnCreditWithNoClientAsksForTheClient()
+        Dim d As Datos = Sembrar()
+        Leer("IF NOT EXISTS (SELECT 1 FROM CondicionesPago WHERE CondicionesPago = 'CREDITO 30 DIAS') INSERT INTO CondicionesPago (CondicionesPago) VALUES ('CREDITO 30 DIAS')")
+        Using frm As New frmFactura33
+            frm.Show()
+            Application.DoEvents()
+            ' A new document (Nuevo) leaves the client's data empty.
+            frm.btnLimpiar.PerformClick()
+            frm.cbTipoDocumento.SelectedValue = d.idTipoDocumento
+            Manejador(frm, "cbTipoDocumento_Leave", EventArgs.Empty)
+            frm.cbUsoCfdi.SelectedValue = "G03"
+            frm.cbFormaPago.SelectedValue = "01"
+            frm.cbMetodoPago.SelectedValue = "PUE"
+            frm.cbCondicionesPago.SelectedIndex = frm.cbCondicionesPago.FindStringExact("CREDITO 30 DIAS")
+            Assert.Equal({"Debe seleccionar el cliente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LinePricedFromItsListAndEditedIsSavedWithDiscountAndTaxOnTheNextFolio()
         Dim d As Datos = Sembrar()
         Leer("UPDATE Productos SET PrecioMayorista = 80 WHERE idProducto = @p0", d.idProducto)
