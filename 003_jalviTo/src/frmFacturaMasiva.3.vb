@@ -35,10 +35,11 @@ Partial Public Class frmFacturaMasiva
         Dim Folio As Integer
         Dim RutaXML As String
         ' One invoice is created per grid row before GuardarFactura runs. If the save fails, those
-        ' invoices already exist.
+        ' invoices already exist and are reused on the next attempt.
         For i As Integer = 0 To dgDetalle.Rows.Count - 1
             vidCliente = dgDetalle.Rows(i).Cells("clidCliente").Value
-            idFactura = CrearFactura(arrDatosPlantilla, vidCliente, EsCFD, dgDetalle.Rows(i).Cells("clSerie").Value)
+            idFactura = CInt(Val(dgDetalle.Rows(i).Cells("clidFactura").Value & ""))
+            If idFactura = 0 Then idFactura = CrearFactura(arrDatosPlantilla, vidCliente, EsCFD, dgDetalle.Rows(i).Cells("clSerie").Value)
             dgDetalle.Rows(i).Cells("clidFactura").Value = idFactura
             Folio = DameFolio(idFactura)
 
@@ -73,6 +74,7 @@ Partial Public Class frmFacturaMasiva
         Dim frmB As New frmBuscarFacturaMasiva()
         frmB.StartPosition = FormStartPosition.CenterScreen
         frmB.ShowDialog()
+        frmB.Dispose()
         frmB = Nothing
         GC.Collect()
 
@@ -91,8 +93,8 @@ Partial Public Class frmFacturaMasiva
                     With cmdSelect
                         .CommandType = CommandType.Text
                         ' Only Serie and Importe are null-guarded. A NULL in UUID, RutaXML, Folio
-                        ' or the text columns throws, and the empty Catch stops loading silently
-                        ' with only the rows read so far shown.
+                        ' or the text columns throws, and the Catch stops loading with an error
+                        ' message, with only the rows read so far shown.
                         .CommandText = "SELECT idFacturaMasivaDetalle ,idFacturaMasiva ,idCliente ,Codigo ,RFC ,Nombre ,idFactura ,isnull(Serie,'') as Serie ,Folio ,UUID ,RutaXML ,isnull(Importe,0) as Importe FROM FacturaMasivaDetalle Where idFacturaMasiva = @idFacturaMasiva"
                         .Parameters.AddWithValue("@idFacturaMasiva", idFactMasiva)
                         .Connection = cnE
@@ -140,6 +142,7 @@ Partial Public Class frmFacturaMasiva
                     End With
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cnE.State = ConnectionState.Open Then
                     cnE.Close()
@@ -267,9 +270,11 @@ Partial Public Class frmFacturaMasiva
                         End With
                         transaction.Commit()
                     Catch ex As Exception
-                        ' The error is swallowed after rollback, so the caller still receives the
-                        ' UUID even though neither row was written.
+                        ' The error is shown after rollback and Nothing is returned, since
+                        ' neither row was written.
                         transaction.Rollback()
+                        datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                        UUID = Nothing
                     Finally
                         If cn.State = ConnectionState.Open Then
                             cn.Close()
@@ -403,6 +408,8 @@ Partial Public Class frmFacturaMasiva
                 End If
 
             End If
+            r.Close()
+            r.Dispose()
             r = Nothing
 
         Finally
