@@ -96,8 +96,8 @@ Partial Public Class frmFacturaMasivaGAS
     End Function
     ''' <summary>
     ''' Returns an 11-slot array whose slots 0 to 9 start as "0". When the procedure returns no row
-    ''' or throws, they stay "0", and callers treat slot 0 = "0" as "no folio row". Only the first
-    ''' row is read. Slot 5 holds UltimoFolioUsado.
+    ''' or throws, they stay "0", and callers treat slot 0 = "0" as "no folio row"; a throw puts its
+    ''' message in slot 10. Only the first row is read. Slot 5 holds UltimoFolioUsado.
     ''' </summary>
     Private Function fnFolioDocumento(ByVal idTipoDoc As Integer, ByVal vSerie As String) As String()
 
@@ -139,6 +139,7 @@ Partial Public Class frmFacturaMasivaGAS
 
                 End Using
             Catch ex As Exception
+                vFD(10) = ex.Message
             Finally
                 If cnnFD.State = ConnectionState.Open Then cnnFD.Close()
 
@@ -164,8 +165,12 @@ Partial Public Class frmFacturaMasivaGAS
             arrFolioDocumento(I) = "0"
         Next
         arrFolioDocumento = fnFolioDocumento(cbTipoDocumento.SelectedValue, vSerie)
+        If arrFolioDocumento(10) IsNot Nothing Then
+            MessageBox.Show(arrFolioDocumento(10))
+            Return 0
+        End If
 
-        ' fnFolioDocumento leaves index 0 as "0" when no folio row comes back or the query throws;
+        ' fnFolioDocumento leaves index 0 as "0" when no folio row comes back;
         ' Folio then stays 0. Otherwise it is one past the last used, e.g. UltimoFolioUsado 41
         ' gives folio 42.
         If Not arrFolioDocumento(0) = "0" Then
@@ -299,6 +304,7 @@ Partial Public Class frmFacturaMasivaGAS
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Transaction.Rollback()
+                    idFact = 0
                 Finally
                     ' The connection is closed here on both commit and rollback paths; Using also
                     ' disposes it.
