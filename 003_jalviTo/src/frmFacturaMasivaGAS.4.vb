@@ -26,7 +26,7 @@ Partial Public Class frmFacturaMasivaGAS
     ''' <summary>
     ''' Builds one CFDI 3.3 Comprobante for a customer and serializes it to vArchivoXML. It
     ''' returns True only when the file was written. A failure in the tax query further down is
-    ''' swallowed, and the file is still written.
+    ''' reported, and no file is written.
     ''' </summary>
     Private Function CrearArchivoXML(ByVal vArchivoXML As String, ByVal vidFactura As String, ByVal vFolio As String, ByVal vSerie As String, RFCCliente As String, NombreCliente As String, ByVal datosPlantilla As String(), ByVal Importe As String) As Boolean
 
@@ -190,9 +190,9 @@ Partial Public Class frmFacturaMasivaGAS
 
         XMLListaImpuestosT = New List(Of ComprobanteImpuestosTraslado)
 
-        ' Only the number of rows returned matters here. Each IVA rate group for the invoice
-        ' adds one general traslado, with rate 0.000000 and importe 0.00. If the query fails
-        ' or returns no rows, no general Impuestos node is written.
+        ' Each IVA rate group for the invoice adds one general traslado, with the group's
+        ' rate and importe 0.00. If the query fails, no file is written. If it returns no
+        ' rows, no general Impuestos node is written.
         Using sqlcon As New SqlConnection(StringConection)
             Try
                 Using sqlcmd As New SqlCommand()
@@ -216,7 +216,7 @@ Partial Public Class frmFacturaMasivaGAS
                                 ImpuestoTrasladosDetalle = New ComprobanteImpuestosTraslado
                                 ImpuestoTrasladosDetalle.Importe = Format(TasaIvaNeto, "0.00")
                                 ImpuestoTrasladosDetalle.Impuesto = "002"
-                                ImpuestoTrasladosDetalle.TasaOCuota = Format(0, "0.000000")
+                                ImpuestoTrasladosDetalle.TasaOCuota = Format(tasaTraslado, "0.000000")
                                 ImpuestoTrasladosDetalle.TipoFactor = c_TipoFactor.Tasa
                                 XMLListaImpuestosT.Add(ImpuestoTrasladosDetalle)
                                 vHayIva = True
@@ -225,7 +225,8 @@ Partial Public Class frmFacturaMasivaGAS
                     End With
                 End Using
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Return False
             Finally
                 If sqlcon.State = ConnectionState.Open Then
                     sqlcon.Close()
@@ -341,7 +342,9 @@ Partial Public Class frmFacturaMasivaGAS
                 Dim ImporteDetalle As String = dgDetalle.Rows(i).Cells("clImporte").Value
 
                 If EsCFD = True Then
-                    CrearArchivoXML(ArchivoXML, ld_Id, folio, serie, dgDetalle.Rows(i).Cells("clRFC").Value, dgDetalle.Rows(i).Cells("clNombre").Value, arrDatosPlantilla, ImporteDetalle)
+                    If Not CrearArchivoXML(ArchivoXML, ld_Id, folio, serie, dgDetalle.Rows(i).Cells("clRFC").Value, dgDetalle.Rows(i).Cells("clNombre").Value, arrDatosPlantilla, ImporteDetalle) Then
+                        Continue For
+                    End If
                     Dim vCadenaOriginal As String
                     Dim Archivoxslt1 As String
 
@@ -364,8 +367,8 @@ Partial Public Class frmFacturaMasivaGAS
                                 .Connection = sqlcon
                                 .CommandType = CommandType.Text
                                 Try
-                                    ' A failed update is ignored, and stamping still goes
-                                    ' ahead for this row.
+                                    ' A failed update is reported, and this row is not
+                                    ' stamped.
                                     .CommandText = "Update Facturas Set CadenaOriginal = @CadenaOriginal, SelloDigital = @SelloDigital Where idFactura = @idFactura"
                                     .Parameters.AddWithValue("@CadenaOriginal", vCadenaOriginal)
                                     .Parameters.AddWithValue("@SelloDigital", sellooo)
@@ -373,6 +376,8 @@ Partial Public Class frmFacturaMasivaGAS
                                     .ExecuteNonQuery()
 
                                 Catch ex As Exception
+                                    MessageBox.Show(ex.Message)
+                                    Continue For
 
                                 Finally
                                     If sqlcon.State = ConnectionState.Open Then
@@ -409,6 +414,7 @@ Partial Public Class frmFacturaMasivaGAS
                                 .ExecuteNonQuery()
 
                             Catch ex As Exception
+                                MessageBox.Show(ex.Message)
 
                             Finally
                                 If sqlcon.State = ConnectionState.Open Then
@@ -422,6 +428,9 @@ Partial Public Class frmFacturaMasivaGAS
 
             End If
         Next
+        If EsCFD = True AndAlso File.Exists(RutaAplicacion & "pkey.key.pem") Then
+            File.Delete(RutaAplicacion & "pkey.key.pem")
+        End If
         If Not EsCFD Then
             ShowMessage("Documentos creados correctamente", DatosEmpresa.Nombre)
         End If
@@ -521,12 +530,13 @@ Partial Public Class frmFacturaMasivaGAS
                                         generaImagenEncoder(vRFC, Total, UUIDF, vSello)
 
                                         ' The QR image is saved before ImprimirCFDI runs for
-                                        ' this row. Any failure in this block is ignored, and
+                                        ' this row. A failure in this block is reported, and
                                         ' the row is printed anyway.
                                         guardaarchivoEnBD(imagen, vidFactura)
 
 
                                     Catch ex As Exception
+                                        MessageBox.Show(ex.Message)
 
                                     Finally
                                         If sqlcon.State = ConnectionState.Open Then
