@@ -205,6 +205,8 @@ Partial Public Class frmFacturaNotaria33
                         End With
                     End Using
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Return False
                 Finally
                     If cnP.State = ConnectionState.Open Then
                         cnP.Close()
@@ -375,7 +377,7 @@ Partial Public Class frmFacturaNotaria33
                 doci.Save(archivoXML)
             End If
             If TieneComplementoPagos(txtidFacturaNotaria.Text.Trim) Then
-                AgregarComplementoPagos(archivoXML)
+                If Not AgregarComplementoPagos(archivoXML) Then Exit Sub
                 Dim doci As New XmlDocument
                 doci.Load(archivoXML)
                 ' The prefix searched here must match the "pago10" prefix given in
@@ -417,6 +419,8 @@ Partial Public Class frmFacturaNotaria33
                         cmdF.Parameters.AddWithValue("@idFactura", txtidFacturaNotaria.Text)
                         cmdF.ExecuteNonQuery()
                     Catch ex As Exception
+                        ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                        Exit Sub
 
                     Finally
                         If cnF.State = ConnectionState.Open Then
@@ -487,6 +491,7 @@ Partial Public Class frmFacturaNotaria33
                 Catch ex As Exception
                     If tran.Connection IsNot Nothing Then
                         tran.Rollback()
+                        ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                     End If
                 Finally
                     If cn.State = ConnectionState.Open Then
