@@ -57,8 +57,8 @@ Partial Public Class frmFacturaNotaria33
             txtCantidad.Text = "0"
         End If
 
-        ' A missing product/service key opens the capture dialog but does not stop the add;
-        ' execution continues with the array as it stands afterward.
+        ' A missing product/service key opens the capture dialog; the product is then read again,
+        ' and the add stops if the key is still missing.
         If arrDatosProducto(24) = "" Then
             datos.ShowErrorMessage("Capture clave de productos y servicios.", DatosEmpresa.Nombre)
 
@@ -67,6 +67,8 @@ Partial Public Class frmFacturaNotaria33
             frmNvo.StartPosition = FormStartPosition.CenterScreen
             frmNvo.ShowDialog()
             frmNvo = Nothing
+            arrDatosProducto = fnLeerDatosProducto33(txtIdentificador.Text.Trim)
+            If arrDatosProducto(24) = "" Then Exit Sub
 
         End If
 
@@ -152,7 +154,7 @@ Partial Public Class frmFacturaNotaria33
     End Sub
 
     Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
-        If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
+        If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" AndAlso e.RowIndex >= 0 AndAlso btnGuardar.Enabled Then
             dgDetalle.Rows.RemoveAt(e.RowIndex)
             ActualizaTotal()
         End If
