@@ -170,8 +170,8 @@ Partial Public Class frmFacturaRestaurant33
         ' The header is reset only when not searching, so this event leaves loaded invoice data
         ' untouched.
         If Not Buscando Then
-            arrMoneda = fnDatosMoneda(cbMoneda.SelectedValue)
             cbMoneda.SelectedValue = 1
+            arrMoneda = fnDatosMoneda(cbMoneda.SelectedValue)
             txtFecha.Text = FechaServidor
             txtFechaSat.Text = Format(Now, "yyyy-MM-ddTHH:mm:ss")
             txtTipoCambio.Text = 1
@@ -235,6 +235,7 @@ Partial Public Class frmFacturaRestaurant33
         objCliente.ShowDialog()
         txtCodigoCliente.Text = objCliente.txtRFC.Text
         arrDatosCliente = fnDatosCliente(objCliente.txtidCliente.Text)
+        objCliente.Dispose()
 
         ' The CFDI use list is filtered by RFC length. On load it is filled with 13 before any
         ' customer is picked.
@@ -276,6 +277,7 @@ Partial Public Class frmFacturaRestaurant33
             objProductos.StartPosition = FormStartPosition.CenterScreen
             objProductos.ShowDialog()
             txtIdentificador.Text = objProductos.txtIdentificador.Text
+            objProductos.Dispose()
             txtIdentificador.Focus()
         Else
             ShowErrorMessage("Información incompleta en los datos de la factura.", DatosEmpresa.Nombre)
@@ -303,14 +305,22 @@ Partial Public Class frmFacturaRestaurant33
         If String.IsNullOrEmpty(txtRetIVA.Text) Then txtRetIVA.Text = "0"
         If String.IsNullOrEmpty(txtISR.Text) Then txtISR.Text = "0"
         If String.IsNullOrEmpty(txtCantidad.Text) Then txtCantidad.Text = "0"
-        ' A missing product/service key opens a capture dialog. The add continues afterwards and
-        ' does not stop there.
+        If String.IsNullOrEmpty(txtISSH.Text) Then txtISSH.Text = "0"
+        If arrDatosProducto Is Nothing Then
+            ShowErrorMessage("Información incompleta en los datos del producto.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        ' A missing product/service key opens a capture dialog. The product is then read again,
+        ' and the add stops if the key is still missing.
         If arrDatosProducto(24) = "" Then
             ShowErrorMessage("Capture clave de productos y servicios.", DatosEmpresa.Nombre)
             Dim objClaveProdServ As New frmCapturaClaveProdServ(arrDatosProducto(0), arrDatosProducto(3))
             objClaveProdServ.StartPosition = FormStartPosition.CenterScreen
             objClaveProdServ.ShowDialog()
+            objClaveProdServ.Dispose()
             objClaveProdServ = Nothing
+            arrDatosProducto = fnDatosProducto(txtIdentificador.Text)
+            If arrDatosProducto(24) = "" Then Exit Sub
         End If
 
         If arrDatosProducto(27) = "I" Then
