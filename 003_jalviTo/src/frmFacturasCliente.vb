@@ -57,8 +57,8 @@ Public Class frmFacturasCliente
                 sStr.Append("F.idCliente = C.idCliente AND ")
                 sStr.Append("F.idEmpresa  = ").Append(DatosEmpresa.idEmpresa)
                 sStr.Append(" And F.idCliente  = ").Append(txtidCliente.Text)
-                sStr.Append(" and F.Fecha between  '").Append(fInicial).Append("' ")
-                sStr.Append(" and '").Append(fFinal).Append("' ")
+                sStr.Append(" and F.Fecha >= '").Append(fInicial).Append("' ")
+                sStr.Append(" and F.Fecha < DATEADD(day, 1, '").Append(fFinal).Append("') ")
 
                 dgFacturas.DataSource = LoadDataSet(sStr.ToString, cnx)
 
@@ -135,6 +135,7 @@ Public Class frmFacturasCliente
         f = New frmImprimirReporteMovimientosCliente(fInicial, fFinal, txtidCliente.Text, "ingreso", "0")
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
