@@ -33,6 +33,7 @@ Public Class frmGraficas
         ' ShowDialog blocks until the chart window closes, so the menu stays inactive meanwhile
         ' and the lines below run only after the chart is gone.
         frmCobrosVsPagos.ShowDialog()
+        frmCobrosVsPagos.Dispose()
         frmCobrosVsPagos = Nothing               'libera la referencia (notas importantes su destruccion) 
         ' Forces a full collection each time a chart closes, after its only local reference was
         ' cleared above.
@@ -43,6 +44,7 @@ Public Class frmGraficas
         Dim frmComprasAgrupadas As New GraficaComprasAgrupadas
         frmComprasAgrupadas.StartPosition = FormStartPosition.CenterScreen
         frmComprasAgrupadas.ShowDialog()
+        frmComprasAgrupadas.Dispose()
         frmComprasAgrupadas = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -51,6 +53,7 @@ Public Class frmGraficas
         Dim frmVentasAgrupadas As New GraficaVentasAgrupadas
         frmVentasAgrupadas.StartPosition = FormStartPosition.CenterScreen
         frmVentasAgrupadas.ShowDialog()
+        frmVentasAgrupadas.Dispose()
         frmVentasAgrupadas = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -59,6 +62,7 @@ Public Class frmGraficas
         Dim frmVentasAnuales As New GraficaVentasAnuales
         frmVentasAnuales.StartPosition = FormStartPosition.CenterScreen
         frmVentasAnuales.ShowDialog()
+        frmVentasAnuales.Dispose()
         frmVentasAnuales = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -67,6 +71,7 @@ Public Class frmGraficas
         Dim frmVentasDiarias As New GraficaVentasDiaria
         frmVentasDiarias.StartPosition = FormStartPosition.CenterScreen
         frmVentasDiarias.ShowDialog()
+        frmVentasDiarias.Dispose()
         frmVentasDiarias = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -75,6 +80,7 @@ Public Class frmGraficas
         Dim frmVentasMensuales As New GraficaVentasMensuales
         frmVentasMensuales.StartPosition = FormStartPosition.CenterScreen
         frmVentasMensuales.ShowDialog()
+        frmVentasMensuales.Dispose()
         frmVentasMensuales = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -83,6 +89,7 @@ Public Class frmGraficas
         Dim frmVentasVsCobros As New GraficaVentasVsCobros
         frmVentasVsCobros.StartPosition = FormStartPosition.CenterScreen
         frmVentasVsCobros.ShowDialog()
+        frmVentasVsCobros.Dispose()
         frmVentasVsCobros = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
@@ -91,6 +98,7 @@ Public Class frmGraficas
         Dim frmIngresosVsEgresos As New GraficaIngresosVsEgresos
         frmIngresosVsEgresos.StartPosition = FormStartPosition.CenterScreen
         frmIngresosVsEgresos.ShowDialog()
+        frmIngresosVsEgresos.Dispose()
         frmIngresosVsEgresos = Nothing               'libera la referencia (notas importantes su destruccion) 
         GC.Collect()
     End Sub
