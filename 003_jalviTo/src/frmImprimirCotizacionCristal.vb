@@ -47,7 +47,12 @@ Public Class frmImprimirCotizacionCristal
             ' "tbl" must match the name passed in Tablas to FillDataset.
             repLoc.SetDataSource(dsLoc.Tables("tbl"))
 
+            Dim repAnterior As ReportDocument = TryCast(crCotizacion.ReportSource, ReportDocument)
             crCotizacion.ReportSource = repLoc
+            If repAnterior IsNot Nothing Then
+                repAnterior.Close()
+                repAnterior.Dispose()
+            End If
             crCotizacion.Show()
 
             Dim diskOpts As New CrystalDecisions.Shared.DiskFileDestinationOptions
@@ -72,5 +77,14 @@ Public Class frmImprimirCotizacionCristal
 
     Private Sub frmImprimirCotizacionCristal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cbFormato.SelectedIndex = 0
+    End Sub
+
+    Private Sub frmImprimirCotizacionCristal_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim repLoc As ReportDocument = TryCast(crCotizacion.ReportSource, ReportDocument)
+        If repLoc IsNot Nothing Then
+            crCotizacion.ReportSource = Nothing
+            repLoc.Close()
+            repLoc.Dispose()
+        End If
     End Sub
 End Class
