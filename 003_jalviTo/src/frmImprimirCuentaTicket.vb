@@ -36,15 +36,22 @@ Public Class frmImprimirCuentaTicket
 
             ' ModuloRestaurante is compared as the text "1", and any other value prints the
             ' standard ticket layout.
+            lrd.Close()
+            lrd.Dispose()
             If ContaConfiguracion.ModuloRestaurante = "1" Then
                 lrd = New crCuenta58Ticket2017
             Else
                 lrd = New crCuentaTicket2017
             End If
 
-            lrd.SetDataSource(ldtsDatos.Tables("tbl"))
-            ' One copy, uncollated. A start and end page of 0 prints every page.
-            lrd.PrintToPrinter(1, False, 0, 0)
+            Try
+                lrd.SetDataSource(ldtsDatos.Tables("tbl"))
+                ' One copy, uncollated. A start and end page of 0 prints every page.
+                lrd.PrintToPrinter(1, False, 0, 0)
+            Finally
+                lrd.Close()
+                lrd.Dispose()
+            End Try
             ' Closing inside Load means the form is never shown to the user.
             Me.Close()
         End Using
