@@ -47,6 +47,15 @@ Public Class frmImprimirDentalOrdenTrabajo
 
     End Sub
 
+    Private Sub frmImprimirDentalOrdenTrabajo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crPedidoCliente.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lReporte IsNot Nothing Then
+            crPedidoCliente.ReportSource = Nothing
+            lReporte.Close()
+            lReporte.Dispose()
+        End If
+    End Sub
+
 #Region "Exportación"
 
     ''' <summary>
