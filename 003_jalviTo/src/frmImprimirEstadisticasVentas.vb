@@ -52,7 +52,9 @@ Public Class frmImprimirEstadisticasVentas
             Dim rpt = New crEstadisticasVentas
             rpt.SetDataSource(ds.Tables("tbl"))
 
+            Dim rptAnterior As IDisposable = TryCast(crEstadisticas.ReportSource, IDisposable)
             crEstadisticas.ReportSource = rpt
+            If rptAnterior IsNot Nothing Then rptAnterior.Dispose()
             crEstadisticas.Show()
 
         End Using
