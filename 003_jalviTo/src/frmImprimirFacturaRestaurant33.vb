@@ -105,7 +105,11 @@ Public Class frmImprimirFacturaRestaurant33
                         .ExportFormatType = ExportFormatType.PortableDocFormat
                     End With
 
-                    objReporte.Export()
+                    If ld_ArchivoPDF <> "" Then
+                        objReporte.Export()
+                    End If
+                    objReporte.Close()
+                    objReporte.Dispose()
                     Me.Close()
                     Exit Sub
                 End If
