@@ -14,6 +14,15 @@ Public Class frmImprimirMovimientosCuentaBancos
         Me.dtpFechaFinal.Value = Now.AddDays(1)
     End Sub
 
+    Private Sub frmImprimirMovimientosCuentaBancos_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dim objAnterior As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crMovimientosCuenta.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        crMovimientosCuenta.ReportSource = Nothing
+        If objAnterior IsNot Nothing Then
+            objAnterior.Close()
+            objAnterior.Dispose()
+        End If
+    End Sub
+
     Private Sub cbBanco_Leave(sender As Object, e As EventArgs) Handles cbBanco.Leave
         ' Accounts are reloaded only when the bank list loses focus, so the account list follows
         ' the bank shown at that moment.
@@ -72,7 +81,12 @@ Public Class frmImprimirMovimientosCuentaBancos
                 objFact = New crObrasMovimientosCuentaBanco
             End If
             objFact.SetDataSource(myDS.Tables("tbl"))
+            Dim objAnterior As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crMovimientosCuenta.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             crMovimientosCuenta.ReportSource = objFact
+            If objAnterior IsNot Nothing Then
+                objAnterior.Close()
+                objAnterior.Dispose()
+            End If
             crMovimientosCuenta.Show()
             objFact = Nothing
         End Using
