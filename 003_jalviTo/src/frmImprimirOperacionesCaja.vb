@@ -35,6 +35,15 @@ Public Class frmImprimirOperacionesCaja
         Imprimir()
     End Sub
 
+    Private Sub frmImprimirFactura_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lrd As ReportDocument = TryCast(crPedidoCliente.ReportSource, ReportDocument)
+        crPedidoCliente.ReportSource = Nothing
+        If lrd IsNot Nothing Then
+            lrd.Close()
+            lrd.Dispose()
+        End If
+    End Sub
+
     Private Sub Imprimir()
 
         'Usamos SqlHelper para traer de la BDs segun nuestro select y el 
