@@ -9,6 +9,7 @@ Imports ClassDatos
 Public Class frmImprimirPedaceriaMovimiento
 
     Dim ld_idPedaceriaMovimiento As Integer
+    Dim ld_repPedaceria As ReportDocument
 
     Public Sub New(ByVal idPedaceriaMovimiento As Integer)
 
@@ -36,6 +37,7 @@ Public Class frmImprimirPedaceriaMovimiento
             SqlHelper.FillDataset(ConnLoc, CommandType.StoredProcedure, "SPPedaceriaMovimiento", dsLoc, Tablas, paramLoc)
 
             repLoc = New crPedaceriaMovimiento
+            ld_repPedaceria = repLoc
 
             ' "tbl" must match the table name passed to FillDataset.
             repLoc.SetDataSource(dsLoc.Tables("tbl"))
@@ -44,5 +46,13 @@ Public Class frmImprimirPedaceriaMovimiento
 
         End Using
 
+    End Sub
+
+    Private Sub frmImprimirPedaceriaMovimiento_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If ld_repPedaceria IsNot Nothing Then
+            ld_repPedaceria.Close()
+            ld_repPedaceria.Dispose()
+            ld_repPedaceria = Nothing
+        End If
     End Sub
 End Class
