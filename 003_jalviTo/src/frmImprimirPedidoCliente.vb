@@ -96,6 +96,15 @@ Public Class frmImprimirPedidoCliente
 
     End Sub
 
+    Private Sub frmImprimirPedidoCliente_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rptDoc As ReportDocument = TryCast(Me.crPedidoCliente.ReportSource, ReportDocument)
+        If rptDoc IsNot Nothing Then
+            Me.crPedidoCliente.ReportSource = Nothing
+            rptDoc.Close()
+            rptDoc.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Adds a PDF-only copy of the ImageIndex 8 toolbar button at the front and hides the built-in
     ''' export button, even when no match is found.
