@@ -166,6 +166,9 @@ Partial Public Class frmImprimirReciboNomina33
         If ld_ArchivoPDF <> "" Then
             crReporte.Export()
         End If
+        crReciboNomina.ReportSource = Nothing
+        crReporte.Close()
+        crReporte.Dispose()
         ' The form closes whether or not a PDF was written.
         Me.Close()
     End Sub
