@@ -20,7 +20,12 @@ Public Class frmImprimirReporteArtesanos
             Dim rp As New crVentasArtesanos
             ' The table is looked up by the same name passed in tbl(0); the two must stay equal.
             rp.SetDataSource(ds.Tables("tbl"))
+            Dim anterior As crVentasArtesanos = TryCast(Me.crCotizacionesPeriodo.ReportSource, crVentasArtesanos)
             Me.crCotizacionesPeriodo.ReportSource = rp
+            If anterior IsNot Nothing Then
+                anterior.Close()
+                anterior.Dispose()
+            End If
             Me.crCotizacionesPeriodo.Show()
         End Using
 
