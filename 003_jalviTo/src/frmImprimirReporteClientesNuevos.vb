@@ -40,9 +40,14 @@ Public Class frmImprimirReporteClientesNuevos
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(cn, CommandType.StoredProcedure, "SPClientesNuevos", ds, Tablas, prmParameter)
 
+            Dim anterior As ReportDocument = TryCast(Me.crVentasGlobalesAgrupadasPorCliente.ReportSource, ReportDocument)
             myReporte = New crClientesNuevos
             myReporte.SetDataSource(ds.Tables("tbl"))
             Me.crVentasGlobalesAgrupadasPorCliente.ReportSource = myReporte
+            If anterior IsNot Nothing Then
+                anterior.Close()
+                anterior.Dispose()
+            End If
             Me.crVentasGlobalesAgrupadasPorCliente.Show()
         Finally
             ' Runs even when the fill or report fails, so the connection is released on every
@@ -51,6 +56,15 @@ Public Class frmImprimirReporteClientesNuevos
         End Try
 
 
+    End Sub
+
+    Private Sub frmImprimirReporteClientesNuevos_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim actual As ReportDocument = TryCast(Me.crVentasGlobalesAgrupadasPorCliente.ReportSource, ReportDocument)
+        If actual IsNot Nothing Then
+            Me.crVentasGlobalesAgrupadasPorCliente.ReportSource = Nothing
+            actual.Close()
+            actual.Dispose()
+        End If
     End Sub
 
     Private Sub RadButton1_Click(sender As Object, e As EventArgs) Handles RadButton1.Click
