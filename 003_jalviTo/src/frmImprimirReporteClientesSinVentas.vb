@@ -37,9 +37,14 @@ Public Class frmImprimirReporteClientesSinVentas
             ' no rows.
             nomTablas(0) = "tbl"
             SqlHelper.FillDataset(cnx, CommandType.StoredProcedure, "SPClientesSinVentas", dsDatos, nomTablas, params)
+            Dim prevReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crClientesSinVentas.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             myReporte = New crClientesSinVentas
             myReporte.SetDataSource(dsDatos.Tables("tbl"))
             Me.crClientesSinVentas.ReportSource = myReporte
+            If prevReporte IsNot Nothing Then
+                prevReporte.Close()
+                prevReporte.Dispose()
+            End If
             Me.crClientesSinVentas.Show()
         End Using
     End Sub
