@@ -70,6 +70,15 @@ Public Class frmImprimirReporteComisionFamilia
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteComisionFamilia_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crVentasPeriodo.ReportSource = Nothing
+        If report IsNot Nothing Then
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
+
 
     Private Sub ChangeExportButton()
 
