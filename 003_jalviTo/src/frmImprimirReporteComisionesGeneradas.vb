@@ -52,6 +52,15 @@ Public Class frmImprimirReporteComisionesGeneradas
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteComisionesGeneradas_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim cryRpt As ReportDocument = TryCast(crVentasPeriodo.ReportSource, ReportDocument)
+        If cryRpt IsNot Nothing Then
+            crVentasPeriodo.ReportSource = Nothing
+            cryRpt.Close()
+            cryRpt.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the first toolbar button with image index 8 at the front of the viewer's
     ''' toolbar, wired to Export_Click, then hides the viewer's own export button.
