@@ -58,6 +58,15 @@ Public Class frmImprimirReporteComisionesPorPagar
     End Sub
 
 
+    Private Sub frmImprimirReporteComisionesPorPagar_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crVentasPeriodo.ReportSource = Nothing
+        If report IsNot Nothing Then
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
+
     Private Sub ChangeExportButton()
 
         '** buscamos el botón de exportar **'
