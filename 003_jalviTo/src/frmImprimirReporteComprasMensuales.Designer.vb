@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteComprasMensuales
         Me.Controls.Add(Me.crComprasMensuales)
         Me.Name = "frmImprimirReporteComprasMensuales"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Salidas de almacén"
+        Me.Text = "Compras mensuales"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 
