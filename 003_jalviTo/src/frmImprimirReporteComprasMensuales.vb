@@ -51,4 +51,13 @@ Public Class frmImprimirReporteComprasMensuales
             Me.crComprasMensuales.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteComprasMensuales_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim doc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crComprasMensuales.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crComprasMensuales.ReportSource = Nothing
+        If doc IsNot Nothing Then
+            doc.Close()
+            doc.Dispose()
+        End If
+    End Sub
 End Class
