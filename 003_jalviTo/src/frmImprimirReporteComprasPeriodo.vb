@@ -68,6 +68,15 @@ Public Class frmImprimirReporteComprasPeriodo
 
     End Sub
 
+    Private Sub frmImprimirReporteComprasPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crComprasPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crComprasPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the first toolbar button with ImageIndex 8 at the front of the toolbar, wired
     ''' to Export_Click, and hides the viewer's own export button.
