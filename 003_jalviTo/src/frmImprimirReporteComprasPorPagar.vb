@@ -69,6 +69,15 @@ Public Class frmImprimirReporteComprasPorPagar
 
     End Sub
 
+    Private Sub frmImprimirReporteComprasPorPagar_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crComprasPorPagar.ReportSource, ReportDocument)
+        crComprasPorPagar.ReportSource = Nothing
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the first toolbar button with ImageIndex 8 at the front of the toolbar, wired
     ''' to Export_Click, and hides the viewer's own export button.
