@@ -63,6 +63,15 @@ Public Class frmImprimirReporteComprobantesPagoEmitidosYCancelados
         End Using
 
     End Sub
+
+    Private Sub frmImprimirReporte_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crComprobantesPago.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crComprobantesPago.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
     ''' <summary>
     ''' Puts a copy of the first toolbar button with ImageIndex 8 at the front of the toolbar, wired
     ''' to Export_Click, and hides the viewer's own export button.
