@@ -70,6 +70,15 @@ Public Class frmImprimirReporteCostoDeLoVendido
         End Using
     End Sub
 
+    Private Sub frmImprimirFactura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim reportDoc As ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, ReportDocument)
+        If reportDoc IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            reportDoc.Close()
+            reportDoc.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the viewer's export button first in the toolbar and hides the original, so
     ''' exporting goes through Export_Click and only offers PDF.
