@@ -88,6 +88,15 @@ Public Class frmImprimirReporteCotizacionesPeriodo
 
     End Sub
 
+    Private Sub frmImprimirReporteCotizacionesPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(Me.crCotizacionesPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crCotizacionesPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
+
 #Region "Imprimir/Guardar pdf"
 
     Private Sub ChangeExportButton()
