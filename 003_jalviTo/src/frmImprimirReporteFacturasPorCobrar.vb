@@ -113,6 +113,15 @@ Public Class frmImprimirReporteFacturasPorCobrar
         End Try
     End Sub
 
+    Private Sub frmImprimirReporteFacturasPorCobrar_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim oReport As ReportDocument = TryCast(Me.crFacturasPorCobrar.ReportSource, ReportDocument)
+        Me.crFacturasPorCobrar.ReportSource = Nothing
+        If oReport IsNot Nothing Then
+            oReport.Close()
+            oReport.Dispose()
+        End If
+    End Sub
+
 #Region "Imprimir/Guardar pdf"
 
     Private Sub ChangeExportButton()
