@@ -70,6 +70,15 @@ Public Class frmImprimirReporteInventariosMaximo
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteInventariosMaximo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lrd_Report As ReportDocument = TryCast(crMaximo.ReportSource, ReportDocument)
+        If lrd_Report IsNot Nothing Then
+            crMaximo.ReportSource = Nothing
+            lrd_Report.Close()
+            lrd_Report.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' The export button is found only by its image index. The built-in button is hidden at the end
     ''' even when nothing matched, which would leave the toolbar with no export button.
