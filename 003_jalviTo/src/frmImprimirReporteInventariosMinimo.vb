@@ -70,6 +70,16 @@ Public Class frmImprimirReporteInventariosMinimo
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteInventariosMinimo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        'Libera el reporte
+        Dim doc As ReportDocument = TryCast(crMinimo.ReportSource, ReportDocument)
+        If doc IsNot Nothing Then
+            crMinimo.ReportSource = Nothing
+            doc.Close()
+            doc.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' The export button is found only by its image index. The built-in button is hidden at the end
     ''' even when nothing matched, which would leave the toolbar with no export button.
