@@ -12,6 +12,7 @@ Imports ClassDatos
 Public Class frmImprimirReporteInventariosNegativos
     Dim ld_idFamilia As String
     Dim ld_idAlmacen As String
+    Dim ld_rptDocumento As ReportDocument
 
     Public Sub New(ByVal idFamilia As String, ByVal idAlmacen As String)
         'Inicializa formulario
@@ -58,6 +59,7 @@ Public Class frmImprimirReporteInventariosNegativos
 
             'crea el reporte usando el data set
             dst = New crNegativos
+            ld_rptDocumento = dst
             dst.SetDataSource(lds_rptTable.Tables("tbl"))
 
             'Visualiza el reporte
@@ -68,6 +70,15 @@ Public Class frmImprimirReporteInventariosNegativos
             'Limpia la cadena
             Sql = Nothing
         End Using
+    End Sub
+
+    Private Sub frmImprimirReporteInventariosNegativos_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        'Libera el reporte
+        If ld_rptDocumento IsNot Nothing Then
+            ld_rptDocumento.Close()
+            ld_rptDocumento.Dispose()
+            ld_rptDocumento = Nothing
+        End If
     End Sub
 
     ''' <summary>
