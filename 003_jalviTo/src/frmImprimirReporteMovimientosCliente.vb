@@ -61,9 +61,14 @@ Public Class frmImprimirReporteMovimientosCliente
                 rpd.SetDataSource(dts.Tables("tbl"))
                 ' One print call per copy. A non-numeric setting makes CInt throw; zero or less
                 ' prints nothing, but the form still closes.
-                For l As Integer = 1 To CInt(ContaConfiguracion.CantidadCopiasTicket)
-                    rpd.PrintToPrinter(1, False, 0, 0)
-                Next l
+                Try
+                    For l As Integer = 1 To CInt(ContaConfiguracion.CantidadCopiasTicket)
+                        rpd.PrintToPrinter(1, False, 0, 0)
+                    Next l
+                Finally
+                    rpd.Close()
+                    rpd.Dispose()
+                End Try
                 Me.Close()
                 Exit Sub
             End If
