@@ -59,4 +59,13 @@ Public Class frmImprimirReporteMovimientosProductosCliente
 
     End Sub
 
+    Private Sub frmImprimirReporteMovimientosProductosCliente_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Dim lRpt As ReportDocument = TryCast(crVentasPeriodo.ReportSource, ReportDocument)
+        crVentasPeriodo.ReportSource = Nothing
+        If lRpt IsNot Nothing Then
+            lRpt.Close()
+            lRpt.Dispose()
+        End If
+    End Sub
+
 End Class
