@@ -71,6 +71,15 @@ Public Class frmImprimirReporteMovimientosProveedor
         '---------------------------------------------------------------------
     End Sub
 
+    Private Sub frmImprimirFactura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(crMovimientosProveedor.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            crMovimientosProveedor.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Swaps the viewer's own export button for a copy that runs Export_Click, so exporting always
     ''' goes through the PDF-only dialog below. Only the first matching button on each toolbar is
