@@ -43,6 +43,14 @@ Public Class frmImprimirReporteProductosConComision
             Me.crVentasPeriodo.Show()
         End Using
     End Sub
+    Private Sub frmImprimirFactura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim reportDoc As Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, Engine.ReportDocument)
+        Me.crVentasPeriodo.ReportSource = Nothing
+        If reportDoc IsNot Nothing Then
+            reportDoc.Close()
+            reportDoc.Dispose()
+        End If
+    End Sub
     Private Sub ChangeExportButton()
         For Each ctrl As Control In Me.crVentasPeriodo.Controls
             If TypeOf ctrl Is ToolStrip Then
