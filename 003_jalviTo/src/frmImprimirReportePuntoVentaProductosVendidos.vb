@@ -54,6 +54,7 @@ Public Class frmImprimirReportePuntoVentaProductosVendidos
             lstrTableNames(0) = "tbl"
             FillDataset(ldbConnection, CommandType.StoredProcedure, "SPReportePuntoVentaProductosVendidos", ldtsDatos, lstrTableNames, lprmParam)
             lrd = New crPuntoVentaProductosVendidos
+            AddHandler Me.FormClosed, Sub(s As Object, ev As FormClosedEventArgs) lrd.Dispose()
             ' The table named "tbl" in the fill is the one bound here, and the report renders from
             ' the DataSet after the connection closes.
             lrd.SetDataSource(ldtsDatos.Tables("tbl"))
