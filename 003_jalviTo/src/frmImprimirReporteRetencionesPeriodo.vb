@@ -58,6 +58,15 @@ Public Class frmImprimirReporteRetencionesPeriodo
             Me.crVentasPeriodo.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteRetencionesPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rptDoc As ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, ReportDocument)
+        If rptDoc IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            rptDoc.Close()
+            rptDoc.Dispose()
+        End If
+    End Sub
     'Carga Boton Exportar
     Private Sub ChangeExportButton()
         ' Copies the first ToolStripButton with ImageIndex 8, with its size, text and state, to
