@@ -62,6 +62,15 @@ Public Class frmImprimirReporteVentasCliente
 
     End Sub
 
+    Private Sub frmImprimirReporteVentasCliente_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim Rdoc As ReportDocument = TryCast(Me.crCotizacionesPeriodo.ReportSource, ReportDocument)
+        If Rdoc IsNot Nothing Then
+            Me.crCotizacionesPeriodo.ReportSource = Nothing
+            Rdoc.Close()
+            Rdoc.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Swaps the viewer's own export button (ImageIndex 8) for a look-alike that runs Export_Click,
     ''' so exporting only offers PDF.
