@@ -11,6 +11,7 @@ Public Class frmImprimirReporteVentasMensuales
     Private ld_fFinal As String
     Private ld_idfamilia As String
     Private ld_idalmacen As String
+    Private rptReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument
     Public Sub New(ByVal fInicial As String, ByVal fFinal As String, ByVal idfamilia As String, ByVal idalmacen As String)
 
         InitializeComponent()
@@ -59,11 +60,20 @@ Public Class frmImprimirReporteVentasMensuales
             SqlHelper.FillDataset(Sqlcon, CommandType.Text, strSql, DsRepVentas, Tables, Param)
             Dim rptDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument
             rptDoc = New crVentasMensuales
+            rptReporte = rptDoc
             ' The report binds to the table named "tbl", the name given in Tables(0).
             rptDoc.SetDataSource(DsRepVentas.Tables("tbl"))
             Me.crVentasMensuales.ReportSource = rptDoc
             Me.crVentasMensuales.Show()
         End Using
+    End Sub
+
+    Private Sub frmImprimirReporteVentasMensuales_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rptReporte IsNot Nothing Then
+            rptReporte.Close()
+            rptReporte.Dispose()
+            rptReporte = Nothing
+        End If
     End Sub
 
 End Class
