@@ -75,6 +75,18 @@ Public Class frmImprimirReporteVentasParaRutas
 
     End Sub
 
+    Private Sub frmImprimirFactura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+
+        Dim crReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+
+        If crReportDocument IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            crReportDocument.Close()
+            crReportDocument.Dispose()
+        End If
+
+    End Sub
+
     Private Sub ChangeExportButton()
 
         For Each ctrl As Control In Me.crVentasPeriodo.Controls
