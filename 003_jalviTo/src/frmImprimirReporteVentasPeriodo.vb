@@ -105,6 +105,16 @@ Public Class frmImprimirReporteVentasPeriodo
 
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteVentasPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rptDoc As ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, ReportDocument)
+        If rptDoc IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            rptDoc.Close()
+            rptDoc.Dispose()
+        End If
+    End Sub
+
     Private Sub ChangeExportButton()
         For Each c1 As Control In Me.crVentasPeriodo.Controls
             If TypeOf c1 Is ToolStrip Then
