@@ -43,6 +43,7 @@ Public Class frmImprimirReporteVentasProductosAgrupadasPorCliente
             SqlHelper.FillDataset(lo_Conexion, CommandType.StoredProcedure, "SPVentasProductosAgrupadasPorCliente", ds_Imprimir, ls_Parametros, lr_SqlParameter)
 
             'Imprimir
+            LiberarReporte()
             Dim myReportDocument = New crVentasProductosAgrupadasPorCliente
             myReportDocument.SetDataSource(ds_Imprimir.Tables("tbl"))
             'Mostramos el reporte
@@ -59,5 +60,18 @@ Public Class frmImprimirReporteVentasProductosAgrupadasPorCliente
 
     Private Sub RadButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadButton1.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmImprimirReporteVentasProductosAgrupadasPorCliente_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        LiberarReporte()
+    End Sub
+
+    Private Sub LiberarReporte()
+        Dim lo_Reporte = TryCast(Me.crVentasProductosAgrupadasPorCliente.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crVentasProductosAgrupadasPorCliente.ReportSource = Nothing
+        If lo_Reporte IsNot Nothing Then
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
     End Sub
 End Class
