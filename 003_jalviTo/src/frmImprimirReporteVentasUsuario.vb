@@ -61,6 +61,15 @@ Public Class frmImprimirReporteVentasUsuario
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteVentasUsuario_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim report As ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, ReportDocument)
+        If report IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            report.Close()
+            report.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the viewer's export button, found by ImageIndex 8, in front of the toolbar
     ''' and wires the copy to Export_Click. Only the first match is copied.
