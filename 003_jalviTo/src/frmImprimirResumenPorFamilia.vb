@@ -11,6 +11,7 @@ Public Class frmImprimirResumenPorFamilia
     Private ld_Almacen As String
     Private ld_Tipo As String
     Private ld_TipoDoc As String
+    Private mo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument
 
     Public Sub New(ByVal FechaInicial As String, ByVal FechaFinal As String, ByVal Familia As String, ByVal Almacen As String, ByVal Tipo As String, ByVal tipoDoc As String)
 
@@ -59,6 +60,7 @@ Public Class frmImprimirResumenPorFamilia
             SqlHelper.FillDataset(miConexion, CommandType.StoredProcedure, "SPMovimientosPorFamilia", ds, TablasDelReporte, parameters)
 
             cryrpt = New crMoviemientosPorFamilia
+            mo_Reporte = cryrpt
             ' Only the exact text "1" selects landscape; any other value prints portrait.
             If ContaConfiguracion.ControlObras = "1" Then
                 cryrpt.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.Landscape
@@ -75,5 +77,13 @@ Public Class frmImprimirResumenPorFamilia
             Me.crVentasPeriodo.Show()
 
         End Using
+    End Sub
+
+    Private Sub frmImprimirResumenPorFamilia_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If mo_Reporte IsNot Nothing Then
+            mo_Reporte.Close()
+            mo_Reporte.Dispose()
+            mo_Reporte = Nothing
+        End If
     End Sub
 End Class
