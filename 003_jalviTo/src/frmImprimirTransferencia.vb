@@ -113,4 +113,16 @@ Public Class frmImprimirTransferencia
         End With
     End Sub
 
+    ''' <summary>
+    ''' Releases the report document shown in the viewer when the form closes.
+    ''' </summary>
+    Private Sub frmImprimirTransferencia_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Dim rep As ReportDocument = TryCast(crTransferencia.ReportSource, ReportDocument)
+        crTransferencia.ReportSource = Nothing
+        If rep IsNot Nothing Then
+            rep.Close()
+            rep.Dispose()
+        End If
+    End Sub
+
 End Class
