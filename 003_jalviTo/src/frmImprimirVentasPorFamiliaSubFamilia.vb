@@ -61,6 +61,15 @@ Public Class frmImprimirVentasPorFamiliaSubFamilia
         End Using
     End Sub
 
+    Private Sub frmImprimirVentasPorFamiliaSubFamilia_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a copy of the viewer's export button on the toolbar whose click runs Export_Click,
     ''' which only writes PDF.
