@@ -20,6 +20,7 @@ Public Class frmInventarioConExistencias
         Dim frm As New frmImprimirInventarioconExistencias(CStr(Me.cbTipoProducto.SelectedValue), CStr(Me.cbAlmacen.SelectedValue))
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
