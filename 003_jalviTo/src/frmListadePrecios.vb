@@ -43,6 +43,7 @@ Public Class frmListadePrecios
         Dim f As New frmImprimirListadePrecios(sListaPrecios, sFiltros)
         f.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
         Me.Close()
