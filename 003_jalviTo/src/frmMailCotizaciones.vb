@@ -36,11 +36,18 @@ Public Class frmMailCotizaciones
         Cursor.Current = Cursors.WaitCursor
         txtEmail.Text = txtEmail.Text.Replace(";", ",")
         If arrMailSaliente(1) <> "" Then
-            Dim email As New System.Net.Mail.MailMessage(arrMailSaliente(1), txtEmail.Text)
+            Dim email As System.Net.Mail.MailMessage = Nothing
+            Try
+                email = New System.Net.Mail.MailMessage(arrMailSaliente(1), txtEmail.Text)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                Cursor.Current = Cursors.Default
+                datos.ShowErrorMessage("La dirección de correo no es válida. Mensaje no enviado", DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
             With email
                 .Subject = txtEmisor.Text
                 .IsBodyHtml = True
-                .Body = txtMensaje.Text
+                .Body = txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                 .From = New System.Net.Mail.MailAddress(arrMailSaliente(1))
 
                 Dim ArchivoXML As String = txtArchivoPDF.Text.Replace(".pdf", ".xml")
@@ -53,6 +60,7 @@ Public Class frmMailCotizaciones
                     .Attachments.Add(inc2)
                 Else
                     datos.ShowErrorMessage("No se encuentra el archivo pdf asociado a esta Cotización. Mensaje no enviado", DatosEmpresa.Nombre)
+                    email.Dispose()
                     Exit Sub
                 End If
             End With
@@ -71,6 +79,8 @@ Public Class frmMailCotizaciones
                 datos.ShowErrorMessage("No se pudo enviar el correo. Reintente más tarde.", DatosEmpresa.Nombre)
             Finally
                 Cursor.Current = Cursors.Default
+                email.Dispose()
+                sendmail.Dispose()
             End Try
         Else
             datos.ShowErrorMessage("No  tiene configurado el correo.", DatosEmpresa.Nombre)
