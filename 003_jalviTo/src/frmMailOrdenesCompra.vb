@@ -71,6 +71,7 @@ Public Class frmMailOrdenesCompra
             Catch ex As SmtpException
                 ShowErrorMessage("No se pudo enviar el correo. Reintente más tarde.", DatosEmpresa.Nombre)
             Finally
+                mail.Dispose()
                 Cursor.Current = Cursors.Default
             End Try
         Else
