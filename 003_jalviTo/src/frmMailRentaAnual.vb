@@ -41,14 +41,25 @@ Public Class frmMailRentaAnual
         ' An empty sender address in slot 1 selects the default account. Slots 2 to 6 are then not
         ' read.
         If arrEmpresaMail(1) <> "" Then
-            Dim correo As MailMessage = New MailMessage(arrEmpresaMail(1), _
-                Me.txtEmail.Text)
+            Dim correo As MailMessage = Nothing
+            Try
+                correo = New MailMessage(arrEmpresaMail(1), _
+                    Me.txtEmail.Text)
+            Catch ex As ArgumentException
+                Cursor.Current = Cursors.Default
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Exit Sub
+            Catch ex As FormatException
+                Cursor.Current = Cursors.Default
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
             With correo
 
                 ' The subject is the issuer line built in Load from the company RFC and name.
                 .Subject = Me.txtEmisor.Text
                 .IsBodyHtml = True   'True para que se adapte al texto cuando se incluyen retornos de carro "<br>"
-                .Body = Me.txtMensaje.Text
+                .Body = Me.txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                 .From = New MailAddress(arrEmpresaMail(1))
 
                 ' Read the file and create the data stream.  
@@ -86,16 +97,24 @@ Public Class frmMailRentaAnual
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     Cursor.Current = Cursors.Default
+                    correo.Dispose()
                 End Try
             End With
         Else
-            Dim correo As MailMessage = New MailMessage("facturacion@correo.example", _
-                Me.txtEmail.Text)
+            Dim correo As MailMessage = Nothing
+            Try
+                correo = New MailMessage("facturacion@correo.example", _
+                    Me.txtEmail.Text)
+            Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException
+                Cursor.Current = Cursors.Default
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
 
             With correo
                 .Subject = Me.txtEmisor.Text
                 .IsBodyHtml = True   'True para que se adapte al texto cuando se incluyen retornos de carro "<br>"
-                .Body = Me.txtMensaje.Text
+                .Body = Me.txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                 .From = New MailAddress("facturacion@correo.example")
 
                 ' Read the file and create the data stream.  
@@ -128,6 +147,8 @@ Public Class frmMailRentaAnual
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     Cursor.Current = Cursors.Default
+                    correo.Dispose()
+                    .Dispose()
                 End Try
             End With
         End If
