@@ -47,12 +47,18 @@ Public Class frmMailZIP
         ' With no sender address configured, the click sends nothing and shows no message.
         If Not (arrEmpresaMail(1) = "") Then
 
-            mail = New System.Net.Mail.MailMessage(arrEmpresaMail(1), txtEmail.Text)
+            Try
+                mail = New System.Net.Mail.MailMessage(arrEmpresaMail(1), txtEmail.Text)
+            Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException
+                Cursor.Current = Cursors.Default
+                datos.ShowErrorMessage("La direccion de correo no es valida. Mensaje no enviado", DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
             With mail
                 .Subject = txtEmisor.Text
-                ' The body is sent as HTML, so plain line breaks typed in the message text
-                ' collapse when the mail is read.
-                .IsBodyHtml = True
+                ' The body is sent as plain text, so line breaks typed in the message text
+                ' are kept when the mail is read.
+                .IsBodyHtml = False
                 .Body = txtMensaje.Text
 
                 .From = New System.Net.Mail.MailAddress(arrEmpresaMail(1))
@@ -89,6 +95,8 @@ Public Class frmMailZIP
                 datos.ShowErrorMessage("No se pudo enviar el correo. Envie manualmente.", DatosEmpresa.Nombre)
 
             Finally
+                mail.Dispose()
+                SmtpMail.Dispose()
                 Cursor.Current = Cursors.Default
             End Try
         End If
