@@ -102,10 +102,10 @@ Public Class frmMensajesProveedor
                 If strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(dgEmisor, hsFields, strTableName, Me, cnSQL, DatosEmpresa.Nombre)
+                        HuboCambios = False
                     End If
                 End If
             End Using
-            HuboCambios = False
             'Cargar datos iniciales
             fnDatosEmpresa(CInt(txtidEmpresa.Text))
 
