@@ -66,9 +66,12 @@ Public Class frmMeserosPermisos
 
                             End While
                         End Using
+                        btnGuardarMenu.Enabled = True
                     End With
                 End Using
             Catch ex As Exception
+                btnGuardarMenu.Enabled = False
+                MessageBox.Show(ex.Message)
             Finally
                 If connection.State = ConnectionState.Open Then connection.Close()
             End Try
@@ -98,6 +101,7 @@ Public Class frmMeserosPermisos
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If connection.State = ConnectionState.Open Then connection.Close()
             End Try
@@ -107,7 +111,12 @@ Public Class frmMeserosPermisos
     Private Sub btnGuardarMenu_Click(sender As Object, e As EventArgs) Handles btnGuardarMenu.Click
         ' CInt throws on an empty or non-numeric id before anything is saved, so the id passed to
         ' the constructor must be an integer.
-        GuardarPermisoMesero(CInt(txtidMesero.Text))
+        Try
+            GuardarPermisoMesero(CInt(txtidMesero.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         fnDatosMesero(CInt(txtidMesero.Text))
         Me.Close()
     End Sub
