@@ -99,15 +99,16 @@ Public Class frmMotivoDescuento
                         ' The reload filters on the description still in the text box, so the grid
                         ' shows rows matching what was just saved.
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgMotivoDescuento, hsFields, strTableName, Me, conn, DatosEmpresa.Nombre)
                         btnBuscar.PerformClick()
+                        HuboCambios = False
                     End If
                 End If
             End Using
-            HuboCambios = False
 
         Catch ex As Exception
             ' A duplicate is recognised only by the index name appearing in the database error
