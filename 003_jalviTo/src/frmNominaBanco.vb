@@ -119,27 +119,32 @@ Public Class frmNominaBanco
 
     Private Sub btnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
+            Dim guardado As Boolean = False
             Using conn As New SqlConnection(StringConection)
                 If String.IsNullOrEmpty(strOptType) Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         ' Gives the hidden id field a numeric value before the insert.
                         txtidBanco.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, conn)
+                        guardado = True
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgBanco, hsFields, strTableName, Me, conn, DatosEmpresa.Nombre)
+                        guardado = True
                     End If
                 End If
             End Using
 
             ' Clear before searching: the search filters on txtBanco and txtClaveBanco, so
             ' reloading first would show only the saved row.
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
+            If guardado Then
+                btnLimpiar.PerformClick()
+                btnBuscar.PerformClick()
 
-            ' Set again here because clearing the fields can raise txtBanco.TextChanged.
-            HuboCambios = False
+                ' Set again here because clearing the fields can raise txtBanco.TextChanged.
+                HuboCambios = False
+            End If
         Catch ex As Exception
             ' A duplicate bank is recognised only by the index name appearing in the error text.
             If InStr(ex.Message, "idx_NominaBanco") > 0 Then
