@@ -112,24 +112,29 @@ Public Class frmNominaDepartamento
     End Sub
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
+            Dim blnValido As Boolean = False
             Using scGral As New SqlConnection(StringConection)
                 ' An empty operation type means insert.
                 If String.IsNullOrEmpty(strOptType) Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
+                        blnValido = True
                         txtidDepartamento.Text = "0"
                         CreateItem(hsFields, strTableName, Me, scGral)
                     End If
                 ElseIf strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
+                        blnValido = True
                         UpdateItem(dgPeriodicidadPago, hsFields, strTableName, Me, scGral, DatosEmpresa.Nombre)
                     End If
                 End If
             End Using
 
             ' On an exception these steps are skipped, so the entered values stay on screen.
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
-            HuboCambios = False
+            If blnValido Then
+                btnLimpiar.PerformClick()
+                btnBuscar.PerformClick()
+                HuboCambios = False
+            End If
         Catch ex As Exception
             'lo agrego para cuando se repita en la unique.
             If InStr(ex.Message, "idx_Departamento") > 0 Then
