@@ -175,10 +175,10 @@ Public Class frmNominaDetalleEmpleados33
             lc_IdNominaDetalleEmpleado = row.Cells(0).Value.ToString 'idNominaDetalleEmpleados
             lc_idEmpleado = row.Cells(2).Value.ToString 'idEmpleado 
             ' A true result stops the whole loop at this row. Rows handled earlier in the loop
-            ' stay removed, later rows are skipped, and the grids are not reloaded.
+            ' stay removed, later rows are skipped, and the grids are still reloaded.
             If EstaTimbrado(ld_idNomina, lc_idEmpleado) Then
                 datos.ShowErrorMessage("No se puede quitar ese empleado porque tiene recibo timbrado en esta nómina.", DatosEmpresa.Nombre)
-                Return
+                Exit For
             Else
                 EjecutarQuerySinResultados("DELETE FROM NOMINA_DetalleEmpleados WHERE idNominaDetalleEmpleados = " & lc_IdNominaDetalleEmpleado)
                 ' Deletes every movement for this employee in this run. It is only reached after
