@@ -127,10 +127,14 @@ Public Class frmNominaPeriodicidadPago
             ' The hidden id box is set to "0" before an insert.
             txtidPeriodicidadPago.Text = "0"
             datos.CreateItem(hsFields, strTableName, Me, cnn)
+          Else
+            Exit Sub
           End If
         ElseIf strOptType = "U" Then
           If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
             datos.UpdateItem(dgPeriodicidadPago, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
+          Else
+            Exit Sub
           End If
         End If
       End Using
