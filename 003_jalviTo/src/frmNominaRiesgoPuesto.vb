@@ -141,9 +141,11 @@ Public Class frmNominaRiesgoPuesto
 
             ' Clearing before searching empties both filters, so the refreshed grid shows the full
             ' list. It also returns the form to insert mode.
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
-            HuboCambios = False
+            If blnResult Then
+                btnLimpiar.PerformClick()
+                btnBuscar.PerformClick()
+                HuboCambios = False
+            End If
         Catch ex As Exception
             ' A duplicate is recognised by the unique index name in the server's message.
             If InStr(ex.Message, "idx_RiesgoPuesto") > 0 Then
@@ -178,7 +180,7 @@ Public Class frmNominaRiesgoPuesto
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRiesgoPuesto.TextChanged
+    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRiesgoPuesto.TextChanged, txtClaveRiesgoPuesto.TextChanged
         HuboCambios = True
     End Sub
 
