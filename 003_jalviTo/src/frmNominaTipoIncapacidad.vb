@@ -191,9 +191,8 @@ Public Class frmNominaTipoIncapacidad
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoIncapacidad.TextChanged
-        ' Only description edits mark the form as changed. Edits to the clave do not trigger the
-        ' close warning.
+    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoIncapacidad.TextChanged, txtClaveTipoIncapacidad.TextChanged
+        ' Description and clave edits mark the form as changed and trigger the close warning.
         HuboCambios = True
     End Sub
 
