@@ -3,6 +3,8 @@ Imports ClassDatos
 Partial Public Class frmObra
     Inherits Telerik.WinControls.UI.ShapedForm
 
+    Private presupuestoCargado As Boolean = True
+
     Private Sub Buscar()
         Buscando = True
         Dim cnn As New SqlClient.SqlConnection(StringConection)
@@ -174,6 +176,7 @@ Partial Public Class frmObra
         txtidPresupuesto.Text = "0"
         txtidProducto.Text = "0"
         dgPresupuesto.Rows.Clear()
+        presupuestoCargado = True
         txtRFCCliente.Text = ""
         lblNombreCliente.Text = ""
         txtViaticos.Text = "0.00"
@@ -184,9 +187,11 @@ Partial Public Class frmObra
     End Sub
 
     Private Sub GuardarPresupuesto(idObra As String)
+        If Not presupuestoCargado Then Exit Sub
         Using cnn As New SqlClient.SqlConnection(StringConection)
             cnn.Open()
-            Using Cmd As New SqlClient.SqlCommand("Delete From ObraPresupuesto Where idObra = @idObra", cnn)
+            Using tran As SqlClient.SqlTransaction = cnn.BeginTransaction()
+            Using Cmd As New SqlClient.SqlCommand("Delete From ObraPresupuesto Where idObra = @idObra", cnn, tran)
                 Cmd.CommandType = CommandType.Text
                 Cmd.Parameters.AddWithValue("@idObra", idObra)
                 Cmd.ExecuteNonQuery()
@@ -194,7 +199,7 @@ Partial Public Class frmObra
             For i As Integer = 0 To dgPresupuesto.Rows.Count - 1
                 Dim fechaPresupuesto As String = dgPresupuesto.Rows(i).Cells("clFechaPresupuesto").Value
                 Dim Presupuesto = dgPresupuesto.Rows(i).Cells("clPresupuesto").Value.ToString.Replace("$", "").Replace(",", "")
-                Using Cmd As New SqlClient.SqlCommand("insert into ObraPresupuesto (idObra, FechaPresupuesto, Presupuesto) VALUES (@idObra, @FechaPresupuesto, @Presupuesto)", cnn)
+                Using Cmd As New SqlClient.SqlCommand("insert into ObraPresupuesto (idObra, FechaPresupuesto, Presupuesto) VALUES (@idObra, @FechaPresupuesto, @Presupuesto)", cnn, tran)
                     Cmd.CommandType = CommandType.Text
                     Cmd.Parameters.AddWithValue("@idObra", idObra)
                     Cmd.Parameters.AddWithValue("@FechaPresupuesto", FechaISO(fechaPresupuesto))
@@ -202,6 +207,8 @@ Partial Public Class frmObra
                     Cmd.ExecuteNonQuery()
                 End Using
             Next
+            tran.Commit()
+            End Using
         End Using
 
     End Sub
@@ -225,7 +232,10 @@ Partial Public Class frmObra
                         datos.CreateItem(hsFields, strTableName, Me, cnn)
 
                         Buscar()
-                        Me.dgObra.Rows(0).Selected = True
+                        ' The search is ordered by idObra, so the new obra is the last row.
+                        Dim filaNueva As Integer = dgObra.Rows.Count - 1
+                        Me.dgObra.Rows(filaNueva).Selected = True
+                        Me.dgObra.CurrentCell = Me.dgObra.Rows(filaNueva).Cells(0)
                         datos.FillControlsOnSelectRow(dgObra, hsFields, Me)
                         GuardarPresupuesto(txtidObra.Text)
 
@@ -238,10 +248,17 @@ Partial Public Class frmObra
                     If msg Then
                         datos.UpdateItem(dgObra, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
                         GuardarPresupuesto(txtidObra.Text)
+                        Dim idActual As String = txtidObra.Text
 
                         Buscar()
-                        Me.dgObra.Rows(0).Selected = True
-                        datos.FillControlsOnSelectRow(dgObra, hsFields, Me)
+                        For i As Integer = 0 To dgObra.Rows.Count - 1
+                            If Not dgObra.Rows(i).IsNewRow AndAlso dgObra.Rows(i).Cells("idObra").Value.ToString = idActual Then
+                                Me.dgObra.Rows(i).Selected = True
+                                Me.dgObra.CurrentCell = Me.dgObra.Rows(i).Cells(0)
+                                datos.FillControlsOnSelectRow(dgObra, hsFields, Me)
+                                Exit For
+                            End If
+                        Next
                     End If
                 End If
             Finally
@@ -258,6 +275,7 @@ Partial Public Class frmObra
     End Sub
 
     Sub LlenarGridPresupuesto(idObra As String)
+        presupuestoCargado = False
         Dim cnn As New SqlClient.SqlConnection(StringConection)
         Try
             Using Cmd As New SqlClient.SqlCommand
@@ -274,7 +292,9 @@ Partial Public Class frmObra
                     End Using
                 End With
             End Using
+            presupuestoCargado = True
         Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
             If cnn.State = ConnectionState.Open Then cnn.Close()
             If Not cnn Is Nothing Then cnn.Dispose()
