@@ -175,8 +175,8 @@ Partial Public Class frmObra
 
     ''' <summary>
     ''' This loads one customer by id into the address fields. With no matching row, the fields are
-    ''' left as they were. Any exception is swallowed, so fields assigned before the failure keep
-    ''' their new values.
+    ''' left as they were. Any exception is shown to the user, and fields assigned before the failure
+    ''' keep their new values.
     ''' </summary>
     Sub fnDatosCliente(ByVal idCli As String)
         Using cnx As New SqlConnection(StringConection)
@@ -215,6 +215,7 @@ Partial Public Class frmObra
                     End With
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cnx.State = ConnectionState.Open Then cnx.Close()
             End Try
