@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports ClassDatos
 Imports jalviTo.ModuleGenerales
 
@@ -18,9 +19,8 @@ Partial Public Class frmObra
         If txtDiasReales.Text = "" Then
             txtDiasReales.Text = "0"
         End If
-        ' Both day boxes must hold whole numbers, or the implicit conversion throws.
-        dias = txtDiasContrato.Text
-        diasReales = txtDiasReales.Text
+        ' Both day boxes must hold whole numbers, or the difference is not recalculated.
+        If Not Integer.TryParse(txtDiasContrato.Text, NumberStyles.Any, CultureInfo.CurrentCulture, dias) OrElse Not Integer.TryParse(txtDiasReales.Text, NumberStyles.Any, CultureInfo.CurrentCulture, diasReales) Then Exit Sub
         ' A negative difference, such as 120 contracted against 130 actual giving -10, means the
         ' actual days exceed the contract, and it is shown in red.
         lblDiferenciaDias.Text = dias - diasReales
@@ -46,6 +46,7 @@ Partial Public Class frmObra
                 txtPrecioAmortizacion.Text = "0"
             End If
             Dim precioIVA As Double = 0
+            If Not Double.TryParse(txtPrecioSubTotal.Text, NumberStyles.Any, CultureInfo.CurrentCulture, precioIVA) OrElse Not Double.TryParse(txtPrecio5alMillar.Text, NumberStyles.Any, CultureInfo.CurrentCulture, precioIVA) OrElse Not Double.TryParse(txtPrecioAmortizacion.Text, NumberStyles.Any, CultureInfo.CurrentCulture, precioIVA) Then Exit Sub
             ' IVA is charged on the subtotal less the 5alMillar and Amortizacion amounts, at the
             ' company IVA percentage. With subtotal 1000, 5alMillar 5, Amortizacion 95 and IVA 16,
             ' the base is 900, IVA is 144 and the total is 1044.
@@ -72,12 +73,14 @@ Partial Public Class frmObra
             f.StartPosition = FormStartPosition.CenterScreen
 
             f.ShowDialog()
+            f.Dispose()
             f = Nothing
 
             GC.Collect()
+            ' The search rebinds the grid, so the row is picked again after it.
+            Buscar()
             dgObra.Rows(pos).Selected = True
             dgObra.CurrentCell = dgObra.Rows(pos).Cells(0)
-            Buscar()
             datos.FillControlsOnSelectRow(Me.dgObra, hsFields, Me)
             dgObra.Select()
             ' The id is cleared so no later screen sees this job's id.
@@ -99,9 +102,10 @@ Partial Public Class frmObra
             f = Nothing
 
             GC.Collect()
+            ' The search rebinds the grid, so the row is picked again after it.
+            Buscar()
             dgObra.Rows(pos).Selected = True
             dgObra.CurrentCell = dgObra.Rows(pos).Cells(0)
-            Buscar()
             datos.FillControlsOnSelectRow(Me.dgObra, hsFields, Me)
             dgObra.Select()
             ld_idObraDesdeObra = ""
