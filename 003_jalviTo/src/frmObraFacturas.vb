@@ -82,6 +82,7 @@ Public Class frmObraFacturas
                 lstridFactura = sender.Rows(ldblRow).Cells("idFactura").Value
                 Dim lfrm As New frmVisualizarFactura(lstridFactura) With {.StartPosition = FormStartPosition.CenterScreen}
                 lfrm.ShowDialog()
+                lfrm.Dispose()
                 lfrm = Nothing
                 GC.Collect()
                 ' This message appears only after the preview window is closed.
