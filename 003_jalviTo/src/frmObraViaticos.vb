@@ -89,6 +89,7 @@ Public Class frmObraViaticos
         Dim frm As New frmImprimirViaticoObra(Me.ld_idObra)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
