@@ -472,17 +472,18 @@ Public Class frmObrasRegistroGastos
             If txtidGastoObra.Text = "" Then
                 If GuardarGastoObra() Then
                     btnEliminar.Enabled = True
+                    HuboCambios = False
                 Else
                     datos.ShowErrorMessage("Error al guardar el gasto.", DatosEmpresa.Nombre)
                 End If
             Else
                 If ModificarGastoObra() Then
                     btnEliminar.Enabled = True
+                    HuboCambios = False
                 Else
                     datos.ShowErrorMessage("Error al guardar el gasto.", DatosEmpresa.Nombre)
                 End If
             End If
-            HuboCambios = False
         Else
             datos.ShowErrorMessage("Información incompleta.", DatosEmpresa.Nombre)
         End If
@@ -512,6 +513,7 @@ Public Class frmObrasRegistroGastos
 
                 fechaCorte = dtpFecha.Value
 
+                Try
                 With Sql_Cmd
                     .CommandType = CommandType.Text
                     ''se actualiza la información del cabecero
@@ -562,7 +564,6 @@ Public Class frmObrasRegistroGastos
                 detalleSQL = GuardarDetalle(txtidGastoObra.Text)
                 'inserta todo el detalle
                 Sql_Cmd.CommandType = CommandType.Text
-                Try
                     For Each parametrosDetalle As SqlClient.SqlParameter() In detalleSQL
                         ' Each row brings new SqlParameter objects. The collection is cleared
                         ' first so the previous row's parameters are not sent again and no
@@ -664,6 +665,7 @@ Public Class frmObrasRegistroGastos
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Sql_Tran.Rollback()
+                    txtidGastoObra.Text = ""
                     blnReturn = False
                 Finally
                     If Sql_Conn.State = ConnectionState.Open Then
