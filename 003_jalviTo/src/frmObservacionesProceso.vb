@@ -127,6 +127,7 @@ Public Class frmObservacionesProceso
                     End If
                 ElseIf strOptType = "U" Then
                     datos.ShowErrorMessage("No es posible editar. Capture una nueva observación.", DatosEmpresa.Nombre)
+                    btnLimpiar.PerformClick() 'limpia
                     strOptType = String.Empty
                 End If
 
