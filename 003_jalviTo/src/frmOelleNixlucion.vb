@@ -154,7 +154,12 @@ Public Class frmOelleNixlucion
         ' The returns already in the grid plus the new quantity may not exceed the delivered
         ' quantity ld_Cantidad. For example, with 10 delivered and 7 returned, a new 4 (total 11)
         ' is refused and a new 3 (total 10) is allowed.
-        If (CDbl(txtTotal.Text) + CDbl(txtPrecioCantidad.Text)) > ld_Cantidad Then
+        Dim vCantidad As Double
+        If Not Double.TryParse(txtPrecioCantidad.Text, vCantidad) Then
+            datos.ShowErrorMessage("La cantidad no es válida.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        If (CDbl(txtTotal.Text) + vCantidad) > ld_Cantidad Then
             datos.ShowErrorMessage("No es posible devolver cantidad mayor a la entregada.", DatosEmpresa.Nombre)
             Exit Sub
         End If
