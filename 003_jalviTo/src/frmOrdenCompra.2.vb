@@ -82,8 +82,8 @@ Partial Public Class frmOrdenCompra
         Dim idCliente As Integer
         Try
             i = e.RowIndex
-            idCliente = sender.Rows(i).Cells("idProveedor").Value
             If i >= 0 Then
+                idCliente = sender.Rows(i).Cells("idProveedor").Value
                 txtCodigoProveedor.Text = sender.Rows(i).Cells("RFC").Value
                 arrDatosProveedor = fnDatosProveedor(idCliente)
             End If
@@ -250,8 +250,8 @@ Partial Public Class frmOrdenCompra
         Dim idProducto As Integer
         Try
             i = e.RowIndex
-            idProducto = sender.Rows(i).Cells("idProducto").Value
             If i >= 0 Then
+                idProducto = sender.Rows(i).Cells("idProducto").Value
                 txtIdentificador.Text = sender.Rows(i).Cells("Identificador").Value
                 arrDatosProducto = fnDatosProducto(idProducto, cbAlmacen.SelectedValue)
             End If
@@ -310,7 +310,7 @@ Partial Public Class frmOrdenCompra
 
     Private Sub dgDetalle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
 
-        If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
+        If e.RowIndex >= 0 AndAlso dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
             dgDetalle.Rows.RemoveAt(e.RowIndex)
             ' The total is recalculated after the row is removed, so it reflects only the
             ' remaining lines.
@@ -324,6 +324,7 @@ Partial Public Class frmOrdenCompra
         f = New frmMailOrdenesCompra("ordenes@proveedor.example", txtRutaPDF.Text)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
