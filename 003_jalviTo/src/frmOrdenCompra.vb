@@ -6,7 +6,7 @@ Partial Public Class frmOrdenCompra
 
     Private Function fnDatosProducto(ByVal idProd As Integer, ByVal idAlmacen As String) As String()
         ' Slots 0–12, 16–18 and 22 are filled from the row (10 and 12 both hold Modelo); the other
-        ' slots stay "". An exception is swallowed and leaves the array as filled so far.
+        ' slots stay "". An exception is reported and leaves slots 0–24 empty.
         Dim tmpFila(25) As String
         Using cnNet As New SqlConnection(StringConection)
 
@@ -62,10 +62,8 @@ Partial Public Class frmOrdenCompra
                                 Precio = CDbl(tmpFila(4))
 
                                 ImporteIVA = CDbl(DatosEmpresaImpuestos.IVA) * CInt(tmpFila(11)) / 100
-                                ' CInt rounds the excise percentage to a whole number before
-                                ' dividing, e.g. 8 becomes 0.08. A fractional percentage such as
-                                ' 26.5 becomes 26 (banker's rounding).
-                                ImporteIEPS = CInt(tmpFila(22)) / 100
+                                ' The excise percentage is divided by 100, e.g. 8 becomes 0.08.
+                                ImporteIEPS = CDbl(tmpFila(22)) / 100
 
                                 ImporteIEPS2 = Precio * ImporteIEPS
                                 ' VAT on the base price plus VAT on the excise amount. With price
@@ -87,7 +85,10 @@ Partial Public Class frmOrdenCompra
                     End With
                 End Using
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                For i As Integer = 0 To 24
+                    tmpFila(i) = ""
+                Next
             Finally
                 If cnNet.State = ConnectionState.Open Then cnNet.Close()
             End Try
@@ -247,6 +248,7 @@ Partial Public Class frmOrdenCompra
         Dim frm As New frmBuscarOrdenCompra
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -258,13 +260,13 @@ Partial Public Class frmOrdenCompra
             Using cmd As SqlCommand = cnNet.CreateCommand
                 Dim strInsert As String = ""
                 ' Header update, detail delete and detail reinserts share one transaction, so the
-                ' details are replaced completely or not at all. An exception from the update or
-                ' delete is not caught here; it escapes, and the uncommitted transaction is
-                ' discarded when the connection is disposed.
+                ' details are replaced completely or not at all. An exception from the update,
+                ' delete or details is caught, shown and rolled back.
                 Dim trans As SqlTransaction = cnNet.BeginTransaction
                 cmd.Connection = cnNet
                 cmd.Transaction = trans
                 With cmd
+                    Try
                     .CommandType = CommandType.Text
                     strInsert = "Update Pedidos Set NombreProveedor=@NombreProveedor,FechaPromesa=@FechaPromesa, Observaciones = @Observaciones,SubTotal = @SubTotal ,ImporteIVA = @Iva, PorcentajeDescuento=@PorcentajeDescuento, idAlmacen=@idAlmacen ,ImporteDescuento=@ImporteDescuento, ImporteIEPS=@ImporteIEPS, Total = @Total Where idPedido= @idPed"
                     .CommandText = strInsert.ToString()
@@ -289,7 +291,6 @@ Partial Public Class frmOrdenCompra
                     .Parameters.AddWithValue("@idPedido", txtidPedido.Text)
                     .ExecuteNonQuery()
 
-                    Try
                         'Guar detalle.
                         Dim queries As ArrayList = GuardarDetalle(txtidPedido.Text)
 
@@ -392,6 +393,7 @@ Partial Public Class frmOrdenCompra
                 Dim trans As SqlTransaction = cnNet.BeginTransaction
                 cmd.Connection = cnNet
                 cmd.Transaction = trans
+                Try
                 With cmd
                     .CommandType = CommandType.StoredProcedure
                     ' 0 means no command timeout.
@@ -419,7 +421,7 @@ Partial Public Class frmOrdenCompra
                     cmd.Parameters.Add(outParam)
 
                     .ExecuteNonQuery()
-                    ' The new id is shown before the details are written, and it stays even if
+                    ' The new id is shown before the details are written, and it is cleared if
                     ' they roll back. A non-empty txtidPedido sends the next save to
                     ' ModificarPedido.
                     idPed = .Parameters("@idPedido").Value.ToString()
@@ -427,7 +429,6 @@ Partial Public Class frmOrdenCompra
                 End With
 
                 cmd.CommandType = CommandType.Text
-                Try
                     'Guar detalle.
                     Dim queries As ArrayList = GuardarDetalle(idPed)
                     For Each query As SqlCommand In queries
@@ -440,6 +441,7 @@ Partial Public Class frmOrdenCompra
 
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
+                    txtidPedido.Text = ""
                     trans.Rollback()
                 Finally
                     ' This also runs after the catch, so a failed save shows both the exception
