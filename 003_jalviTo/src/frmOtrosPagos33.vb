@@ -67,7 +67,8 @@ Public Class frmOtrosPagos33
                 End Using
 
             Catch ex As Exception
-
+                btnGuardar.Enabled = False
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If _sqlConexion.State = ConnectionState.Open Then
                     _sqlConexion.Close()
@@ -258,7 +259,7 @@ Public Class frmOtrosPagos33
                 End Using
 
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If _sqlConexion.State = ConnectionState.Open Then
                     _sqlConexion.Close()
