@@ -495,8 +495,8 @@ Public Class frmPedaceriaInventario
         Dim Id As Integer
         Try
             rowIndex = e.RowIndex
-            Id = sender.Rows(rowIndex).Cells("idProducto").Value
             If rowIndex >= 0 Then
+                Id = sender.Rows(rowIndex).Cells("idProducto").Value
                 txtIdentificador.Text = sender.Rows(rowIndex).Cells("Identificador").Value
                 arrDatosProducto = fnDatosProducto(Id)
             End If
