@@ -276,9 +276,9 @@ Public Class frmPedaceriaMovimiento
     End Sub
 
     Private Function ValidaCamposDetalle() As Boolean
-        ' The zero checks compare text. "0" is rejected, but "0.00", which fnDatosProducto writes
-        ' into txtPrecio, is not treated as zero here.
-        If arrDatosProducto(0) = "" Or String.IsNullOrEmpty(txtCantidad.Text) Or txtCantidad.Text = "0" Or String.IsNullOrEmpty(txtPrecio.Text) Or txtPrecio.Text = "0" Then
+        ' The quantity check compares text. The price is compared as a number, so "0.00", which
+        ' fnDatosProducto writes into txtPrecio, is treated as zero here.
+        If arrDatosProducto(0) = "" OrElse String.IsNullOrEmpty(txtCantidad.Text) OrElse txtCantidad.Text = "0" OrElse String.IsNullOrEmpty(txtPrecio.Text) OrElse CDbl(txtPrecio.Text) = 0 Then
             Return False
         End If
 
@@ -365,6 +365,10 @@ Public Class frmPedaceriaMovimiento
 
     Private Sub dgDetalle_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellContentClick
         If dgDetalle.Columns(e.ColumnIndex).Name = "Eliminar" Then
+            If Not btnGuardar.Enabled Then
+                ShowErrorMessage("Esta factura ya está cerrada.", DatosEmpresa.Nombre)
+                Exit Sub
+            End If
             dgDetalle.Rows.RemoveAt(e.RowIndex)
             Call ActualizaTotal()
         End If
@@ -424,9 +428,10 @@ Public Class frmPedaceriaMovimiento
                         lblEstatus.BackColor = Color.Red
                         btnEliminar.Enabled = False
                     Catch ex As Exception
-                        ' On failure the label, colour and button keep their previous state. No
-                        ' message is shown.
+                        ' On failure the label, colour and button keep their previous state. The
+                        ' error message is shown.
                         Tran.Rollback()
+                        ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                     Finally
                         If Conection.State = ConnectionState.Open Then
                             Conection.Close()
