@@ -171,7 +171,7 @@ Partial Public Class frmPedidosCliente
                 End Using
 
             Catch ex As Exception
-                MessageBox.Show(ex.Message)
+                Throw
             Finally
                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
             End Try
@@ -209,6 +209,7 @@ Partial Public Class frmPedidosCliente
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
             End Try
@@ -290,6 +291,20 @@ Partial Public Class frmPedidosCliente
                                             comand.ExecuteNonQuery()
                                         Next
 
+                                        'Aqui colocamos el pedido descargado
+                                        Using sql5 As New SqlConnection(StringConeccionPedidosWEB)
+                                            Try
+                                                Using Actualiza As New SqlCommand("Update pedido set EstatusDescargado=1 where id=" & parIDPedidoWEB, sql5)
+                                                    sql5.Open()
+                                                    Actualiza.ExecuteNonQuery()
+                                                End Using
+                                            Catch ex As Exception
+                                                Throw
+                                            Finally
+                                                sql5.Close()
+                                            End Try
+                                        End Using
+
                                         transaction.Commit()
 
                                     Catch ex As Exception
@@ -300,19 +315,6 @@ Partial Public Class frmPedidosCliente
                                     End Try
                                 End Using
                                 transaction.Dispose()
-                            End Using
-
-                            'Aqui colocamos el pedido descargado
-                            Using sql5 As New SqlConnection(StringConeccionPedidosWEB)
-                                Try
-                                    Using Actualiza As New SqlCommand("Update pedido set EstatusDescargado=1 where id=" & parIDPedidoWEB, sql5)
-                                        sql5.Open()
-                                        Actualiza.ExecuteNonQuery()
-                                    End Using
-                                Catch ex As Exception
-                                Finally
-                                    sql5.Close()
-                                End Try
                             End Using
 
                         End If
@@ -349,6 +351,7 @@ Partial Public Class frmPedidosCliente
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
             End Try
@@ -360,7 +363,13 @@ Partial Public Class frmPedidosCliente
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
 
         If ContaConfiguracion.ProductosWEB <> "0" Then
-            Dim idUsuWeb As Integer = fnDameidUsuarioPedidosWEB(CInt(ContaConfiguracion.ProductosWEB))
+            Dim idUsuWeb As Integer
+            Try
+                idUsuWeb = fnDameidUsuarioPedidosWEB(CInt(ContaConfiguracion.ProductosWEB))
+            Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
             If idUsuWeb = 0 Then
                 datos.ShowErrorMessage("No esta registrado ningun usuario en el sistema de pedidos WEB", DatosEmpresa.Nombre)
                 Exit Sub
