@@ -331,8 +331,8 @@ Partial Public Class frmPedidosCliente
         Dim vID As Integer
         Try
             vRow = e.RowIndex
-            vID = sender.Rows(vRow).Cells("idCliente").Value
             If vRow >= 0 Then
+                vID = sender.Rows(vRow).Cells("idCliente").Value
                 txtCodigoCliente.Text = sender.Rows(vRow).Cells("RFC").Value
                 arrDatosCliente = fnDatosCliente(vID)
             End If
