@@ -113,7 +113,7 @@ Partial Public Class frmPedidosCliente
             ' Notes longer than 250 characters are cut down before they are written back to the
             ' row.
             If Observaciones.Length > 250 Then
-                Observaciones = Observaciones.Substring(0, 249)
+                Observaciones = Observaciones.Substring(0, 250)
             End If
             sender.Rows(fila).Cells("clObservaciones").Value() = Observaciones
         End If
@@ -148,6 +148,9 @@ Partial Public Class frmPedidosCliente
             Dim rowToMove As DataGridViewRow = _
                 TryCast(e.Data.GetData( _
                 GetType(DataGridViewRow)), DataGridViewRow)
+            If rowToMove Is Nothing Then
+                Exit Sub
+            End If
             ' The dragged row is removed before it is inserted again, because a grid row cannot
             ' sit at two positions at once. The target index is then applied to the shortened
             ' list.
