@@ -100,7 +100,8 @@ Partial Public Class frmPedidosCliente
                 End Using
 
             Catch ex As Exception
-
+                arrDatosCliente(0) = ""
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conecCliente.State = ConnectionState.Open Then
                     conecCliente.Close()
