@@ -208,8 +208,8 @@ Public Class frmPedidosClienteDetalleSerie
         Dim idProductoDetalle As Integer
         Try
             intIndice = e.RowIndex
-            idProductoDetalle = sender.Rows(intIndice).Cells("idProductoDetalle").Value
             If intIndice >= 0 Then
+                idProductoDetalle = sender.Rows(intIndice).Cells("idProductoDetalle").Value
                 txtIdentificador.Text = sender.Rows(intIndice).Cells("Serie").Value
                 arrDatosSerie = fnDatosSerie(idProductoDetalle)
             End If
@@ -248,7 +248,7 @@ Public Class frmPedidosClienteDetalleSerie
         Try
             If dgSeries.RowCount > 0 Then
                 If dgSeries.SelectedCells.Count > 0 Then
-                    intIndice = dgSeries.SelectedCells(1).RowIndex
+                    intIndice = dgSeries.SelectedCells(0).RowIndex
                     idProductoDetalle = sender.Rows(intIndice).Cells("idProductoDetalle").Value
                     If intIndice >= 0 Then
                         txtIdentificador.Text = dgSeries.Rows(intIndice).Cells("Serie").Value
@@ -319,8 +319,9 @@ Public Class frmPedidosClienteDetalleSerie
                 Using cmd As New SqlClient.SqlCommand
                     With cmd
                         .CommandType = CommandType.Text
-                        .CommandText = "Select  idProductoDetalle,idProducto,Serie FROM ProductosDetalle WHERE Serie = @Serie "
+                        .CommandText = "Select  idProductoDetalle,idProducto,Serie FROM ProductosDetalle WHERE Serie = @Serie and Activo = 1 and idProducto = @idProducto "
                         .Parameters.AddWithValue("@Serie", vSerie)
+                        .Parameters.AddWithValue("@idProducto", vidProducto)
                         .Connection = con
                         .Connection.Open()
                         Using dr As SqlClient.SqlDataReader = .ExecuteReader
@@ -347,7 +348,11 @@ Public Class frmPedidosClienteDetalleSerie
             arrDatosSerie = fnDatosSerie(txtIdentificador.Text)
             ' Nothing checks this against rows already chosen, so every add counts once more
             ' toward Suma.
-            dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2))
+            If arrDatosSerie(1) <> "" Then
+                dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2))
+            Else
+                datos.ShowErrorMessage("Seleccione la serie ", DatosEmpresa.Nombre)
+            End If
         Else
             datos.ShowErrorMessage("Seleccione la serie ", DatosEmpresa.Nombre)
         End If
