@@ -36,10 +36,10 @@ Public Class frmPlantillaFacturas
 
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
+                        ' This runs only after a successful update, so the next save inserts unless a row
+                        ' is picked again.
+                        strOptType = String.Empty
                     End If
-                    ' This runs even when validation fails, so the next save inserts unless a row
-                    ' is picked again.
-                    strOptType = String.Empty
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, DatosEmpresa.Nombre, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -188,7 +188,8 @@ Public Class frmPlantillaFacturas
 
     Private Sub dgNomina_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgPlantillaFactura.CellContentClick
         Me.Enabled = False
-        If dgPlantillaFactura.Columns(e.ColumnIndex).Name = "clBtnDetalle" Then
+        Try
+        If e.ColumnIndex >= 0 AndAlso dgPlantillaFactura.Columns(e.ColumnIndex).Name = "clBtnDetalle" Then
             If e.RowIndex >= 0 Then
                 Dim intRow As Integer = e.RowIndex
                 Dim frmDialogo As New frmFacturaPlantillaDetalle(sender.Rows(intRow).Cells("idPlantillaFactura").Value)
@@ -206,7 +207,11 @@ Public Class frmPlantillaFacturas
                 dgPlantillaFactura.Select()
             End If
         End If
-        Me.Enabled = True
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+        Finally
+            Me.Enabled = True
+        End Try
     End Sub
 
     Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
