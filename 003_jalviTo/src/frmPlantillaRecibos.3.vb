@@ -35,8 +35,9 @@ Partial Public Class frmPlantillaRecibos
 
         Dim id As Integer = e.RowIndex
 
-        Dim ClaveTipoPercepcion As String = sender.Rows(id).Cells("ClaveTipoPercepcion").Value
+        Dim ClaveTipoPercepcion As String = ""
         If id >= 0 Then
+            ClaveTipoPercepcion = sender.Rows(id).Cells("ClaveTipoPercepcion").Value
             txtTipoPercepcion.Text = ClaveTipoPercepcion
             ' Fills arrPercepciones with the id, type key, key and concept of the chosen type.
             arrPercepciones = fnDatosPercepcion(ClaveTipoPercepcion)
@@ -78,7 +79,7 @@ Partial Public Class frmPlantillaRecibos
 
         If dgTipoPercepcion.RowCount > 0 Then
             If dgTipoPercepcion.SelectedCells.Count > 0 Then
-                Dim Idx As Integer = dgTipoPercepcion.SelectedCells(1).RowIndex
+                Dim Idx As Integer = dgTipoPercepcion.SelectedCells(0).RowIndex
 
                 If Idx >= 0 Then
                     txtTipoPercepcion.Text = sender.Rows(Idx).Cells("ClaveTipoPercepcion").Value
@@ -205,6 +206,7 @@ Partial Public Class frmPlantillaRecibos
                 cmd.Transaction = Transaccion
 
 
+                Try
                 '--ENCABEZADO
                 cmd.CommandType = CommandType.Text
 
@@ -236,7 +238,6 @@ Partial Public Class frmPlantillaRecibos
 
 
 
-                Try
 
                     ''--DETALLE PERCEPCION
                     SentVarios = GuardarDetallePercepciones(txtidPlantillaRecibo.Text)
@@ -467,6 +468,7 @@ Partial Public Class frmPlantillaRecibos
                     End If
 
                     Transaccion.Rollback()
+                    txtidPlantillaRecibo.Text = ""
                     EsOK = False
                 Finally
                     If conn.State = ConnectionState.Open Then
@@ -537,7 +539,7 @@ Partial Public Class frmPlantillaRecibos
                 dgTipoDeduccion.Columns("TipoDeduccion").Width = 250
 
                 dgTipoDeduccion.Columns("idTipoDeduccion").Visible = False
-                dgTipoDeduccion.Columns("TipoDeduccion").HeaderText = "Concepto percepción"
+                dgTipoDeduccion.Columns("TipoDeduccion").HeaderText = "Concepto deducción"
                 dgTipoDeduccion.Columns("ClaveTipoDeduccion").HeaderText = "Tipo"
                 dgTipoDeduccion.Columns("ClaveDeduccion").HeaderText = "Clave"
 
@@ -576,7 +578,7 @@ Partial Public Class frmPlantillaRecibos
 
     ''' <summary>
     ''' Returns six strings: 0 id, 1 type key, 2 key, 3 concept, with 4 and 5 always empty. If there
-    ''' is no match or any error occurs, all six are empty, because the Catch is empty.
+    ''' is no match or any error occurs, all six are empty. An error is also shown to the user.
     ''' </summary>
     Private Function fnDatosDeduccion(ByVal clave As String) As String()
         Dim Datos(5) As String
@@ -611,6 +613,7 @@ Partial Public Class frmPlantillaRecibos
                 End Using
 
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conn.State = ConnectionState.Open Then
                     conn.Close()
