@@ -52,6 +52,8 @@ Public Class frmPolizasCliente
                     End With
                 End Using
             Catch ex As Exception
+                arrDatosCliente(0) = ""
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If cnCliente.State = ConnectionState.Open Then cnCliente.Close()
             End Try
@@ -137,7 +139,7 @@ Public Class frmPolizasCliente
     End Sub
 
     Private Sub btnBuscarCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarCliente.Click
-        Dim frmClientes As New jalviTo.frmClientes
+        Using frmClientes As New jalviTo.frmClientes
         With frmClientes
             .StartPosition = FormStartPosition.CenterScreen
             .txtRFC.Text = Me.txtCodigoCliente.Text
@@ -147,6 +149,7 @@ Public Class frmPolizasCliente
             Me.arrDatosCliente = Me.fnDatosCliente(.txtidCliente.Text)
             Me.txtNombreCliente.Focus()
         End With
+        End Using
     End Sub
 
     Private Sub txtCodigoCliente_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCodigoCliente.MouseEnter
@@ -204,6 +207,7 @@ Public Class frmPolizasCliente
         ' Buscando was reset above, so this assignment fires TextChanged and immediately runs the
         ' live search for this value.
         Me.txtCodigoCliente.Text = "XAXX010101000"
+        Call Me.fnBuscarCliente(Me.txtCodigoCliente.Text)
 
         If arrDatosCliente(0) <> "" Then Me.arrDatosCliente = Me.fnDatosCliente(arrDatosCliente(0))
 
@@ -429,6 +433,7 @@ Public Class frmPolizasCliente
 
     Private Sub txtCodigoCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCodigoCliente.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
+            Me.arrDatosCliente(0) = ""
             Call Me.fnBuscarCliente(Me.txtCodigoCliente.Text)
             ' Slot 0 now holds the single match or an empty string. fnDatosCliente then loads that
             ' customer or returns an array of blanks.
