@@ -61,13 +61,13 @@ Public Class frmPreCargarCotizacion
                                 frmCotizaciones.btnGuardar.Enabled = True
                                 frmCotizaciones.txtidEmpresa.Text = DatosEmpresa.idEmpresa
 
-                                frmCotizaciones.txtDescuento.Text = reader("PorcentajeDescuento")
+                                frmCotizaciones.txtDescuento.Text = reader("PorcentajeDescuento").ToString()
                                 frmCotizaciones.arrDatosCliente = frmFactura33.fnDatosCliente(reader("idCliente"))
                                 frmCotizaciones.txtCodigoCliente.Text = reader("RFC")
                                 ' Uses the current server date, not the quotation's own Fecha.
                                 frmCotizaciones.txtFecha.Text = ModuleGenerales.fnFechaServidor
                                 frmCotizaciones.cbMoneda.SelectedValue = reader("idMoneda")
-                                frmCotizaciones.txtObservaciones.Text = reader("Observaciones")
+                                frmCotizaciones.txtObservaciones.Text = reader("Observaciones").ToString()
                                 frmCotizaciones.txtNombreCliente.Text = reader("NombreCliente")
                                 frmCotizaciones.txtCosto.Text = reader("Costo")
 
@@ -90,7 +90,8 @@ Public Class frmPreCargarCotizacion
                 End Using
 
             Catch ex As Exception
-                ShowErrorMessage("Error", "")
+                frmCotizaciones.LimpiaTodo()
+                ShowErrorMessage("Error: " & ex.Message, "")
             Finally
                 If (cnnConexion.State = ConnectionState.Open) Then
                     cnnConexion.Close()
