@@ -20,7 +20,7 @@ Public Class frmPreCargarFactura33
         sql.Append(",F.SubTotalAntesDescuento,F.ImporteDescuento")
         sql.Append(",F.ImporteIVA,F.DatosEnvio,F.Estatus, F.ImporteIEPS, F.ImporteRetIVA, F.ImporteISR, F.ImporteIMCD, F.ImporteISSH ")
         ' Only Propina and idCondicionesPago are defaulted to 0 here. The other columns read below
-        ' must be non-null, or the assignment throws and only the generic error is shown.
+        ' must be non-null, or the assignment throws, the editor is cleared and the error is shown.
         sql.Append(",F.idMoneda, M.Descripcion as Moneda, F.TipoCambio, F.NumCtaPago, isnull(F.Propina,0) as Propina ")
         sql.Append(",isnull(F.idCondicionesPago,0) as  idCondicionesPago, F.DatosEnvio, F.UsoCFDi  ")
         sql.Append("FROM Facturas F, TipoDocumento TD, Cliente C, Monedas M ")
@@ -84,7 +84,8 @@ Public Class frmPreCargarFactura33
                     End With
                 End Using
             Catch ex As Exception
-                datos.ShowErrorMessage("Error", "")
+                frmFactura33.LimpiaTodo()
+                datos.ShowErrorMessage("Error: " + ex.Message, "")
             Finally
                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
             End Try
