@@ -90,7 +90,6 @@ Partial Public Class frmPrincipal
     Public Sub Respaldar()
         Dim cmd As SqlCommand
         Dim sqlconn As New SqlConnection(ModuleGenerales.StringConection)
-        sqlconn.Open()
 
         Dim fullPathToFile As String = ""
         Dim result As System.Windows.Forms.DialogResult
@@ -120,6 +119,7 @@ Partial Public Class frmPrincipal
                 ' C:\App\Respaldo and database ixdaTo give C:\App\Respaldo\ixdaTo.bak. A later
                 ' backup to the same folder reuses that name.
                 fullPathToFile = .SelectedPath & "\" & ModuleGenerales.NombreDatabase & ".bak"
+                sqlconn.Open()
                 Try
 
                     cmd = New SqlCommand
