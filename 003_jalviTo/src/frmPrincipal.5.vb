@@ -261,8 +261,8 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Returns the Usuario id tied to the given web branch. Returns 0 when no user is found or the
-    ''' query fails.
+    ''' Returns the Usuario id tied to the given web branch. Returns 0 when no user is found. A
+    ''' failed query reaches the caller as an exception.
     ''' </summary>
     Private Function fnDameidUsuarioPedidosWEB(ByVal sucWEB As Integer) As Integer
         Dim icon As Integer = 0
@@ -279,13 +279,14 @@ Partial Public Class frmPrincipal
                         .Parameters.AddWithValue("@SucWeb", sucWEB)
                         .Connection = con
                         ' ExecuteScalar gives Nothing when no user has this SucursalWEB, and
-                        ' Nothing converts to 0. A NULL id throws on conversion, and the empty
-                        ' Catch also leaves 0. When several users match, the id from the first row
+                        ' Nothing converts to 0. A NULL id throws on conversion, and that error
+                        ' reaches the caller. When several users match, the id from the first row
                         ' returned is used.
                         icon = .ExecuteScalar()
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If con.State = ConnectionState.Open Then
                     con.Close()
@@ -302,10 +303,15 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub fnTraerClientes()
         'Se busca el ID del propietario del punto de venta de pedidos WEB
-        Dim idUsario = fnDameidUsuarioPedidosWEB(ContaConfiguracion.ProductosWEB)
+        Dim idUsario As Integer
+        Try
+            idUsario = fnDameidUsuarioPedidosWEB(ContaConfiguracion.ProductosWEB)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
-        ' Zero covers both "no user registered" and a failed query, and nothing is copied in
-        ' either case.
+        ' Zero means no user is registered, and nothing is copied in that case.
         If idUsario = 0 Then
             datos.ShowErrorMessage("No esta registrado ningun usuario en el sistema de pedidos WEB", DatosEmpresa.Nombre)
             Return

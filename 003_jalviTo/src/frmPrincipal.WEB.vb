@@ -19,12 +19,12 @@ Partial Class frmPrincipal
     ''' fractions, as frmPedidosCliente reads them back.
     ''' </summary>
     Private Sub fnTraerProductos(ByVal soloExistencias As Boolean)
-        Dim idUsuarioWEB = fnDameidUsuarioPedidosWEB(ContaConfiguracion.ProductosWEB)
-        If idUsuarioWEB = 0 Then
-            datos.ShowErrorMessage("No esta registrado ningun usuario en el sistema de pedidos WEB", DatosEmpresa.Nombre)
-            Return
-        End If
         Try
+            Dim idUsuarioWEB = fnDameidUsuarioPedidosWEB(ContaConfiguracion.ProductosWEB)
+            If idUsuarioWEB = 0 Then
+                datos.ShowErrorMessage("No esta registrado ningun usuario en el sistema de pedidos WEB", DatosEmpresa.Nombre)
+                Return
+            End If
             Dim productos As DataTable = fnConsultaINV("SELECT idProducto, Producto, ISNULL(Precio,0) AS Precio, ISNULL(Existencia,0) AS Existencia, ISNULL(AplicaIVA,0) * dbo.fnIvaVigente(idEmpresa) / 100 AS PorcientoIva, ISNULL(PorcientoIEPS,0) / 100 AS PorcientoIeps FROM Productos WHERE ISNULL(Estatus,'A') = 'A' AND idEmpresa = @idEmpresa", "@idEmpresa", DatosEmpresa.idEmpresa)
             Using conW As New SqlConnection(StringConeccionPedidosWEB)
                 conW.Open()
