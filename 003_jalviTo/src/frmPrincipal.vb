@@ -110,10 +110,14 @@ Partial Public Class frmPrincipal
         Dim NombreInstancia As String
         Dim Estado As String
         Dim Partes() As String
-        ' NombreServicioSQL must contain a backslash, e.g. "PC\SQLEXPRESS" gives
-        ' "MSSQL$SQLEXPRESS"; without one, Partes(1) throws here, outside the Try.
+        ' NombreServicioSQL may contain a backslash, e.g. "PC\SQLEXPRESS" gives
+        ' "MSSQL$SQLEXPRESS"; without one it names the default instance, "MSSQLSERVER".
         Partes = NombreServicio.Split("\"c)
-        NombreInstancia = "MSSQL$" & Partes(1)
+        If Partes.Length > 1 Then
+            NombreInstancia = "MSSQL$" & Partes(1)
+        Else
+            NombreInstancia = "MSSQLSERVER"
+        End If
         sc = New ServiceController(NombreInstancia)
         Try
             ' Reading Status throws when no service has that name, which is how a missing install
@@ -123,13 +127,13 @@ Partial Public Class frmPrincipal
             MsgBox("Service not found. It is probably not installed. [exception=" & ex.Message & "]", MsgBoxStyle.OkOnly)
             End
         End Try
-        ' A service that is still stopping is treated the same as a stopped one.
+        ' A service that is still stopping is waited on until it has stopped, then started.
         If sc.Status.Equals(ServiceControllerStatus.Stopped) Or sc.Status.Equals(ServiceControllerStatus.StopPending) Then
             Try
+                sc.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(30))
                 sc.Start()
-                ' No timeout is given, so the UI thread blocks until the service reports Running,
-                ' however long that takes.
-                sc.WaitForStatus(ServiceControllerStatus.Running)
+                ' The UI thread waits at most 30 seconds for the service to report Running.
+                sc.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(30))
                 MsgBox("The service is now " & sc.Status.ToString, MsgBoxStyle.OkOnly)
             Catch ex As Exception
                 MsgBox("Error in starting the service: " & ex.Message, MsgBoxStyle.OkOnly)
