@@ -120,9 +120,8 @@ Public Class frmProductoCodigo
             If CType(sender, DataGridView).RowCount > 0 Then
 
 
-                ' Index 1 requires at least two selected cells in the row, or this throws and the
-                ' message box is shown.
-                Dim index As Integer = dgProductoCodigo.SelectedCells(1).RowIndex
+                ' The row index comes from the current cell, and is -1 when no cell is current.
+                Dim index As Integer = If(dgProductoCodigo.CurrentCell IsNot Nothing, dgProductoCodigo.CurrentCell.RowIndex, -1)
 
                 Select Case e.KeyValue
                     ' Up, Down, Enter, PageUp and PageDown load the selected row into the
