@@ -319,7 +319,10 @@ Public Class frmProductoCostos
             ' The base is the profit with "$" and "," removed, divided by 1.16. For example,
             ' $1,160.00 gives a base of 1000, and an amount of 50 gives 5.00 percent.
             Dim vBase = CDbl(txtUtilidad.Text.Replace("$", "").Replace(",", "")) / 1.16
-            txtPorcentajeComision.Text = Format(CDbl(txtImporteComision.Text) / vBase * 100, "0.00")
+            Dim vImporte As Double
+            If vBase <> 0 AndAlso Double.TryParse(txtImporteComision.Text, vImporte) Then
+                txtPorcentajeComision.Text = Format(vImporte / vBase * 100, "0.00")
+            End If
 
         End If
         enImporte = False
@@ -341,7 +344,10 @@ Public Class frmProductoCostos
 
             ' This is the reverse of the amount handler. With a base of 1000, 5 percent gives
             ' 50.00.
-            txtImporteComision.Text = Format(CDbl(txtPorcentajeComision.Text) / 100 * vBase, "0.00")
+            Dim vPorcentaje As Double
+            If Double.TryParse(txtPorcentajeComision.Text, vPorcentaje) Then
+                txtImporteComision.Text = Format(vPorcentaje / 100 * vBase, "0.00")
+            End If
         End If
         enComision = False
     End Sub
