@@ -343,7 +343,7 @@ Partial Class frmProductoDocumentos
         Me.MinimumSize = New System.Drawing.Size(970, 582)
         Me.Name = "frmProductoDocumentos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmProductoDocumentos"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()
