@@ -67,12 +67,12 @@ Public Class frmProductoDocumentos
                 ElseIf Me.strOptType = "U" Then
                     If ValidateInfo(Me.hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(Me.dgProductoDocumento, Me.hsFields, Me.strTableName, Me, Conn, DatosEmpresa.Nombre)
+                        ' This is reset only after a successful update, so a corrected save still
+                        ' updates the selected row.
+                        Me.strOptType = ""
                         Me.btnLimpiar.PerformClick()
                         Me.btnBuscar.PerformClick()
                     End If
-                    ' This is reset even when validation fails, so the next save inserts unless a
-                    ' row is selected again.
-                    Me.strOptType = ""
                 End If
             Finally
                 If (Conn IsNot Nothing) Then
@@ -210,9 +210,10 @@ Public Class frmProductoDocumentos
         Try
             intResult = Me.DeleteItemObra(Me.dgProductoDocumento, Me.hsFields, Me.strTableName, Conn, DatosEmpresa.Nombre)
 
-            ' strOptType keeps "U" while rows remain and is cleared only when the grid empties.
-            If intResult = 1 And Me.dgProductoDocumento.RowCount = 0 Then
+            ' After a delete the controls are cleared and strOptType is reset.
+            If intResult = 1 Then
                 Me.strOptType = ""
+                Me.btnLimpiar.PerformClick()
             End If
         Finally
             If (Conn IsNot Nothing) Then
