@@ -221,11 +221,12 @@ Public Class frmProductoProveedor
             Dim intIndex As Integer = e.RowIndex
             If intIndex >= 0 Then
                 ' Setting the text fires TextChanged, which runs the supplier search again
-                ' filtered by this tax ID. Exceptions here are swallowed.
-                txtProveedor.Text = sender.Rows(intIndex).Cells("RFC").Value
+                ' filtered by this tax ID. Exceptions here are reported.
                 txtidProveedor.Text = sender.Rows(intIndex).Cells("idProveedor").Value
+                txtProveedor.Text = sender.Rows(intIndex).Cells("RFC").Value
             End If
         Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         End Try
 
     End Sub
