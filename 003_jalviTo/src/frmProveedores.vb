@@ -89,6 +89,7 @@ Public Class frmProveedores
             ' Guardar do nothing.
             strOptType = "U"
         End If
+        HuboCambios = False
         cargando = False
     End Sub
 
@@ -248,6 +249,7 @@ Public Class frmProveedores
                         datos.FillControlsOnSelectRow(dgProveedores, hsFields, Me)
                         datos.ShowMessage("Proveedor guardado correctamente.", DatosEmpresa.Nombre)
                         strOptType = "U"
+                        HuboCambios = False
                     End If
                 Else
                     If strOptType = "U" Then
@@ -256,13 +258,13 @@ Public Class frmProveedores
                             btnBuscar.PerformClick()
                             dgProveedores.Rows(0).Selected = True
                             datos.FillControlsOnSelectRow(dgProveedores, hsFields, Me)
+                            HuboCambios = False
                         End If
                     End If
                 End If
             End Using
-            ' This is reached only when no exception was raised, so a failed save keeps the
-            ' unsaved-changes prompt on close.
-            HuboCambios = False
+            ' The unsaved-changes flag is cleared only inside the branches that saved, so a failed
+            ' save keeps the unsaved-changes prompt on close.
         Catch ex As Exception
             ' A duplicate RFC breaks the unique index named here. It is reported as an existing
             ' supplier instead of showing the raw database text.
