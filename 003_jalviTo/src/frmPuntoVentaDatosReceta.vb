@@ -45,6 +45,9 @@ Public Class frmPuntoVentaDatosReceta
         lblDireccion.Text = ""
         lblNombreDoctor.Text = ""
         lblTelefono.Text = ""
+        For index As Integer = 0 To 5
+            arrDatosDoctor(index) = ""
+        Next
     End Sub
 
     Private Sub frmPuntoVentaDatosReceta_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -115,8 +118,8 @@ Public Class frmPuntoVentaDatosReceta
     Private Sub dgDoctores_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDoctores.CellContentClick
         Try
             Dim lRowIndex As Integer = e.RowIndex
-            Dim vidDoctor As Integer = CInt(sender.Rows(lRowIndex).Cells("idDoctor").Value)
             If lRowIndex >= 0 Then
+                Dim vidDoctor As Integer = CInt(sender.Rows(lRowIndex).Cells("idDoctor").Value)
                 txtDoctor.Text = CStr(sender.Rows(lRowIndex).Cells("Cedula").Value)
                 arrDatosDoctor = fnDatosDoctorXID(vidDoctor)
             End If
@@ -205,7 +208,7 @@ Public Class frmPuntoVentaDatosReceta
                     End With
                 End Using
             Catch ex As Exception
-
+                ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Cnt.State = ConnectionState.Open Then Cnt.Close()
             End Try
@@ -222,6 +225,7 @@ Public Class frmPuntoVentaDatosReceta
         ObjDoc.StartPosition = FormStartPosition.CenterScreen
         ObjDoc.ShowDialog()
         txtDoctor.Text = ObjDoc.txtCedula.Text
+        ObjDoc.Dispose()
         txtDoctor.Focus()
     End Sub
 
