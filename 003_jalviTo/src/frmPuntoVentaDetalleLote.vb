@@ -13,6 +13,7 @@ Public Class frmPuntoVentaDetalleLote
     Protected strOptType As String = String.Empty
     Protected hsFields As New Dictionary(Of String, String())
     Private arrDatosLote(5) As String
+    Private vErrorCargaLotes As Boolean
 
     Public Sub New(ByVal FormPadre As frmPuntodeVenta, ByVal idProducto As Integer, ByVal CantidadVendida As String, ByVal FilaAgregada As Integer, ByVal LotesCapturados As String)
         ' The shape and border are set before InitializeComponent runs.
@@ -56,8 +57,8 @@ Public Class frmPuntoVentaDetalleLote
     Private Sub LlenaGridConLotesCapturados(ListaLotes As String, Cantidades As String)
         Dim arrCantidades() As String = Cantidades.Split(",")
         Dim itr As Integer = 0
-        ' Any exception while loading is discarded, so the grid keeps whatever rows were added
-        ' before the failure.
+        ' Any exception while loading is reported, and closing then leaves the saved lots as they
+        ' were, so the rows loaded before the failure are not saved back.
         Using vConection As New SqlConnection(ModuleGenerales.StringConection)
             Try
                 Using vSqlCmd As New SqlCommand
@@ -77,20 +78,28 @@ Public Class frmPuntoVentaDetalleLote
                         .Connection = vConection
                         .Connection.Open()
                         Using vSqlData As SqlDataReader = .ExecuteReader()
+                            Dim vFilas As New Dictionary(Of String, Object())
                             While vSqlData.Read()
 
                                 ' The value order must match the grid columns: idProducto, idLote,
                                 ' Lote, Caducidad, Existencia, Cantidad.
-                                dgProductoLote.Rows.Add(New Object() _
-                                    {vSqlData("idProducto"), vSqlData("idProductoDetalle"), vSqlData("Lote"), vSqlData("Caducidad"), vSqlData("ExistenciaDetalle"), arrCantidades(itr)})
-                                itr += 1
+                                vFilas(vSqlData("idProductoDetalle").ToString) = New Object() _
+                                    {vSqlData("idProducto"), vSqlData("idProductoDetalle"), vSqlData("Lote"), vSqlData("Caducidad"), vSqlData("ExistenciaDetalle"), Nothing}
                             End While
                             vSqlData.Close()
+                            For itr = 0 To arrLotes.Length - 1
+                                If vFilas.ContainsKey(arrLotes(itr).Trim) Then
+                                    Dim vFila() As Object = CType(vFilas(arrLotes(itr).Trim).Clone(), Object())
+                                    vFila(5) = arrCantidades(itr)
+                                    dgProductoLote.Rows.Add(vFila)
+                                End If
+                            Next
                         End Using
                     End With
                 End Using
             Catch ex As Exception
-
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                vErrorCargaLotes = True
             Finally
                 If vConection.State = ConnectionState.Open Then vConection.Close()
             End Try
@@ -109,7 +118,9 @@ Public Class frmPuntoVentaDetalleLote
         For i As Integer = 0 To dgProductoLote.RowCount - 1
             ' Cell values are added with implicit conversion. An empty cell counts as 0, and text
             ' such as "2.50" is parsed as a number.
-            Suma += dgProductoLote.Rows(i).Cells("clCantidad").Value
+            If Convert.ToString(dgProductoLote.Rows(i).Cells("clCantidad").Value).Trim <> "" Then
+                Suma += dgProductoLote.Rows(i).Cells("clCantidad").Value
+            End If
         Next
         txtSuma.Text = Suma
     End Sub
@@ -127,7 +138,7 @@ Public Class frmPuntoVentaDetalleLote
         ' Closing is allowed when the lot total equals the quantity sold, or when no quantity was
         ' assigned. For example, sold 5 with a total of 0 closes, but sold 5 with a total of 3
         ' does not.
-        If CDbl(txtCantidadVendida.Text) <> CDbl(txtSuma.Text) And CInt(txtSuma.Text) <> 0 Then
+        If CDbl(txtCantidadVendida.Text) <> CDbl(txtSuma.Text) And CDbl(txtSuma.Text) <> 0 Then
             datos.ShowErrorMessage("No coinciden las cantidades ", DatosEmpresa.Nombre)
         Else
             ' Builds "(id,id,)" and then drops the trailing comma. Ids 12 and 15 give "(12,15)".
@@ -146,7 +157,9 @@ Public Class frmPuntoVentaDetalleLote
             vCantidades = vCantidades.Replace(",)", ")")
             ' The parent row gets "(12,15);(2,3)", the same format the constructor reads back when
             ' the form is reopened.
-            vFormPadre.dgDetalle.Rows(vFilaAgregada).Cells("clidProductoLotes").Value = vLotes & ";" & vCantidades
+            If Not vErrorCargaLotes Then
+                vFormPadre.dgDetalle.Rows(vFilaAgregada).Cells("clidProductoLotes").Value = vLotes & ";" & vCantidades
+            End If
             Me.Close()
         End If
     End Sub
@@ -209,10 +222,8 @@ Public Class frmPuntoVentaDetalleLote
         Dim vidSerie As Integer
         Try
             vidProducto = e.RowIndex
-            ' The id is read before the row check, so a header click (RowIndex -1) raises and
-            ' falls through to the message.
-            vidSerie = CInt(sender.Rows(vidProducto).Cells("idProductoDetalle").Value)
             If vidProducto >= 0 Then
+                vidSerie = CInt(sender.Rows(vidProducto).Cells("idProductoDetalle").Value)
                 txtIdentificador.Text = sender.Rows(vidProducto).Cells("Lote").Value
                 arrDatosLote = fnDatosLote(vidSerie)
             End If
@@ -323,8 +334,9 @@ Public Class frmPuntoVentaDetalleLote
                          & "idProducto," _
                          & "Lote, Caducidad, " _
                           & "ExistenciaDetalle" _
-                          & " FROM ProductosDetalle WHERE Lote = @Lote "
+                          & " FROM ProductosDetalle WHERE Lote = @Lote AND idProducto = @idProducto "
                         .Parameters.AddWithValue("@Lote", vLote)
+                        .Parameters.AddWithValue("@idProducto", vidProducto)
                         .Connection = vConection
                         .Connection.Open()
                         Using vSqlData As SqlDataReader = .ExecuteReader()
@@ -353,11 +365,15 @@ Public Class frmPuntoVentaDetalleLote
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         If txtIdentificador.Text <> "" Then
-            ' The lot is looked up by the typed or selected text. When nothing matches, a row of
-            ' empty strings is still added with the entered quantity.
+            ' The lot is looked up by the typed or selected text. When nothing matches, or no
+            ' quantity is typed, no row is added.
             arrDatosLote = fnDatosLote(txtIdentificador.Text)
-            dgProductoLote.Rows.Add(New Object() _
+            If arrDatosLote(1) <> "" And txtCantidad.Text.Trim <> "" Then
+                dgProductoLote.Rows.Add(New Object() _
                                 {arrDatosLote(0), arrDatosLote(1), arrDatosLote(2), arrDatosLote(3), arrDatosLote(4), txtCantidad.Text})
+            Else
+                datos.ShowErrorMessage("Seleccione el lote y la cantidad ", DatosEmpresa.Nombre)
+            End If
         Else
             datos.ShowErrorMessage("Seleccione el lote ", DatosEmpresa.Nombre)
         End If
