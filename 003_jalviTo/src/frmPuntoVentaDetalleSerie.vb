@@ -21,6 +21,7 @@ Public Class frmPuntoVentaDetalleSerie
     Protected strOptType As String = String.Empty
     Protected hsFields As New Dictionary(Of String, String())
     Private arrDatosSerie(5) As String
+    Private vErrorCargaSeries As Boolean
 
     ''' <summary>
     ''' SeriesCapturadas uses the same "(id,id,...)" form this dialog writes on close.
@@ -61,6 +62,7 @@ Public Class frmPuntoVentaDetalleSerie
     End Sub
 
     Private Sub LlenaGridConSeriesCapturadas(ByVal ListaSeries As String)
+        If String.IsNullOrEmpty(ListaSeries) Then Exit Sub
         Using dbConn As New SqlConnection(StringConection)
             Try
                 Using cmdProductos = New SqlCommand
@@ -93,6 +95,8 @@ Public Class frmPuntoVentaDetalleSerie
                     End With
                 End Using
             Catch ex As Exception
+                vErrorCargaSeries = True
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If dbConn.State = ConnectionState.Open Then dbConn.Close()
             End Try
@@ -144,7 +148,9 @@ Public Class frmPuntoVentaDetalleSerie
 
         ' vFilaAgregada must still index the same row in the parent grid, and that grid must have
         ' a clidProductoSeries column.
-        vFormPadre.dgDetalle.Rows(vFilaAgregada).Cells("clidProductoSeries").Value = vSeries
+        If Not vErrorCargaSeries Then
+            vFormPadre.dgDetalle.Rows(vFilaAgregada).Cells("clidProductoSeries").Value = vSeries
+        End If
 
         Me.Close()
     End Sub
@@ -224,8 +230,8 @@ Public Class frmPuntoVentaDetalleSerie
         Dim vidSerie As Integer
         Try
             vRow = e.RowIndex
-            vidSerie = sender.Rows(vRow).Cells("idProductoDetalle").Value
             If vRow >= 0 Then
+                vidSerie = sender.Rows(vRow).Cells("idProductoDetalle").Value
                 txtIdentificador.Text = sender.Rows(vRow).Cells("Serie").Value
                 arrDatosSerie = fnDatosSerie(vidSerie)
             End If
@@ -342,9 +348,10 @@ Public Class frmPuntoVentaDetalleSerie
                     With cmdProductos
                         .CommandType = CommandType.Text
                         .CommandText = "Select  idProductoDetalle,idProducto,Serie,isnull(FechaCapturaSerie, getdate()) as FechaCapturaSerie  FROM ProductosDetalle " & _
-                                       "WHERE Serie = @Serie "
+                                       "WHERE Serie = @Serie and Activo = 1 and idProducto = @idProducto "
 
                         .Parameters.AddWithValue("@Serie", vSerie)
+                        .Parameters.AddWithValue("@idProducto", vidProducto)
 
                         .Connection = dbConn
                         .Connection.Open()
@@ -360,6 +367,7 @@ Public Class frmPuntoVentaDetalleSerie
                     End With
                 End Using
             Catch ex As Exception
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If dbConn.State = ConnectionState.Open Then dbConn.Close()
             End Try
@@ -371,9 +379,15 @@ Public Class frmPuntoVentaDetalleSerie
 
         If txtIdentificador.Text <> "" Then
             arrDatosSerie = fnDatosSerie(txtIdentificador.Text)
-            ' The row uses the String overload's index order to fill clidProducto, clidSerie,
-            ' clSerie and clFecha.
-            dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2), arrDatosSerie(3))
+            If arrDatosSerie(1) = "" Then
+                ShowErrorMessage("Serie no encontrada ", DatosEmpresa.Nombre)
+            ElseIf SerieYaCapturada(arrDatosSerie(1)) Then
+                ShowErrorMessage("La serie ya fue capturada ", DatosEmpresa.Nombre)
+            Else
+                ' The row uses the String overload's index order to fill clidProducto, clidSerie,
+                ' clSerie and clFecha.
+                dgProductoSerie.Rows.Add(arrDatosSerie(0), arrDatosSerie(1), arrDatosSerie(2), arrDatosSerie(3))
+            End If
         Else
             ShowErrorMessage("Seleccione la serie ", DatosEmpresa.Nombre)
         End If
@@ -382,6 +396,13 @@ Public Class frmPuntoVentaDetalleSerie
         ' arrDatosSerie.
         btnLimpiar.PerformClick()
     End Sub
+
+    Private Function SerieYaCapturada(ByVal vidSerie As String) As Boolean
+        For fila As Integer = 0 To dgProductoSerie.Rows.Count - 1
+            If CStr(dgProductoSerie.Rows(fila).Cells("clidSerie").Value) = vidSerie Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub txtIdentificador_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdentificador.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
