@@ -39,13 +39,16 @@ Partial Public Class frmPuntodeVenta
 
                     End If
                     sender.Rows(rowIndex).Cells("clCantidad").Value = clCantidad
-                    ' A package line is followed by its item rows, marked "-1". Every later row
-                    ' with that mark is removed and the items are added again for the new
-                    ' quantity.
+                    ' A package line is followed by its item rows, marked "-1". The run of rows
+                    ' with that mark right after it is removed and the items are added again for
+                    ' the new quantity.
                     If clesPaquete > 0 Then
+                        dgDetalle.ClearSelection()
                         For i As Integer = (rowIndex + 1) To sender.Rows.Count - 1
                             If sender.Rows(i).Cells("clesPaquete").Value = "-1" Then
                                 sender.Rows(i).Selected = True
+                            Else
+                                Exit For
                             End If
                         Next
                         For Each row As DataGridViewRow In dgDetalle.SelectedRows
@@ -71,9 +74,12 @@ Partial Public Class frmPuntodeVenta
                     If clCantidad >= 1 Then
                         sender.Rows(rowIndex).Cells("clCantidad").Value = clCantidad
                         If clesPaquete > 0 Then
+                            dgDetalle.ClearSelection()
                             For i As Integer = (rowIndex + 1) To sender.Rows.Count - 1
                                 If sender.Rows(i).Cells("clesPaquete").Value = "-1" Then
                                     sender.Rows(i).Selected = True
+                                Else
+                                    Exit For
                                 End If
                             Next
                             For Each row As DataGridViewRow In dgDetalle.SelectedRows
