@@ -89,7 +89,7 @@ Partial Public Class frmPuntodeVenta
         Dim idProd As Integer
         If txtCantidad.Text <> "" Then
             If arrDatosProducto(45) <> "" Or vTienePresentacion <> 0 Then
-                If (arrDatosProducto(45) > 0) Or (vTienePresentacion <> 0) Then
+                If (vTienePresentacion <> 0) OrElse (arrDatosProducto(45) > 0) Then
                     idProd = arrDatosProducto(0)
                     ' A selected presentation's child product id takes precedence over the item's
                     ' own id for the promotion lookup.
@@ -111,7 +111,7 @@ Partial Public Class frmPuntodeVenta
         Dim NumFilaPresentacion As Integer
         If Me.dgProductoPresentacion.RowCount > 0 Then
             If dgProductoPresentacion.SelectedCells.Count > 0 Then
-                NumFilaPresentacion = dgProductoPresentacion.SelectedCells(1).RowIndex
+                NumFilaPresentacion = dgProductoPresentacion.SelectedCells(0).RowIndex
                 If NumFilaPresentacion >= 0 Then
                     ' The stored price follows the display mode, so later reads of item 4 match
                     ' whether prices are shown with or without taxes.
@@ -379,13 +379,13 @@ Partial Public Class frmPuntodeVenta
                     comm.Parameters.AddWithValue("@Folio", vFolio)
                     vFolioDanado = CInt(comm.ExecuteScalar)
 
-                    ' An error from the query is swallowed and the function ends with False, the
-                    ' same result as "not damaged". A failure in Open, which runs before the Try,
-                    ' still propagates. fnFolioUsado and fnFolioActivo behave the same way.
+                    ' An error from the query is shown and the function returns True, so the folio
+                    ' is refused. A failure in Open, which runs before the Try, still propagates.
                     Return (vFolioDanado <> 0)
 
                 Catch exc As Exception
-
+                    ShowErrorMessage(exc.Message, DatosEmpresa.Nombre)
+                    Return True
                 Finally
                     If conne.State = ConnectionState.Open Then
                         conne.Close()
@@ -411,7 +411,8 @@ Partial Public Class frmPuntodeVenta
                     Return (vFolioUsado <> 0)
 
                 Catch exc As Exception
-
+                    ShowErrorMessage(exc.Message, DatosEmpresa.Nombre)
+                    Return True
                 Finally
                     If cone.State = ConnectionState.Open Then
                         cone.Close()
