@@ -90,6 +90,7 @@ Partial Public Class frmPuntodeVenta
                         drProdMaster.Close()
                     End With
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 Finally
                     If cnProdMaster.State = ConnectionState.Open Then
                         cnProdMaster.Close()
@@ -217,6 +218,7 @@ Partial Public Class frmPuntodeVenta
                             drSubFamilias.Close()
                         End With
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
                     Finally
                         If cnSubFamilia.State = ConnectionState.Open Then
                             cnSubFamilia.Close()
@@ -291,6 +293,7 @@ Partial Public Class frmPuntodeVenta
                             drProductos.Close()
                         End With
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
                     Finally
                         If cnProductos.State = ConnectionState.Open Then
                             cnProductos.Close()
@@ -355,6 +358,7 @@ Partial Public Class frmPuntodeVenta
                             drProductos.Close()
                         End With
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message)
                     Finally
                         If cnProductos.State = ConnectionState.Open Then
                             cnProductos.Close()
@@ -422,6 +426,7 @@ Partial Public Class frmPuntodeVenta
                         drProductos.Close()
                     End With
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 Finally
                     If cnProductos.State = ConnectionState.Open Then
                         cnProductos.Close()
@@ -585,6 +590,7 @@ Partial Public Class frmPuntodeVenta
 
                 End Using
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             Finally
 
                 If cn.State = ConnectionState.Open Then
