@@ -198,8 +198,9 @@ Partial Public Class frmPuntodeVenta
             Catch ex As Exception
 
                 ' Any failure to connect, query or convert gives a price of 0 instead of raising
-                ' an error.
+                ' an error, and the user is shown the error message.
                 fmDamePrecioMayorista = 0.0
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
             Finally
                 If cnSával.State = ConnectionState.Open Then
@@ -247,6 +248,7 @@ Partial Public Class frmPuntodeVenta
             Catch ex As Exception
 
                 fmDamePrecioVenta = 0.0
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
 
             Finally
                 If cnSával.State = ConnectionState.Open Then
@@ -261,6 +263,7 @@ Partial Public Class frmPuntodeVenta
         Dim conceptoSca As New frmRecargasCaptura
         conceptoSca.StartPosition = FormStartPosition.CenterScreen
         conceptoSca.ShowDialog()
+        conceptoSca.Dispose()
 
         conceptoSca = Nothing
 
