@@ -13,7 +13,7 @@ Partial Public Class frmPuntodeVenta
 
         If txtIdentificador.Text = "" Then Exit Sub
 
-        If txtCantidad.Text = 0 Then
+        If txtCantidad.Text <> "" AndAlso txtCantidad.Text = 0 Then
             ShowErrorMessage("El valor de cantidad no puede ser ceros", DatosEmpresa.Nombre)
             Exit Sub
         End If
@@ -166,7 +166,7 @@ Partial Public Class frmPuntodeVenta
                 ' so litres = amount / price. Example: 500 at 25 gives 20 litres. An IEPS of 0.50
                 ' per litre gives 10.00, leaving 490.00, which at 16% splits into 422.41 base and
                 ' 67.59 IVA.
-                Dim litros As Double = CDbl(txtCantidad.Text) / CDbl(txtPrecio.Text)
+                Dim litros As Double = If(CDbl(txtPrecio.Text) <> 0, CDbl(txtCantidad.Text) / CDbl(txtPrecio.Text), 0)
                 ' Here txtIEPS is an amount per litre, not the percentage from txtPorcientoIEPS
                 ' used in the other branch.
                 Dim tasaIEPS As Double = Math.Round(CDbl(txtIEPS.Text), 6)
@@ -219,6 +219,7 @@ Partial Public Class frmPuntodeVenta
                     Dim Datos As New frmPuntoVentaDatosReceta(myfrm, arrDatosProducto(3), arrDatosProducto(0))
                     Datos.StartPosition = FormStartPosition.CenterScreen
                     Datos.ShowDialog()
+                    Datos.Dispose()
                     Datos = Nothing
 
                     ' An empty or "0" doctor id means no prescription was captured, and the
@@ -438,6 +439,7 @@ Partial Public Class frmPuntodeVenta
                                       Math.Round(ivaI, 2), Math.Round(subTotal1, 2), arrDatosProducto(7), "0", "0", "0", "0", "", "", "", "",
                                        "", "", "", arrDatosProducto(48), "", "", arrDatosProducto(9), "", "", porcIEPS,
                                       Tara, porcIVA, arrDatosProducto(26), "", arrDatosProducto(20), arrDatosProducto(47), txtPlacas.Text, txtFolioHolograma.Text, vTienePresentacion, vidDoctor, vNumeroReceta)
+                        idRow = -1
                     End If
 
                 End If
@@ -447,8 +449,10 @@ Partial Public Class frmPuntodeVenta
                 Dim series As String
                 Dim talla As String
                 Dim frmPrin As New frmPuntodeVenta
-                ' The dialogs receive the index of the last grid row.
-                Index = dgDetalle.RowCount - 1
+                ' The dialogs receive the index of the merged row, or else of the last grid row.
+                Index = If(idRow > -1, idRow, dgDetalle.RowCount - 1)
+                ' A merged row holds the summed quantity, which its series, lots or sizes must match.
+                cantidad = CDec(dgDetalle.Rows(Index).Cells("clCantidad").Value)
                 series = dgDetalle.Rows(Index).Cells("clidProductoSeries").Value
                 serie = dgDetalle.Rows(Index).Cells("clidProductoLotes").Value
                 talla = dgDetalle.Rows(Index).Cells("clidProductoTallas").Value
@@ -462,20 +466,23 @@ Partial Public Class frmPuntodeVenta
 
                     frm.StartPosition = FormStartPosition.CenterScreen
                     frm.ShowDialog()
+                    frm.Dispose()
                     frm = Nothing
                     frmPrin = Nothing
                 End If
                 If CInt(arrDatosProducto(23)) > 0 Then
                     dgDetalle.Columns("clBtnLotes").Visible = True
-                    Dim frm As New frmPuntoVentaDetalleLote(frmPrin, arrDatosProducto(0), cantidad, Index, serie)
+                    Dim frm As New frmPuntoVentaDetalleLote(Me, arrDatosProducto(0), cantidad, Index, serie)
                     frm.StartPosition = FormStartPosition.CenterScreen
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
                 If CInt(arrDatosProducto(27)) > 0 Then
                     dgDetalle.Columns("clBtnTallas").Visible = True
-                    Dim frm As New frmPuntoVentaDetalleTalla(frmPrin, arrDatosProducto(0), cantidad, Index, talla)
+                    Dim frm As New frmPuntoVentaDetalleTalla(Me, arrDatosProducto(0), cantidad, Index, talla)
                     frm.StartPosition = FormStartPosition.CenterScreen
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If CInt(arrDatosProducto(20)) > 0 Then
