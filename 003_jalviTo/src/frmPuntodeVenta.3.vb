@@ -88,6 +88,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
+                MessageBox.Show("Error al cargar el detalle del paquete: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             Finally
                 If ctaCon.State = ConnectionState.Open Then
@@ -197,6 +198,7 @@ Partial Public Class frmPuntodeVenta
                                     pUnitario.StartPosition = FormStartPosition.CenterScreen
                                     pUnitario.ShowDialog()
 
+                                    pUnitario.Dispose()
                                     pUnitario = Nothing
                                     frmDetallePrec = Nothing
                                 End If
@@ -207,6 +209,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
+                MessageBox.Show("Error al agregar el detalle del paquete: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             Finally
                 If ctaCon.State = ConnectionState.Open Then
@@ -243,6 +246,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
+                MessageBox.Show("Error al eliminar el detalle del ticket pendiente: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             Finally
                 If ctaCon.State = ConnectionState.Open Then
