@@ -116,6 +116,7 @@ Partial Public Class frmPuntodeVenta
                 With frmSerie
                     .StartPosition = FormStartPosition.CenterScreen
                     .ShowDialog()
+                    .Dispose()
                 End With
                 frmSerie = Nothing
                 frm = Nothing
@@ -136,6 +137,7 @@ Partial Public Class frmPuntodeVenta
                 With frmLote
                     .StartPosition = FormStartPosition.CenterScreen
                     .ShowDialog()
+                    .Dispose()
                 End With
                 frmLote = Nothing
                 frm = Nothing
@@ -156,6 +158,7 @@ Partial Public Class frmPuntodeVenta
                 With frmTalla
                     .StartPosition = FormStartPosition.CenterScreen
                     .ShowDialog()
+                    .Dispose()
                 End With
 
                 frmTalla = Nothing
