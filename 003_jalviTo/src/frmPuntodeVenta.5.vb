@@ -14,8 +14,8 @@ Partial Public Class frmPuntodeVenta
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Days the customer's oldest unpaid income invoice has been open. Returns 0 when there is none
-    ''' or the query throws, because the empty Catch leaves the function with Integer's default.
+    ''' Days the customer's oldest unpaid income invoice has been open. Returns 0 when there is none;
+    ''' a failing query raises its exception to the caller.
     ''' </summary>
     Private Function fnDiasVencidos(ByVal idCli As String) As Integer
 
@@ -31,7 +31,7 @@ Partial Public Class frmPuntodeVenta
                 Try
                     ' An invoice counts while Total exceeds what has been collected. For example,
                     ' unpaid invoices dated 3 and 40 days ago give 40.
-                    cmd.CommandText = "select  max(DATEDIFF(day, fecha, getdate())) from facturas F, Tipodocumento TD with (NOLOCK) Where (Total - dbo.fnFacturaTotalCobrado(idfactura) >0) and Estatus ='A' And F.idTipoDocumento=TD.idTipodocumento and TD.Tipocomprobante ='ingreso' AND idCliente = @idCliente"
+                    cmd.CommandText = "select  isNull(max(DATEDIFF(day, fecha, getdate())),0) from facturas F, Tipodocumento TD with (NOLOCK) Where (Total - dbo.fnFacturaTotalCobrado(idfactura) >0) and Estatus ='A' And F.idTipoDocumento=TD.idTipodocumento and TD.Tipocomprobante ='ingreso' AND idCliente = @idCliente"
                     cmd.Parameters.AddWithValue("@idCliente", idCli)
 
                     Dim _dd As Integer = cmd.ExecuteScalar
@@ -39,6 +39,7 @@ Partial Public Class frmPuntodeVenta
                     Return _dd
 
                 Catch ex As Exception
+                    Throw
                 Finally
                     If cnn.State = ConnectionState.Open Then cnn.Close()
                 End Try
@@ -68,6 +69,7 @@ Partial Public Class frmPuntodeVenta
                     Return _dd
 
                 Catch ex As Exception
+                    Throw
                 Finally
                     If cnn.State = ConnectionState.Open Then cnn.Close()
                 End Try

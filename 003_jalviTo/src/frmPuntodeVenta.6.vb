@@ -112,7 +112,14 @@ Partial Public Class frmPuntodeVenta
                 ' Credit days may arrive with decimals, so they are converted through Double
                 ' first. Zero means no overdue check.
                 Dim diasCredito As Integer = CInt(CDbl(arrDatosCliente(19)))
-                Dim diasVencidos As Integer = Me.fnDiasVencidos(arrDatosCliente(0))
+                Dim diasVencidos As Integer
+                ' A failed query stops the sale: it must not pass as a customer with no overdue days.
+                Try
+                    diasVencidos = Me.fnDiasVencidos(arrDatosCliente(0))
+                Catch ex As Exception
+                    ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    Exit Function
+                End Try
                 If diasCredito <> 0 Then 'valida si el cliente tiene días de credito
                     ' More overdue days than credit days stop the sale. Exit Function returns
                     ' False and nothing is saved.
