@@ -20,6 +20,7 @@ Partial Public Class frmPuntodeVenta
         Dim frmCobro As New frmCobroPuntoVenta(Me.txtTotal.Text.Replace("$", "").Replace(",", ""), Me.lblNombreCliente.Text)
         frmCobro.StartPosition = FormStartPosition.CenterScreen
         frmCobro.ShowDialog()
+        frmCobro.Dispose()
         If PagoCorrecto Then
 
             ' Only the first payment decides whether taxes are split out, and only when its form
@@ -473,6 +474,8 @@ Partial Public Class frmPuntodeVenta
                             If TipoComprobante = "egreso" Then
                                 Operacion = "Devolución en caja"
                             End If
+                            ' Returns keep the till's label too: the cash cut reads "Cobro en caja" and
+                            ' the -1 multiplier below takes them out.
                             cm.Parameters.AddWithValue("@Operacion", "Cobro en caja")
                             cm.Parameters.AddWithValue("@FechaCaja", FechaISOconHora(Format(fnFechaServidor(), "dd/MM/yyyyTHH:mm:ss")))
                             cm.Parameters.AddWithValue("@Importe", txtTotal.Text.Replace("$", "").Replace(",", ""))
@@ -524,7 +527,9 @@ Partial Public Class frmPuntodeVenta
                         vGuardar = True
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
-                        mTransaction.Rollback()
+                        If mTransaction.Connection IsNot Nothing Then
+                            mTransaction.Rollback()
+                        End If
                         vGuardar = False
                     Finally
                         If cn.State = ConnectionState.Open Then
