@@ -175,6 +175,7 @@ Partial Public Class frmPuntodeVenta
                         .Connection = Conn
                         .Connection.Open()
                         Using dr As SqlDataReader = .ExecuteReader()
+                            Dim cantidadesPorProducto As New Dictionary(Of Integer, Double)
                             Do While dr.Read
 
                                 Dim cantidad As Double = dr("Cantidad")
@@ -195,13 +196,17 @@ Partial Public Class frmPuntodeVenta
                                 Dim porcietps As String = dr("PorcientoIEPS")
                                 Dim exento As String = dr("Exento")
                                 arrDatosProducto = fnDatosProducto(dr("idProducto"))
+                                Dim idProd As Integer = dr("idProducto")
+                                Dim acumulado As Double = 0
+                                cantidadesPorProducto.TryGetValue(idProd, acumulado)
+                                acumulado += cantidad
+                                cantidadesPorProducto(idProd) = acumulado
                                 ' The line is refused only when element 16 of the product data is
-                                ' "1", the stored stock minus this line's quantity is below zero,
-                                ' and negative sales are off. Each line is checked against the
-                                ' stored stock alone, so quantities of a product repeated across
-                                ' lines are not summed. Lines added before the refused one are
-                                ' already in the grid when Limpiar is clicked.
-                                If arrDatosProducto(16) = "1" And Existencia - cantidad < 0 And ContaConfiguracion.PermiteVentaNegativos = 0 Then
+                                ' "1", the stored stock minus the quantity of this product so far
+                                ' is below zero, and negative sales are off. Quantities of a
+                                ' product repeated across lines are summed. Lines added before the
+                                ' refused one are already in the grid when Limpiar is clicked.
+                                If arrDatosProducto(16) = "1" And Existencia - acumulado < 0 And ContaConfiguracion.PermiteVentaNegativos = 0 Then
 
                                     ShowErrorMessage("No hay suficiente existencia para esta venta. Producto: " & dr("Producto"), DatosEmpresa.Nombre)
                                     btnLimpiar.PerformClick()
@@ -316,7 +321,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End Try
@@ -333,7 +338,7 @@ Partial Public Class frmPuntodeVenta
                 Using comm As New SqlCommand()
                     With comm
                         .CommandType = CommandType.Text
-                        .CommandText = "SELECT CD.idFacturaDetalle, CD.idProducto,CD.Cantidad, isnull(CD.FactorExistencia,0) as Factor " +
+                        .CommandText = "SELECT CD.idFacturaDetalle, CD.idProducto,CD.Cantidad, isnull(CD.FactorExistencia,1) as Factor " +
                         " FROM FacturasDetalle CD  with (NOLOCK) Where CD.idFactura = @idFact  "
                         .Parameters.AddWithValue("@idFact", idFact)
                         .Connection = Conn
@@ -352,8 +357,7 @@ Partial Public Class frmPuntodeVenta
                                 ExisFinal = DameExistencia(idProducto)
                                 ' FactorExistencia converts the invoiced quantity to stock units.
                                 ' Example: 3 units with factor 12 reverse 36, or -36 for an
-                                ' egreso. A null factor reads as 0 here, not 1 as in
-                                ' BuscarDetalles, so such lines post a zero adjustment.
+                                ' egreso. A null factor reads as 1, as in BuscarDetalles.
                                 cantidad *= factor
                                 ' An egreso added stock back when issued, so its cancellation is
                                 ' posted with the opposite sign. The comparison is case-sensitive.
@@ -376,7 +380,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End Try
@@ -416,7 +420,7 @@ Partial Public Class frmPuntodeVenta
                     End With
                 End Using
             Catch ex As Exception
-
+                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End Try
