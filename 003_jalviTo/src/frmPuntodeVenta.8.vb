@@ -167,6 +167,8 @@ Partial Public Class frmPuntodeVenta
                         ' Commit waits until the series, lot and size statements have all run, so
                         ' a failure in any of them also undoes the status change.
                         SqlTran.Commit()
+                        ' Only a committed cancellation writes its stock adjustment rows.
+                        CalcularExistenciaCancelaciones(txtidFactura.Text)
 
                         lblEstatus.Text = "Cancelada"
                         lblEstatus.BackColor = Me.BackColor
@@ -178,12 +180,10 @@ Partial Public Class frmPuntodeVenta
                         ' Any failure undoes every statement above, so the ticket keeps its
                         ' previous status and stock.
                         SqlTran.Rollback()
+                        datos.ShowErrorMessage("No se pudo cancelar el ticket: " & ex.Message, DatosEmpresa.Nombre)
                     Finally
                         If SqlConnectionCancelaTicket.State = ConnectionState.Open Then SqlConnectionCancelaTicket.Close()
                     End Try
-
-                    ' Runs after the transaction has ended, whether it committed or rolled back.
-                    CalcularExistenciaCancelaciones(txtidFactura.Text)
                 End Using
 
             Finally
@@ -221,6 +221,7 @@ Partial Public Class frmPuntodeVenta
                     .Connection.Open()
 
                     Using dr As SqlDataReader = .ExecuteReader
+                        Dim cantidadesPorProducto As New Dictionary(Of Integer, Double)
                         While dr.Read
                             Dim Cantidad As Double = dr("Cantidad")
                             Dim Existencia As Double = dr("Existencia")
@@ -250,10 +251,15 @@ Partial Public Class frmPuntodeVenta
                             Dim Exento As Double = dr("Exento")
 
                             arrDatosProducto = fnDatosProducto(CInt(dr("idProducto")))
+                            Dim acumulado As Double = 0
+                            cantidadesPorProducto.TryGetValue(CInt(dr("idProducto")), acumulado)
+                            acumulado += Cantidad
+                            cantidadesPorProducto(CInt(dr("idProducto"))) = acumulado
                             ' Stock is checked only when item 16 of the product data is "1" and
-                            ' negative sales are off. Existencia is 0 when null. Example:
+                            ' negative sales are off. Existencia is 0 when null. A product repeated
+                            ' across lines is checked with its quantities summed. Example:
                             ' Existencia 2, Cantidad 3 gives -1, and the sale is rejected.
-                            If arrDatosProducto(16) = "1" And Existencia - Cantidad < 0 And ContaConfiguracion.PermiteVentaNegativos = 0 Then
+                            If arrDatosProducto(16) = "1" And Existencia - acumulado < 0 And ContaConfiguracion.PermiteVentaNegativos = 0 Then
                                 datos.ShowErrorMessage("No hay suficiente existencia para esta venta. Producto: " & dr("Producto"), DatosEmpresa.Nombre)
                                 btnLimpiar.PerformClick()
                                 Exit Sub
@@ -277,6 +283,7 @@ Partial Public Class frmPuntodeVenta
                                 ' The dialog is modal, so the reader and connection stay open
                                 ' while serials are entered.
                                 frmDS.ShowDialog()
+                                frmDS.Dispose()
                                 frmDS = Nothing
                                 frm = Nothing
                             End If
@@ -290,7 +297,7 @@ Partial Public Class frmPuntodeVenta
                 End With
             End Using
         Catch ex As Exception
-
+            datos.ShowErrorMessage("Error al cargar el detalle de la cotización: " & ex.Message, DatosEmpresa.Nombre)
         Finally
             ' Also runs on the early Exit Sub above, so the connection is closed either way.
             If Cta_Productos.State = ConnectionState.Open Then Cta_Productos.Close()
