@@ -58,9 +58,10 @@ Public Class frmRecargaReferencia
             End If
         End If
 
+        If txtPrecio.Text = "" Then txtPrecio.Text = "0"
+
         If vidBolsa = 2 Then
 
-            If txtPrecio.Text = "" Then txtPrecio.Text = "0"
 
             If CDbl(txtPrecio.Text) = 0 Then
                 ClassDatos.datos.ShowErrorMessage("El importe no puede ser ceros.", DatosEmpresa.Nombre)
