@@ -92,6 +92,8 @@ Public Class frmRecargasRegistro
             Dim responseReader As New StreamReader(oHTTP_Response.GetResponseStream())
             ' GetResponseStream() nos descarga la respuesta a un Stream que leemos ahora...
             Dim fileString As String = responseReader.ReadToEnd()
+            responseReader.Close()
+            oHTTP_Response.Close()
 
             ' If the body does not deserialize as RecargaAltaUsuario, or its data is missing, the
             ' same text is parsed again as ErrorResponse so its message can be shown.
@@ -141,7 +143,7 @@ Public Class frmRecargasRegistro
                 oHTTP_Response.Close()
                 postStream.Close()
 
-            Catch ex As Exception
+            Catch ex As Exception When Not TypeOf ex Is SqlException
 
 
                 Dim roError As ErrorResponse = Newtonsoft.Json.JsonConvert.DeserializeObject(Of ErrorResponse)(fileString)
@@ -149,7 +151,7 @@ Public Class frmRecargasRegistro
             End Try
 
         Catch ex As Exception
-
+            ClassDatos.datos.ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
         Finally
             btnRegistrarCuenta.Cursor = Cursors.Default
         End Try
@@ -222,7 +224,7 @@ Public Class frmRecargasRegistro
 
 
                 Catch ex As Exception
-
+                    Throw
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
