@@ -88,13 +88,14 @@ Partial Public Class frmRecargasReporte
             postreqstream.Close()
             ' HTTP error statuses raise a WebException here, which reaches the Catch and shows its
             ' message.
-            Dim postresponse As WebResponse = postReq.GetResponse()
+            Using postresponse As WebResponse = postReq.GetResponse()
             If postresponse Is Nothing Then
                 datos.ShowErrorMessage("Problemas de conexión a internet.", DatosEmpresa.Nombre)
             Else
-                Dim postreqreader As New StreamReader(postresponse.GetResponseStream())
-
-                Dim readJson As String = postreqreader.ReadToEnd()
+                Dim readJson As String
+                Using postreqreader As New StreamReader(postresponse.GetResponseStream())
+                    readJson = postreqreader.ReadToEnd()
+                End Using
                 ' The service names this field with a space, which cannot match a property name,
                 ' so every occurrence of the key in the text is renamed to SaldoFinal before
                 ' deserializing; without it SaldoFinal stays empty.
@@ -110,6 +111,7 @@ Partial Public Class frmRecargasReporte
                     dgRecargaReporte.Rows.Add(row.TransID, row.Fecha, row.Carrier, row.Telefono, row.Folio, row.Status, row.Monto, row.Cargo, row.Abono, row.Bolsa, row.Comision, row.SaldoFinal)
                 Next row
             End If
+            End Using
         Catch ex As Exception
             datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
