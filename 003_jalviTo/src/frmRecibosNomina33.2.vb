@@ -48,7 +48,12 @@ Partial Public Class frmRecibosNomina33
                     folioInternoRecibo = CInt(NuevoFolio(5)) + 1   'este lleva la navegacion en los foliosInternos
 
                 End If
-                lstDatosRecibo = DameDatosRecibo(dgRecibos.Rows(a).Cells("idNominaMovimiento").Value)
+                Try
+                    lstDatosRecibo = DameDatosRecibo(dgRecibos.Rows(a).Cells("idNominaMovimiento").Value)
+                Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
+                    Continue For
+                End Try
 
                 lstDatosRecibo.Serie = NuevoFolio(3)
                 lstDatosRecibo.Folio = folioInternoRecibo

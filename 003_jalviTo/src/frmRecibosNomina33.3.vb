@@ -111,7 +111,7 @@ Partial Public Class frmRecibosNomina33
 
             Com.FormaPagoSpecified = True
             Com.FormaPago = "99"
-            Com.LugarExpedicion = DatosEmpresa.CodigoPostal
+            Com.LugarExpedicion = CP
             Com.MetodoPago = "PUE"
             Com.MetodoPagoSpecified = True
             Com.Moneda = "MXN"
@@ -144,6 +144,7 @@ Partial Public Class frmRecibosNomina33
                             End With
                         End Using
                     Catch ex As Exception
+                        Throw
                     Finally
                         If cn1.State = ConnectionState.Open Then cn1.Close()
                     End Try
@@ -235,9 +236,9 @@ Partial Public Class frmRecibosNomina33
     End Function
 
     ''' <summary>
-    ''' Loads one receipt via SPNominaRecibo. If there is no row, or any error occurs, the exception
-    ''' is swallowed and a TDatosRecibo is still returned, with every field not yet copied left at
-    ''' its default. Callers cannot tell a missing receipt from a failed read.
+    ''' Loads one receipt via SPNominaRecibo. If there is no row, a TDatosRecibo is still returned
+    ''' with every field left at its default. Any error while reading is passed on to the caller
+    ''' instead of returning a partially filled receipt.
     ''' </summary>
     Private Function DameDatosRecibo(idRecibo As String) As TDatosRecibo
         Dim vRecibo As New TDatosRecibo
@@ -326,6 +327,7 @@ Partial Public Class frmRecibosNomina33
                     End With
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
             End Try
@@ -352,10 +354,9 @@ Partial Public Class frmRecibosNomina33
                     RutaXml = dgRecibos.SelectedRows(i).Cells("RutaXML").Value
 
                     Dim rutaPdf As String = ""
-                    ' A case-sensitive replace of every ".xml" in the path, e.g. "recibos\A1.xml"
-                    ' becomes "recibos\A1.pdf". A path ending in ".XML" is left unchanged, so
-                    ' File.Exists would test the XML itself.
-                    rutaPdf = RutaXml.Replace(".xml", ".pdf")
+                    ' The file extension is replaced whatever its case, e.g. "recibos\A1.xml"
+                    ' or "recibos\A1.XML" becomes "recibos\A1.pdf".
+                    rutaPdf = Path.ChangeExtension(RutaXml, ".pdf")
 
                     Dim UUID As String = ""
                     UUID = dgRecibos.SelectedRows(i).Cells("UUID").Value
@@ -439,6 +440,7 @@ Partial Public Class frmRecibosNomina33
                         Dim f As New frmImprimirReciboNomina33(idNominaMovimiento, rutaPdf)
                         f.StartPosition = FormStartPosition.CenterScreen
                         f.ShowDialog()
+                        f.Dispose()
                         f = Nothing
                         GC.Collect()
                     End If
