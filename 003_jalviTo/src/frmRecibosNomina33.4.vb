@@ -44,6 +44,7 @@ Partial Public Class frmRecibosNomina33
                                 tran.Commit()
                             Catch ex As Exception
                                 tran.Rollback()
+                                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                             Finally
                                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
                             End Try
@@ -114,7 +115,9 @@ Partial Public Class frmRecibosNomina33
                                 End If
 
                             Catch ex As Exception
-                                tran.Rollback()
+                                If tran.Connection IsNot Nothing Then tran.Rollback()
+                                ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                                Return
                             Finally
                                 If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
                             End Try
@@ -217,7 +220,7 @@ Partial Public Class frmRecibosNomina33
                         ' SSL flag, 5 user, 6 password, 7 HTML body. An empty sender falls back to
                         ' the fixed account below.
                         If arrEmpresaMail(1) <> "" Then
-                            Dim correo As New MailMessage(arrEmpresaMail(1), eMail)
+                            Using correo As New MailMessage(arrEmpresaMail(1), eMail)
                             With correo
                                 .Bcc.Add("facturacion@proveedor.example")
                                 .Subject = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
@@ -241,7 +244,7 @@ Partial Public Class frmRecibosNomina33
                                     Return
                                 End If
                             End With
-                            Dim smtp As New SmtpClient
+                            Using smtp As New SmtpClient
                             smtp.Host = arrEmpresaMail(2)
                             smtp.Port = CInt(arrEmpresaMail(3))
                             smtp.EnableSsl = CBool(arrEmpresaMail(4))
@@ -252,10 +255,12 @@ Partial Public Class frmRecibosNomina33
                             Catch ex As SmtpException
                                 ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                             End Try
+                            End Using
+                            End Using
                         Else
                             ' The fallback account sends through port 587 with SSL and a fixed
                             ' body text.
-                            Dim mensaje As New MailMessage("facturacion@proveedor.example", eMail)
+                            Using mensaje As New MailMessage("facturacion@proveedor.example", eMail)
                             With mensaje
                                 .Subject = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
                                 .IsBodyHtml = True
@@ -276,7 +281,7 @@ Partial Public Class frmRecibosNomina33
                                     Return
                                 End If
                             End With
-                            Dim smtp As New SmtpClient
+                            Using smtp As New SmtpClient
                             smtp.Host = "smtp.gmail.com"
                             smtp.Port = 587
                             smtp.EnableSsl = True
@@ -287,6 +292,8 @@ Partial Public Class frmRecibosNomina33
                             Catch ex As SmtpException
                                 ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                             End Try
+                            End Using
+                            End Using
                         End If
                     End If
                 End If
