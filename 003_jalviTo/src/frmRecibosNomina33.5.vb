@@ -68,7 +68,7 @@ Partial Public Class frmRecibosNomina33
                 End If
             Catch ex As Exception
                 Exito = False
-                Errores = vTimbrado(0)
+                Errores = If(UUID <> "", UUID & ": " & ex.Message, vTimbrado(0))
                 datos.ShowErrorMessage(Errores, DatosEmpresa.Nombre)
             End Try
             If Exito = True Then
@@ -139,11 +139,12 @@ Partial Public Class frmRecibosNomina33
                                 .ExecuteNonQuery()
                             End With
                             ' The three statements are committed together; on failure they are
-                            ' rolled back, but Exito stays True.
+                            ' rolled back and Exito is set to False.
                             transaction.Commit()
                         Catch ex As Exception
-
+                            Exito = False
                             transaction.Rollback()
+                            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                         Finally
                             If con.State = ConnectionState.Open Then
                                 con.Close()
