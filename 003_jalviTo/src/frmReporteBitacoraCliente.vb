@@ -101,6 +101,7 @@ Public Class frmReporteBitacoraCliente
         Dim sRep As frmImprimirReporteBitacoraCliente = New frmImprimirReporteBitacoraCliente(fInicial, fFinal, Usu, cbCanal.SelectedValue, cbGiroComercial.SelectedValue)
         sRep.StartPosition = FormStartPosition.CenterScreen
         sRep.ShowDialog()
+        sRep.Dispose()
         sRep = Nothing
         GC.Collect()
     End Sub
