@@ -96,6 +96,7 @@ Public Class frmReporteBitacoraComisionista
         Dim frmImprimir As New frmImprimirReporteBitacoraComisionista(fInicial, fFinal, Usu)
         frmImprimir.StartPosition = FormStartPosition.CenterScreen
         frmImprimir.ShowDialog()
+        frmImprimir.Dispose()
         frmImprimir = Nothing
         GC.Collect()
     End Sub
