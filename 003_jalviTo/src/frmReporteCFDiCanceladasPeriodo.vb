@@ -117,6 +117,7 @@ Public Class frmReporteCFDiCanceladasPeriodo
         Dim showReporte As New frmImprimirReporteCFDiCanceladasPeriodo(fInicial, fFinal, TipoDoc)
         showReporte.StartPosition = FormStartPosition.CenterScreen
         showReporte.ShowDialog()
+        showReporte.Dispose()
         showReporte = Nothing
         GC.Collect()
     End Sub
@@ -124,6 +125,7 @@ Public Class frmReporteCFDiCanceladasPeriodo
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         ' Index 0 is clver and index 1 is clAcuseSAT. The designer columns come before the
         ' generated ones, and user reordering changes only DisplayIndex, not ColumnIndex.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             Dim rowIndex As Integer = e.RowIndex
             Dim ruta As String = sender.Rows(rowIndex).Cells("RutaXML").Value
@@ -140,7 +142,7 @@ Public Class frmReporteCFDiCanceladasPeriodo
             Dim uuid As String
             Dim r As DataGridViewRow
             For Each r In dgFacturas.SelectedRows
-                Dim rowIndex As Integer = e.RowIndex
+                Dim rowIndex As Integer = r.Index
                 uuid = sender.Rows(rowIndex).Cells("UUID").Value
                 ' An empty UUID means the invoice was never stamped; Nothing also compares equal
                 ' to "" here.
