@@ -436,8 +436,8 @@ Partial Public Class frmFacturaMasivaGAS
                                 arrPlantilla(0) = reader.Item("idPlantillaFactura")
                                 arrPlantilla(1) = reader.Item("idFormaPago")
                                 arrPlantilla(2) = reader.Item("idMetodoPago")
-                                arrPlantilla(3) = reader.Item("idCondicionesPago")
-                                arrPlantilla(4) = reader.Item("CondicionesPago")
+                                arrPlantilla(3) = reader.Item("idCondicionesPago").ToString
+                                arrPlantilla(4) = reader.Item("CondicionesPago").ToString
                                 arrPlantilla(5) = reader.Item("idUsoCFDi")
                             End If
                         End Using
