@@ -127,8 +127,8 @@ Partial Public Class frmFacturaMasiva
 
     ''' <summary>
     ''' Returns an 11-slot array whose slots 0 to 9 start as "0". When the procedure returns no row
-    ''' or throws, they stay "0", and callers treat slot 0 = "0" as "no folio row". Only the first
-    ''' row is read. Slot 5 holds UltimoFolioUsado.
+    ''' or throws, they stay "0", and callers treat slot 0 = "0" as "no folio row"; a throw puts its
+    ''' message in slot 10. Only the first row is read. Slot 5 holds UltimoFolioUsado.
     ''' </summary>
     Private Function fnFolioDocumento(ByVal idTipoDoc As Integer, ByVal vSerie As String) As String()
 
@@ -170,6 +170,7 @@ Partial Public Class frmFacturaMasiva
 
                 End Using
             Catch ex As Exception
+                vFD(10) = ex.Message
             Finally
                 If cnnFD.State = ConnectionState.Open Then cnnFD.Close()
 
@@ -252,7 +253,9 @@ Partial Public Class frmFacturaMasiva
                 Dim ArchivoXML As String = dgDetalle.Rows(i).Cells("clRutaXML").Value
 
                 If EsCFD = True Then
-                    CrearArchivoXML(ArchivoXML, ld_Id, folio, serie, dgDetalle.Rows(i).Cells("clRFC").Value, dgDetalle.Rows(i).Cells("clNombre").Value, arrDatosPlantilla)
+                    If Not CrearArchivoXML(ArchivoXML, ld_Id, folio, serie, dgDetalle.Rows(i).Cells("clRFC").Value, dgDetalle.Rows(i).Cells("clNombre").Value, arrDatosPlantilla) Then
+                        Continue For
+                    End If
                     Dim vCadenaOriginal As String
                     Dim Archivoxslt1 As String
 
@@ -275,8 +278,8 @@ Partial Public Class frmFacturaMasiva
                                 .Connection = sqlcon
                                 .CommandType = CommandType.Text
                                 Try
-                                    ' A failed update is ignored, and stamping still goes
-                                    ' ahead for this row.
+                                    ' A failed update is reported, and this row is not
+                                    ' stamped.
                                     .CommandText = "Update Facturas Set CadenaOriginal = @CadenaOriginal, SelloDigital = @SelloDigital Where idFactura = @idFactura"
                                     .Parameters.AddWithValue("@CadenaOriginal", vCadenaOriginal)
                                     .Parameters.AddWithValue("@SelloDigital", sellooo)
@@ -284,6 +287,8 @@ Partial Public Class frmFacturaMasiva
                                     .ExecuteNonQuery()
 
                                 Catch ex As Exception
+                                    MessageBox.Show(ex.Message)
+                                    Continue For
 
                                 Finally
                                     If sqlcon.State = ConnectionState.Open Then
@@ -320,6 +325,7 @@ Partial Public Class frmFacturaMasiva
                                 .ExecuteNonQuery()
 
                             Catch ex As Exception
+                                MessageBox.Show(ex.Message)
 
                             Finally
                                 If sqlcon.State = ConnectionState.Open Then
@@ -333,6 +339,9 @@ Partial Public Class frmFacturaMasiva
 
             End If
         Next
+        If EsCFD = True AndAlso File.Exists(RutaAplicacion & "pkey.key.pem") Then
+            File.Delete(RutaAplicacion & "pkey.key.pem")
+        End If
         If Not EsCFD Then
             ShowMessage("Documentos creados correctamente", DatosEmpresa.Nombre)
         End If
@@ -432,12 +441,13 @@ Partial Public Class frmFacturaMasiva
                                         generaImagenEncoder(vRFC, Total, UUIDF, vSello)
 
                                         ' The QR image is saved before ImprimirCFDI runs for
-                                        ' this row. Any failure in this block is ignored, and
+                                        ' this row. A failure in this block is reported, and
                                         ' the row is printed anyway.
                                         guardaarchivoEnBD(imagen, vidFactura)
 
 
                                     Catch ex As Exception
+                                        MessageBox.Show(ex.Message)
 
                                     Finally
                                         If sqlcon.State = ConnectionState.Open Then
@@ -512,8 +522,8 @@ Partial Public Class frmFacturaMasiva
                                 arrPlantilla(0) = reader.Item("idPlantillaFactura")
                                 arrPlantilla(1) = reader.Item("idFormaPago")
                                 arrPlantilla(2) = reader.Item("idMetodoPago")
-                                arrPlantilla(3) = reader.Item("idCondicionesPago")
-                                arrPlantilla(4) = reader.Item("CondicionesPago")
+                                arrPlantilla(3) = reader.Item("idCondicionesPago").ToString
+                                arrPlantilla(4) = reader.Item("CondicionesPago").ToString
                                 arrPlantilla(5) = reader.Item("idUsoCFDi")
                             End If
                         End Using
@@ -631,6 +641,10 @@ Partial Public Class frmFacturaMasiva
         Dim Folio As Integer = 0
 
         arrFolioDocumento = fnFolioDocumento(cbTipoDocumento.SelectedValue, vSerie)
+        If arrFolioDocumento(10) IsNot Nothing Then
+            MessageBox.Show(arrFolioDocumento(10))
+            Return 0
+        End If
 
         If Not arrFolioDocumento(0) = "0" Then
             Folio = CInt(arrFolioDocumento(5)) + 1
@@ -739,6 +753,7 @@ Partial Public Class frmFacturaMasiva
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Transaction.Rollback()
+                    idFact = 0
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
@@ -1029,7 +1044,8 @@ Partial Public Class frmFacturaMasiva
                     End With
                 End Using
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Return False
             Finally
                 If sqlcon.State = ConnectionState.Open Then
                     sqlcon.Close()
