@@ -238,6 +238,7 @@ Partial Public Class frmFacturaRestaurant33
         Dim frmMail As New frmMailRestaurant33(txtRutaXML.Text)
         frmMail.StartPosition = FormStartPosition.CenterScreen
         frmMail.ShowDialog()
+        frmMail.Dispose()
         frmMail = Nothing
         GC.Collect()
     End Sub
@@ -309,10 +310,9 @@ Partial Public Class frmFacturaRestaurant33
         Dim idCte As Integer
         Try
             i = e.RowIndex
-            ' The id is read before the row check. A header click (RowIndex -1) throws here, and
-            ' the Catch asks for a customer.
-            idCte = sender.Rows(i).Cells("idCliente").Value
+            ' The id is read only for a data row, so a header click (RowIndex -1) is ignored.
             If i >= 0 Then
+                idCte = sender.Rows(i).Cells("idCliente").Value
                 txtCodigoCliente.Text = sender.Rows(i).Cells("RFC").Value
                 arrDatosCliente = fnDatosCliente(idCte)
             End If
