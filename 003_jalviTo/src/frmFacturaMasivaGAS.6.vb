@@ -126,6 +126,8 @@ Partial Public Class frmFacturaMasivaGAS
                                 tran.Commit()
                             Catch ex As Exception
                                 tran.Rollback()
+                                Datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                                vUUID = ""
                                 Exit Try
                             Finally
                                 If cnn.State = ConnectionState.Open Then cnn.Close()
@@ -141,7 +143,8 @@ Partial Public Class frmFacturaMasivaGAS
         frmPrincipal.Text = MensajeTimbresPrincipal(DatosEmpresa.esDEMO)
         Cursor.Current = Cursors.Default
         ' Returns the UUID on success, the service's element 0 when reading the result threw, and
-        ' an empty string when no UUID came back. The early exits above return Nothing.
+        ' an empty string when no UUID came back or it could not be stored. The early exits above
+        ' return Nothing.
         Return vUUID
     End Function
 
