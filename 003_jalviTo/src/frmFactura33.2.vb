@@ -74,13 +74,16 @@ Partial Public Class frmFactura33
             If arrDatosProducto(44) = "1" Then
                 dgDetalle.Columns("clPredial").Visible = True
             End If
-            ' The product/service key is demanded only when TipoComprobante33 is set.
+            ' The product/service key is demanded only when TipoComprobante33 is set. After the
+            ' capture dialog the key is read again, and the add stops if it is still missing.
             If arrDatosProducto(24) = "" And Not TipoComprobante33 = "" Then
                 ShowErrorMessage("Capture clave de productos y servicios.", DatosEmpresa.Nombre)
                 Dim vForm As New frmCapturaClaveProdServ(arrDatosProducto(0), arrDatosProducto(3))
                 vForm.StartPosition = FormStartPosition.CenterScreen
                 vForm.ShowDialog()
                 vForm = Nothing
+                arrDatosProducto(24) = fnDatosProducto(arrDatosProducto(0))(24)
+                If arrDatosProducto(24) = "" Then Exit Sub
             End If
             If arrDatosProducto(27) = "I" Then
                 ShowErrorMessage("El concepto no tiene Unidad de medida correcta.", DatosEmpresa.Nombre)
