@@ -417,6 +417,8 @@ Public Class FacturasVariantesTests
                               FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick())
                               Dim idFactura As Integer = CInt(frm.dgDetalle.Rows(0).Cells("clidFactura").Value)
                               Assert.Equal(450.5D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              ' The template has no payment condition; its CFDI use still reaches the invoice.
+                              Assert.Equal("G03", CStr(fac.Leer("SELECT usoCFDi FROM Facturas WHERE idFactura = @p0", idFactura)))
                               frm.chkTodos.Checked = True
                               FacturacionTests.Manejador(frm, "chkTodos_Click", EventArgs.Empty, frm.chkTodos)
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
