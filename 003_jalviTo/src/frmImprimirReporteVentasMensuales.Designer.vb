@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteVentasMensuales
         Me.Controls.Add(Me.crVentasMensuales)
         Me.Name = "frmImprimirReporteVentasMensuales"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Salidas de almacén"
+        Me.Text = "Ventas mensuales"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 
