@@ -35,11 +35,24 @@ Public Class frmImprimirChecador
         End Using
         Dim rptDocument As New crChecador
         rptDocument.SetDataSource(dts.Tables("SPChecador"))
+        Dim rptAnterior As ReportDocument = TryCast(crReporteChecador.ReportSource, ReportDocument)
         crReporteChecador.ReportSource = rptDocument
+        If rptAnterior IsNot Nothing Then
+            rptAnterior.Close()
+            rptAnterior.Dispose()
+        End If
     End Sub
 
     Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
         Me.Close()
     End Sub
 
+    Private Sub frmImprimirChecador_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crReporteChecador.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crReporteChecador.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
