@@ -37,4 +37,13 @@ Public Class frmImprimirCodigoBarrasTallasColores
             crCodigoBarras.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirCodigoBarrasTallasColores_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crCodigoBarras.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crCodigoBarras.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
