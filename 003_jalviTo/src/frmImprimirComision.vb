@@ -35,4 +35,13 @@ Public Class frmImprimirComision
             crFactura.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirComision_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crFactura.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crFactura.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
