@@ -157,4 +157,13 @@ Public Class frmImprimirCorteZTicket
     Private Sub crCorteZTicket_Load(sender As System.Object, e As System.EventArgs) Handles crCorteZTicket.Load
 
     End Sub
+
+    Private Sub frmImprimirCorteZTicket_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crCorteZTicket.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crCorteZTicket.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
