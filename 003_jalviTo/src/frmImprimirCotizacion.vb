@@ -73,4 +73,13 @@ Public Class frmImprimirCotizacion
             If Not (Sql_Command Is Nothing) Then Sql_Command.Dispose()
         End Try
     End Sub
+
+    Private Sub frmImprimirCotizacion_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crCotizacion.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            crCotizacion.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
