@@ -31,4 +31,13 @@ Public Class frmImprimirDevolucion
 
         End Using
     End Sub
+
+    Private Sub frmImprimirDevolucion_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crCompra.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            crCompra.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
