@@ -79,4 +79,12 @@ Public Class frmImprimirFactura33
         End If
     End Sub
 
+    Private Sub frmImprimirFactura33_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crFactura.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crFactura.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
