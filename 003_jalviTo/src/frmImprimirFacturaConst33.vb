@@ -107,4 +107,12 @@ Public Class frmImprimirFacturaConst33
 
     End Sub
 
+    Private Sub frmImprimirFacturaConst33_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crFacturaConst.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crFacturaConst.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
