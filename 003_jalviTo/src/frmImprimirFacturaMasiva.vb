@@ -122,8 +122,7 @@ Public Class frmImprimirFacturaMasiva
                     cr.Export()
                 End If
             End If
-            ' This drops only the local reference; the object behind FormatoCFDi is not disposed
-            ' here.
+            ' This drops only the local reference; the report is released when the form closes.
             cr = Nothing
         End Using
         ' The form closes as soon as Load finishes, so it serves only to produce the PDF.
@@ -132,6 +131,12 @@ Public Class frmImprimirFacturaMasiva
     End Sub
 
     Private Sub frmImprimirFactura33_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crFactura.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        crFactura.ReportSource = Nothing
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
         crFactura.Dispose()
     End Sub
 End Class
