@@ -52,4 +52,13 @@ Public Class frmImprimirInventarioconExistencias
 
         End Using
     End Sub
+
+    Private Sub frmImprimirInventarioconExistencias_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crInventarioConExistencias.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            crInventarioConExistencias.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
