@@ -131,4 +131,12 @@ Public Class frmImprimirMovimientosProducto
         End If
     End Sub
 
+    Private Sub frmImprimirMovimientosProducto_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crMovimientosProducto.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crMovimientosProducto.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
