@@ -145,4 +145,12 @@ Public Class frmImprimirOrdenCompra
         End If
     End Sub
 
+    Private Sub frmImprimirOrdenCompra_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crOrdenCompra.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crOrdenCompra.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
