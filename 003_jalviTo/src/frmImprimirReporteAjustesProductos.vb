@@ -132,4 +132,13 @@ Public Class frmImprimirReporteAjustesProductos
             Report.Export(ExportOptions)
         End If
     End Sub
+
+    Private Sub frmImprimirReporteAjustesProductos_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crVentasPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crVentasPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
