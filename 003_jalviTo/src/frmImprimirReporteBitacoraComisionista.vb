@@ -26,4 +26,13 @@ Public Class frmImprimirReporteBitacoraComisionista
             crReporte.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteBitacoraComisionista_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(crReporte.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            crReporte.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
