@@ -106,4 +106,13 @@ Public Class frmImprimirReporteCFDiCanceladasPeriodo
             rptDoc.Export(exportOpts)
         End If
     End Sub
+
+    Private Sub frmImprimirReporteCFDiCanceladasPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crCancelacionesPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crCancelacionesPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
