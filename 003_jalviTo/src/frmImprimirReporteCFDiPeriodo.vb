@@ -138,4 +138,12 @@ Public Class frmImprimirReporteCFDiPeriodo
         End If
     End Sub
 
+    Private Sub frmImprimirReporteCFDiPeriodo_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crVentasPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crVentasPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
