@@ -114,4 +114,13 @@ Public Class frmImprimirReporteComisionesPagadas
             cryrpt.Export(CrExportOptions)
         End If
     End Sub
+
+    Private Sub frmImprimirReporteComisionesPagadas_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(crVentasPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            crVentasPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
