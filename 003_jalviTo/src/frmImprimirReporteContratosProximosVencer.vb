@@ -104,4 +104,13 @@ Public Class frmImprimirReporteContratosProximosVencer
             reportDoc.Export(expOpts)
         End If
     End Sub
+
+    Private Sub frmImprimirReporteContratosProximosVencer_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As ReportDocument = TryCast(Me.crCotizacionesPeriodo.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crCotizacionesPeriodo.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
