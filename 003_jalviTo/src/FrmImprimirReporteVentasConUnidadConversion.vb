@@ -58,6 +58,15 @@ Public Class frmImprimirReporteVentasConUnidadConversion
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteVentasConUnidadConversion_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crVentasProductosUnidadConversion.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crVentasProductosUnidadConversion.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Adds a copy of the viewer's export button at the front of its toolbar, wired to the PDF-only
     ''' export, and then hides the built-in button.
