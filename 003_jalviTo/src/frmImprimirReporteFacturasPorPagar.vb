@@ -37,4 +37,13 @@ Public Class frmImprimirReporteFacturasPorPagar
             crFacturasPorPagar.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteFacturasPorPagar_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crFacturasPorPagar.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crFacturasPorPagar.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 End Class
