@@ -80,6 +80,15 @@ Public Class frmImprimirReporteInventariosInventarioGeneral
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteInventariosInventarioGeneral_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crInventarios.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crInventarios.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Maps Nothing, "" and "NULL" to DBNull.Value, ignoring letter case and surrounding spaces.
     ''' Any other value is returned as given, untrimmed. For example, " null " gives DBNull, while "
