@@ -44,6 +44,15 @@ Public Class frmImprimirReporteInventariosInventarioKardex
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteInventariosInventarioKardex_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crKardex.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crKardex.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Copies the button with ImageIndex 8 to the front of the viewer's toolbar, wired to PDF
     ''' export, and then hides the viewer's own export button even if no match is found.
