@@ -53,4 +53,13 @@ Public Class frmImprimirReporteMejoresClientes
         End Using
 
     End Sub
+
+    Private Sub frmImprimirReporteMejoresClientes_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crPedidosPeriodo.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crPedidosPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 End Class
