@@ -54,4 +54,13 @@ Public Class frmImprimirReporteMovimientoProductos
             crMovimientoProductos.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteMovimientoProductos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crMovimientoProductos.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crMovimientoProductos.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 End Class
