@@ -49,6 +49,15 @@ Public Class frmImprimirReporteNominaFechaPago
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteNominaFechaPago_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crRecibosFechaPago.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crRecibosFechaPago.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     Private Sub ChangeExportButton()
         For Each ctl As Control In Me.crRecibosFechaPago.Controls
             If TypeOf (ctl) Is ToolStrip Then
