@@ -47,6 +47,15 @@ Public Class frmImprimirReporteNotasCreditoCanceladasPeriodo
         End Using
     End Sub
 
+    Private Sub frmImprimirReporteNotasCreditoCanceladasPeriodo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crCancelacionesPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crCancelacionesPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Puts a PDF-only button at the start of the viewer toolbar, copying the look of the export
     ''' button, then hides the original.
