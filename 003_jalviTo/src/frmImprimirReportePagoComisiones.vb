@@ -47,6 +47,15 @@ Public Class frmImprimirReportePagoComisiones
         End Using
     End Sub
 
+    Private Sub frmImprimirReportePagoComisiones_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
 
     Private Sub ChangeExportButton()
 
