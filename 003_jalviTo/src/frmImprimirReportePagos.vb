@@ -64,6 +64,15 @@ Public Class frmImprimirReportePagos
         End Using
     End Sub
 
+    Private Sub frmImprimirReportePagos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crPagos.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crPagos.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Same replacement as in frmImprimirReporteCobros. The button matched by image index gets a
     ''' copy that runs Export_Click, and the old one is hidden even when nothing matches.
