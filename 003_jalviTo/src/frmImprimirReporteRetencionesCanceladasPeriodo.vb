@@ -58,6 +58,15 @@ Public Class frmImprimirReporteRetencionesCanceladasPeriodo
             Me.crVentasPeriodo.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteRetencionesCanceladasPeriodo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
     'Carga Boton Exportar
     Private Sub ChangeExportButton()
         ' Puts a copy of the first ToolStripButton whose ImageIndex is 8 at the left of the viewer
