@@ -31,4 +31,13 @@ Public Class frmImprimirReportefacturasProveedor
             crFacturasProveedor.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirReportefacturasProveedor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crFacturasProveedor.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crFacturasProveedor.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 End Class
