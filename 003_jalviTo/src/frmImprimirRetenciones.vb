@@ -50,4 +50,13 @@ Partial Public Class frmImprimirRetenciones
         End If
     End Sub
 
+    Private Sub frmImprimirRetenciones_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As ReportDocument = TryCast(Me.crRetencion.ReportSource, ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crRetencion.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
+
 End Class
