@@ -26,4 +26,13 @@ Public Class frmImprimirViaticoObra
             crViaticos.Show()
         End Using
     End Sub
+
+    Private Sub frmImprimirViaticoObra_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crViaticos.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crViaticos.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 End Class
