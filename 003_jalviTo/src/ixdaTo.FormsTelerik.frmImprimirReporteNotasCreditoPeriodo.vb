@@ -94,6 +94,15 @@ Public Class frmImprimirReporteNotasCreditoPeriodo
 
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteNotasCreditoPeriodo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVentasPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crVentasPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
     ''' <summary>
     ''' Puts a copy of the viewer's export button (matched by image index 8) at the front of its
     ''' tool strip, wired to the PDF-only save dialog.
