@@ -78,6 +78,15 @@ Public Class frmImprimirReportePedidosPeriodo
 
         End Using
     End Sub
+
+    Private Sub frmImprimirReportePedidosPeriodo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crPedidosPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crPedidosPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
     ''' <summary>
     ''' Swaps the viewer's own export button for a copy that opens a PDF save dialog. The original
     ''' is hidden even if no match was found.
