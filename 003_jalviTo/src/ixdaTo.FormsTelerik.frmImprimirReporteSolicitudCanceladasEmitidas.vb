@@ -69,6 +69,15 @@ Public Class frmImprimirReporteSolicitudCanceladasEmitidas
 
         End Using
     End Sub
+
+    Private Sub frmImprimirReporteSolicitudCanceladasEmitidas_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim lo_Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crCancelacionesPeriodo.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If lo_Reporte IsNot Nothing Then
+            Me.crCancelacionesPeriodo.ReportSource = Nothing
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
     ''' <summary>
     ''' Adds a copy of the export button (image index 8) routed to Export_Click, then hides the
     ''' viewer's own export button.
