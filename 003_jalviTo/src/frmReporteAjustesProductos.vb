@@ -54,6 +54,7 @@ Public Class frmReporteAjustesProductos
         Dim frm As New frmImprimirReporteAjustesProductos(fInicial, fFinal, CStr(Val(CStr(cbOperacion.SelectedValue))))
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
