@@ -78,6 +78,7 @@ Public Class frmReporteCFDiPagos
 
                 Frmf.StartPosition = FormStartPosition.CenterScreen
                 Frmf.ShowDialog()
+                Frmf.Dispose()
                 Frmf = Nothing
                 GC.Collect()
                 ' Shown only after the invoice window is closed.
@@ -97,6 +98,7 @@ Public Class frmReporteCFDiPagos
 
             Frmf.StartPosition = FormStartPosition.CenterScreen
             Frmf.ShowDialog()
+            Frmf.Dispose()
             Frmf = Nothing
             GC.Collect()
 
