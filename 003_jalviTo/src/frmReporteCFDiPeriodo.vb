@@ -244,8 +244,9 @@ Public Class frmReporteCFDiPeriodo
         Dim f As New frmImprimirReporteCFDiPeriodo(fInicial, fFinal, TipoDoc, Comisionista, FolioInicial, FolioFinal, cbCondicionesPago.SelectedValue, idUsuarioB, strFolio)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
-        ' The reference is released after the modal dialog closes, and a collection is forced to
-        ' free the form.
+        f.Dispose()
+        ' The modal dialog is disposed once it closes, then the reference is released and a
+        ' collection is forced.
         f = Nothing
         'Aqui se libera la memoria que tomo el formulario
         GC.Collect()
@@ -279,6 +280,7 @@ Public Class frmReporteCFDiPeriodo
                 Dim f As New frmVisualizarFactura(CInt(idFactura))
                 f.StartPosition = FormStartPosition.CenterScreen
                 f.ShowDialog()
+                f.Dispose()
                 f = Nothing
                 'Aqui se libera la memoria que tomo el formulario
                 GC.Collect()
@@ -343,6 +345,7 @@ Public Class frmReporteCFDiPeriodo
             Dim frm As New frmMailZIP(arc)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             'Aqui se libera la memoria que tomo el formulario
             GC.Collect()
@@ -368,6 +371,7 @@ Public Class frmReporteCFDiPeriodo
             Dim f As New frmReporteCFDiPagos(CInt(dgFacturas.Rows(rowindex).Cells("idFactura").Value))
             f.StartPosition = FormStartPosition.CenterScreen
             f.ShowDialog()
+            f.Dispose()
             f = Nothing
             'Aqui se libera la memoria que tomo el formulario
             GC.Collect()
