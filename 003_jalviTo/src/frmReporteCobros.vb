@@ -198,6 +198,7 @@ Public Class frmReporteCobros
         Dim frm As New frmImprimirReporteCobros(fInicial, fFinal, FormaPago, txtNumDoc.Text, Filtro, Comisionista, TipoDocumento, CuentaBanco, cbCondicionesPago.SelectedValue, vidCliente, idUsuario, Cobrador)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
