@@ -144,6 +144,7 @@ Public Class frmReporteCobrosPuntoVenta
         Dim x As New frmImprimirReporteCobros(fInicial, fFinal, FormaPago, txtNumDoc.Text, Filtro, Comisionista, TipoDocumento, CuentaBanco, 0, 0, 0, 0)
         x.StartPosition = FormStartPosition.CenterScreen
         x.ShowDialog()
+        x.Dispose()
         x = Nothing
 
         GC.Collect()
