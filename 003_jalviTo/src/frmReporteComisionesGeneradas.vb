@@ -66,6 +66,7 @@ Public Class frmReporteComisionesGeneradas
         Dim frm As New frmImprimirReporteComisionesGeneradas(fInicial, fFinal, CStr(l_idCom), CStr(fnUsuarioReporte()))
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
