@@ -112,6 +112,7 @@ Public Class frmReporteComisionesPagadas
         Dim frm As New frmImprimirReporteComisionesPagadas(Me.fInicial, Me.fFinal, Me.l_idCom, idUsu)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
