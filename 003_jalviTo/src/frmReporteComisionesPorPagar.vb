@@ -110,6 +110,7 @@ Public Class frmReporteComisionesPorPagar
         Dim l_facturas As New frmImprimirReporteComisionesPorPagar(fInicial, fFinal, CStr(l_idCom), CStr(idUsuario))
         l_facturas.StartPosition = FormStartPosition.CenterScreen
         l_facturas.ShowDialog()
+        l_facturas.Dispose()
         l_facturas = Nothing
         GC.Collect()
     End Sub
@@ -209,6 +210,7 @@ Public Class frmReporteComisionesPorPagar
             Dim l_Fac As New frmBuscarFacturaDetalle33(CInt(idFac))
             l_Fac.StartPosition = FormStartPosition.CenterScreen
             l_Fac.ShowDialog()
+            l_Fac.Dispose()
             l_Fac = Nothing
             GC.Collect()
         End If
