@@ -91,6 +91,7 @@ Public Class frmReporteComprasMensuales
         Dim FrmS As New frmImprimirReporteComprasMensuales(fInicial, fFinal, cbTipoProducto.SelectedValue, cbAlmacen.SelectedValue)
         FrmS.StartPosition = FormStartPosition.CenterScreen
         FrmS.ShowDialog()
+        FrmS.Dispose()
         FrmS = Nothing
         GC.Collect()
     End Sub
