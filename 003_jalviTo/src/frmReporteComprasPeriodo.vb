@@ -111,6 +111,7 @@ Public Class frmReporteComprasPeriodo
         Dim infrmReporte As New frmImprimirReporteComprasPeriodo(fInicial, fFinal, TipoDoc)
         infrmReporte.StartPosition = FormStartPosition.CenterScreen
         infrmReporte.ShowDialog()
+        infrmReporte.Dispose()
         infrmReporte = Nothing
         GC.Collect()
     End Sub
@@ -144,6 +145,7 @@ Public Class frmReporteComprasPeriodo
                 Dim infrmReporte As New frmImprimirCompra(CInt(idCompra), PDFPath)
                 infrmReporte.StartPosition = FormStartPosition.CenterScreen
                 infrmReporte.ShowDialog()
+                infrmReporte.Dispose()
                 infrmReporte = Nothing
                 GC.Collect()
             Else
