@@ -119,6 +119,7 @@ Public Class frmReporteComprasPorPagar
         Dim oForm As New frmImprimirReporteComprasPorPagar(fInicial, fFinal, TipoDoc, USU)
         oForm.StartPosition = FormStartPosition.CenterScreen
         oForm.ShowDialog()
+        oForm.Dispose()
         oForm = Nothing
         GC.Collect()
     End Sub
@@ -204,6 +205,7 @@ Public Class frmReporteComprasPorPagar
                 Dim oform As New frmImprimirCompra(CInt(idCompra), RepositorioXML)
                 oform.StartPosition = FormStartPosition.CenterScreen
                 oform.ShowDialog()
+                oform.Dispose()
                 oform = Nothing
                 GC.Collect()
             Else
@@ -254,6 +256,7 @@ Public Class frmReporteComprasPorPagar
             Dim oForm As New frmCambiarTipoGasto(idCompras)
             oForm.StartPosition = FormStartPosition.CenterScreen
             oForm.ShowDialog()
+            oForm.Dispose()
             oForm = Nothing
             GC.Collect()
         End If
