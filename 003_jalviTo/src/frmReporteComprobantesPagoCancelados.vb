@@ -99,6 +99,7 @@ Public Class frmReporteComprobantesPagoCancelados
         frm = New frmImprimirReporteComprobantesPagoEmitidosYCancelados(fInicial, fFinal, "C")
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -122,6 +123,7 @@ Public Class frmReporteComprobantesPagoCancelados
                 frmFactura = New frmVisualizarFactura(idFactura)
                 frmFactura.StartPosition = FormStartPosition.CenterScreen
                 frmFactura.ShowDialog()
+                frmFactura.Dispose()
                 frmFactura = Nothing
                 GC.Collect()
 
