@@ -108,6 +108,7 @@ Public Class frmReporteComprobantesPagoEmitidos
         Dim frm As New frmImprimirReporteComprobantesPagoEmitidosYCancelados(fInicial, fFinal, "A")
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
 
@@ -132,6 +133,7 @@ Public Class frmReporteComprobantesPagoEmitidos
                 Dim frmFatura As New frmVisualizarFactura(numFactura)
                 frmFatura.StartPosition = FormStartPosition.CenterScreen
                 frmFatura.ShowDialog()
+                frmFatura.Dispose()
                 frmFatura = Nothing
                 GC.Collect()
                 datos.ShowErrorMessage("Imprima la factura para generer el archivo pdf.", DatosEmpresa.Nombre)
