@@ -93,6 +93,7 @@ Public Class frmReporteComprobantesPagoPendientes
                 Dim form As New frmVisualizarFactura(idFactura)
                 form.StartPosition = FormStartPosition.CenterScreen
                 form.ShowDialog()
+                form.Dispose()
                 form = Nothing
                 GC.Collect()
                 datos.ShowErrorMessage("Imprima la factura para generer el archivo pdf.", DatosEmpresa.Nombre)
@@ -143,6 +144,7 @@ Public Class frmReporteComprobantesPagoPendientes
         Dim form As New frmCrearComplementoPagosCobros(DatosFactura, DatosComplemento)
         form.StartPosition = FormStartPosition.CenterScreen
         form.ShowDialog()
+        form.Dispose()
         form = Nothing
         GC.Collect()
         ' Searching again refreshes the list, so an invoice whose balance was just covered can
