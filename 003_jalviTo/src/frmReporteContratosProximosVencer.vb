@@ -81,6 +81,7 @@ Public Class frmReporteContratosProximosVencer
         Dim f As New frmImprimirReporteContratosProximosVencer(fInicial, fFinal)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
