@@ -84,6 +84,7 @@ Public Class frmReporteCostoDeLoComprado
         Dim frmImprimirReporte As New frmImprimirReporteCostoDeLoComprado(fInicial, fFinal, cbTipoProducto.SelectedValue, cbAlmacen.SelectedValue)
         frmImprimirReporte.StartPosition = FormStartPosition.CenterScreen
         frmImprimirReporte.ShowDialog()
+        frmImprimirReporte.Dispose()
         frmImprimirReporte = Nothing
         GC.Collect()
     End Sub
