@@ -175,6 +175,7 @@ Public Class frmReporteCostoDeLoVendido
         Dim f As New frmImprimirReporteCostoDeLoVendido(fInicial, fFinal, vFamilia, CInt(vGanancia), vAlmacen, vVendedor, vfacturas)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
