@@ -186,6 +186,7 @@ Public Class frmReporteCotizacionesPeriodo
         Dim frmImprimirReporteCotizacionesPeriodo As New frmImprimirReporteCotizacionesPeriodo(fInicial, fFinal, cbComisionista.SelectedValue, sqlCotizaciones, cbEstatus.SelectedValue, cbFacturado.SelectedValue, cbCanal.SelectedValue, cbGiroComercial.SelectedValue)
         frmImprimirReporteCotizacionesPeriodo.StartPosition = FormStartPosition.CenterScreen
         frmImprimirReporteCotizacionesPeriodo.ShowDialog()
+        frmImprimirReporteCotizacionesPeriodo.Dispose()
         frmImprimirReporteCotizacionesPeriodo = Nothing
         GC.Collect()
 
@@ -218,6 +219,7 @@ Public Class frmReporteCotizacionesPeriodo
             Dim frmEstatusPresupuesto As New frmEstatusPresupuesto(idCotizacion, i)
             frmEstatusPresupuesto.StartPosition = FormStartPosition.CenterScreen
             frmEstatusPresupuesto.ShowDialog()
+            frmEstatusPresupuesto.Dispose()
             frmEstatusPresupuesto = Nothing
             GC.Collect()
             ' Color is read again after the dialog, and "0" means no row colour. Any other value
