@@ -95,6 +95,7 @@ Public Class frmReporteFacturasPorCobrar
         Dim frm As New frmImprimirReporteFacturasPorCobrar(fInicial, fFinal, ld_idCliente, ld_Comisionista, ld_TipoDocumento, "", "", "", "0", fnUsuarioReporte(), "", "")
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
