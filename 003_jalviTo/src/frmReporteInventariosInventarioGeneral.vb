@@ -85,6 +85,7 @@ Public Class frmReporteInventariosInventarioGeneral
         Dim loForm As New frmImprimirReporteInventariosInventarioGeneral(CStr(Me.cbTipoProducto.SelectedValue), CStr(Me.cbAlmacen.SelectedValue), CInt(Me.cbFormato.SelectedValue))
         loForm.StartPosition = FormStartPosition.CenterScreen
         loForm.ShowDialog()
+        loForm.Dispose()
         loForm = Nothing
         GC.Collect()
     End Sub
@@ -151,6 +152,7 @@ Public Class frmReporteInventariosInventarioGeneral
             Dim loFormMailCotizacion As New frmMailCotizaciones(FileXLS)
             loFormMailCotizacion.StartPosition = FormStartPosition.CenterScreen
             loFormMailCotizacion.ShowDialog()
+            loFormMailCotizacion.Dispose()
             loFormMailCotizacion = Nothing
             GC.Collect()
         Else
