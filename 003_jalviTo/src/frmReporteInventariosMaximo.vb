@@ -98,6 +98,7 @@ Public Class frmReporteInventariosMaximo
         Dim frmImprimirMaximo As New frmImprimirReporteInventariosMaximo(TipoProducto, cbAlmacen.SelectedValue)
         frmImprimirMaximo.StartPosition = FormStartPosition.CenterScreen
         frmImprimirMaximo.ShowDialog()
+        frmImprimirMaximo.Dispose()
         frmImprimirMaximo = Nothing
         GC.Collect()
 
