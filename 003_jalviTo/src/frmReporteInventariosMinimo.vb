@@ -88,6 +88,7 @@ Public Class frmReporteInventariosMinimo
         Dim frm As frmImprimirReporteInventariosMinimo = New frmImprimirReporteInventariosMinimo(idTipoProducto, cbAlmacen.SelectedValue)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
