@@ -96,6 +96,7 @@ Public Class frmReporteInventariosNegativos
 
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
