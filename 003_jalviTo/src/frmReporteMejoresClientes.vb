@@ -83,6 +83,7 @@ Public Class frmReporteMejoresClientes
         Dim frmReporteMejoresClientes As New frmImprimirReporteMejoresClientes(fInicial, fFinal)
         frmReporteMejoresClientes.StartPosition = FormStartPosition.CenterScreen
         frmReporteMejoresClientes.ShowDialog()
+        frmReporteMejoresClientes.Dispose()
         frmReporteMejoresClientes = Nothing
         GC.Collect()
     End Sub
