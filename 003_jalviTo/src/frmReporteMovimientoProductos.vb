@@ -117,6 +117,7 @@ Partial Public Class frmReporteMovimientoProductos
 
         frmPV.StartPosition = FormStartPosition.CenterScreen
         frmPV.ShowDialog()
+        frmPV.Dispose()
 
         frmPV = Nothing
         '**** Limpiar memoria ocupada por el reporte
@@ -139,6 +140,7 @@ Partial Public Class frmReporteMovimientoProductos
         End If
         frmMovimientos.StartPosition = FormStartPosition.CenterScreen
         frmMovimientos.ShowDialog()
+        frmMovimientos.Dispose()
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
