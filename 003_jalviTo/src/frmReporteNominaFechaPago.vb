@@ -117,6 +117,7 @@ Public Class frmReporteNominaFechaPago
             Dim frm As New frmImprimirReporteNominaFechaPago(fInicial, fFinal)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
 
             frm = Nothing
             GC.Collect()
