@@ -112,6 +112,7 @@ Public Class frmReporteNotasCreditoCanceladasPeriodo
         Dim Reporte As New frmImprimirReporteNotasCreditoCanceladasPeriodo(fInicial, fFinal, TipoDoc)
         Reporte.StartPosition = FormStartPosition.CenterScreen
         Reporte.ShowDialog()
+        Reporte.Dispose()
         Reporte = Nothing
         GC.Collect()
     End Sub
