@@ -166,6 +166,7 @@ Public Class frmReporteNotasCreditoPeriodo
         Dim f As New frmImprimirReporteNotasCreditoPeriodo(fInicial, fFinal, TipoDoc, Comisionista, FolioInicial, FolioFinal, CType(cbCondicionesPago.SelectedValue, String))
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
@@ -187,6 +188,7 @@ Public Class frmReporteNotasCreditoPeriodo
                 Dim f As New frmVisualizarFactura(CInt(noFactura))
                 f.StartPosition = FormStartPosition.CenterScreen
                 f.ShowDialog()
+                f.Dispose()
                 f = Nothing
                 GC.Collect()
 
