@@ -131,6 +131,7 @@ Public Class frmReporteOrdenesCompraPeriodo
             Dim formulario As New frmEstatusOrdenCompra(estatus, indice)
             formulario.StartPosition = FormStartPosition.CenterScreen
             formulario.ShowDialog()
+            formulario.Dispose()
             formulario = Nothing
             GC.Collect()
             ' Once the dialog closes, the row's colour is reapplied from its Color cell without
