@@ -85,6 +85,7 @@ Public Class frmReportePagoComisiones
         Dim frmI As New frmImprimirReportePagoComisiones(fInicial, fFinal)
         frmI.StartPosition = FormStartPosition.CenterScreen
         frmI.ShowDialog()
+        frmI.Dispose()
         frmI = Nothing
         GC.Collect()
     End Sub
