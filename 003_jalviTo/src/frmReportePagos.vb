@@ -91,6 +91,7 @@ Public Class frmReportePagos
         Dim frmReporte As New frmImprimirReportePagos(fInicial, fFinal, TipoDoc)
         frmReporte.StartPosition = FormStartPosition.CenterScreen
         frmReporte.ShowDialog()
+        frmReporte.Dispose()
         frmReporte = Nothing
         GC.Collect()
     End Sub
@@ -124,6 +125,7 @@ Public Class frmReportePagos
                 Dim Form As New frmImprimirCompra(CInt(idCompra), Archivo)
                 Form.StartPosition = FormStartPosition.CenterScreen
                 Form.ShowDialog()
+                Form.Dispose()
                 Form = Nothing
                 GC.Collect()
             Else
