@@ -119,6 +119,7 @@ Public Class frmReportePedidosPeriodo
         Dim frm As New frmImprimirReportePedidosPeriodo(fInicial, fFinal, Usuario, cbFacturado.SelectedValue, cbComisionista.SelectedValue)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -135,6 +136,7 @@ Public Class frmReportePedidosPeriodo
             Dim frm As New frmImprimirPedidoCliente(idPedidoCliente.ToString, RutaPDF)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             GC.Collect()
         End If
