@@ -81,6 +81,7 @@ Public Class frmReporteProductosConComision
 
         ReporteMensual.StartPosition = FormStartPosition.CenterScreen
         ReporteMensual.ShowDialog()
+        ReporteMensual.Dispose()
         ReporteMensual = Nothing
         GC.Collect()
     End Sub
