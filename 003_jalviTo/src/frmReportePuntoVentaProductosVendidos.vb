@@ -90,6 +90,7 @@ Public Class frmReportePuntoVentaProductosVendidos
         Dim fImprimirReporteFacturasFechas As New frmImprimirReportePuntoVentaProductosVendidos(fInicial, fFinal, fidUsuario)
         fImprimirReporteFacturasFechas.StartPosition = FormStartPosition.CenterScreen
         fImprimirReporteFacturasFechas.ShowDialog()
+        fImprimirReporteFacturasFechas.Dispose()
         fImprimirReporteFacturasFechas = Nothing
         GC.Collect()
     End Sub
