@@ -81,6 +81,7 @@ Public Class frmReporteRetencionesCanceladasPeriodo
         Dim frm As New frmImprimirReporteRetencionesCanceladasPeriodo(fInicial, fFinal)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -102,6 +103,7 @@ Public Class frmReporteRetencionesCanceladasPeriodo
                 Dim frm As New frmVisualizarFactura(idMov)
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
                 datos.ShowErrorMessage("Imprima la constancia para generer el archivo pdf.", DatosEmpresa.Nombre)
