@@ -81,6 +81,7 @@ Public Class frmReporteRetencionesPeriodo
         Dim frm As New frmImprimirReporteRetencionesPeriodo(fInicial, fFinal)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         System.GC.Collect()
     End Sub
@@ -100,6 +101,7 @@ Public Class frmReporteRetencionesPeriodo
                 Dim frm As New frmVisualizarFactura(CInt(id))
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 System.GC.Collect()
                 ' This message appears only after the viewer has closed.
