@@ -182,6 +182,7 @@ Public Class frmReporteTicketReimprimir
 
         vistaprevia.StartPosition = FormStartPosition.CenterScreen
         vistaprevia.ShowDialog()
+        vistaprevia.Dispose()
         vistaprevia = Nothing
         GC.Collect()
     End Sub
