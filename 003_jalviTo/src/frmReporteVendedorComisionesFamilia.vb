@@ -151,6 +151,7 @@ Public Class frmReporteVendedorComisionesFamilia
         vFormImprimir = New frmImprimirReporteComisionFamilia(Me.fInicial, Me.fFinal, Me.fidUsuario, Me.fidTipoProducto, Me.fidComisionista, selectedFacturas)
         vFormImprimir.StartPosition = FormStartPosition.CenterScreen
         vFormImprimir.ShowDialog()
+        vFormImprimir.Dispose()
         vFormImprimir = Nothing
         GC.Collect()
     End Sub
