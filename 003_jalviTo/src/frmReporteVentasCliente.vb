@@ -91,6 +91,7 @@ Public Class frmReporteVentasCliente
         Dim form As New frmImprimirReporteVentasCliente(fInicial, fFinal, fImporte)
         form.StartPosition = FormStartPosition.CenterScreen
         form.ShowDialog()
+        form.Dispose()
         form = Nothing
         GC.Collect()
     End Sub
