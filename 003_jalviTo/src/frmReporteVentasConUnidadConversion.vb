@@ -109,6 +109,7 @@ Public Class frmReporteVentasConUnidadConversion
         Dim frm As New frmImprimirReporteVentasConUnidadConversion(fInicial, fFinal)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
