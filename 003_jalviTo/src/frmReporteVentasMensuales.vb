@@ -76,6 +76,7 @@ Public Class frmReporteVentasMensuales
         Dim FrmS As New frmImprimirReporteVentasMensuales(fInicial, fFinal, CLng(Val(cbTipoProducto.SelectedValue)), CLng(Val(cbAlmacen.SelectedValue)))
         FrmS.StartPosition = FormStartPosition.CenterScreen
         FrmS.ShowDialog()
+        FrmS.Dispose()
         FrmS = Nothing
         GC.Collect()
     End Sub
