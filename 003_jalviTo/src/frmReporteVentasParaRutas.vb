@@ -127,6 +127,7 @@ Public Class frmReporteVentasParaRutas
         Dim f As New frmImprimirReporteVentasParaRutas(fInicial, fFinal, Comisionista, TipoDoc, pagado)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
