@@ -192,6 +192,7 @@ Public Class frmReporteVentasPeriodo
                                                                idUser, SelectedIdFacturas)
         frmImprimir.StartPosition = FormStartPosition.CenterScreen
         frmImprimir.ShowDialog()
+        frmImprimir.Dispose()
         frmImprimir = Nothing
         GC.Collect()
     End Sub
@@ -211,6 +212,7 @@ Public Class frmReporteVentasPeriodo
                 Dim frm As New frmVisualizarFactura(CInt(idPedido))
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
                 ShowErrorMessage("Imprima la factura para generer el archivo pdf.", DatosEmpresa.Nombre)
@@ -222,6 +224,7 @@ Public Class frmReporteVentasPeriodo
             Dim frm As New frmEstatusProceso(idPedido, idFila)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             GC.Collect()
             If sender.Rows(idFila).Cells("Color").Value <> "0" Then
@@ -234,6 +237,7 @@ Public Class frmReporteVentasPeriodo
             Dim frm As New frmObservacionesProceso(CInt(idPedido))
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             GC.Collect()
         End If
