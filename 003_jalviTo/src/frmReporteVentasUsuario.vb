@@ -111,6 +111,7 @@ Public Class frmReporteVentasUsuario
         Dim dlg = New frmImprimirReporteVentasUsuario(fInicial, fFinal, Usu)
         dlg.StartPosition = FormStartPosition.CenterScreen
         dlg.ShowDialog()
+        dlg.Dispose()
         dlg = Nothing
         GC.Collect()
     End Sub
