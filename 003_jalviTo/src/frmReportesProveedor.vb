@@ -32,6 +32,7 @@ Public Class frmReportesProveedor
         Dim frm As New frmImprimirReporteFacturasPorPagar(fInicial, fFinal, CInt(Me.txtidProveedor.Text))
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -42,6 +43,7 @@ Public Class frmReportesProveedor
         Dim frm As New frmImprimirReporteMovimientosProveedor(fInicial, fFinal, Me.txtidProveedor.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
@@ -52,6 +54,7 @@ Public Class frmReportesProveedor
         Dim frm As New frmImprimirReportefacturasProveedor(fInicial, fFinal, Me.txtidProveedor.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
