@@ -123,6 +123,7 @@ Public Class frmResumenPorFamilia
         Dim f As New frmImprimirResumenPorFamilia(fInicial, fFinal, vFamilia, cbAlmacen.SelectedValue, cbTipo.SelectedValue, cbTipoDocumento.SelectedValue)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
