@@ -139,6 +139,7 @@ Public Class frmTransferenciasAlmacen
         Dim frm As New frmImprimirTransferencia(CInt(txtidTransferencia.Text))
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub
