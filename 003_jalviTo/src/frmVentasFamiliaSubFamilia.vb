@@ -76,6 +76,7 @@ Public Class frmVentasFamiliaSubFamilia
         Dim fr As New frmImprimirVentasPorFamiliaSubFamilia(fInicial, fFinal, CStr(cbTipoProducto.SelectedValue), CStr(cbAlmacen.SelectedValue))
         fr.StartPosition = FormStartPosition.CenterScreen
         fr.ShowDialog()
+        fr.Dispose()
         fr = Nothing
         GC.Collect()
     End Sub
