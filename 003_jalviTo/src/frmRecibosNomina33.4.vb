@@ -106,9 +106,9 @@ Partial Public Class frmRecibosNomina33
                                 End With
                                 tran.Commit()
                                 ' The PDF sits beside the XML with the same name, for example
-                                ' C:\Recibos\A1.xml gives C:\Recibos\A1.pdf.
+                                ' C:\Recibos\A1.xml or C:\Recibos\A1.XML gives C:\Recibos\A1.pdf.
                                 Dim RutaPDF As String = ""
-                                RutaPDF = VruT.Replace(".xml", ".pdf")
+                                RutaPDF = Path.ChangeExtension(VruT, ".pdf")
                                 ' The PDF is only removed after the commit succeeds.
                                 If File.Exists(RutaPDF) = True Then
                                     File.Delete(RutaPDF)
@@ -212,7 +212,7 @@ Partial Public Class frmRecibosNomina33
                     ' Employees without an address are skipped without a message.
                     If eMail <> "" Then
                         RutaXML = CStr(dgRecibos.SelectedRows(K).Cells("RutaXML").Value)
-                        RutaPDF = RutaXML.Replace(".xml", ".pdf")
+                        RutaPDF = Path.ChangeExtension(RutaXML, ".pdf")
                         ' MailMessage's string constructor accepts several recipients separated by
                         ' commas, so stored semicolon lists are converted.
                         eMail = eMail.Replace(";", ",")
