@@ -85,6 +85,7 @@ Public Class frmNominaCFDiRelacionados33
 
                 Catch ex As Exception
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
@@ -121,21 +122,20 @@ Public Class frmNominaCFDiRelacionados33
 
             ' The delete must run before the inserts. Saving replaces the whole stored set with
             ' the grid contents, so rows removed in the grid disappear and nothing is stored
-            ' twice.
-            SqlStr = "DELETE FROM NOMINA_MovimientosCFDiRelacionados WHERE idNominaMovimiento = '" & TextoSql(vidRecibo) & "'"
-
-            EjecutarQuerySinResultados(SqlStr)
+            ' twice. Delete and inserts run as one transaction, so a failure keeps the old set.
+            SqlStr = "SET XACT_ABORT ON; BEGIN TRANSACTION; DELETE FROM NOMINA_MovimientosCFDiRelacionados WHERE idNominaMovimiento = '" & TextoSql(vidRecibo) & "';"
 
             For i As Integer = 0 To dgDetalle.Rows.Count - 1
-                SqlStr = "INSERT INTO NOMINA_MovimientosCFDiRelacionados " & _
+                SqlStr &= "INSERT INTO NOMINA_MovimientosCFDiRelacionados " & _
                          "(idNominaMovimiento, idNominaMovimientoRelacionada  ,Folio  ,UUID )  " & _
                          "VALUES ('" & TextoSql(vidRecibo) & _
                          "','" & TextoSql(dgDetalle.Rows(i).Cells("clidNominaMovimientoRelacionada").Value) & _
                          "','" & TextoSql(dgDetalle.Rows(i).Cells("clFolio").Value) & _
                          "','" & TextoSql(dgDetalle.Rows(i).Cells("clUUID").Value) & "');"
-
-                EjecutarQuerySinResultados(SqlStr)
             Next
+            SqlStr &= " COMMIT TRANSACTION;"
+
+            EjecutarQuerySinResultados(SqlStr)
 
         End If
 
