@@ -72,6 +72,7 @@ Public Class frmCFDiRelacionados33
                     End Using
                 Catch ex As Exception
                     ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)
+                    btnGuardar.Enabled = False
                 Finally
                     If Conexion.State = ConnectionState.Open Then Conexion.Close()
                 End Try
@@ -94,19 +95,19 @@ Public Class frmCFDiRelacionados33
 
         ' The stored list is replaced as a whole: every row for this invoice is deleted, then each
         ' grid row is inserted again, so rows removed in the grid also leave the table. Single
-        ' quotes are doubled to keep each value inside its SQL literal.
+        ' quotes are doubled to keep each value inside its SQL literal. Delete and inserts run as one
+        ' transaction, so a failure keeps the old list.
         If Not vidFact = "" Then
             Dim Sql As String = ""
 
-            Sql = "DELETE FROM FacturasCFDiRelacionados WHERE idFactura = '" & vidFact.Replace("'", "''") & "'"
-            ModuleGenerales.EjecutarQuerySinResultados(Sql)
+            Sql = "SET XACT_ABORT ON; BEGIN TRANSACTION; DELETE FROM FacturasCFDiRelacionados WHERE idFactura = '" & vidFact.Replace("'", "''") & "';"
 
             For i = 0 To dgDetalle.Rows.Count - 1
-                Sql = "INSERT INTO FacturasCFDiRelacionados (idFactura, idFacturaRelacionada  ,Folio  ,UUID )  " & _
+                Sql &= "INSERT INTO FacturasCFDiRelacionados (idFactura, idFacturaRelacionada  ,Folio  ,UUID )  " & _
                       "VALUES ('" & vidFact.Replace("'", "''") & "','" & Convert.ToString(dgDetalle.Rows(i).Cells("clidFacturaRelacionada").Value).Replace("'", "''") & "','" & Convert.ToString(dgDetalle.Rows(i).Cells("clFolio").Value).Replace("'", "''") & "','" & Convert.ToString(dgDetalle.Rows(i).Cells("clUUID").Value).Replace("'", "''") & "');"
-
-                ModuleGenerales.EjecutarQuerySinResultados(Sql)
             Next
+            Sql &= " COMMIT TRANSACTION;"
+            ModuleGenerales.EjecutarQuerySinResultados(Sql)
         End If
 
 
