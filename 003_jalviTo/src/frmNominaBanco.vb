@@ -180,8 +180,8 @@ Public Class frmNominaBanco
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtBanco.TextChanged
-        ' Only description edits mark the form as changed; key edits don't.
+    Private Sub txtDescripcion_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtBanco.TextChanged, txtClaveBanco.TextChanged
+        ' Description and key edits mark the form as changed.
         HuboCambios = True
     End Sub
 
