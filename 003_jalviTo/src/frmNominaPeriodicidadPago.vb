@@ -175,10 +175,9 @@ Public Class frmNominaPeriodicidadPago
   End Sub
 
   ''' <summary>
-  ''' Any change to the description, including one made in code, marks the form dirty. Key edits do
-  ''' not.
+  ''' Any change to the description or the key, including one made in code, marks the form dirty.
   ''' </summary>
-  Private Sub txtDescripcion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPeriodicidadPago.TextChanged
+  Private Sub txtDescripcion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPeriodicidadPago.TextChanged, txtClavePeriodicidadPago.TextChanged
     HuboCambios = True
   End Sub
 End Class
