@@ -164,7 +164,7 @@ Public Class frmNominaTipoDeduccion
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
-        ' Only edits to the description set HuboCambios. Changing the codes alone does not prompt.
+        ' Edits to the description or the codes set HuboCambios.
         If HuboCambios Then
             If MessageBox.Show("Existen cambios sin guardar." & vbCr & "¿Seguro desea salir y perder los cambios?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Me.Close()
@@ -174,7 +174,7 @@ Public Class frmNominaTipoDeduccion
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(sender As Object, e As EventArgs) Handles txtTipoDeduccion.TextChanged
+    Private Sub txtDescripcion_TextChanged(sender As Object, e As EventArgs) Handles txtTipoDeduccion.TextChanged, txtClaveTipoDeduccion.TextChanged, txtClaveDeduccion.TextChanged
         HuboCambios = True
     End Sub
 
