@@ -178,9 +178,8 @@ Public Class frmNominaTipoPercepcion
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoPercepcion.TextChanged
-        ' Only the description box marks changes, so edits to the two key boxes alone do not
-        ' trigger the warning on close.
+    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoPercepcion.TextChanged, txtClaveTipoPercepcion.TextChanged, txtClavePercepcion.TextChanged
+        ' The description and the two key boxes mark changes for the warning on close.
         HuboCambios = True
     End Sub
 
