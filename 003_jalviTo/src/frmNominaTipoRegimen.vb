@@ -167,8 +167,8 @@ Public Class frmNominaTipoRegimen
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoRegimen.TextChanged
-        ' Only description edits mark pending changes; key edits do not.
+    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoRegimen.TextChanged, txtClaveTipoRegimen.TextChanged
+        ' Description and key edits mark pending changes.
         HuboCambios = True
     End Sub
 
