@@ -315,6 +315,8 @@ Public Class NominaTests
         Dim correo As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-nomina-" & n)
         Dim procesos As Process() = Servidores(correo)
         Try
+            ' The company's postal code as loaded without its leading zero (Detener reloads the company).
+            DatosEmpresa.CodigoPostal = "6600"
             ' The employee's template (1000 taxed + 200 exempt wages, 150 income tax), the employee and the run.
             Dim plantilla As Integer = Id("INSERT INTO NOMINA_PlantillaRecibos (NombrePlantilla, idEmpresa) VALUES (@p0, 1)", "Plantilla " & n)
             Leer("INSERT INTO NOMINA_PlantillaReciboPercepcion (idPlantillaRecibo, TipoPercepcion, ClavePercepcion, ConceptoPercepcion, ImporteGravadoPercepcion, ImporteExentoPercepcion) VALUES (@p0, '001', '001', 'Sueldos, Salarios', 1000, 200)", plantilla)
@@ -381,6 +383,7 @@ Public Class NominaTests
                 Assert.Equal(50D, importe(nom, "TotalOtrosPagos"))
                 Assert.Equal(60D, importe(CType(nom.GetElementsByTagName("SubsidioAlEmpleo", "http://www.sat.gob.mx/nomina12")(0), Xml.XmlElement), "SubsidioCausado"))
                 Assert.Equal(1100D, importe(xml.DocumentElement, "Total"))
+                Assert.Equal("06600", xml.DocumentElement.GetAttribute("LugarExpedicion"))
                 Assert.Equal(uuid, CType(xml.GetElementsByTagName("TimbreFiscalDigital", "http://www.sat.gob.mx/TimbreFiscalDigital")(0), Xml.XmlElement).GetAttribute("UUID"))
 
                 ' Printed to PDF beside the XML, then mailed to the employee with both files.
