@@ -82,6 +82,39 @@ Public Class ObrasRentasTests
     End Sub
 
     <Fact>
+    Public Sub NewWorkBudgetStaysWithItWhenAnOlderWorkMatchesItsName()
+        Dim n As String = CatalogosTests.Unico("")
+        Dim vieja As Integer = NuevaObra(n & " bis")
+        Dim tipo As Integer = CInt(programa.Valor("SELECT idTipoObra FROM Obras WHERE idObra = @o", New SqlParameter("@o", vieja)))
+        Dim empleado As Integer = CInt(programa.Valor("SELECT idEmpleadoResponsable FROM Obras WHERE idObra = @o", New SqlParameter("@o", vieja)))
+        EnMexico(Sub()
+                     Dim obra As frmObra = jalviTo.My.MyProject.Forms.frmObra
+                     obra.Show()
+                     Application.DoEvents()
+                     obra.txtDescripcion.Text = "Obra " & n
+                     obra.txtRFCCliente.Text = "Cliente " & n & " bis"
+                     GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(obra.dgClientes, {New DataGridViewCellEventArgs(1, 0)})
+                     obra.cbTipoObra.SelectedValue = tipo
+                     obra.cbEmpleadoResponsable.SelectedValue = empleado
+                     obra.txtFechaInicioContrato.Text = "01/03/2026"
+                     obra.txtFechaFinContrato.Text = "31/07/2026"
+                     obra.cbEstatus.SelectedValue = "A"
+                     obra.txtAnno.Text = "2026"
+                     obra.txtPrecioPresupuesto.Text = "5000"
+                     obra.btnAgregarPresupuesto.PerformClick()
+                     Mensajes.Atendiendo(Sub() obra.btnGuardar.PerformClick())
+                     Dim nueva As Integer = CInt(programa.Valor("SELECT idObra FROM Obras WHERE Descripcion = @d", New SqlParameter("@d", "Obra " & n)))
+                     Assert.Equal(CStr(nueva), obra.txtidObra.Text)
+                     Assert.Equal(1, CInt(programa.Valor("SELECT COUNT(*) FROM ObraPresupuesto WHERE idObra = @o AND Presupuesto = 5000", New SqlParameter("@o", nueva))))
+                     Assert.Equal(0, CInt(programa.Valor("SELECT COUNT(*) FROM ObraPresupuesto WHERE idObra = @o", New SqlParameter("@o", vieja))))
+                     ' Saved again, it is updated and stays on the form.
+                     Mensajes.Atendiendo(Sub() obra.btnGuardar.PerformClick())
+                     Assert.Equal(CStr(nueva), obra.txtidObra.Text)
+                     obra.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AsignarObraMueveElDocumentoElegidoAOtraObra()
         Dim n As String = CatalogosTests.Unico("")
         Dim origen As Integer = NuevaObra(n & "a")
