@@ -391,6 +391,33 @@ Public Class ComprasInventariosTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnaOrdenDeCompraConPreciosConImpuestosYIEPSFraccionarioConservaElPrecioDeCompra()
+        Dim d As Datos = Sembrar()
+        Leer("UPDATE Productos SET PorcientoIEPS = 26.5 WHERE idProducto = @p0", d.idProducto1)
+        Dim antes As String = ContaConfiguracion.MostrarPreciosConImpuestos
+        ContaConfiguracion.MostrarPreciosConImpuestos = "1"
+        Dim o As New frmOrdenCompra
+        o.Show()
+        Application.DoEvents()
+        Try
+            Dialogos.Cerrando(Sub()
+                                  o.cbAlmacen.SelectedValue = d.idAlmacen1
+                                  o.txtCodigoProveedor.Text = d.RFC
+                                  o.arrDatosProveedor = o.fnDatosProveedor(d.idProveedor)
+                                  o.txtIdentificador.Text = d.Identificador
+                                  o.btnBuscarProducto.PerformClick()
+                                  o.txtCantidad.Text = "1"
+                                  o.btnAgregar.PerformClick()
+                              End Sub)
+            ' The purchase price 5 grossed up at IEPS 26.5% and IVA 16% is 7.34, and the line nets it back to 5.
+            Assert.Equal(5.0, CDbl(o.dgDetalle.Rows(0).Cells("clPrecio").Value), 2)
+        Finally
+            ContaConfiguracion.MostrarPreciosConImpuestos = antes
+            o.Close()
+        End Try
+    End Sub
+
     ''' <summary>Runs an action with the company's mail pointed at the SMTP stand-in; returns the message it sent.</summary>
     Private Function Correo(ByVal action As Action) As String
         Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-correo-" & Guid.NewGuid().ToString("N"))
