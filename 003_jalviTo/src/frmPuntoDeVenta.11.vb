@@ -53,6 +53,7 @@ Partial Public Class frmPuntodeVenta
         Dim frmEditarArticuloPunto As New frmEditarArticuloPuntoVenta(CantidadOriginal, PrecioFinal, ventanaAAbrir, c)
         frmEditarArticuloPunto.StartPosition = FormStartPosition.CenterScreen
         frmEditarArticuloPunto.ShowDialog()
+        frmEditarArticuloPunto.Dispose()
         frmEditarArticuloPunto = Nothing
         ventanaAAbrir = Nothing
 
@@ -76,12 +77,15 @@ Partial Public Class frmPuntodeVenta
                 End If
             End If
 
-            ' A package row is followed by component rows marked "-1". Every later row with that
-            ' mark is selected, removed, and then rebuilt for the new quantity.
+            ' A package row is followed by component rows marked "-1". The run of rows with that
+            ' mark directly after it is selected, removed, and then rebuilt for the new quantity.
             If Paquete > 0 Then
+                dgDetalle.ClearSelection()
                 For r As Integer = NumeroFila + 1 To dgDetalle.Rows.Count - 1 Step 1
                     If dgDetalle.Rows(r).Cells("clesPaquete").Value = "-1" Then
                         dgDetalle.Rows(r).Selected = True
+                    Else
+                        Exit For
                     End If
                 Next
 
