@@ -127,6 +127,35 @@ Public Class CajaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AlEditarLaCantidadDeUnPaqueteLosComponentesDelSiguientePaqueteSeQuedan()
+        Dim idTipoDocumento, otro As Integer
+        Dim paqueteA As String = pv.Sembrar(idTipoDocumento), paqueteB As String = pv.Sembrar(otro), hijo As String = pv.Sembrar(otro)
+        pv.Leer("INSERT INTO ProductoPaquete (idProducto, idProductoHijo, Cantidad) SELECT P.idProducto, H.idProducto, 1 FROM Productos P, Productos H " &
+                "WHERE P.Identificador IN (@p0, @p1) AND H.Identificador = @p2", paqueteA, paqueteB, hijo)
+        Dim permiso As String = DatosUsuario.PtoVentaPrecio
+        DatosUsuario.PtoVentaPrecio = "1"
+        Try
+            Using caja As New frmContenedorPuntoVenta
+                caja.Show()
+                Application.DoEvents()
+                Dim venta As frmPuntodeVenta = caja.VentaActiva
+                venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+                Agregar(venta, paqueteA, "1")
+                Agregar(venta, paqueteB, "1")
+                PuntoVentaTests.Modales(Sub() Evento(venta, "dgDetalle_CellContentDoubleClick", New DataGridViewCellEventArgs(venta.dgDetalle.Columns("clCantidad").Index, 0)),
+                    PuntoVentaTests.Con(Of frmEditarArticuloPuntoVenta)(Sub(d)
+                                                                          d.txtCantidad.Text = "2"
+                                                                          d.btnAceptar.PerformClick()
+                                                                      End Sub))
+                Assert.Equal({paqueteA & " 2", hijo & " 2", paqueteB & " 1", hijo & " 1"},
+                             venta.dgDetalle.Rows.Cast(Of DataGridViewRow)().Select(Function(r) $"{r.Cells("clIdentificador").Value} {CDbl(r.Cells("clCantidad").Value)}").ToArray())
+            End Using
+        Finally
+            DatosUsuario.PtoVentaPrecio = permiso
+        End Try
+    End Sub
+
     ''' <summary>The rows a report's preview shows (the viewer's grid).</summary>
     Private Shared Function Vista(ByVal visor As Control) As DataGridView
         Return visor.Controls.OfType(Of DataGridView)().Single()
