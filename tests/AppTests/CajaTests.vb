@@ -148,8 +148,11 @@ Public Class CajaTests
                                                                           d.txtCantidad.Text = "2"
                                                                           d.btnAceptar.PerformClick()
                                                                       End Sub))
-                Assert.Equal({paqueteA & " 2", hijo & " 2", paqueteB & " 1", hijo & " 1"},
-                             venta.dgDetalle.Rows.Cast(Of DataGridViewRow)().Select(Function(r) $"{r.Cells("clIdentificador").Value} {CDbl(r.Cells("clCantidad").Value)}").ToArray())
+                Dim renglones = Function() venta.dgDetalle.Rows.Cast(Of DataGridViewRow)().Select(Function(r) $"{r.Cells("clIdentificador").Value} {CDbl(r.Cells("clCantidad").Value)}").ToArray()
+                Assert.Equal({paqueteA & " 2", hijo & " 2", paqueteB & " 1", hijo & " 1"}, renglones())
+                venta.dgDetalle.CurrentCell = venta.dgDetalle.Rows(0).Cells("clCantidad")
+                GetType(frmPuntodeVenta).GetMethod("dgDetalle_KeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(venta, {venta.dgDetalle, New KeyPressEventArgs("-"c)})
+                Assert.Equal({paqueteA & " 1", hijo & " 1", paqueteB & " 1", hijo & " 1"}, renglones())
             End Using
         Finally
             DatosUsuario.PtoVentaPrecio = permiso
