@@ -452,6 +452,36 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub UnLoteSeTomaDelProductoVendidoAunqueOtroProductoTengaElMismoLote()
+        Dim idTipoDocumento, otro As Integer
+        Dim ajeno As String = pv.Sembrar(otro), codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim lote As String = "L" & codigo
+        For Each producto As String In {ajeno, codigo}
+            pv.Leer("INSERT INTO ProductosDetalle (idProducto, ACTIVO, Lote, ExistenciaDetalle, Caducidad) SELECT idProducto, 1, @p1, 5, '20300101' FROM Productos WHERE Identificador = @p0", producto, lote)
+        Next
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            venta.txtIdentificador.Text = codigo
+            Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            venta.txtCantidad.Text = "2"
+            PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaDetalleLote)(
+                    Sub(l)
+                        l.txtIdentificador.Text = lote
+                        l.txtCantidad.Text = "2"
+                        l.btnGuardar.PerformClick()
+                        l.btnCerrar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
+        End Using
+        Dim existencia = Function(producto As String) CDbl(pv.Leer("SELECT D.ExistenciaDetalle FROM ProductosDetalle D, Productos P WHERE D.idProducto = P.idProducto AND P.Identificador = @p0", producto))
+        Assert.Equal({5.0, 3.0}, {existencia(ajeno), existencia(codigo)})
+    End Sub
+
+    <Fact>
     Public Sub LasSeriesVendidasQuedanInactivasConSuTicket()
         Dim idTipoDocumento As Integer
         Dim codigo As String = pv.Sembrar(idTipoDocumento)
