@@ -515,6 +515,32 @@ Public Class CajaTests
         Assert.Equal({$"0 {idFactura}", $"0 {idFactura}", "1 0"}, series.Select(estado).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub UnaSerieYaVendidaNoSeVendeOtraVez()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim serie As String = "SV" & codigo
+        pv.Leer("INSERT INTO ProductosDetalle (idProducto, ACTIVO, Serie, FechaCapturaSerie) SELECT idProducto, 0, @p1, GETDATE() FROM Productos WHERE Identificador = @p0", codigo, serie)
+        Using caja As New frmContenedorPuntoVenta
+            caja.Show()
+            Application.DoEvents()
+            Dim venta As frmPuntodeVenta = caja.VentaActiva
+            venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+            venta.txtIdentificador.Text = codigo
+            Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+            venta.txtCantidad.Text = "1"
+            PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                PuntoVentaTests.Con(Of frmPuntoVentaDetalleSerie)(
+                    Sub(d)
+                        d.txtIdentificador.Text = serie
+                        d.btnGuardar.PerformClick()
+                        d.btnCerrar.PerformClick()
+                    End Sub))
+            PuntoVentaTests.Modales(Sub() venta.btnGuardar.PerformClick(), PuntoVentaTests.Cobrando(Nothing))
+        End Using
+        Assert.Equal(0, CInt(pv.Leer("SELECT ISNULL(idFactura,0) FROM ProductosDetalle WHERE Serie = @p0", serie)))
+    End Sub
+
     ''' <summary>Answers an InputBox with the text.</summary>
     Private Shared Function Respondiendo(ByVal texto As String) As Func(Of Form, Boolean)
         Return Function(f)
