@@ -541,6 +541,49 @@ Public Class CajaTests
         Assert.Equal(0, CInt(pv.Leer("SELECT ISNULL(idFactura,0) FROM ProductosDetalle WHERE Serie = @p0", serie)))
     End Sub
 
+    <Fact>
+    Public Sub LaSerieDeUnProductoRepetidoSeSumaASuRenglonYNoAlUltimo()
+        Dim idTipoDocumento, otroTipo As Integer
+        Dim codigo As String = pv.Sembrar(idTipoDocumento)
+        Dim otro As String = pv.Sembrar(otroTipo)
+        Dim idProducto As Integer = CInt(pv.Leer("SELECT idProducto FROM Productos WHERE Identificador = @p0", codigo))
+        Dim series As String() = {"S1" & codigo, "S2" & codigo}
+        Dim ids As New List(Of String)
+        For Each serie As String In series
+            ids.Add(CStr(pv.Leer("INSERT INTO ProductosDetalle (idProducto, ACTIVO, Serie, FechaCapturaSerie) VALUES (@p0, 1, @p1, GETDATE()); SELECT CAST(SCOPE_IDENTITY() AS int)", idProducto, serie)))
+        Next
+        Dim sumar As String = ContaConfiguracion.SumarProductosIguales
+        ContaConfiguracion.SumarProductosIguales = "1"
+        Try
+            Using caja As New frmContenedorPuntoVenta
+                caja.Show()
+                Application.DoEvents()
+                Dim venta As frmPuntodeVenta = caja.VentaActiva
+                venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+                Dim conSerie = Sub(serie As String)
+                                   venta.txtIdentificador.Text = codigo
+                                   Evento(venta, "txtIdentificador_KeyPress", New KeyPressEventArgs(ChrW(13)))
+                                   venta.txtCantidad.Text = "1"
+                                   PuntoVentaTests.Modales(Sub() venta.btnAgregar.PerformClick(),
+                                       PuntoVentaTests.Con(Of frmPuntoVentaDetalleSerie)(Sub(d)
+                                                                                             d.txtIdentificador.Text = serie
+                                                                                             d.btnGuardar.PerformClick()
+                                                                                             d.btnCerrar.PerformClick()
+                                                                                         End Sub))
+                               End Sub
+                conSerie(series(0))
+                Agregar(venta, otro, "1")
+                conSerie(series(1))
+                Assert.Equal(2, venta.dgDetalle.Rows.Count)
+                Assert.Equal(2.0, CDbl(venta.dgDetalle.Rows(0).Cells("clCantidad").Value))
+                Assert.Equal("(" & String.Join(",", ids) & ")", CStr(venta.dgDetalle.Rows(0).Cells("clidProductoSeries").Value))
+                Assert.Equal("", CStr(venta.dgDetalle.Rows(1).Cells("clidProductoSeries").Value))
+            End Using
+        Finally
+            ContaConfiguracion.SumarProductosIguales = sumar
+        End Try
+    End Sub
+
     ''' <summary>Answers an InputBox with the text.</summary>
     Private Shared Function Respondiendo(ByVal texto As String) As Func(Of Form, Boolean)
         Return Function(f)
