@@ -317,6 +317,7 @@ Public Class PuntoVentaTests
         Dim folio As Integer = CInt(Leer("SELECT Folio FROM Facturas WHERE idFactura = @p0", idTicket))
         Dim idDevolucion As Integer = Id("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'egreso',0)", "DEVOLUCION " & Guid.NewGuid().ToString("N").Substring(0, 8))
         Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'D',1,0,'A')", idDevolucion)
+        Dim efectivo As Double = EfectivoDelDia()
         Using caja As New frmContenedorPuntoVenta
             caja.Show()
             Application.DoEvents()
@@ -337,6 +338,7 @@ Public Class PuntoVentaTests
         Assert.Equal(23.2, CDbl(Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)), 2)
         Assert.Equal(20.0, CDbl(Leer("SELECT Existencia FROM Productos WHERE Identificador = @p0", codigo)))
         Assert.Equal(-1, CInt(Leer("SELECT Multiplicador FROM OperacionCaja WHERE idFactura = @p0", idFactura)))
+        Assert.Equal(efectivo - 23.2, EfectivoDelDia(), 2)
     End Sub
 
     ''' <summary>The Efectivo of the cashier's day close (frmReporteCierreDia), as its report shows it.</summary>
