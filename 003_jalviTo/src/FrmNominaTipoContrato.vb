@@ -186,7 +186,7 @@ Public Class frmNominaTipoContrato
     End Sub
 
     Private Sub btnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
-        ' Only the description box sets HuboCambios. Edits to the key alone do not prompt.
+        ' The description and key boxes set HuboCambios.
         If HuboCambios Then
             If MessageBox.Show("Existen cambios sin guardar." & vbCr & "¿Seguro desea salir y perder los cambios?", _
                                 "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
@@ -197,7 +197,7 @@ Public Class frmNominaTipoContrato
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoContrato.TextChanged
+    Private Sub txtDescripcion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipoContrato.TextChanged, txtClaveTipoContrato.TextChanged
         ' Handlers that fill the controls reset this flag afterwards, so loading a row is not
         ' counted as a change.
         HuboCambios = True
