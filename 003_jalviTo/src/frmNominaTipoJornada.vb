@@ -172,7 +172,7 @@ Public Class frmNominaTipoJornada
     End Sub
 
     Private Sub btnCerrar_Click(sender As System.Object, e As System.EventArgs) Handles btnCerrar.Click
-        ' Only edits to the description set HuboCambios. Key edits are not tracked.
+        ' Edits to the description and the key set HuboCambios.
         If HuboCambios Then
             If MessageBox.Show("Existen cambios sin guardar." & Chr(13) & "¿Seguro desea salir y perder los cambios?", "Salir", _
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -183,7 +183,7 @@ Public Class frmNominaTipoJornada
         End If
     End Sub
 
-    Private Sub txtDescripcion_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTipoJornada.TextChanged
+    Private Sub txtDescripcion_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTipoJornada.TextChanged, txtClaveTipoJornada.TextChanged
         HuboCambios = True
     End Sub
 End Class
