@@ -177,10 +177,9 @@ Public Class frmNominaTipoOtroPago
         End If
     End Sub
     ''' <summary>
-    ''' Only description edits mark the form as changed. Editing the code alone does not trigger the
-    ''' exit prompt.
+    ''' Description and code edits mark the form as changed.
     ''' </summary>
-    Private Sub txtDescripcion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTipoOtroPago.TextChanged
+    Private Sub txtDescripcion_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTipoOtroPago.TextChanged, txtClaveTipoOtroPago.TextChanged
         HuboCambios = True
     End Sub
 
