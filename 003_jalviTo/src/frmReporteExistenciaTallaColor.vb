@@ -31,6 +31,7 @@ Public Class frmReporteExistenciaTallaColor
             FillDataset(con, CommandType.StoredProcedure, StoredProcedure, ds, tableNames, parameters)
 
 
+            LiberarReporte()
             Dim rpt As New crExistenciaTallaColor
             rpt.SetDataSource(ds.Tables("tbl"))
             crLotesCaducos.ReportSource = rpt
@@ -49,5 +50,18 @@ Public Class frmReporteExistenciaTallaColor
         FillTallas(Me.cbTalla)
         FillColores(Me.cbColor)
         ModuleGenerales.FillAlmacenes(Me.cbAlmacen)
+    End Sub
+
+    Private Sub frmReporteExistenciaTallaColor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        LiberarReporte()
+    End Sub
+
+    Private Sub LiberarReporte()
+        Dim lo_Reporte = TryCast(Me.crLotesCaducos.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crLotesCaducos.ReportSource = Nothing
+        If lo_Reporte IsNot Nothing Then
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
     End Sub
 End Class
