@@ -26,6 +26,7 @@ Public Class frmReporteLotesCaducos
       sqlPrm(2).Value = cbAlmacen.SelectedValue
 
       SqlHelper.FillDataset(Conn, CommandType.StoredProcedure, StoreProcedure, DsSQL, TablasOrigen, sqlPrm)
+      LiberarReporte()
       ' Here crLotesCaducos names the report class; on the next line the same name is the viewer
       ' field.
       cr = New crLotesCaducos
@@ -43,5 +44,18 @@ Public Class frmReporteLotesCaducos
   Private Sub frmReporteLotesCaducos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     FillTipoProducto(cbTipoProducto)
     FillAlmacenes(cbAlmacen)
+  End Sub
+
+  Private Sub frmReporteLotesCaducos_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+    LiberarReporte()
+  End Sub
+
+  Private Sub LiberarReporte()
+    Dim lo_Reporte = TryCast(Me.crLotesCaducos.ReportSource, ReportDocument)
+    Me.crLotesCaducos.ReportSource = Nothing
+    If lo_Reporte IsNot Nothing Then
+      lo_Reporte.Close()
+      lo_Reporte.Dispose()
+    End If
   End Sub
 End Class
