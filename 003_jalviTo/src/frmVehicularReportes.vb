@@ -73,6 +73,7 @@ Public Class frmVehicularReportes
             ' ds.Tables("tbl") lookup below; if they differ the lookup returns Nothing.
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularCartaReporteMensual", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularCartaReporteMensual
             reporte.SetDataSource(ds.Tables("tbl"))
             ' Assigning a new ReportSource replaces the report already shown in the viewer.
@@ -109,6 +110,7 @@ Public Class frmVehicularReportes
             param(2).Value = DatosEmpresa.idEmpresa
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularHologramas", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularHologramas
             reporte.SetDataSource(ds.Tables("tbl"))
             crVehicularReportes.ReportSource = reporte
@@ -144,6 +146,7 @@ Public Class frmVehicularReportes
             param(2).Value = DatosEmpresa.idEmpresa
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularHologramasDanados", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularHologramasDanados
             reporte.SetDataSource(ds.Tables("tbl"))
             crVehicularReportes.ReportSource = reporte
@@ -178,6 +181,7 @@ Public Class frmVehicularReportes
             param(2).Value = DatosEmpresa.idEmpresa
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularCorteCaja", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularCorteCaja
             reporte.SetDataSource(ds.Tables("tbl"))
             crVehicularReportes.ReportSource = reporte
@@ -212,6 +216,7 @@ Public Class frmVehicularReportes
             param(2).Value = DatosEmpresa.idEmpresa
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularResumenHologramas", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularResumenHologramas
             reporte.SetDataSource(ds.Tables("tbl"))
             crVehicularReportes.ReportSource = reporte
@@ -245,6 +250,7 @@ Public Class frmVehicularReportes
 
             Tablas(0) = "tbl"
             SqlHelper.FillDataset(conection, CommandType.StoredProcedure, "SPVehicularConsolidado", ds, Tablas, param)
+            LiberarReporte()
             reporte = New crVehicularConsolidado
             reporte.SetDataSource(ds.Tables("tbl"))
             crVehicularReportes.ReportSource = reporte
@@ -255,5 +261,18 @@ Public Class frmVehicularReportes
     End Sub
 
 #End Region
+
+    Private Sub frmVehicularReportes_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        LiberarReporte()
+    End Sub
+
+    Private Sub LiberarReporte()
+        Dim lo_Reporte = TryCast(Me.crVehicularReportes.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.crVehicularReportes.ReportSource = Nothing
+        If lo_Reporte IsNot Nothing Then
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
+    End Sub
 
 End Class
