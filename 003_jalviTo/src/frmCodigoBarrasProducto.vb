@@ -71,6 +71,7 @@ Public Class frmCodigoBarrasProducto
         For i As Integer = 1 To Cantidad
             t.Rows.Add(p.Rows(0)("Identificador"), p.Rows(0)("Producto"), p.Rows(0)("PrecioConIVA"), Codigo, Imagen, DatosEmpresa.Nombre)
         Next
+        LiberarReporte()
         Dim Reporte As ReportDocument = fnReporte()
         Reporte.SetDataSource(t)
         crCodigoBarras.ReportSource = Reporte
@@ -79,5 +80,18 @@ Public Class frmCodigoBarrasProducto
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmCodigoBarrasProducto_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        LiberarReporte()
+    End Sub
+
+    Private Sub LiberarReporte()
+        Dim lo_Reporte = TryCast(Me.crCodigoBarras.ReportSource, ReportDocument)
+        Me.crCodigoBarras.ReportSource = Nothing
+        If lo_Reporte IsNot Nothing Then
+            lo_Reporte.Close()
+            lo_Reporte.Dispose()
+        End If
     End Sub
 End Class
