@@ -33,4 +33,13 @@ Public Class frmVistaPreviaFormatoCompra
 
         End Using
     End Sub
+
+    Private Sub frmVistaPreviaFormatoCompra_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crVistaPrevia.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crVistaPrevia.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
