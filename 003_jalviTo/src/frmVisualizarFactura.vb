@@ -63,4 +63,13 @@ Public Class frmVisualizarFactura
             crFactura.Show()
         End Using
     End Sub
+
+    Private Sub frmVisualizarFactura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.crFactura.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.crFactura.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+    End Sub
 End Class
