@@ -298,7 +298,7 @@ Partial Class frmNominaTipoContrato
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoContrato"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoContrato"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

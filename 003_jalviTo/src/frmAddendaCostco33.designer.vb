@@ -351,7 +351,7 @@ Partial Class frmAddendaCostco33
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmAddendaCostco33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAddendaSorianaServicios"
+        Me.Text = "frmAddendaCostco33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

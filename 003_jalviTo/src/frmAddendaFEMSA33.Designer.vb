@@ -451,7 +451,7 @@ Partial Class frmAddendaFEMSA33
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmAddendaFEMSA33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAddendaSorianaServicios"
+        Me.Text = "frmAddendaFEMSA33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

@@ -494,7 +494,7 @@ Partial Class frmAddendaIMSS33
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmAddendaIMSS33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAddendaSorianaServicios"
+        Me.Text = "frmAddendaIMSS33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

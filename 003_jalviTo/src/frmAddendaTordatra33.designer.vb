@@ -1546,7 +1546,7 @@ Partial Class frmAddendaTordatra33
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmAddendaTordatra33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAddendaDalvolioServicios"
+        Me.Text = "frmAddendaTordatra33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

@@ -449,7 +449,7 @@ Partial Class frmAddendaZF33
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txtSerie)
         Me.Name = "frmAddendaZF33"
-        Me.Text = "frmAddendaAXA"
+        Me.Text = "frmAddendaZF33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidFactura, System.ComponentModel.ISupportInitialize).EndInit()

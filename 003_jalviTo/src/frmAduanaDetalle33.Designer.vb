@@ -629,7 +629,7 @@ Partial Class frmAduanaDetalle33
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmAduanaDetalle"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAduanaDetalle"
+        Me.Text = "frmAduanaDetalle33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -1267,7 +1267,7 @@ Partial Class frmAgregarEmpresa
         Me.KeyPreview = True
         Me.Name = "frmAgregarEmpresa"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmDatosGeneralesEmpresa"
+        Me.Text = "frmAgregarEmpresa"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

@@ -337,7 +337,7 @@ Partial Class frmAlmacenes
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmAlmacenes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmUnidadMedida"
+        Me.Text = "frmAlmacenes"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

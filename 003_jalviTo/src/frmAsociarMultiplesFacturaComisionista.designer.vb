@@ -725,7 +725,7 @@ Partial Class frmAsociarMultiplesFacturaComisionista
     Me.Controls.Add(Me.RadPanelBar1)
     Me.Controls.Add(Me.txtComentarios)
     Me.Name = "frmAsociarMultiplesFacturaComisionista"
-    Me.Text = "frmAsociarFacturaComisionista"
+    Me.Text = "frmAsociarMultiplesFacturaComisionista"
     CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
     Me.RadPanelBar1.ResumeLayout(False)
     Me.RadPanelBar1.PerformLayout()

@@ -165,7 +165,7 @@ Partial Class frmAutoFactura
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmAutoFactura"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEmpresaExpedicion"
+        Me.Text = "frmAutoFactura"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -1126,7 +1126,7 @@ Partial Class frmBuscarFactura33
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmBuscarFactura33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmBuscarFactura"
+        Me.Text = "frmBuscarFactura33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -580,7 +580,7 @@ Partial Class frmBuscarObraRegistroGasto
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmBuscarObraRegistroGasto"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmBuscarFactura"
+        Me.Text = "frmBuscarObraRegistroGasto"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -242,7 +242,7 @@ Partial Class frmBuscarPlantillaRecibos
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmBuscarPlantillaRecibos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmBuscarFactura"
+        Me.Text = "frmBuscarPlantillaRecibos"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

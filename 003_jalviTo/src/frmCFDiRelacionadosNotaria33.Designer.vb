@@ -416,7 +416,7 @@ Partial Class frmCFDiRelacionadosNotaria33
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmCFDiRelacionadosNotaria33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmCFDiRelacionadosNotaria33"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

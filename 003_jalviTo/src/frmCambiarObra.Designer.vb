@@ -139,7 +139,7 @@ Partial Class frmCambiarObra
         Me.MinimumSize = New System.Drawing.Size(604, 308)
         Me.Name = "frmCambiarObra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmCambiarObra"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -117,7 +117,7 @@ Partial Class frmCantidadProductos
         Me.MinimumSize = New System.Drawing.Size(338, 180)
         Me.Name = "frmCantidadProductos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCantidadPersonas"
+        Me.Text = "frmCantidadProductos"
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnMas, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnMenos, System.ComponentModel.ISupportInitialize).EndInit()

@@ -179,7 +179,7 @@ Partial Class frmCapturaUnidadMedida
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txtidProducto)
         Me.Name = "frmCapturaUnidadMedida"
-        Me.Text = "frmCapturaClaveProdServ"
+        Me.Text = "frmCapturaUnidadMedida"
         CType(Me.btnBuscarClaveProdServ, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

@@ -332,7 +332,7 @@ Partial Class frmCategoriaClienteObservacioneso
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmCategoriaClienteObservacioneso"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMetodoPago"
+        Me.Text = "frmCategoriaClienteObservacioneso"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -511,7 +511,7 @@ Partial Class frmChequesTransito
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmChequesTransito"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCobros"
+        Me.Text = "frmChequesTransito"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

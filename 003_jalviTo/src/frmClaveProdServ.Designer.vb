@@ -292,7 +292,7 @@ Partial Class frmClaveProdServ
         Me.Controls.Add(Me.txtDescripcionClaveProdServ)
         Me.Name = "frmClaveProdServ"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmClaveProdServ"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -120,7 +120,7 @@ Partial Class frmClienteFotoCaptura
         Me.MaximumSize = New System.Drawing.Size(632, 487)
         Me.MinimumSize = New System.Drawing.Size(632, 487)
         Me.Name = "frmClienteFotoCaptura"
-        Me.Text = "frmHuellaCaptura"
+        Me.Text = "frmClienteFotoCaptura"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -301,7 +301,7 @@ Partial Class frmCobranzaBitacora
         Me.MinimumSize = New System.Drawing.Size(722, 516)
         Me.Name = "frmCobranzaBitacora"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmCobranzaBitacora"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

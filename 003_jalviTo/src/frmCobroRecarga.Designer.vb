@@ -246,7 +246,7 @@ Partial Class frmCobroRecarga
         Me.MinimumSize = New System.Drawing.Size(510, 565)
         Me.Name = "frmCobroRecarga"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCobroPuntoVenta"
+        Me.Text = "frmCobroRecarga"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

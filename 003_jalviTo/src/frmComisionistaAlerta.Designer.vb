@@ -382,7 +382,7 @@ Partial Class frmComisionistaAlerta
         Me.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Name = "frmComisionistaAlerta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmComisionistaAlerta"
         CType(Me.txtidComisionista, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -467,7 +467,7 @@ Partial Class frmComisionistaDocumentos
         Me.MinimumSize = New System.Drawing.Size(970, 582)
         Me.Name = "frmComisionistaDocumentos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmComisionistaDocumentos"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

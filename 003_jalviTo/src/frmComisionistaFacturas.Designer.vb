@@ -168,7 +168,7 @@ Partial Class frmComisionistaFacturas
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmComisionistaFacturas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmComisionistaFacturas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -387,7 +387,7 @@ Partial Class frmComisionistaMeta
         Me.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Name = "frmComisionistaMeta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmComisionistaMeta"
         CType(Me.btnBuscar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidComisionista, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()

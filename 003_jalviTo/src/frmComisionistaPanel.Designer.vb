@@ -329,7 +329,7 @@ Partial Class frmComisionistaPanel
         Me.MinimumSize = New System.Drawing.Size(968, 623)
         Me.Name = "frmComisionistaPanel"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmComisionistaPanel"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()

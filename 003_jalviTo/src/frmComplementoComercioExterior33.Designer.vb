@@ -1346,7 +1346,7 @@ Partial Class frmComplementoComercioExterior33
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmComplementoComercioExterior33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAduanaDetalle"
+        Me.Text = "frmComplementoComercioExterior33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

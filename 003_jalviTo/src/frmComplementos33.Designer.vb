@@ -207,7 +207,7 @@ Partial Class frmComplementos33
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmComplementos33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAduanaDetalle"
+        Me.Text = "frmComplementos33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

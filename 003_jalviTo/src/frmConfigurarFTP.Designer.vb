@@ -275,7 +275,7 @@ Partial Class frmConfigurarFTP
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmConfigurarFTP"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConfigurarMail"
+        Me.Text = "frmConfigurarFTP"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -372,7 +372,7 @@ Partial Class frmConsumoFinkok
         Me.Controls.Add(Me.dgConsumoPAC)
         Me.Name = "frmConsumoFinkok"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteInventariosInventarioGeneral"
+        Me.Text = "frmConsumoFinkok"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

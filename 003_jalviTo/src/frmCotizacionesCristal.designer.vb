@@ -1524,7 +1524,7 @@ Partial Class frmCotizacionesCristal
         Me.KeyPreview = True
         Me.Name = "frmCotizacionesCristal"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCotizaciones"
+        Me.Text = "frmCotizacionesCristal"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -432,7 +432,7 @@ Partial Class frmCuentasBancos
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmCuentasBancos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCobros"
+        Me.Text = "frmCuentasBancos"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

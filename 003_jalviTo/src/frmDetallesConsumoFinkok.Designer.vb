@@ -431,7 +431,7 @@ Partial Class frmDetallesConsumoFinkok
         Me.MinimumSize = New System.Drawing.Size(996, 718)
         Me.Name = "frmDetallesConsumoFinkok"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteInventariosInventarioGeneral"
+        Me.Text = "frmDetallesConsumoFinkok"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -358,7 +358,7 @@ Partial Class frmDoctores
         Me.KeyPreview = True
         Me.Name = "frmDoctores"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmComisionista"
+        Me.Text = "frmDoctores"
         CType(Me.txtCedula, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadLabel3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgComisionistas, System.ComponentModel.ISupportInitialize).EndInit()

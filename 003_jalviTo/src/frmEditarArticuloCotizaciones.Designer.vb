@@ -121,7 +121,7 @@ Partial Class frmEditarArticuloCotizaciones
         Me.MinimumSize = New System.Drawing.Size(330, 107)
         Me.Name = "frmEditarArticuloCotizaciones"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEditarArticulo"
+        Me.Text = "frmEditarArticuloCotizaciones"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

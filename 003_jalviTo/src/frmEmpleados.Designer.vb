@@ -1375,7 +1375,7 @@ Partial Class frmEmpleados
 		Me.Margin = New System.Windows.Forms.Padding(4)
 		Me.Name = "frmEmpleados"
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-		Me.Text = "frmClientes"
+		Me.Text = "frmEmpleados"
 		CType(Me.dgEmpleados, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.txtidEmpresa, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.txtidEmpleado, System.ComponentModel.ISupportInitialize).EndInit()

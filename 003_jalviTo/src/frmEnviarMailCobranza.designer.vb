@@ -314,7 +314,7 @@ Partial Class frmEnviarMailCobranza
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmEnviarMailCobranza"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmEnviarMailCobranza"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

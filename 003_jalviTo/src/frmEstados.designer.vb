@@ -327,7 +327,7 @@ Partial Class frmEstados
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmEstados"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmTipoProducto"
+        Me.Text = "frmEstados"
         CType(Me.dgEstados, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidEstado, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtDescripcion, System.ComponentModel.ISupportInitialize).EndInit()

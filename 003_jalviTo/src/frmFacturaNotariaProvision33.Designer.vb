@@ -246,7 +246,7 @@ Partial Class frmFacturaNotariaProvision33
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmFacturaNotariaProvision"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAduanaDetalle"
+        Me.Text = "frmFacturaNotariaProvision33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

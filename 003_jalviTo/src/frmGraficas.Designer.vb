@@ -182,7 +182,7 @@ Partial Class frmGraficas
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmGraficas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAduanaDetalle"
+        Me.Text = "frmGraficas"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -162,7 +162,7 @@ Partial Class frmHistoricoPrecioCompra
         Me.MinimumSize = New System.Drawing.Size(807, 468)
         Me.Name = "frmHistoricoPrecioCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmPasswordCancelacion"
+        Me.Text = "frmHistoricoPrecioCompra"
         CType(Me.dgHistorico, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -164,7 +164,7 @@ Partial Class frmHistoricoPrecioVenta
         Me.MinimumSize = New System.Drawing.Size(807, 468)
         Me.Name = "frmHistoricoPrecioVenta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmPasswordCancelacion"
+        Me.Text = "frmHistoricoPrecioVenta"
         CType(Me.dgHistorico, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -342,7 +342,7 @@ Partial Class frmHologramasDanados
         Me.MinimumSize = New System.Drawing.Size(722, 516)
         Me.Name = "frmHologramasDanados"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmHologramasDanados"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -48,7 +48,7 @@ Partial Class frmImprimirComision
         Me.ClientSize = New System.Drawing.Size(835, 456)
         Me.Controls.Add(Me.crFactura)
         Me.Name = "frmImprimirFactura"
-        Me.Text = "frmImprimirFactura"
+        Me.Text = "frmImprimirComision"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

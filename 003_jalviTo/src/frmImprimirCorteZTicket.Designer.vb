@@ -49,7 +49,7 @@ Partial Class frmImprimirCorteZTicket
         Me.Controls.Add(Me.crCorteZTicket)
         Me.Name = "frmImprimirCorteZTicket"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteFacturasPorCobrar"
+        Me.Text = "frmImprimirCorteZTicket"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -87,7 +87,7 @@ Partial Class frmImprimirCotizacionCristal
         Me.Controls.Add(Me.btnImprimir)
         Me.Controls.Add(Me.crCotizacion)
         Me.Name = "frmImprimirCotizacionCristal"
-        Me.Text = "frmImprimirCotizacion"
+        Me.Text = "frmImprimirCotizacionCristal"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
         Me.PerformLayout()

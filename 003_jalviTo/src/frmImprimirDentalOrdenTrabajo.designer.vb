@@ -49,7 +49,7 @@ Partial Class frmImprimirDentalOrdenTrabajo
         Me.ClientSize = New System.Drawing.Size(795, 485)
         Me.Controls.Add(Me.crPedidoCliente)
         Me.Name = "frmImprimirPedidoCliente"
-        Me.Text = "frmImprimirCotizacion"
+        Me.Text = "frmImprimirDentalOrdenTrabajo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -93,7 +93,7 @@ Partial Class frmImprimirFacturaConst33
         Me.Controls.Add(Me.crFacturaConst)
         Me.Name = "frmImprimirFacturaConst"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirFacturaConst"
+        Me.Text = "frmImprimirFacturaConst33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -48,7 +48,7 @@ Partial Class frmImprimirFacturaMasiva
         Me.ClientSize = New System.Drawing.Size(835, 456)
         Me.Controls.Add(Me.crFactura)
         Me.Name = "frmImprimirFactura33"
-        Me.Text = "frmImprimirFactura"
+        Me.Text = "frmImprimirFacturaMasiva"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

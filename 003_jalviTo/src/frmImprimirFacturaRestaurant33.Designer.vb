@@ -48,7 +48,7 @@ Partial Class frmImprimirFacturaRestaurant33
         Me.ClientSize = New System.Drawing.Size(835, 456)
         Me.Controls.Add(Me.crFactura)
         Me.Name = "frmImprimirFacturaRestaurant33"
-        Me.Text = "frmImprimirFactura"
+        Me.Text = "frmImprimirFacturaRestaurant33"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

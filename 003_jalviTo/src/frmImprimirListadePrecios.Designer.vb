@@ -49,7 +49,7 @@ Partial Class frmImprimirListadePrecios
         Me.Controls.Add(Me.crListaPrecios)
         Me.Name = "frmImprimirListadePrecios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteInventariosMinimo"
+        Me.Text = "frmImprimirListadePrecios"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

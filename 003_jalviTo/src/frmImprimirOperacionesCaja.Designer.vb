@@ -49,7 +49,7 @@ Partial Class frmImprimirOperacionesCaja
         Me.ClientSize = New System.Drawing.Size(795, 485)
         Me.Controls.Add(Me.crPedidoCliente)
         Me.Name = "frmImprimirOperacionesCaja"
-        Me.Text = "frmImprimirCotizacion"
+        Me.Text = "frmImprimirOperacionesCaja"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

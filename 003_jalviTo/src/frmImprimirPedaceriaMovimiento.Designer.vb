@@ -49,7 +49,7 @@ Partial Class frmImprimirPedaceriaMovimiento
         Me.ClientSize = New System.Drawing.Size(795, 485)
         Me.Controls.Add(Me.crPedaceriaMovimiento)
         Me.Name = "frmImprimirPedaceriaMovimiento"
-        Me.Text = "frmImprimirCotizacion"
+        Me.Text = "frmImprimirPedaceriaMovimiento"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteCFDiPeriodo
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crVentasPeriodo)
         Me.Name = "frmImprimirReporteVentasPeriodo"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteCFDiPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -48,7 +48,7 @@ Partial Class frmImprimirReporteComisionesPorPagar
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crVentasPeriodo)
         Me.Name = "frmImprimirReporteVentasPeriodo"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteComisionesPorPagar"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

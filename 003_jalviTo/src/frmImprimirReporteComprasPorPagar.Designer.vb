@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteComprasPorPagar
         Me.Controls.Add(Me.crComprasPorPagar)
         Me.Name = "frmImprimirReporteComprasPorPagar"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmComprasPorPagar"
+        Me.Text = "frmImprimirReporteComprasPorPagar"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

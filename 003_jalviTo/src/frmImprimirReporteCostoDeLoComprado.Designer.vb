@@ -48,7 +48,7 @@ Partial Class frmImprimirReporteCostoDeLoComprado
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crVentasPeriodo)
         Me.Name = "frmImprimirReporteMovimientosCliente"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteCostoDeLoComprado"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

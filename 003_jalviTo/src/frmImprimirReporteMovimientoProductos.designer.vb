@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteMovimientoProductos
         Me.Controls.Add(Me.crMovimientoProductos)
         Me.Name = "frmImprimirReporteMovimientoProductos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteVentasMensuales"
+        Me.Text = "frmImprimirReporteMovimientoProductos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

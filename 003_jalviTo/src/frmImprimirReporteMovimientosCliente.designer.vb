@@ -48,7 +48,7 @@ Partial Class frmImprimirReporteMovimientosCliente
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crVentasPeriodo)
         Me.Name = "frmImprimirReporteMovimientosCliente"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteMovimientosCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

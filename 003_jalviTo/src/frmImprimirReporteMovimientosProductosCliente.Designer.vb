@@ -48,7 +48,7 @@ Partial Class frmImprimirReporteMovimientosProductosCliente
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crVentasPeriodo)
         Me.Name = "frmImprimirReportefacturasCliente"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteMovimientosProductosCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

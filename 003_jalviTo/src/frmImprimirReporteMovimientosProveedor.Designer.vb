@@ -48,7 +48,7 @@ Partial Class frmImprimirReporteMovimientosProveedor
         Me.ClientSize = New System.Drawing.Size(813, 491)
         Me.Controls.Add(Me.crMovimientosProveedor)
         Me.Name = "frmImprimirReporteMovimientosProveedor"
-        Me.Text = "frmImprimirReporteVentasPeriodo"
+        Me.Text = "frmImprimirReporteMovimientosProveedor"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteNotasCreditoCanceladasPeriodo
         Me.Controls.Add(Me.crCancelacionesPeriodo)
         Me.Name = "frmImprimirReporteCanceladasPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteCanceladasPeriodo"
+        Me.Text = "frmImprimirReporteNotasCreditoCanceladasPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

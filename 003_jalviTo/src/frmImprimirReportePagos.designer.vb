@@ -49,7 +49,7 @@ Partial Class frmImprimirReportePagos
         Me.Controls.Add(Me.crPagos)
         Me.Name = "frmImprimirReportePagos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteCobros"
+        Me.Text = "frmImprimirReportePagos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

@@ -49,7 +49,7 @@ Partial Class frmImprimirReporteVentasCliente
         Me.Controls.Add(Me.crCotizacionesPeriodo)
         Me.Name = "frmImprimirReporteCotizacionesPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirReporteCotizacionesPeriodo"
+        Me.Text = "frmImprimirReporteVentasCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

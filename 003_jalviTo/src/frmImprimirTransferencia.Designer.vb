@@ -49,7 +49,7 @@ Partial Class frmImprimirTransferencia
         Me.ClientSize = New System.Drawing.Size(795, 485)
         Me.Controls.Add(Me.crTransferencia)
         Me.Name = "frmImprimirTransferencia"
-        Me.Text = "frmImprimirCotizacion"
+        Me.Text = "frmImprimirTransferencia"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

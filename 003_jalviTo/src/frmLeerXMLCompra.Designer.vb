@@ -76,7 +76,7 @@ Partial Class frmLeerXMLCompra
         Me.MinimumSize = New System.Drawing.Size(381, 108)
         Me.Name = "frmLeerXMLCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEditarArticulo"
+        Me.Text = "frmLeerXMLCompra"
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

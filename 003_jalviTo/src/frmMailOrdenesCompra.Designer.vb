@@ -174,7 +174,7 @@ Partial Class frmMailOrdenesCompra
         Me.MinimumSize = New System.Drawing.Size(559, 225)
         Me.Name = "frmMailOrdenesCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmMailOrdenesCompra"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -214,7 +214,7 @@ Partial Class frmMailRentaAnual
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmMailPoliza"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmMailRentaAnual"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

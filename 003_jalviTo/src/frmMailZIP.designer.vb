@@ -201,7 +201,7 @@ Partial Class frmMailZIP
         Me.MinimumSize = New System.Drawing.Size(559, 266)
         Me.Name = "frmMailZIP"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmMailZIP"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

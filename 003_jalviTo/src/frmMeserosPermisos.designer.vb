@@ -287,7 +287,7 @@ Partial Class frmMeserosPermisos
         Me.Controls.Add(Me.txtidMesero)
         Me.Name = "frmMeserosPermisos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "frmPermisoUsuarios"
+        Me.Text = "frmMeserosPermisos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.txtidMesero, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtNombreMesero, System.ComponentModel.ISupportInitialize).EndInit()

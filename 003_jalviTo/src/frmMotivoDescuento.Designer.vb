@@ -274,7 +274,7 @@ Partial Class frmMotivoDescuento
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmMotivoDescuento"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmUnidadMedida"
+        Me.Text = "frmMotivoDescuento"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

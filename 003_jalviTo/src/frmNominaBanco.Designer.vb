@@ -302,7 +302,7 @@ Partial Class frmNominaBanco
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaBanco"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaBanco"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -415,7 +415,7 @@ Partial Class frmNominaCFDiRelacionados33
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaCFDiRelacionados33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMail"
+        Me.Text = "frmNominaCFDiRelacionados33"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

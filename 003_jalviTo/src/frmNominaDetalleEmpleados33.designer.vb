@@ -196,7 +196,7 @@ Partial Class frmNominaDetalleEmpleados33
         Me.MinimumSize = New System.Drawing.Size(832, 482)
         Me.Name = "frmNominaDetalleEmpleados"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmNominaDetalleEmpleados33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

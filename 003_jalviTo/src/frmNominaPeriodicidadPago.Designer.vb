@@ -298,7 +298,7 @@ Partial Class frmNominaPeriodicidadPago
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaPeriodicidadPago"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaPeriodicidadPago"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -356,7 +356,7 @@ Partial Class frmNominaTipoDeduccion
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoDeduccion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoDeduccion"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

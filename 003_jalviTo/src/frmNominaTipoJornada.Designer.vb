@@ -300,7 +300,7 @@ Partial Class frmNominaTipoJornada
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoJornada"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoJornada"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

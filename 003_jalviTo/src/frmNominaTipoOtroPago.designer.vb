@@ -299,7 +299,7 @@ Partial Class frmNominaTipoOtroPago
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoOtroPago"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoOtroPago"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

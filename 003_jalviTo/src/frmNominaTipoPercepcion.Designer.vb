@@ -306,7 +306,7 @@ Partial Class frmNominaTipoPercepcion
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoPercepcion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoPercepcion"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

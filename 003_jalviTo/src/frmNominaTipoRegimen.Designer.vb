@@ -300,7 +300,7 @@ Partial Class frmNominaTipoRegimen
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmNominaTipoRegimen"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNominaTipoRegimen"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -277,7 +277,7 @@ Partial Class frmNotariaTipoInmueble
         Me.Controls.Add(Me.txtTipoInmueble)
         Me.Name = "frmNotariaTipoInmueble"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmNotariaTipoInmueble"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

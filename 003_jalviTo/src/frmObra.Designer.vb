@@ -1479,7 +1479,7 @@ Partial Class frmObra
         Me.KeyPreview = True
         Me.Name = "frmObra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmProveedores"
+        Me.Text = "frmObra"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

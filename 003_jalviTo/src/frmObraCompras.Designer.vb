@@ -294,7 +294,7 @@ Partial Class frmObraCompras
     Me.Controls.Add(Me.dgComprasOculto)
     Me.Name = "frmObraCompras"
     Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-    Me.Text = "frmRecibosNominaMasivos"
+    Me.Text = "frmObraCompras"
     CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
     Me.RadPanelBar3.ResumeLayout(False)
     Me.RadPanelBar3.PerformLayout()

@@ -515,7 +515,7 @@ Partial Class frmObraDocumentos
         Me.MinimumSize = New System.Drawing.Size(970, 582)
         Me.Name = "frmObraDocumentos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmObraDocumentos"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

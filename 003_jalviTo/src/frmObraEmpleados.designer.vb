@@ -243,7 +243,7 @@ Partial Class frmObraEmpleados
         Me.MinimumSize = New System.Drawing.Size(832, 482)
         Me.Name = "frmObraEmpleados"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmObraEmpleados"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

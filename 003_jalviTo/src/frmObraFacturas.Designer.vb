@@ -236,7 +236,7 @@ Partial Class frmObraFacturas
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmObraFacturas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmObraFacturas"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

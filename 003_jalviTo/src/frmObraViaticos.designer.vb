@@ -177,7 +177,7 @@ Partial Class frmObraViaticos
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmObraViaticos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmObraViaticos"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -314,7 +314,7 @@ Partial Class frmObservacionesProceso
         Me.MinimumSize = New System.Drawing.Size(722, 516)
         Me.Name = "frmObservacionesProceso"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmObservacionesProceso"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -344,7 +344,7 @@ Partial Class frmOelleNixlucion
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmOelleNixlucion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmOelleNixlucion"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

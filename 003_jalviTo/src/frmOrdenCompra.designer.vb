@@ -1092,7 +1092,7 @@ Partial Class frmOrdenCompra
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmOrdenCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmPedidos"
+        Me.Text = "frmOrdenCompra"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -593,7 +593,7 @@ Partial Class frmOtrosPagos33
         Me.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Name = "frmOtrosPagos33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmOtrosPagos33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -516,7 +516,7 @@ Partial Class frmPedaceriaInventario
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmPedaceriaInventario"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFormaPago"
+        Me.Text = "frmPedaceriaInventario"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

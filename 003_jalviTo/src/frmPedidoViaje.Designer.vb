@@ -356,7 +356,7 @@ Partial Class frmPedidoViaje
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmPedidoViaje"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPedidoViaje"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -1332,7 +1332,7 @@ Partial Class frmPedidosCliente
         Me.KeyPreview = True
         Me.Name = "frmPedidosCliente"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCotizaciones"
+        Me.Text = "frmPedidosCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

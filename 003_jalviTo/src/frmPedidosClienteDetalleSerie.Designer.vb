@@ -390,7 +390,7 @@ Partial Class frmPedidosClienteDetalleSerie
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmFacturaDetalleSerie"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPedidosClienteDetalleSerie"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -1406,7 +1406,7 @@ Partial Class frmPlantillaRecibos
         Me.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmPlantillaRecibos"
-        Me.Text = "frmRecibosNomina"
+        Me.Text = "frmPlantillaRecibos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

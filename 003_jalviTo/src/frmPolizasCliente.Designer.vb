@@ -561,7 +561,7 @@ Partial Class frmPolizasCliente
         Me.KeyPreview = True
         Me.Name = "frmPolizasCliente"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmCotizaciones"
+        Me.Text = "frmPolizasCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

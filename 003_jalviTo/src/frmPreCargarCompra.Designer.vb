@@ -96,7 +96,7 @@ Partial Class frmPreCargarCompra
         Me.MinimumSize = New System.Drawing.Size(329, 128)
         Me.Name = "frmPreCargarCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPreCargarCompra"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioFactura, System.ComponentModel.ISupportInitialize).EndInit()

@@ -96,7 +96,7 @@ Partial Class frmPreCargarCotizacion
         Me.MinimumSize = New System.Drawing.Size(329, 128)
         Me.Name = "frmPreCargarCotizacion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPreCargarCotizacion"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioCotizacion, System.ComponentModel.ISupportInitialize).EndInit()

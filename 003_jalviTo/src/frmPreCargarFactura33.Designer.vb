@@ -128,7 +128,7 @@ Partial Class frmPreCargarFactura33
         Me.MinimumSize = New System.Drawing.Size(329, 128)
         Me.Name = "frmPreCargarFactura33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPreCargarFactura33"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioFactura, System.ComponentModel.ISupportInitialize).EndInit()

@@ -96,7 +96,7 @@ Partial Class frmPreCargarPedidoCliente
         Me.MinimumSize = New System.Drawing.Size(329, 128)
         Me.Name = "frmPreCargarPedidoCliente"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPreCargarPedidoCliente"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioPedido, System.ComponentModel.ISupportInitialize).EndInit()

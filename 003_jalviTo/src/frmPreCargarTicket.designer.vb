@@ -128,7 +128,7 @@ Partial Class frmPreCargarTicket
         Me.MinimumSize = New System.Drawing.Size(329, 128)
         Me.Name = "frmPreCargarTicket"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPreCargarTicket"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioFactura, System.ComponentModel.ISupportInitialize).EndInit()

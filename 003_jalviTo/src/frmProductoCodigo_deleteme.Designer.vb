@@ -277,7 +277,7 @@ Partial Class frmProductoCodigo
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmProductoCodigo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmProductoCodigo"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

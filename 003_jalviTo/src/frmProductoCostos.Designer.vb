@@ -543,7 +543,7 @@ Partial Class frmProductoCostos
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmProductoCostos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmProductoCostos"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

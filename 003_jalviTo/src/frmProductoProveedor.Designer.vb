@@ -368,7 +368,7 @@ Partial Class frmProductoProveedor
         Me.MinimumSize = New System.Drawing.Size(912, 516)
         Me.Name = "frmProductoProveedor"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmProductoProveedor"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -360,7 +360,7 @@ Partial Class frmPuntoVentaDatosReceta
         Me.Controls.Add(Me.txtNumeroReceta)
         Me.Name = "frmPuntoVentaDatosReceta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPuntoVentaDatosReceta"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

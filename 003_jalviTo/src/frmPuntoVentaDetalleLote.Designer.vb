@@ -435,7 +435,7 @@ Partial Class frmPuntoVentaDetalleLote
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmFacturaDetalleLote"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPuntoVentaDetalleLote"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

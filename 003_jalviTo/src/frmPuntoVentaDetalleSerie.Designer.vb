@@ -401,7 +401,7 @@ Partial Class frmPuntoVentaDetalleSerie
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmPuntoVentaDetalleSerie"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPuntoVentaDetalleSerie"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

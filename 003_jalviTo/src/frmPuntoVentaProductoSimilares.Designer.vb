@@ -241,7 +241,7 @@ Partial Class frmPuntoVentaProductoSimilares
         Me.MinimumSize = New System.Drawing.Size(912, 516)
         Me.Name = "frmPuntoVentaProductoSimilares"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmPuntoVentaProductoSimilares"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -141,7 +141,7 @@ Partial Class frmPuntoVentabuscaDevolucion
         Me.MinimumSize = New System.Drawing.Size(365, 157)
         Me.Name = "frmPuntoVentabuscaDevolucion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmPuntoVentabuscaDevolucion"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtFolioFactura, System.ComponentModel.ISupportInitialize).EndInit()

@@ -177,7 +177,7 @@ Partial Class frmRecargaReferencia
         Me.Controls.Add(Me.btnAceptar)
         Me.Name = "frmRecargaReferencia"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConvertirCotizacion"
+        Me.Text = "frmRecargaReferencia"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtReferencia1, System.ComponentModel.ISupportInitialize).EndInit()

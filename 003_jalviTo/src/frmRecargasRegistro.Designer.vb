@@ -250,7 +250,7 @@ Partial Class frmRecargasRegistro
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmRecargasRegistro"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConfigurarMail"
+        Me.Text = "frmRecargasRegistro"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

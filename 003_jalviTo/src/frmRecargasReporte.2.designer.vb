@@ -1730,7 +1730,7 @@ Partial Class frmRecargasReporte
 		Me.Margin = New System.Windows.Forms.Padding(4)
 		Me.Name = "frmRecargasReporte"
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-		Me.Text = "frmConfigurarMail"
+		Me.Text = "frmRecargasReporte"
 		CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
 		Me.RadPanelBar1.ResumeLayout(False)
 		Me.RadPanelBar1.PerformLayout()

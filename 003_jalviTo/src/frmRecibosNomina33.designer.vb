@@ -428,7 +428,7 @@ Partial Class frmRecibosNomina33
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmRecibosNomina33"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmRecibosNomina33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -261,7 +261,7 @@ Partial Class frmReportMedicamentoReceta
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReportMedicamentoReceta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReportMedicamentoReceta"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -292,7 +292,7 @@ Partial Class frmReportVentasConExistencias
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReportePuntoVentaProductosVendidos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReportVentasConExistencias"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3,System.ComponentModel.ISupportInitialize).EndInit
         Me.RadPanelBar3.ResumeLayout(false)

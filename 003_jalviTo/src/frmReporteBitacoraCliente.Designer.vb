@@ -347,7 +347,7 @@ Partial Class frmReporteBitacoraCliente
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteBitacoraCliente"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteBitacoraCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -280,7 +280,7 @@ Partial Class frmReporteBitacoraComisionista
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteBitacoraComisionista"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteBitacoraComisionista"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -319,7 +319,7 @@ Partial Class frmReporteCFDiCanceladasPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteCFDiCanceladasPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmReporteCanceladasPeriodo"
+        Me.Text = "frmReporteCFDiCanceladasPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

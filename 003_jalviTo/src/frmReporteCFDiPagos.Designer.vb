@@ -178,7 +178,7 @@ Partial Class frmReporteCFDiPagos
         Me.Controls.Add(Me.RadPanelBar1)
         Me.Name = "frmReporteCFDiPagos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmAjusteExistencias"
+        Me.Text = "frmReporteCFDiPagos"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

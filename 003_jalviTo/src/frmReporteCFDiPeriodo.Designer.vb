@@ -452,7 +452,7 @@ Partial Class frmReporteCFDiPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteCFDiPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteCFDiPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

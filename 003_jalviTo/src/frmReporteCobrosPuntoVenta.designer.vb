@@ -473,7 +473,7 @@ Partial Public Class frmReporteCobrosPuntoVenta
         Me.Controls.Add(Me.dgCobros)
         Me.Name = "frmReporteCobrosPuntoVenta"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteCobros"
+        Me.Text = "frmReporteCobrosPuntoVenta"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dgCobros, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()

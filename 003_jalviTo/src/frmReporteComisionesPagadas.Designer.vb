@@ -327,7 +327,7 @@ Partial Class frmReporteComisionesPagadas
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteComisionesPagadas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteComisionesPagadas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

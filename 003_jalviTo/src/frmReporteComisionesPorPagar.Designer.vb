@@ -343,7 +343,7 @@ Partial Class frmReporteComisionesPorPagar
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteComisionesPorPagar"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteComisionesPorPagar"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -305,7 +305,7 @@ Partial Class frmReporteComprasMensuales
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteComprasMensuales"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteComprasMensuales"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -415,7 +415,7 @@ Partial Class frmReporteComprasPorPagar
         Me.KeyPreview = True
         Me.Name = "frmReporteComprasPorPagar"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmComprasPorPagar"
+        Me.Text = "frmReporteComprasPorPagar"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dgComprasPagar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()

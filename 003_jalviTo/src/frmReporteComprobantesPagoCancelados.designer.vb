@@ -264,7 +264,7 @@ Partial Class frmReporteComprobantesPagoCancelados
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteComprobantesPagoCancelados"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteComprobantesPagoCancelados"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

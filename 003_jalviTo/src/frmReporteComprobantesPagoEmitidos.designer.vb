@@ -264,7 +264,7 @@ Partial Class frmReporteComprobantesPagoEmitidos
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteComprobantesPagoEmitidos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteComprobantesPagoEmitidos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

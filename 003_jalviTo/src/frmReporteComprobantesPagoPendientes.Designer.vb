@@ -285,7 +285,7 @@ Partial Class frmReporteComprobantesPagoPendientes
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteComprobantesPagoPendientes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteComprobantesPagoPendientes"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -321,7 +321,7 @@ Partial Class frmReporteContabilidadInventarios
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteContabilidadInventarios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteContabilidadInventarios"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -247,7 +247,7 @@ Partial Class frmReporteContratosProximosVencer
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteContratosProximosVencer"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteCotizacionesPeriodo"
+        Me.Text = "frmReporteContratosProximosVencer"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -298,7 +298,7 @@ Partial Class frmReporteCostoDeLoComprado
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteCostoDeLoComprado"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteCostoDeLoComprado"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

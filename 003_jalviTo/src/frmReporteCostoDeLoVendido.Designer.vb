@@ -365,7 +365,7 @@ Partial Class frmReporteCostoDeLoVendido
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteCostoDeLoVendido"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteCostoDeLoVendido"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

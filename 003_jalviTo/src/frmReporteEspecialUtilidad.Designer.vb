@@ -314,7 +314,7 @@ Partial Class frmReporteEspecialUtilidad
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteEspecialUtilidad"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteEspecialUtilidad"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -193,7 +193,7 @@ Partial Class frmReporteExistenciaTallaColor
         Me.Controls.Add(Me.crLotesCaducos)
         Me.Name = "frmReporteExistenciaTallaColor"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmImprimirFacturaConst"
+        Me.Text = "frmReporteExistenciaTallaColor"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadButton1, System.ComponentModel.ISupportInitialize).EndInit()

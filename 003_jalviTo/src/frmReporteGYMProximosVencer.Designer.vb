@@ -249,7 +249,7 @@ Partial Class frmReporteGYMProximosVencer
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteGYMProximosVencer"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteCotizacionesPeriodo"
+        Me.Text = "frmReporteGYMProximosVencer"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -251,7 +251,7 @@ Partial Class frmReporteMejoresClientes
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteMejoresClientes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteMejoresClientes"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

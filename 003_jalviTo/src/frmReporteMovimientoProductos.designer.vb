@@ -342,7 +342,7 @@ Partial Class frmReporteMovimientoProductos
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteMovimientoProductos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteMovimientoProductos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -275,7 +275,7 @@ Partial Class frmReporteNominaCanceladosFechaPago
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteNominaCanceladosFechaPago"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteNominaFechaPago"
+        Me.Text = "frmReporteNominaCanceladosFechaPago"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

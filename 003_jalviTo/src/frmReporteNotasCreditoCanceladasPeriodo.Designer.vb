@@ -306,7 +306,7 @@ Partial Class frmReporteNotasCreditoCanceladasPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteNotasCreditoCanceladasPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmReporteCanceladasPeriodo"
+        Me.Text = "frmReporteNotasCreditoCanceladasPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

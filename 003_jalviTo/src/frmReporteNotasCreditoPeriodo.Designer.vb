@@ -442,7 +442,7 @@ Partial Class frmReporteNotasCreditoPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteNotasCreditoPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteNotasCreditoPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -244,7 +244,7 @@ Partial Class frmReporteObrasPresupuestos
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteObrasPresupuestos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteObrasPresupuestos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -326,7 +326,7 @@ Partial Class frmReporteOrdenesCompraPeriodo
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteOrdenesCompraPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteCotizacionesPeriodo"
+        Me.Text = "frmReporteOrdenesCompraPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -317,7 +317,7 @@ Partial Class frmReportePagoComisiones
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReportePagoComisiones"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReportePagoComisiones"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -327,7 +327,7 @@ Partial Class frmReportePagos
         Me.Controls.Add(Me.Label1)
         Me.Name = "frmReportePagos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteCobros"
+        Me.Text = "frmReportePagos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.dgPagos, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()

@@ -394,7 +394,7 @@ Partial Class frmReportePedidosPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReportePedidosPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReportePedidosPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

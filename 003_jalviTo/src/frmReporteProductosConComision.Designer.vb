@@ -227,7 +227,7 @@ Partial Class frmReporteProductosConComision
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteProductosConComision"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteProductosConComision"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

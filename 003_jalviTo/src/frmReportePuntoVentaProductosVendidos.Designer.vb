@@ -291,7 +291,7 @@ Partial Class frmReportePuntoVentaProductosVendidos
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReportePuntoVentaProductosVendidos"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReportePuntoVentaProductosVendidos"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -268,7 +268,7 @@ Partial Class frmReporteRecibosEmpleado
         Me.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.Name = "frmReporteRecibosEmpleado"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMovimientosProductos"
+        Me.Text = "frmReporteRecibosEmpleado"
         CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgMovimientos, System.ComponentModel.ISupportInitialize).EndInit()

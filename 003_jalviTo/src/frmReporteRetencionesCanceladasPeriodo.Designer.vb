@@ -306,7 +306,7 @@ Partial Class frmReporteRetencionesCanceladasPeriodo
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteRetencionesCanceladasPeriodo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteRetencionesCanceladasPeriodo"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -450,7 +450,7 @@ Partial Class frmReporteVendedorComisionesFamilia
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteVendedorComisionesFamilia"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteVendedorComisionesFamilia"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

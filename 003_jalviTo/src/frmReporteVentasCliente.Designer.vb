@@ -268,7 +268,7 @@ Partial Class frmReporteVentasCliente
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteVentasCliente"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasMensuales"
+        Me.Text = "frmReporteVentasCliente"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

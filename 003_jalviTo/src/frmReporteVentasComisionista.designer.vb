@@ -277,7 +277,7 @@ Partial Class frmReporteVentasComisionista
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteVentasComisionista"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteVentasComisionista"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -253,7 +253,7 @@ Partial Class frmReporteVentasConUnidadConversion
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteVentasConUnidadConversion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteVentasConUnidadConversion"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

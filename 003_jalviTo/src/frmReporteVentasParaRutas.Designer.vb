@@ -382,7 +382,7 @@ Partial Class frmReporteVentasParaRutas
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmReporteVentasParaRutas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteVentasParaRutas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

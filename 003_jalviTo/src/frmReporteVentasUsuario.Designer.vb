@@ -293,7 +293,7 @@ Partial Class frmReporteVentasUsuario
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmReporteVentasUsuario"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmReporteVentasUsuario"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

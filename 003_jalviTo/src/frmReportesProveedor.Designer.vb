@@ -191,7 +191,7 @@ Partial Class frmReportesProveedor
         Me.MinimumSize = New System.Drawing.Size(505, 411)
         Me.Name = "frmReportesProveedor"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmFacturasCliente"
+        Me.Text = "frmReportesProveedor"
         CType(Me.dtpFechaFinal, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtpFechaInicial, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidProveedor, System.ComponentModel.ISupportInitialize).EndInit()

@@ -148,7 +148,7 @@ Partial Class frmRestaurantEditarArticulo
         Me.Controls.Add(Me.txtCantidad)
         Me.Name = "frmRestaurantEditarArticulo"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEditarArticulo"
+        Me.Text = "frmRestaurantEditarArticulo"
         CType(Me.btnCerrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.btnAceptar, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

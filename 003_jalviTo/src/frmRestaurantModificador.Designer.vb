@@ -78,7 +78,7 @@ Partial Class frmRestaurantModificador
         Me.Controls.Add(Me.panelProductos)
         Me.Name = "frmRestaurantModificador"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRestaurantComplemento"
+        Me.Text = "frmRestaurantModificador"
         Me.panelProductos.ResumeLayout(False)
         Me.panelProductos.PerformLayout()
         Me.ResumeLayout(False)

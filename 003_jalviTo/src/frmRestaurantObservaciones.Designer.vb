@@ -104,7 +104,7 @@ Partial Class frmRestaurantObservaciones
         Me.Controls.Add(Me.panelProductos)
         Me.Name = "frmRestaurantObservaciones"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRestaurantComplemento"
+        Me.Text = "frmRestaurantObservaciones"
         Me.panelProductos.ResumeLayout(False)
         Me.panelProductos.PerformLayout()
         CType(Me.txtReferencia, System.ComponentModel.ISupportInitialize).EndInit()

@@ -365,7 +365,7 @@ Partial Class frmResumenPorFamilia
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmResumenPorFamilia"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmResumenPorFamilia"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -316,7 +316,7 @@ Partial Class frmSolicitudCancelacionEmitidas
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmSolicitudCancelacionEmitidas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmReporteCanceladasPeriodo"
+        Me.Text = "frmSolicitudCancelacionEmitidas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -309,7 +309,7 @@ Partial Class frmSolicitudCancelacionRecibidas
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmSolicitudCancelacionRecibidas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "frmReporteCanceladasPeriodo"
+        Me.Text = "frmSolicitudCancelacionRecibidas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

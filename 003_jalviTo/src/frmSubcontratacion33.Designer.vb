@@ -271,7 +271,7 @@ Partial Class frmSubcontratacion33
         Me.ForeColor = System.Drawing.Color.MidnightBlue
         Me.Name = "frmSubcontratacion12"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmNominaDetalleEmpleados"
+        Me.Text = "frmSubcontratacion33"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

@@ -272,7 +272,7 @@ Partial Class frmTipoComisionista
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmTipoComisionista"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmTipoProducto"
+        Me.Text = "frmTipoComisionista"
         CType(Me.dgTipoProducto, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidTipoComisionista, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtTipoComisionista, System.ComponentModel.ISupportInitialize).EndInit()

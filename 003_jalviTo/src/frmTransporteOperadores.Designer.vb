@@ -329,7 +329,7 @@ Partial Class frmTransporteOperadores
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmTransporteOperadores"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmUnidadMedida"
+        Me.Text = "frmTransporteOperadores"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)
         Me.RadPanelBar1.PerformLayout()

@@ -1254,7 +1254,7 @@ Partial Class frmTransporteOrdenCompra
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmTransporteOrdenCompra"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmPedidos"
+        Me.Text = "frmTransporteOrdenCompra"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

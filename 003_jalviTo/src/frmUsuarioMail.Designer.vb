@@ -412,7 +412,7 @@ Partial Class frmUsuarioMail
         Me.MinimumSize = New System.Drawing.Size(556, 393)
         Me.Name = "frmUsuarioMail"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmConfigurarMail"
+        Me.Text = "frmUsuarioMail"
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(false)
         Me.RadPanelBar1.PerformLayout

@@ -500,7 +500,7 @@ Partial Class frmVehicularHologramaFolios
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmVehicularHologramaFolios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEmpresaFolios"
+        Me.Text = "frmVehicularHologramaFolios"
         CType(Me.txtUltimoFolioUsado, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtidEmpresa, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgHolograma, System.ComponentModel.ISupportInitialize).EndInit()

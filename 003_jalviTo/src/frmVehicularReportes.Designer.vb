@@ -260,7 +260,7 @@ Partial Class frmVehicularReportes
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "frmVehicularReportes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmEmpresaFolios"
+        Me.Text = "frmVehicularReportes"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar1.ResumeLayout(False)

@@ -304,7 +304,7 @@ Partial Class frmVentasFamiliaSubFamilia
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmVentasFamiliaSubFamilia"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmReporteVentasPeriodo"
+        Me.Text = "frmVentasFamiliaSubFamilia"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)

@@ -450,7 +450,7 @@ Partial Class frmViaticoComprobacion
         Me.Controls.Add(Me.RadPanelBar3)
         Me.Name = "frmViaticoComprobacion"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmRecibosNominaMasivos"
+        Me.Text = "frmViaticoComprobacion"
         CType(Me.RadPanelBar3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RadPanelBar3.ResumeLayout(False)
         Me.RadPanelBar3.PerformLayout()

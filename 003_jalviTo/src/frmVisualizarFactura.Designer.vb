@@ -50,7 +50,7 @@ Partial Class frmVisualizarFactura
         Me.Controls.Add(Me.crFactura)
         Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.Name = "frmImprimirFactura"
-        Me.Text = "frmImprimirFactura"
+        Me.Text = "frmVisualizarFactura"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 

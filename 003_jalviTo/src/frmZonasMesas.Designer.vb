@@ -239,7 +239,7 @@ Partial Class frmZonasMesas
         Me.Controls.Add(Me.panelOperaciones)
         Me.Name = "frmZonasMesas"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmLoginMesero"
+        Me.Text = "frmZonasMesas"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.panelOperaciones.ResumeLayout(False)
         Me.panelMesero.ResumeLayout(False)

@@ -194,7 +194,7 @@ Partial Class frmreAbrirMesa
         Me.Controls.Add(Me.panelBotonera)
         Me.Name = "frmreAbrirMesa"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "frmMasOpciones"
+        Me.Text = "frmreAbrirMesa"
         Me.panelBotonera.ResumeLayout(False)
         Me.panelBotonera.PerformLayout()
         Me.PanelPrincipal.ResumeLayout(False)

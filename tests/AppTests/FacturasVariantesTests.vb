@@ -362,7 +362,7 @@ Public Class FacturasVariantesTests
                               ' One document's PDF, again, from its row header (frmImprimirFacturaMasiva).
                               File.Delete(pdf)
                               Assert.Empty(FacturacionTests.Mensajes(Sub() GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-                                  Invoke(frm.dgDetalle, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})).Where(Function(m) m <> "frmImprimirFactura"))
+                                  Invoke(frm.dgDetalle, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})).Where(Function(m) m <> "frmImprimirFacturaMasiva"))
                               Assert.True(File.Exists(pdf))
                               ' Mail: the stamped row goes to its client, with its XML and PDF.
                               fnDatosEmpresaMail(1)
