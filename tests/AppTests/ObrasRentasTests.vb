@@ -545,6 +545,11 @@ Public Class ObrasRentasTests
                                                                     o.txtObservaciones.Text = "Vidrio con ralladura, repetir templado"
                                                                     Mensajes.Atendiendo(Sub() o.btnGuardar.PerformClick())
                                                                     listadas.AddRange(o.dgObservacionesProceso.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Observaciones").Value) & " / " & CStr(r.Cells("NombreCompleto").Value)))
+                                                                    ' A picked note saved twice is refused, not inserted again.
+                                                                    o.dgObservacionesProceso.CurrentCell = o.dgObservacionesProceso.Rows(0).Cells("Observaciones")
+                                                                    FacturacionTests.Manejador(o, "dgAjuste_CellClick", New DataGridViewCellEventArgs(0, 0), o.dgObservacionesProceso)
+                                                                    Mensajes.Atendiendo(Sub() o.btnGuardar.PerformClick())
+                                                                    Mensajes.Atendiendo(Sub() o.btnGuardar.PerformClick())
                                                                 End Sub))
             Assert.Equal(0, antes)
             Assert.Contains(avisos, Function(t) t.StartsWith("Por favor, revise la siguiente información"))
@@ -570,6 +575,10 @@ Public Class ObrasRentasTests
         Assert.Equal("CON" & n.Substring(0, 6) & "AB1", polizas.txtCodigoCliente.Text)
         Assert.Equal("Contratante " & n, polizas.txtNombreCliente.Text)
         Assert.Equal(CStr(cliente), polizas.arrDatosCliente(0))
+        ' Enter on an RFC of no customer drops the customer taken before.
+        polizas.txtCodigoCliente.Text = "SIN" & n.Substring(0, 6) & "AB1"
+        FacturacionTests.Manejador(polizas, "txtCodigoCliente_KeyPress", New KeyPressEventArgs(ChrW(13)), polizas.txtCodigoCliente)
+        Assert.Equal("", polizas.arrDatosCliente(0))
         polizas.Close()
     End Sub
 
