@@ -734,14 +734,14 @@ Public Class VentasTests
             Buscar(frm.btnBuscar, nombre)
             Assert.Equal({"Cotización  ya está facturada."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
 
-            ' Ctrl+F copies a quote, found by its number, into a new one.
+            ' Ctrl+F copies a quote, found by its number, into a new one; a quote stored without a note too.
+            programa.Valor("UPDATE Cotizaciones SET Observaciones = NULL WHERE idCotizacion = @c", New SqlParameter("@c", idCotizacion))
             Dim numero As String = frm.txtNumeroCotizacion.Text
             Modales(Sub() Evento(frm, "OnKeyUp", New KeyEventArgs(Keys.Control Or Keys.F)), Function(f)
                                                                                                 Dim copia As frmPreCargarCotizacion = TryCast(f, frmPreCargarCotizacion)
                                                                                                 If copia Is Nothing Then Return False
                                                                                                 copia.txtFolioCotizacion.Text = numero
-                                                                                                copia.btnAceptar.PerformClick()
-                                                                                                Return True
+                                                                                                Return Mensajes(Sub() copia.btnAceptar.PerformClick()).Count = 0
                                                                                             End Function)
             Assert.Equal({"", nombre, "1"}, {frm.txtidCotizacion.Text, frm.txtNombreCliente.Text, CStr(frm.dgDetalle.Rows.Count)})
             Assert.Equal({"Cotización guardado correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
