@@ -125,6 +125,7 @@ Public Class frmAgregarEmpresa
         Dim frmL As New frmEmpresaExpedicion
         frmL.StartPosition = FormStartPosition.CenterScreen
         frmL.ShowDialog()
+        frmL.Dispose()
         frmL = Nothing
     End Sub
 
@@ -132,6 +133,7 @@ Public Class frmAgregarEmpresa
         Dim frmL As New frmEmpresaImpuestos
         frmL.StartPosition = FormStartPosition.CenterScreen
         frmL.ShowDialog()
+        frmL.Dispose()
         frmL = Nothing
     End Sub
 
@@ -227,6 +229,7 @@ Public Class frmAgregarEmpresa
         Dim frmL As New frmConfigurarMail
         frmL.StartPosition = FormStartPosition.CenterScreen
         frmL.ShowDialog()
+        frmL.Dispose()
         frmL = Nothing
         GC.Collect()
     End Sub

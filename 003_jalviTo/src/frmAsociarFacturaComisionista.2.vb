@@ -276,6 +276,7 @@ Partial Public Class frmAsociarFacturaComisionista
         Dim imprimir As New frmImprimirComision(txtidFacturaComisionista.Text)
         imprimir.StartPosition = FormStartPosition.CenterScreen
         imprimir.ShowDialog()
+        imprimir.Dispose()
         imprimir = Nothing
         GC.Collect()
 

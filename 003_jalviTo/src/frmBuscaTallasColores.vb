@@ -142,6 +142,7 @@ Public Class frmBuscaTallasColores
         Dim pd As frmImprimirCodigoBarrasTallasColores = New frmImprimirCodigoBarrasTallasColores(txtIdentificador.Text, cbTipoProducto.SelectedValue, cbTipoProductoDetalle.SelectedValue, cbTalla.SelectedValue, cbColor.SelectedValue, cbAlmacen.SelectedValue)
         pd.StartPosition = FormStartPosition.CenterScreen
         pd.ShowDialog()
+        pd.Dispose()
         pd = Nothing
         GC.Collect()
     End Sub

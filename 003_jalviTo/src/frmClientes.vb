@@ -101,6 +101,7 @@ Partial Public Class frmClientes
             Dim capHuella As New frmClienteHuellaCaptura(CInt(Me.txtidCliente.Text))
             capHuella.StartPosition = FormStartPosition.CenterScreen
             capHuella.ShowDialog()
+            capHuella.Dispose()
             capHuella = Nothing
             GC.Collect()
         End If
@@ -113,6 +114,7 @@ Partial Public Class frmClientes
             Dim capFoto As New frmClienteFotoCaptura(CInt(Me.txtidCliente.Text), PictureFoto.Image)
             capFoto.StartPosition = FormStartPosition.CenterScreen
             capFoto.ShowDialog()
+            capFoto.Dispose()
             capFoto = Nothing
             GC.Collect()
         End If

@@ -32,6 +32,7 @@ Public Class frmComplementos33
         ' ShowDialog blocks until the editor closes, whatever its result, so the picker closes
         ' right after and each opening attaches at most one add-on.
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -42,6 +43,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -52,6 +54,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -62,6 +65,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -72,6 +76,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -82,6 +87,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -93,6 +99,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -103,6 +110,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -144,6 +152,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()
@@ -155,6 +164,7 @@ Public Class frmComplementos33
 
         vfrm.StartPosition = FormStartPosition.CenterScreen
         vfrm.ShowDialog()
+        vfrm.Dispose()
         vfrm = Nothing
         GC.Collect()
         Me.Close()

@@ -197,6 +197,7 @@ Partial Public Class frmCompras
         Dim FORMA As New frmBuscarCompra(frm)
         FORMA.StartPosition = FormStartPosition.CenterScreen
         FORMA.ShowDialog()
+        FORMA.Dispose()
         FORMA = Nothing
         GC.Collect()
     End Sub

@@ -247,6 +247,7 @@ Partial Public Class frmCompras
                             Dim frmBusc As New frmBuscarFamilia(vDescripcion, txtPorcientoUtilidad.Text, vPrecio)
                             frmBusc.StartPosition = FormStartPosition.CenterScreen
                             frmBusc.ShowDialog()
+                            frmBusc.Dispose()
                             frmBusc = Nothing
                             GC.Collect()
 
@@ -476,6 +477,7 @@ Partial Public Class frmCompras
                             Dim frmBusc As New frmBuscarFamilia(vDescripcion, txtPorcientoUtilidad.Text, vPrecio)
                             frmBusc.StartPosition = FormStartPosition.CenterScreen
                             frmBusc.ShowDialog()
+                            frmBusc.Dispose()
                             frmBusc = Nothing
                             GC.Collect()
 

@@ -467,6 +467,7 @@ Partial Public Class frmCompras
         Dim frm As New frmImprimirCompra(CInt(txtidCompra.Text), txtRutaPDF.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub

@@ -307,6 +307,7 @@ Public Class frmConsumoFinkok
                 Dim deta As New frmDetallesConsumoFinkok(RFC, idcli, nombre)
                 deta.StartPosition = FormStartPosition.CenterScreen
                 deta.ShowDialog()
+                deta.Dispose()
                 deta = Nothing
 
                 ' The colour is read again once the detail dialog closes.

@@ -517,6 +517,7 @@ Partial Public Class frmCotizaciones
             Dim vf As New frmImprimirCotizacion(txtidCotizacion.Text, txtRutaPDF.Text)
             vf.StartPosition = FormStartPosition.CenterScreen
             vf.ShowDialog()
+            vf.Dispose()
             vf = Nothing
             GC.Collect()
         Else
@@ -530,6 +531,7 @@ Partial Public Class frmCotizaciones
         Dim vf As New frmBuscarCotizacion
         vf.StartPosition = FormStartPosition.CenterScreen
         vf.ShowDialog()
+        vf.Dispose()
         vf = Nothing
         GC.Collect()
         btnAnticipos.Enabled = True

@@ -226,6 +226,7 @@ Partial Public Class frmCotizaciones
         Dim _formulario As New frmMailCotizaciones(txtRutaPDF.Text)
         _formulario.StartPosition = FormStartPosition.CenterScreen
         _formulario.ShowDialog()
+        _formulario.Dispose()
         _formulario = Nothing
         GC.Collect()
     End Sub
@@ -435,6 +436,7 @@ Partial Public Class frmCotizaciones
             Dim _formulario As New frmListaPrecios(arrDatosProducto(0), CInt(arrDatosCliente(20)))
             _formulario.StartPosition = FormStartPosition.CenterScreen
             _formulario.ShowDialog()
+            _formulario.Dispose()
             _formulario = Nothing
             GC.Collect()
             txtPrecio.Focus()

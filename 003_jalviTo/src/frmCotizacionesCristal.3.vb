@@ -197,6 +197,7 @@ Partial Public Class frmCotizacionesCristal
         Dim Mail As New frmMailCotizaciones(Me.txtRutaPDF.Text)
         Mail.StartPosition = FormStartPosition.CenterScreen
         Mail.ShowDialog()
+        Mail.Dispose()
         Mail = Nothing
         GC.Collect()
     End Sub

@@ -531,6 +531,7 @@ Partial Public Class frmFactura33
             Dim cFrmEdit As New frmListaPrecios(arrDatosProducto(0), CInt(arrDatosCliente(20)))
             cFrmEdit.StartPosition = FormStartPosition.CenterScreen
             cFrmEdit.ShowDialog()
+            cFrmEdit.Dispose()
             cFrmEdit = Nothing
             GC.Collect()
             txtPrecio.Focus()
@@ -542,6 +543,7 @@ Partial Public Class frmFactura33
         Dim cfrmDonativos As New frmComplementos33(txtidFactura.Text, TipoComprobante33)
         cfrmDonativos.StartPosition = FormStartPosition.CenterScreen
         cfrmDonativos.ShowDialog()
+        cfrmDonativos.Dispose()
         cfrmDonativos = Nothing
         GC.Collect()
     End Sub

@@ -81,6 +81,7 @@ Partial Public Class frmFactura33
                 Dim vForm As New frmCapturaClaveProdServ(arrDatosProducto(0), arrDatosProducto(3))
                 vForm.StartPosition = FormStartPosition.CenterScreen
                 vForm.ShowDialog()
+                vForm.Dispose()
                 vForm = Nothing
                 arrDatosProducto(24) = fnDatosProducto(arrDatosProducto(0))(24)
                 If arrDatosProducto(24) = "" Then Exit Sub
@@ -90,6 +91,7 @@ Partial Public Class frmFactura33
                 Dim vForm As New frmCapturaUnidadMedida(arrDatosProducto(0), arrDatosProducto(3))
                 vForm.StartPosition = FormStartPosition.CenterScreen
                 vForm.ShowDialog()
+                vForm.Dispose()
                 vForm = Nothing
             End If
             ' The unit field must split into exactly two parts on "|". Otherwise the unit capture
@@ -100,6 +102,7 @@ Partial Public Class frmFactura33
                 Dim vForm As New frmCapturaUnidadMedida(arrDatosProducto(0), arrDatosProducto(3))
                 vForm.StartPosition = FormStartPosition.CenterScreen
                 vForm.ShowDialog()
+                vForm.Dispose()
                 vForm = Nothing
             End If
             Dim vCantidadTrasladado As Double = 0
@@ -171,6 +174,7 @@ Partial Public Class frmFactura33
                                 Dim vFormAutoriza As New frmAutorizacionFactura33
                                 vFormAutoriza.StartPosition = FormStartPosition.CenterScreen
                                 vFormAutoriza.ShowDialog()
+                                vFormAutoriza.Dispose()
                                 vFormAutoriza = Nothing
                                 GC.Collect()
                                 ' vAutorizadoFactura33 is read after the dialog closes and set
@@ -197,6 +201,7 @@ Partial Public Class frmFactura33
 
                         vForm.StartPosition = FormStartPosition.CenterScreen
                         vForm.ShowDialog()
+                        vForm.Dispose()
                         vForm = Nothing
                         GC.Collect()
 

@@ -143,6 +143,7 @@ Partial Public Class frmFactura33
 
         x.StartPosition = FormStartPosition.CenterScreen
         x.ShowDialog()
+        x.Dispose()
         x = Nothing
         GC.Collect()
         btnOtrosDatos.Visible = TipoComprobante = "traslado"
@@ -265,6 +266,7 @@ Partial Public Class frmFactura33
                 Dim fImp As New frmImprimirFactura33(txtidFactura.Text, rutaFichero, EsCFD)
                 fImp.StartPosition = FormStartPosition.CenterScreen
                 fImp.ShowDialog()
+                fImp.Dispose()
                 fImp = Nothing
                 GC.Collect()
                 btnMail.Enabled = True
@@ -342,6 +344,7 @@ Partial Public Class frmFactura33
                         Dim fImp As New frmImprimirFacturaGAS33(txtidFactura.Text, rutaFichero, EsCFD)
                         fImp.StartPosition = FormStartPosition.CenterScreen
                         fImp.ShowDialog()
+                        fImp.Dispose()
                         fImp = Nothing
                     Else
                         'Si la empresa es de Comercio Exterior 
@@ -350,11 +353,13 @@ Partial Public Class frmFactura33
                             Dim fecp As New frmImprimirFactura33ComercioExterior(txtidFactura.Text, rutaFichero, EsCFD, iComExt)
                             fecp.StartPosition = FormStartPosition.CenterScreen
                             fecp.ShowDialog()
+                            fecp.Dispose()
                             fecp = Nothing
                         Else
                             Dim fImp As New frmImprimirFactura33(txtidFactura.Text, rutaFichero, EsCFD)
                             fImp.StartPosition = FormStartPosition.CenterScreen
                             fImp.ShowDialog()
+                            fImp.Dispose()
                             fImp = Nothing
                         End If
 

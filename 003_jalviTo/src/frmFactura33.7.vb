@@ -322,6 +322,7 @@ Partial Public Class frmFactura33
         Dim EnviarCorreo As New frmMail33(txtRutaXML.Text, CInt(txtidFactura.Text))
         EnviarCorreo.StartPosition = FormStartPosition.CenterScreen
         EnviarCorreo.ShowDialog()
+        EnviarCorreo.Dispose()
         EnviarCorreo = Nothing
         GC.Collect()
     End Sub

@@ -209,6 +209,7 @@ Partial Public Class frmFactura33
                 Dim frmTV As New frmConvertirVariasCotizaciones33
                 frmTV.StartPosition = FormStartPosition.CenterScreen
                 frmTV.ShowDialog()
+                frmTV.Dispose()
                 frmTV = Nothing
                 GC.Collect()
 
@@ -217,6 +218,7 @@ Partial Public Class frmFactura33
                 Dim frmNV As New frmConvertirVariasNotaVenta33
                 frmNV.StartPosition = FormStartPosition.CenterScreen
                 frmNV.ShowDialog()
+                frmNV.Dispose()
                 frmNV = Nothing
                 GC.Collect()
 
@@ -228,6 +230,7 @@ Partial Public Class frmFactura33
                     Dim frmfg As New frmConvertirFacturaGlobal33
                     frmfg.StartPosition = FormStartPosition.CenterScreen
                     frmfg.ShowDialog()
+                    frmfg.Dispose()
                     frmfg = Nothing
                     GC.Collect()
                     ActualizaTotal()
@@ -261,6 +264,7 @@ Partial Public Class frmFactura33
                 Dim frmfCA As New frmConvertirFacturaConsumoAlimentos
                 frmfCA.StartPosition = FormStartPosition.CenterScreen
                 frmfCA.ShowDialog()
+                frmfCA.Dispose()
                 frmfCA = Nothing
                 GC.Collect()
                 ActualizaTotal()
@@ -270,6 +274,7 @@ Partial Public Class frmFactura33
                 Dim frmTap As New frmConvertirVariosPedidosCliente33
                 frmTap.StartPosition = FormStartPosition.CenterScreen
                 frmTap.ShowDialog()
+                frmTap.Dispose()
                 frmTap = Nothing
                 GC.Collect()
 
@@ -291,6 +296,7 @@ Partial Public Class frmFactura33
                 Dim frmTB As New frmCambiarFormatoImpresion(txtidFactura.Text)
                 frmTB.StartPosition = FormStartPosition.CenterScreen
                 frmTB.ShowDialog()
+                frmTB.Dispose()
                 frmTB = Nothing
                 GC.Collect()
 
@@ -304,6 +310,7 @@ Partial Public Class frmFactura33
                 Dim frmTB As New frmCambiarVendedor(txtidFactura.Text, cbComisionista.SelectedValue, idUsuario)
                 frmTB.StartPosition = FormStartPosition.CenterScreen
                 frmTB.ShowDialog()
+                frmTB.Dispose()
                 frmTB = Nothing
                 GC.Collect()
 

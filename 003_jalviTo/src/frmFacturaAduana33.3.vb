@@ -190,6 +190,7 @@ Partial Public Class frmFacturaAduana33
         Dim Buscar As New frmBuscarFacturaAduana33
         Buscar.StartPosition = FormStartPosition.CenterScreen
         Buscar.ShowDialog()
+        Buscar.Dispose()
         Buscar = Nothing
         GC.Collect()
         Buscando = False
@@ -296,6 +297,7 @@ Partial Public Class frmFacturaAduana33
                 Dim frmResumen As New frmImprimirFacturaAduana33(txtidFactura.Text, Ruta, EsCFD)
                 frmResumen.StartPosition = FormStartPosition.CenterScreen
                 frmResumen.ShowDialog()
+                frmResumen.Dispose()
                 frmResumen = Nothing
                 GC.Collect()
                 btnMail.Enabled = True

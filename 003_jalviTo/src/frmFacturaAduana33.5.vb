@@ -251,6 +251,7 @@ Partial Public Class frmFacturaAduana33
 
         fmMail.StartPosition = FormStartPosition.CenterScreen
         fmMail.ShowDialog()
+        fmMail.Dispose()
         fmMail = Nothing
         GC.Collect()
     End Sub
@@ -328,6 +329,7 @@ Partial Public Class frmFacturaAduana33
                 Dim xForm As New frmConvertirVariasNotaVenta33
                 xForm.StartPosition = FormStartPosition.CenterScreen
                 xForm.ShowDialog()
+                xForm.Dispose()
                 xForm = Nothing
                 GC.Collect()
 
@@ -336,6 +338,7 @@ Partial Public Class frmFacturaAduana33
                 Dim xForm As New frmConvertirVariosPedidosCliente33
                 xForm.StartPosition = FormStartPosition.CenterScreen
                 xForm.ShowDialog()
+                xForm.Dispose()
                 xForm = Nothing
                 GC.Collect()
             Case Keys.Control Or Keys.F
@@ -343,6 +346,7 @@ Partial Public Class frmFacturaAduana33
                 Dim xForm As New frmPreCargarFactura33
                 xForm.StartPosition = FormStartPosition.CenterScreen
                 xForm.ShowDialog()
+                xForm.Dispose()
                 xForm = Nothing
                 GC.Collect()
         End Select

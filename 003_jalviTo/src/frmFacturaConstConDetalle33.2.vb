@@ -179,6 +179,7 @@ Partial Public Class frmFacturaConstConDetalle33
         Dim f As New frmMail33(txtRutaXML.Text, CInt(txtidFactura.Text))
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         ' The mail form is modal, so it has closed before the reference is dropped and the
         ' collection runs.

@@ -522,6 +522,7 @@ Partial Public Class frmFacturaMasivaGAS
         Dim nuevo As New frmBuscarFacturaMasivaGAS
         nuevo.StartPosition = FormStartPosition.CenterScreen
         nuevo.ShowDialog()
+        nuevo.Dispose()
         nuevo = Nothing
         GC.Collect()
         txtCantClientes.Text = fnCantClientes()

@@ -66,6 +66,7 @@ Partial Public Class frmFacturaNotaria33
             Dim frmNvo As New frmCapturaClaveProdServ(arrDatosProducto(0), arrDatosProducto(3))
             frmNvo.StartPosition = FormStartPosition.CenterScreen
             frmNvo.ShowDialog()
+            frmNvo.Dispose()
             frmNvo = Nothing
             arrDatosProducto = fnLeerDatosProducto33(txtIdentificador.Text.Trim)
             If arrDatosProducto(24) = "" Then Exit Sub

@@ -337,6 +337,7 @@ Partial Public Class frmObra
         Dim oForm As New frmObraViaticos(txtidObra.Text, txtDescripcion.Text)
         oForm.StartPosition = FormStartPosition.CenterScreen
         oForm.ShowDialog()
+        oForm.Dispose()
         oForm = Nothing
     End Sub
 

@@ -99,6 +99,7 @@ Partial Public Class frmObra
             f.StartPosition = FormStartPosition.CenterScreen
 
             f.ShowDialog()
+            f.Dispose()
             f = Nothing
 
             GC.Collect()
@@ -154,6 +155,7 @@ Partial Public Class frmObra
             f.StartPosition = FormStartPosition.CenterScreen
 
             f.ShowDialog()
+            f.Dispose()
             f = Nothing
 
             GC.Collect()

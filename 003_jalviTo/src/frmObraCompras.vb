@@ -154,6 +154,7 @@ Public Class frmObraCompras
         Dim rep As New frmImprimirCompra(ID, "")
         rep.StartPosition = FormStartPosition.CenterScreen
         rep.ShowDialog()
+        rep.Dispose()
         rep = Nothing
         GC.Collect()
       Else
@@ -163,6 +164,7 @@ Public Class frmObraCompras
 
         lfrm.StartPosition = FormStartPosition.CenterScreen
         lfrm.ShowDialog()
+        lfrm.Dispose()
         lfrm = Nothing
         GC.Collect()
 

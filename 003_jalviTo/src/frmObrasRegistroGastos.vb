@@ -405,6 +405,7 @@ Public Class frmObrasRegistroGastos
                 Dim f As New frmObraProveedor(ObraidProveedor, ObraidFormaPago, ObraidTipoDocumento, ObraNumeroDocumento, ObraFechaDocumento, ObraidBanco, ObraidCuentaBanco)
                 f.StartPosition = FormStartPosition.CenterScreen
                 f.ShowDialog()
+                f.Dispose()
                 f = Nothing
                 GC.Collect()
 
@@ -763,6 +764,7 @@ Public Class frmObrasRegistroGastos
         Dim f As New frmBuscarObraRegistroGasto(ld_idObra, ld_idCliente, pf)
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         pf = Nothing
         GC.Collect()

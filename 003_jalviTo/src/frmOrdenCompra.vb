@@ -512,6 +512,7 @@ Partial Public Class frmOrdenCompra
             Dim frm As New frmImprimirOrdenCompra(txtidPedido.Text, txtRutaPDF.Text)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             GC.Collect()
         Else

@@ -457,6 +457,7 @@ Public Class frmPedaceriaMovimiento
         Dim f As New frmBuscarPedaceriaMovimiento
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
         f = Nothing
         GC.Collect()
     End Sub
@@ -840,6 +841,7 @@ Public Class frmPedaceriaMovimiento
             Dim f As New frmImprimirPedaceriaMovimiento(CType(txtidPedaceriaMovimiento.Text, Integer))
             f.StartPosition = FormStartPosition.CenterScreen
             f.ShowDialog()
+            f.Dispose()
             f = Nothing
             GC.Collect()
         Else

@@ -57,6 +57,7 @@ Partial Public Class frmPedidosCliente
             Dim frm As New frmImprimirPedidoCliente(txtidPedidoCliente.Text, txtRutaPDF.Text)
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             System.GC.Collect()
         Else
@@ -383,6 +384,7 @@ Partial Public Class frmPedidosCliente
         Dim frm As New frmBuscarPedidoCliente()
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub

@@ -95,6 +95,7 @@ Partial Public Class frmPedidosCliente
         Dim Forma As New frmMailCotizaciones(txtRutaPDF.Text)
         Forma.StartPosition = FormStartPosition.CenterScreen
         Forma.ShowDialog()
+        Forma.Dispose()
         Forma = Nothing
         GC.Collect()
     End Sub
@@ -361,6 +362,7 @@ Partial Public Class frmPedidosCliente
                 Dim frm As New frmConvertirVariasCotizacionesPedidoCliente
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
 

@@ -349,6 +349,7 @@ Partial Public Class frmPuntodeVenta
         ofrmAyudaPuntoVenta = New frmAyudaPuntoVenta
         ofrmAyudaPuntoVenta.StartPosition = FormStartPosition.CenterScreen
         ofrmAyudaPuntoVenta.ShowDialog()
+        ofrmAyudaPuntoVenta.Dispose()
         ofrmAyudaPuntoVenta = Nothing
         GC.Collect()
     End Sub

@@ -314,6 +314,7 @@ Partial Public Class frmPuntodeVenta
                 Dim frm As New frmAyudaPuntoVenta
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
 
@@ -321,6 +322,7 @@ Partial Public Class frmPuntodeVenta
                 Dim frm As New frmVerificadorPrecios
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
 
@@ -333,6 +335,7 @@ Partial Public Class frmPuntodeVenta
                 Dim frm As New frmBuscaTallasColores
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                frm.Dispose()
                 frm = Nothing
                 GC.Collect()
             Case Keys.F9 'activo el combo del tipo de documento
@@ -356,6 +359,7 @@ Partial Public Class frmPuntodeVenta
                 Dim frm2 As New frmConvertirVariasCotizacionesTicket(frm)
                 frm2.StartPosition = FormStartPosition.CenterScreen
                 frm2.ShowDialog()
+                frm2.Dispose()
                 frm2 = Nothing
                 frm = Nothing
                 GC.Collect()
@@ -367,6 +371,7 @@ Partial Public Class frmPuntodeVenta
                 Dim frm2 As New frmConvertirPedidoClienteEnTicket(frm)
                 frm2.StartPosition = FormStartPosition.CenterScreen
                 frm2.ShowDialog()
+                frm2.Dispose()
                 frm2 = Nothing
                 frm = Nothing
                 GC.Collect()
@@ -396,6 +401,7 @@ Partial Public Class frmPuntodeVenta
         Dim frm3 As New frmPuntoVentareimprimir(frm2)
         frm3.StartPosition = FormStartPosition.CenterScreen
         frm3.ShowDialog()
+        frm3.Dispose()
         frm3 = Nothing
         frm2 = Nothing
         GC.Collect()

@@ -230,6 +230,7 @@ Partial Public Class frmRecibosNomina33
         Dim frmImprimirRecibos As New frmImprimirReciboNomina33(CInt(vRecibo.idNominaMovimiento), pdfFilename)
         frmImprimirRecibos.StartPosition = FormStartPosition.CenterScreen
         frmImprimirRecibos.ShowDialog()
+        frmImprimirRecibos.Dispose()
         frmImprimirRecibos = Nothing
         GC.Collect()
     End Sub

@@ -108,6 +108,7 @@ Partial Public Class frmRetenciones
 
             FrmRetencionesRP.StartPosition = FormStartPosition.CenterScreen
             FrmRetencionesRP.ShowDialog()
+            FrmRetencionesRP.Dispose()
             FrmRetencionesRP = Nothing
             GC.Collect()
 
@@ -234,6 +235,7 @@ Partial Public Class frmRetenciones
         Dim mymail As New frmMailCotizaciones(Me.txtRutaXML.Text.Replace(".xml", ".pdf"))
         mymail.StartPosition = FormStartPosition.CenterScreen
         mymail.ShowDialog()
+        mymail.Dispose()
         mymail = Nothing
         GC.Collect()
 

@@ -130,6 +130,7 @@ Public Class frmSolicitudCancelacionEmitidas
         Dim frm As New frmImprimirReporteSolicitudCanceladasEmitidas(fInicial, fFinal, vEstatus)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub

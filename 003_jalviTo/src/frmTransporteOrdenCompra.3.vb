@@ -346,6 +346,7 @@ Partial Public Class frmTransporteOrdenCompra
         Dim frm As New frmBuscarTransporteOrdenCompra
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
         GC.Collect()
     End Sub

@@ -602,6 +602,7 @@ Public Class frmVehicularHologramaFolios
             Dim frmHoloDanados As New frmHologramasDanados(idHologramas, sender.Rows(pos).Cells("Producto").Value)
             frmHoloDanados.StartPosition = FormStartPosition.CenterScreen
             frmHoloDanados.ShowDialog()
+            frmHoloDanados.Dispose()
             frmHoloDanados = Nothing
         End If
     End Sub

@@ -47,6 +47,7 @@ Public Class frmZonasMesas
                 Dim frmPersonas As New frmCantidadPersonas
                 frmPersonas.StartPosition = FormStartPosition.CenterScreen
                 frmPersonas.ShowDialog()
+                frmPersonas.Dispose()
                 frmPersonas = Nothing
             End If
             AbrirComanda()
@@ -117,6 +118,7 @@ Public Class frmZonasMesas
         Dim frmComandas As New frmComandero(ld_idMesero, ld_NombreMesero, ld_idZonaSeleccionada, ld_idMesaSeleccionada)
         frmComandas.StartPosition = FormStartPosition.CenterScreen
         frmComandas.ShowDialog()
+        frmComandas.Dispose()
         frmComandas = Nothing
         ' The child form sets cierrame to ask this screen to close too. It sets DesdeComanda when
         ' the tables need repainting.
@@ -138,6 +140,7 @@ Public Class frmZonasMesas
                 Dim frmPersonas As New frmCantidadPersonas
                 frmPersonas.StartPosition = FormStartPosition.CenterScreen
                 frmPersonas.ShowDialog()
+                frmPersonas.Dispose()
                 frmPersonas = Nothing
             End If
         End If
@@ -342,6 +345,7 @@ Public Class frmZonasMesas
         Dim frmOpciones As New frmMasOpciones(ld_idMesero, ld_NombreMesero)
         frmOpciones.StartPosition = FormStartPosition.CenterScreen
         frmOpciones.ShowDialog()
+        frmOpciones.Dispose()
         frmOpciones = Nothing
         PintaMesas(ld_idZonaSeleccionada)
     End Sub
