@@ -62,14 +62,15 @@ Public Class frmMail33
             Using email As New System.Net.Mail.MailMessage(arrEmpresaMail(1), txtEmail.Text)
                 email.Subject = txtAsunto.Text
                 email.IsBodyHtml = True
-                email.Body = txtMensaje.Text
+                email.Body = txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                 email.Attachments.Add(New System.Net.Mail.Attachment(txtArchivoXML.Text, "application/octet-stream"))
                 If File.Exists(txtArchivoPDF.Text) Then email.Attachments.Add(New System.Net.Mail.Attachment(txtArchivoPDF.Text, "application/octet-stream"))
-                Dim smtp As New System.Net.Mail.SmtpClient(arrEmpresaMail(2), CInt(Val(arrEmpresaMail(3))))
+                Using smtp As New System.Net.Mail.SmtpClient(arrEmpresaMail(2), CInt(Val(arrEmpresaMail(3))))
                 smtp.EnableSsl = Val(arrEmpresaMail(4)) <> 0
                 smtp.UseDefaultCredentials = False
                 smtp.Credentials = New System.Net.NetworkCredential(arrEmpresaMail(5), arrEmpresaMail(6))
                 smtp.Send(email)
+                End Using
             End Using
         Catch ex As Exception
             Cursor.Current = Cursors.Default
