@@ -154,9 +154,9 @@ Partial Public Class frmClientes
         ' Index 1 holds the sender address. When it is empty, nothing is sent and no error is
         ' shown.
         If arrEmpresaMail(1) <> "" Then
-            ' Only SmtpException is caught, so the caller's loop moves on to the next client.
-            ' Other exceptions, such as CInt or CBool failing on the settings, escape after
-            ' Finally restores the cursor.
+            ' SmtpException and a malformed address (FormatException) are reported, and the
+            ' caller's loop moves on to the next client. Other exceptions, such as CInt or CBool
+            ' failing on the settings, escape after Finally restores the cursor.
             Try
                 Using _message As New System.Net.Mail.MailMessage(arrEmpresaMail(1), email)
                 With _message
@@ -186,6 +186,8 @@ Partial Public Class frmClientes
                 End Using
                 End Using
             Catch ex As SmtpException
+                MessageBox.Show("No se pudo enviar el correo a " & email & ": " & ex.Message)
+            Catch ex As FormatException
                 MessageBox.Show("No se pudo enviar el correo a " & email & ": " & ex.Message)
             Finally
                 Cursor.Current = Cursors.Default
