@@ -147,7 +147,7 @@ Public Class frmUsuarioMail
             Exit Sub
         End If
         Try
-            Dim msg As New MailMessage(txtDireccionCorreo.Text, resp)
+            Using msg As New MailMessage(txtDireccionCorreo.Text, resp)
 
             With msg
                 .Subject = "Correo prueba"
@@ -155,7 +155,7 @@ Public Class frmUsuarioMail
                 .Body = "Este es un correo prueba enviado desde SYBERIA. No lo responda."
                 .From = New MailAddress(txtDireccionCorreo.Text)
             End With
-            Dim client As New SmtpClient()
+            Using client As New SmtpClient()
             client.Host = txtSMTPHost.Text
             client.Port = txtSMTPPort.Text
             ' EnableSsl takes whatever value FillSiNo bound to cbSSL.
@@ -166,8 +166,12 @@ Public Class frmUsuarioMail
             datos.ShowValidationMessage("Correo enviado con exito.", DatosEmpresa.Nombre)
             ' The window closes only after a successful send.
             Me.Close()
+            End Using
+            End Using
         Catch ex2 As SmtpException
             datos.ShowErrorMessage(ex2.Message, DatosEmpresa.Nombre)
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
             Cursor.Current = Cursors.Default
         End Try
