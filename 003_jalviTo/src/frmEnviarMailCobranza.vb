@@ -61,7 +61,7 @@ Public Class frmEnviarMailCobranza
                     With mmessage
                         .Subject = txtAsunto.Text
                         .IsBodyHtml = True
-                        .Body = txtMensaje.Text
+                        .Body = txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                         .From = New System.Net.Mail.MailAddress(arrEmpresaMail(1))
 
                         If chkXML.Checked = True Then
@@ -123,7 +123,7 @@ Public Class frmEnviarMailCobranza
                     With mmessage
                         .Subject = txtAsunto.Text
                         .IsBodyHtml = True
-                        .Body = txtMensaje.Text
+                        .Body = txtMensaje.Text.Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                         .From = New System.Net.Mail.MailAddress("facturacion@correo-ejemplo.example")
 
                         If chkXML.Checked = True Then
