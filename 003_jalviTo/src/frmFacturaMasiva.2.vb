@@ -348,7 +348,7 @@ Partial Public Class frmFacturaMasiva
                     With message
                         .Subject = String.Concat(DatosEmpresa.RFC, " - ", DatosEmpresa.Nombre)
                         .IsBodyHtml = True
-                        .Body = arrEmpresaMail(7)
+                        .Body = arrEmpresaMail(7).Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                         .From = New MailAddress(arrEmpresaMail(1))
                         If System.IO.File.Exists(ArchivoXML) Then
                             Dim mailAttachment As System.Net.Mail.Attachment = New System.Net.Mail.Attachment(ArchivoXML, "application/octet-stream")
