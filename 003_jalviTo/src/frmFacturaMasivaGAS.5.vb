@@ -210,7 +210,7 @@ Partial Public Class frmFacturaMasivaGAS
                         'cuerpo
                         .Subject = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
                         .IsBodyHtml = True
-                        .Body = arrEmpresaMail(7)
+                        .Body = arrEmpresaMail(7).Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                         .From = New Net.Mail.MailAddress(arrEmpresaMail(1))
 
                         If System.IO.File.Exists(vArchXML) Then
