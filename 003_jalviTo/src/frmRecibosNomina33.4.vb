@@ -225,7 +225,7 @@ Partial Public Class frmRecibosNomina33
                                 .Bcc.Add("facturacion@proveedor.example")
                                 .Subject = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
                                 .IsBodyHtml = True
-                                .Body = arrEmpresaMail(7)
+                                .Body = arrEmpresaMail(7).Replace(vbCrLf, "<br>").Replace(vbCr, "<br>").Replace(vbLf, "<br>")
                                 .From = New MailAddress(arrEmpresaMail(1))
                                 ' Both the XML and the PDF are required. A missing file ends the
                                 ' whole loop with Return, so later selected rows are not sent.
@@ -264,7 +264,7 @@ Partial Public Class frmRecibosNomina33
                             With mensaje
                                 .Subject = DatosEmpresa.RFC & " - " & DatosEmpresa.Nombre
                                 .IsBodyHtml = True
-                                .Body = "Sistema de Facturación Electrónica, www.proveedor.example Tel. (000) 0.00.00.00" & vbCr & "NOTA: La cuenta de correo de Facturación de ixdaTo, no es monitoreada por ningún miembro de soporte por lo que todos los correos electrónicos que sean respondidos a dicha cuenta serán ignorados en su totalidad."
+                                .Body = "Sistema de Facturación Electrónica, www.proveedor.example Tel. (000) 0.00.00.00" & "<br>" & "NOTA: La cuenta de correo de Facturación de ixdaTo, no es monitoreada por ningún miembro de soporte por lo que todos los correos electrónicos que sean respondidos a dicha cuenta serán ignorados en su totalidad."
                                 .From = New MailAddress("facturacion@proveedor.example")
                                 If System.IO.File.Exists(RutaXML) = True Then
                                     Dim adjunto As New System.Net.Mail.Attachment(RutaXML, "application/octet-stream")
