@@ -38,7 +38,14 @@ Public Class frmMailOrdenesCompra
         Me.txtEmail.Text = Me.txtEmail.Text.Replace(";", ",") 'Cambia punto y coma por coma
 
         If Me.arrMailSaliente(1) <> "" Then
-            Dim mail As New MailMessage(Me.arrMailSaliente(1), Me.txtEmail.Text)
+            Dim mail As MailMessage = Nothing
+            Try
+                mail = New MailMessage(Me.arrMailSaliente(1), Me.txtEmail.Text)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                Cursor.Current = Cursors.Default
+                ShowErrorMessage("La dirección de correo no es válida. Mensaje no enviado", DatosEmpresa.Nombre)
+                Exit Sub
+            End Try
 
             With mail
                 .Subject = "ORDEN DE COMPRA"
@@ -72,6 +79,7 @@ Public Class frmMailOrdenesCompra
                 ShowErrorMessage("No se pudo enviar el correo. Reintente más tarde.", DatosEmpresa.Nombre)
             Finally
                 mail.Dispose()
+                smtp.Dispose()
                 Cursor.Current = Cursors.Default
             End Try
         Else
