@@ -63,9 +63,12 @@ Public Class FacturacionTests
                         mail.Show()
                         Application.DoEvents()
                         mail.txtEmail.Text = "cliente@correo.example"
+                        mail.txtMensaje.Text = "Su factura" & vbCrLf & "Gracias"
                         Assert.Equal({"Correo enviado con exito."}, Mensajes(Sub() mail.btnEnviar.PerformClick()))
                     End Using
                     Dim eml As String = File.ReadAllText(Directory.GetFiles(correo, "*.eml").Single())
+                    ' The HTML body keeps the typed line break.
+                    Assert.Contains("Su factura<br>Gracias", eml)
                     Assert.Contains("cliente@correo.example", eml)
                     Assert.Contains(Path.GetFileName(frm.txtRutaXML.Text).Replace(" ", ""), eml.Replace(" ", "").Replace(vbCrLf & vbTab, ""))
                     Assert.Contains(".pdf", eml)
