@@ -201,7 +201,7 @@ Public Class frmReporteComprasPorPagar
             If Not String.IsNullOrEmpty(idCompra) Then
                 Dim MES As String = fnMesActual(CDate(Fecha))
                 If Not Directory.Exists(RutaAplicacion & "Compras\" & MES) Then Directory.CreateDirectory(RutaAplicacion & "Compras\" & MES)
-                Dim RepositorioXML As String = RutaAplicacion & "Compras\" & MES & "_" & RFC & "_" & Folio & ".pdf"
+                Dim RepositorioXML As String = RutaAplicacion & "Compras\" & MES & "\" & RFC & "_" & Folio & ".pdf"
                 Dim oform As New frmImprimirCompra(CInt(idCompra), RepositorioXML)
                 oform.StartPosition = FormStartPosition.CenterScreen
                 oform.ShowDialog()
