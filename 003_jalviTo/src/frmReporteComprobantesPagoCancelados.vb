@@ -110,9 +110,9 @@ Public Class frmReporteComprobantesPagoCancelados
         If (e.ColumnIndex = 0) Then
             Dim index As Integer = e.RowIndex
             Dim ruta As String = sender.Rows(index).Cells("RutaXML").Value
-            ' The PDF is expected next to the XML with the same name: every lowercase "xml" in the
-            ' path becomes "pdf", e.g. C:\CFDI\A1.xml becomes C:\CFDI\A1.pdf.
-            ruta = ruta.Replace("xml", "pdf")
+            ' The PDF is expected next to the XML with the same name: only the file's extension
+            ' becomes "pdf", e.g. C:\CFDI\A1.xml becomes C:\CFDI\A1.pdf.
+            ruta = Path.ChangeExtension(ruta, ".pdf")
 
             If System.IO.File.Exists(ruta) Then
                 System.Diagnostics.Process.Start(ruta)
