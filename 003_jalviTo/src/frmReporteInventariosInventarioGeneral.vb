@@ -62,9 +62,13 @@ Public Class frmReporteInventariosInventarioGeneral
                     ' this cast and end in the Catch.
                     CType(dgData.DataSource, DataTable).WriteXml(lsfile)
                 End If
+            Else
+                FileXLS = Nothing
+                datos.ShowMessage("No hay datos para exportar", DatosEmpresa.Nombre)
             End If
         Catch ex As Exception
-            datos.ShowErrorMessage("Error", DatosEmpresa.Nombre)
+            FileXLS = Nothing
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         End Try
     End Sub
 
@@ -78,7 +82,9 @@ Public Class frmReporteInventariosInventarioGeneral
         ' second export on the same day reuses the name.
         FileXLS = RutaAplicacion & "Inventarios\" & lcMes & "\" & "Inventarios" & DatosEmpresa.RFC & "_AL_" & Now.ToString("dd_MMMM_yyyy") & ".xls"
         ExportToXML(dgInventario, FileXLS)
-        datos.ShowMessage("Archivo guardado correctamente en: " & FileXLS, DatosEmpresa.Nombre)
+        If FileXLS IsNot Nothing Then
+            datos.ShowMessage("Archivo guardado correctamente en: " & FileXLS, DatosEmpresa.Nombre)
+        End If
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
