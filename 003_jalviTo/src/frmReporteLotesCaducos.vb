@@ -16,8 +16,13 @@ Public Class frmReporteLotesCaducos
       Dim DsSQL As New DataSet
 
       sqlPrm(0) = New SqlParameter("@DiasAdelante", SqlDbType.Int)
-      ' The text becomes Int only when the command runs.
-      sqlPrm(0).Value = txtDiasAdelante.Text
+      ' The text is converted to Int before the command runs.
+      Dim diasAdelante As Integer
+      If Not Integer.TryParse(txtDiasAdelante.Text, diasAdelante) Then
+        datos.ShowMessage("Capture un número de días válido.", DatosEmpresa.Nombre)
+        Exit Sub
+      End If
+      sqlPrm(0).Value = diasAdelante
 
       sqlPrm(1) = New SqlParameter("@idTipoProducto", SqlDbType.Int)
       sqlPrm(1).Value = cbTipoProducto.SelectedValue
