@@ -108,8 +108,9 @@ Public Class frmReporteNominaCanceladosFechaPago
     End Sub
 
     Private Sub btnImprimir_Click(sender As System.Object, e As System.EventArgs) Handles btnImprimir.Click
-        If txtFechaInicialPago.Text <> "  /  /" Then
-            ' Before any search both dates are Nothing, because only the search assigns them.
+        If txtFechaInicialPago.Text <> "  /  /" AndAlso fInicial IsNot Nothing Then
+            ' Before any search both dates are Nothing, because only the search assigns them, so
+            ' nothing is printed then.
             Using oPrint As New frmImprimirReporteNominaCanceladosFechaPago(fInicial, fFinal)
                 oPrint.StartPosition = FormStartPosition.CenterScreen
                 oPrint.ShowDialog()
@@ -120,6 +121,7 @@ Public Class frmReporteNominaCanceladosFechaPago
     Private Sub dgFacturas_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgRecibos.CellContentClick
         ' Column 0 is clVer and column 1 is clAcuseSAT, because the designer adds them before the
         ' bound columns.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             Dim row As Integer = CInt(e.RowIndex)
             Dim sRutaPDF As String = CStr(sender.Rows(row).Cells("RutaXML").Value)
@@ -173,7 +175,7 @@ Public Class frmReporteNominaCanceladosFechaPago
             End Try
         End If
 
-        If txtFechaInicialPago.Text.Trim <> "/  /" And txtFechaFinalPago.Text.Trim <> "/  /" Then
+        If txtFechaInicialPago.Text.Trim <> "/  /" And txtFechaFinalPago.Text.Trim <> "/  /" AndAlso IsDate(txtFechaInicialPago.Text) AndAlso IsDate(txtFechaFinalPago.Text) Then
             Dim iDiffDays As Integer = 0
             ' The count is inclusive: equal dates give 1, and a final date one day before the
             ' initial date gives 0, which is rejected.
@@ -188,7 +190,7 @@ Public Class frmReporteNominaCanceladosFechaPago
         End If
     End Sub
 
-    Private Sub txtFechaInicialPago_Enter(sender As System.Object, e As System.EventArgs) Handles txtFechaInicialPago.Enter
+    Private Sub txtFechaInicialPago_Enter(sender As System.Object, e As System.EventArgs) Handles txtFechaInicialPago.Enter, txtFechaFinalPago.Enter
         Dim txtFecha As MaskedTextBox = DirectCast(sender, MaskedTextBox)
         If txtFecha.Name = "txtFechaFinalPago" Then
             txtFechaFinalPago.Focus()
