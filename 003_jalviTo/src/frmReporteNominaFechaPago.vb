@@ -112,7 +112,7 @@ Public Class frmReporteNominaFechaPago
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnImprimir.Click
-        If txtFechaInicialPago.Text <> "  /  /" Then
+        If txtFechaInicialPago.Text <> "  /  /" AndAlso Not String.IsNullOrEmpty(fInicial) AndAlso Not String.IsNullOrEmpty(fFinal) Then
             ' Passes the dates from the last search, not the current text of the boxes.
             Dim frm As New frmImprimirReporteNominaFechaPago(fInicial, fFinal)
             frm.StartPosition = FormStartPosition.CenterScreen
@@ -127,8 +127,8 @@ Public Class frmReporteNominaFechaPago
 
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgRecibos.CellContentClick
         ' Column 0 is the clVer button column. The designer adds it before the bound columns.
-        If e.ColumnIndex = 0 Then
-            Dim pathPDF As String = sender.Rows(e.RowIndex).Cells("RutaXML").Value
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
+            Dim pathPDF As String = Convert.ToString(sender.Rows(e.RowIndex).Cells("RutaXML").Value)
             ' Replace is case sensitive and changes every "xml" in the path. For example,
             ' C:\R\A1.xml becomes C:\R\A1.pdf.
             pathPDF = pathPDF.Replace("xml", "pdf")
@@ -179,7 +179,7 @@ Public Class frmReporteNominaFechaPago
         End If
     End Sub
 
-    Private Sub txtFechaInicialPago_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtFechaInicialPago.Enter
+    Private Sub txtFechaInicialPago_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtFechaInicialPago.Enter, txtFechaFinalPago.Enter
         Dim Ctrl As MaskedTextBox = CType(sender, MaskedTextBox)
         If Ctrl.Name = "txtFechaFinalPago" Then
             txtFechaFinalPago.Focus()
