@@ -177,7 +177,7 @@ Public Class frmReporteNotasCreditoPeriodo
             Dim index = e.RowIndex
             Dim xmlFile = CType(sender.Rows(index).Cells("RutaXML").Value, String)
             ' The PDF is looked for beside the XML, e.g. C:\CFD\A1.xml becomes C:\CFD\A1.pdf.
-            xmlFile = xmlFile.Replace("xml", "pdf")
+            xmlFile = System.IO.Path.ChangeExtension(xmlFile, "pdf")
             If System.IO.File.Exists(xmlFile) Then
                 ' Opens the PDF with the program the system associates with it.
                 Process.Start(xmlFile)
