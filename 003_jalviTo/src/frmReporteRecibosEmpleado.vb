@@ -82,10 +82,10 @@ Public Class frmReporteRecibosEmpleado
         ' after it; RowIndex -1 is the header row.
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim i = e.RowIndex
-            ' The PDF is expected beside the stored XML: every lowercase "xml" in the path becomes
+            ' The PDF is expected beside the stored XML: only the file extension becomes
             ' "pdf", so C:\Recibos\12.xml opens C:\Recibos\12.pdf.
             Dim RutaPDF As String = sender.Rows(i).Cells("RutaXML").Value
-            RutaPDF = RutaPDF.Replace("xml", "pdf")
+            RutaPDF = System.IO.Path.ChangeExtension(RutaPDF, ".pdf")
             If System.IO.File.Exists(RutaPDF) Then
                 System.Diagnostics.Process.Start(RutaPDF)
             Else
