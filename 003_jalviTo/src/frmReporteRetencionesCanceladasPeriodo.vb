@@ -92,9 +92,9 @@ Public Class frmReporteRetencionesCanceladasPeriodo
         If e.ColumnIndex = 0 Then
             Dim indice As Integer = e.RowIndex
             Dim RutaXML As String = sender.Rows(indice).Cells("RutaXML").Value
-            ' The PDF path is built from the XML path by swapping each lowercase "xml" for "pdf",
+            ' The PDF path is built from the XML path by changing only its extension to "pdf",
             ' for example C:\CFDI\A1.xml becomes C:\CFDI\A1.pdf.
-            RutaXML = RutaXML.Replace("xml", "pdf")
+            RutaXML = System.IO.Path.ChangeExtension(RutaXML, "pdf")
 
             If System.IO.File.Exists(RutaXML) Then
                 Diagnostics.Process.Start(RutaXML)
