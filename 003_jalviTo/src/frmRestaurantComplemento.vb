@@ -88,6 +88,7 @@ Public Class frmRestaurantComplemento
                             NewButton.BackgroundImageLayout = ImageLayout.Stretch
                             NewButton.FlatAppearance.BorderSize = 0
                             toolTip1.SetToolTip(NewButton, NewButton.Text)
+                            AddHandler NewButton.Disposed, AddressOf toolTip1.Dispose
                             li_x += 95
                             panelProductos.Controls.Add(NewButton)
                             AddHandler NewButton.Click, AddressOf Agregar_Click
@@ -104,7 +105,7 @@ Public Class frmRestaurantComplemento
                         dr.Close()
                     End With
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     If cnn.State = ConnectionState.Open Then cnn.Close()
                 End Try
