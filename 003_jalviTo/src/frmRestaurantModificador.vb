@@ -152,6 +152,8 @@ Partial Public Class frmRestaurantModificador
 
                 Catch ex As Exception
 
+                    MessageBox.Show("No se pudieron cargar los modificadores: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
                 Finally
 
                     If cnn.State = ConnectionState.Open Then cnn.Close()
