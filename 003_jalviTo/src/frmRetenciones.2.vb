@@ -178,7 +178,7 @@ Partial Public Class frmRetenciones
 
         ' The grid becomes editable only while a data-row cell in these columns is clicked. Header
         ' clicks have RowIndex -1 and are ignored. CellLeave sets it back to read-only.
-        If sender.Columns(e.ColumnIndex).Name = "clBaseImpuesto" Or sender.Columns(e.ColumnIndex).Name = "clBaseImpuesto" Or sender.Columns(e.ColumnIndex).Name = "clTipoImpuestoRetenido" Or sender.Columns(e.ColumnIndex).Name = "clTipoImpuestoRetenido" Then
+        If e.ColumnIndex >= 0 AndAlso (sender.Columns(e.ColumnIndex).Name = "clBaseImpuesto" Or sender.Columns(e.ColumnIndex).Name = "clBaseImpuesto" Or sender.Columns(e.ColumnIndex).Name = "clTipoImpuestoRetenido" Or sender.Columns(e.ColumnIndex).Name = "clTipoImpuestoRetenido") Then
             If e.RowIndex >= 0 Then
                 sender.ReadOnly = False
             End If
@@ -228,9 +228,13 @@ Partial Public Class frmRetenciones
     Private Sub Grid_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles dgDetalleImpuestosRetenidos.DragOver
 
 
-        ' Every drag over the grid is accepted as a move, so DragDrop always takes the Move
-        ' branch.
-        e.Effect = DragDropEffects.Move
+        ' A drag carrying a grid row is accepted as a move; any other data is refused, so
+        ' DragDrop takes the Move branch only for rows.
+        If e.Data.GetDataPresent(GetType(DataGridViewRow)) Then
+            e.Effect = DragDropEffects.Move
+        Else
+            e.Effect = DragDropEffects.None
+        End If
 
     End Sub
 
