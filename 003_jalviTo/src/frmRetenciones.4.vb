@@ -16,12 +16,11 @@ Partial Public Class frmRetenciones
         ' While Buscando is set, a selection change opens no dialog and writes nothing.
         If Buscando Then Exit Sub
 
-        ' Only index 1 opens the dividends dialog. The insert below runs for any selection change
-        ' and takes whatever values that dialog currently holds.
-        If cbComplemento.SelectedIndex = 1 Then
-            frmComplementoDividendos.StartPosition = FormStartPosition.CenterScreen
-            frmComplementoDividendos.ShowDialog()
-        End If
+        ' Only index 1 opens the dividends dialog and runs the insert below, which
+        ' takes whatever values that dialog currently holds.
+        If cbComplemento.SelectedIndex <> 1 Then Exit Sub
+        frmComplementoDividendos.StartPosition = FormStartPosition.CenterScreen
+        frmComplementoDividendos.ShowDialog()
 
         ' The dividend amounts go to the procedure as trimmed text and are not converted here.
         Using CN As New SqlConnection(ModuleGenerales.StringConection)
@@ -49,6 +48,7 @@ Partial Public Class frmRetenciones
 
                     End With
                 Catch ex As Exception
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 End Try
             End Using
         End Using
@@ -65,6 +65,7 @@ Partial Public Class frmRetenciones
             ' For example, C:\Recibos\R1.xml becomes C:\Recibos\R1.pdf.
             MyPDF = Me.txtRutaXML.Text.Replace(".xml", ".pdf")
 
+            If MyPDF <> "" Then
             'Vuelve a generar la Cadena Orginal TFD.
             Dim ArchivoXSLT As String
             ArchivoXSLT = ModuleGenerales.RutaAplicacion & "cadenaoriginal_TFD_1_0.xslt"
@@ -89,12 +90,13 @@ Partial Public Class frmRetenciones
                         End With
 
                         'genera QR de la retencion timbrada
-                        generaImagenEncoder(txtRFCReceptor.Text, txtMontoRetenido.Text.Replace("$", "").Replace(",", ""), Me.txtUUID.Text)
-                        ' This stores whatever bitmap is in imagen. The result of
-                        ' generaImagenEncoder is not checked, so after a failed encode the
-                        ' previous image, or Nothing, is passed.
-                        guardaarchivoEnBD(Me.imagen, CInt(Me.txtidCFDiRetencion.Text))
+                        If Not generaImagenEncoder(txtRFCReceptor.Text, txtMontoRetenido.Text.Replace("$", "").Replace(",", ""), Me.txtUUID.Text) Then Exit Sub
+                        ' This stores the bitmap just encoded into imagen; a failed encode
+                        ' stops printing before this point.
+                        If Not guardaarchivoEnBD(Me.imagen, CInt(Me.txtidCFDiRetencion.Text)) Then Exit Sub
                     Catch ex As Exception
+                        ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+                        Exit Sub
                     Finally
                         If CN.State = ConnectionState.Open Then
                             CN.Close()
@@ -102,6 +104,7 @@ Partial Public Class frmRetenciones
                     End Try
                 End Using
             End Using
+            End If
 
 
             Dim FrmRetencionesRP As frmImprimirRetenciones = New frmImprimirRetenciones(CInt(Me.txtidCFDiRetencion.Text), MyPDF)
@@ -331,7 +334,7 @@ Partial Public Class frmRetenciones
 
             ' The old file is removed so the writer starts from an empty file.
             If File.Exists(ArchivoXML) Then File.Delete(ArchivoXML)
-            Dim tw As New XmlTextWriter(ArchivoXML, System.Text.Encoding.UTF8)
+            Using tw As New XmlTextWriter(ArchivoXML, System.Text.Encoding.UTF8)
             Dim ns As New System.Xml.Serialization.XmlSerializerNamespaces
 
             ns.Add("retenciones", "http://www.sat.gob.mx/esquemas/retencionpago/1")
@@ -340,6 +343,7 @@ Partial Public Class frmRetenciones
             serializer.Serialize(tw, ComprobanteXML, ns)
             ' The writer must be closed before the same file is loaded again.
             tw.Close()
+            End Using
 
             Dim doc As XmlDocument = New XmlDocument
             doc.Load(ArchivoXML)
