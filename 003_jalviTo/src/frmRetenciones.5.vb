@@ -421,9 +421,11 @@ Partial Public Class frmRetenciones
 
                         transaccion.Commit()
                     Catch ex As Exception
-                        ' Update errors are rolled back without a message, and the code after this
+                        ' Update errors are rolled back and shown, and the code after this
                         ' still disables stamping.
                         transaccion.Rollback()
+                        ClassDatos.datos.ShowErrorMessage("No se guardaron los datos del timbre (UUID " & UUID & "): " & ex.Message,
+                                                  DatosEmpresa.Nombre)
                     Finally
                         If conexion.State = ConnectionState.Open Then
                             conexion.Close()
