@@ -121,7 +121,7 @@ Public Class frmTipoComisionista
                     End If
                 End If
             End Using
-            HuboCambios = False
+            If Res Then HuboCambios = False
         Catch ex As Exception
             ' A duplicate is detected by the unique index name appearing in the exception message.
             If InStr(ex.Message, "idx_NombreTipoProducto") > 0 Then
