@@ -164,10 +164,14 @@ Public Class frmTipoViatico
                         ' A new record is sent with id "0".
                         txtidTipoViatico.Text = "0"
                         datos.CreateItem(hsFields, strTableName, Me, cnn)
+                    Else
+                        Exit Sub
                     End If
                 ElseIf strOptType = "U" Then
                     If datos.ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         datos.UpdateItem(dgTipoViatico, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
+                    Else
+                        Exit Sub
                     End If
                 End If
             End Using
