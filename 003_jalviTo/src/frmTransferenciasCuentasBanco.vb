@@ -68,8 +68,7 @@ Public Class frmTransferenciasCuentasBanco
 
     ''' <summary>
     ''' Returns False when the account's opening date is after the typed date. Returns True on the
-    ''' same day. Returns False on any error, because the exception is swallowed and Res keeps its
-    ''' default. A null FechaApertura counts as today.
+    ''' same day. Any error is passed on to the caller. A null FechaApertura counts as today.
     ''' </summary>
     Private Function fnParaMovimientoEnCuenta(ByVal idCuenta As String) As Boolean
         Dim Res As Boolean
@@ -94,7 +93,7 @@ Public Class frmTransferenciasCuentasBanco
                     Res = True
                     Return Res
                 Catch ex As Exception
-
+                    Throw
                 Finally
                     If cnn.State = ConnectionState.Open Then
                         cnn.Close()
@@ -136,13 +135,23 @@ Public Class frmTransferenciasCuentasBanco
         End If
 
 
-        ' Only the selected destination account is checked against its opening date.
-        If Me.cbCuentaDestino.SelectedValue <> 0 Then
-            If fnParaMovimientoEnCuenta(Me.cbCuentaDestino.SelectedValue) = False Then
+        ' The selected destination account, and for a transfer the origin account, are checked
+        ' against their opening date.
+        Try
+            If Me.cbCuentaDestino.SelectedValue <> 0 Then
+                If fnParaMovimientoEnCuenta(Me.cbCuentaDestino.SelectedValue) = False Then
+                    datos.ShowErrorMessage("El movimiento es anterior a la creacion de la cuenta.", DatosEmpresa.Nombre)
+                    Exit Sub
+                End If
+            End If
+            If Me.cbOperacion.SelectedIndex = 3 AndAlso fnParaMovimientoEnCuenta(Me.cbCuentaOrigen.SelectedValue) = False Then
                 datos.ShowErrorMessage("El movimiento es anterior a la creacion de la cuenta.", DatosEmpresa.Nombre)
                 Exit Sub
             End If
-        End If
+        Catch ex As Exception
+            datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Exit Sub
+        End Try
 
         Using cnn As New SqlClient.SqlConnection(StringConection)
             Try
