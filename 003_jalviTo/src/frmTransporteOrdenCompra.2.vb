@@ -81,8 +81,11 @@ Partial Public Class frmTransporteOrdenCompra
                     End Using
                 End Using
             Catch ex As Exception
+                dgDetalle.RowCount = 0
+                ActualizaTotal()
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
-                ' If an error occurs, the rows already added stay in the grid. The connection is
+                ' If an error occurs, the grid is emptied and the error is reported. The connection is
                 ' closed either way.
                 If Cnn.State = ConnectionState.Open Then Cnn.Close()
             End Try
@@ -221,8 +224,8 @@ Partial Public Class frmTransporteOrdenCompra
                         reader.Read()
                         If reader.HasRows Then
 
-                            ' A NULL column makes CStr fail. The Catch then leaves the fields
-                            ' copied so far and returns with the rest empty.
+                            ' A NULL column makes CStr fail. The Catch then reports the error
+                            ' and returns with all fields empty.
                             DatosProveedort(0) = CStr(reader.Item("idProveedor"))
                             DatosProveedort(1) = CStr(reader.Item("idEmpresa"))
                             DatosProveedort(2) = CStr(reader.Item("CodigoProveedor"))
@@ -248,6 +251,10 @@ Partial Public Class frmTransporteOrdenCompra
                     End Using
                 End Using
             Catch ex As Exception
+                For p As Integer = 0 To 18 ' Arreggo de campos de proveedor
+                    DatosProveedort(p) = ""
+                Next
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If Cnn.State = ConnectionState.Open Then
                     Cnn.Close()
@@ -286,6 +293,7 @@ Partial Public Class frmTransporteOrdenCompra
                     End Using
                 End Using
             Catch ex As Exception
+                Throw
             Finally
                 If Cnn.State = ConnectionState.Open Then Cnn.Close()
             End Try
