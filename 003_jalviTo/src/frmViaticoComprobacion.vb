@@ -179,7 +179,16 @@ Public Class frmViaticoComprobacion
         ActualizaTotal()
         ' Both sides are in currency units: with an advance of 1000, a recorded total of 800 and a
         ' new amount of 250, 1050 > 1000 and the save is refused.
-        If CDbl(txtTotal.Text) + CDbl(txtPrecioImporte.Text) > ld_Total Then
+        If Not IsNumeric(txtPrecioImporte.Text) Then
+            datos.ShowErrorMessage("Información incompleta.", DatosEmpresa.Nombre)
+            Exit Sub
+        End If
+        ' When editing, the row's previous amount is already part of the grid total.
+        Dim ld_ImporteAnterior As Double = 0
+        If strOptType = "U" AndAlso dgViaticoComprobacion.CurrentRow IsNot Nothing Then
+            ld_ImporteAnterior = CDbl(dgViaticoComprobacion.CurrentRow.Cells("Importe").Value)
+        End If
+        If CDbl(txtTotal.Text) - ld_ImporteAnterior + CDbl(txtPrecioImporte.Text) > ld_Total Then
             datos.ShowErrorMessage("La cantidad a comprobar es mayor al importe entregado.", DatosEmpresa.Nombre)
             Exit Sub
         End If
