@@ -168,6 +168,7 @@ Public Class frmViaticos
 
         Try
             Dim cnn As New SqlConnection(StringConection)
+            Dim bGuardado As Boolean = False
             Try
                 If String.IsNullOrEmpty(strOptType) Then
                     ' Creando Item
@@ -175,11 +176,13 @@ Public Class frmViaticos
                         txtidViatico.Text = "0"
                         CreateItem(hsFields, strTableName, Me, cnn)
                         strOptType = "U"
+                        bGuardado = True
                     End If
                 ElseIf strOptType = "U" Then
                     ' Actualizando Item
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(dgViaticos, hsFields, strTableName, Me, cnn, DatosEmpresa.Nombre)
+                        bGuardado = True
                     End If
                 End If
 
@@ -189,8 +192,10 @@ Public Class frmViaticos
 
             ' Clearing and then searching resets the form to new-entry mode and shows the saved
             ' data.
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
+            If bGuardado Then
+                btnLimpiar.PerformClick()
+                btnBuscar.PerformClick()
+            End If
 
         Catch ex As Exception
             ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
@@ -215,7 +220,7 @@ Public Class frmViaticos
 
     Private Sub btnComprobacion_Click(sender As System.Object, e As System.EventArgs) Handles btnComprobacion.Click
         ' An empty id means no advance has been loaded from the grid.
-        If txtidViatico.Text <> "" Then
+        If txtidViatico.Text <> "" AndAlso Me.dgViaticos.SelectedCells.Count > 1 Then
             Dim ix As Integer = Me.dgViaticos.SelectedCells.Item(1).RowIndex
             Dim frmVComprobacion As New frmViaticoComprobacion(CStr(ix), txtidViatico.Text, cbEmpleado.Text + " por " + Format(CDbl(txtPrecioImporteEntregado.Text), "c"), CDbl(txtPrecioImporteEntregado.Text))
             frmVComprobacion.StartPosition = FormStartPosition.CenterScreen
