@@ -133,16 +133,13 @@ Public Class frmZonasMesas
     End Sub
 
     Private Sub btnComanda_Click(sender As Object, e As EventArgs) Handles btnComanda.Click
+        ' As on a double click, a free table asks for the number of people before its order opens.
         If ld_MesaOcupada = False Then
-            ' vCantidadPersonas converts to Boolean, so the people prompt appears only for a free
-            ' table with a non-zero value.
-            If vCantidadPersonas Then
-                Dim frmPersonas As New frmCantidadPersonas
-                frmPersonas.StartPosition = FormStartPosition.CenterScreen
-                frmPersonas.ShowDialog()
-                frmPersonas.Dispose()
-                frmPersonas = Nothing
-            End If
+            Dim frmPersonas As New frmCantidadPersonas
+            frmPersonas.StartPosition = FormStartPosition.CenterScreen
+            frmPersonas.ShowDialog()
+            frmPersonas.Dispose()
+            frmPersonas = Nothing
         End If
         AbrirComanda()
 
@@ -304,6 +301,7 @@ Public Class frmZonasMesas
                         drd.Close()
                     End With
                 Catch ex As Exception
+                    datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If conne.State = ConnectionState.Open Then
                         conne.Close()
