@@ -75,11 +75,10 @@ Public Class frmreAbrirMesa
                             With cmd
                                 .CommandType = CommandType.Text
 
-                                ' Reopens every 'P' account of the chosen table, not only the
-                                ' selected row, since the filter is by idMesa rather than
+                                ' Reopens only the selected 'P' account, since the filter is by
                                 ' idCuenta.
-                                .CommandText = "UPDATE RestaurantCuenta Set Estatus='A' Where idMesa=@idMesaOrigen and Estatus='P'"
-                                .Parameters.AddWithValue("@idMesaOrigen", idMesa)
+                                .CommandText = "UPDATE RestaurantCuenta Set Estatus='A' Where idCuenta=@idCuenta and Estatus='P'"
+                                .Parameters.AddWithValue("@idCuenta", dgOrigen.Rows(dgOrigen.CurrentRow.Index).Cells("idCuenta").Value)
                                 .ExecuteNonQuery()
 
                             End With
