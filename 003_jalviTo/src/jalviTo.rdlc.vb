@@ -160,6 +160,8 @@ Partial Public Class frmFactura33
                 End Using
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             Finally
                 If conParametros.State = ConnectionState.Open Then conParametros.Close()
             End Try
@@ -198,6 +200,8 @@ Partial Public Class frmFactura33
                     End Using
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
                 Finally
                     If conProp.State = ConnectionState.Open Then conProp.Close()
                 End Try
@@ -246,6 +250,8 @@ Partial Public Class frmFactura33
                 End Using
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             Finally
                 If conDest.State = ConnectionState.Open Then conDest.Close()
             End Try
@@ -306,6 +312,8 @@ Partial Public Class frmFactura33
 
             Catch ex As Exception
 
+                MessageBox.Show(ex.Message)
+                Exit Sub
             Finally
                 If conMer.State = ConnectionState.Open Then conMer.Close()
             End Try
