@@ -189,13 +189,13 @@ Public Class NumbarTextBox
         ' Runs on KeyUp, so a held arrow key steps once, on release.
         Select Case e.KeyCode
             Case Keys.Up
-                ' String plus number is numeric addition here, so "5" becomes "6".
-                txtNumbar.Text = txtNumbar.Text + 1
+                ' Val reads the leading number, so "5" becomes "6" and "" becomes "1".
+                txtNumbar.Text = Val(txtNumbar.Text) + 1
                 ' A string compared with a Long compares as numbers, not text.
                 If txtNumbar.Text > Max Then txtNumbar.Text = Max
 
             Case Keys.Down
-                txtNumbar.Text = txtNumbar.Text - 1
+                txtNumbar.Text = Val(txtNumbar.Text) - 1
                 If txtNumbar.Text < Min Then txtNumbar.Text = Min
         End Select
         Me.Invalidate()
