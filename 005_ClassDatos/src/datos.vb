@@ -146,6 +146,7 @@ Public NotInheritable Class datos
                     ' Fields flagged "" are optional. They are checked for format only. Flags
                     ' other than K, M and "" are not validated.
                     If arrField(1).Equals("") Then
+                        strTypeControl = frmForm.Controls(key).ToString.ToLower()
 
                         If strTypeControl.IndexOf("numbartextbox") >= 0 Then
                             existValue = frmForm.Controls(key).Value.ToString()
@@ -241,8 +242,13 @@ Public NotInheritable Class datos
                     strTypeControl = frmForm.Controls(item).ToString.ToLower()
 
                     If strTypeControl.IndexOf("combobox") >= 0 Or strTypeControl.IndexOf("listbox") >= 0 Then
-                        existValue = CType(frmForm.Controls(item), ListControl).SelectedValue.ToString().Trim()
+                        If IsNothing(CType(frmForm.Controls(item), ListControl).SelectedValue) Then
+                            existValue = String.Empty
+                        Else
+                            existValue = CType(frmForm.Controls(item), ListControl).SelectedValue.ToString().Trim()
+                        End If
                     ElseIf strTypeControl.IndexOf("groupbox") >= 0 Then
+                        existValue = String.Empty
                         For i As Integer = 0 To frmForm.Controls(item).Controls.Count - 1
                             If CType(frmForm.Controls(item).Controls(i), RadioButton).Checked Then
                                 existValue = CType(frmForm.Controls(item).Controls(i), RadioButton).Tag
@@ -296,7 +302,7 @@ Public NotInheritable Class datos
                     ElseIf arrField(2).ToUpper().Equals("NC") Then
                         ' NC is stored as the entered number divided by 100. For example, 15 is
                         ' stored as 0.15.
-                        strFields.Append(CType(existValue, Double) / 100)
+                        strFields.Append((CType(existValue, Double) / 100).ToString(CultureInfo.InvariantCulture))
                     End If
                     strFields.Append(",")
                 End If
@@ -337,6 +343,7 @@ Public NotInheritable Class datos
                 If strTypeControl.IndexOf("combobox") >= 0 Or strTypeControl.IndexOf("listbox") >= 0 Then
                     strNewControlValue = CType(frmForm.Controls(item), ListControl).SelectedValue.ToString().Trim()
                 ElseIf strTypeControl.IndexOf("groupbox") >= 0 Then
+                    strNewControlValue = String.Empty
 
                     For i As Integer = 0 To frmForm.Controls(item).Controls.Count - 1
                         If CType(frmForm.Controls(item).Controls(i), RadioButton).Checked Then
@@ -365,6 +372,9 @@ Public NotInheritable Class datos
                     'cuando se hace serialización del control, se carga campos diferentes fecha y se debe hacer un cast adicional para poder utilizar la propiedad value
                     If strTypeControl.IndexOf("raddatetimepicker") >= 0 Then
                         strNewControlValue = Format(CDate(frmForm.Controls(item).Value), "yyyyMMdd")
+                        If strCurrentControlValue.Length > 0 Then
+                            strCurrentControlValue = Format(CDate(strCurrentControlValue), "yyyyMMdd")
+                        End If
                     Else
                         If strNewControlValue.Length = 10 Then
                             strNewControlValue = Format(CDate(strNewControlValue), "yyyyMMdd")
@@ -424,16 +434,16 @@ Public NotInheritable Class datos
                         ElseIf strNewControlValue.Length > 0 And strCurrentControlValue.Length = 0 Then
                             strFields.Append(arrField(0)).Append(" = ")
                             If arrField(2).ToUpper().Equals("NC") Then
-                                strFields.Append(CType(strNewControlValue, Double) / 100)
+                                strFields.Append((CType(strNewControlValue, Double) / 100).ToString(CultureInfo.InvariantCulture))
                             Else
-                                strFields.Append(NumericLiteral(strNewControlValue))
+                                strFields.Append(NumericLiteral(strNewControlValue.Replace(",", "")))
                             End If
                             strFields.Append(",")
                         ElseIf strNewControlValue.Length > 0 And strCurrentControlValue.Length > 0 Then
                             'Se compara si es número
                             If (arrField(2).ToUpper().Equals("NC") And Not CType(strNewControlValue, Double) / 100 = CType(strCurrentControlValue, Double)) Then
                                 strFields.Append(arrField(0)).Append(" = ")
-                                strFields.Append(CType(strNewControlValue, Double) / 100)
+                                strFields.Append((CType(strNewControlValue, Double) / 100).ToString(CultureInfo.InvariantCulture))
                                 strFields.Append(",")
                             ElseIf (arrField(2).ToUpper().Equals("N")) And (Not CType(strNewControlValue, Double) = CType(strCurrentControlValue, Double)) Then
                                 strFields.Append(arrField(0)).Append(" = ")
@@ -543,8 +553,10 @@ Public NotInheritable Class datos
                         strValue = CType(frmForm.Controls(item), NumericUpDown).Value
                     End If
 
-                    ' Strips thousands separators, so "1,234.50" becomes "1234.50".
-                    strValue = strValue.Replace(",", "")
+                    ' Strips thousands separators from N values, so "1,234.50" becomes "1234.50".
+                    If arrField(2).ToUpper().Equals("N") Then
+                        strValue = strValue.Replace(",", "")
+                    End If
 
                     ' "/  /" is what an empty date mask leaves after trimming. An empty time mask
                     ' leaves ":", which is stored as "00:00".
