@@ -116,9 +116,8 @@ Public Class frmFacturasCliente
         If dgFacturas.Columns(e.ColumnIndex).Name = "clPDF" Then
             Dim fila As Integer = e.RowIndex
             Dim rutaPDF As String = sender.Rows(fila).Cells("RutaXML").Value
-            ' The PDF is expected beside the XML. Every lowercase "xml" in the path is swapped, so
-            ' C:\F\A1.xml becomes C:\F\A1.pdf. The replace is case-sensitive.
-            rutaPDF = rutaPDF.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            rutaPDF = IO.Path.ChangeExtension(rutaPDF, ".pdf")
             Dim IsExistFile As Boolean
             IsExistFile = System.IO.File.Exists(rutaPDF)
             If IsExistFile Then

@@ -72,10 +72,9 @@ Public Class frmObraFacturas
             Dim lstridFactura As String
             lstrRutaXML = sender.Rows(ldblRow).Cells("RutaXML").Value
 
-            ' Replace is case-sensitive and changes every lowercase "xml" in the path, e.g.
-            ' "C:\xml\A1.xml" becomes "C:\pdf\A1.pdf". An empty RutaXML stays empty and falls
-            ' through to the preview.
-            lstrRutaXML = lstrRutaXML.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            ' An empty RutaXML stays empty and falls through to the preview.
+            lstrRutaXML = IO.Path.ChangeExtension(lstrRutaXML, ".pdf")
             If File.Exists(lstrRutaXML) Then
                 Process.Start(lstrRutaXML)
             Else

@@ -129,9 +129,8 @@ Public Class frmReporteCFDiCanceladasPeriodo
         If e.ColumnIndex = 0 Then
             Dim rowIndex As Integer = e.RowIndex
             Dim ruta As String = sender.Rows(rowIndex).Cells("RutaXML").Value
-            ' Every lowercase "xml" in the path is replaced, so C:\xml\A.xml becomes C:\pdf\A.pdf,
-            ' and the PDF must exist at that derived path.
-            ruta = ruta.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            ruta = IO.Path.ChangeExtension(ruta, ".pdf")
             If System.IO.File.Exists(ruta) Then
                 System.Diagnostics.Process.Start(ruta)
             Else

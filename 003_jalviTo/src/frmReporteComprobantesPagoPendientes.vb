@@ -83,9 +83,8 @@ Public Class frmReporteComprobantesPagoPendientes
             ' RutaXML and idFactura are hidden columns, but they must still be returned by the
             ' stored procedure for this lookup to work.
             Dim xml As String = sender.Rows(rowIndex).Cells("RutaXML").Value
-            ' Every lowercase "xml" in the path is replaced, not just the extension. The PDF is
-            ' looked for at the rewritten path.
-            xml = xml.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            xml = IO.Path.ChangeExtension(xml, ".pdf")
             If File.Exists(xml) Then
                 Process.Start(xml)
             Else

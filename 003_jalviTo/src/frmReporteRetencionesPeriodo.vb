@@ -91,9 +91,8 @@ Public Class frmReporteRetencionesPeriodo
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim row As Integer = e.RowIndex
             Dim files As String = sender.Rows(row).Cells("RutaXML").Value
-            ' The PDF path comes from the XML path by swapping every lowercase "xml" for "pdf",
-            ' e.g. C:\CFDI\R15.xml becomes C:\CFDI\R15.pdf.
-            files = files.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            files = IO.Path.ChangeExtension(files, ".pdf")
             If System.IO.File.Exists(files) Then
                 System.Diagnostics.Process.Start(files)
             Else

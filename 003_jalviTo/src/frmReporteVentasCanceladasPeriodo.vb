@@ -127,9 +127,8 @@ Public Class frmReporteVentasCanceladasPeriodo
         If e.ColumnIndex = 0 Then
             Dim row As Integer = e.RowIndex
             Dim strFileName As String = sender.Rows(row).Cells("RutaXML").Value
-            ' Every lowercase "xml" in the path is replaced, folders included: C:\xml\A.xml
-            ' becomes C:\pdf\A.pdf.
-            strFileName = strFileName.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+            strFileName = IO.Path.ChangeExtension(strFileName, ".pdf")
 
             If IO.File.Exists(strFileName) Then
                 Process.Start(strFileName)

@@ -129,9 +129,8 @@ Public Class frmReporteVentasComisionista
         Dim fila As Integer = e.RowIndex
         Dim rutaPDF As String
         rutaPDF = sender.Rows(fila).Cells("RutaXML").Value
-        ' Every lowercase "xml" in the path becomes "pdf", e.g. C:\F\A1.xml -> C:\F\A1.pdf. An
-        ' uppercase ".XML" stays unchanged, so no file is found.
-        rutaPDF = rutaPDF.Replace("xml", "pdf")
+        ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+        rutaPDF = IO.Path.ChangeExtension(rutaPDF, ".pdf")
         If IO.File.Exists(rutaPDF) Then
             Process.Start(rutaPDF)
         Else

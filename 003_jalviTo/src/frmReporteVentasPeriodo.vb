@@ -202,7 +202,7 @@ Public Class frmReporteVentasPeriodo
         If e.ColumnIndex = 0 Then
             'ABRIR ARCHIVO PDF
             Dim FilePdf As String = sender.Rows(idFila).Cells("RutaXML").Value
-            FilePdf = FilePdf.Replace("xml", "pdf")
+            FilePdf = IO.Path.ChangeExtension(FilePdf, ".pdf")
 
             If System.IO.File.Exists(FilePdf) Then
                 'ABRIMOS CON LA APLICACIÓN PREDETERMINADA

@@ -121,9 +121,8 @@ Public Class frmReporteVentasUsuario
         ' Header clicks give a row index of -1.
         If fila < 0 Then Exit Sub
         Dim ArchivoPDF As String = (sender.Rows(fila).Cells("RutaXML").Value)
-        ' Every lowercase "xml" in the path is replaced, so C:\Facturas\A100.xml becomes
-        ' C:\Facturas\A100.pdf.
-        ArchivoPDF = ArchivoPDF.Replace("xml", "pdf")
+        ' The PDF is looked for beside the XML: only the extension becomes .pdf.
+        ArchivoPDF = IO.Path.ChangeExtension(ArchivoPDF, ".pdf")
 
         If System.IO.File.Exists(ArchivoPDF) Then
             Process.Start(ArchivoPDF)
