@@ -63,9 +63,10 @@ Public Class frmReporteCFDiPagos
     End Sub
 
     Private Sub dgCfdiPagos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgCfdiPagos.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If sender.Columns(e.ColumnIndex).Name = "clver" Then
             Dim rRutaXML As String = sender.Rows(e.RowIndex).Cells("RutaXML").Value
-            rRutaXML = rRutaXML.Replace("xml", "pdf")
+            rRutaXML = IO.Path.ChangeExtension(rRutaXML, ".pdf")
             If IO.File.Exists(rRutaXML) Then
                 System.Diagnostics.Process.Start(rRutaXML)
             Else
