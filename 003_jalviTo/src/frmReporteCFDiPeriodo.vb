@@ -257,15 +257,14 @@ Public Class frmReporteCFDiPeriodo
 
         ' Column 0 is clVer, the image column from the designer, which stays ahead of the columns
         ' added by data binding.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
 
             Dim rowindex As Integer
             rowindex = e.RowIndex
 
             Dim rutaArchivo As String = sender.Rows(rowindex).Cells("RutaXML").Value
-            ' The PDF is expected beside the XML under the same name. Every lowercase "xml" in the
-            ' path becomes "pdf", including any in folder names.
-            rutaArchivo = rutaArchivo.Replace("xml", "pdf")
+            ' The PDF is expected beside the XML under the same name; only the extension changes.
+            rutaArchivo = System.IO.Path.ChangeExtension(rutaArchivo, ".pdf")
 
             If System.IO.File.Exists(rutaArchivo) Then
 
@@ -356,7 +355,7 @@ Public Class frmReporteCFDiPeriodo
     Private Sub dgFacturas_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgFacturas.CellContentDoubleClick
         ' This compares the column name rather than an index, so the check still holds if the user
         ' reorders columns.
-        If dgFacturas.Columns(e.ColumnIndex).Name = "TieneCFDiPago" Then
+        If e.RowIndex >= 0 AndAlso dgFacturas.Columns(e.ColumnIndex).Name = "TieneCFDiPago" Then
             Dim rowindex As Integer = e.RowIndex
 
             ' A value of 0 means the invoice has no linked payment receipt, so there is nothing to
