@@ -219,7 +219,7 @@ Public Class frmReporteCobros
     Private Sub dgCobros_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgCobros.CellContentClick
         ' Column 0 is clVer, the designer's button column. It comes before the columns bound from
         ' the query.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim fila As Integer = e.RowIndex
             Dim RutaComprobante As String = sender.Rows(fila).Cells("RutaComprobante").Value
             If System.IO.File.Exists(RutaComprobante) Then
