@@ -128,10 +128,9 @@ Public Class frmReporteComisionesPagadas
 
             ruta = sender.Rows(f).Cells("RutaXML").Value
 
-            ' Every lowercase "xml" in the path becomes "pdf", folder names included, and the
-            ' match is case-sensitive, so the PDF is looked for beside the XML under the same base
-            ' name.
-            ruta = ruta.Replace("xml", "pdf")
+            ' Only the file's extension becomes "pdf", so the PDF is looked for beside the XML
+            ' under the same base name.
+            ruta = System.IO.Path.ChangeExtension(ruta, ".pdf")
 
             If System.IO.File.Exists(ruta) Then
                 Process.Start(ruta)
