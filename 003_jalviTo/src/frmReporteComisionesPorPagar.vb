@@ -124,9 +124,9 @@ Public Class frmReporteComisionesPorPagar
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             i = e.RowIndex
             Dim file = CStr(sender.Rows(i).Cells("RutaXML").Value)
-            ' Every lowercase "xml" in the path is replaced. For example, C:\xml\F1.xml becomes
-            ' C:\pdf\F1.pdf.
-            file = file.Replace("xml", "pdf")
+            ' Only the file's extension is replaced. For example, C:\xml\F1.xml becomes
+            ' C:\xml\F1.pdf.
+            file = IO.Path.ChangeExtension(file, ".pdf")
             If IO.File.Exists(file) Then
                 Process.Start(file)
             Else
@@ -152,12 +152,14 @@ Public Class frmReporteComisionesPorPagar
                 Dim l_pagos = New frmPagosComisiones(CStr(dgFacturas.Rows(Idx).Cells("Comisionista").Value), CStr(dgFacturas.Rows(Idx).Cells("idFacturaComisionista").Value), CStr(dgFacturas.Rows(Idx).Cells("ImporteComision").Value))
                 l_pagos.StartPosition = FormStartPosition.CenterScreen
                 l_pagos.ShowDialog()
+                l_pagos.Dispose()
                 ' Searching again reloads the grid so amounts paid in the dialog show up.
                 Me.btnBuscar.PerformClick()
             Else
                 Dim l_pagos = New frmPagosComisiones2(CStr(dgFacturas.Rows(Idx).Cells("Comisionista").Value), CStr(dgFacturas.Rows(Idx).Cells("idFacturaComisionista").Value), CStr(dgFacturas.Rows(Idx).Cells("ImporteComision").Value))
                 l_pagos.StartPosition = FormStartPosition.CenterScreen
                 l_pagos.ShowDialog()
+                l_pagos.Dispose()
                 Me.btnBuscar.PerformClick()
             End If
         Else
@@ -184,6 +186,7 @@ Public Class frmReporteComisionesPorPagar
             Dim l_pagos = New frmPagosComisionesMultiples(CStr(Me.cbComisionista.SelectedValue), idFacCom, Pendiente, CStr(ImporteDisponible), Nivel)
             l_pagos.StartPosition = FormStartPosition.CenterScreen
             l_pagos.ShowDialog()
+            l_pagos.Dispose()
             Me.btnBuscar.PerformClick()
         End If
 
