@@ -128,7 +128,7 @@ Public Class frmReporteComprasPeriodo
 
     Private Sub dgCompras_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgCompras.CellContentClick
         ' Column 0 is the VER button column, added in the designer ahead of the bound columns.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim RowIndex As Integer = e.RowIndex
             Dim Serie As String = sender.Rows(RowIndex).Cells("Folio").Value
             Dim idCompra As String = sender.Rows(RowIndex).Cells("idCompra").Value
@@ -140,7 +140,7 @@ Public Class frmReporteComprasPeriodo
                 If Not Directory.Exists(RutaAplicacion & "Compras\" & MesAnterior) Then
                     Directory.CreateDirectory(RutaAplicacion & "Compras\" & MesAnterior)
                 End If
-                Dim PDFPath As String = RutaAplicacion & "Compras\" & MesAnterior & "_" & RFCProveedor & "_" & Serie & ".pdf"
+                Dim PDFPath As String = RutaAplicacion & "Compras\" & MesAnterior & "\" & RFCProveedor & "_" & Serie & ".pdf"
 
                 Dim infrmReporte As New frmImprimirCompra(CInt(idCompra), PDFPath)
                 infrmReporte.StartPosition = FormStartPosition.CenterScreen
