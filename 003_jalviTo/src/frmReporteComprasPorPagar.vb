@@ -190,7 +190,7 @@ Public Class frmReporteComprasPorPagar
     Private Sub dgComprasPagar_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgComprasPagar.CellContentClick
         ' Column 0 is the "Ver" button column. It is added in the designer before the data
         ' columns, and ColumnIndex ignores user reordering.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
 
             Dim idRow As Integer = e.RowIndex
             Dim Folio As String = sender.Rows(idRow).Cells("Folio").Value
