@@ -107,7 +107,7 @@ Public Class frmReporteComprobantesPagoCancelados
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         ' Column 0 is the "Ver" image column from the designer; columns from the data source are
         ' added after it, so this index stays fixed.
-        If (e.ColumnIndex = 0) Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim index As Integer = e.RowIndex
             Dim ruta As String = sender.Rows(index).Cells("RutaXML").Value
             ' The PDF is expected next to the XML with the same name: only the file's extension
