@@ -117,15 +117,15 @@ Public Class frmReporteComprobantesPagoEmitidos
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         ' Column 0 is clVer, the designer's "Ver" image column, which stays ahead of the columns
         ' generated on binding.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
 
             Dim i As Integer = e.RowIndex
             Dim rutaXML, numFactura As String
             rutaXML = sender.Rows(i).Cells("RutaXML").Value
 
-            ' The PDF is looked for beside the XML, under the same path with "xml" changed to
-            ' "pdf".
-            rutaXML = rutaXML.Replace("xml", "pdf")
+            ' The PDF is looked for beside the XML, under the same path with the extension
+            ' changed to "pdf".
+            rutaXML = Path.ChangeExtension(rutaXML, ".pdf")
             If File.Exists(rutaXML) Then
                 Process.Start(rutaXML)
             Else
