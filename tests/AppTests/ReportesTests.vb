@@ -637,6 +637,15 @@ Public Class ReportesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AClickOnTheHeaderOfAnInvoicesPaymentReceiptsOpensNothing()
+        Using reporte As New frmReporteCFDiPagos(0)
+            Abrir(reporte)
+            Assert.Empty(Mensajes.Atendiendo(Sub() FacturacionTests.Manejador(reporte, "dgCfdiPagos_CellContentClick", New DataGridViewCellEventArgs(reporte.dgCfdiPagos.Columns("clver").Index, -1), reporte.dgCfdiPagos)))
+            reporte.Close()
+        End Using
+    End Sub
+
     Private Shared Sub Exportar(ByVal fuente As Object, ByVal archivo As String)
         Dim documento As ReportDocument = CType(fuente, ReportDocument)
         Dim opciones As ExportOptions = documento.ExportOptions
