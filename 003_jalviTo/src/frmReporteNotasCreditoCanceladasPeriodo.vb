@@ -120,13 +120,13 @@ Public Class frmReporteNotasCreditoCanceladasPeriodo
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         ' Index 0 is the designer's "Ver" column and index 1 is "Acuse SAT"; both stay ahead of
         ' the bound columns, and reordering columns changes only their display position.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             Dim Fila As Integer = e.RowIndex
             Dim RutaXML As String = sender.Rows(Fila).Cells("RutaXML").Value
-            ' The PDF is expected beside the XML under the same name; the replacement is
-            ' case-sensitive and changes every "xml" in the path, e.g. C:\xml\a.xml becomes
-            ' C:\pdf\a.pdf.
-            RutaXML = RutaXML.Replace("xml", "pdf")
+            ' The PDF is expected beside the XML under the same name, e.g. C:\xml\a.xml gives
+            ' C:\xml\a.pdf.
+            RutaXML = System.IO.Path.ChangeExtension(RutaXML, "pdf")
             If System.IO.File.Exists(RutaXML) Then
                 Process.Start(RutaXML)
             Else
