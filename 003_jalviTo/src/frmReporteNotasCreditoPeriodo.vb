@@ -173,7 +173,7 @@ Public Class frmReporteNotasCreditoPeriodo
 
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
         ' Column 0 is the "Ver" image column from the designer; bound columns follow it.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim index = e.RowIndex
             Dim xmlFile = CType(sender.Rows(index).Cells("RutaXML").Value, String)
             ' The PDF is looked for beside the XML, e.g. C:\CFD\A1.xml becomes C:\CFD\A1.pdf.
