@@ -129,9 +129,8 @@ Public Class frmReporteNominaFechaPago
         ' Column 0 is the clVer button column. The designer adds it before the bound columns.
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim pathPDF As String = Convert.ToString(sender.Rows(e.RowIndex).Cells("RutaXML").Value)
-            ' Replace is case sensitive and changes every "xml" in the path. For example,
-            ' C:\R\A1.xml becomes C:\R\A1.pdf.
-            pathPDF = pathPDF.Replace("xml", "pdf")
+            ' Only the extension changes. For example, C:\R\A1.xml becomes C:\R\A1.pdf.
+            pathPDF = System.IO.Path.ChangeExtension(pathPDF, "pdf")
             If System.IO.File.Exists(pathPDF) Then
                 System.Diagnostics.Process.Start(pathPDF)
             Else
@@ -164,7 +163,7 @@ Public Class frmReporteNominaFechaPago
 
         End If
 
-        If txtFechaInicialPago.Text.Trim <> "/  /" And txtFechaFinalPago.Text.Trim <> "/  /" Then
+        If txtFechaInicialPago.Text.Trim <> "/  /" And txtFechaFinalPago.Text.Trim <> "/  /" AndAlso IsDate(txtFechaInicialPago.Text) AndAlso IsDate(txtFechaFinalPago.Text) Then
             Dim Total As Integer = 0
             ' DateDiff plus one counts both ends, so 01/03/2020 to 01/03/2020 gives 1. Any total
             ' below 1 means the start date is after the end date. CDate parses using the current
