@@ -125,9 +125,8 @@ Public Class frmReporteNominaCanceladosFechaPago
         If e.ColumnIndex = 0 Then
             Dim row As Integer = CInt(e.RowIndex)
             Dim sRutaPDF As String = CStr(sender.Rows(row).Cells("RutaXML").Value)
-            ' Every lowercase "xml" in the path becomes "pdf", so a file at C:\r\A1.xml maps to
-            ' C:\r\A1.pdf.
-            sRutaPDF = sRutaPDF.Replace("xml", "pdf")
+            ' Only the extension changes, so a file at C:\r\A1.xml maps to C:\r\A1.pdf.
+            sRutaPDF = Path.ChangeExtension(sRutaPDF, "pdf")
 
             ' The PDF exists only after the receipt has been printed, which is why the message
             ' asks for that.
