@@ -937,6 +937,9 @@ Public Class ComprasInventariosTests
             f.Show()
             Application.DoEvents()
             f.cbTipoProducto.SelectedValue = d.idFamilia
+            ' An empty days box is told, not sent to the procedure.
+            f.txtDiasAdelante.Text = ""
+            Assert.NotEmpty(Dialogos.Cerrando(Sub() f.RadButton1.PerformClick()))
             f.txtDiasAdelante.Text = "30"
             f.RadButton1.PerformClick()
             Assert.Equal({"Pronto" & d.Identificador}, Visor(f, "Lote"))

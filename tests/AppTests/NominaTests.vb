@@ -264,6 +264,9 @@ Public Class NominaTests
             Assert.Empty(Dialogos.Cerrando(Sub() f.btnBuscar.PerformClick()))
             Dim fila As DataGridViewRow = Assert.Single(f.dgRecibos.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("NumeroEmpleado").Value) = "R" & n)
             Assert.Equal(1050.0, CDbl(fila.Cells("Neto").Value))
+            ' Leaving the start box while the end date is still being typed searches nothing and says nothing.
+            f.txtFechaFinalPago.Text = "3"
+            Assert.Empty(Dialogos.Cerrando(Sub() FacturacionTests.Manejador(f, "txtFechaInicial_Leave", EventArgs.Empty, f.txtFechaInicialPago)))
         End Using
         Dim pdf As String = IO.Path.Combine(IO.Path.GetTempPath(), "recibos-" & n & ".pdf")
         Using impresion As New frmImprimirReporteNominaFechaPago("20310301", "20310331")
