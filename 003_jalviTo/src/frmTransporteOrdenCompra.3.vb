@@ -5,7 +5,7 @@ Partial Public Class frmTransporteOrdenCompra
     Inherits Telerik.WinControls.UI.ShapedForm
 
     Private Function fnBuscarProducto(ByVal codProd As String) As Boolean
-        ' Any database error is swallowed. The function then ends without a Return and yields
+        ' Any database error is reported to the user. The function then ends without a Return and yields
         ' False, the same result as not found.
         Using conn As New SqlConnection(StringConection)
             Try
@@ -36,6 +36,7 @@ Partial Public Class frmTransporteOrdenCompra
                 End Using
 
             Catch ex As Exception
+                Call ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conn.State = ConnectionState.Open Then conn.Close()
             End Try
@@ -114,6 +115,8 @@ Partial Public Class frmTransporteOrdenCompra
                 End Using
 
             Catch ex As Exception
+                arr(0) = ""
+                Call ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conn.State = ConnectionState.Open Then conn.Close()
             End Try
@@ -181,6 +184,8 @@ Partial Public Class frmTransporteOrdenCompra
                     End With
                 End Using
             Catch ex As Exception
+                arr(0) = ""
+                Call ClassDatos.datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 If conn.State = ConnectionState.Open Then conn.Close()
             End Try
