@@ -99,6 +99,10 @@ Public Class frmUsuarioMail
                         datos.CreateItem(hsFields, strTableName, Me, cn)
                         ' Requeries after inserting so dgMail holds the new row.
                         btnBuscar.PerformClick()
+                        If dgMail.RowCount = 1 Then
+                            dgMail.Rows(0).Selected = True
+                            strOptType = "U"
+                        End If
 
                         datos.ShowMessage("Información guardada correctamente.", DatosEmpresa.Nombre)
 
@@ -170,7 +174,7 @@ Public Class frmUsuarioMail
             End Using
         Catch ex2 As SmtpException
             datos.ShowErrorMessage(ex2.Message, DatosEmpresa.Nombre)
-        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidCastException
             datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
             Cursor.Current = Cursors.Default
