@@ -10,7 +10,7 @@ Public Class frmVehicularHologramaFolios
     Private Buscando As Boolean
     ''' <summary>
     ''' Holds the chosen hologram type in the fixed slot order that fnDatosProducto fills. Slot 0
-    ''' empty means no type is chosen, and Guardar refuses to save then.
+    ''' empty means no type is chosen, and Guardar refuses to insert then.
     ''' </summary>
     Public arrDatosProducto(60) As String
 
@@ -113,6 +113,10 @@ Public Class frmVehicularHologramaFolios
                 End With
             End Using
         Catch ex As Exception
+            For j As Int32 = 0 To 60
+                arrDatos(j) = ""
+            Next
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
             If sqlConn.State = ConnectionState.Open Then sqlConn.Close()
             sqlConn.Dispose()
@@ -198,6 +202,10 @@ Public Class frmVehicularHologramaFolios
                 End With
             End Using
         Catch ex As Exception
+            For j As Int32 = 0 To 60
+                arrDatos(j) = ""
+            Next
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
         Finally
             If sqlconn.State = ConnectionState.Open Then sqlconn.Close()
             sqlconn.Dispose()
@@ -228,11 +236,12 @@ Public Class frmVehicularHologramaFolios
         cbEstatus.SelectedValue = "A"
     End Sub
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
-        If arrDatosProducto(0) = "" Then
+        If arrDatosProducto(0) = "" AndAlso strOptType <> "U" Then
             ShowErrorMessage("Debe seleccionar el tipo de Holograma", DatosEmpresa.Nombre)
             Exit Sub
         End If
         Try
+            Dim Guardado As Boolean = False
             Using sqlConn As New SqlClient.SqlConnection(StringConection)
                 ' Empty strOptType means insert. "U" is set when a grid row is loaded into the
                 ' controls, and any other value saves nothing.
@@ -243,18 +252,22 @@ Public Class frmVehicularHologramaFolios
                         txtidHolograma.Text = "0"
                         CreateItem(hsFields, strTableName, Me, sqlConn)
                         btnBuscar.PerformClick()
+                        Guardado = True
                     End If
                 ElseIf strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(dgHolograma, hsFields, strTableName, Me, sqlConn, DatosEmpresa.Nombre)
+                        Guardado = True
                     End If
                 End If
             End Using
             ' Runs after both insert and update. Limpiar itself triggers another search, so the
             ' list is reloaded after saving.
-            btnLimpiar.PerformClick()
-            btnBuscar.PerformClick()
-            HuboCambios = False
+            If Guardado Then
+                btnLimpiar.PerformClick()
+                btnBuscar.PerformClick()
+                HuboCambios = False
+            End If
         Catch ex As Exception
             ' A duplicate folio range is recognised only by the index name idx_Holograma appearing
             ' in the database error text. If that index is renamed, users get the raw message
@@ -271,9 +284,9 @@ Public Class frmVehicularHologramaFolios
         If Not String.IsNullOrEmpty(txtidHolograma.Text) Then
             ' Deleting is refused once UltimoFolioUsado has reached FolioInicial. For a batch 100
             ' to 200, a last-used value of 0 (what the search returns for NULL) allows deletion,
-            ' while 100 or more blocks it. Both boxes must hold integers for CInt, and they are
+            ' while 100 or more blocks it. An empty box counts as 0, and both boxes are
             ' filled from the selected row.
-            If CInt(txtUltimoFolioUsado.Text) >= CInt(txtFolioInicial.Text) Then
+            If Val(txtUltimoFolioUsado.Text) >= Val(txtFolioInicial.Text) Then
                 ShowErrorMessage("No puede eliminar este folio ya que está en uso", DatosEmpresa.Nombre)
                 Exit Sub
             End If
