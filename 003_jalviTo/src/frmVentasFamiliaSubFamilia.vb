@@ -8,6 +8,8 @@ Public Class frmVentasFamiliaSubFamilia
     ''' </summary>
     Private fInicial As String
     Private fFinal As String
+    Private fTipoProducto As String
+    Private fAlmacen As String
     Sub New()
 
         Me.Shape = New Telerik.WinControls.RoundRectShape(12)
@@ -44,6 +46,8 @@ Public Class frmVentasFamiliaSubFamilia
                 btnBuscar.Cursor = Cursors.WaitCursor
                 fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
                 fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fTipoProducto = CStr(cbTipoProducto.SelectedValue)
+                fAlmacen = CStr(cbAlmacen.SelectedValue)
                 Dim sb As New Text.StringBuilder
                 sb.Append("EXEC SPVentasPorFamiliaAgrupado ")
                 sb.Append("@FechaInicial = '").Append(fInicial).Append("' ")
@@ -71,9 +75,9 @@ Public Class frmVentasFamiliaSubFamilia
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        ' Dates come from the last search, while family and warehouse are read from the combos
-        ' now, so changing either combo without searching again prints a mixed filter.
-        Dim fr As New frmImprimirVentasPorFamiliaSubFamilia(fInicial, fFinal, CStr(cbTipoProducto.SelectedValue), CStr(cbAlmacen.SelectedValue))
+        ' Dates, family and warehouse all come from the last search, so the report
+        ' matches the grid even if a combo has changed since.
+        Dim fr As New frmImprimirVentasPorFamiliaSubFamilia(fInicial, fFinal, fTipoProducto, fAlmacen)
         fr.StartPosition = FormStartPosition.CenterScreen
         fr.ShowDialog()
         fr.Dispose()
