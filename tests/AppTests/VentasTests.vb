@@ -594,6 +594,11 @@ Public Class VentasTests
             frm.txtImporte.Text = "500.01"
             Assert.Equal({"Revise la cantidad. No hay saldo suficiente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
             frm.txtImporte.Text = "200"
+            ' A transfer dated before the origin account was opened is refused as well.
+            Dim apertura = Sub(f As Date) programa.Valor("UPDATE CuentasBancos SET FechaApertura = @f WHERE idCuentaBanco = @c", New SqlParameter("@f", f), New SqlParameter("@c", cuentas(0)))
+            apertura(Today.AddDays(1))
+            Assert.Equal({"El movimiento es anterior a la creacion de la cuenta."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
+            apertura(Today.AddDays(-1))
             Assert.Equal({"Cobros guardados correctamente"}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
         End Using
         Assert.Equal(200D, CDec(programa.Valor("SELECT SUM(Retiro) FROM MovimientosCuentaBanco WHERE idCuentaBanco = @c", New SqlParameter("@c", cuentas(0)))))
