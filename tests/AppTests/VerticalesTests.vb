@@ -466,6 +466,19 @@ Public Class VerticalesTests
             Finally
                 ContaConfiguracion.ModuloVehicular = vehicular
             End Try
+
+            ' A batch picked from the list on a newly opened screen is edited without picking its type again.
+            hologramas = jalviTo.My.MyProject.Forms.frmVehicularHologramaFolios
+            hologramas.Show()
+            Application.DoEvents()
+            Elegir(hologramas.dgHolograma, "FolioInicial", CStr(folio))
+            hologramas.txtFolioFinal.Text = CStr(folio + 199)
+            ComoElPrograma(Sub()
+                               hologramas.txtFecha.Text = "05/12/2026"
+                               Assert.Equal({"Información guardada correctamente."}, PuntoVentaTests.Modales(Sub() hologramas.btnGuardar.PerformClick(), PuntoVentaTests.Todos()))
+                           End Sub)
+            Assert.Equal(folio + 199, CInt(pos.Leer("SELECT FolioFinal FROM Hologramas WHERE FolioInicial = @p0", folio)))
+            hologramas.Close()
         End Using
     End Sub
 
@@ -601,6 +614,15 @@ Public Class VerticalesTests
         comprobar("800")
         Assert.Equal(800.0, CDbl(programa.Valor("SELECT dbo.fnViaticoComprobacionObra(@o)", New SqlParameter("@o", idObra))))
         Assert.Equal(800.0, Val(viaticos.txtImporteComprobado.Text.Replace("$", "").Replace(",", "")))
+        ' The proof's amount is corrected within what was given: its old amount is not counted twice.
+        Assert.DoesNotContain("La cantidad a comprobar es mayor al importe entregado.", PuntoVentaTests.Modales(Sub() viaticos.btnComprobacion.PerformClick(),
+            PuntoVentaTests.Todos(PuntoVentaTests.Con(Of frmViaticoComprobacion)(Sub(c)
+                                                                                     Elegir(c.dgViaticoComprobacion, "NumeroDocumento", "C-" & n)
+                                                                                     c.txtPrecioImporte.Text = "900"
+                                                                                     c.btnGuardar.PerformClick()
+                                                                                     c.btnCerrar.PerformClick()
+                                                                                 End Sub))))
+        Assert.Equal(900.0, CDbl(programa.Valor("SELECT SUM(Importe) FROM ViaticoComprobacion WHERE idViatico = @v", New SqlParameter("@v", idViatico))))
         viaticos.Close()
 
         Using porObra As New frmObraViaticos(CStr(idObra), "Obra " & n)
