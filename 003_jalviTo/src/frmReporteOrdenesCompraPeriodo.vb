@@ -126,7 +126,7 @@ Public Class frmReporteOrdenesCompraPeriodo
         ' Index 0 is the frozen clEstatus button column. The designer adds it before binding, so
         ' the bound columns come after it, and reordering columns by hand does not change its
         ' index.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso indice >= 0 Then
             Dim estatus As String = sender.Rows(indice).Cells("idPedido").Value
             Dim formulario As New frmEstatusOrdenCompra(estatus, indice)
             formulario.StartPosition = FormStartPosition.CenterScreen
@@ -148,6 +148,7 @@ Public Class frmReporteOrdenesCompraPeriodo
     ''' alternating colours.
     ''' </summary>
     Private Sub dgCotizaciones_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgOrdenesCompra.CellFormatting
+        If e.RowIndex < 0 Then Return
         Dim row As DataGridViewRow = dgOrdenesCompra.Rows(e.RowIndex)
         Dim statusColor As String = row.Cells("Color").Value
         If statusColor <> "0" Then row.DefaultCellStyle.BackColor = Color.FromArgb(statusColor)
