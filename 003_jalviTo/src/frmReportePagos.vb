@@ -108,12 +108,12 @@ Public Class frmReportePagos
 
     Private Sub dgPagos_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgPagos.CellContentClick
         ' Index 0 is the designer's "Ver" button column, and data-bound columns follow it.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim Fila As Integer = e.RowIndex
-            Dim folio As String = sender.Rows(Fila).Cells("Folio").Value
-            Dim idCompra As String = sender.Rows(Fila).Cells("idCompra").Value
+            Dim folio As String = Convert.ToString(sender.Rows(Fila).Cells("Folio").Value)
+            Dim idCompra As String = Convert.ToString(sender.Rows(Fila).Cells("idCompra").Value)
             Dim Fecha As String = sender.Rows(Fila).Cells("Fecha").Value
-            Dim RFC As String = sender.Rows(Fila).Cells("RFC").Value
+            Dim RFC As String = Convert.ToString(sender.Rows(Fila).Cells("RFC").Value)
             If Not String.IsNullOrEmpty(idCompra) Then
                 Dim MesActual As String = fnMesActual(CDate(Fecha))
                 ' PDFs are stored per month under Compras, named RFC_folio.pdf. The folder is
