@@ -126,7 +126,7 @@ Public Class frmReportePedidosPeriodo
     Private Sub dgFacturas_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgPedidos.CellContentClick
         ' Column 0 is clVer, the PDF image column from the designer, which stays first after
         ' binding.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim index As Integer = e.RowIndex
             Dim fecha As String = fnMesActual(CDate(sender.Rows(index).Cells("Fecha").Value))
             Dim idPedidoCliente As Integer = CInt(sender.Rows(index).Cells("idPedidoCliente").Value)
