@@ -86,7 +86,12 @@ Public Class frmReporteVentasCliente
         fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
         fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
         ' Removes thousands separators and a dollar sign before parsing, so "$1,500" becomes 1500.
-        fImporte = CInt(txtPrecio.Text.Replace(",", "").Replace("$", ""))
+        Try
+            fImporte = CInt(txtPrecio.Text.Replace(",", "").Replace("$", ""))
+        Catch ex As Exception
+            ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
+            Exit Sub
+        End Try
 
         Dim form As New frmImprimirReporteVentasCliente(fInicial, fFinal, fImporte)
         form.StartPosition = FormStartPosition.CenterScreen
