@@ -89,6 +89,7 @@ Public Class frmReporteRetencionesCanceladasPeriodo
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
 
         ' Column 0 is clVer because the designer adds it before the bound columns.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             Dim indice As Integer = e.RowIndex
             Dim RutaXML As String = sender.Rows(indice).Cells("RutaXML").Value
