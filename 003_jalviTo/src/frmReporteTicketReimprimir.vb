@@ -193,7 +193,7 @@ Public Class frmReporteTicketReimprimir
         Dim idFactura As String
         Dim Facturado As String
 
-        If e.ColumnIndex = 1 Then
+        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
             ROW = e.RowIndex
             idFactura = sender.Rows(ROW).Cells("idFactura").Value
             Facturado = sender.Rows(ROW).Cells("Facturado").Value
