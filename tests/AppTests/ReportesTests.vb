@@ -50,6 +50,8 @@ Public Class ReportesTests
             ' The amount is required: without it the search stops at an error.
             reporte.txtPrecio.Text = ""
             Assert.Single(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
+            ' So does Imprimir, which opens no print form.
+            Assert.DoesNotContain("frmImprimirReporteVentasCliente", Assert.Single(Mensajes.Atendiendo(Sub() reporte.btnImprimir.PerformClick())))
 
             reporte.txtPrecio.Text = "1000"
             Assert.Empty(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
