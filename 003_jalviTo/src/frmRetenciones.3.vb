@@ -42,7 +42,7 @@ Partial Public Class frmRetenciones
 
         ' Only a click on the clEliminar button column removes the row. Other cells ignore the
         ' click.
-        If dgDetalleImpuestosRetenidos.Columns(e.ColumnIndex).Name = "clEliminar" Then
+        If e.RowIndex >= 0 AndAlso dgDetalleImpuestosRetenidos.Columns(e.ColumnIndex).Name = "clEliminar" Then
             dgDetalleImpuestosRetenidos.Rows.RemoveAt(e.RowIndex)
         End If
     End Sub
@@ -78,30 +78,11 @@ Partial Public Class frmRetenciones
             End If
         End If
 
-        Dim SW As StreamWriter
-
-        ' This check comes before the key file is touched or anything is saved, so a save without
-        ' a connection leaves no trace.
+        ' This check comes before anything is saved, so a save without a connection leaves no
+        ' trace.
         If Not modulegenerales.IsConnectionAvailable Then
             datos.ShowErrorMessage("No hay conexion a internet, reintente cuando se solucione el problema.", DatosEmpresa.Nombre)
             Exit Sub
-        End If
-
-        ' The signing batch in CrearSelloRetencion reads pkey.key.pem, so the key is rewritten
-        ' here from DatosEmpresaCertificado.LlavePrivada on every save. Deleting first makes the
-        ' write below run each time, so a key left from another company is never reused.
-        If System.IO.File.Exists(RutaAplicacion & "pkey.key.pem") Then
-            System.IO.File.Delete(RutaAplicacion & "pkey.key.pem")
-        End If
-
-        If Not System.IO.File.Exists(RutaAplicacion & "pkey.key.pem") Then
-            SW = New StreamWriter(RutaAplicacion & "pkey.key.pem")
-            Try
-                SW.Write(DatosEmpresaCertificado.LlavePrivada)
-                SW.Close()
-            Finally
-                If Not SW Is Nothing Then SW.Dispose()
-            End Try
         End If
 
         Cursor.Current = Cursors.WaitCursor
@@ -211,9 +192,9 @@ Partial Public Class frmRetenciones
                         Using sdr As SqlClient.SqlDataReader = .ExecuteReader()
                             sdr.Read()
                             If sdr.HasRows Then
-                                ' The next folio is the stored last folio plus one. With no row, a
-                                ' null value or any error, the method returns 0, and the caller
-                                ' cannot tell that apart from a real number.
+                                ' The next folio is the stored last folio plus one. On an error
+                                ' the message is shown and the method returns 0, which the caller
+                                ' refuses.
                                 UltimoFolio = sdr.Item("UltimoFolioRetencion") + 1
                                 Return UltimoFolio
                             End If
@@ -221,6 +202,7 @@ Partial Public Class frmRetenciones
                     End With
                 End Using
             Catch ex As Exception
+                datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
             Finally
                 ' This still runs after the Return inside the Try, so the connection is closed on
                 ' every path.
@@ -245,6 +227,9 @@ Partial Public Class frmRetenciones
 
     Private Function CrearSelloRetencion() As String
         Dim selloCFDI As String = ""
+        ' The batch reads the key from pkey.key.pem, written from LlavePrivada for this seal only
+        ' and removed once the batch has run.
+        System.IO.File.WriteAllText(RutaAplicacion & "pkey.key.pem", DatosEmpresaCertificado.LlavePrivada)
         Dim EscribirArchivo As StreamWriter = New StreamWriter(RutaAplicacion & "selloRetenciones.bat")
         ' This signs the original chain with SHA-1 using the PEM key, then base64-encodes the
         ' signature. CadenaOriginaRetenciones.txt must already exist
@@ -255,6 +240,7 @@ Partial Public Class frmRetenciones
         EscribirArchivo.Close()
         Threading.Thread.Sleep(1000)
         EjecutarPrograma(modulegenerales.RutaAplicacion & "selloRetenciones.bat")
+        System.IO.File.Delete(RutaAplicacion & "pkey.key.pem")
         System.IO.File.Delete(RutaAplicacion & "sha1Retenciones.txt")
         System.IO.File.Delete(RutaAplicacion & "selloRetenciones.bat")
         System.IO.File.Delete(RutaAplicacion & "CadenaOriginaRetenciones.txt")
@@ -425,9 +411,10 @@ Partial Public Class frmRetenciones
                     .ExecuteNonQuery()
                 End With
             Catch ex As Exception
-                ' A failure shows a message but does not throw, so the caller's transaction goes
-                ' on as if the insert had succeeded.
+                ' A failure shows a message and is passed on, so the caller's transaction is
+                ' rolled back.
                 datos.ShowErrorMessage("Error al guardar Complemento Dividendos", DatosEmpresa.Nombre)
+                Throw
             End Try
         End Using
     End Sub
@@ -481,7 +468,7 @@ Partial Public Class frmRetenciones
                             lblEstatus.Text = "Cancelada"
                             lblEstatus.BackColor = Color.Red
                         Catch ex As Exception
-
+                            datos.ShowErrorMessage("Error al actualizar el estatus de la Retención cancelada: " & ex.Message, DatosEmpresa.Nombre)
                         Finally
                             If con.State = ConnectionState.Open Then con.Close()
                         End Try

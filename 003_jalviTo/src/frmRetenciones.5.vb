@@ -27,6 +27,7 @@ Partial Public Class frmRetenciones
         ' The folio is parsed back from txtFolioInt for @FolioInterno and used in the file name,
         ' so the text box must keep this value unchanged until the insert.
         ultimoFolio = fnTraerNumeroRetencion(DatosEmpresa.idEmpresa)
+        If ultimoFolio = 0 Then Return False
 
         FolioActual = ultimoFolio
         txtFolioInt.Text = CStr(FolioActual)
