@@ -41,6 +41,9 @@ Public Class frmSubcontratacion33
                     End With
                 End Using
             Catch ex As Exception
+                ' Saving would replace the stored entries with an empty grid, so it is blocked.
+                MessageBox.Show(ex.Message)
+                btnGuardar.Enabled = False
                 Exit Sub
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
@@ -73,6 +76,8 @@ Public Class frmSubcontratacion33
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
                 transaction.Rollback()
+                ' The form stays open so the grid edits are not lost.
+                Exit Sub
 
             Finally
                 If cn.State = ConnectionState.Open Then cn.Close()
@@ -135,7 +140,7 @@ Public Class frmSubcontratacion33
         If Not System.Text.RegularExpressions.Regex.IsMatch(txtRFCLabora.Text, "^[A-ZÑ&]{3,4}[0-9]{2}[0-1][0-9][0-3][0-9][A-Z0-9][A-Z0-9][0-9A-Z]$") Then
             MessageBox.Show("Teclee un RFC valido", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtRFCLabora.Focus()
-        ElseIf CInt(txtPorcentajeTiempo.Text) = 0 Or CInt(txtPorcentajeTiempo.Text) > 100 Then
+        ElseIf Not IsNumeric(txtPorcentajeTiempo.Text) OrElse (CInt(txtPorcentajeTiempo.Text) = 0 Or CInt(txtPorcentajeTiempo.Text) > 100) Then
             datos.ShowErrorMessage("Debe ser entre 0 y 100.", DatosEmpresa.Nombre)
             txtPorcentajeTiempo.Focus()
         Else 'ACEPTADO
@@ -156,7 +161,7 @@ Public Class frmSubcontratacion33
         txtRFCLabora.Select()
     End Sub
     Private Sub dgDetalleSubcontratacion_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalleSubcontratacion.CellContentClick
-        If dgDetalleSubcontratacion.Columns(e.ColumnIndex).Name = "clEliminarSubcontratacion" Then
+        If e.RowIndex >= 0 AndAlso dgDetalleSubcontratacion.Columns(e.ColumnIndex).Name = "clEliminarSubcontratacion" Then
             ' Removal affects only the grid; the database changes only when Guardar is pressed.
             dgDetalleSubcontratacion.Rows.RemoveAt(e.RowIndex)
         End If
