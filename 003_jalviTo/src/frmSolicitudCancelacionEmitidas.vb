@@ -234,7 +234,7 @@ Public Class frmSolicitudCancelacionEmitidas
             Dim RutaXMLAcuse As String
             Dim RutaCerAcuse As String
 
-            If sender.Rows(renglon).Cells("Estatus").Value = "A" Then
+            If sender.Rows(renglon).Cells("Estatus").Value = "C" Then
                 ' An empty UUID means the document was never stamped, so there is no
                 ' acknowledgement to request.
                 If Not uuid = "" Then
