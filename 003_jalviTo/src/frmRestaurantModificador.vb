@@ -127,6 +127,7 @@ Partial Public Class frmRestaurantModificador
                             Btn.FlatAppearance.BorderSize = 0
 
                             tooltip1.SetToolTip(Btn, Btn.Text)
+                            AddHandler Btn.Disposed, AddressOf tooltip1.Dispose
 
                             x += 95
                             panelProductos.Controls.Add(Btn)
