@@ -592,6 +592,21 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub ReabrirUnaCuentaCerradaDejaCerradasLasDemasDeLaMesa()
+        Dim idZona, idMesero As Integer
+        Dim idMesa As Integer = NuevaMesa(idZona, idMesero)
+        Dim cuentas As Integer() = {Id("INSERT INTO RestaurantCuenta (Estatus, idMesa, idFactura, Fecha, Total, idMesero) VALUES ('P', @p0, 0, GETDATE(), 10, @p1)", idMesa, idMesero),
+                                    Id("INSERT INTO RestaurantCuenta (Estatus, idMesa, idFactura, Fecha, Total, idMesero) VALUES ('P', @p0, 0, GETDATE(), 20, @p1)", idMesa, idMesero)}
+        Using r As New frmreAbrirMesa
+            r.Show()
+            Application.DoEvents()
+            r.dgOrigen.CurrentCell = r.dgOrigen.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CInt(x.Cells("idCuenta").Value) = cuentas(1)).Cells("Mesa")
+            Modales(Sub() r.btnGuardar.PerformClick(), ContestandoSi())
+        End Using
+        Assert.Equal({"P", "A"}, cuentas.Select(Function(c) CStr(Leer("SELECT Estatus FROM RestaurantCuenta WHERE idCuenta = @p0", c))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub UnaMesaOcupadaNoLaTomaOtroMesero()
         Dim idTipoDocumento As Integer
         Sembrar(idTipoDocumento)
