@@ -569,13 +569,15 @@ Public Class NominaTests
                                                                                 sub33.txtRFCLabora.Text = "SUB0101019A1"
                                                                                 sub33.txtPorcentajeTiempo.Text = "150"
                                                                                 porcentaje = FacturacionTests.Mensajes(Sub() sub33.btnAgregarSubcontratacion.PerformClick())
+                                                                                sub33.txtPorcentajeTiempo.Text = ""
+                                                                                porcentaje.AddRange(FacturacionTests.Mensajes(Sub() sub33.btnAgregarSubcontratacion.PerformClick()))
                                                                                 sub33.txtPorcentajeTiempo.Text = "60"
                                                                                 sub33.btnAgregarSubcontratacion.PerformClick()
                                                                                 sub33.btnGuardar.PerformClick()
                                                                             End Sub)
                                                              guardado = FacturacionTests.Mensajes(Sub() editor.btnGuardar.PerformClick())
                                                          End Sub)
-            Assert.Equal({"Debe ser entre 0 y 100."}, porcentaje)
+            Assert.Equal({"Debe ser entre 0 y 100.", "Debe ser entre 0 y 100."}, porcentaje)
             Assert.Equal(60, CInt(Leer("SELECT PorcentajeTiempo FROM NOMINA_MovimientosSubcontratacion WHERE idNominaMovimiento = @p0 AND RFCLabora = 'SUB0101019A1'", recibo)))
             Assert.Equal({"Debe agregar al menos una percepción."}, guardado)
             Assert.Equal(0, CInt(Leer("SELECT COUNT(*) FROM NOMINA_MovimientosPercepciones WHERE idNominaMovimiento = @p0", recibo)))
