@@ -117,6 +117,7 @@ Public Class frmComisionistaFacturas
     End Sub
 
     Private Sub dgFacturas_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the designer's "Ver" image column, since the columns built from the query
         ' are added after it.
         If e.ColumnIndex = 0 Then

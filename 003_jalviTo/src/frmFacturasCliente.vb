@@ -113,6 +113,7 @@ Public Class frmFacturasCliente
     End Sub
 
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If dgFacturas.Columns(e.ColumnIndex).Name = "clPDF" Then
             Dim fila As Integer = e.RowIndex
             Dim rutaPDF As String = sender.Rows(fila).Cells("RutaXML").Value

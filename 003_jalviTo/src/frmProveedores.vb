@@ -341,6 +341,7 @@ Public Class frmProveedores
     End Sub
 
     Private Sub dgProveedores_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProveedores.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             Dim currentMouseOverRow As Integer = e.RowIndex
             ' Column 0 is the frozen "Compras" button column, the first column added in the

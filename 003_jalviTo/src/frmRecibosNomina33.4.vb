@@ -19,6 +19,7 @@ Partial Public Class frmRecibosNomina33
     ''' authority first.
     ''' </summary>
     Private Sub dgRecibos_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgRecibos.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim i As Integer = e.RowIndex
         If dgRecibos.Columns(e.ColumnIndex).Name = "clCancelar" Then
 

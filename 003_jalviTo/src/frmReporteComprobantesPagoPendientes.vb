@@ -76,6 +76,7 @@ Public Class frmReporteComprobantesPagoPendientes
         End Using
     End Sub
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the designer's clVer image column. The bound columns from the stored
         ' procedure are added after it.
         If e.ColumnIndex = 0 Then

@@ -123,6 +123,7 @@ Public Class frmReporteVentasCanceladasPeriodo
     End Sub
 
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 is the designer's "Ver" button column; bound columns are added after it.
         If e.ColumnIndex = 0 Then
             Dim row As Integer = e.RowIndex

@@ -126,6 +126,7 @@ Public Class frmReporteVentasComisionista
     ''' PDF, not only the Ver button.
     ''' </summary>
     Private Sub dgFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim fila As Integer = e.RowIndex
         Dim rutaPDF As String
         rutaPDF = sender.Rows(fila).Cells("RutaXML").Value

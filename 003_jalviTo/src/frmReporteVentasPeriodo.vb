@@ -198,6 +198,7 @@ Public Class frmReporteVentasPeriodo
     End Sub
 
     Private Sub dgFacturas_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgFacturas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim idFila As Integer = e.RowIndex
         If e.ColumnIndex = 0 Then
             'ABRIR ARCHIVO PDF
