@@ -538,6 +538,7 @@ Public NotInheritable Class datos
                         strValue = CType(frmForm.Controls(item), System.Windows.Forms.ListControl).SelectedValue.ToString().Trim()
 
                     ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
+                        strValue = String.Empty
 
                         For i As Integer = 0 To frmForm.Controls(item).Controls.Count - 1
                             If CType(frmForm.Controls(item).Controls(i), RadioButton).Checked Then
