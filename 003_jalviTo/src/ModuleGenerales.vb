@@ -67,6 +67,7 @@ Partial Module ModuleGenerales
                 If strTipoObjeto.IndexOf("combobox") >= 0 Or strTipoObjeto.IndexOf("listbox") >= 0 Then
                     strValue = CType(tbPage.Controls(key), System.Windows.Forms.ListControl).SelectedValue.ToString().Trim()
                 ElseIf strTipoObjeto.IndexOf("groupbox") >= 0 Then
+                    strValue = String.Empty
 
                     For i As Integer = 0 To tbPage.Controls(key).Controls.Count - 1
                         If CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Checked Then
@@ -273,6 +274,7 @@ Partial Module ModuleGenerales
                     ElseIf strTipoObjeto.IndexOf("combobox") >= 0 Or strTipoObjeto.IndexOf("listbox") >= 0 Then
                         strRowValue = CType(tbPage.Controls(key), System.Windows.Forms.ListControl).SelectedValue.ToString().Trim()
                     ElseIf strTipoObjeto.IndexOf("groupbox") >= 0 Then
+                        strRowValue = String.Empty
                         For i As Integer = 0 To tbPage.Controls(key).Controls.Count - 1
                             If CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Checked Then
                                 strRowValue = CStr(CType(tbPage.Controls(key).Controls(i), System.Windows.Forms.RadioButton).Tag)
@@ -288,7 +290,8 @@ Partial Module ModuleGenerales
                         strRowValue = tbPage.Controls(key).Text.Trim()
                     End If
 
-                    strRowValue = strRowValue.Replace(",", "")
+                    ' Strips thousands separators from N values, so "1,234.50" becomes "1234.50".
+                    If strControls(2).ToUpper.Equals("N") Then strRowValue = strRowValue.Replace(",", "")
                     ' "/  /" is treated as an empty date. ":" is treated as an empty time and
                     ' shown as "00:00".
                     If strRowValue = "/  /" Then strRowValue = ""
