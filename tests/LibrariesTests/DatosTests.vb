@@ -59,6 +59,17 @@ Public Class DatosTests
     End Sub
 
     <Fact>
+    Public Sub UpdateGridRow_ShowsTheSavedNameWithItsComma()
+        dgBanco.CurrentCell = dgBanco(0, 0)
+        datos.FillControlsOnSelectRow(dgBanco, hsFields, frm)
+        txtBanco.Text = "BANORTE, S.A."
+
+        datos.UpdateGridRow(dgBanco, hsFields, frm)
+
+        Assert.Equal("BANORTE, S.A.", dgBanco.CurrentRow.Cells("Banco").Value)
+    End Sub
+
+    <Fact>
     Public Sub ValidateInfo_RejectsAnEmptyRequiredFieldAndAcceptsItFilled()
         txtIdBanco.Text = "0"
         Dim result As Boolean = True
