@@ -242,6 +242,7 @@ Public Class AddendasTests
                     Assert.IsType(Of frmImprimirFactura33ComercioExterior)(impreso)
                     Assert.Equal({"Exportacion " & d.Identificador, "5.800000"}, {CStr(complemento.Rows(0)("Observaciones")), CDec(complemento.Rows(0)("TotalUSD")).ToString(Globalization.CultureInfo.InvariantCulture)})
                     Assert.True(File.Exists(frm.txtRutaXML.Text.Replace(".xml", ".pdf").Replace("\", "/")))
+                    Assert.Contains("<cce11:ComercioExterior", File.ReadAllText(frm.txtRutaXML.Text.Replace("\", "/")))
                 End Using
             Finally
                 timbrado.Kill()
