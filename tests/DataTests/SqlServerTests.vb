@@ -141,6 +141,19 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub CreateItem_StoresNullForAnOptionalListWithNothingSelected()
+        Using frm As New Form, conn As New SqlConnection(cs)
+            frm.Controls.Add(New TextBox With {.Name = "txtBanco", .Text = "Sin estatus"})
+            frm.Controls.Add(New ComboBox With {.Name = "cbEstatus"})
+            Dim fields As New Dictionary(Of String, String()) From {
+                {"txtBanco", New String() {"Nombre", "M", "V"}},
+                {"cbEstatus", New String() {"Estatus", "", "V"}}}
+            datos.CreateItem(fields, "Bancos", frm, conn)
+            Assert.Equal(1, CInt(SqlHelper.ExecuteDataset(conn, CommandType.Text, "SELECT COUNT(*) FROM Bancos WHERE Nombre = 'Sin estatus' AND Estatus IS NULL").Tables(0).Rows(0)(0)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProgramQueries_JoinOrderInsertWithoutColumnListAndDecimalDivision()
         Using conn As New SqlConnection(cs)
             Dim id As Integer = NewBank(conn, "Afirme")
