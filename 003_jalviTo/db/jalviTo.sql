@@ -955,7 +955,10 @@ CREATE TABLE dbo.FacturasComplementoComercioExterior (
     CalleReceptor varchar(250) NULL,
     EstadoReceptor varchar(250) NULL,
     PaisReceptor varchar(250) NULL,
-    CodigoPostalReceptor varchar(250) NULL
+    CodigoPostalReceptor varchar(250) NULL,
+    ClaveMunicipioEmisor varchar(250) NULL DEFAULT '',
+    ClaveColoniaEmisor varchar(250) NULL DEFAULT '',
+    ClaveLocalidadEmisor varchar(250) NULL DEFAULT ''
 )
 GO
 
