@@ -4,7 +4,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area FAC (core), the invoice's helpers: the customers' addenda written into the stamped XML
+''' The invoice's helpers: the customers' addenda written into the stamped XML
 ''' (frmAddendas33), the discount reason, the print format, lots and sizes of a line, and the
 ''' foreign-trade print; each run from frmFactura33 as its caller does.
 ''' </summary>

@@ -6,7 +6,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The outside libraries as the program's own forms call them (issue 4): the barcode it draws, the
+''' The outside libraries as the program's own forms call them: the barcode it draws, the
 ''' zip of a period's invoices, the export of a report grid to Excel and the import of a sheet into
 ''' an invoice, each on input the test makes.
 ''' </summary>

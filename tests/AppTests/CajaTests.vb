@@ -3,7 +3,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Point of sale (area POS), the till's secondary dialogs and the area's reports: the price
+''' Point of sale, the till's secondary dialogs and its reports: the price
 ''' checker (F3), the administrator's Ctrl+A authorization of a discount, a line's quantity edited,
 ''' the ticket report (menu Tickets); and the rules they rest on. The data and the till's dialog
 ''' helpers are PuntoVentaTests' own.

@@ -4,7 +4,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The catalogs (issue 11): the shared catalog pattern once per kind of key (frmTallas, keyed by an
+''' The catalogs: the shared catalog pattern once per kind of key (frmTallas, keyed by an
 ''' identity; frmPaises, keyed by a SAT key typed by the user), then clients, products and suppliers.
 ''' </summary>
 <Collection("Programa")>

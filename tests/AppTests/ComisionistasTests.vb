@@ -4,7 +4,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area VEN, the agent's goal screen and what it opens: the month's margin by product family, the invoices of one
+''' Sales, the agent's goal screen and what it opens: the month's margin by product family, the invoices of one
 ''' family, and the works status of a quote in the quotes of the period.
 ''' </summary>
 <Collection("Programa")>

@@ -4,7 +4,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Purchases and inventory (area INV): a purchase saved, paid, found and cancelled through frmCompras
+''' Purchases and inventory: a purchase saved, paid, found and cancelled through frmCompras
 ''' and its helper forms; transfers, physical counts and mass price changes; and the rules they rest on.
 ''' </summary>
 <Collection("Programa")>

@@ -3,7 +3,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area CFG, the rest of the configuration: the stamps the company bought at the provider, its mail
+''' The rest of the configuration: the stamps the company bought at the provider, its mail
 ''' account, a permission granted to a user and the backup offered when the program closes.
 ''' </summary>
 <Collection("Programa")>

@@ -6,7 +6,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area FAC (core): the CFDI 3.3 invoice of frmFactura33 saved, sealed with a CSD the test makes
+''' The core invoice: the CFDI 3.3 invoice of frmFactura33 saved, sealed with a CSD the test makes
 ''' (openssl), stamped and cancelled through the stamping stand-in, printed and mailed.
 ''' </summary>
 <Collection("Programa")>

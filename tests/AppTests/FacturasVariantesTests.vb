@@ -5,7 +5,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area FAC (variants): the invoice screens built on the core invoice, driven through their forms
+''' The invoice variants: the invoice screens built on the core invoice, driven through their forms
 ''' with the core tests' catalog rows, client and product; stamping and mail go through the stand-ins.
 ''' </summary>
 <Collection("Programa")>

@@ -3,7 +3,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The charts of frmGraficas that ReportesTests does not draw from its own rows (issue 19): daily, yearly,
+''' The charts of frmGraficas that ReportesTests does not draw from its own rows: daily, yearly,
 ''' purchases per family and income against expenses, each read from the points its query added, on sales and
 ''' purchases the test makes in years no other test uses.
 ''' </summary>

@@ -3,9 +3,9 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Payroll (area NOM): employees, payrolls, receipt templates, the time clock and the payroll reports,
-''' and the rules they rest on. Payroll receipts themselves (frmRecibosNomina33, stamping) and
-''' withholdings (frmRetenciones) are not in the build yet.
+''' Payroll: employees, payrolls, receipt templates, the time clock and the payroll reports, payroll
+''' receipts (frmRecibosNomina33) and withholdings (frmRetenciones) stamped through the stand-ins,
+''' and the rules they rest on.
 ''' </summary>
 <Collection("Programa")>
 Public Class NominaTests
@@ -254,7 +254,7 @@ Public Class NominaTests
         Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Dim idEmpleado As Integer = CInt(Leer("INSERT INTO Empleados (idEmpresa, NumeroEmpleado, NombreEmpleado, RFC, CURP) VALUES (1, @p0, @p1, @p2, 'GAXX800101HJCRRN09'); SELECT CAST(SCOPE_IDENTITY() AS int)", "R" & n, "Recibo " & n, "RAXX800101" & n.Substring(0, 3)))
         Dim idNomina As Integer = CInt(Leer("INSERT INTO NOMINA (idEmpresa, Descripcion, FechaInicialPago, FechaFinalPago, FechaPago, NumDiasPagados, idTipoNomina) VALUES (1, @p0, '20310301', '20310315', '20310315', 15, 'O'); SELECT CAST(SCOPE_IDENTITY() AS int)", "Quincena " & n))
-        ' The receipt as frmRecibosNomina33 makes it (that form is not in the build yet).
+        ' A receipt row as frmRecibosNomina33 saves it.
         Leer("INSERT INTO NOMINA_Movimientos (idNomina, idEmpleado, idEmpresa, Estatus, Fecha, NETO, TotalPercepciones, TotalDeducciones, ISR, TotalOtroPago, TotalIncapacidad, TotalHorasExtra, Serie, Folio) VALUES (@p0, @p1, 1, 'A', GETDATE(), 1050, 1200, 150, 150, 0, 0, 0, 'N', 1)", idNomina, idEmpleado)
         Using f As New frmReporteNominaFechaPago
             f.Show()

@@ -4,7 +4,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The secondary jobs of the industry modules (issue 12): a works' purchases, invoices, employees and
+''' The secondary jobs of the industry modules: a works' purchases, invoices, employees and
 ''' documents as frmObra opens them, and the other verticals' reports and dialogs.
 ''' </summary>
 <Collection("Programa")>

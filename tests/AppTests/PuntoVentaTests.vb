@@ -5,7 +5,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Point of sale (area POS): a ticket sold and paid, found again, cancelled, returned and invoiced,
+''' Point of sale: a ticket sold and paid, found again, cancelled, returned and invoiced,
 ''' a quote sold, cash withdrawals, the day's close and the corte Z, restaurant tables ordered,
 ''' printed, reopened and closed to a ticket, and a phone top-up sold through the top-ups
 ''' stand-in; and the rules they rest on.

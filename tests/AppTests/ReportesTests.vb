@@ -6,7 +6,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The sales reports and charts (issue 19): a filter form with its frmImprimir* print form and PDF,
+''' The sales reports and charts: a filter form with its frmImprimir* print form and PDF,
 ''' and a chart form, each on sales the test makes in a year of its own.
 ''' </summary>
 <Collection("Programa")>

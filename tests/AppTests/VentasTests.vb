@@ -5,7 +5,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' Area VEN driven through its forms: collections and advances, receivables and the collection mail,
+''' Sales driven through their forms: collections and advances, receivables and the collection mail,
 ''' the customer and agent logs, agents and their commissions and payments, banks, accounts and
 ''' transfers, order folios and payment operation types.
 ''' </summary>

@@ -5,7 +5,7 @@ Imports jalviTo
 Imports Xunit
 
 ''' <summary>
-''' The industry modules (issue 12): works (from a quote, materials, expenses, travel allowances),
+''' The industry modules: works (from a quote, materials, expenses, travel allowances),
 ''' the notary's data and stamped invoice, dental orders, annual rents' policies, transport orders,
 ''' vehicle holograms, pharmacy prescriptions, glass tempering processes and the gym report.
 ''' </summary>
