@@ -160,22 +160,22 @@ Public NotInheritable Class datos
                             ' counts as not entered and is skipped. Any non-blank part, as in "12/
                             ' /    ", makes the whole value go through IsDate.
                             Dim dateValues() As String = existValue.Split("/")
-                            Dim isEmpty As Boolean = False
+                            Dim hasValue As Boolean = False
 
                             '-Si fecha tiene espacios, no cumple con formato dd/mm/yyyy))
                             ' cuando solo tiene espacio en blanco, el split no se ejecuta y es tuplas.length es 0,
                             'por eso se prueba que existValue tenga más de 0 caracteres)                         
                             For j As Integer = 0 To dateValues.Length - 1
                                 If dateValues(j).Trim().Length > 0 Then
-                                    isEmpty = True
+                                    hasValue = True
                                     Exit For
                                 End If
                             Next
-                            If Not isEmpty And dateValues.Length = 0 And existValue.Length > 0 Then
-                                isEmpty = True
+                            If Not hasValue And dateValues.Length = 0 And existValue.Length > 0 Then
+                                hasValue = True
                             End If
 
-                            If isEmpty And Not IsDate(existValue) Then
+                            If hasValue And Not IsDate(existValue) Then
                                 msgError.Append("- ").Append(frmForm.Controls(key).Tag).Append(" formato incorrecto").Append(vbCrLf)
                                 If keyField.Length = 0 Then
                                     keyField = key
