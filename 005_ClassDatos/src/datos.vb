@@ -514,30 +514,30 @@ Public NotInheritable Class datos
     Public Shared Sub UpdateGridRow(ByVal dgData As DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal frmForm As Object)
         If dgData.RowCount > 0 And fields.Count > 0 Then
 
-            Dim strTypetemp As String = String.Empty
+            Dim strTypeControl As String = String.Empty
             Dim strValue As String = String.Empty
 
             For Each item As String In fields.Keys
                 Dim arrField() As String = fields.Item(item)
                 If Not arrField(1).ToUpper().Equals("K") And Not arrField(1).ToUpper().Equals("KF") And Not arrField(1).ToUpper().Equals("KA") Then
-                    strTypetemp = frmForm.Controls(item).ToString.ToLower()
+                    strTypeControl = frmForm.Controls(item).ToString.ToLower()
 
                     ' "numbartextbox" also contains "textbox", so those controls land here. The NC
                     ' check comes before the Value read.
-                    If strTypetemp.IndexOf("textbox") >= 0 Or strTypetemp.IndexOf("maskededit") >= 0 Then
+                    If strTypeControl.IndexOf("textbox") >= 0 Or strTypeControl.IndexOf("maskededit") >= 0 Then
                         If arrField(2).Equals("NC") AndAlso frmForm.Controls(item).Text.Trim().Length > 0 Then
                             ' Stores the NC value divided by 100, as CreateItem and UpdateItem
                             ' write it.
                             strValue = CType(frmForm.Controls(item).Text.Trim(), Double) / 100
-                        ElseIf strTypetemp.IndexOf("numbartextbox") >= 0 Then
+                        ElseIf strTypeControl.IndexOf("numbartextbox") >= 0 Then
                             strValue = frmForm.Controls(item).Value.ToString()
                         Else
                             strValue = frmForm.Controls(item).Text.Trim()
                         End If
-                    ElseIf strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
+                    ElseIf strTypeControl.IndexOf("combobox") >= 0 Or strTypeControl.IndexOf("listbox") >= 0 Then
                         strValue = CType(frmForm.Controls(item), System.Windows.Forms.ListControl).SelectedValue.ToString().Trim()
 
-                    ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
+                    ElseIf strTypeControl.IndexOf("groupbox") >= 0 Then
                         strValue = String.Empty
 
                         For i As Integer = 0 To frmForm.Controls(item).Controls.Count - 1
@@ -548,9 +548,9 @@ Public NotInheritable Class datos
                                 End If
                             End If
                         Next
-                    ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 Then
+                    ElseIf strTypeControl.IndexOf("raddatetimepicker") >= 0 Then
                         strValue = CType(frmForm.Controls(item), RadDateTimePicker).Value
-                    ElseIf strTypetemp.IndexOf("numericupdown") >= 0 Then
+                    ElseIf strTypeControl.IndexOf("numericupdown") >= 0 Then
                         strValue = CType(frmForm.Controls(item), NumericUpDown).Value
                     End If
 
@@ -583,7 +583,7 @@ Public NotInheritable Class datos
     ''' Loads the current grid row into the controls. This is the reverse of UpdateGridRow.
     ''' </summary>
     Public Shared Sub FillControlsOnSelectRow(ByVal dg As DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal frm As Object)
-        Dim strTypetemp As String = String.Empty
+        Dim strTypeControl As String = String.Empty
         Dim strValue As String = String.Empty
         Dim strValueRBtn As String = String.Empty
         Dim rowIndex As Integer = dg.CurrentCell.RowIndex
@@ -592,22 +592,22 @@ Public NotInheritable Class datos
         For Each item As String In fields.Keys
             Dim arrField() As String = fields.Item(item)
 
-            strTypetemp = frm.Controls(item).ToString.ToLower()
+            strTypeControl = frm.Controls(item).ToString.ToLower()
             strValue = dg.Rows(rowIndex).Cells(arrField(0)).Value.ToString()
 
             If IsNothing(strValue) Then
                 strValue = ""
             End If
 
-            If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
+            If strTypeControl.IndexOf("combobox") >= 0 Or strTypeControl.IndexOf("listbox") >= 0 Then
                 ' The list must hold an item whose value equals the cell text for the selection to
                 ' match; the text is given in the type of the list's key, since Mono does not convert it.
                 Dim lista As ListControl = CType(frm.Controls(item), ListControl)
                 Dim tabla As DataTable = TryCast(lista.DataSource, DataTable)
                 lista.SelectedValue = If(tabla Is Nothing OrElse strValue = "", CObj(strValue), Convert.ChangeType(strValue, tabla.Columns(lista.ValueMember).DataType))
-            ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 And Not strValue = "" Then
+            ElseIf strTypeControl.IndexOf("raddatetimepicker") >= 0 And Not strValue = "" Then
                 frm.Controls(item).value = strValue
-            ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
+            ElseIf strTypeControl.IndexOf("groupbox") >= 0 Then
 
                 For i As Integer = 0 To frm.Controls(item).Controls.Count - 1
                     If Not IsNothing(CType(frm.Controls(item).Controls(i), RadioButton).Tag) Then
@@ -621,7 +621,7 @@ Public NotInheritable Class datos
                         CType(frm.Controls(item).Controls(i), RadioButton).Checked = True
                     End If
                 Next
-            ElseIf strTypetemp.IndexOf("numbartextbox") >= 0 Then
+            ElseIf strTypeControl.IndexOf("numbartextbox") >= 0 Then
                 frm.Controls(item).Value = strValue
 
             ElseIf arrField(2).Equals("NC") And Not strValue.Length = 0 Then
@@ -646,26 +646,26 @@ Public NotInheritable Class datos
     ''' it disabled are enabled again, and the grid loses its selection, so DeleteItem finds no row.
     ''' </summary>
     Public Shared Sub AddItem(ByVal dg As DataGridView, ByVal fields As Dictionary(Of String, String()), ByVal frm As Object)
-        Dim strTypetemp As String = String.Empty
+        Dim strTypeControl As String = String.Empty
 
         dg.ClearSelection()
         For Each item As String In fields.Keys
             Dim arrField() As String = fields.Item(item)
-            strTypetemp = frm.Controls(item).ToString.ToLower()
+            strTypeControl = frm.Controls(item).ToString.ToLower()
 
-            If strTypetemp.IndexOf("combobox") >= 0 Or strTypetemp.IndexOf("listbox") >= 0 Then
+            If strTypeControl.IndexOf("combobox") >= 0 Or strTypeControl.IndexOf("listbox") >= 0 Then
                 ' A list goes back to its first row, the placeholder the Fill methods put first
                 ' ("0", "..Pais.."); an empty list has none.
                 CType(frm.Controls(item), ListControl).SelectedIndex = If(frm.Controls(item).Items.Count > 0, 0, -1)
-            ElseIf strTypetemp.IndexOf("raddatetimepicker") >= 0 Then
+            ElseIf strTypeControl.IndexOf("raddatetimepicker") >= 0 Then
                 frm.Controls(item).Value = Date.Today
-            ElseIf strTypetemp.IndexOf("groupbox") >= 0 Then
+            ElseIf strTypeControl.IndexOf("groupbox") >= 0 Then
                 For i As Integer = 0 To frm.Controls(item).Controls.Count - 1
                     CType(frm.Controls(item).Controls(i), RadioButton).Checked = False
                 Next
-            ElseIf strTypetemp.IndexOf("numbartextbox") >= 0 Then
+            ElseIf strTypeControl.IndexOf("numbartextbox") >= 0 Then
                 frm.Controls(item).Value = 0
-            ElseIf strTypetemp.IndexOf("numericupdown") >= 0 Then
+            ElseIf strTypeControl.IndexOf("numericupdown") >= 0 Then
                 CType(frm.Controls(item), NumericUpDown).Value = CType(frm.Controls(item), NumericUpDown).Minimum
             Else
                 frm.Controls(item).Text = String.Empty
