@@ -117,7 +117,7 @@ Public Class frmUsuarios
     Private Sub dgUsuarios_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgUsuarios.CellClick
         Try
             If dgUsuarios.RowCount > 0 AndAlso e.RowIndex >= 0 Then
-                FillControlsOnSelectRow(dgUsuarios, hsFields, CType(Me, Form))
+                FillControlsOnSelectRow(dgUsuarios, hsFields, Me)
                 ' The lists of numbers and of "0"/"1" texts are set from the row here, whatever the
                 ' type of the cell, and only when they differ: under Mono a list given the value it
                 ' already shows loses its selection.
@@ -166,7 +166,7 @@ Public Class frmUsuarios
     End Sub
 
     Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
-        AddItem(dgUsuarios, hsFields, CType(Me, Form))
+        AddItem(dgUsuarios, hsFields, Me)
         strOptType = String.Empty
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
         cbEstatus.SelectedValue = "A"
@@ -183,12 +183,12 @@ Public Class frmUsuarios
             ' The placeholder of the user types may come back as 0 rather than empty.
             If CStr(cbTipoUsuario.SelectedValue & "") = "0" Then reglas = "- Tipo de usuario no puede ser blanco" & vbCrLf
             Using cn As New SqlConnection(StringConection)
-                If ValidateInfo(hsFields, CType(Me, Form), reglas, DatosEmpresa.Nombre) Then
+                If ValidateInfo(hsFields, Me, reglas, DatosEmpresa.Nombre) Then
                     If String.IsNullOrEmpty(strOptType) Then
                         txtidUsuario.Text = "0"
-                        CreateItem(hsFields, strTableName, CType(Me, Form), cn)
+                        CreateItem(hsFields, strTableName, Me, cn)
                     Else
-                        UpdateItem(dgUsuarios, hsFields, strTableName, CType(Me, Form), cn, DatosEmpresa.Nombre)
+                        UpdateItem(dgUsuarios, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
                     End If
                     btnLimpiar.PerformClick()
                     btnBuscar.PerformClick()
