@@ -42,10 +42,10 @@ Partial Module ModuleGenerales
                                 ' non-text columns therefore leave blank sheet columns. For
                                 ' example, grid columns text, checkbox, text fill sheet columns 1
                                 ' and 3 and leave column 2 empty.
-                                If CType(dgData.Columns(ColIndex), Object).GetType.Name <> "DataGridViewTextBoxColumn" Or dgData.Columns(ColIndex).Visible = False Then
+                                If dgData.Columns(ColIndex).GetType.Name <> "DataGridViewTextBoxColumn" Or dgData.Columns(ColIndex).Visible = False Then
                                     FC = FC + 1
                                 End If
-                                If CType(dgData.Columns(ColIndex), Object).GetType.Name = "DataGridViewTextBoxColumn" Then
+                                If dgData.Columns(ColIndex).GetType.Name = "DataGridViewTextBoxColumn" Then
                                     If dgData.Columns(ColIndex).Visible Then
                                         SH.cells(1, ColIndex + 1).value = dgData.Columns(ColIndex).HeaderText
                                     End If
@@ -54,10 +54,10 @@ Partial Module ModuleGenerales
                             FC = 0
                             For RowIndex As Integer = 0 To dgData.RowCount - 1
                                 For ColIndex As Integer = 0 To dgData.Columns.Count - 1
-                                    If CType(dgData.Columns(ColIndex), Object).GetType.Name <> "DataGridViewTextBoxColumn" Or dgData.Columns(ColIndex).Visible = False Then
+                                    If dgData.Columns(ColIndex).GetType.Name <> "DataGridViewTextBoxColumn" Or dgData.Columns(ColIndex).Visible = False Then
                                         FC = FC + 1
                                     End If
-                                    If CType(dgData.Columns(ColIndex), Object).GetType.Name = "DataGridViewTextBoxColumn" Then
+                                    If dgData.Columns(ColIndex).GetType.Name = "DataGridViewTextBoxColumn" Then
                                         If dgData.Columns(ColIndex).Visible Then
                                             ' Grid row 0 goes to sheet row 2 because row 1 holds
                                             ' the headers. Values are written one cell at a time
