@@ -650,8 +650,7 @@ Partial Module ModuleGenerales
 
     Public Function stringToBase64String(input As String) As String
         Dim byteArray As Byte() = System.Text.Encoding.UTF8.GetBytes(input)
-        Dim string64 As String = Convert.ToBase64String(byteArray)
-        Return string64
+        Return Convert.ToBase64String(byteArray)
     End Function
 
 
@@ -669,8 +668,7 @@ Partial Module ModuleGenerales
     Public Function Base64StringtoString(input As String) As String
         ' Throws FormatException when the input is not valid Base64.
         Dim byteArray As Byte() = Convert.FromBase64String(input)
-        Dim decodifiedString As String = System.Text.Encoding.UTF8.GetString(byteArray)
-        Return decodifiedString
+        Return System.Text.Encoding.UTF8.GetString(byteArray)
     End Function
 
     Public Function CrearFolioAutoFactura() As String
