@@ -279,8 +279,7 @@ Public Class frmTransferenciasCuentasBanco
                         cmd.Parameters.AddWithValue("@idCuentaBanco", Me.cbCuentaOrigen.SelectedValue)
                         ' With no matching row, ExecuteScalar gives Nothing and CDbl turns that
                         ' into 0.
-                        Dim dblMonto As Double = CDbl(cmd.ExecuteScalar)
-                        Return dblMonto
+                        Return CDbl(cmd.ExecuteScalar)
                     Catch ex As Exception
                         Return 0
                     Finally
@@ -308,8 +307,7 @@ Public Class frmTransferenciasCuentasBanco
                     Try
                         cmd.CommandText = "Select isnull(Saldo,0) From CuentasBancos Where idCuentaBanco=@idCuentaBanco"
                         cmd.Parameters.AddWithValue("@idCuentaBanco", Me.cbCuentaDestino.SelectedValue)
-                        Dim dblMonto As Double = CDbl(cmd.ExecuteScalar)
-                        Return dblMonto
+                        Return CDbl(cmd.ExecuteScalar)
                     Catch ex As Exception
                         Return 0
                     Finally
