@@ -423,8 +423,7 @@ Partial Public Class frmFactura33
                 Try
                     sqlcm3.CommandText = "SELECT isnull(sum(idFacturaComisionista),0) FROM FacturaComisionista where idfactura = @idfactura"
                     sqlcm3.Parameters.AddWithValue("@idfactura", idfactura)
-                    Dim id As Integer = sqlcm3.ExecuteScalar
-                    Return id
+                    Return sqlcm3.ExecuteScalar
                 Catch ex As Exception
                 Finally
                     If con3.State = ConnectionState.Open Then con3.Close()
