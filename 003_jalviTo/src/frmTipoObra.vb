@@ -140,7 +140,7 @@ Public Class frmTipoObra
 
         Try
 
-            Dim cnArea As New SqlClient.SqlConnection(StringConection)
+            Dim cnTipoObra As New SqlClient.SqlConnection(StringConection)
 
             Try
 
@@ -154,20 +154,20 @@ Public Class frmTipoObra
                         ' Overwrites any id left from a previously selected row before creating.
                         Me.txtidTipoObra.Text = "0"
 
-                        CreateItem(hsFields, strTableName, Me, cnArea)
+                        CreateItem(hsFields, strTableName, Me, cnTipoObra)
                     End If
 
                 ElseIf strOptType = "U" Then
 
                     'Verificar Cambios en Registros
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
-                        UpdateItem(dgTipoObra, hsFields, strTableName, Me, cnArea, DatosEmpresa.Nombre)
+                        UpdateItem(dgTipoObra, hsFields, strTableName, Me, cnTipoObra, DatosEmpresa.Nombre)
                     End If
 
                 End If
 
             Finally
-                If Not cnArea Is Nothing Then cnArea.Dispose()
+                If Not cnTipoObra Is Nothing Then cnTipoObra.Dispose()
             End Try
 
             'Por ultimo, limpiar y actualizar Grid.
@@ -194,11 +194,11 @@ Public Class frmTipoObra
     '7. Eliminar Tipo de obra
     Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
 
-        Dim cnurea As New SqlClient.SqlConnection(StringConection)
+        Dim cnTipoObra As New SqlClient.SqlConnection(StringConection)
         Dim iDeleted As Integer = 0
 
         Try
-            iDeleted = DeleteItem(dgTipoObra, hsFields, strTableName, cnurea, DatosEmpresa.Nombre)
+            iDeleted = DeleteItem(dgTipoObra, hsFields, strTableName, cnTipoObra, DatosEmpresa.Nombre)
 
             ' The form returns to create mode only when one row was deleted and the grid is now
             ' empty.
@@ -207,7 +207,7 @@ Public Class frmTipoObra
             End If
 
         Finally
-            If Not cnurea Is Nothing Then cnurea.Dispose()
+            If Not cnTipoObra Is Nothing Then cnTipoObra.Dispose()
         End Try
         HuboCambios = False
     End Sub
