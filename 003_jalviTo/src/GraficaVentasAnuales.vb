@@ -40,11 +40,11 @@ Public Class GraficaVentasAnuales
             Cmd.ExecuteNonQuery()
             Using dr As SqlDataReader = Cmd.ExecuteReader
                 While dr.Read()
-                    Dim Cupo = dr("Año")
+                    Dim AnioFila = dr("Año")
                     ' A null Total fails the conversion to Double.
-                    Dim Cupo2 As Double = dr("Total")
+                    Dim TotalAnio As Double = dr("Total")
                     GraficaVentasAnual.Series(0).Points.AddXY("Año " & dr("Año"), dr("Total"))
-                    Total = Total + Cupo2
+                    Total = Total + TotalAnio
                 End While
                 ' For 1234567.5 this shows "Total :  $ 1,234,567.50".
                 tot.Text = "Total :  " & Format(Total, "$ #,##0.00")
