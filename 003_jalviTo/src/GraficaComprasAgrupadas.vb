@@ -62,7 +62,7 @@ Public Class GraficaComprasAgrupadas
                     While dr.Read
                         monto = dr("Total")
                         name = dr("TipoProducto")
-                        MatPoint = dr("TipoProducto") + " = " + Format(monto, "$ #,##0.00").ToString
+                        MatPoint = dr("TipoProducto") + " = " + Format(monto, "$ #,##0.00")
                         Dim serie As System.Windows.Forms.DataVisualization.Charting.Series = graficaCompraAgrupadas.Series.Add(name)
                         serie.ChartType = SeriesChartType.Pie
                         Me.graficaCompraAgrupadas.Series(0)("PieLabelStyle") = "Outside"

@@ -56,7 +56,7 @@ Public Class GraficaVentasAgrupadas
 
                         ' Example: "Ropa" and 1234.5 give "Ropa = $ 1,234.50", which is also the
                         ' legend text via #VALX.
-                        ValorN = DR("TipoProducto") + " = " + Format(Valor, "$ #,##0.00").ToString
+                        ValorN = DR("TipoProducto") + " = " + Format(Valor, "$ #,##0.00")
                         ' A repeated TipoProducto name makes Series.Add throw.
                         With Me.GraficaVentaAgrupada.Series.Add(Serie)
                             .ChartType = DataVisualization.Charting.SeriesChartType.Pie
