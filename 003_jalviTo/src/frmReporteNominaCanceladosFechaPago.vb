@@ -178,7 +178,7 @@ Public Class frmReporteNominaCanceladosFechaPago
             Dim iDiffDays As Integer = 0
             ' The count is inclusive: equal dates give 1, and a final date one day before the
             ' initial date gives 0, which is rejected.
-            iDiffDays = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text.ToString), CDate(txtFechaFinalPago.Text.ToString)) + 1)
+            iDiffDays = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text), CDate(txtFechaFinalPago.Text)) + 1)
 
             If iDiffDays <= 0 Then
                 datos.ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", DatosEmpresa.Nombre)

@@ -168,7 +168,7 @@ Public Class frmReporteNominaFechaPago
             ' DateDiff plus one counts both ends, so 01/03/2020 to 01/03/2020 gives 1. Any total
             ' below 1 means the start date is after the end date. CDate parses using the current
             ' culture.
-            Total = DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text.ToString), CDate(txtFechaFinalPago.Text.ToString)) + 1
+            Total = DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text), CDate(txtFechaFinalPago.Text)) + 1
             If Total < 1 Then
                 ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", ModuleGenerales.DatosEmpresa.Nombre)
                 Exit Sub
