@@ -104,7 +104,6 @@ Partial Public Class frmRetenciones
 
     Private Function Serializar(TypeComplemento As Type, ObjComplemento As Object, name As String, esquema As String) As XmlNode
         Dim xmlSerializer As Serialization.XmlSerializer = New Serialization.XmlSerializer(TypeComplemento)
-        Dim InstanceXml As XmlNode
         Dim doc As XmlDocument = New XmlDocument()
         Dim nav As XPath.XPathNavigator = doc.CreateNavigator()
 
@@ -119,8 +118,7 @@ Partial Public Class frmRetenciones
 
         ' The caller receives the first node of the document built with the given prefix and
         ' namespace.
-        InstanceXml = doc.FirstChild
-        Return InstanceXml
+        Return doc.FirstChild
     End Function
 
     ''' <summary>
@@ -226,7 +224,6 @@ Partial Public Class frmRetenciones
     End Sub
 
     Private Function CrearSelloRetencion() As String
-        Dim selloCFDI As String = ""
         ' The batch reads the key from pkey.key.pem, written from LlavePrivada for this seal only
         ' and removed once the batch has run.
         System.IO.File.WriteAllText(RutaAplicacion & "pkey.key.pem", DatosEmpresaCertificado.LlavePrivada)
@@ -246,8 +243,7 @@ Partial Public Class frmRetenciones
         System.IO.File.Delete(RutaAplicacion & "CadenaOriginaRetenciones.txt")
         ' openssl enc -base64 breaks its output into 64-character lines. Removing the line breaks
         ' joins the seal back into one string before it goes into the Sello attribute.
-        selloCFDI = My.Computer.FileSystem.ReadAllText(RutaAplicacion & "selloRetenciones.txt").Trim.Replace(vbCr, "").Replace(vbLf, "")
-        Return selloCFDI
+        Return My.Computer.FileSystem.ReadAllText(RutaAplicacion & "selloRetenciones.txt").Trim.Replace(vbCr, "").Replace(vbLf, "")
     End Function
 
     Private Function GeneraCadenaOriginalRetenciones(ByVal ArchivoXML As String, Optional ByVal ArchivoXSLT As String = "") As String
