@@ -46,7 +46,7 @@ Partial Public Class frmFacturaMasivaGAS
         Dim XMLListaImpuestosTrasladosDetalle As List(Of ComprobanteConceptoImpuestosTraslado)
         Dim ImpuestoTraslados As ComprobanteConceptoImpuestosTraslado
 
-        Dim Complemetno As ComprobanteComplemento
+        Dim Complemento As ComprobanteComplemento
 
         Dim textoConcepto As String
         Dim cve As String()
@@ -253,8 +253,8 @@ Partial Public Class frmFacturaMasivaGAS
 
         ' One empty Complemento element is always written into the XML.
         XMLcomplemento = New List(Of ComprobanteComplemento)
-        Complemetno = New ComprobanteComplemento
-        XMLcomplemento.Add(Complemetno)
+        Complemento = New ComprobanteComplemento
+        XMLcomplemento.Add(Complemento)
 
         NuevoCFDI.Complemento = XMLcomplemento.ToArray
 
@@ -352,11 +352,11 @@ Partial Public Class frmFacturaMasivaGAS
                     ' The cadena original has to be generated from the freshly written XML
                     ' before the seal is created and applied.
                     vCadenaOriginal = GeneraCadenaOriginal33(ArchivoXML, Archivoxslt1)
-                    Dim Selloo As String = CrearSello33()
+                    Dim selloCFDI As String = CrearSello33()
                     ' Line feeds are removed from the seal before it is stored and written
                     ' into the XML.
-                    Dim sellooo As String = Selloo.Replace(vbLf, "")
-                    AplicarSello33(ArchivoXML, sellooo)
+                    Dim selloDigital As String = selloCFDI.Replace(vbLf, "")
+                    AplicarSello33(ArchivoXML, selloDigital)
 
                     'Guardar la cadena original en la tabla
                     Using sqlcon As New SqlConnection(StringConection)
@@ -371,7 +371,7 @@ Partial Public Class frmFacturaMasivaGAS
                                     ' stamped.
                                     .CommandText = "Update Facturas Set CadenaOriginal = @CadenaOriginal, SelloDigital = @SelloDigital Where idFactura = @idFactura"
                                     .Parameters.AddWithValue("@CadenaOriginal", vCadenaOriginal)
-                                    .Parameters.AddWithValue("@SelloDigital", sellooo)
+                                    .Parameters.AddWithValue("@SelloDigital", selloDigital)
                                     .Parameters.AddWithValue("@idFactura", ld_Id)
                                     .ExecuteNonQuery()
 
