@@ -92,12 +92,12 @@ Partial Public Class frmFacturaMasiva
     ''' currency is not found or the query throws. Only the first matching row is used.
     ''' </summary>
     Public Function fnDatosMoneda(ByVal moneda As String) As String()
-        Dim vMr(3) As String
+        Dim vMoneda(3) As String
         Using cnn2 As New SqlConnection(StringConection)
             Dim I As Integer
             Try
                 For I = 0 To 2
-                    vMr(I) = ""
+                    vMoneda(I) = ""
                 Next
                 Using cmd As New SqlCommand
                     With cmd
@@ -109,9 +109,9 @@ Partial Public Class frmFacturaMasiva
                         Using dr As SqlDataReader = .ExecuteReader()
                             dr.Read()
                             If dr.HasRows = True Then
-                                vMr(0) = dr("idMoneda")
-                                vMr(1) = dr("Descripcion")
-                                vMr(2) = dr("Abreviatura")
+                                vMoneda(0) = dr("idMoneda")
+                                vMoneda(1) = dr("Descripcion")
+                                vMoneda(2) = dr("Abreviatura")
                             End If
                         End Using
                     End With
@@ -122,7 +122,7 @@ Partial Public Class frmFacturaMasiva
                 If cnn2.State = ConnectionState.Open Then cnn2.Close()
             End Try
         End Using
-        Return vMr
+        Return vMoneda
     End Function
 
     ''' <summary>
