@@ -110,7 +110,7 @@ Partial Public Class frmFacturaMasiva
                         Dim Folio As Integer
                         Dim RutaXML As String
                         Dim Importe As String
-                        Dim lessSep As Boolean
+                        Dim Facturar As Boolean
                         Dim vUUID As String
                         Using drSelect As SqlDataReader = .ExecuteReader()
 
@@ -128,12 +128,12 @@ Partial Public Class frmFacturaMasiva
                                 RutaXML = drSelect("RutaXML")
                                 Importe = drSelect("Importe")
 
-                                lessSep = False
+                                Facturar = False
                                 ' Rows that already have a UUID come in checked, which preselects
                                 ' stamped invoices for printing.
-                                If vUUID = "" Then lessSep = False Else lessSep = True
+                                If vUUID = "" Then Facturar = False Else Facturar = True
                                 ' The argument order must match the grid's column order.
-                                dgDetalle.Rows.Add(lessSep, idCliente, Codigo, RFC, Nombre, idFactura, Serie, Folio, vUUID, RutaXML, Importe)
+                                dgDetalle.Rows.Add(Facturar, idCliente, Codigo, RFC, Nombre, idFactura, Serie, Folio, vUUID, RutaXML, Importe)
 
                                 dgDetalle.PerformLayout()
                             Loop
