@@ -474,7 +474,7 @@ Partial Public Class frmFacturaAduana33
 
         ' Verificamos cuál es el motivo de cancelacion
         Dim motivo As String
-        Dim EsCancea As String = ""
+        Dim EsCancelable As String = ""
         Dim estatusCance As String = ""
         Dim Estado As String = ""
         Dim ProcCance As String = ""
@@ -502,7 +502,7 @@ Partial Public Class frmFacturaAduana33
 
             ' Each node must be present in the response, otherwise SelectSingleNode yields Nothing
             ' and InnerText throws.
-            EsCancea = sDocACuse.SelectSingleNode("//a:EsCancelable", namespaceManager).InnerText
+            EsCancelable = sDocACuse.SelectSingleNode("//a:EsCancelable", namespaceManager).InnerText
             estatusCance = sDocACuse.SelectSingleNode("//a:CodigoEstatus", namespaceManager).InnerText
             Estado = sDocACuse.SelectSingleNode("//a:Estado", namespaceManager).InnerText
             ProcCance = sDocACuse.SelectSingleNode("//a:EstatusCancelacion", namespaceManager).InnerText
@@ -532,10 +532,10 @@ Partial Public Class frmFacturaAduana33
 
                 datos.ShowErrorMessage(ProcCance, DatosEmpresa.Nombre)
                 Exit Sub
-            ElseIf EsCancea = "No cancelable" And Estado = "Vigente" Then
+            ElseIf EsCancelable = "No cancelable" And Estado = "Vigente" Then
                 datos.ShowErrorMessage("No cancelable. Revise si tiene CFDI relacionados.", DatosEmpresa.Nombre)
                 Exit Sub
-            ElseIf EsCancea = "Cancelable con aceptación" And Estado = "Vigente" Then
+            ElseIf EsCancelable = "Cancelable con aceptación" And Estado = "Vigente" Then
 
                 ' Premium "0" blocks cancellation that needs the receiver's acceptance.
                 If ContaConfiguracion.Premium = "0" Then
