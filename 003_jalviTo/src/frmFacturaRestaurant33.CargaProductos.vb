@@ -64,13 +64,13 @@ Partial Public Class frmFacturaRestaurant33
                     lblEstatus.Text = "Cancelada"
                     lblEstatus.BackColor = Me.BackColor
                     lblEstatus.ForeColor = Color.Red
-                    Dim sasX As String = ""
+                    Dim vArchivoPDF As String = ""
                     If txtUUID.Text <> "" And lblEstatus.Text = "Cancelada" Then
                         ' The PDF path is taken as the XML path with ".xml" replaced by ".pdf".
                         ' The file is deleted only for invoices with a UUID.
-                        sasX = txtRutaXML.Text.Replace(".xml", ".pdf")
+                        vArchivoPDF = txtRutaXML.Text.Replace(".xml", ".pdf")
                     End If
-                    If System.IO.File.Exists(sasX) Then System.IO.File.Delete(sasX)
+                    If System.IO.File.Exists(vArchivoPDF) Then System.IO.File.Delete(vArchivoPDF)
                 Catch ex As Exception
                     ' The exception is not rethrown or shown, so a failed cancellation is silent.
                     ' A failure after the commit (the PDF delete) has nothing to roll back.
@@ -293,8 +293,8 @@ Partial Public Class frmFacturaRestaurant33
                         .Parameters.AddWithValue("@idprod", idProductoVenta)
                         .Connection = CONSU
                         If .Connection.State = ConnectionState.Closed Then .Connection.Open()
-                        Dim dx As Integer = .ExecuteScalar()
-                        If dx > 0 Then
+                        Dim Conteo As Integer = .ExecuteScalar()
+                        If Conteo > 0 Then
                             Return True
                         Else
                             Return False
