@@ -44,11 +44,11 @@ Partial Public Class frmFacturaMasivaGAS
         Dim xmlDoc As New XmlDocument
         xmlDoc.Load(cfdiBase)
 
-        Dim clf As New com.talbezo.timbradodcs.FacturacionRALNEZO
+        Dim servicioTimbrado As New com.talbezo.timbradodcs.FacturacionRALNEZO
         ' The service returns a string array: 0 stamped XML, 1 UUID, 2 stamping date, 3 tax
         ' authority seal, 4 its certificate number, 5 the stamping provider's RFC. When reading
         ' these throws, the catch below shows element 0 as the message.
-        Dim lrResultadoTimbrado() As String = clf.TimbrarCFDI(xmlDoc.OuterXml, DatosEmpresa.RFC, "PASSWORD_PLACEHOLDER", "WebUser", 1, "1")
+        Dim lrResultadoTimbrado() As String = servicioTimbrado.TimbrarCFDI(xmlDoc.OuterXml, DatosEmpresa.RFC, "PASSWORD_PLACEHOLDER", "WebUser", 1, "1")
 
         Try
 
