@@ -102,10 +102,10 @@ Partial Public Class frmFacturaNotaria33
             Dim porcentajeIVA As Double = Math.Round(CDbl(txtIVA.Text) / 100, 6)
             Dim porcentajeRetencionIVA As Double = Math.Round(CDbl(txtRetIVA.Text) / 100, 6)
             Dim porcentajeRetencionISR As Double = Math.Round(CDbl(txtISR.Text) / 100, 6)
-            Dim porcentajeRetencion8 As Double = Math.Round(CDbl(txtIMCD.Text) / 100, 6)
+            Dim porcentajeRetencionIMCD As Double = Math.Round(CDbl(txtIMCD.Text) / 100, 6)
 
             Dim tasa As Double = Math.Round(porcentajeIVA, 6)
-            Dim tasaRet As Double = Math.Round(porcentajeRetencionIVA + porcentajeRetencionISR + porcentajeRetencion8, 6)
+            Dim tasaRet As Double = Math.Round(porcentajeRetencionIVA + porcentajeRetencionISR + porcentajeRetencionIMCD, 6)
 
             ' The entered price includes IVA and has withholdings subtracted, so dividing by (1 +
             ' tasa - tasaRet) gives the pre-tax base. For example, with IVA 16% and ISR 10%, the
@@ -122,7 +122,7 @@ Partial Public Class frmFacturaNotaria33
 
             Dim montoretivaDP As Double = baseImpuestos * porcentajeRetencionIVA
             Dim montoretivaISR As Double = baseImpuestos * porcentajeRetencionISR
-            Dim monto8 As Double = baseImpuestos * porcentajeRetencion8
+            Dim montoIMCD As Double = baseImpuestos * porcentajeRetencionIMCD
 
 
 
@@ -132,7 +132,7 @@ Partial Public Class frmFacturaNotaria33
 
 
             ' Row values are positional, so their order must match the grid's column order.
-            dgDetalle.Rows.Add(arrDatosProducto(0), arrDatosProducto(2), arrDatosProducto(12), arrDatosProducto(3), Cantidad, ValorUnitarioSinIVA, ValorUnitario, porcentajeDescuento, Math.Round(montoTotalConDescuentosConIVA, 2), Math.Round(subtotal, 2), Math.Round(baseImpuestos, 2), Math.Round(iva, 2), Math.Round(MontoDescuento, 2), arrDatosProducto(7), Math.Round(montoretivaDP, 2), Math.Round(montoretivaISR, 2), Math.Round(monto8, 2), "", arrDatosProducto(24), porcentajeIVA, porcentajeRetencionIVA, porcentajeRetencionISR, arrDatosProducto(26))
+            dgDetalle.Rows.Add(arrDatosProducto(0), arrDatosProducto(2), arrDatosProducto(12), arrDatosProducto(3), Cantidad, ValorUnitarioSinIVA, ValorUnitario, porcentajeDescuento, Math.Round(montoTotalConDescuentosConIVA, 2), Math.Round(subtotal, 2), Math.Round(baseImpuestos, 2), Math.Round(iva, 2), Math.Round(MontoDescuento, 2), arrDatosProducto(7), Math.Round(montoretivaDP, 2), Math.Round(montoretivaISR, 2), Math.Round(montoIMCD, 2), "", arrDatosProducto(24), porcentajeIVA, porcentajeRetencionIVA, porcentajeRetencionISR, arrDatosProducto(26))
 
             ActualizaTotal()
             LimpiaCamposDetalle()
