@@ -190,17 +190,17 @@ Partial Public Class frmFacturaConstConDetalle33
 
                 Dim ConceptoImpuestos As New ComprobanteConceptoImpuestos
                 Dim ArrTraslados1 As New List(Of ComprobanteConceptoImpuestosTraslado)
-                Dim vTasaIGV As Double = 0
+                Dim vTasaIVA As Double = 0
                 ' The percent text is turned into a rate, e.g. 16 becomes 0.16 and is written as
                 ' "0.160000".
-                vTasaIGV = txtIVA.Text / 100
+                vTasaIVA = txtIVA.Text / 100
 
                 Dim Traslados1 As New ComprobanteConceptoImpuestosTraslado
                 Traslados1.Impuesto = "002"
                 Traslados1.Base = Format(SubTotalConDesc, "")
                 Traslados1.Importe = Format(TotalIVA, "0.00")
                 Traslados1.ImporteSpecified = True
-                Traslados1.TasaOCuota = Format(vTasaIGV, "0.000000")
+                Traslados1.TasaOCuota = Format(vTasaIVA, "0.000000")
                 Traslados1.TasaOCuotaSpecified = True
                 Traslados1.TipoFactor = c_TipoFactor.Tasa
                 ArrTraslados1.Add(Traslados1)
