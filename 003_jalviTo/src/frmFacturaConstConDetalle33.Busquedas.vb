@@ -133,17 +133,17 @@ Partial Public Class frmFacturaConstConDetalle33
         Try
             Dim bArray() As Byte
             guardaarchivoEnBD = True
-            Dim men As MemoryStream = New MemoryStream()
+            Dim ms As MemoryStream = New MemoryStream()
 
-            f_imagen.Save(men, System.Drawing.Imaging.ImageFormat.Bmp)
+            f_imagen.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
             ' The stream is rewound after Save; otherwise Read starts at the end and the array
             ' stays zero-filled.
-            men.Position = 0
+            ms.Position = 0
 
             ' The array is sized to the stream length exactly, so the stored BMP has no trailing
             ' bytes.
-            ReDim bArray(men.Length - 1)
-            men.Read(bArray, 0, men.Length)
+            ReDim bArray(ms.Length - 1)
+            ms.Read(bArray, 0, ms.Length)
 
             Dim ruta As String
             ruta = (RutaAplicacion & "imagenQR.bmp")
