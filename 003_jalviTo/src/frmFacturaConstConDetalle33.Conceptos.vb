@@ -216,12 +216,12 @@ Partial Public Class frmFacturaConstConDetalle33
         End If
 
         Dim num As Double = CDbl(txtImporte.Text)
-        Dim IretenidoPrecio As Integer = CType(IIf(chkRetenido.Checked = True, 1, 0), Integer)
-        Dim ItrasladoPrecio As Integer = CType(IIf(chkTrasladado.Checked = True, 1, 0), Integer)
-        Dim ItotalDescuento As Integer = CType(IIf(chkDescuento.Checked = True, 1, 0), Integer)
+        Dim iImpuestoRetenido As Integer = CType(IIf(chkRetenido.Checked = True, 1, 0), Integer)
+        Dim iImpuestoTrasladado As Integer = CType(IIf(chkTrasladado.Checked = True, 1, 0), Integer)
+        Dim iDescuento As Integer = CType(IIf(chkDescuento.Checked = True, 1, 0), Integer)
         ' Arguments must follow the column order of dgDetalle. The flags are stored as 1 or 0, and
         ' both rates are stored even when their box is unchecked and hidden.
-        dgDetalle.Rows.Add(arrDatosConcepto(0), arrDatosConcepto(3), num, IretenidoPrecio, txtTasaRetenido.Text, ItrasladoPrecio, txtTasaTrasladado.Text, ItotalDescuento)
+        dgDetalle.Rows.Add(arrDatosConcepto(0), arrDatosConcepto(3), num, iImpuestoRetenido, txtTasaRetenido.Text, iImpuestoTrasladado, txtTasaTrasladado.Text, iDescuento)
 
         ' Totals are recomputed before the entry fields are cleared.
         Call ActualizaTotal()
