@@ -514,7 +514,7 @@ Partial Public Class frmFacturaAduana33
                                     frmClave = New frmCapturaClaveProdServ(CStr(readerCTL("idProducto")), CStr(readerCTL("Producto")))
                                     frmClave.StartPosition = FormStartPosition.CenterScreen
                                     frmClave.ShowDialog()
-                                    clavebiene = CStr(frmClave.txtClaveProdServ.Text)
+                                    clavebiene = frmClave.txtClaveProdServ.Text
                                     frmClave = Nothing
                                 End If
                                 ' Order lines keep the amounts stored with the order and are not
