@@ -54,7 +54,7 @@ Public Class frmNominaTipoContrato
                 Dim kCode As Integer = e.KeyValue
                 ' KeyUp fires after the grid has moved its current row, so the row loaded here is
                 ' the newly selected one.
-                If kCode = 38 Or kCode = 40 Or kCode = 13 Or kCode = 33 Or kCode = 34 Then  'arriba-abajo-enter-arribaPag-abajoPag
+                If kCode = Keys.Up Or kCode = Keys.Down Or kCode = Keys.Enter Or kCode = Keys.PageUp Or kCode = Keys.PageDown Then  'arriba-abajo-enter-arribaPag-abajoPag
                     datos.FillControlsOnSelectRow(sender, hsFields, Me)
                     strOptType = "U"
                     HuboCambios = False
