@@ -107,12 +107,12 @@ Public Class frmImprimirFacturaMasiva
 
             If True Then
 
-                Dim letraDestination As New CrystalDecisions.Shared.DiskFileDestinationOptions
+                Dim diskOpts As New CrystalDecisions.Shared.DiskFileDestinationOptions
                 Dim expo As CrystalDecisions.Shared.ExportOptions
                 expo = cr.ExportOptions
-                letraDestination.DiskFileName = ld_ArchivoPDF
+                diskOpts.DiskFileName = ld_ArchivoPDF
                 With expo
-                    .DestinationOptions = letraDestination
+                    .DestinationOptions = diskOpts
                     .ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
                     .ExportFormatType = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat
                 End With

@@ -150,15 +150,15 @@ Partial Public Class frmImprimirReciboNomina33
         crReciboNomina.ReportSource = crReporte
 
 
-        Dim ews As New CrystalDecisions.Shared.DiskFileDestinationOptions
+        Dim diskOpts As New CrystalDecisions.Shared.DiskFileDestinationOptions
         Dim export As ExportOptions
 
         export = crReporte.ExportOptions
 
         ' The destination is set even for an empty path; only the check below decides whether
         ' Export runs.
-        ews.DiskFileName = ld_ArchivoPDF
-        export.DestinationOptions = ews
+        diskOpts.DiskFileName = ld_ArchivoPDF
+        export.DestinationOptions = diskOpts
         export.ExportDestinationType = ExportDestinationType.DiskFile
         export.ExportFormatType = ExportFormatType.PortableDocFormat
         ' In Visual Basic, Nothing also compares equal to "", so a missing path skips the export

@@ -100,20 +100,20 @@ Public Class frmImprimirReporteNominaFechaPago
         If (sd.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
             Dim diskfileset As CrystalDecisions.Shared.DiskFileDestinationOptions
             Dim rep As CrystalDecisions.CrystalReports.Engine.ReportDocument
-            Dim expext As CrystalDecisions.Shared.ExportOptions
+            Dim exportOpts As CrystalDecisions.Shared.ExportOptions
 
             ' Exports whatever report the viewer shows, which is the one bound in Load; the format
             ' is always PDF.
             rep = Me.crRecibosFechaPago.ReportSource
-            expext = rep.ExportOptions
+            exportOpts = rep.ExportOptions
 
             diskfileset = New CrystalDecisions.Shared.DiskFileDestinationOptions
             diskfileset.DiskFileName = sd.FileName
 
-            expext.ExportDestinationOptions = diskfileset
-            expext.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-            expext.ExportFormatType = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat
-            rep.Export(expext)
+            exportOpts.ExportDestinationOptions = diskfileset
+            exportOpts.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+            exportOpts.ExportFormatType = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat
+            rep.Export(exportOpts)
         End If
     End Sub
 End Class

@@ -40,10 +40,10 @@ Partial Public Class frmImprimirRetenciones
         crRetencion.ReportSource = crReporte
 
         If ld_ArchivoPDF <> "" Then
-            Dim ews As New DiskFileDestinationOptions
+            Dim diskOpts As New DiskFileDestinationOptions
             Dim export As ExportOptions = crReporte.ExportOptions
-            ews.DiskFileName = ld_ArchivoPDF
-            export.DestinationOptions = ews
+            diskOpts.DiskFileName = ld_ArchivoPDF
+            export.DestinationOptions = diskOpts
             export.ExportDestinationType = ExportDestinationType.DiskFile
             export.ExportFormatType = ExportFormatType.PortableDocFormat
             crReporte.Export()
