@@ -66,10 +66,10 @@ Public Class frmImprimirReporteComisionesGeneradas
     ''' toolbar, wired to Export_Click, then hides the viewer's own export button.
     ''' </summary>
     Private Sub ChangeExportButton()
-        Dim cci As System.Windows.Forms.Control
-        For Each cci In Me.crVentasPeriodo.Controls
-            If TypeOf cci Is System.Windows.Forms.ToolStrip Then
-                Dim ts As System.Windows.Forms.ToolStrip = cci
+        Dim ctl As System.Windows.Forms.Control
+        For Each ctl In Me.crVentasPeriodo.Controls
+            If TypeOf ctl Is System.Windows.Forms.ToolStrip Then
+                Dim ts As System.Windows.Forms.ToolStrip = ctl
                 For Each tsi As System.Windows.Forms.ToolStripItem In ts.Items
                     ' Skips every item that is not a button or has another image index.
                     If Not TypeOf tsi Is System.Windows.Forms.ToolStripButton OrElse Not tsi.ImageIndex = 8 Then

@@ -57,10 +57,10 @@ Public Class frmImprimirReporteComisionesPagadas
     ''' viewer's toolbar, bound to Export_Click, and hides the viewer's own export button.
     ''' </summary>
     Private Sub ChangeExportButton()
-        Dim cci As System.Windows.Forms.Control
-        For Each cci In Me.crVentasPeriodo.Controls
-            If TypeOf cci Is System.Windows.Forms.ToolStrip Then
-                Dim ts As System.Windows.Forms.ToolStrip = cci
+        Dim ctl As System.Windows.Forms.Control
+        For Each ctl In Me.crVentasPeriodo.Controls
+            If TypeOf ctl Is System.Windows.Forms.ToolStrip Then
+                Dim ts As System.Windows.Forms.ToolStrip = ctl
                 For Each tsi As System.Windows.Forms.ToolStripItem In ts.Items
                     ' Only a button with image index 8 reaches the Else branch.
                     If Not TypeOf tsi Is System.Windows.Forms.ToolStripButton OrElse Not tsi.ImageIndex = 8 Then
