@@ -271,8 +271,7 @@ Partial Public Class frmFacturaAduana33
                     ' that fails the Double conversion, leaves the function returning 0.
                     cmd.CommandText = "select dbo.fnFacturaTotalCobrado(@idFactura) "
                     cmd.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
-                    Dim dblTotalCobrado As Double = cmd.ExecuteScalar()
-                    Return dblTotalCobrado
+                    Return cmd.ExecuteScalar()
                 Catch ex As Exception
                 Finally
                     If cn.State = ConnectionState.Open Then

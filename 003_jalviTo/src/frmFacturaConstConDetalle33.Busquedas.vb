@@ -200,8 +200,7 @@ Partial Public Class frmFacturaConstConDetalle33
                     ' A NULL result counts as 0. A failure shows its message and the function
                     ' ends without a Return, which yields 0.
                     Dim res As Object = cmd.ExecuteScalar
-                    Dim Ventas As Double = If(res Is Nothing OrElse IsDBNull(res), 0, CDbl(res))
-                    Return Ventas
+                    Return If(res Is Nothing OrElse IsDBNull(res), 0, CDbl(res))
                 Catch ex As Exception
                     ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
