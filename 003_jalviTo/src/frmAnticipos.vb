@@ -18,7 +18,7 @@ Public Class frmAnticipos
         InitializeComponent()
         lblEncabezado.Text = "Anticipos recibidos de " & NombreCliente
         ld_idCotizacion = idCotizacion
-        ld_Total = Val(CStr(Total).Replace("$", "").Replace(",", ""))
+        ld_Total = Val(Total.Replace("$", "").Replace(",", ""))
     End Sub
 
     Private Sub frmAnticipos_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -21,7 +21,7 @@ Public Class frmCobros
         InitializeComponent()
         lblEncabezado.Text = "Cobros realizados a " & NombreCliente
         ld_idFactura = idFactura
-        ld_Total = Val(CStr(Total).Replace("$", "").Replace(",", ""))
+        ld_Total = Val(Total.Replace("$", "").Replace(",", ""))
         ld_NotaVenta = NotaVenta
     End Sub
 
