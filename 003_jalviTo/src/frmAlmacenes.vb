@@ -54,7 +54,7 @@ Public Class frmAlmacenes
             If dgTipoProducto.RowCount > 0 Then
                 ' Filling the controls raises TextChanged, so the flag below must be reset after
                 ' this call, not before.
-                FillControlsOnSelectRow(CType(sender, System.Windows.Forms.DataGridView), hsFields, CType(Me, Form))
+                FillControlsOnSelectRow(CType(sender, System.Windows.Forms.DataGridView), hsFields, Me)
                 strOptType = "U"
                 huboCambios = False
             End If
@@ -71,7 +71,7 @@ Public Class frmAlmacenes
             If CType(sender, System.Windows.Forms.DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
                     Case 38, 40, 13, 33, 34 'ARRIBA, ABAJO, ENTER, PGUP Y PGDOWN
-                        FillControlsOnSelectRow(CType(sender, System.Windows.Forms.DataGridView), hsFields, CType(Me, Form))
+                        FillControlsOnSelectRow(CType(sender, System.Windows.Forms.DataGridView), hsFields, Me)
                         strOptType = "U"
                         huboCambios = False
                 End Select
@@ -118,7 +118,7 @@ Public Class frmAlmacenes
     End Sub
 
     Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
-        AddItem(dgTipoProducto, hsFields, CType(Me, Form))
+        AddItem(dgTipoProducto, hsFields, Me)
         strOptType = String.Empty
         ' Put back after AddItem so a following insert carries the current company.
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
@@ -129,18 +129,18 @@ Public Class frmAlmacenes
         Try
             Using cn As New SqlClient.SqlConnection(StringConection)
                 If String.IsNullOrEmpty(strOptType) Then
-                    If ValidateInfo(hsFields, CType(Me, Form), String.Empty, DatosEmpresa.Nombre) Then
+                    If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         ' A new row always goes to CreateItem with the hidden id box set to 0.
                         txtidAlmacen.Text = "0"
-                        CreateItem(hsFields, strTableName, CType(Me, Form), cn)
+                        CreateItem(hsFields, strTableName, Me, cn)
                         ' Clearing first empties txtAlmacen, so the reload lists all rows instead
                         ' of filtering by the saved name.
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
                     End If
                 ElseIf strOptType = "U" Then
-                    If ValidateInfo(hsFields, CType(Me, Form), String.Empty, DatosEmpresa.Nombre) Then
-                        UpdateItem(dgTipoProducto, hsFields, strTableName, CType(Me, Form), cn, DatosEmpresa.Nombre)
+                    If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
+                        UpdateItem(dgTipoProducto, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
                     End If
