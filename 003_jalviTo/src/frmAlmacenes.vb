@@ -70,7 +70,7 @@ Public Class frmAlmacenes
         Try
             If CType(sender, System.Windows.Forms.DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
-                    Case 38, 40, 13, 33, 34 'ARRIBA, ABAJO, ENTER, PGUP Y PGDOWN
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown 'ARRIBA, ABAJO, ENTER, PGUP Y PGDOWN
                         FillControlsOnSelectRow(CType(sender, System.Windows.Forms.DataGridView), hsFields, Me)
                         strOptType = "U"
                         huboCambios = False

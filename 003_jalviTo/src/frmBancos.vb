@@ -54,7 +54,7 @@ Public Class frmBancos
         Try
             If CType(sender, DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
-                    Case 38, 40, 13, 33, 34  '-- (13:<enter>, 38:<flecha arriba> 40:<flecha abajo> 33:<AvPag> 34:<RePag>
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(CType(sender, DataGridView), hsFields, Me)
                         strOptType = "U"
                         HuboCambios = False

@@ -128,9 +128,8 @@ Public Class frmBuscarObraRegistroGasto
         Try
             If CType(sender, DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
-                    ' 33 and 34 are PageUp and PageDown. KeyUp fires after the grid has moved, so
-                    ' the new current row is the one copied.
-                    Case Keys.Up, Keys.Down, Keys.Enter, 33, 34
+                    ' KeyUp fires after the grid has moved, so the new current row is the one copied.
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                 End Select
             End If

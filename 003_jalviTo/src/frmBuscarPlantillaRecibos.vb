@@ -83,9 +83,8 @@ Public Class frmBuscarPlantillaRecibos
             If CType(sender, DataGridView).RowCount > 0 Then
                 Dim intTecla As Integer = e.KeyValue
 
-                ' 38 and 40 are the Up and Down arrow keys. KeyUp fires after the grid has moved,
-                ' so the new current row is read.
-                If intTecla = 38 Or intTecla = 40 Or intTecla = Keys.Enter Or intTecla = Keys.PageUp Or intTecla = Keys.PageDown Then
+                ' KeyUp fires after the grid has moved, so the new current row is read.
+                If intTecla = Keys.Up Or intTecla = Keys.Down Or intTecla = Keys.Enter Or intTecla = Keys.PageUp Or intTecla = Keys.PageDown Then
                     FillControlsOnSelectRow(CType(sender, DataGridView), hsFields, Me)
                 End If
             End If

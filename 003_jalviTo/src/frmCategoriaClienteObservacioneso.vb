@@ -56,9 +56,8 @@ Public Class frmCategoriaClienteObservacioneso
         Try
             If DirectCast(sender, DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
-                    ' 38/40 are Up/Down, 13 Enter, 33/34 PageUp/PageDown; on KeyUp the
-                    ' selection has already moved, so the new row is loaded.
-                    Case 38, 40, 13, 33, 34
+                    ' On KeyUp the selection has already moved, so the new row is loaded.
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(DirectCast(sender, DataGridView), Me.hsFields, Me)
                         Me.strOptType = "U"
                         Me.HuboCambios = False
