@@ -41,12 +41,12 @@ Public Class frmAddendaIMSS33
         Try
             xmlDoc.Load(txtRutaXML.Text)
             ' Create the root element.           
-            Dim programmersNode As XmlElement = xmlDoc.CreateElement("cfdi", "Addenda", "http://www.sat.gob.mx/cfd/3")
+            Dim AddendaElement As XmlElement = xmlDoc.CreateElement("cfdi", "Addenda", "http://www.sat.gob.mx/cfd/3")
             'Proveedor
             Dim Proveedor_IMSSElement As XmlElement = xmlDoc.CreateElement("Proveedor_IMSS")
             ' Children are created without a namespace, so only the Addenda wrapper carries the
             ' cfdi prefix. The order of the appends fixes the order of the elements in the file.
-            programmersNode.AppendChild(Proveedor_IMSSElement)
+            AddendaElement.AppendChild(Proveedor_IMSSElement)
 
             Dim ProveedorElement As XmlElement = xmlDoc.CreateElement("Proveedor")
 
@@ -57,7 +57,7 @@ Public Class frmAddendaIMSS33
             Proveedor_IMSSElement.AppendChild(ProveedorElement)
             'Delegacion
             Dim Delegacion As XmlElement = xmlDoc.CreateElement("Delegacion")
-            programmersNode.AppendChild(Delegacion)
+            AddendaElement.AppendChild(Delegacion)
             'UnidadNegocio
             Dim UnidadNegocio As XmlElement = xmlDoc.CreateElement("UnidadNegocio")
             Dim UnidadAttr As XmlAttribute = xmlDoc.CreateAttribute("unidad")
@@ -66,7 +66,7 @@ Public Class frmAddendaIMSS33
             Delegacion.AppendChild(UnidadNegocio)
             'ConceptoDocumento
             Dim ConceptoDocumento As XmlElement = xmlDoc.CreateElement("ConceptoDocumento")
-            programmersNode.AppendChild(ConceptoDocumento)
+            AddendaElement.AppendChild(ConceptoDocumento)
             Dim DocumentoElement As XmlElement = xmlDoc.CreateElement("Documento")
             Dim conceptoAttr As XmlAttribute = xmlDoc.CreateAttribute("concepto")
             conceptoAttr.Value = cbConceptoDocumento.Text
@@ -74,7 +74,7 @@ Public Class frmAddendaIMSS33
             ConceptoDocumento.AppendChild(DocumentoElement)
             'DocumentoFiscal
             Dim DocumentoFiscal As XmlElement = xmlDoc.CreateElement("TipoDocumentoFiscal")
-            programmersNode.AppendChild(DocumentoFiscal)
+            AddendaElement.AppendChild(DocumentoFiscal)
             Dim TipoDocumentoElement As XmlElement = xmlDoc.CreateElement("DocumentoFiscal")
             Dim tipoDocAttr As XmlAttribute = xmlDoc.CreateAttribute("tipoDocumento")
             tipoDocAttr.Value = cbTipoDocumento.Text
@@ -82,7 +82,7 @@ Public Class frmAddendaIMSS33
             DocumentoFiscal.AppendChild(TipoDocumentoElement)
             'MonedaPago
             Dim MonedaPago As XmlElement = xmlDoc.CreateElement("MonedaPago")
-            programmersNode.AppendChild(MonedaPago)
+            AddendaElement.AppendChild(MonedaPago)
             Dim TipoMonedaElement As XmlElement = xmlDoc.CreateElement("TipoMoneda")
             Dim tipoMonedaAttr As XmlAttribute = xmlDoc.CreateAttribute("moneda")
             tipoMonedaAttr.Value = cbTipoMoneda.Text
@@ -108,7 +108,7 @@ Public Class frmAddendaIMSS33
                 ' DocumentoReferencia is written only when a folio is entered. Pedido,
                 ' NumeroFianza and Afianzadora are always written, even when empty.
                 Dim DocumentoReferencia As XmlElement = xmlDoc.CreateElement("DocumentoReferencia")
-                programmersNode.AppendChild(DocumentoReferencia)
+                AddendaElement.AppendChild(DocumentoReferencia)
                 Dim ReferenciaFactura As XmlElement = xmlDoc.CreateElement("ReferenciaFactura")
                 Dim idAttr As XmlAttribute = xmlDoc.CreateAttribute("id")
                 idAttr.Value = txtReferenciaFactura.Text
@@ -117,7 +117,7 @@ Public Class frmAddendaIMSS33
             End If
             ' Concepto
             Dim Concepto As XmlElement = xmlDoc.CreateElement("Concepto")
-            programmersNode.AppendChild(Concepto)
+            AddendaElement.AppendChild(Concepto)
 
             Dim NombreConcepto As XmlElement = xmlDoc.CreateElement("NombreConcepto")
             Dim conceptoPagoAttr As XmlAttribute = xmlDoc.CreateAttribute("concepto")
@@ -134,7 +134,7 @@ Public Class frmAddendaIMSS33
                 ' Contrato is optional in the same way: the element is omitted when the box is
                 ' empty.
                 Dim Contrato As XmlElement = xmlDoc.CreateElement("Contrato")
-                programmersNode.AppendChild(Contrato)
+                AddendaElement.AppendChild(Contrato)
                 Dim NumeroContrato As XmlElement = xmlDoc.CreateElement("NumeroContrato")
                 Dim numeroContratoAttr As XmlAttribute = xmlDoc.CreateAttribute("contrato")
                 numeroContratoAttr.Value = txtNumeroContrato.Text
@@ -146,7 +146,7 @@ Public Class frmAddendaIMSS33
 
 
             Dim Pedido As XmlElement = xmlDoc.CreateElement("Pedido")
-            programmersNode.AppendChild(Pedido)
+            AddendaElement.AppendChild(Pedido)
 
             Dim NumeroPedido As XmlElement = xmlDoc.CreateElement("NumeroPedido")
             Dim numeroPedidoAttr As XmlAttribute = xmlDoc.CreateAttribute("pedido")
@@ -157,7 +157,7 @@ Public Class frmAddendaIMSS33
             ' NumeroFianza
 
             Dim NumeroFianza As XmlElement = xmlDoc.CreateElement("NumeroFianza")
-            programmersNode.AppendChild(NumeroFianza)
+            AddendaElement.AppendChild(NumeroFianza)
             Dim NumeroDeFianza As XmlElement = xmlDoc.CreateElement("NumeroDeFianza")
             Dim numeroFianzaAttr As XmlAttribute = xmlDoc.CreateAttribute("numerofianza")
             numeroFianzaAttr.Value = txtNumeroFianza.Text
@@ -167,7 +167,7 @@ Public Class frmAddendaIMSS33
             ' Afianzadora
 
             Dim Afianzadora As XmlElement = xmlDoc.CreateElement("Afianzadora")
-            programmersNode.AppendChild(Afianzadora)
+            AddendaElement.AppendChild(Afianzadora)
             Dim NombreAfianzadora As XmlElement = xmlDoc.CreateElement("NombreAfianzadora")
             Dim afianzadoraAttr As XmlAttribute = xmlDoc.CreateAttribute("afianzadora")
             afianzadoraAttr.Value = txtAfianzadora.Text
@@ -181,7 +181,7 @@ Public Class frmAddendaIMSS33
             ' AppendChild moves a node that is already in the tree. With several matches, the
             ' addenda ends up only under the last one.
             For Each xNode As XmlNode In xRoot
-                xNode.AppendChild(programmersNode)
+                xNode.AppendChild(AddendaElement)
             Next
 
             ' Save the XML file            
