@@ -89,13 +89,13 @@ Public Class frmBuscarObraRegistroGasto
     ''' </summary>
     Private Function fnTraeNotasVenta(ByVal idFactura As String) As String
         Dim vNotas As String = "("
-        Dim vcnnMySQL = New SqlClient.SqlConnection(StringConection)
-        Using vcnnMySQL
-            vcnnMySQL.Open()
-            Dim cmdDatos = vcnnMySQL.CreateCommand
+        Dim vcnnSQL = New SqlClient.SqlConnection(StringConection)
+        Using vcnnSQL
+            vcnnSQL.Open()
+            Dim cmdDatos = vcnnSQL.CreateCommand
             Using cmdDatos
 
-                cmdDatos.Connection = vcnnMySQL
+                cmdDatos.Connection = vcnnSQL
                 cmdDatos.CommandText = "SELECT idFactura FROM Facturas WHERE idNotaVenta =  @idFactura and idFactura <> @idFactura"
                 cmdDatos.Parameters.AddWithValue("@idFactura", idFactura)
                 Dim drDatos As SqlClient.SqlDataReader = cmdDatos.ExecuteReader()
@@ -140,8 +140,8 @@ Public Class frmBuscarObraRegistroGasto
 
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
 
-        Dim vcnnMySQL = New SqlClient.SqlConnection(StringConection)
-        Using vcnnMySQL
+        Dim vcnnSQL = New SqlClient.SqlConnection(StringConection)
+        Using vcnnSQL
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 Dim sqlstr As New System.Text.StringBuilder
@@ -187,7 +187,7 @@ Public Class frmBuscarObraRegistroGasto
 
 
                 sqlstr.Append(" ORDER BY G.Folio")
-                dgGastoObra.DataSource = datos.LoadDataSet(sqlstr.ToString, vcnnMySQL)
+                dgGastoObra.DataSource = datos.LoadDataSet(sqlstr.ToString, vcnnSQL)
 
                 dgGastoObra.Columns("idObraGasto").Visible = False
                 dgGastoObra.Columns("idObra").Visible = False
