@@ -10,7 +10,7 @@ Partial Public Class frmClientes
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     Private Sub btnOpenFoto_Click(sender As Object, e As EventArgs) Handles btnOpenFotoArchivo.Click
-        If Me.txtNombre.Text.ToString.Equals("") Then
+        If Me.txtNombre.Text.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
 
@@ -93,7 +93,7 @@ Partial Public Class frmClientes
     End Function
 
     Private Sub btnHuella_Click(sender As Object, e As EventArgs) Handles btnHuella.Click
-        If Me.txtNombre.Text.ToString.Equals("") Then
+        If Me.txtNombre.Text.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
             ' The guard checks only txtNombre, so CInt throws if txtidCliente is empty or not
@@ -108,7 +108,7 @@ Partial Public Class frmClientes
     End Sub
 
     Private Sub btnOpenFotoCamara_Click(sender As Object, e As EventArgs) Handles btnOpenFotoCamara.Click
-        If Me.txtNombre.Text.ToString.Equals("") Then
+        If Me.txtNombre.Text.Equals("") Then
             MessageBox.Show("Debe seleccionar algún cliente")
         Else
             Dim capFoto As New frmClienteFotoCaptura(CInt(Me.txtidCliente.Text), PictureFoto.Image)
