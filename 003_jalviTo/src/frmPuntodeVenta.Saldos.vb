@@ -34,9 +34,7 @@ Partial Public Class frmPuntodeVenta
                     cmd.CommandText = "select  isNull(max(DATEDIFF(day, fecha, getdate())),0) from facturas F, Tipodocumento TD with (NOLOCK) Where (Total - dbo.fnFacturaTotalCobrado(idfactura) >0) and Estatus ='A' And F.idTipoDocumento=TD.idTipodocumento and TD.Tipocomprobante ='ingreso' AND idCliente = @idCliente"
                     cmd.Parameters.AddWithValue("@idCliente", idCli)
 
-                    Dim _dd As Integer = cmd.ExecuteScalar
-
-                    Return _dd
+                    Return cmd.ExecuteScalar
 
                 Catch ex As Exception
                     Throw
@@ -64,9 +62,7 @@ Partial Public Class frmPuntodeVenta
                     cmd.CommandText = "select  isNull(dbo.fnSaldoenCaja(@idUsuario),0)  "
                     cmd.Parameters.AddWithValue("@idUsuario", idUSU)
 
-                    Dim _dd As Double = cmd.ExecuteScalar
-
-                    Return _dd
+                    Return cmd.ExecuteScalar
 
                 Catch ex As Exception
                     Throw
