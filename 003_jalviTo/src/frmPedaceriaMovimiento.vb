@@ -300,9 +300,9 @@ Public Class frmPedaceriaMovimiento
             precio += CDbl(dgDetalle.Rows(i).Cells("clTotal").Value)
         Next
 
-        txtSubTotal.Text = Format(CType(SubTotal, Double), "c")
-        txtTotalIVA.Text = Format(CType(IVA, Double), "c")
-        txtTotal.Text = Format(CType(precio, Double), "c")
+        txtSubTotal.Text = Format(SubTotal, "c")
+        txtTotalIVA.Text = Format(IVA, "c")
+        txtTotal.Text = Format(precio, "c")
     End Sub
 
     Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAgregar.Click
