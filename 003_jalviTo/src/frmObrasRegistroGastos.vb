@@ -928,7 +928,7 @@ Public Class frmObrasRegistroGastos
                 If fila >= 0 Then
                     'Ejecuta el método para llenar los datos del nuevo detalle en las controles
                     txtIdentificador.Text = dgProductos.Rows(fila).Cells("Identificador").Value
-                    arrDatosProducto = fnDatosProducto(CType(idProducto, Integer))
+                    arrDatosProducto = fnDatosProducto(idProducto)
                 End If
             End If
         End If
