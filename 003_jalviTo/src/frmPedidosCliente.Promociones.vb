@@ -345,7 +345,7 @@ Partial Public Class frmPedidosCliente
         ' Taxes are added on top only when prices are configured to show with taxes and a
         ' promotion tier was found. The base price is returned as it is.
         If ContaConfiguracion.MostrarPreciosConImpuestos = "1" And vCant <> 0 Then
-            precio = Math.Round((CDbl(precio) + ieps + total), 2)
+            precio = Math.Round((precio + ieps + total), 2)
         End If
 
         txtPrecio.Text = precio
