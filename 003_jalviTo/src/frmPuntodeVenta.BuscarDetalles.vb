@@ -192,8 +192,8 @@ Partial Public Class frmPuntodeVenta
                                 Dim unidad As String = dr("UnidadMedida")
                                 Dim obserrvaciones As String = dr("Observaciones")
                                 Dim identificador As String = dr("Identificador")
-                                Dim porciveta As String = dr("PorcientoIVA")
-                                Dim porcietps As String = dr("PorcientoIEPS")
+                                Dim porcientoIVA As String = dr("PorcientoIVA")
+                                Dim porcientoIEPS As String = dr("PorcientoIEPS")
                                 Dim exento As String = dr("Exento")
                                 arrDatosProducto = fnDatosProducto(dr("idProducto"))
                                 Dim idProd As Integer = dr("idProducto")
@@ -219,8 +219,8 @@ Partial Public Class frmPuntodeVenta
                                 ' those slots are filled with "0" or "" in the same column order
                                 ' as BuscarDetalles.
                                 i.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, PrecioFinal, porcDesc,
-                                       descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, "0", "0", "0", "0", obserrvaciones, "", "", "", "", "", "", "", "", "0", "0", "", "", porcietps,
-                                "0", porciveta, exento, "", "0", "1", "", "0", "0", "", "")
+                                       descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, "0", "0", "0", "0", obserrvaciones, "", "", "", "", "", "", "", "", "0", "0", "", "", porcientoIEPS,
+                                "0", porcientoIVA, exento, "", "0", "1", "", "0", "0", "", "")
                                 dgDetalle.PerformLayout()
                                 ' Totals are recomputed after every row, so they already match the
                                 ' grid if loading stops part way.
@@ -287,7 +287,7 @@ Partial Public Class frmPuntodeVenta
                                 Dim subtotalDesc As Double = dr("SubTotalConDescuentoDetalle")
                                 Dim iva As Double = dr("ImporteIVA")
                                 Dim isr As Double = dr("ISR")
-                                Dim imcp As Double = dr("IMCD")
+                                Dim imcd As Double = dr("IMCD")
                                 Dim issh As Double = dr("ISSH")
                                 Dim retIva As Double = dr("RetIVA")
                                 Dim total As Double = dr("TotalDetalle")
@@ -309,7 +309,7 @@ Partial Public Class frmPuntodeVenta
                                 ' vTienePresentacion is the form-level value at call time and is
                                 ' the same for every row.
                                 i.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, precioFinal, porcDesc,
-                                       descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, retIva, isr, imcp, issh, observaciones, "", "", "", "", "", "", "",
+                                       descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, retIva, isr, imcd, issh, observaciones, "", "", "", "", "", "", "",
                                 cuentaPredial, "0", "0", idProductoSeries, "", porcieIEPS, tara, porciIVA, exento, idProductoTallas,
                                 esPaquete, dr("FactorExistencia"), placas, folioHolograma, vTienePresentacion, "", "")
                                 dgDetalle.PerformLayout()
