@@ -55,7 +55,7 @@ Partial Public Class frmRecibosNomina33
                     End Try
                 End If
             Else
-                Dim VruT As String = sender.Rows(i).Cells("RutaXML").Value
+                Dim VrutaXML As String = sender.Rows(i).Cells("RutaXML").Value
                 Dim VrutaCer As String = sender.Rows(i).Cells("RutaCertificado").Value
                 Dim vFechaPagoIN As String = sender.Rows(i).Cells("FechaPago").Value
                 Dim VRFCReceptorIN As String = sender.Rows(i).Cells("RFC").Value
@@ -109,7 +109,7 @@ Partial Public Class frmRecibosNomina33
                                 ' The PDF sits beside the XML with the same name, for example
                                 ' C:\Recibos\A1.xml or C:\Recibos\A1.XML gives C:\Recibos\A1.pdf.
                                 Dim RutaPDF As String = ""
-                                RutaPDF = Path.ChangeExtension(VruT, ".pdf")
+                                RutaPDF = Path.ChangeExtension(VrutaXML, ".pdf")
                                 ' The PDF is only removed after the commit succeeds.
                                 If File.Exists(RutaPDF) = True Then
                                     File.Delete(RutaPDF)
@@ -145,7 +145,7 @@ Partial Public Class frmRecibosNomina33
                 ' This is reached only when the code is not a rejection, the receipt is not
                 ' already cancelled, no request is pending, and it is not blocked as not
                 ' cancellable.
-                CancelacionRALNEZO(VRFCReceptorIN, vUUID, VruT)
+                CancelacionRALNEZO(VRFCReceptorIN, vUUID, VrutaXML)
             End If
 
             ' Refreshes the grid after a delete or cancel. The early Returns above skip the
