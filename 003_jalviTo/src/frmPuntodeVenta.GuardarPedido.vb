@@ -319,10 +319,10 @@ Partial Public Class frmPuntodeVenta
                         .Parameters.AddWithValue("@CantidadLetra", lblCantidadLetras.Text)
 
                         .Parameters.AddWithValue("@idVendedor", cbComisionista.SelectedValue)
-                        Dim FacturaPopam As SqlClient.SqlParameter
-                        FacturaPopam = New SqlClient.SqlParameter("@idPedidoCliente", SqlDbType.Int)
-                        FacturaPopam.Direction = ParameterDirection.Output
-                        command.Parameters.Add(FacturaPopam)
+                        Dim paramIdPedido As SqlClient.SqlParameter
+                        paramIdPedido = New SqlClient.SqlParameter("@idPedidoCliente", SqlDbType.Int)
+                        paramIdPedido.Direction = ParameterDirection.Output
+                        command.Parameters.Add(paramIdPedido)
                         command.ExecuteNonQuery()
 
                         ' The new order id from the output parameter is the foreign key for every
