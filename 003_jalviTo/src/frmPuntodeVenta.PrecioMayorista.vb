@@ -260,12 +260,12 @@ Partial Public Class frmPuntodeVenta
         End Using
     End Function
     Private Sub btnRecargas_Click(sender As System.Object, e As System.EventArgs) Handles btnRecargas.Click
-        Dim conceptoSca As New frmRecargasCaptura
-        conceptoSca.StartPosition = FormStartPosition.CenterScreen
-        conceptoSca.ShowDialog()
-        conceptoSca.Dispose()
+        Dim capturaRecarga As New frmRecargasCaptura
+        capturaRecarga.StartPosition = FormStartPosition.CenterScreen
+        capturaRecarga.ShowDialog()
+        capturaRecarga.Dispose()
 
-        conceptoSca = Nothing
+        capturaRecarga = Nothing
 
         GC.Collect()
     End Sub
