@@ -65,11 +65,11 @@ Partial Public Class frmRecibosNomina33
                 ' VB And does not short-circuit, so AgregarComplementoNomina runs even when
                 ' CrearArchivoXML returns False. Signing happens only when both succeed.
                 If CrearArchivoXML(lstDatosRecibo) And AgregarComplementoNomina(lstDatosRecibo) Then
-                    Dim docFCBB As New XmlDocument
-                    docFCBB.Load(lstDatosRecibo.RutaXML)
+                    Dim docRecibo As New XmlDocument
+                    docRecibo.Load(lstDatosRecibo.RutaXML)
                     ' The namespace attributes are taken off the nomina12:Nomina node and declared
                     ' once on the root element.
-                    For Each nodo As XmlNode In docFCBB.GetElementsByTagName("nomina12:Nomina")
+                    For Each nodo As XmlNode In docRecibo.GetElementsByTagName("nomina12:Nomina")
                         'Quito los atributos xmlns:nomina12, xsi:schemaLocation y xmlns:xsi al nodo principal
                         Dim attr As XmlAttribute
                         attr = nodo.Attributes.ItemOf("xmlns:nomina12")
@@ -80,13 +80,13 @@ Partial Public Class frmRecibosNomina33
                         nodo.Attributes.Remove(attr)
                     Next
                     'Agrego atributos xmlns:nomina12, xsi:schemaLocation al nodo principal
-                    docFCBB.DocumentElement.SetAttribute("xmlns:nomina12", "http://www.sat.gob.mx/nomina12")
+                    docRecibo.DocumentElement.SetAttribute("xmlns:nomina12", "http://www.sat.gob.mx/nomina12")
                     ' schemaLocation pairs each namespace with its XSD: CFDI 3.3 first, then the
                     ' nomina12 complement.
-                    docFCBB.DocumentElement.SetAttribute("xsi:schemaLocation", "http://www.sat.gob.mx/cfd/3 http://www.sat.gob.mx/sitio_internet/cfd/3/cfdv33.xsd http://www.sat.gob.mx/nomina12 http://www.sat.gob.mx/sitio_internet/cfd/nomina/nomina12.xsd")
+                    docRecibo.DocumentElement.SetAttribute("xsi:schemaLocation", "http://www.sat.gob.mx/cfd/3 http://www.sat.gob.mx/sitio_internet/cfd/3/cfdv33.xsd http://www.sat.gob.mx/nomina12 http://www.sat.gob.mx/sitio_internet/cfd/nomina/nomina12.xsd")
                     ' The file is saved before the original chain is built, because
                     ' GeneraCadenaOriginal33 reads the XML from disk, not from this document.
-                    docFCBB.Save(lstDatosRecibo.RutaXML)
+                    docRecibo.Save(lstDatosRecibo.RutaXML)
 
                     'Obtener cadena original
                     If File.Exists(ModuleGenerales.RutaAplicacion & "pkey.key.pem") Then
