@@ -213,12 +213,12 @@ Partial Public Class frmPuntodeVenta
                                     Exit Sub
                                 End If
 
-                                Dim i = dgDetalle.Rows
+                                Dim filas = dgDetalle.Rows
 
                                 ' Order lines carry no retentions, ISR, local taxes or series, so
                                 ' those slots are filled with "0" or "" in the same column order
                                 ' as BuscarDetalles.
-                                i.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, PrecioFinal, porcDesc,
+                                filas.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, PrecioFinal, porcDesc,
                                        descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, "0", "0", "0", "0", obserrvaciones, "", "", "", "", "", "", "", "", "0", "0", "", "", porcientoIEPS,
                                 "0", porcientoIVA, exento, "", "0", "1", "", "0", "0", "", "")
                                 dgDetalle.PerformLayout()
@@ -304,11 +304,11 @@ Partial Public Class frmPuntodeVenta
                                 Dim Pedimento As String = dr("Pedimento")
                                 Dim placas As String = dr("Placas")
                                 Dim folioHolograma As String = dr("FolioHolograma")
-                                Dim i = dgDetalle.Rows
+                                Dim filas = dgDetalle.Rows
                                 ' The values must follow the column order of dgDetalle.
                                 ' vTienePresentacion is the form-level value at call time and is
                                 ' the same for every row.
-                                i.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, precioFinal, porcDesc,
+                                filas.Add(dr("idProducto"), dr("Identificador"), dr("Modelo"), dr("Producto"), cantidad, precioInicial, precioFinal, porcDesc,
                                        descuento, ieps, subTotal, subtotalDesc, iva, total, unidad, retIva, isr, imcd, issh, observaciones, "", "", "", "", "", "", "",
                                 cuentaPredial, "0", "0", idProductoSeries, "", porcieIEPS, tara, porciIVA, exento, idProductoTallas,
                                 esPaquete, dr("FactorExistencia"), placas, folioHolograma, vTienePresentacion, "", "")
