@@ -47,10 +47,10 @@ Public Class frmReporteBitacoraCliente
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' One day is added to the selected end date, and ToShortDateString drops the time.
                 ' A range ending on the 15th therefore sends the 16th.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString)
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
                 Usu = cbUsuario.SelectedValue
 
                 cmd = New StringBuilder

@@ -43,10 +43,10 @@ Public Class frmReporteBitacoraComisionista
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' One day is added to the final date so the whole final day is covered: a final
                 ' date of the 25th is sent as the 26th.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString)
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
                 Usu = cbUsuario.SelectedValue.ToString
                 ' A selected value of "0" is sent as an empty user id instead of a real user.
                 If Usu = "0" Then Usu = ""

@@ -41,7 +41,7 @@ Public Class frmReporteCFDiCanceladasPeriodo
             Dim sql As System.Text.StringBuilder
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' Moves the upper bound to the day after the chosen end date, so an end date of
                 ' the 15th sends the 16th and invoices from any hour of the 15th can still fall
                 ' inside the range.

@@ -80,8 +80,8 @@ Public Class frmReporteCFDiPeriodo
 
                 ' Only the date part is sent, so the final day's time of day does not narrow the
                 ' range.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 TipoDoc = cbTipoDocumento.SelectedValue
                 Comisionista = cbComisionista.SelectedValue
                 ' An empty folio box leaves that end of the range open: 0 as the lowest and
@@ -307,7 +307,7 @@ Public Class frmReporteCFDiPeriodo
 
         ' The file name uses the dates now in the pickers, which may differ from those of the rows
         ' listed. RutaArchivosZIP is concatenated directly, so it must end with a path separator.
-        Dim arc As String = RutaArchivosZIP & "Facturas_del_" & FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString) & "_al_" & FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString()) & ".zip"
+        Dim arc As String = RutaArchivosZIP & "Facturas_del_" & FechaISO(dtpFechaInicial.Value.ToShortDateString) & "_al_" & FechaISO(dtpFechaFinal.Value.ToShortDateString) & ".zip"
 
         Dim j As Ionic.Utils.Zip.ZipFile
         j = New Ionic.Utils.Zip.ZipFile(arc)
