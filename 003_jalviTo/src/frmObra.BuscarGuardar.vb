@@ -367,7 +367,7 @@ Partial Public Class frmObra
         CalculaDiasContrato = 0
         If Not txtFechaInicioContrato.Text.Trim = "/  /" And Not txtFechaFinContrato.Text.Trim = "/  /" Then
             Try
-                CalculaDiasContrato = DateDiff(DateInterval.Day, CDate(txtFechaInicioContrato.Text.ToString()), CDate(txtFechaFinContrato.Text.ToString())) + 1
+                CalculaDiasContrato = DateDiff(DateInterval.Day, CDate(txtFechaInicioContrato.Text), CDate(txtFechaFinContrato.Text)) + 1
             Catch ex As Exception
                 datos.ShowErrorMessage("Formato de fecha no válido.", DatosEmpresa.Nombre)
                 CalculaDiasContrato = 0
@@ -380,7 +380,7 @@ Partial Public Class frmObra
         CalculaDiasReales = 0
         If Not txtFechaInicioReal.Text.Trim = "/  /" And Not txtFechaFinReal.Text.Trim = "/  /" Then
             Try
-                CalculaDiasReales = DateDiff(DateInterval.Day, CDate(txtFechaInicioReal.Text.ToString()), CDate(txtFechaFinReal.Text.ToString())) + 1
+                CalculaDiasReales = DateDiff(DateInterval.Day, CDate(txtFechaInicioReal.Text), CDate(txtFechaFinReal.Text)) + 1
             Catch ex As Exception
                 datos.ShowErrorMessage("Formato de fecha no válido.", DatosEmpresa.Nombre)
                 CalculaDiasReales = 0

@@ -36,7 +36,7 @@ Partial Public Class frmObra
             ' The +1 counts both ends. Start and end on the same day give 1, so a result below 1
             ' means the end date comes before the start. For example, 01/03 to 05/03 is 4 + 1 = 5
             ' days.
-            dias = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicioContrato.Text.ToString()), CDate(txtFechaFinContrato.Text.ToString())) + 1)
+            dias = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicioContrato.Text), CDate(txtFechaFinContrato.Text)) + 1)
             If dias < 1 Then
                 ' This only warns. The dates stay as entered and focus is not moved.
                 datos.ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", DatosEmpresa.Nombre)
@@ -361,7 +361,7 @@ Partial Public Class frmObra
         Dim dias As Integer = 0
         Dim mtxt As MaskedTextBox = DirectCast(sender, MaskedTextBox)
         If txtFechaFinReal.Text.Trim().Replace(" ", "").Length = 10 And txtFechaInicioReal.Text.Trim().Replace(" ", "").Length = 10 Then
-            dias = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicioReal.Text.ToString()), CDate(txtFechaFinReal.Text.ToString())) + 1)
+            dias = CInt(DateDiff(DateInterval.Day, CDate(txtFechaInicioReal.Text), CDate(txtFechaFinReal.Text)) + 1)
             If dias < 1 Then
                 datos.ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", DatosEmpresa.Nombre)
             Else
