@@ -214,7 +214,7 @@ Public Class frmComisionista
                 Dim intKey = e.KeyValue ' obtiene la tecla presionada
                 ' These are Up, Down, Enter, PageUp and PageDown. On KeyUp the current row has
                 ' already moved.
-                If intKey = 38 Or intKey = 40 Or intKey = 13 Or intKey = 33 Or intKey = 34 Then
+                If intKey = Keys.Up Or intKey = Keys.Down Or intKey = Keys.Enter Or intKey = Keys.PageUp Or intKey = Keys.PageDown Then
                     FillControlsOnSelectRow(sender, hsFields, Me)
                     strOptType = "U"
                     HuboCambios = False
@@ -250,8 +250,8 @@ Public Class frmComisionista
     End Sub
 
     Private Sub frmComisionista_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        ' 116 is F5. KeyPreview lets the form see it before the focused control.
-        If e.KeyValue = 116 Then 'F5 datos generales
+        ' KeyPreview lets the form see F5 before the focused control.
+        If e.KeyValue = Keys.F5 Then 'F5 datos generales
             ' The hidden id is filled only by selecting a row.
             If txtidComisionista.Text <> "" Then
                 Me.Refresh()

@@ -227,11 +227,9 @@ Partial Public Class frmEmpleados
     Private Sub dgClientes_KeyUp(sender As Object, e As KeyEventArgs) Handles dgEmpleados.KeyUp
         Try
             If DirectCast(sender, DataGridView).RowCount > 0 Then
-                ' Windows key codes: 38 and 40 are the up and down arrows, 13 is Enter, and 33 and
-                ' 34 are Page Up and Page Down. Only these keys reload the controls from the
-                ' current row.
+                ' Only the arrows, Enter and the page keys reload the controls from the current row.
                 Select Case e.KeyValue
-                    Case 38, 40, 13, 33, 34
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                         cbPais.SelectedValue = txtClavePais.Text
                         cbEstado.SelectedValue = txtClaveEstado.Text

@@ -223,7 +223,7 @@ Public Class frmEmpresaFolios
 
                 ' The Up, Down, Enter, Page Up and Page Down keys load the selected row into the
                 ' controls for editing.
-                If nTecla = 38 Or nTecla = 40 Or nTecla = 13 Or nTecla = 33 Or nTecla = 34 Then
+                If nTecla = Keys.Up Or nTecla = Keys.Down Or nTecla = Keys.Enter Or nTecla = Keys.PageUp Or nTecla = Keys.PageDown Then
                     datos.FillControlsOnSelectRow(DirectCast(sender, DataGridView), hsFields, Me)
                     ActivaControles(True)
                     strOptType = "U"
