@@ -2,9 +2,8 @@ Imports System.Data.SqlClient
 Imports ClassDatos
 
 ''' <summary>
-''' The purchase's missing members: the line and header checks, product and supplier lookups,
-''' totals, saving a new purchase with its stock movement, and the handlers of its buttons, lookup
-''' grids and total boxes.
+''' The purchase's line and header checks, product and supplier lookups, totals, saving a new
+''' purchase with its stock movement, and the handlers of its buttons, lookup grids and total boxes.
 ''' </summary>
 Partial Public Class frmCompras
     Inherits Telerik.WinControls.UI.ShapedForm

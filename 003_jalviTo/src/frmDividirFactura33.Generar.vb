@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' The split invoice's start, capture, totals, saving, stamping and printing ("Generar"): the
-''' buttons that nothing handled, with the same rules as the customs invoice.
+''' The split invoice's start, capture, totals, saving, stamping and printing ("Generar"), with
+''' the same rules as the customs invoice.
 ''' </summary>
 Partial Public Class frmDividirFactura33
     Private Buscando As Boolean
