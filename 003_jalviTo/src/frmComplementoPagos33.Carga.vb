@@ -89,8 +89,7 @@ Partial Public Class frmComplementoPagos33
                     ' Any failure, including a NULL RFC that CStr cannot convert, is reported
                     ' here. The function then returns Nothing.
                     cmd.CommandText = "Select C.RFC from Facturas F, Cliente C Where C.idCliente=F.idCliente and idFactura =  " & idfactura
-                    Dim rfc As String = CStr(cmd.ExecuteScalar())
-                    Return rfc
+                    Return CStr(cmd.ExecuteScalar())
                 Catch ex As Exception
                     datos.ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally

@@ -260,8 +260,7 @@ Partial Public Class frmCotizaciones
 					cmm.Parameters.AddWithValue("@idCotizacion", txtidCotizacion.Text)
 					Dim res As Object = cmm.ExecuteScalar
 					If res Is Nothing OrElse IsDBNull(res) Then Return 0
-					Dim tmp As Double = res
-					Return tmp
+					Return res
 
 				Catch ex As Exception
 					datos.ShowErrorMessage(ex.Message, ModuleGenerales.DatosEmpresa.Nombre)

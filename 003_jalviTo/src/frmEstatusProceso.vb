@@ -78,8 +78,7 @@ Public Class frmEstatusProceso
                 Try
                     CmdLoc.CommandText = "Select Color From ProcesoTempladora Where idProcesoTempladora=@idProc"
                     CmdLoc.Parameters.AddWithValue("@idProc", idProc)
-                    Dim idColor = CType(CmdLoc.ExecuteScalar(), Integer)
-                    Return idColor
+                    Return CType(CmdLoc.ExecuteScalar(), Integer)
 
                 Catch ex As Exception
                     Return 0

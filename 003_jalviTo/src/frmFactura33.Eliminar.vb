@@ -341,8 +341,7 @@ Partial Public Class frmFactura33
                     'FnFacturaTotalCobrado solo considera los cobros que no tienen idNotaVenta que quiere decir que son los registrados como total o saldos finales y que se usa para determinar si la factura ya está cobrada al 100%
                     comm.CommandText = "select dbo.fnFacturaTotalCobrado(@idFactura) "
                     comm.Parameters.AddWithValue("@idFactura", txtidFactura.Text)
-                    Dim totalCobrado As Double = CDbl(comm.ExecuteScalar)
-                    Return totalCobrado
+                    Return CDbl(comm.ExecuteScalar)
                 Catch ex As Exception
                 Finally
                     If cnx.State = ConnectionState.Open Then

@@ -231,8 +231,7 @@ Partial Public Class frmFactura33
                     vCmd.Parameters.AddWithValue("@idCliente", idCli)
                     Dim vResultado As Object = vCmd.ExecuteScalar()
                     If vResultado Is Nothing OrElse IsDBNull(vResultado) Then Return 0
-                    Dim R As Int32 = CInt(vResultado)
-                    Return R
+                    Return CInt(vResultado)
                 Catch ex As Exception
                     Return Int32.MinValue
                 Finally
