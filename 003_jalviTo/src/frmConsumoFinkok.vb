@@ -255,7 +255,7 @@ Public Class frmConsumoFinkok
 
                     ' The file name, without its extension, goes into the third column of each row
                     ' added from that file.
-                    Dim prueba = System.IO.Path.GetFileNameWithoutExtension(oDir)
+                    Dim nombreArchivo = System.IO.Path.GetFileNameWithoutExtension(oDir)
                     Dim line As String = ""
 
                     If System.IO.File.Exists(oDir) Then
@@ -278,7 +278,7 @@ Public Class frmConsumoFinkok
                                 ' date1 is month followed by year, so the month must be written as
                                 ' two digits in the file for this comparison to match.
                                 If date1 <> "082016" Then
-                                    dgConsumoPAC.Rows.Add(Mes, Anno, prueba, rfc, 0)
+                                    dgConsumoPAC.Rows.Add(Mes, Anno, nombreArchivo, rfc, 0)
                                 End If
                             End If
 
