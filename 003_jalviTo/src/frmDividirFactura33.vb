@@ -233,12 +233,12 @@ Partial Public Class frmDividirFactura33
                 ' second, if present, becomes Unidad.
                 ArrConcep = dgDetalle.Rows(i).Cells("clUnidadMedida").Value.ToString().Split("|"c)
                 vUnidad = ArrConcep(0)
-                Dim sNepSat As String = ""
-                If ArrConcep.Length > 1 Then sNepSat = ArrConcep(1)
+                Dim vUnidadTexto As String = ""
+                If ArrConcep.Length > 1 Then vUnidadTexto = ArrConcep(1)
 
                 ''14072023 eliminar la unidad de medida de PUBLICO GENERAL
                 If arrDatosCliente(4) <> "XAXX010101000" Then
-                    Concepto.Unidad = sNepSat
+                    Concepto.Unidad = vUnidadTexto
                 End If
 
                 Concepto.Cantidad = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), CantidadCerosParaFormatCantidad))
@@ -375,7 +375,7 @@ Partial Public Class frmDividirFactura33
                             Conceptoparte.NoIdentificacion = dgDetalle.Rows(i).Cells("clIdentificador").Value
                             Conceptoparte.Cantidad = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), "0.000000"))
                             ' Parts take the unit name of their kit row, not their own.
-                            Conceptoparte.Unidad = sNepSat
+                            Conceptoparte.Unidad = vUnidadTexto
                             Dim vConParteProducto As String
                             ' Part descriptions lose . ( ) / ® and ™. The kit description above
                             ' keeps them.
