@@ -155,8 +155,8 @@ Partial Public Class frmCompras
                     'Aseguramos que inicie en cero
                     Dim vImporteporConceptoIvaTrasladado As Double = 0.0
                     Dim vImporteporConceptoIEPS As Double = 0.0
-                    Dim vMontoIVA2 As Double = 0.0
-                    Dim vMontoIEPS2 As Double = 0.0
+                    Dim vTasaIVA As Double = 0.0
+                    Dim vTasaIEPS As Double = 0.0
 
                     vCodigo = ""
                     Try
@@ -212,18 +212,18 @@ Partial Public Class frmCompras
                                 ' transfer of the same tax, the last one wins for both amount and
                                 ' rate.
                                 vImporteporConceptoIvaTrasladado = vImporteporConcepto
-                                vMontoIVA2 = vTasaCuota
+                                vTasaIVA = vTasaCuota
                             End If
                             If vImpuesto = "003" Then
                                 vImporteporConceptoIEPS = vImporteporConcepto
-                                vMontoIEPS2 = vTasaCuota
+                                vTasaIEPS = vTasaCuota
                             End If
                         End If
                     Next
 
                     Dim preciocondescConIVA As Double = 0.0
                     Dim aplicaiva As Integer = 0
-                    Dim IEPS As Double = vPrecio * vMontoIEPS2
+                    Dim IEPS As Double = vPrecio * vTasaIEPS
                     ' aplicaiva follows the transferred IVA amount, not the rate, so a line taxed
                     ' at 0% IVA is stored with AplicaIVA 0.
                     If vImporteporConceptoIvaTrasladado > 0 Then
@@ -233,7 +233,7 @@ Partial Public Class frmCompras
                     ' price, and IVA is charged on price plus IEPS, but only when the line
                     ' transfers a positive IVA amount. Example: price 100, IEPS rate 0.08 and IVA
                     ' rate 0.16 give 8 + 100 + 108 × 0.16 = 125.28.
-                    preciocondescConIVA = IEPS + vPrecio + aplicaiva * (IEPS + vPrecio) * vMontoIVA2
+                    preciocondescConIVA = IEPS + vPrecio + aplicaiva * (IEPS + vPrecio) * vTasaIVA
 
 
                     'fin del Sacar Iva
@@ -276,7 +276,7 @@ Partial Public Class frmCompras
                                             .Parameters.AddWithValue("@PrecioConIVA", preciocondescConIVA)
 
                                             .Parameters.AddWithValue("@IEPS", IEPS)
-                                            .Parameters.AddWithValue("@PorcientoIEPS", vMontoIEPS2 * 100)
+                                            .Parameters.AddWithValue("@PorcientoIEPS", vTasaIEPS * 100)
                                             .Parameters.AddWithValue("@ClaveUnidad", vUnidad)
                                             .Parameters.AddWithValue("@ClaveProdServ", vclaveProdServ)
 
@@ -410,8 +410,8 @@ Partial Public Class frmCompras
                     'Aseguramos que inicie en cero
                     Dim vImporteporConceptoIvaTrasladado As Double = 0.0
                     Dim vImporteporConceptoIEPS As Double = 0.0
-                    Dim vMontoIVA2 As Double = 0
-                    Dim vMontoIEPS2 As Double = 0
+                    Dim vTasaIVA As Double = 0
+                    Dim vTasaIEPS As Double = 0
 
                     'Puede que el xml no haya sido tomado desde un xml.h, si no que se puso la opcion en pdf. Entonces el codigo quedara vacio por la falta de url
                     vDescripcion = XNode.Attribute("Descripcion").Value
@@ -447,24 +447,24 @@ Partial Public Class frmCompras
                             vTasaCuota = XNode1.Attribute("TasaOCuota").Value
                             If vImpuesto = "002" Then
                                 vImporteporConceptoIvaTrasladado = vImporteporConcepto
-                                vMontoIVA2 = vTasaCuota
+                                vTasaIVA = vTasaCuota
                             End If
                             If vImpuesto = "003" Then
                                 vImporteporConceptoIEPS = vImporteporConcepto
-                                vMontoIEPS2 = vTasaCuota
+                                vTasaIEPS = vTasaCuota
                             End If
                         End If
                     Next
 
                     Dim preciocondescConIVA As Double = 0.0
                     Dim aplicaiva As Integer = 0
-                    Dim IEPS As Double = vPrecio * vMontoIEPS2
+                    Dim IEPS As Double = vPrecio * vTasaIEPS
                     If vImporteporConceptoIvaTrasladado > 0 Then
                         aplicaiva = 1
                     End If
                     ' Same stacking as the code-based path: IEPS on the net price, then IVA on
                     ' price plus IEPS when IVA applies.
-                    preciocondescConIVA = IEPS + vPrecio + aplicaiva * (IEPS + vPrecio) * vMontoIVA2
+                    preciocondescConIVA = IEPS + vPrecio + aplicaiva * (IEPS + vPrecio) * vTasaIVA
 
 
                     'fin del Sacar Iva
@@ -504,7 +504,7 @@ Partial Public Class frmCompras
                                             .Parameters.AddWithValue("@PrecioConIVA", preciocondescConIVA)
 
                                             .Parameters.AddWithValue("@IEPS", IEPS)
-                                            .Parameters.AddWithValue("@PorcientoIEPS", vMontoIEPS2 * 100)
+                                            .Parameters.AddWithValue("@PorcientoIEPS", vTasaIEPS * 100)
                                             .Parameters.AddWithValue("@ClaveUnidad", vUnidad)
                                             .Parameters.AddWithValue("@ClaveProdServ", vclaveProdServ)
 
