@@ -12,7 +12,7 @@ Partial Public Class frmCompras
 
     ''' <summary>A number shown with "$" or thousands separators, as the total boxes hold them.</summary>
     Private Function fnImporte(ByVal Texto As String) As Double
-        Return Val(CStr(Texto).Replace("$", "").Replace(",", "").Trim)
+        Return Val(Texto.Replace("$", "").Replace(",", "").Trim)
     End Function
 
     Private Function ValidaCamposDetalle() As Boolean
