@@ -342,13 +342,13 @@ Partial Public Class frmCotizaciones
         aIEPS = Math.Round(TotalIEPS, 6)
 
 
-        txtSubTotalSinDesc.Text = Format(CDbl(aSTot), "c")
-        txtTotalDescuento.Text = Format(CDbl(aDesc), "c")
-        txtSubTotalConDesc.Text = Format(CDbl(aSDesc), "c")
-        txtTotalIVA.Text = Format(CDbl(aIVA), "c")
-        txtTotal.Text = Format(CDbl(aTOT), "c")
-        txtCosto.Text = Format(CDbl(aTotCosto), "c")
-        txtTotalIEPS.Text = Format(CDbl(aIEPS), "c")
+        txtSubTotalSinDesc.Text = Format(aSTot, "c")
+        txtTotalDescuento.Text = Format(aDesc, "c")
+        txtSubTotalConDesc.Text = Format(aSDesc, "c")
+        txtTotalIVA.Text = Format(aIVA, "c")
+        txtTotal.Text = Format(aTOT, "c")
+        txtCosto.Text = Format(aTotCosto, "c")
+        txtTotalIEPS.Text = Format(aIEPS, "c")
 
 
         Dim convertidor As New Numalet
