@@ -42,7 +42,7 @@ Public Class frmEmpresaExpedicion
     Private Sub dgExpedicion_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgExpedicion.CellClick
         Try
             If dgExpedicion.RowCount > 0 AndAlso e.RowIndex >= 0 Then
-                FillControlsOnSelectRow(dgExpedicion, hsFields, CType(Me, Form))
+                FillControlsOnSelectRow(dgExpedicion, hsFields, Me)
                 strOptType = "U"
             End If
         Catch ex As Exception
@@ -66,7 +66,7 @@ Public Class frmEmpresaExpedicion
     End Sub
 
     Private Sub btnLimpiar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiar.Click
-        AddItem(dgExpedicion, hsFields, CType(Me, Form))
+        AddItem(dgExpedicion, hsFields, Me)
         strOptType = String.Empty
         txtidEmpresa.Text = DatosEmpresa.idEmpresa
     End Sub
@@ -74,12 +74,12 @@ Public Class frmEmpresaExpedicion
     Private Sub btnGuardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardar.Click
         Try
             Using cn As New SqlConnection(StringConection)
-                If ValidateInfo(hsFields, CType(Me, Form), String.Empty, DatosEmpresa.Nombre) Then
+                If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                     If String.IsNullOrEmpty(strOptType) Then
                         txtidEmpresaExpedicion.Text = "0"
-                        CreateItem(hsFields, strTableName, CType(Me, Form), cn)
+                        CreateItem(hsFields, strTableName, Me, cn)
                     Else
-                        UpdateItem(dgExpedicion, hsFields, strTableName, CType(Me, Form), cn, DatosEmpresa.Nombre)
+                        UpdateItem(dgExpedicion, hsFields, strTableName, Me, cn, DatosEmpresa.Nombre)
                     End If
                     btnLimpiar.PerformClick()
                     btnBuscar.PerformClick()

@@ -100,7 +100,7 @@ Public Class frmHologramasDanados
         Try
             If CType(sender, DataGridView).RowCount > 0 Then
                 Select Case CType(e.KeyValue, Integer)
-                    Case 38, 40, 13, 33, 34 ' Up, Down, Enter, Pageup, Pagedown
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown ' Up, Down, Enter, Pageup, Pagedown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                         strOptType = "U"
                 End Select

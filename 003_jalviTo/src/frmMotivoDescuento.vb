@@ -43,7 +43,7 @@ Public Class frmMotivoDescuento
                 ' Handled on KeyUp so the grid's current row has already moved when the controls
                 ' are filled.
                 Select Case e.KeyValue
-                    Case 38, 40, 13, 33, 34 ' Arriba, Abajo, Enter, RePag, AvPag
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown ' Arriba, Abajo, Enter, RePag, AvPag
                         datos.FillControlsOnSelectRow(CType(sender, DataGridView), hsFields, Me)
                         strOptType = "U"
                         ' Reset after the fill for the same reason: filling the text box marks the

@@ -330,7 +330,7 @@ Partial Public Class frmObra
             If CType(sender, DataGridView).RowCount > 0 Then
                 intKey = e.KeyValue
                 Select Case intKey
-                    Case 38, 40, 13, 33, 34
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                         txtViaticos.Text = dgObra.Rows(dgObra.SelectedCells(1).RowIndex).Cells.Item("Viaticos").Value
                         txtAcumulado.Text = dgObra.Rows(dgObra.SelectedCells(1).RowIndex).Cells.Item("Acumulado").Value

@@ -161,7 +161,7 @@ Public Class frmPagosComisiones
             If CType(sender, DataGridView).RowCount > 0 Then
                 Select Case e.KeyValue
                     ' Up, Down, Enter, PageUp and PageDown load the selected row into the editors.
-                    Case 38, 40, 13, 33, 34
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         FillControlsOnSelectRow(sender, hsFields, Me)
                         txtidFacturaComision.Text = vidFacturaComision
                         strOptType = "U"

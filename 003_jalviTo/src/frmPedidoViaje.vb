@@ -112,9 +112,9 @@ Public Class frmPedidoViaje
             If CType(sender, DataGridView).RowCount > 0 Then
                 Dim iRowIndex As Integer = dgPedidoViaje.SelectedCells(1).RowIndex
                 Dim nKey As Integer = e.KeyValue
-                ' Reloads the fields only after Up (38), Down (40), Enter (13), PageUp (33) or
-                ' PageDown (34). Other keys leave them as they are.
-                If nKey = 38 Or nKey = 40 Or nKey = 13 Or nKey = 33 Or nKey = 34 Then
+                ' Reloads the fields only after Up, Down, Enter, PageUp or
+                ' PageDown. Other keys leave them as they are.
+                If nKey = Keys.Up Or nKey = Keys.Down Or nKey = Keys.Enter Or nKey = Keys.PageUp Or nKey = Keys.PageDown Then
                     FillControlsOnSelectRow(sender, hsFields, Me)
                     strOptType = "U"
                 End If

@@ -126,7 +126,7 @@ Public Class frmProductoCodigo
                 Select Case e.KeyValue
                     ' Up, Down, Enter, PageUp and PageDown load the selected row into the
                     ' controls, just as a click does.
-                    Case 38, 40, 13, 33, 34
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                         strOptType = "U"
                 End Select

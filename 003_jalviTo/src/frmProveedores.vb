@@ -312,7 +312,7 @@ Public Class frmProveedores
                 Select Case e.KeyValue
                     ' These are Up, Down, Enter, Page Up and Page Down, the keys that move the
                     ' selected row.
-                    Case 38, 40, 13, 33, 34
+                    Case Keys.Up, Keys.Down, Keys.Enter, Keys.PageUp, Keys.PageDown
                         datos.FillControlsOnSelectRow(sender, hsFields, Me)
                         cbPais.SelectedValue = txtClavePais.Text
                         cbEstado.SelectedValue = txtClaveEstado.Text

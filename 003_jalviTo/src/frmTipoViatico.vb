@@ -81,12 +81,7 @@ Public Class frmTipoViatico
         Try
             If CType(sender, DataGridView).RowCount > 0 Then
                 keyCode = e.KeyValue
-                ' [Down]: 40
-                ' [Up]: 38
-                ' [Enter]: 13
-                ' [PageDwn]: 34
-                ' [PageUp]: 33
-                If keyCode = 38 Or keyCode = 40 Or keyCode = 13 Or keyCode = 33 Or keyCode = 34 Then
+                If keyCode = Keys.Up Or keyCode = Keys.Down Or keyCode = Keys.Enter Or keyCode = Keys.PageUp Or keyCode = Keys.PageDown Then
                     '# Llenamos los controles con los datos del Grid.
                     datos.FillControlsOnSelectRow(CType(sender, DataGridView), hsFields, Me)
                     '# Seteamos la operación
