@@ -3,9 +3,8 @@ Imports System.IO
 Imports System.Xml
 
 ''' <summary>
-''' The customs-agency invoice's start, look-ups, lines, totals, checks, clearing and saving, and
-''' the complements its stamping adds: the members its other pieces call and the buttons that
-''' nothing handled, as in the core invoice screen.
+''' The customs-agency invoice's start, look-ups, lines, totals, checks, clearing and saving, the
+''' complements its stamping adds and the handlers of its buttons, as in the core invoice screen.
 ''' </summary>
 Partial Public Class frmFacturaAduana33
 

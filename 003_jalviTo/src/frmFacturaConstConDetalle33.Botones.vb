@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The construction estimate's start, client look-up, field checks, clearing, saving and
-''' printing: the members its other pieces call and the buttons that nothing handled.
+''' printing, and the handlers of its buttons.
 ''' </summary>
 Partial Public Class frmFacturaConstConDetalle33
 

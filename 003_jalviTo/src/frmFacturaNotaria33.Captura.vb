@@ -5,7 +5,7 @@ Imports System.Xml
 ''' <summary>
 ''' The notary's invoice: its start, look-ups, totals, checks, clearing and saving (with the
 ''' notaries' complement data and the provision), the CFDI 3.3 file and the notaries' complement
-''' that stamping adds, and the buttons that nothing handled.
+''' that stamping adds, and the handlers of its buttons.
 ''' </summary>
 Partial Public Class frmFacturaNotaria33
 

@@ -6,9 +6,9 @@ Imports ClassCFDi_RALNEZO_V32
 Imports ClassCFDiv33
 
 ''' <summary>
-''' The restaurant invoice's clearing, saving, CFDI building, stamping and printing: the buttons
-''' that nothing handled; the CFDI is built from the lines as the split invoice builds it, without
-''' the tip, which is no part of the voucher.
+''' The restaurant invoice's clearing, saving, CFDI building, stamping and printing, with the
+''' handlers of their buttons; the CFDI is built from the lines as the split invoice builds it,
+''' without the tip, which is no part of the voucher.
 ''' </summary>
 Partial Public Class frmFacturaRestaurant33
 

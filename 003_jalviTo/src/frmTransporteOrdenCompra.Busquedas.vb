@@ -3,7 +3,7 @@ Imports System.IO
 Imports ClassDatos
 
 ''' <summary>
-''' The transport order's missing members: the next order number, saving a new order with its
+''' The transport order's next order number, saving a new order with its
 ''' lines, and the handlers of its buttons, lookup grids and entry boxes.
 ''' </summary>
 Partial Public Class frmTransporteOrdenCompra
