@@ -713,10 +713,10 @@ Partial Class frmContaConfiguracion
         Me.cbSNCF.Size = New System.Drawing.Size(55, 22)
         Me.cbSNCF.TabIndex = 21
         Me.cbSNCF.Tag = "SNCF"
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeDefaults()
+        Me.InitializeOcultos()
+        Me.InitializeFormatos()
+        Me.InitializeEjecutivo()
     End Sub
 
     Friend WithEvents RadPanelBar1 As Telerik.WinControls.UI.RadPanelBar

@@ -5,7 +5,7 @@ Partial Class frmContaConfiguracion
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeOcultos()
         Me.cbPrecioPorNumero.FormattingEnabled = True
         Me.cbPrecioPorNumero.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.cbPrecioPorNumero.Location = New System.Drawing.Point(198, 242)

@@ -5,7 +5,7 @@ Partial Class frmProductos
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeTabAdicionales()
         '
         'lblTieneLote
         '

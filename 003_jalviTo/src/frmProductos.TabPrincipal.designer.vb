@@ -5,7 +5,7 @@ Partial Class frmProductos
     'Se puede modificar mediante el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeTabPrincipal()
         '
         'txtPorcentajePrecio19
         '

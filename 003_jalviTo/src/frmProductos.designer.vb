@@ -855,10 +855,10 @@ Partial Class frmProductos
         '
         Me.txtPorcentajePrecio19.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!)
         Me.txtPorcentajePrecio19.Location = New System.Drawing.Point(364, 118)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeTabPrincipal()
+        InitializeTabAdicionales()
+        InitializeTabPrecios()
+        InitializeFormulario()
     End Sub
 
     Private components As System.ComponentModel.IContainer
