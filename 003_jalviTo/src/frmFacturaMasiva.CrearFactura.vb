@@ -908,7 +908,7 @@ Partial Public Class frmFacturaMasiva
         Dim TasaIvaNeto As Double
 
         Dim ClaveUnidadADM As String
-        Dim ClaveUnidadSAT As String
+        Dim vUnidadTexto As String
 
 
         ImporteConcepto = CDbl(txtTotal.Text.Replace("$", "").Replace(",", ""))
@@ -965,11 +965,11 @@ Partial Public Class frmFacturaMasiva
             conceptos = New ComprobanteConcepto
             cve = dgPlantilla.Rows(r).Cells("clUnidadMedida").Value.ToString().Split("|")
             ClaveUnidadADM = cve(0)
-            ClaveUnidadSAT = ""
+            vUnidadTexto = ""
             If cve.Length > 1 Then
-                ClaveUnidadSAT = cve(1)
+                vUnidadTexto = cve(1)
             End If
-            conceptos.Unidad = ClaveUnidadSAT
+            conceptos.Unidad = vUnidadTexto
             conceptos.Cantidad = Format(CDbl(dgPlantilla.Rows(r).Cells("clCantidad").Value), CantidadCerosParaFormatCantidad)
             conceptos.ClaveProdServ = dgPlantilla.Rows(r).Cells("clClaveProdServ").Value 'ClaveProdServ
             conceptos.ClaveUnidad = cve(0).Trim

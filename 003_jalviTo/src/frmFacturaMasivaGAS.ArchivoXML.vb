@@ -60,7 +60,7 @@ Partial Public Class frmFacturaMasivaGAS
         Dim TasaIvaNeto As Double
 
         Dim ClaveUnidadADM As String
-        Dim ClaveUnidadSAT As String
+        Dim vUnidadTexto As String
 
 
         ' Importe arrives as a string and is converted to Double under the current culture.
@@ -134,11 +134,11 @@ Partial Public Class frmFacturaMasivaGAS
             ' ClaveUnidad still takes the first part, trimmed.
             cve = dgPlantilla.Rows(r).Cells("clUnidadMedida").Value.ToString().Split("|")
             ClaveUnidadADM = cve(0)
-            ClaveUnidadSAT = ""
+            vUnidadTexto = ""
             If cve.Length > 1 Then
-                ClaveUnidadSAT = cve(1)
+                vUnidadTexto = cve(1)
             End If
-            conceptos.Unidad = ClaveUnidadSAT
+            conceptos.Unidad = vUnidadTexto
             ' The number of decimals in Cantidad comes from CantidadCerosParaFormatCantidad.
             conceptos.Cantidad = Format(CDbl(dgPlantilla.Rows(r).Cells("clCantidad").Value), CantidadCerosParaFormatCantidad)
             conceptos.ClaveProdServ = dgPlantilla.Rows(r).Cells("clClaveProdServ").Value 'ClaveProdServ

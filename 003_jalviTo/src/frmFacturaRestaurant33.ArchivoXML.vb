@@ -333,11 +333,11 @@ Partial Public Class frmFacturaRestaurant33
 
                 ArrConcep = dgDetalle.Rows(i).Cells("clUnidadMedida").Value.ToString().Split("|"c)
                 vUnidad = ArrConcep(0)
-                Dim vUnidadMedida As String = ""
-                If ArrConcep.Length > 1 Then vUnidadMedida = ArrConcep(1)
+                Dim vUnidadTexto As String = ""
+                If ArrConcep.Length > 1 Then vUnidadTexto = ArrConcep(1)
 
                 If arrDatosCliente(4) <> "XAXX010101000" Then
-                    Concepto.Unidad = vUnidadMedida
+                    Concepto.Unidad = vUnidadTexto
                 End If
 
                 Concepto.Cantidad = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), CantidadCerosParaFormatCantidad))
@@ -448,7 +448,7 @@ Partial Public Class frmFacturaRestaurant33
                             Conceptoparte.ClaveProdServ = dgDetalle.Rows(i).Cells("clClaveProdServ").Value
                             Conceptoparte.NoIdentificacion = dgDetalle.Rows(i).Cells("clIdentificador").Value
                             Conceptoparte.Cantidad = CDec(Format(CDbl(dgDetalle.Rows(i).Cells("clCantidad").Value), "0.000000"))
-                            Conceptoparte.Unidad = vUnidadMedida
+                            Conceptoparte.Unidad = vUnidadTexto
                             Dim vConParteProducto As String
                             vConParteProducto = dgDetalle.Rows(i).Cells("clProducto").Value.ToString().Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "").Replace("®", "").Replace("™", "")
                             If vConParteProducto.Length > 1000 Then
