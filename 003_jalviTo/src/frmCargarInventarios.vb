@@ -318,8 +318,7 @@ Public Class frmCargarInventarios
                 _cmd.Connection = _conn
                 Try
                     _cmd.CommandText = "Select isnull(Existencia,0) as Existencia from Productos Where idProducto =  " & idProd.ToString()
-                    Dim existencia As Double = CDbl(_cmd.ExecuteScalar())
-                    Return existencia
+                    Return CDbl(_cmd.ExecuteScalar())
                 Catch ex As Exception
                 Finally
                     If _conn.State = ConnectionState.Open Then
