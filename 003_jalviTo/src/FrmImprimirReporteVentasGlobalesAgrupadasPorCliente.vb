@@ -21,8 +21,8 @@ Public Class frmImprimirReporteVentasGlobalesAgrupadasPorCliente
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         ' The pickers' short-date text goes through FechaISO before it is sent as a string
         ' parameter.
-        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString())
-        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString())
+        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Dim Cnn As New SqlConnection(StringConection)
 
         Try

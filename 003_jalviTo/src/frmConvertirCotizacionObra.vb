@@ -107,7 +107,7 @@ Public Class frmConvertirCotizacionObra
     End Sub
 
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
         ' The end date is moved forward one day, so a final date of 25/06 sends 26/06 and quotes
         ' from the whole of 25/06 can fall inside the range.
         fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString)

@@ -67,7 +67,7 @@ Public Class frmDatosNomina33
 
         If txtFechaFinalPago.Text.Trim.Replace(" ", "").Length = 10 And _
                     txtFechaInicialPago.Text.Trim.Replace(" ", "").Length = 10 Then
-            NumDiasPagados = DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text.ToString), CDate(txtFechaFinalPago.Text.ToString)) + 1
+            NumDiasPagados = DateDiff(DateInterval.Day, CDate(txtFechaInicialPago.Text), CDate(txtFechaFinalPago.Text)) + 1
             If NumDiasPagados <= 0 Then
                 ShowErrorMessage("La fecha inicial no puede ser posterior a la fecha final.", DatosEmpresa.Nombre)
                 Exit Sub

@@ -43,8 +43,8 @@ Public Class frmFacturasCliente
 
                 ' ToShortDateString drops the time of day, so only the picked dates reach the
                 ' query.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 sStr.Append("SELECT F.idFactura,F.idEmpresa ,F.idTipoDocumento,TD.TipoDocumento,F.idCliente")
                 sStr.Append(",C.Nombre as NombreCliente, F.idFormaPago,F.idMetodoPago")

@@ -18,10 +18,10 @@ Public Class frmImprimirEstadisticasVentas
     Private Sub btnImprimir_Click(sender As System.Object, e As System.EventArgs) Handles btnImprimir.Click
 
         'deterimar rango de fechas
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
         ' ToShortDateString drops the time of day and follows the current culture's short date
         ' format. That string is what FechaISO receives.
-        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString)
+        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
 
         Using Sql_Command As SqlConnection = New SqlConnection(StringConection)
             Dim StoredProcedure As String = "SPEstadisticaVentas"

@@ -41,8 +41,8 @@ Public Class frmImprimirMovimientosCuentaBancos
         End If
 
         ' Only the date part is sent, so the time of day held by the pickers is dropped.
-        Me.fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        Me.fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        Me.fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        Me.fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using cn As New SqlConnection(StringConection)
             Dim cmdText As String

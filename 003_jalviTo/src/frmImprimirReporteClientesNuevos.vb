@@ -21,8 +21,8 @@ Public Class frmImprimirReporteClientesNuevos
     Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
         ' ToShortDateString drops the time and follows the current culture's format; that text is
         ' what FechaISO receives.
-        ld_FechaIni = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        ld_FechaFin = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        ld_FechaIni = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        ld_FechaFin = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Dim cn As New SqlClient.SqlConnection(StringConection)
         Dim Tablas(0) As String

@@ -20,8 +20,8 @@ Public Class frmImprimirReporteClientesSinVentas
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         ' Dates reach the procedure as text of at most 20 characters, in whatever form FechaISO
         ' returns for the short date string.
-        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Using cnx As New SqlConnection(StringConection)
             Dim params(3) As SqlParameter
             Dim dsDatos As New DataSet

@@ -18,8 +18,8 @@ Public Class frmImprimirReporteVentasProductosAgrupadasPorCliente
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         ' Only the date part is kept, in the current culture's short format, before FechaISO
         ' converts it. The procedure receives text (VarChar 20), not a datetime.
-        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        ld_FechaIni = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        ld_FechaFin = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Dim lo_Conexion As New SqlConnection(StringConection)
 
         Try

@@ -23,8 +23,8 @@ Public Class frmReportMedicamentoReceta
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' Only the date part is passed on, so the pickers' time of day never reaches the
                 ' query.
-                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim cSQL As New StringBuilder
 
@@ -55,8 +55,8 @@ Public Class frmReportMedicamentoReceta
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
         GC.Collect()
     End Sub

@@ -36,8 +36,8 @@ Public Class frmReportVentasConExistencias
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString follows the current culture, so FechaISO receives that
                 ' culture's short date text.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
                 fidTipoProducto = CStr(cbFamilia.SelectedValue)
                 Dim strSQL As New StringBuilder
                 strSQL.Append("EXEC SPVentasProductosConExistencia ")
@@ -71,8 +71,8 @@ Public Class frmReportVentasConExistencias
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
-        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
+        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
         fidTipoProducto = CStr(cbFamilia.SelectedValue)
         GC.Collect()
     End Sub

@@ -68,7 +68,7 @@ Public Class frmReporteCobros
             Dim Sql As StringBuilder
             btnBuscar.Cursor = Cursors.WaitCursor
 
-            fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+            fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
 
             FormaPago = cbFormaPago.SelectedValue.ToString().Trim()
             Comisionista = cbComisionista.SelectedValue
@@ -76,14 +76,14 @@ Public Class frmReporteCobros
             TipoDocumento = cbTipoDocumento.SelectedValue
             CuentaBanco = cbCuentaBanco.SelectedValue
             If rbFechaDeposito.Checked = True Then
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString())
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
                 Filtro = "1"
             Else
                 ' For capture date the upper bound is the day after the chosen final date. For
                 ' example, a final date of 25/06 sends 26/06. For deposit date the chosen date
                 ' itself is sent. Filtro tells SPCobros which date to compare: "1" is deposit and
                 ' "2" is capture. btnImprimir_Click builds the same bound and must stay in step.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString().ToString())
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString())
                 Filtro = "2"
             End If
             Sql = New StringBuilder()
@@ -175,7 +175,7 @@ Public Class frmReporteCobros
     End Sub
 
     Private Sub btnImprimir_Click(sender As System.Object, e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
         FormaPago = cbFormaPago.SelectedValue.ToString()
 
         Dim idUsuario As Integer = ModuleGenerales.idUsuario
@@ -188,10 +188,10 @@ Public Class frmReporteCobros
         Cobrador = cbCobrador.SelectedValue
 
         If rbFechaDeposito.Checked = True Then
-            fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString())
+            fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
             Filtro = "1"
         Else
-            fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString().ToString())
+            fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString())
             Filtro = "2"
         End If
 

@@ -50,7 +50,7 @@ Public Class frmReporteCobrosPuntoVenta
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 FormaPago = cbFormaPago.SelectedValue.ToString.Trim
                 Comisionista = cbComisionista.SelectedValue
                 TipoDocumento = cbTipoDocumento.SelectedValue
@@ -58,13 +58,13 @@ Public Class frmReporteCobrosPuntoVenta
                 If rbFechaDeposito.Checked Then
                     ' Filtro tells SPCobros which date to filter on: "1" for deposit date, "2" for
                     ' capture date.
-                    fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString())
+                    fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                     Filtro = "1"
                 Else
                     ' With the capture-date filter the end bound sent is one day past the chosen
                     ' final date (final 15/03 sends 16/03). The deposit-date filter sends the
                     ' chosen date unchanged.
-                    fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString())
+                    fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
                     Filtro = "2"
                 End If
 
@@ -127,17 +127,17 @@ Public Class frmReporteCobrosPuntoVenta
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         ' This repeats the parameter building in btnBuscar_Click, so the printed report matches
         ' the grid. Keep both in step.
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString())
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
         FormaPago = cbFormaPago.SelectedValue.ToString.Trim
         Comisionista = cbComisionista.SelectedValue
         TipoDocumento = cbTipoDocumento.SelectedValue
         CuentaBanco = "0"
 
         If rbFechaDeposito.Checked Then
-            fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString())
+            fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
             Filtro = "1"
         Else
-            fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString())
+            fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
             Filtro = "2"
         End If
 

@@ -44,8 +44,8 @@ Public Class frmReporteComisionesPagadas
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 ' Only the date part is sent, so the time of day from Now is dropped.
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
                 l_idCom = Me.cbComisionista.SelectedValue
 
                 Dim sel As New Text.StringBuilder

@@ -43,8 +43,8 @@ Public Class frmReporteComisionesPorPagar
         Using cnx As New SqlClient.SqlConnection(StringConection)
             Try
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 ' A SelectedValue of 0 is what btnPagos_Click treats as not filtered to one agent.
                 l_idCom = Me.cbComisionista.SelectedValue

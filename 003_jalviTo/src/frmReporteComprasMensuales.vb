@@ -33,8 +33,8 @@ Public Class frmReporteComprasMensuales
             Try
                 ' Both bounds keep only the date part of the pickers; the range goes to the query
                 ' as ISO strings.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim SQL As New StringBuilder
 
@@ -86,8 +86,8 @@ Public Class frmReporteComprasMensuales
     Private Sub btnImprimir_Click(sender As System.Object, e As System.EventArgs) Handles btnImprimir.Click
         ' Dates and filters are read from the controls again, so the printout follows what is on
         ' screen even if Buscar was not pressed since.
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Dim FrmS As New frmImprimirReporteComprasMensuales(fInicial, fFinal, cbTipoProducto.SelectedValue, cbAlmacen.SelectedValue)
         FrmS.StartPosition = FormStartPosition.CenterScreen
         FrmS.ShowDialog()

@@ -39,10 +39,10 @@ Public Class frmReporteComprasPeriodo
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' The final date goes forward one day and loses its time; for a chosen 25/06 the
                 ' procedure receives 26/06 at midnight.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString)
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
                 ' With no document type selected, SelectedValue is Nothing and the exception goes
                 ' to the message in the Catch.
                 TipoDoc = cbTipoDocumento.SelectedValue.ToString

@@ -47,10 +47,10 @@ Public Class frmReporteComprasPorPagar
 
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' The final date is sent as the next day with its time dropped. For example, a
                 ' picker showing the 15th sends the 16th.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString.ToString)
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToShortDateString)
                 ' With no selection in either combo this throws; the catch shows the message and
                 ' the grid keeps its previous rows.
                 TipoDoc = cbTipoDocumento.SelectedValue.ToString

@@ -38,8 +38,8 @@ Public Class frmReporteComprobantesPagoCancelados
             Try
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
                 Dim query As New StringBuilder
                 query.Append("EXEC SPComprobantesPagoEmitidosYCancelados ")

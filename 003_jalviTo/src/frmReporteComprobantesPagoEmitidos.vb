@@ -45,8 +45,8 @@ Public Class frmReporteComprobantesPagoEmitidos
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 ' Only the date part is passed, so the time of day in the pickers is dropped.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
 
                 Dim top As New StringBuilder
                 top.Append("EXEC SPComprobantesPagoEmitidosYCancelados ")

@@ -37,8 +37,8 @@ Public Class frmReporteComprobantesPagoPendientes
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time, so both bounds are sent as whole dates.
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
                 Dim sQl As New System.Text.StringBuilder
                 sQl.Append("EXEC SPFacturasPendientesComplementoPago ")
                 sQl.Append("@FechaInicial = '").Append(fInicial).Append("' ")

@@ -45,8 +45,8 @@ Public Class frmReporteContratosProximosVencer
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 'Construir la fecha inicial y final del reporte en formato ISO
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim strSQL As New System.Text.StringBuilder
                 strSQL.Append("EXEC SPContratosProximosVencer ")

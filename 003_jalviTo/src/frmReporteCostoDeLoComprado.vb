@@ -36,10 +36,10 @@ Public Class frmReporteCostoDeLoComprado
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
                 ' The end date is sent one day later, so a final date of the 25th goes as the
                 ' 26th; ToShortDateString drops the time of day first.
-                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, Me.dtpFechaFinal.Value).ToShortDateString.ToString)
+                fFinal = FechaISO(DateAdd(DateInterval.Day, 1, Me.dtpFechaFinal.Value).ToShortDateString)
 
                 Dim sql As New System.Text.StringBuilder
                 sql.Append("EXEC SPCostoDeLoComprado ")

@@ -70,8 +70,8 @@ Public Class frmReporteCostoDeLoVendido
 
                 ' The date is cut to its short date before conversion, so the time of day never
                 ' reaches the query.
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
                 vGanancia = cbGanancia.SelectedValue
                 vAlmacen = cbAlmacen.SelectedValue
@@ -162,8 +162,8 @@ Public Class frmReporteCostoDeLoVendido
         End If
         ' The filters are read again from the controls, so printing uses what is on screen now,
         ' not what the last search used.
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         vGanancia = cbGanancia.SelectedValue
         vAlmacen = cbAlmacen.SelectedValue

@@ -66,7 +66,7 @@ Public Class frmReporteCotizacionesPeriodo
 
                 ' Only the date part of the start picker is used, so the lower bound begins at the
                 ' start of that day.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
                 ' The upper bound is the day after the chosen end date. For example, an end date
                 ' of 25 June is sent as 26 June, with the picker's time of day kept.
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString())

@@ -34,8 +34,8 @@ Public Class frmReporteEspecialUtilidad
 
                 ' ToShortDateString drops the time, so the final date reaches the procedure as a
                 ' day only.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' The warehouse is read from the combo at search time, while the family comes only
                 ' from the change handler.
                 vAlmacen = cbAlmacen.SelectedValue

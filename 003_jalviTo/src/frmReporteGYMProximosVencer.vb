@@ -43,8 +43,8 @@ Public Class frmReporteGYMProximosVencer
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time and follows the current thread culture, not the
                 ' pickers' es-MX culture; FechaISO receives that text.
-                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim sbSQLstring As StringBuilder = New StringBuilder
                 sbSQLstring.Append("EXEC SPGYMProximosVencer ")

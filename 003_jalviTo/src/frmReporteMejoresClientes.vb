@@ -41,8 +41,8 @@ Public Class frmReporteMejoresClientes
 
                 ' ToShortDateString drops the time of day, so only the date part reaches the
                 ' query.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim strSQl As New StringBuilder
                 strSQl.Append("EXEC SPreporteMejoresClientes ")

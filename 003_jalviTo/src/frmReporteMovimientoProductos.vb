@@ -40,8 +40,8 @@ Partial Public Class frmReporteMovimientoProductos
             Try
                 ' ToShortDateString drops the time of day, so only the date part reaches FechaISO
                 ' for both ends of the range.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 Dim strQuery As New StringBuilder
 
@@ -108,8 +108,8 @@ Partial Public Class frmReporteMovimientoProductos
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
         ' Printing re-reads the pickers and combos rather than the grid, so the report follows the
         ' current filters even if Buscar was not pressed since they changed.

@@ -41,7 +41,7 @@ Public Class frmReporteNotasCreditoCanceladasPeriodo
 
                 ' The dates, type and company are stored so that printing reuses the last searched
                 ' range, not whatever the pickers show afterwards.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' The day after the chosen final date is sent, e.g. a final date of 25/06 sends
                 ' 26/06.
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString)

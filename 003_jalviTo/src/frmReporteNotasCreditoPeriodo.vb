@@ -56,8 +56,8 @@ Public Class frmReporteNotasCreditoPeriodo
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 ' ToShortDateString drops the time part, so only the picked day reaches the query.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
 
                 TipoDoc = CType(cbTipoDocumento.SelectedValue, String)
                 Comisionista = CType(cbComisionista.SelectedValue, String)

@@ -35,8 +35,8 @@ Public Class frmReporteObrasPresupuestos
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
                 ' Only the short-date text of each picker is passed on, so the time of day is
                 ' dropped from both ends of the range.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString().ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString())
                 Dim cadena As New StringBuilder
                 cadena.Append("EXEC SPVentasProductosConExistencia ")
                 cadena.Append("@FechaInicial = '").Append(fInicial).Append("' ")

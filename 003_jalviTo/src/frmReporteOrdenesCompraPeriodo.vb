@@ -45,8 +45,8 @@ Public Class frmReporteOrdenesCompraPeriodo
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' The time part is dropped, so only calendar dates are sent to the procedure.
-                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 Dim str As New StringBuilder
                 str.Append("EXEC SPOrdenesCompraPorFecha ")
                 str.Append("@FechaInicial = '")

@@ -44,8 +44,8 @@ Public Class frmReportePagoComisiones
                 Dim strConsulta As System.Text.StringBuilder
                 Try
                     btnBuscar.Cursor = Cursors.WaitCursor
-                    fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                    fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                    fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                    fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                     strConsulta = New System.Text.StringBuilder
 
                     strConsulta.Append("EXEC SPPagosComisiones ")

@@ -39,8 +39,8 @@ Public Class frmReportePagos
             Try
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
                 ' Only the date part is sent, so the time on the pickers is ignored.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 TipoDoc = cbTipoDocumento.SelectedValue.ToString()
                 Dim squeryClientesSaldo As New StringBuilder
                 squeryClientesSaldo.Append("EXEC SPPagos ")

@@ -39,8 +39,8 @@ Public Class frmReportePedidosPeriodo
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time of day, so only whole days reach the procedure.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' These values are kept in fields, not locals, so that printing reuses the values
                 ' of the last search.
                 Usuario = cbUsuarios.SelectedValue.ToString

@@ -35,8 +35,8 @@ Public Class frmReportePuntoVentaProductosVendidos
 
                 btnBuscar.Cursor = Cursors.WaitCursor
                 'Convertimos a formato ISO (YYYY/MM/DD)
-                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 fidUsuario = cbUsuario.SelectedValue
                 Dim sql As New StringBuilder
                 sql.Append("EXEC SPReportePuntoVentaProductosVendidos ")
@@ -82,8 +82,8 @@ Public Class frmReportePuntoVentaProductosVendidos
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
         'Convertimos a formato ISO (YYYY/MM/DD)
-        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
         fidUsuario = cbUsuario.SelectedValue
         ' Dates and user are read again from the controls, so the printout follows the current
         ' filters even if the grid was loaded with earlier ones.

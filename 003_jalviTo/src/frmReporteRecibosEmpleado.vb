@@ -25,8 +25,8 @@ Public Class frmReporteRecibosEmpleado
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 Dim query As New StringBuilder
-                Dim FechaInicialISO = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                Dim FechaFinalISO = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                Dim FechaInicialISO = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                Dim FechaFinalISO = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 query.Append("EXEC SPNominaRecibosEmpleadoPorFecha ")
                 query.Append("@FechaInicial = '").Append(FechaInicialISO).Append("' ")
                 query.Append(",@FechaFinal = '").Append(FechaFinalISO).Append("' ")

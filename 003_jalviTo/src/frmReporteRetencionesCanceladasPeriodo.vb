@@ -39,8 +39,8 @@ Public Class frmReporteRetencionesCanceladasPeriodo
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' Only the date part is kept; the time of the pickers is dropped.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 Dim sSQL As New Text.StringBuilder
                 sSQL.Append("EXEC SPRetencionesCanceladasPorFecha ")
                 sSQL.Append("@FechaInicial = '")

@@ -39,8 +39,8 @@ Public Class frmReporteRetencionesPeriodo
         Using cn As New SqlClient.SqlConnection(StringConection)
             Try
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
                 Dim sql As New Text.StringBuilder
                 sql.Append("EXEC SPRetencionesPorFecha ")

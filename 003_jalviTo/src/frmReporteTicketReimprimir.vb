@@ -59,8 +59,8 @@ Public Class frmReporteTicketReimprimir
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 'Se hacen las validaciones necesarias
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 TipoDoc = cbTipoDocumento.SelectedValue.ToString
                 Proceso = "0"
 

@@ -40,8 +40,8 @@ Public Class frmReporteVendedorComisionesFamilia
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time of day, so both ends of the range are passed as
                 ' dates only.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 fidTipoProducto = cbFamilia.SelectedValue
                 fidComisionista = cbComisionista.SelectedValue
                 fidUsuario = cbUsuario.SelectedValue
@@ -142,8 +142,8 @@ Public Class frmReporteVendedorComisionesFamilia
 
         ' The filters are read again from the controls, so printing uses what is shown now, even
         ' if Buscar was not pressed after a change.
-        Me.fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        Me.fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        Me.fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        Me.fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Me.fidTipoProducto = cbFamilia.SelectedValue
         Me.fidComisionista = cbComisionista.SelectedValue
         Me.fidUsuario = cbUsuario.SelectedValue

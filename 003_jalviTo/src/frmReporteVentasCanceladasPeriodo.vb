@@ -44,7 +44,7 @@ Public Class frmReporteVentasCanceladasPeriodo
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time of day, so the range starts at the beginning of
                 ' the chosen first day.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
                 ' One day is added so records from the chosen final day fall inside the range; a
                 ' final date of 25/06 is sent as 26/06.
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString())

@@ -28,8 +28,8 @@ Public Class frmReporteVentasCliente
                 btnBuscar.Cursor = Cursors.WaitCursor
 
                 ' Only the short date text is sent, so the time of day from the picker is dropped.
-                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' Empty or non-numeric text makes CInt throw, and the message is shown through the
                 ' Catch below.
                 fImporte = CInt(txtPrecio.Text)
@@ -83,8 +83,8 @@ Public Class frmReporteVentasCliente
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = ModuleGenerales.FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = ModuleGenerales.FechaISO(dtpFechaFinal.Value.ToShortDateString)
         ' Removes thousands separators and a dollar sign before parsing, so "$1,500" becomes 1500.
         Try
             fImporte = CInt(txtPrecio.Text.Replace(",", "").Replace("$", ""))

@@ -50,8 +50,8 @@ Public Class frmReporteVentasComisionista
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time, so dtpFechaFinal = Now sends only today's
                 ' date.
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
                 ' If no salesperson is selected, SelectedValue is Nothing and this line throws;
                 ' the Catch below turns that into an error message.
                 Usu = If(cbComisionista.SelectedValue.ToString() = "0", "", cbComisionista.SelectedValue.ToString())

@@ -44,8 +44,8 @@ Public Class frmReporteVentasConUnidadConversion
 
                 ' The time of day is dropped before conversion, so only the calendar dates reach
                 ' the query.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' === Consulta del SP =================================================================
                 Dim sql1 As New StringBuilder
                 sql1.Append("EXEC SPVentasProductosUnidadConversion ")

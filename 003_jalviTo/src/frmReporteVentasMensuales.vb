@@ -28,8 +28,8 @@ Public Class frmReporteVentasMensuales
     Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnBuscar.Click
         Using Conexion As New SqlConnection(StringConection)
             Try
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' The same rows as the printout: invoices with Estatus 'A', lines not returned; a
                 ' family or warehouse of 0 turns that filter off.
                 Dim query As String = "Select isnull(F.Serie,'')+ cast(F.Folio as varchar(50)) as Folio," & _
@@ -71,8 +71,8 @@ Public Class frmReporteVentasMensuales
     End Sub
 
     Private Sub btnImprimir_Click(sender As System.Object, e As System.EventArgs) Handles btnImprimir.Click
-        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
         Dim FrmS As New frmImprimirReporteVentasMensuales(fInicial, fFinal, CLng(Val(cbTipoProducto.SelectedValue)), CLng(Val(cbAlmacen.SelectedValue)))
         FrmS.StartPosition = FormStartPosition.CenterScreen
         FrmS.ShowDialog()

@@ -69,8 +69,8 @@ Public Class frmReporteVentasParaRutas
                 ' Only the date part is sent, because ToShortDateString drops the time. A range of
                 ' 1 to 15 March therefore covers both days in full only if the stored procedure
                 ' treats the final date as inclusive.
-                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
                 ' These fields keep the values from the last search. Printing reuses them, so it
                 ' follows the last search, not what the combos show now.
                 Comisionista = Me.cbComisionista.SelectedValue

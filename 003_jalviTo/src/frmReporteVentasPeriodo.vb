@@ -68,8 +68,8 @@ Public Class frmReporteVentasPeriodo
 
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
 
-                fInicial = FechaISO((Me.dtpFechaInicial.Value).ToShortDateString.ToString)
-                fFinal = FechaISO((Me.dtpFechaFinal.Value).ToShortDateString.ToString)
+                fInicial = FechaISO((Me.dtpFechaInicial.Value).ToShortDateString)
+                fFinal = FechaISO((Me.dtpFechaFinal.Value).ToShortDateString)
                 TipoDoc = cbTipoDocumento.SelectedValue.ToString
                 Comisionista = cbComisionista.SelectedValue
                 Proceso = cbProcesoTempladora.SelectedValue

@@ -42,8 +42,8 @@ Public Class frmReporteVentasUsuario
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' Only the short date text reaches FechaISO, so the time of day is dropped.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 ' "0" is the --TODOS-- row: every user.
                 Usu = If(cbUsuario.SelectedValue.ToString = "0", "", cbUsuario.SelectedValue.ToString)
                 Dim SQL = New StringBuilder()

@@ -25,8 +25,8 @@ Public Class frmReportesProveedor
     Private Sub lblReporteFacturasPorPagar_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblReporteFacturasPorPagar.LinkClicked
         ' ToShortDateString uses the current thread culture, not the pickers' es-MX Culture, so
         ' FechaISO gets the date in whatever format the machine uses, without the time of day.
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString().ToString())
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString())
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString())
         ' The ID comes back from the hidden text box; this report takes it as Integer, the other
         ' two as text.
         Dim frm As New frmImprimirReporteFacturasPorPagar(fInicial, fFinal, CInt(Me.txtidProveedor.Text))
@@ -38,8 +38,8 @@ Public Class frmReportesProveedor
     End Sub
 
     Private Sub lblReporteMovimientos_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblReporteMovimientos.LinkClicked
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString().ToString())
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString())
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString())
         Dim frm As New frmImprimirReporteMovimientosProveedor(fInicial, fFinal, Me.txtidProveedor.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()
@@ -49,8 +49,8 @@ Public Class frmReportesProveedor
     End Sub
 
     Private Sub lblReporteFacturasRecibidas_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblReporteFacturasRecibidas.LinkClicked
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString().ToString())
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString().ToString())
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString())
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString())
         Dim frm As New frmImprimirReportefacturasProveedor(fInicial, fFinal, Me.txtidProveedor.Text)
         frm.StartPosition = FormStartPosition.CenterScreen
         frm.ShowDialog()

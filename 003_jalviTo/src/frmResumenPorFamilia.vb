@@ -58,8 +58,8 @@ Public Class frmResumenPorFamilia
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time part, so each bound is a whole date.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 Dim strSQL As New StringBuilder
                 strSQL.Append("EXEC SPMovimientosPorFamilia ")
                 strSQL.Append("@FechaInicial = '")

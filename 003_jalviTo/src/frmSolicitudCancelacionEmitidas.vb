@@ -52,7 +52,7 @@ Public Class frmSolicitudCancelacionEmitidas
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
                 ' ToShortDateString drops the time part, so the start bound is midnight of the
                 ' chosen day.
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
                 ' One day is added to the final date so the whole selected day lies inside the
                 ' range; a final date of 25 June is sent as 26 June.
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString)

@@ -40,7 +40,7 @@ Public Class frmSolicitudCancelacionRecibidas
         Using dbConexion As New SqlConnection(StringConection)
             Try
                 Me.btnBuscar.Cursor = Cursors.WaitCursor
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString().ToString())
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString())
                 fFinal = FechaISO(DateAdd(DateInterval.Day, 1, dtpFechaFinal.Value).ToString)
                 vEstatus = Estat
                 Dim sql As New Text.StringBuilder

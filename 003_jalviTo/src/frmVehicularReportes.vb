@@ -46,8 +46,8 @@ Public Class frmVehicularReportes
     Private Sub ReporteCartaMensual()
         ' ToShortDateString formats with the thread's current culture, not the pickers' es-MX
         ' culture, so FechaISO receives the machine's short-date layout and only the date part.
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         ' The connection is disposed at End Using; the report still shows afterwards because its
         ' data was copied into the DataSet table, not read through the connection.
@@ -90,8 +90,8 @@ Public Class frmVehicularReportes
     End Sub
 
     Private Sub DetalleHologramas()
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using conection As SqlClient.SqlConnection = New SqlClient.SqlConnection(StringConection)
             Dim param As SqlClient.SqlParameter()
@@ -126,8 +126,8 @@ Public Class frmVehicularReportes
     End Sub
 
     Private Sub HologramasDanados()
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using conection As SqlClient.SqlConnection = New SqlClient.SqlConnection(StringConection)
             Dim param As SqlClient.SqlParameter()
@@ -161,8 +161,8 @@ Public Class frmVehicularReportes
     End Sub
 
     Private Sub CorteCaja()
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using conection As SqlClient.SqlConnection = New SqlClient.SqlConnection(StringConection)
             Dim param As SqlClient.SqlParameter()
@@ -196,8 +196,8 @@ Public Class frmVehicularReportes
     End Sub
 
     Private Sub ResumenHologramas()
-        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString.ToString)
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fInicial = FechaISO(Me.dtpFechaInicial.Value.ToShortDateString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using conection As SqlClient.SqlConnection = New SqlClient.SqlConnection(StringConection)
             Dim param As SqlClient.SqlParameter()
@@ -232,7 +232,7 @@ Public Class frmVehicularReportes
     Private Sub Consolidado()
         ' The consolidated report covers one day only, the final date, sent as @Fecha; the initial
         ' date picker plays no part here.
-        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString.ToString)
+        fFinal = FechaISO(Me.dtpFechaFinal.Value.ToShortDateString)
 
         Using conection As SqlClient.SqlConnection = New SqlClient.SqlConnection(StringConection)
             Dim param As SqlClient.SqlParameter()

@@ -44,8 +44,8 @@ Public Class frmVentasFamiliaSubFamilia
         Using oConn As New SqlClient.SqlConnection(StringConection)
             Try
                 btnBuscar.Cursor = Cursors.WaitCursor
-                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString.ToString)
-                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString.ToString)
+                fInicial = FechaISO(dtpFechaInicial.Value.ToShortDateString)
+                fFinal = FechaISO(dtpFechaFinal.Value.ToShortDateString)
                 fTipoProducto = CStr(cbTipoProducto.SelectedValue)
                 fAlmacen = CStr(cbAlmacen.SelectedValue)
                 Dim sb As New Text.StringBuilder
