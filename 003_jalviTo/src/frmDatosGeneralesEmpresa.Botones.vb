@@ -45,10 +45,10 @@ Partial Public Class frmDatosGeneralesEmpresa
                 iExForm.ShowDialog()
                 Dim R As String = iExForm.DefaultResponse
                 iExForm.Dispose()
-                ' Only an exact match shows the hidden controls. Cancelling or typing anything
-                ' else does nothing. Each control's visibility is flipped, so entering the code
-                ' again hides them.
-                If R = "123456" Then
+                ' Only an exact match of the ClaveMostrarOcultos setting in the program's config shows
+                ' the hidden controls. Cancelling or typing anything else does nothing. Each control's
+                ' visibility is flipped, so entering the code again hides them.
+                If String.Equals(R, System.Configuration.ConfigurationManager.AppSettings("ClaveMostrarOcultos")) Then
                     lblPuntoVenta.Visible = Not lblPuntoVenta.Visible
                     cbEsPuntoVenta.Visible = Not cbEsPuntoVenta.Visible
                     lblidSYBERIA.Visible = Not lblidSYBERIA.Visible

@@ -71,9 +71,9 @@ Partial Public Class frmPrincipal
                 InBox.ShowDialog()
                 PASS = InBox.DefaultResponse
                 InBox.Dispose()
-                ' Only this exact text opens the users screen. Any other entry, including an empty
-                ' one, shows the error instead.
-                If (PASS = "<ADMIN_PASSWORD>") Then
+                ' Only the exact text of the ClaveUsuarios setting in the program's config opens the
+                ' users screen. Any other entry, including an empty one, shows the error instead.
+                If String.Equals(PASS, System.Configuration.ConfigurationManager.AppSettings("ClaveUsuarios")) Then
                     Dim frmU As New frmUsuarios
                     frmU.StartPosition = FormStartPosition.CenterScreen
                     frmU.ShowDialog()
