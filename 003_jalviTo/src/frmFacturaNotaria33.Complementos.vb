@@ -350,6 +350,7 @@ Partial Public Class frmFacturaNotaria33
             If TieneDatosImpuestosLocales(txtidFacturaNotaria.Text.Trim) Then
                 If Not AgregarComplementoImpuestosLocales(archivoXML) Then
                     datos.ShowErrorMessage("Error al agregar el complemento de impuestos locales", DatosEmpresa.Nombre)
+                    File.Delete(RutaAplicacion + "pkey.key.pem")
                     Exit Sub
                 End If
             End If
@@ -377,7 +378,7 @@ Partial Public Class frmFacturaNotaria33
                 doci.Save(archivoXML)
             End If
             If TieneComplementoPagos(txtidFacturaNotaria.Text.Trim) Then
-                If Not AgregarComplementoPagos(archivoXML) Then Exit Sub
+                If Not AgregarComplementoPagos(archivoXML) Then File.Delete(RutaAplicacion + "pkey.key.pem") : Exit Sub
                 Dim doci As New XmlDocument
                 doci.Load(archivoXML)
                 ' The prefix searched here must match the "pago10" prefix given in
@@ -403,6 +404,7 @@ Partial Public Class frmFacturaNotaria33
             txtCadenaOriginal.Text = GeneraCadenaOriginal33(archivoXML, rutaCadenaOriginal)
 
             Dim sello As String = CrearSello33()
+            File.Delete(RutaAplicacion + "pkey.key.pem")
             ' Line feeds are stripped so the seal is stored and applied as one unbroken line.
             txtSelloDigital.Text = sello.Replace(vbLf, "")
             AplicarSello33(archivoXML, txtSelloDigital.Text)
@@ -432,6 +434,7 @@ Partial Public Class frmFacturaNotaria33
             End Using
         Else
             ShowErrorMessage("Error al crear archivo XML", DatosEmpresa.Nombre)
+            File.Delete(RutaAplicacion + "pkey.key.pem")
             Exit Sub
         End If
 

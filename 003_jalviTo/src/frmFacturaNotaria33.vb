@@ -297,7 +297,7 @@ Partial Public Class frmFacturaNotaria33
 
         Dim archivo As StreamWriter
         ' The key file is deleted and rewritten so it always holds the current certificate's
-        ' private key.
+        ' private key. It is deleted again when the save ends, so it is not left behind.
         If IO.File.Exists(RutaAplicacion & "pkey.key.pem") Then
             IO.File.Delete(RutaAplicacion & "pkey.key.pem")
         End If
@@ -356,6 +356,7 @@ Partial Public Class frmFacturaNotaria33
         Else
             datos.ShowErrorMessage("Información incompleta en los datos de la " + cbTipoDocumento.Text, DatosEmpresa.Nombre)
         End If
+        IO.File.Delete(RutaAplicacion & "pkey.key.pem")
         ' The cursor is reset here only; the early exits above happen before the wait cursor is
         ' set.
         Cursor.Current = Cursors.Default

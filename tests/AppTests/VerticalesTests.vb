@@ -337,9 +337,12 @@ Public Class VerticalesTests
                         Assert.Equal("4521", CStr(fac.Leer("SELECT NotariaEscritura FROM Facturas WHERE idFactura = @p0", idFactura)))
                         Assert.Equal("COMP010101AB1", CStr(fac.Leer("SELECT RFC FROM FacturasNotaria_DatosAdquiriente WHERE idFactura = @p0", idFactura)))
                         Assert.Equal(1500000D, CDec(fac.Leer("SELECT MontoOperacion FROM FacturasNotaria_DatosOperacion WHERE idFactura = @p0", idFactura)))
+                        ' The private key written for the seal is not left in the program folder.
+                        Assert.False(File.Exists(RutaAplicacion & "pkey.key.pem"))
 
                         FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
                         Dim uuid As String = CStr(fac.Leer("SELECT UUID FROM Facturas WHERE idFactura = @p0", idFactura))
+                        Assert.False(File.Exists(RutaAplicacion & "pkey.key.pem"))
                         Dim xml As New Xml.XmlDocument()
                         xml.LoadXml(File.ReadAllText(frm.txtRutaXML.Text.Replace("\", "/")))
                         Assert.Equal(uuid, CType(xml.GetElementsByTagName("tfd:TimbreFiscalDigital")(0), Xml.XmlElement).GetAttribute("UUID"))
