@@ -498,11 +498,12 @@ Partial Public Class frmFacturaConstConDetalle33
                 cadSQL.Append("SELECT C.idFacturaConstConcepto, C.IdentificadorConcepto, ")
                 cadSQL.Append("C.Descripcion ")
                 cadSQL.Append("FROM FacturasConstConceptos C ")
-                ' "1 = 1" lets the optional filter always begin with "and".
-                cadSQL.Append("Where  1 = 1 ")
+                ' Only the current company's concepts are listed; the optional filter begins with
+                ' "and".
+                cadSQL.Append("Where  C.idEmpresa = @idEmp ")
 
                 ' Text made only of spaces passes the caller's length check but adds no filter
-                ' here, so all concepts are listed.
+                ' here, so all the company's concepts are listed.
                 If txtConcepto.Text.Trim.Length > 0 Then
                     cadSQL.Append(" and (identificadorConcepto like '%")
                     cadSQL.Append(txtConcepto.Text.Trim.Replace("'", "''")).Append("%' ")
@@ -514,7 +515,7 @@ Partial Public Class frmFacturaConstConDetalle33
 
 
                 cadSQL.Append(" ORDER BY C.Descripcion")
-                dgProductos.DataSource = datos.LoadDataSet(cadSQL.ToString, cn)
+                dgProductos.DataSource = datos.LoadDataSet(cadSQL.ToString, {New SqlParameter("@idEmp", DatosEmpresa.idEmpresa)}, cn)
 
                 dgProductos.Columns("idFacturaConstConcepto").Visible = False
                 dgProductos.Columns("IdentificadorConcepto").Width = 150

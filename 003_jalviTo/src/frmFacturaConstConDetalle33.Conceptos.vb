@@ -100,14 +100,14 @@ Partial Public Class frmFacturaConstConDetalle33
                 Using cmd As New SqlCommand
                     With cmd
                         .CommandType = CommandType.Text
-                        ' Matches on the identifier alone, without the idEmpresa filter that
-                        ' fnBuscarConcepto applies. If several companies share an identifier, the
-                        ' first row returned is used.
+                        ' Matches on the identifier within the current company, as
+                        ' fnBuscarConcepto does, so another company's concept is never loaded.
                         .CommandText = "Select idFacturaConstConcepto,idEmpresa,IdentificadorConcepto,Descripcion " &
                                        "FROM FacturasConstConceptos " &
-                                       "WHERE IdentificadorConcepto = @idConc "
+                                       "WHERE IdentificadorConcepto = @idConc and idEmpresa = @idEmp"
 
                         .Parameters.AddWithValue("@idConc", IdentificadorConcep)
+                        .Parameters.AddWithValue("@idEmp", DatosEmpresa.idEmpresa)
 
                         .Connection = cnn
                         .Connection.Open()
@@ -267,7 +267,7 @@ Partial Public Class frmFacturaConstConDetalle33
 
         If ValidaCamposEncabezado() Then
             ' The company-filtered check runs first. Only then are the data loaded through the
-            ' unfiltered overload.
+            ' identifier overload, which applies the same filter.
             If fnBuscarConcepto(txtConcepto.Text) Then
                 arrDatosConcepto = fnDatosConcepto(txtConcepto.Text)
 

@@ -501,6 +501,23 @@ Public Class FacturasVariantesTests
         Assert.Equal(1, CInt(fac.Leer("SELECT COUNT(*) FROM FacturasConstConceptos WHERE IdentificadorConcepto = @p0", "D" & n)))
     End Sub
 
+    <Fact>
+    Public Sub EstimateConceptIsTakenFromTheCompanysOwnCatalogOnly()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Dim concepto As String = "X" & d.Identificador.Substring(3)
+        ' Another company uses the same identifier, and its row comes first.
+        fac.Leer("INSERT INTO FacturasConstConceptos (IdentificadorConcepto, Descripcion, idEmpresa) VALUES (@p0, 'Ajeno', 2)", concepto)
+        fac.Leer("INSERT INTO FacturasConstConceptos (IdentificadorConcepto, Descripcion, idEmpresa) VALUES (@p0, 'Propio', 1)", concepto)
+        Using frm As New frmFacturaConstConDetalle33
+            frm.Show()
+            Application.DoEvents()
+            frm.txtConcepto.Text = concepto
+            Assert.Equal({"Propio"}, frm.dgProductos.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Descripcion").Value)))
+            FacturacionTests.Manejador(frm, "txtConcepto_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)), frm.txtConcepto)
+            Assert.Equal("Propio", frm.lblConcepto.Text)
+        End Using
+    End Sub
+
     ' ---- screens, stamps and servers ----
 
     ''' <summary>Fills a variant screen's header and one line as a user does: document type, client and product picked from their lists.</summary>
