@@ -52,6 +52,7 @@ Public Class frmFacturasCliente
                 sStr.Append(",F.CadenaOriginal,F.SelloDigital,F.PorcentajeDescuento")
                 sStr.Append(",F. SubTotalAntesDescuento ,F.ImporteDescuento, F.ImporteIEPS ")
                 sStr.Append(",F.ImporteIVA,F.ImporteRetIVA, F.ImporteISR,F.Estatus,F.DatosEnvio, F.RutaXML ")
+                sStr.Append(",F.Total, dbo.fnFacturaTotalCobrado(F.idFactura) AS Cobrado, F.Total - dbo.fnFacturaTotalCobrado(F.idFactura) AS Saldo, DATEDIFF(day, F.Fecha, GETDATE()) AS Dias ")
                 sStr.Append("FROM Facturas F, TipoDocumento TD, Cliente C ")
                 sStr.Append("WHERE F.idTipoDocumento = TD.idTipoDocumento AND ")
                 sStr.Append("F.idCliente = C.idCliente AND ")
@@ -63,13 +64,15 @@ Public Class frmFacturasCliente
                 dgFacturas.DataSource = LoadDataSet(sStr.ToString, cnx)
 
                 dgFacturas.Columns("idFactura").Visible = False
-                dgFacturas.Columns("Nombre").Visible = False
-                dgFacturas.Columns("RFC").Visible = False
-                dgFacturas.Columns("EmisorNombre").Visible = False
-                dgFacturas.Columns("Logotipo").Visible = False
+                ' This query returns no Nombre, RFC, issuer or period column: each of those is hidden
+                ' only where present.
+                If dgFacturas.Columns.Contains("Nombre") Then dgFacturas.Columns("Nombre").Visible = False
+                If dgFacturas.Columns.Contains("RFC") Then dgFacturas.Columns("RFC").Visible = False
+                If dgFacturas.Columns.Contains("EmisorNombre") Then dgFacturas.Columns("EmisorNombre").Visible = False
+                If dgFacturas.Columns.Contains("Logotipo") Then dgFacturas.Columns("Logotipo").Visible = False
                 dgFacturas.Columns("RutaXML").Visible = False
-                dgFacturas.Columns("FechaInicial").Visible = False
-                dgFacturas.Columns("FechaFinal").Visible = False
+                If dgFacturas.Columns.Contains("FechaInicial") Then dgFacturas.Columns("FechaInicial").Visible = False
+                If dgFacturas.Columns.Contains("FechaFinal") Then dgFacturas.Columns("FechaFinal").Visible = False
 
                 dgFacturas.Columns("Cobrado").DefaultCellStyle.Format = "c"
                 dgFacturas.Columns("Saldo").DefaultCellStyle.Format = "c"

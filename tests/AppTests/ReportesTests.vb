@@ -648,6 +648,22 @@ Public Class ReportesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AClientsInvoicesListWhatIsOwedOnEach()
+        Dim cliente As Integer = NuevoCliente("Adeudo")
+        Dim venta As Integer = NuevaVenta(cliente, Today, 116, tipo:=TipoNoCFD("ADEUDO"))
+        programa.Valor("INSERT INTO Cobros (idFactura, Cantidad, Fecha) VALUES (@f, 16, @d)", New SqlParameter("@f", venta), New SqlParameter("@d", Today))
+        ' As the Reportes button of the client's row opens it: its Load lists the last month.
+        Using facturas As New frmFacturasCliente(cliente, "Adeudo")
+            Assert.Empty(Mensajes.Atendiendo(Sub()
+                                                 facturas.Show()
+                                                 Application.DoEvents()
+                                             End Sub))
+            Assert.Equal({"116-16=100"}, facturas.dgFacturas.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Val(r.Cells("Total").Value) & "-" & Val(r.Cells("Cobrado").Value) & "=" & Val(r.Cells("Saldo").Value)))
+            facturas.Close()
+        End Using
+    End Sub
+
     Private Shared Sub Exportar(ByVal fuente As Object, ByVal archivo As String)
         Dim documento As ReportDocument = CType(fuente, ReportDocument)
         Dim opciones As ExportOptions = documento.ExportOptions
