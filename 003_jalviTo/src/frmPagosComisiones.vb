@@ -21,16 +21,18 @@ Public Class frmPagosComisiones
     End Sub
 
     ''' <summary>
-    ''' Sums Cantidad over the rows currently in the grid, so a search filtered by document, type or
-    ''' date also changes Total pagado and Saldo. An empty grid gives 0.
+    ''' Sums Cantidad over every payment of this commission invoice, so a search filtered by
+    ''' document, type or date does not change Total pagado and Saldo. No payment gives 0.
     ''' </summary>
     Private Function Total() As Double
-        'Calcula la suma de la columna Cantidad de la grid
-        Dim vRes As Double = 0
-        For i As Integer = 0 To dgPagosComisiones.RowCount - 1
-            vRes += dgPagosComisiones.Rows(i).Cells("Cantidad").Value
-        Next
-        Return vRes
+        'Calcula la suma de los pagos de la factura de comisión
+        Using strConx As New SqlConnection(StringConection)
+            Using cmd As New SqlCommand("SELECT dbo.fnComisionesTotalPagado(@idFacturaComision)", strConx)
+                cmd.Parameters.AddWithValue("@idFacturaComision", vidFacturaComision)
+                strConx.Open()
+                Return CDbl(cmd.ExecuteScalar())
+            End Using
+        End Using
     End Function
 
     Private Sub ActualizaTotalComisionesPagadas()
