@@ -181,6 +181,8 @@ Public Class frmPagosComisiones
         Dim PagoTotal, Total, Importe, PagoAcumulado As Double
         Try
             PagoAcumulado = CDbl(Me.txtTotalPagado.Text.Replace("$", "").Replace(",", ""))
+            ' An edited payment's old amount is in the paid total already; its new amount replaces it.
+            If strOptType = "U" Then PagoAcumulado -= CDbl(dgPagosComisiones.CurrentRow.Cells("Cantidad").Value)
             Total = CDbl(txtTotal.Text.Replace("$", "").Replace(",", ""))
             Importe = CDbl(txtImporte.Text.Replace("$", "").Replace(",", ""))
             PagoTotal = PagoAcumulado + Importe

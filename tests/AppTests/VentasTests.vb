@@ -258,7 +258,7 @@ Public Class VentasTests
     End Sub
 
     <Fact>
-    Public Sub CommissionBalanceCountsEveryPaymentWhateverTheSearch()
+    Public Sub CommissionBalanceCountsEveryPaymentOnceWhateverTheSearch()
         Dim tipo As String = "Pago" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim idFacturaComisionista As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@t); INSERT INTO TipoOperacion (TipoOperacion) VALUES (@t); " &
                                                                    "INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@t, @t, 5, @e, 'A'); " &
@@ -276,7 +276,15 @@ Public Class VentasTests
             frm.txtNumeroDocumento.Text = "T-2"
             frm.btnBuscar.PerformClick()
             Assert.Equal(Format(20, "c"), frm.txtSaldo.Text)
+            ' T-1 corrected from 30 to 40 stays within the 50 of the commission.
+            frm.btnLimpiar.PerformClick()
+            frm.btnBuscar.PerformClick()
+            frm.dgPagosComisiones.CurrentCell = frm.dgPagosComisiones.Rows(0).Cells("Cantidad")
+            Evento(frm.dgPagosComisiones, "OnCellClick", New DataGridViewCellEventArgs(frm.dgPagosComisiones.Columns("Cantidad").Index, 0))
+            frm.txtImporte.Text = "40"
+            Assert.Equal({"Información guardada correctamente."}, Mensajes(Sub() frm.btnGuardar.PerformClick()))
         End Using
+        Assert.Equal(40D, CDec(programa.Valor("SELECT dbo.fnComisionesTotalPagado(@i)", New SqlParameter("@i", idFacturaComisionista))))
     End Sub
 
     <Fact>
