@@ -374,6 +374,8 @@ Public Class NominaTests
                 Dim mensajes = FacturacionTests.Mensajes(Sub() f.btnTimbrar.PerformClick())
                 Dim uuid As String = CStr(Leer("SELECT UUID FROM NOMINA_Movimientos WHERE idNominaMovimiento = @p0", recibo))
                 Assert.True(uuid <> "", String.Join(" | ", mensajes))
+                ' The private key written for the seal is not left in the program folder.
+                Assert.False(IO.File.Exists(RutaAplicacion & "pkey.key.pem"))
                 Assert.Equal(41, CInt(Leer("SELECT Folio FROM NOMINA_Movimientos WHERE idNominaMovimiento = @p0", recibo)))
                 Dim rutaXml As String = CStr(Leer("SELECT RutaXML FROM NOMINA_Movimientos WHERE idNominaMovimiento = @p0", recibo)).Replace("\", "/")
                 Dim xml As New Xml.XmlDocument()
