@@ -47,7 +47,7 @@ Public Class frmVisualizarFactura
         Using cn As New SqlConnection(StringConection)
             Dim strTipoDocumento As String = UCase(fnTipoDoc(ld_idFactura))
 
-            Dim nombreSP As String = "SPFactura"
+            Dim nombreSP As String = If(strTipoDocumento.Contains("PAGO"), "SPImprimeComplementoPagos", "SPFactura")
             Dim tablas(0) As String
             Dim [paramArray](0) As SqlParameter
             Dim ds As New DataSet
@@ -57,7 +57,11 @@ Public Class frmVisualizarFactura
             ' The stored procedure's result is filled into a table named "tbl", the same name the
             ' report source reads, so both must change together.
             SqlHelper.FillDataset(cn, CommandType.StoredProcedure, nombreSP, ds, tablas, [paramArray])
-            Dim rpt = New crNotaVenta()
+            ' As frmImprimirFactura33 chooses: a payment shows the payments report; any other document
+            ' the configured CFDI format when its type is a CFD, else the sales note format.
+            Dim filas As DataRowCollection = ds.Tables("tbl").Rows
+            Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = If(strTipoDocumento.Contains("PAGO"), New crFacturaComplementoPago2017,
+                If(filas.Count > 0 AndAlso fnVerificarSiEsCFD(filas(0)("idTipoDocumento").ToString), FormatoCFDi(), FormatoNotaVenta()))
             rpt.SetDataSource(ds.Tables("tbl"))
             crFactura.ReportSource = rpt
             crFactura.Show()

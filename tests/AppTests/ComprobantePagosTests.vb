@@ -349,7 +349,7 @@ Public Class ComplementoPagosProgramaTests
     ''' keeps its files apart from an earlier run's (the program opens an existing PDF instead of printing).</summary>
     Private Function TipoDocumentoPago() As Integer
         fac.Leer("IF NOT EXISTS (SELECT 1 FROM CatalogoUsoCFDi WHERE ClaveUsoCFDi = 'P01') INSERT INTO CatalogoUsoCFDi (ClaveUsoCFDi, UsoCFDi, PersonaMoral) VALUES ('P01','Por definir','1')")
-        Dim id As Object = fac.Leer("SELECT MIN(idTipoDocumento) FROM TipoDocumento WHERE TipoComprobante = 'pago'")
+        Dim id As Object = fac.Leer("SELECT MIN(T.idTipoDocumento) FROM TipoDocumento T JOIN EmpresaFolios F ON F.idTipoDocumento = T.idTipoDocumento AND F.idEmpresa = 1 WHERE T.TipoComprobante = 'pago'")
         If IsDBNull(id) Then
             id = fac.Leer("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@p0,'pago',1); SELECT CAST(SCOPE_IDENTITY() AS int)", "PAGO " & Guid.NewGuid().ToString("N").Substring(0, 8))
             fac.Leer("INSERT INTO EmpresaFolios (idEmpresa, idTipoDocumento, Serie, FolioInicial, UltimoFolioUsado, Estatus) VALUES (1,@p0,'',1,0,'A')", id)

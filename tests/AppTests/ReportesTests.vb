@@ -664,6 +664,30 @@ Public Class ReportesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnInvoiceWithoutItsPdfIsShownInTheFormatOfItsDocumentType()
+        Dim tipo = Function(nombre As String, comprobante As String) CInt(programa.Valor("INSERT INTO TipoDocumento (TipoDocumento, TipoComprobante, esCFD) VALUES (@n, @c, 1); SELECT CAST(SCOPE_IDENTITY() AS int)",
+                                                                                        New SqlParameter("@n", CatalogosTests.Unico(nombre)), New SqlParameter("@c", comprobante)))
+        Dim cliente As Integer = NuevoCliente("Visor")
+        For Each venta As Integer In {NuevaVenta(cliente, #9/5/1964#, 116, tipo:=tipo("FACTURA ", "ingreso")), NuevaVenta(cliente, #9/6/1964#, 50, tipo:=tipo("PAGO ", "pago"))}
+            programa.Valor("UPDATE Facturas SET RutaXML = @x WHERE idFactura = @f", New SqlParameter("@x", Path.Combine(Path.GetTempPath(), CatalogosTests.Unico("sinpdf") & ".xml")), New SqlParameter("@f", venta))
+        Next
+        Using reporte As New frmReporteCFDiPeriodo
+            Abrir(reporte)
+            reporte.dtpFechaInicial.Value = #9/1/1964#
+            reporte.dtpFechaFinal.Value = #9/30/1964#
+            Assert.Empty(Mensajes.Atendiendo(Sub() reporte.btnBuscar.PerformClick()))
+            ' Ver on a row whose PDF is missing opens the viewer.
+            Dim formatos As New List(Of String)
+            For Each fila As DataGridViewRow In reporte.dgFacturas.Rows.Cast(Of DataGridViewRow)().OrderBy(Function(r) CDec(r.Cells("Total").Value)).ToList()
+                Mensajes.Atendiendo(Sub() FacturacionTests.Manejador(reporte, "dgFacturas_CellContentClick", New DataGridViewCellEventArgs(0, fila.Index), reporte.dgFacturas),
+                                    ventana:=Sub(f) formatos.Add(CType(f, frmVisualizarFactura).crFactura.ReportSource.GetType().Name))
+            Next
+            Assert.Equal({"crFacturaComplementoPago2017", FormatoCFDi().GetType().Name}, formatos)
+            reporte.Close()
+        End Using
+    End Sub
+
     Private Shared Sub Exportar(ByVal fuente As Object, ByVal archivo As String)
         Dim documento As ReportDocument = CType(fuente, ReportDocument)
         Dim opciones As ExportOptions = documento.ExportOptions
