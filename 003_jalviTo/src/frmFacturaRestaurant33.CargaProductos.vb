@@ -72,11 +72,12 @@ Partial Public Class frmFacturaRestaurant33
                     End If
                     If System.IO.File.Exists(vArchivoPDF) Then System.IO.File.Delete(vArchivoPDF)
                 Catch ex As Exception
-                    ' The exception is not rethrown or shown, so a failed cancellation is silent.
-                    ' A failure after the commit (the PDF delete) has nothing to roll back.
+                    ' The error is shown. A failure after the commit (the PDF delete) has nothing
+                    ' to roll back.
                     If trn.Connection IsNot Nothing Then
                         trn.Rollback()
                     End If
+                    ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
                 Finally
                     If cn.State = ConnectionState.Open Then cn.Close()
                 End Try
