@@ -151,12 +151,13 @@ Public Class frmEnviarMailCobranza
 
                     ' create the SMTP client with gmail ssl parameters
                     smtp = New System.Net.Mail.SmtpClient()
-                    ' This is the fixed account used when no company sender address is configured.
+                    ' This is the fixed account used when no company sender address is configured; its
+                    ' password is the ContrasenaCorreoCobranza setting in the program's config.
                     smtp.Host = "smtp.gmail.com"
                     smtp.Port = 587
                     smtp.EnableSsl = True
                     smtp.UseDefaultCredentials = False
-                    smtp.Credentials = New System.Net.NetworkCredential("facturacion@correo-ejemplo.example", "<SMTP_PASSWORD>")
+                    smtp.Credentials = New System.Net.NetworkCredential("facturacion@correo-ejemplo.example", System.Configuration.ConfigurationManager.AppSettings("ContrasenaCorreoCobranza"))
 
                     ' send the message
                     smtp.Send(mmessage)

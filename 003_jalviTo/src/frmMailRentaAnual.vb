@@ -139,7 +139,7 @@ Public Class frmMailRentaAnual
 
                 'Envio del Mail
                 Try
-                    .Credentials = New System.Net.NetworkCredential("facturacion@correo.example", "<PASSWORD>")
+                    .Credentials = New System.Net.NetworkCredential("facturacion@correo.example", System.Configuration.ConfigurationManager.AppSettings("ContrasenaCorreoRentaAnual"))
                     .Send(correo)
                     ShowValidationMessage("Correo enviado con exito.", DatosEmpresa.Nombre)
                     Me.Close()

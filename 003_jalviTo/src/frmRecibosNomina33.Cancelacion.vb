@@ -288,7 +288,7 @@ Partial Public Class frmRecibosNomina33
                             smtp.EnableSsl = True
                             smtp.UseDefaultCredentials = False
                             Try
-                                smtp.Credentials = New System.Net.NetworkCredential("facturacion@proveedor.example", "<SMTP_PASSWORD>")
+                                smtp.Credentials = New System.Net.NetworkCredential("facturacion@proveedor.example", System.Configuration.ConfigurationManager.AppSettings("ContrasenaCorreoNomina"))
                                 smtp.Send(mensaje)
                             Catch ex As SmtpException
                                 ShowErrorMessage(ex.Message, DatosEmpresa.Nombre)
