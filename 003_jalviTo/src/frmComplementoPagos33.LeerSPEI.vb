@@ -191,18 +191,18 @@ Partial Public Class frmComplementoPagos33
         Dim hora As String = txtFecha.Text.Substring(11, txtFecha.Text.Length - 11)
         sSecuencial = hora.Split(CType(":", Char))
 
-        ' A one-digit part is padded differently by position: seconds get a trailing zero, minutes
-        ' become 00, hours become 12. For example, "9:5:3" becomes "12:00:30".
+        ' A one-digit part gets a leading zero, so "9:5:3" becomes "09:05:03". An empty part
+        ' becomes 00, except an empty hour, which becomes 12.
         If sSecuencial(2).Trim.Length < 2 Then
-            sSecuencial(2) = sSecuencial(2).PadRight(2, "0")
+            sSecuencial(2) = sSecuencial(2).Trim.PadLeft(2, "0"c)
 
         End If
         If sSecuencial(1).Trim.Length < 2 Then
-            sSecuencial(1) = "00"
+            sSecuencial(1) = sSecuencial(1).Trim.PadLeft(2, "0"c)
 
         End If
         If sSecuencial(0).Trim.Length < 2 Then
-            sSecuencial(0) = "12"
+            sSecuencial(0) = If(sSecuencial(0).Trim = "", "12", sSecuencial(0).Trim.PadLeft(2, "0"c))
 
         End If
         resultadostr = sSecuencial(0) & ":" & sSecuencial(1) & ":" & sSecuencial(2)

@@ -333,6 +333,17 @@ Public Class ComplementoPagosProgramaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PaymentTimeTypedWithOneDigitPartsKeepsItsValue()
+        Using p As New frmComplementoPagos33("0")
+            FacturacionTests.Mensajes(Sub() p.Show())
+            ' Hour 9, minute 5 and second 3, each typed as one digit.
+            p.txtFecha.Text = "15/03/2024 9 :5 :3"
+            FacturacionTests.Manejador(p, "txtFecha_Leave", EventArgs.Empty)
+            Assert.Equal("15/03/2024 09:05:03", p.txtFecha.Text)
+        End Using
+    End Sub
+
     ''' <summary>A 1,160.00 invoice (1,000 + VAT) to be paid later (PPD, form 99), saved and stamped; despues runs on the open form.</summary>
     Private Function FacturaPPDTimbrada(ByVal d As FacturacionTests.Datos, ByVal despues As Action(Of frmFactura33)) As String
         Using frm As frmFactura33 = fac.NuevaFactura(d, 1, 1000)
