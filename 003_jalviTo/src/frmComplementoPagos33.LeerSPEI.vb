@@ -184,6 +184,8 @@ Partial Public Class frmComplementoPagos33
         Dim resultadofecha As DateTime
         DateTime.TryParse(txtFecha.Text, resultadofecha)
         Dim sSecuencial() As String
+        ' With no date typed the time is not filled in, so adding the payment still asks for it.
+        If txtFecha.Text.Substring(0, 10).Replace("/", "").Trim = "" Then Exit Sub
 
         ' Expects the text to begin with an 11-character date part such as dd/MM/yyyy plus a
         ' space, and the time after it to hold three colon-separated parts. A shorter text or

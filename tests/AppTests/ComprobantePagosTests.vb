@@ -344,6 +344,16 @@ Public Class ComplementoPagosProgramaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PaymentDateLeftEmptyIsStillAskedFor()
+        Using p As New frmComplementoPagos33("0")
+            FacturacionTests.Mensajes(Sub() p.Show())
+            ' The user leaves the date field without typing in it.
+            FacturacionTests.Manejador(p, "txtFecha_Leave", EventArgs.Empty)
+            Assert.Equal({"Teclee fecha y hora del pago."}, FacturacionTests.Mensajes(Sub() p.btnAgregarPago.PerformClick()))
+        End Using
+    End Sub
+
     ''' <summary>A 1,160.00 invoice (1,000 + VAT) to be paid later (PPD, form 99), saved and stamped; despues runs on the open form.</summary>
     Private Function FacturaPPDTimbrada(ByVal d As FacturacionTests.Datos, ByVal despues As Action(Of frmFactura33)) As String
         Using frm As frmFactura33 = fac.NuevaFactura(d, 1, 1000)
