@@ -243,9 +243,9 @@ Public Class frmEditarArticuloCotizaciones
                                 ' porIVA 0.16, porIEPS 0.08 gives IVA 16, IEPS 8 + 1.28 = 9.28,
                                 ' total 125.28.
                                 PrecioIEPS = ((Precio * porIEPS) + ((Precio * porIEPS) * porIVA))
-                                Precio = Precio + PrecioIVA + PrecioIEPS
-                                ' Slot 4 now holds the tax-inclusive price, which tier 0 later
-                                ' uses as is.
+                                If ContaConfiguracion.MostrarPreciosConImpuestos = "1" Then Precio = Precio + PrecioIVA + PrecioIEPS
+                                ' Slot 4 now holds the price with taxes only when prices are shown
+                                ' with them, as the other tiers are; tier 0 later uses it as is.
                                 datosProd(4) = Precio
                                 ' This also writes the price box as a side effect, before the
                                 ' caller overwrites it.

@@ -881,6 +881,24 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub QuoteLineQuantityOutsideThePromotionKeepsThePriceWithoutTax()
+        Dim producto As String = NuevoProducto()
+        Dim id As Integer = CInt(programa.Valor("SELECT idProducto FROM Productos WHERE Identificador = @c", New SqlParameter("@c", producto)))
+        programa.Valor("INSERT INTO ProductoPromocion (idproducto, idPrecio, desde, hasta) VALUES (@p, 1, 10, 20)", New SqlParameter("@p", id))
+        Dim antes As String = ContaConfiguracion.MostrarPreciosConImpuestos
+        ContaConfiguracion.MostrarPreciosConImpuestos = "0"
+        Try
+            Using dialogo As New frmEditarArticuloCotizaciones("1", "100", id)
+                dialogo.Show()
+                dialogo.txtCantidad.Text = "2"
+                Assert.Equal(100D, CDec(dialogo.txtPrecio.Text))
+            End Using
+        Finally
+            ContaConfiguracion.MostrarPreciosConImpuestos = antes
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub GlassQuoteTakesTheAreaAsQuantityIsSavedFoundAndPrinted()
         Dim nombre As String = "Cristal" & Guid.NewGuid().ToString("N").Substring(0, 8)
         NuevoCliente(nombre)
