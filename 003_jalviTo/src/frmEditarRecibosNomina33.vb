@@ -363,9 +363,10 @@ Partial Public Class frmEditarRecibosNomina33
     End Sub
     ''' <summary>
     ''' Makes the grid editable only after a click on one of the listed amount or concept columns.
-    ''' Header clicks (row -1) are ignored, and nothing here sets ReadOnly back to True.
+    ''' Header clicks (row or column -1) are ignored, and nothing here sets ReadOnly back to True.
     ''' </summary>
     Private Sub dgDetallePercepcion_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetallePercepcion.CellClick, dgDetalleDeduccion.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
 
         ' The list includes deduction column names as well as percepción ones.
         If sender.Columns(e.ColumnIndex).Name = "clImportePercepcionGravado" _

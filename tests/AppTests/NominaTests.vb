@@ -601,6 +601,14 @@ Public Class NominaTests
     End Sub
 
     <Fact>
+    Public Sub UnClicEnLaCabeceraDeUnaFilaDePercepcionesSeIgnora()
+        Using editor As New frmEditarRecibosNomina33("0")
+            FacturacionTests.Mensajes(Sub() editor.Show())
+            Assert.Empty(FacturacionTests.Mensajes(Sub() FacturacionTests.Manejador(editor, "dgDetallePercepcion_CellClick", New DataGridViewCellEventArgs(-1, 0), editor.dgDetallePercepcion)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnaRetencionDeDividendosLlevaSuComplementoAlXML()
         Dim n As String = Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
         Dim procesos As Process() = Servidores(IO.Path.Combine(IO.Path.GetTempPath(), "jalvito-dividendos-" & n))
