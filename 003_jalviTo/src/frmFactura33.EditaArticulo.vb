@@ -461,6 +461,7 @@ Partial Public Class frmFactura33
     End Sub
 
     Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If dgDetalle.Columns(e.ColumnIndex).Name = "clIdentificador" Then
             If e.RowIndex >= 0 Then
                 ' The whole grid becomes editable, not just this cell. CellLeave sets it back to

@@ -193,6 +193,15 @@ Public Class FacturacionTests
     End Sub
 
     <Fact>
+    Public Sub ClickOnARowHeaderOfTheLinesLeavesThemReadOnly()
+        Dim d As Datos = Sembrar()
+        Using frm As frmFactura33 = NuevaFactura(d, 2, 100)
+            Assert.Empty(Mensajes(Sub() Manejador(frm, "dgDetalle_CellClick", New DataGridViewCellEventArgs(-1, 0), frm.dgDetalle)))
+            Assert.True(frm.dgDetalle.ReadOnly)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LineIsAddedWithTheLocalTaxBoxLeftEmpty()
         Dim d As Datos = Sembrar()
         Using frm As frmFactura33 = Encabezado(d)
