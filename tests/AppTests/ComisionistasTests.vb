@@ -155,9 +155,15 @@ Public Class ComisionistasTests
 
     ''' <summary>A product of a new family of the same name.</summary>
     Private Function Producto(ByVal nombre As String) As Integer
-        Return CInt(programa.Valor("INSERT INTO TipoProducto (Descripcion, TipoProducto, idEmpresa) VALUES (@n, @n, @e); " &
-                                   "INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioCompra, Existencia, AplicaIVA, Estatus, idTipoProducto) VALUES (@e, @n, @n, 100, 0, 0, 0, 'A', SCOPE_IDENTITY()); SELECT SCOPE_IDENTITY()",
-                                   New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        ' The goal screen never counts families 81 and 114, so a new family is not given those ids.
+        Dim familia As Integer
+        Do
+            familia = CInt(programa.Valor("INSERT INTO TipoProducto (Descripcion, TipoProducto, idEmpresa) VALUES (@n, @n, @e); SELECT SCOPE_IDENTITY()",
+                                          New SqlParameter("@n", CatalogosTests.Unico(nombre)), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa))))
+        Loop While familia = 81 OrElse familia = 114
+        programa.Valor("UPDATE TipoProducto SET Descripcion = @n, TipoProducto = @n WHERE idTipoProducto = @f", New SqlParameter("@n", nombre), New SqlParameter("@f", familia))
+        Return CInt(programa.Valor("INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioCompra, Existencia, AplicaIVA, Estatus, idTipoProducto) VALUES (@e, @n, @n, 100, 0, 0, 0, 'A', @f); SELECT SCOPE_IDENTITY()",
+                                   New SqlParameter("@n", nombre), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@f", familia)))
     End Function
 
     ''' <summary>An invoice of this month by the agent, collected up to the amount given; each line is product, quantity, price, cost, discount.</summary>
