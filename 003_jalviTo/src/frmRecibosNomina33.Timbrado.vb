@@ -102,14 +102,10 @@ Partial Public Class frmRecibosNomina33
                             sw.Close()
                         End Using
                     End If
-                    Dim vCadenaOrigina, texto64 As String
-                    Try
-                        vCadenaOrigina = ModuleSellado.GeneraCadenaOriginal33(lstDatosRecibo.RutaXML, strXSLT)
-                        texto64 = ModuleSellado.CrearSello33()
-                    Finally
-                        ' The key file is not left in the application folder once the seal has run.
-                        File.Delete(ModuleGenerales.RutaAplicacion & "pkey.key.pem")
-                    End Try
+                    Dim vCadenaOrigina As String = ModuleSellado.GeneraCadenaOriginal33(lstDatosRecibo.RutaXML, strXSLT)
+                    Dim texto64 As String = ModuleSellado.CrearSello33()
+                    ' The key file is not left in the application folder once the seal has run.
+                    File.Delete(ModuleGenerales.RutaAplicacion & "pkey.key.pem")
                     ' Line feeds are stripped so the Base64 seal is a single line. That same value
                     ' goes into the XML and the database.
                     Dim texto_2 As String = texto64.Replace(vbLf, "")
