@@ -473,10 +473,10 @@ Partial Public Class frmFactura33
                                 FechaFinalContrato = objSreader("FechaFinalContrato")
                                 PrecioCompra = objSreader("PrecioCompra")
 
-                                ' With an amount but no percentage, the percentage is derived and
-                                ' rounded to two places: 30 / 200 = 0.15.
+                                ' With an amount but no percentage, the percentage is derived
+                                ' unrounded, so the discount recomputed below is the stored one.
                                 If PorcentajeDescuento = 0 And Descuento > 0 Then
-                                    PorcentajeDescuento = Math.Round(Descuento / SubTotalSinDescuento, 2)
+                                    PorcentajeDescuento = Descuento / SubTotalSinDescuento
                                 End If
 
                                 ' The dialog runs modally inside the read loop, so the reader and

@@ -270,6 +270,32 @@ Public Class FacturacionTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DiscountStoredAsAnAmountOnlyIsReloadedAsStored()
+        Dim d As Datos = Sembrar()
+        Using primera As frmFactura33 = NuevaFactura(d, 3, 100)
+            Assert.Empty(Mensajes(Sub() primera.btnGuardar.PerformClick()))
+            ' The line keeps its discount as an amount only: 25 off its 300, no percentage.
+            Leer("UPDATE FacturasDetalle SET PorcentajeDescuento = 0, DescuentoDetalle = 25 WHERE idFactura = @p0", CInt(primera.txtidFactura.Text))
+        End Using
+        Dim frm As frmFactura33 = jalviTo.My.MyProject.Forms.frmFactura33
+        Try
+            frm.Show()
+            Application.DoEvents()
+            Mensajes(Sub() frm.btnBuscar.PerformClick(), enDialogo:=Sub(f)
+                                                                        Dim buscar As frmBuscarFactura33 = CType(f, frmBuscarFactura33)
+                                                                        buscar.txtRFCCliente.Text = d.RFC
+                                                                        buscar.btnBuscar.PerformClick()
+                                                                        buscar.dgFacturas.CurrentCell = buscar.dgFacturas.Rows(0).Cells("Folio")
+                                                                        Manejador(buscar, "dgFacturas_CellDoubleClick", New DataGridViewCellEventArgs(0, 0), buscar.dgFacturas)
+                                                                    End Sub)
+            ' 300 less 25 is 275, plus 16% VAT 319.
+            Assert.Equal({25D, 319D}, {"clDescuento", "clTotal"}.Select(Function(c) CDec(frm.dgDetalle.Rows(0).Cells(c).Value)))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData("Cotizaciones", "idCotizacion", "NumeroCotizacion", Keys.Control Or Keys.T)>
     <InlineData("PedidosCliente", "idPedidoCliente", "NumeroPedidoCliente", Keys.Control Or Keys.D)>
