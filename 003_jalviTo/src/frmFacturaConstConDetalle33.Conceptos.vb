@@ -354,10 +354,13 @@ Partial Public Class frmFacturaConstConDetalle33
         If (dgDetalle.Columns(e.ColumnIndex).Name = "clImporte") Then
             If (e.RowIndex >= 0) Then
                 Dim row As Integer = e.RowIndex
-                ' Cancel returns an empty string. The result is written to the cell as text
-                ' without conversion, and totals are not recalculated here.
+                ' Cancel returns an empty string, which leaves the amount as it was. A number is
+                ' stored as one and the totals are recalculated.
                 Dim i As String = InputBox("Capture importe")
-                sender.Rows(row).Cells("clImporte").Value = i
+                If IsNumeric(i) Then
+                    sender.Rows(row).Cells("clImporte").Value = CDbl(i)
+                    ActualizaTotal()
+                End If
             End If
         End If
 

@@ -518,6 +518,30 @@ Public Class FacturasVariantesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EstimateConceptAmountChangedFromItsCellRecalculatesTheTotals()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Dim concepto As String = "M" & d.Identificador.Substring(3)
+        fac.Leer("INSERT INTO FacturasConstConceptos (IdentificadorConcepto, Descripcion, idEmpresa) VALUES (@p0, 'Cinco al millar', 1)", concepto)
+        Using frm As New frmFacturaConstConDetalle33
+            frm.Show()
+            Application.DoEvents()
+            frm.txtSubTotalSinDescuento.Text = "1000"
+            frm.txtIVA.Text = "16"
+            FacturacionTests.Manejador(frm, "txtSubTotalSinDescuento_Leave", EventArgs.Empty)
+            frm.txtConcepto.Text = concepto
+            FacturacionTests.Manejador(frm, "txtConcepto_KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)), frm.txtConcepto)
+            frm.txtImporte.Text = "5"
+            frm.chkRetenido.Checked = True
+            Assert.Empty(FacturacionTests.Mensajes(Sub() frm.btnAgregarConcepto.PerformClick()))
+            ' The amount's cell double-clicked: 10 typed, then the box cancelled. 1000 + 16% VAT less the 10 withheld.
+            Dim importe As New DataGridViewCellEventArgs(frm.dgDetalle.Columns("clImporte").Index, 0)
+            FacturacionTests.Mensajes(Sub() FacturacionTests.Manejador(frm, "dgDetalle_CellContentDoubleClick", importe, frm.dgDetalle), respuesta:="10")
+            FacturacionTests.Mensajes(Sub() FacturacionTests.Manejador(frm, "dgDetalle_CellContentDoubleClick", importe, frm.dgDetalle))
+            Assert.Equal(1150D, CDec(frm.txtTotalGeneral.Text.Replace("$", "").Replace(",", "")))
+        End Using
+    End Sub
+
     ' ---- screens, stamps and servers ----
 
     ''' <summary>Fills a variant screen's header and one line as a user does: document type, client and product picked from their lists.</summary>
