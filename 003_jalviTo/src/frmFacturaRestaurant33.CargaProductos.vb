@@ -103,6 +103,7 @@ Partial Public Class frmFacturaRestaurant33
     ''' editable. Leaving that cell sets the grid back to read-only.
     ''' </summary>
     Private Sub dgDetalle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If dgDetalle.Columns(e.ColumnIndex).Name = "clIdentificador" Then
             If e.RowIndex >= 0 Then
                 dgDetalle.ReadOnly = False

@@ -206,6 +206,18 @@ Public Class FacturasVariantesTests
     End Sub
 
     <Fact>
+    Public Sub ClickOnARowHeaderOfTheRestaurantLinesLeavesThemReadOnly()
+        Dim d As FacturacionTests.Datos = fac.Sembrar()
+        Using frm As New frmFacturaRestaurant33
+            frm.Show()
+            Application.DoEvents()
+            Assert.Empty(FacturacionTests.Mensajes(Sub() Llenar(frm, d, 1)))
+            Assert.Empty(FacturacionTests.Mensajes(Sub() FacturacionTests.Manejador(frm, "dgDetalle_CellClick", New DataGridViewCellEventArgs(-1, 0), frm.dgDetalle)))
+            Assert.True(frm.dgDetalle.ReadOnly)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConstructionEstimateWithConceptsSignaturesAndPartialServicesIsSavedStampedAndPrinted()
         Dim d As FacturacionTests.Datos = fac.Sembrar()
         Dim n As String = d.Identificador.Substring(3)
