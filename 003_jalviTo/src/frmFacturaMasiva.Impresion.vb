@@ -113,6 +113,7 @@ Partial Public Class frmFacturaMasiva
 
             End If
 
+            FacturaReporteTemp.Close()
             FacturaReporteTemp = Nothing
 
         Finally
@@ -189,6 +190,7 @@ Partial Public Class frmFacturaMasiva
 
             End If
 
+            FacturaReporteTemp.Close()
             FacturaReporteTemp = Nothing
 
         Finally

@@ -705,6 +705,7 @@ Partial Public Class frmFacturaMasivaGAS
 
             End If
 
+            rptFactura.Close()
             rptFactura = Nothing
 
         Finally

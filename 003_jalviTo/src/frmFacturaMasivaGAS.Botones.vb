@@ -76,6 +76,7 @@ Partial Public Class frmFacturaMasivaGAS
                         .Export()
                     End If
                 End If
+                .Close()
             End With
         End Using
 

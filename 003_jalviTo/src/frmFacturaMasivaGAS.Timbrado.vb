@@ -253,6 +253,7 @@ Partial Public Class frmFacturaMasivaGAS
                 End If
             End If
 
+            report.Close()
             report = Nothing
 
         End Using
