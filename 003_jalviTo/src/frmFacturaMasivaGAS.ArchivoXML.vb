@@ -125,8 +125,11 @@ Partial Public Class frmFacturaMasivaGAS
 
         XMLconceptos = New List(Of ComprobanteConcepto)
 
-        ' One concept is emitted per template row, and each row carries the full Importe as
-        ' its own Importe and Base.
+        ' One concept is emitted per template row. Each takes the share of Importe that its row
+        ' has in the template's subtotal, and the last one the remainder, so the concepts add up
+        ' to SubTotal.
+        Dim totalPlantilla As Double = dgPlantilla.Rows.Cast(Of DataGridViewRow)().Sum(Function(f) CDbl(f.Cells("clSubTotalConDesc").Value))
+        Dim restante As Double = precioSinIva
         For r As Integer = 0 To dgPlantilla.Rows.Count - 1
 
             conceptos = New ComprobanteConcepto
@@ -150,7 +153,9 @@ Partial Public Class frmFacturaMasivaGAS
                 textoConcepto = textoConcepto.Substring(0, 999)
             End If
             conceptos.Descripcion = textoConcepto
-            conceptos.Importe = Format(precioSinIva, "0.00")
+            Dim importeRenglon As Double = If(r < dgPlantilla.Rows.Count - 1 AndAlso totalPlantilla <> 0, Round(precioSinIva * CDbl(dgPlantilla.Rows(r).Cells("clSubTotalConDesc").Value) / totalPlantilla, 2), Round(restante, 2))
+            restante -= importeRenglon
+            conceptos.Importe = Format(importeRenglon, "0.00")
             conceptos.NoIdentificacion = dgPlantilla.Rows(r).Cells("clIdentificador").Value 'Identificador
 
             ' ValorUnitario is derived from the formatted Importe and Cantidad strings and
@@ -166,7 +171,7 @@ Partial Public Class frmFacturaMasivaGAS
             tasaIva = dgPlantilla.Rows(r).Cells("clPorcientoIVA").Value
             ImpuestoTraslados = New ComprobanteConceptoImpuestosTraslado
             ImpuestoTraslados.Impuesto = "002"
-            ImpuestoTraslados.Base = Format(precioSinIva, "0.00")
+            ImpuestoTraslados.Base = Format(importeRenglon, "0.00")
             ImpuestoTraslados.Importe = Format(TasaIvaNeto, "0.00")
             ImpuestoTraslados.ImporteSpecified = True
             ImpuestoTraslados.TasaOCuota = Format(tasaIva, "0.000000")

@@ -316,8 +316,9 @@ Partial Public Class frmFacturaMasivaGAS
     End Function
 
     ''' <summary>
-    ''' Builds one INSERT per template row, each with quantity 1 and the full Importe as price and
-    ''' total with IVA 0. For example, Importe 500 and two template rows give two lines of 500 each.
+    ''' Builds one INSERT per template row, each with quantity 1 and IVA 0, and as price and total
+    ''' the share of Importe that the row has in the template's subtotal (the last row takes the
+    ''' remainder). For example, Importe 500 and template rows of 100 and 300 give lines of 125 and 375.
     ''' An empty template gives an empty list. The commands have no connection; the caller must
     ''' attach one and dispose them.
     ''' </summary>
@@ -330,7 +331,12 @@ Partial Public Class frmFacturaMasivaGAS
         Dim vSubTotalReal As Double = Importe - vSubTotal
 
 
+        Dim totalPlantilla As Double = dgPlantilla.Rows.Cast(Of DataGridViewRow)().Sum(Function(f) CDbl(f.Cells("clSubTotalConDesc").Value))
+        Dim restante As Double = vSubTotalConIVA
         For X As Integer = 0 To dgPlantilla.Rows.Count - 1
+            vSubTotalReal = If(X < dgPlantilla.Rows.Count - 1 AndAlso totalPlantilla <> 0, Math.Round(CDbl(Importe) * CDbl(dgPlantilla.Rows(X).Cells("clSubTotalConDesc").Value) / totalPlantilla, 2), Math.Round(restante, 2))
+            vSubTotalConIVA = vSubTotalReal
+            restante -= vSubTotalReal
 
             Dim idProductoCFDi As Integer = dgPlantilla.Rows(X).Cells("clidProducto").Value
             Dim identificador As String = dgPlantilla.Rows(X).Cells("clIdentificador").Value

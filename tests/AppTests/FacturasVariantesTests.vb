@@ -400,6 +400,7 @@ Public Class FacturasVariantesTests
         fac.Leer("UPDATE Cliente SET CodigoCliente = @p0 WHERE RFC = @p1", "G" & n, d.RFC)
         Dim idPlantilla As Integer = CInt(fac.Leer("INSERT INTO PantillaFacturas (idEmpresa, NombrePlantillaFactura, Estatus, idFormaPago, idMetodoPago, idUsoCFDi, idCondicionesPago) VALUES (1, @p0, 'A', '01', 'PUE', 'G03', 0); SELECT CAST(SCOPE_IDENTITY() AS int)", "Gas " & n))
         fac.Leer("INSERT INTO PlantillaFacturaDetalle (idPlantillaFactura, idProducto, Cantidad, PrecioInicial, PrecioFinal, PorcentajeDescuentoDetalle, DescuentoDetalle, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, PorcientoIVA, ImporteIVA, TotalDetalle, Observaciones) VALUES (@p0, @p1, 1, 100, 100, 0, 0, 100, 100, 0, 0, 100, '')", idPlantilla, d.idProducto)
+        fac.Leer("INSERT INTO PlantillaFacturaDetalle (idPlantillaFactura, idProducto, Cantidad, PrecioInicial, PrecioFinal, PorcentajeDescuentoDetalle, DescuentoDetalle, SubTotalSinDescuentoDetalle, SubTotalConDescuentoDetalle, PorcientoIVA, ImporteIVA, TotalDetalle, Observaciones) VALUES (@p0, @p1, 1, 300, 300, 0, 0, 300, 300, 0, 0, 300, '')", idPlantilla, d.idProducto)
         Dim libro As String = Path.Combine(Path.GetTempPath(), "gas-" & n & ".xlsx")
         Using nuevo As New NPOI.XSSF.UserModel.XSSFWorkbook(), archivo As New FileStream(libro, FileMode.Create)
             Dim hoja = nuevo.CreateSheet("Gas")
@@ -429,6 +430,8 @@ Public Class FacturasVariantesTests
                               FacturacionTests.Mensajes(Sub() frm.btnGuardar.PerformClick())
                               Dim idFactura As Integer = CInt(frm.dgDetalle.Rows(0).Cells("clidFactura").Value)
                               Assert.Equal(450.5D, CDec(fac.Leer("SELECT Total FROM Facturas WHERE idFactura = @p0", idFactura)))
+                              ' The two template lines share the client's amount by their weight (100 and 300).
+                              Assert.Equal(450.5D, CDec(fac.Leer("SELECT SUM(TotalDetalle) FROM FacturasDetalle WHERE idFactura = @p0", idFactura)))
                               ' The template has no payment condition; its CFDI use still reaches the invoice.
                               Assert.Equal("G03", CStr(fac.Leer("SELECT usoCFDi FROM Facturas WHERE idFactura = @p0", idFactura)))
                               frm.chkTodos.Checked = True
@@ -436,6 +439,10 @@ Public Class FacturasVariantesTests
                               FacturacionTests.Mensajes(Sub() frm.btnTimbrar.PerformClick())
                               Dim xml As String = CStr(frm.dgDetalle.Rows(0).Cells("clRutaXML").Value)
                               Timbrada(xml, idFactura)
+                              Dim cfdi As New XmlDocument()
+                              cfdi.LoadXml(File.ReadAllText(xml))
+                              Assert.Equal({"112.62", "337.88"}, cfdi.GetElementsByTagName("cfdi:Concepto").Cast(Of XmlElement)().Select(Function(c) c.GetAttribute("Importe")))
+                              Assert.Equal("450.50", cfdi.DocumentElement.GetAttribute("SubTotal"))
                               Dim pdf As String = xml.Replace(".xml", ".pdf").Replace("\", "/")
                               File.Delete(pdf)
                               FacturacionTests.Mensajes(Sub() frm.btnImprimir.PerformClick())
