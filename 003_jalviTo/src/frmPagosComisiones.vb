@@ -208,11 +208,11 @@ Public Class frmPagosComisiones
                 ElseIf strOptType = "U" Then
                     If ValidateInfo(hsFields, Me, String.Empty, DatosEmpresa.Nombre) Then
                         UpdateItem(dgPagosComisiones, hsFields, strTableName, Me, strConx, DatosEmpresa.Nombre)
+                        ' Returns to insert mode only once saved; a refused save stays on the selected row.
+                        strOptType = String.Empty
                         btnLimpiar.PerformClick()
                         btnBuscar.PerformClick()
                     End If
-                    ' Returns to insert mode even when validation fails.
-                    strOptType = String.Empty
                 End If
             End Using
 

@@ -288,6 +288,30 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub CommissionPaymentFixedAfterARefusedSaveIsUpdatedNotAddedAgain()
+        Dim tipo As String = "Pago" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim idFacturaComisionista As Integer = CInt(programa.Valor("INSERT INTO Bancos (Banco) VALUES (@t); INSERT INTO TipoOperacion (TipoOperacion) VALUES (@t); " &
+                                                                   "INSERT INTO Comisionista (CodigoComisionista, Nombre, Porcentaje, idEmpresa, Estatus) VALUES (@t, @t, 5, @e, 'A'); " &
+                                                                   "INSERT INTO FacturaComisionista (idfactura, idComisionista, ImporteComision, idUsuario, Fecha, Estatus, Nivel) VALUES (@f, SCOPE_IDENTITY(), 50, @u, GETDATE(), 'A', '1'); SELECT SCOPE_IDENTITY()",
+                                                                   New SqlParameter("@t", tipo), New SqlParameter("@e", CInt(DatosEmpresa.idEmpresa)), New SqlParameter("@f", NuevaFactura(NuevoCliente("Pagos"), 116)), New SqlParameter("@u", idUsuario)))
+        Using frm As New frmPagosComisiones("Vendedor", CStr(idFacturaComisionista), Format(50, "c"))
+            frm.Show()
+            frm.cbTipoOperacion.SelectedIndex = frm.cbTipoOperacion.FindStringExact(tipo)
+            frm.cbBanco.SelectedIndex = frm.cbBanco.FindStringExact(tipo)
+            frm.txtNumeroDocumento.Text = "T-1"
+            frm.txtImporte.Text = "20"
+            Mensajes(Sub() frm.btnGuardar.PerformClick())
+            frm.dgPagosComisiones.CurrentCell = frm.dgPagosComisiones.Rows(0).Cells("Cantidad")
+            Evento(frm.dgPagosComisiones, "OnCellClick", New DataGridViewCellEventArgs(frm.dgPagosComisiones.Columns("Cantidad").Index, 0))
+            frm.txtNumeroDocumento.Text = ""
+            Assert.Contains("no puede ser blanco", Assert.Single(Mensajes(Sub() frm.btnGuardar.PerformClick())))
+            frm.txtNumeroDocumento.Text = "T-2"
+            Mensajes(Sub() frm.btnGuardar.PerformClick())
+            Assert.Equal({"T-2"}, Celdas(frm.dgPagosComisiones, "NumeroDocumento"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub InvoicesOfTheMonthAlreadyCommissionedAreLockedForTheAgentsSelection()
         Dim libre As Integer = NuevaFactura(NuevoCliente("Mensual"), 2900)
         Dim comisionada As Integer = NuevaFactura(NuevoCliente("Mensual"), 1160)
