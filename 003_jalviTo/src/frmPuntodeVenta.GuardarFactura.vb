@@ -61,10 +61,10 @@ Partial Public Class frmPuntodeVenta
                     ' DivideByZeroException here.
                     DescProducto = Math.Round(TotalDet / cantidad, 6)
                     Precio = Math.Round(TotProducto / cantidad, 6)
-                    ' The rates come from the form text boxes, so every row gets the same rates
-                    ' regardless of its own clPorcientoIVA/clPorcientoIEPS cells. 16 becomes 0.16.
-                    PorcIEPS = Math.Round(CDec(Me.txtPorcientoIEPS.Text) / 100, 6)
-                    PorcIva = Math.Round(CDec(Me.txtIVA.Text) / 100, 6)
+                    ' Each row's own rates, already fractions (0.16), so exempt products stay
+                    ' without IVA or IEPS.
+                    PorcIEPS = Math.Round(CDec(dgDetalle.Rows(i).Cells("clPorcientoIEPS").Value), 6)
+                    PorcIva = Math.Round(CDec(dgDetalle.Rows(i).Cells("clPorcientoIVA").Value), 6)
 
                     Dim iva_ieps As Decimal = Math.Round(PorcIEPS + PorcIva, 6)
                     ' 1 + IVA + IEPS + IVA×IEPS equals (1 + IEPS)(1 + IVA), because IVA is charged

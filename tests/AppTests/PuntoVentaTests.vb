@@ -208,6 +208,38 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub UnTicketConTarjetaDesglosaElIVASoloDeLosProductosQueLoLlevan()
+        Dim idTipoDocumento As Integer
+        Dim codigo As String = Sembrar(idTipoDocumento)
+        Dim exento As String = "E" & codigo
+        Leer("INSERT INTO Productos (idEmpresa, Producto, Identificador, Precio, PrecioConIVA, PrecioCompra, Existencia, Maximo, Minimo, idUnidadMedida, AplicaIVA, Estatus) " &
+             "SELECT 1, @p0, @p0, 10, 10, 5, 20, 1000, 0, idUnidadMedida, 0, 'A' FROM Productos WHERE Identificador = @p1", exento, codigo)
+        Leer("IF NOT EXISTS (SELECT 1 FROM FormaPago33 WHERE ClaveFormaPago = '04') INSERT INTO FormaPago33 (ClaveFormaPago, FormaPago) VALUES ('04','Tarjeta de crédito')")
+        Dim comision As String = ContaConfiguracion.PorcientoComisionTC
+        ContaConfiguracion.PorcientoComisionTC = "3"
+        Try
+            Using caja As New frmContenedorPuntoVenta
+                caja.Show()
+                Application.DoEvents()
+                Dim venta As frmPuntodeVenta = caja.VentaActiva
+                venta.cbTipoDocumento.SelectedValue = idTipoDocumento
+                Agregar(venta, codigo, "1")
+                Agregar(venta, exento, "1")
+                Modales(Sub() venta.btnGuardar.PerformClick(), Con(Of frmCobroPuntoVenta)(Sub(c)
+                                                                                            c.cbFormaPago.SelectedValue = "04"
+                                                                                            c.btnGuardar.PerformClick()
+                                                                                        End Sub))
+            End Using
+        Finally
+            ContaConfiguracion.PorcientoComisionTC = comision
+        End Try
+        ' 3% more by card: 11.60 becomes 11.95, of which 1.65 is IVA; the exempt 10.30 carries none.
+        Dim iva As String = "SELECT d.ImporteIVA FROM FacturasDetalle d JOIN Facturas f ON f.idFactura = d.idFactura WHERE f.idTipoDocumento = @p0 AND d.IdentificadorProducto = @p1"
+        Assert.Equal(1.65, CDbl(Leer(iva, idTipoDocumento, codigo)), 2)
+        Assert.Equal(0.0, CDbl(Leer(iva, idTipoDocumento, exento)), 2)
+    End Sub
+
+    <Fact>
     Public Sub UnTicketSinConceptosOPagadoDeMenosNoSeGuarda()
         Dim idTipoDocumento As Integer
         Dim codigo As String = Sembrar(idTipoDocumento)
